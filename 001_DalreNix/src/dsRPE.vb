@@ -1,0 +1,4 @@
+Namespace DalreNix
+Partial Public Class dsRPE
+End Class
+End Namespace

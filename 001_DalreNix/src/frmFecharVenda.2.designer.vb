@@ -1,0 +1,72 @@
+Namespace DalreNix
+Partial Class frmFecharVenda
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents fraLateral As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents fraVendedor As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents fraCliente As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents fraLordaNor As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pctLogo710x355 As PictureBox
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colcodigo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents colmodelo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colcor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colqtde As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colprecopadrao As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldesconto_v As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colprecoliquido As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colprecototal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblValorPago As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTotalBruto As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colcod_vendapagto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents colvalor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblSaldoPagar As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPedido As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmdPedido As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblNomeCliente As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblVendedor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PedidovendaBindingSource As BindingSource
+    Friend WithEvents DsVenda As Global.DalreNix.dsVenda
+    Friend WithEvents VendapagtoBindingSource As BindingSource
+    Friend WithEvents lblCliente As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PagtovendaBindingSource As BindingSource
+    Friend WithEvents DsCaixa As Global.DalreNix.dsCaixa
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents fraTotalPedido As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmdCashback As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblInicial As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarEditItem2 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents cmdReceber As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdCalcular As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdTroco As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdIniciarVenda As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
+End Class
+End Namespace

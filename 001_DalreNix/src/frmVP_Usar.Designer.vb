@@ -1,0 +1,414 @@
+Namespace DalreNix
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmVP_Usar
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmVP_Usar))
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
+        Me.txtNumero = New DevExpress.XtraEditors.TextEdit()
+        Me.fraNumero = New DevExpress.XtraEditors.PanelControl()
+        Me.SimpleButton3 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GroupControl4 = New DevExpress.XtraEditors.GroupControl()
+        Me.calValor = New DevExpress.XtraEditors.CalcEdit()
+        Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
+        Me.SimpleButton6 = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
+        Me.fraFormas = New DevExpress.XtraEditors.PanelControl()
+        Me.GroupControl7 = New DevExpress.XtraEditors.GroupControl()
+        Me.lblSaldoFinal = New System.Windows.Forms.Label()
+        Me.PanelControl4 = New DevExpress.XtraEditors.PanelControl()
+        Me.fraLabel = New DevExpress.XtraEditors.PanelControl()
+        Me.GroupControl6 = New DevExpress.XtraEditors.GroupControl()
+        Me.lblValidade = New System.Windows.Forms.Label()
+        Me.GroupControl5 = New DevExpress.XtraEditors.GroupControl()
+        Me.lblLoja = New System.Windows.Forms.Label()
+        Me.GroupControl3 = New DevExpress.XtraEditors.GroupControl()
+        Me.lblSaldo = New System.Windows.Forms.Label()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl2.SuspendLayout()
+        CType(Me.txtNumero.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fraNumero, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.fraNumero.SuspendLayout()
+        CType(Me.GroupControl4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl4.SuspendLayout()
+        CType(Me.calValor.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl2.SuspendLayout()
+        CType(Me.fraFormas, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.fraFormas.SuspendLayout()
+        CType(Me.GroupControl7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl7.SuspendLayout()
+        CType(Me.PanelControl4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl4.SuspendLayout()
+        CType(Me.fraLabel, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.fraLabel.SuspendLayout()
+        CType(Me.GroupControl6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl6.SuspendLayout()
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl5.SuspendLayout()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl3.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl1.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl1.Controls.Add(Me.LabelControl1)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(446, 69)
+        Me.GroupControl1.TabIndex = 1
+        Me.GroupControl1.Text = "Operação"
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl1.Appearance.Options.UseFont = True
+        Me.LabelControl1.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LabelControl1.Location = New System.Drawing.Point(2, 22)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Padding = New System.Windows.Forms.Padding(10, 0, 0, 0)
+        Me.LabelControl1.Size = New System.Drawing.Size(442, 45)
+        Me.LabelControl1.TabIndex = 1
+        Me.LabelControl1.Text = "UTILIZAR VALE PRESENTE"
+        '
+        'GroupControl2
+        '
+        Me.GroupControl2.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl2.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl2.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl2.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl2.Controls.Add(Me.txtNumero)
+        Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl2.Location = New System.Drawing.Point(2, 2)
+        Me.GroupControl2.Name = "GroupControl2"
+        Me.GroupControl2.Size = New System.Drawing.Size(378, 60)
+        Me.GroupControl2.TabIndex = 1
+        Me.GroupControl2.Text = "Número do Vale Presente"
+        '
+        'txtNumero
+        '
+        Me.txtNumero.EditValue = ""
+        Me.txtNumero.EnterMoveNextControl = True
+        Me.txtNumero.Location = New System.Drawing.Point(6, 26)
+        Me.txtNumero.Name = "txtNumero"
+        Me.txtNumero.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtNumero.Properties.Appearance.Options.UseFont = True
+        Me.txtNumero.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtNumero.Properties.MaxLength = 20
+        Me.txtNumero.Size = New System.Drawing.Size(366, 28)
+        Me.txtNumero.TabIndex = 2
+        '
+        'fraNumero
+        '
+        Me.fraNumero.Controls.Add(Me.GroupControl2)
+        Me.fraNumero.Controls.Add(Me.SimpleButton3)
+        Me.fraNumero.Dock = System.Windows.Forms.DockStyle.Top
+        Me.fraNumero.Location = New System.Drawing.Point(2, 2)
+        Me.fraNumero.Name = "fraNumero"
+        Me.fraNumero.Size = New System.Drawing.Size(442, 64)
+        Me.fraNumero.TabIndex = 0
+        '
+        'SimpleButton3
+        '
+        Me.SimpleButton3.Appearance.Options.UseTextOptions = True
+        Me.SimpleButton3.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.SimpleButton3.Dock = System.Windows.Forms.DockStyle.Right
+        Me.SimpleButton3.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.SimpleButton3.ImageOptions.SvgImage = CType(resources.GetObject("SimpleButton3.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.SimpleButton3.Location = New System.Drawing.Point(380, 2)
+        Me.SimpleButton3.Name = "SimpleButton3"
+        Me.SimpleButton3.Size = New System.Drawing.Size(60, 60)
+        Me.SimpleButton3.TabIndex = 3
+        Me.SimpleButton3.Text = "Validar"
+        '
+        'GroupControl4
+        '
+        Me.GroupControl4.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl4.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl4.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl4.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl4.Controls.Add(Me.calValor)
+        Me.GroupControl4.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl4.Location = New System.Drawing.Point(2, 2)
+        Me.GroupControl4.Name = "GroupControl4"
+        Me.GroupControl4.Size = New System.Drawing.Size(225, 58)
+        Me.GroupControl4.TabIndex = 5
+        Me.GroupControl4.Text = "Valor Utilizado"
+        '
+        'calValor
+        '
+        Me.calValor.EnterMoveNextControl = True
+        Me.calValor.Location = New System.Drawing.Point(6, 25)
+        Me.calValor.Name = "calValor"
+        Me.calValor.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.calValor.Properties.Appearance.Options.UseFont = True
+        Me.calValor.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.calValor.Properties.DisplayFormat.FormatString = "n2"
+        Me.calValor.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.calValor.Properties.EditFormat.FormatString = "n2"
+        Me.calValor.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.calValor.Properties.MaskSettings.Set("mask", "n2")
+        Me.calValor.Size = New System.Drawing.Size(213, 28)
+        Me.calValor.TabIndex = 6
+        '
+        'PanelControl2
+        '
+        Me.PanelControl2.Controls.Add(Me.SimpleButton6)
+        Me.PanelControl2.Controls.Add(Me.cmdConfirma)
+        Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PanelControl2.Location = New System.Drawing.Point(0, 263)
+        Me.PanelControl2.Name = "PanelControl2"
+        Me.PanelControl2.Size = New System.Drawing.Size(446, 64)
+        Me.PanelControl2.TabIndex = 13
+        '
+        'SimpleButton6
+        '
+        Me.SimpleButton6.Appearance.Options.UseTextOptions = True
+        Me.SimpleButton6.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.SimpleButton6.Dock = System.Windows.Forms.DockStyle.Right
+        Me.SimpleButton6.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.SimpleButton6.ImageOptions.SvgImage = CType(resources.GetObject("SimpleButton6.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.SimpleButton6.Location = New System.Drawing.Point(384, 2)
+        Me.SimpleButton6.Name = "SimpleButton6"
+        Me.SimpleButton6.Size = New System.Drawing.Size(60, 60)
+        Me.SimpleButton6.TabIndex = 15
+        Me.SimpleButton6.Text = "Cancela"
+        '
+        'cmdConfirma
+        '
+        Me.cmdConfirma.Appearance.Options.UseTextOptions = True
+        Me.cmdConfirma.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.cmdConfirma.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdConfirma.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.cmdConfirma.ImageOptions.SvgImage = CType(resources.GetObject("cmdConfirma.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.cmdConfirma.Location = New System.Drawing.Point(2, 2)
+        Me.cmdConfirma.Name = "cmdConfirma"
+        Me.cmdConfirma.Size = New System.Drawing.Size(60, 60)
+        Me.cmdConfirma.TabIndex = 14
+        Me.cmdConfirma.Text = "Confirma"
+        '
+        'fraFormas
+        '
+        Me.fraFormas.Controls.Add(Me.GroupControl7)
+        Me.fraFormas.Controls.Add(Me.GroupControl4)
+        Me.fraFormas.Dock = System.Windows.Forms.DockStyle.Top
+        Me.fraFormas.Location = New System.Drawing.Point(2, 130)
+        Me.fraFormas.Name = "fraFormas"
+        Me.fraFormas.Size = New System.Drawing.Size(442, 62)
+        Me.fraFormas.TabIndex = 4
+        '
+        'GroupControl7
+        '
+        Me.GroupControl7.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl7.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl7.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl7.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl7.Controls.Add(Me.lblSaldoFinal)
+        Me.GroupControl7.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl7.Location = New System.Drawing.Point(227, 2)
+        Me.GroupControl7.Name = "GroupControl7"
+        Me.GroupControl7.Size = New System.Drawing.Size(213, 58)
+        Me.GroupControl7.TabIndex = 12
+        Me.GroupControl7.Text = "Valor Final"
+        '
+        'lblSaldoFinal
+        '
+        Me.lblSaldoFinal.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblSaldoFinal.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSaldoFinal.Location = New System.Drawing.Point(2, 22)
+        Me.lblSaldoFinal.Name = "lblSaldoFinal"
+        Me.lblSaldoFinal.Padding = New System.Windows.Forms.Padding(5, 0, 0, 0)
+        Me.lblSaldoFinal.Size = New System.Drawing.Size(209, 34)
+        Me.lblSaldoFinal.TabIndex = 1
+        Me.lblSaldoFinal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PanelControl4
+        '
+        Me.PanelControl4.Controls.Add(Me.fraFormas)
+        Me.PanelControl4.Controls.Add(Me.fraLabel)
+        Me.PanelControl4.Controls.Add(Me.fraNumero)
+        Me.PanelControl4.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelControl4.Location = New System.Drawing.Point(0, 69)
+        Me.PanelControl4.Name = "PanelControl4"
+        Me.PanelControl4.Size = New System.Drawing.Size(446, 194)
+        Me.PanelControl4.TabIndex = 15
+        '
+        'fraLabel
+        '
+        Me.fraLabel.Controls.Add(Me.GroupControl6)
+        Me.fraLabel.Controls.Add(Me.GroupControl5)
+        Me.fraLabel.Controls.Add(Me.GroupControl3)
+        Me.fraLabel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.fraLabel.Location = New System.Drawing.Point(2, 66)
+        Me.fraLabel.Name = "fraLabel"
+        Me.fraLabel.Size = New System.Drawing.Size(442, 64)
+        Me.fraLabel.TabIndex = 13
+        '
+        'GroupControl6
+        '
+        Me.GroupControl6.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl6.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl6.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl6.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl6.Controls.Add(Me.lblValidade)
+        Me.GroupControl6.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl6.Location = New System.Drawing.Point(303, 2)
+        Me.GroupControl6.Name = "GroupControl6"
+        Me.GroupControl6.Size = New System.Drawing.Size(137, 60)
+        Me.GroupControl6.TabIndex = 8
+        Me.GroupControl6.Text = "Validade"
+        '
+        'lblValidade
+        '
+        Me.lblValidade.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblValidade.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblValidade.Location = New System.Drawing.Point(2, 22)
+        Me.lblValidade.Name = "lblValidade"
+        Me.lblValidade.Size = New System.Drawing.Size(133, 36)
+        Me.lblValidade.TabIndex = 1
+        Me.lblValidade.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'GroupControl5
+        '
+        Me.GroupControl5.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl5.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl5.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl5.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl5.Controls.Add(Me.lblLoja)
+        Me.GroupControl5.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl5.Location = New System.Drawing.Point(152, 2)
+        Me.GroupControl5.Name = "GroupControl5"
+        Me.GroupControl5.Size = New System.Drawing.Size(151, 60)
+        Me.GroupControl5.TabIndex = 7
+        Me.GroupControl5.Text = "Loja Emitiu"
+        '
+        'lblLoja
+        '
+        Me.lblLoja.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblLoja.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLoja.Location = New System.Drawing.Point(2, 22)
+        Me.lblLoja.Name = "lblLoja"
+        Me.lblLoja.Size = New System.Drawing.Size(147, 36)
+        Me.lblLoja.TabIndex = 1
+        Me.lblLoja.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'GroupControl3
+        '
+        Me.GroupControl3.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl3.AppearanceCaption.ForeColor = System.Drawing.Color.Navy
+        Me.GroupControl3.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl3.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl3.Controls.Add(Me.lblSaldo)
+        Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl3.Location = New System.Drawing.Point(2, 2)
+        Me.GroupControl3.Name = "GroupControl3"
+        Me.GroupControl3.Size = New System.Drawing.Size(150, 60)
+        Me.GroupControl3.TabIndex = 6
+        Me.GroupControl3.Text = "Valor do Saldo"
+        '
+        'lblSaldo
+        '
+        Me.lblSaldo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblSaldo.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSaldo.Location = New System.Drawing.Point(2, 22)
+        Me.lblSaldo.Name = "lblSaldo"
+        Me.lblSaldo.Size = New System.Drawing.Size(146, 36)
+        Me.lblSaldo.TabIndex = 0
+        Me.lblSaldo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'frmVP_Usar
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(446, 327)
+        Me.Controls.Add(Me.PanelControl4)
+        Me.Controls.Add(Me.PanelControl2)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.IconOptions.ShowIcon = False
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmVP_Usar"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Vale Presente"
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl2.ResumeLayout(False)
+        CType(Me.txtNumero.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fraNumero, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.fraNumero.ResumeLayout(False)
+        CType(Me.GroupControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl4.ResumeLayout(False)
+        CType(Me.calValor.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl2.ResumeLayout(False)
+        CType(Me.fraFormas, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.fraFormas.ResumeLayout(False)
+        CType(Me.GroupControl7, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl7.ResumeLayout(False)
+        CType(Me.PanelControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl4.ResumeLayout(False)
+        CType(Me.fraLabel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.fraLabel.ResumeLayout(False)
+        CType(Me.GroupControl6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl6.ResumeLayout(False)
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl5.ResumeLayout(False)
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl3.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents fraNumero As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents calValor As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents fraFormas As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtNumero As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents fraLabel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblSaldoFinal As Label
+    Friend WithEvents lblValidade As Label
+    Friend WithEvents lblLoja As Label
+    Friend WithEvents lblSaldo As Label
+End Class
+End Namespace

@@ -1,0 +1,2 @@
+Partial Class dsCadastros
+End Class
