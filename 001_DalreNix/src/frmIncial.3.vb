@@ -10,9 +10,7 @@ Partial Public Class frmIncial
     Dim TEFClasse As New ClasseTEF
     Public wc_duasinstancias As String = "N"
 
-    Private Property SplashScreenManager1 As Object
 
-    Property dsInicial As New DataSet
     Public Sub InitSkins()
         SkinManager.EnableFormSkins()
         UserLookAndFeel.Default.SetSkinStyle("WXI")

@@ -146,10 +146,10 @@ Partial Public Class frmIncial
 #End Region
 
     ''' <summary>
-    ''' This field is Public, so code outside the form can read it or replace it. It is Nothing
-    ''' until it is assigned, so callers must check it before reading Tables.
+    ''' This field is Public, so code outside the form can read it or replace it. It starts as an
+    ''' empty DataSet, so Tables can be read before the first load.
     ''' </summary>
-    Public dsInicial As DataSet
+    Public dsInicial As New DataSet
 
 End Class
 End Namespace

@@ -8,11 +8,6 @@ Namespace DalreNix
 Partial Public Class frmPedidoCliente
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>
-    ''' Win32 class style CS_NOCLOSE: disables the title-bar close button and the Close item of the
-    ''' window menu.
-    ''' </summary>
-    Const CP_NOCLOSE_BUTTON = &H200
 
     ''' <summary>
     ''' Windows Forms reads this when the window handle is created, so the style is in place from

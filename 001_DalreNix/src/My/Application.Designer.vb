@@ -1,0 +1,11 @@
+Option Strict On
+Option Explicit On
+
+Namespace My
+    Partial Friend Class MyApplication
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.DalreNix.frmIncial
+        End Sub
+    End Class
+End Namespace
