@@ -6,7 +6,7 @@ Module VariaveisPublicas
     Public wc_versao As String
     Public wc_release As String
     Public wc_caminhonomewebservice As String
-    Public wc_ipDataCenter As String = "203.0.113.10"
+    Public wc_ipDataCenter As String = If(Configuration.ConfigurationManager.AppSettings("ipDataCenter"), "203.0.113.10")
     Public wc_protocolo As String = "http"
 
     '' conexões 

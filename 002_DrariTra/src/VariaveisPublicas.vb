@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 Module VariaveisPublicas
 
-    Public wc_ipDataCenter As String = "203.0.113.10"
+    Public wc_ipDataCenter As String = If(Configuration.ConfigurationManager.AppSettings("ipDataCenter"), "203.0.113.10")
 
     'variaveis para mensagem de alerta'
     Public wc_mensagem_titulo As String
