@@ -323,7 +323,7 @@ Namespace DevExpress.XtraCharts
                 g.DrawString(args(i), f, Brushes.Black, New RectangleF(plot.X + i * cw, plot.Bottom + 2, cw, f.Height * 2), New StringFormat With {.Alignment = StringAlignment.Center})
             Next
             Dim barIdx = vis.Where(Function(s) Not TypeOf s.View Is LineSeriesView).ToList(), bw = cw * 0.8F / Math.Max(1, barIdx.Count)
-            For si = 0 To vis.Count - 1
+            For Each si In Enumerable.Range(0, vis.Count).OrderBy(Function(i) TypeOf vis(i).View Is LineSeriesView)
                 Dim s = vis(si), c = ColorOf(s), lv = TryCast(s.View, LineSeriesView), prev As PointF? = Nothing
                 Dim bv = TryCast(s.View, SideBySideBarSeriesView), bi = barIdx.IndexOf(s)
                 For Each kv In pts(si)
