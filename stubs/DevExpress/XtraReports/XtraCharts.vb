@@ -150,7 +150,7 @@ Namespace DevExpress.XtraCharts
     End Class
 
     Public Class SeriesCollection
-        Inherits ObjectModel.Collection(Of Series)
+        Inherits System.Collections.ObjectModel.Collection(Of Series)
         Public Overloads Default ReadOnly Property Item(name As String) As Series
             Get
                 Return Me.FirstOrDefault(Function(s) s.Name = name)
@@ -189,7 +189,7 @@ Namespace DevExpress.XtraCharts
         Friend ReadOnly Property Value As Double
             Get
                 Dim v As Double
-                Double.TryParse(AxisValueSerializable, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, v)
+                Double.TryParse(AxisValueSerializable, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, v)
                 Return v
             End Get
         End Property

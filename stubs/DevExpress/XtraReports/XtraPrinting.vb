@@ -48,7 +48,7 @@ Namespace DevExpress.XtraPrinting
     ' A rendered document: page bitmaps (at PrintingSystem.Dpi) and the text drawn on each page.
     Public Class PrintingSystem
         Inherits Component
-        Friend Const Dpi As Single = 254
+        Friend Const Dpi As Single = 200
         Friend ReadOnly Pages As New List(Of Bitmap)
         Friend ReadOnly Texts As New List(Of System.Text.StringBuilder)
         Friend DocName As String = "Documento"
@@ -58,7 +58,7 @@ Namespace DevExpress.XtraPrinting
         End Sub
 
         Friend Function AddPage(width As Integer, height As Integer) As Graphics
-            Dim b As New Bitmap(Math.Max(1, width), Math.Max(1, height))
+            Dim b As New Bitmap(Math.Max(1, width), Math.Max(1, height), System.Drawing.Imaging.PixelFormat.Format24bppRgb)
             b.SetResolution(Dpi, Dpi)
             Pages.Add(b) : Texts.Add(New System.Text.StringBuilder())
             Dim g = Graphics.FromImage(b)
@@ -92,7 +92,7 @@ Namespace DevExpress.XtraPrinting
                 n += 1
             Loop While File.Exists(baseName & ".txt")
             For i = 0 To Pages.Count - 1
-                Pages(i).Save(baseName & "_p" & (i + 1) & ".png", Imaging.ImageFormat.Png)
+                Pages(i).Save(baseName & "_p" & (i + 1) & ".png", System.Drawing.Imaging.ImageFormat.Png)
             Next
             File.WriteAllText(baseName & ".txt", AllText)
             Return baseName & ".txt"
@@ -153,7 +153,7 @@ Namespace DevExpress.XtraPrinting
         Inherits Component
         Private ReadOnly _ps As PrintingSystem
         Public Property Component As Object
-        Public Property Margins As New Printing.Margins(100, 100, 100, 100)
+        Public Property Margins As New System.Drawing.Printing.Margins(100, 100, 100, 100)
         Public Property Landscape As Boolean
         Public Event CreateMarginalHeaderArea As CreateAreaEventHandler
         Public Sub New(ps As PrintingSystem)
@@ -171,7 +171,7 @@ Namespace DevExpress.XtraPrinting
                 Dim chart = TryCast(Component, DevExpress.XtraCharts.ChartControl)
                 If ctl Is Nothing Then Return
                 Dim sz = ctl.Size
-                If chart Is Nothing OrElse chart.OptionsPrint.SizeMode = XtraCharts.Printing.PrintSizeMode.Stretch Then sz = New Size(CInt(client.Width * 96 / PrintingSystem.Dpi), CInt(client.Height * 96 / PrintingSystem.Dpi))
+                If chart Is Nothing OrElse chart.OptionsPrint.SizeMode = DevExpress.XtraCharts.Printing.PrintSizeMode.Stretch Then sz = New Size(CInt(client.Width * 96 / PrintingSystem.Dpi), CInt(client.Height * 96 / PrintingSystem.Dpi))
                 Using b As New Bitmap(Math.Max(1, sz.Width), Math.Max(1, sz.Height))
                     If chart IsNot Nothing Then
                         Using cg = Graphics.FromImage(b)

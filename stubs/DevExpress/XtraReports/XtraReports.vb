@@ -58,7 +58,7 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class XRControlCollection(Of T As XRControl)
-        Inherits ObjectModel.Collection(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
         Private ReadOnly _owner As XRControl
         Friend Sub New(owner As XRControl)
             _owner = owner
