@@ -120,17 +120,36 @@ Namespace DevExpress.XtraCharts
     ' One series: its points are (ArgumentDataMember, first of ValueDataMembers) of each row of its data source.
     Public Class Series
         Inherits SeriesBase
-        Public Property Name As String = ""
+        Friend Chart As ChartControl
+        Private _name As String = "", _visible As Boolean = True
         Public Property LegendText As String = ""
         Public Property ArgumentDataMember As String = ""
         Public Property ValueDataMembersSerializable As String = ""
         Public Property DataSource As Object
         Public Property LabelsVisibility As DefaultBoolean = DefaultBoolean.Default
         Public Property SeriesID As Integer
-        Public Property Visible As Boolean = True
         Public Property View As SeriesViewBase
         Public Property Label As SeriesLabelBase
         Public ReadOnly Property TopNOptions As New TopNOptions()
+
+        ' Renaming or hiding a series redraws its chart.
+        Public Property Name As String
+            Get
+                Return _name
+            End Get
+            Set(value As String)
+                _name = value : Chart?.Invalidate()
+            End Set
+        End Property
+
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value : Chart?.Invalidate()
+            End Set
+        End Property
 
         Friend ReadOnly Property Caption As String
             Get
@@ -262,7 +281,7 @@ Namespace DevExpress.XtraCharts
             Set(value As DevExpress.XtraCharts.Series())
                 Series.Clear()
                 For Each s In value
-                    Series.Add(s)
+                    Series.Add(s) : s.Chart = Me
                 Next
             End Set
         End Property
