@@ -244,13 +244,14 @@ Namespace DevExpress.XtraPrinting
         Friend Function Rows(src As Object, member As String) As IList
             If src Is Nothing Then Return New List(Of Object)
             Dim dt = TryCast(src, DataTable), ds = TryCast(src, DataSet)
-            If dt IsNot Nothing AndAlso (String.IsNullOrEmpty(member) OrElse String.Equals(member, dt.TableName, StringComparison.OrdinalIgnoreCase)) Then Return dt.DefaultView
+            If dt IsNot Nothing Then Return dt.DefaultView
             If ds IsNot Nothing AndAlso String.IsNullOrEmpty(member) Then
                 If ds.Tables.Count = 0 Then Return New List(Of Object)
                 Return ds.Tables(0).DefaultView
             End If
             Try
-                Return ListBindingHelper.GetList(src, If(member, "")) ' a DataTable yields its DataView
+                Dim l = ListBindingHelper.GetList(src, If(member, ""))
+                Return If(TryCast(l, IList), New List(Of Object) From {l})
             Catch
                 Return New List(Of Object)
             End Try
