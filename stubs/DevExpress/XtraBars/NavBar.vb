@@ -124,7 +124,7 @@ Namespace DevExpress.XtraNavBar
         Inherits Panel
         Implements ISupportInitialize
         Private mInit As Boolean, mActive As NavBarGroup
-        Private ReadOnly mHead As New Label With {.Dock = DockStyle.Top, .Height = 28, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = SystemColors.ControlDark, .ForeColor = SystemColors.ControlLightLight}
+        Private ReadOnly mHead As New Label With {.Dock = DockStyle.Top, .Height = 28, .Padding = New Padding(6, 0, 0, 0), .TextAlign = ContentAlignment.MiddleLeft, .BackColor = SystemColors.ControlDark, .ForeColor = SystemColors.ControlLightLight}
         Private ReadOnly mList As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True}
         Private ReadOnly mTabs As New Panel With {.Dock = DockStyle.Bottom, .Height = 0}
         Public ReadOnly Property Groups As New BarList(Of NavBarGroup) With {.Changed = AddressOf Rebuild}
@@ -166,9 +166,9 @@ Namespace DevExpress.XtraNavBar
             For Each c In mList.Controls.Cast(Of Control)().ToList() : c.Dispose() : Next
             For Each c In mTabs.Controls.Cast(Of Control)().ToList() : c.Dispose() : Next
             Dim ap = Appearance.GroupHeader
-            mHead.Font = If(ap.Options.UseFont, ap.Font, New Font(Font, FontStyle.Bold))
+            mHead.Font = If(g IsNot Nothing AndAlso g.Appearance.Options.UseFont, g.Appearance.Font, If(ap.Options.UseFont, ap.Font, New Font(Font, FontStyle.Bold)))
             mHead.Text = If(g?.Caption, "")
-            Dim tabs = Groups.Where(Function(x) x.NavigationPaneVisible).ToList()
+            Dim tabs = Groups.Where(Function(x) x.NavigationPaneVisible AndAlso NavigationPaneMaxVisibleGroups <> 0).ToList()
             If tabs.Count > 1 Then
                 For Each x In Enumerable.Reverse(tabs)
                     Dim gx = x
@@ -179,23 +179,25 @@ Namespace DevExpress.XtraNavBar
                 Next
             End If
             mTabs.Height = If(tabs.Count > 1, tabs.Count * 28, 0)
-            mList.Visible = True
+            Dim useList = True
             For Each x In Groups
                 x.Nav = Me
                 For Each l In x.ItemLinks : l.Item.Nav = Me : Next
                 Dim cc = x.ControlContainer
                 If cc Is Nothing Then Continue For
+                Dim show = x Is g AndAlso x.GroupStyle = NavBarGroupStyle.ControlContainer
                 cc.Dock = DockStyle.Fill
                 If cc.Appearance.Options.UseBackColor Then cc.BackColor = cc.Appearance.BackColor
-                cc.Visible = x Is g AndAlso x.GroupStyle = NavBarGroupStyle.ControlContainer
-                If cc.Visible Then mList.Visible = False : cc.BringToFront()
+                cc.Visible = show
+                If show Then useList = False : cc.BringToFront()
             Next
-            If g IsNot Nothing AndAlso mList.Visible Then
+            mList.Visible = useList
+            If g IsNot Nothing AndAlso useList Then
                 For Each l In Enumerable.Reverse(g.ItemLinks.ToList())
                     Dim it = l.Item, lk = l
                     If Not it.Visible Then Continue For
                     Dim b As New Button With {.Text = it.Caption.Replace("&", "&&"), .Dock = DockStyle.Top, .Height = 30, .Enabled = it.Enabled,
-                        .FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleLeft, .Image = it.ImageOptions.SmallImage,
+                        .FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleLeft, .Image = If(ShowIcons = DefaultBoolean.False, Nothing, it.ImageOptions.SmallImage),
                         .ImageAlign = ContentAlignment.MiddleLeft, .TextImageRelation = TextImageRelation.ImageBeforeText}
                     b.FlatAppearance.BorderSize = 0
                     If it.Appearance.Options.UseFont Then b.Font = it.Appearance.Font

@@ -137,7 +137,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 Dim tp As New TabPage(p.Text.Replace("&", "&&"))
                 Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
                 AddHandler flow.Resize, Sub()
-                                            For Each c As Control In flow.Controls : c.Height = Math.Max(40, flow.ClientSize.Height - c.Margin.Vertical) : Next
+                                            For Each c As Control In flow.Controls : c.Height = Math.Max(40, flow.Height - SystemInformation.HorizontalScrollBarHeight - c.Margin.Vertical) : Next
                                         End Sub
                 For Each g In p.Groups
                     g.Owner = p
@@ -253,6 +253,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Implements ISupportInitialize
         Friend Client As GalleryControlClient
         Friend ReadOnly CaptionLabel As New Label With {.Dock = DockStyle.Top, .Height = 24, .Visible = False}
+        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property Gallery As GalleryControlGallery
 
         Public Sub New()
