@@ -8,7 +8,6 @@ Namespace DevExpress.XtraBars
         Always
         Never
         OnlyInCustomizing
-        OnlyInRuntime
     End Enum
 
     Public Delegate Sub ItemClickEventHandler(sender As Object, e As ItemClickEventArgs)
@@ -83,12 +82,6 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
-        Friend ReadOnly Property Shown As Boolean
-            Get
-                Return mVis = BarItemVisibility.Always OrElse mVis = BarItemVisibility.OnlyInRuntime
-            End Get
-        End Property
-
         Friend Sub Sync()
             Dim t = mCaption.Replace("&", "&&"), m = -1
             For i = 0 To t.Length - 1
@@ -97,7 +90,7 @@ Namespace DevExpress.XtraBars
             For Each v In Views
                 ' Large ribbon buttons show their caption on two lines.
                 v.Text = If(m >= 0 AndAlso v.TextImageRelation = TextImageRelation.ImageAboveText, t.Substring(0, m) & vbLf & t.Substring(m + 1), t)
-                v.Enabled = mEnabled : v.Available = Shown
+                v.Enabled = mEnabled : v.Available = mVis = BarItemVisibility.Always
             Next
         End Sub
 
@@ -109,9 +102,6 @@ Namespace DevExpress.XtraBars
             If mEnabled Then RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, link))
         End Sub
 
-        Public Overrides Function ToString() As String
-            Return mCaption
-        End Function
     End Class
 
     Public Class BarButtonItem
@@ -135,12 +125,8 @@ Namespace DevExpress.XtraBars
 
     Public Class LinkPersistInfo
         Public ReadOnly Property Item As BarItem
-        Public Property BeginGroup As Boolean
         Public Sub New(item As BarItem)
             Me.Item = item
-        End Sub
-        Public Sub New(item As BarItem, beginGroup As Boolean)
-            Me.Item = item : Me.BeginGroup = beginGroup
         End Sub
     End Class
 
@@ -173,8 +159,6 @@ Namespace DevExpress.XtraBars
         Implements ISupportInitialize
         Public Property Name As String
         Public Property Ribbon As RibbonControl
-        Public Sub New()
-        End Sub
         Public Sub New(container As IContainer)
             container?.Add(Me)
         End Sub
@@ -189,7 +173,6 @@ End Namespace
 Namespace DevExpress.XtraBars.Docking2010
     Public Enum ButtonStyle
         PushButton
-        CheckButton
     End Enum
 
     Public Delegate Sub BaseButtonEventHandler(sender As Object, e As BaseButtonEventArgs)

@@ -7,8 +7,6 @@ Namespace DevExpress.XtraNavBar
 
     Public Enum NavBarGroupStyle
         [Default]
-        LargeIconsText
-        SmallIconsText
         ControlContainer
     End Enum
 
@@ -68,9 +66,6 @@ Namespace DevExpress.XtraNavBar
             If mEnabled Then RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs(link))
         End Sub
 
-        Public Overrides Function ToString() As String
-            Return mCaption
-        End Function
     End Class
 
     Public Class NavBarItemLink
@@ -131,7 +126,7 @@ Namespace DevExpress.XtraNavBar
         Public ReadOnly Property Items As New BarList(Of NavBarItem) With {.Changed = AddressOf Rebuild}
         Public ReadOnly Property OptionsNavPane As New NavPaneOptions
         Public ReadOnly Property Appearance As New NavBarAppearances
-        Public Property View As ViewInfo.BaseViewInfoRegistrator
+        Public Property View As ViewInfo.StandardSkinNavigationPaneViewInfoRegistrator
         Public Property NavigationPaneMaxVisibleGroups As Integer = -1
         Public Property ShowIcons As DefaultBoolean
 
@@ -214,14 +209,8 @@ Namespace DevExpress.XtraNavBar
 End Namespace
 
 Namespace DevExpress.XtraNavBar.ViewInfo
-    Public Class BaseViewInfoRegistrator
-    End Class
-
     Public Class StandardSkinNavigationPaneViewInfoRegistrator
-        Inherits BaseViewInfoRegistrator
-        Public ReadOnly Property SkinName As String
         Public Sub New(skinName As String)
-            Me.SkinName = skinName
         End Sub
     End Class
 End Namespace

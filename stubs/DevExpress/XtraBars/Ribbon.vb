@@ -16,7 +16,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Enum RibbonQuickAccessToolbarLocation
         [Default]
-        Above
         Below
         Hidden
     End Enum
@@ -183,7 +182,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Private Sub AddSub(col As ToolStripItemCollection, s As BarSubItem)
             For Each p In s.LinksPersistInfo
-                If p.BeginGroup AndAlso col.Count > 0 Then col.Add(New ToolStripSeparator)
                 Dim mi As New ToolStripMenuItem, it = p.Item
                 If TypeOf it Is BarSubItem Then
                     AddSub(mi.DropDownItems, DirectCast(it, BarSubItem))
@@ -225,11 +223,10 @@ Namespace DevExpress.XtraBars.Ribbon
         Friend Tile As Control
         Public Property Image As Image
         Public Property Caption As String
-        Public Property Description As String
         Public Property Visible As Boolean = True
 
         Public Sub New(image As Image, caption As String, description As String)
-            Me.Image = image : Me.Caption = caption : Me.Description = description
+            Me.Image = image : Me.Caption = caption
         End Sub
 
         Public Property Checked As Boolean
@@ -293,8 +290,6 @@ Namespace DevExpress.XtraBars.Ribbon.Gallery
 
     Public Enum ItemCheckMode
         None
-        SingleCheck
-        SingleRadio
         Multiple
     End Enum
 
@@ -382,25 +377,13 @@ Namespace DevExpress.XtraBars.Ribbon.Gallery
             tile.Controls.Add(pb)
             If mShowText Then tile.Controls.Add(New Label With {.Text = it.Caption, .Dock = DockStyle.Bottom, .Height = 18, .TextAlign = ContentAlignment.MiddleCenter})
             For Each c As Control In tile.Controls.Cast(Of Control)().Concat({tile})
-                AddHandler c.Click, Sub() Toggle(it)
+                AddHandler c.Click, Sub() If ItemCheckMode = ItemCheckMode.Multiple Then it.Checked = Not it.Checked
                 AddHandler c.DoubleClick, Sub() RaiseEvent ItemDoubleClick(Me, New GalleryItemClickEventArgs(it))
             Next
             it.Tile = tile
             it.Checked = it.Checked
             Return tile
         End Function
-
-        Private Sub Toggle(it As GalleryItem)
-            Select Case ItemCheckMode
-                Case ItemCheckMode.None
-                Case ItemCheckMode.Multiple
-                    it.Checked = Not it.Checked
-                Case Else
-                    Dim v = ItemCheckMode = ItemCheckMode.SingleRadio OrElse Not it.Checked
-                    For Each o In Groups.SelectMany(Function(g) g.Items) : o.Checked = False : Next
-                    it.Checked = v
-            End Select
-        End Sub
     End Class
 
     Public Class GalleryControlGallery
