@@ -158,7 +158,7 @@ Partial Class frmCR_MelhoresModelos
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupControl3.Location = New System.Drawing.Point(242, 2)
         Me.GroupControl3.Name = "GroupControl3"
-        Me.GroupControl3.Size = New System.Drawing.Size(340, 69)
+        Me.GroupControl3.Size = New System.Drawing.Size(370, 69)
         Me.GroupControl3.TabIndex = 1
         Me.GroupControl3.Text = "Marca"
         '
@@ -168,12 +168,12 @@ Partial Class frmCR_MelhoresModelos
         Me.RadioGroup1.Location = New System.Drawing.Point(2, 22)
         Me.RadioGroup1.Name = "RadioGroup1"
         Me.RadioGroup1.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Escolher"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Todas")})
-        Me.RadioGroup1.Size = New System.Drawing.Size(110, 45)
+        Me.RadioGroup1.Size = New System.Drawing.Size(150, 45)
         Me.RadioGroup1.TabIndex = 0
         '
         'LookUpEdit1
         '
-        Me.LookUpEdit1.Location = New System.Drawing.Point(117, 33)
+        Me.LookUpEdit1.Location = New System.Drawing.Point(157, 33)
         Me.LookUpEdit1.Name = "LookUpEdit1"
         Me.LookUpEdit1.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LookUpEdit1.Properties.Appearance.Options.UseFont = True
@@ -183,7 +183,7 @@ Partial Class frmCR_MelhoresModelos
         Me.LookUpEdit1.Properties.DisplayMember = "descricao"
         Me.LookUpEdit1.Properties.DropDownRows = 15
         Me.LookUpEdit1.Properties.ValueMember = "codigo"
-        Me.LookUpEdit1.Size = New System.Drawing.Size(215, 28)
+        Me.LookUpEdit1.Size = New System.Drawing.Size(205, 28)
         Me.LookUpEdit1.TabIndex = 1
         '
         'GroupControl2
@@ -198,7 +198,7 @@ Partial Class frmCR_MelhoresModelos
         Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupControl2.Location = New System.Drawing.Point(582, 2)
         Me.GroupControl2.Name = "GroupControl2"
-        Me.GroupControl2.Size = New System.Drawing.Size(360, 69)
+        Me.GroupControl2.Size = New System.Drawing.Size(460, 69)
         Me.GroupControl2.TabIndex = 2
         Me.GroupControl2.Text = "Ordem / Agrupamento"
         '
@@ -207,20 +207,20 @@ Partial Class frmCR_MelhoresModelos
         Me.optOrdem.Location = New System.Drawing.Point(5, 24)
         Me.optOrdem.Name = "optOrdem"
         Me.optOrdem.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Quantidade"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Valor")})
-        Me.optOrdem.Size = New System.Drawing.Size(110, 42)
+        Me.optOrdem.Size = New System.Drawing.Size(150, 42)
         Me.optOrdem.TabIndex = 0
         '
         'optAgrupar
         '
-        Me.optAgrupar.Location = New System.Drawing.Point(120, 24)
+        Me.optAgrupar.Location = New System.Drawing.Point(160, 24)
         Me.optAgrupar.Name = "optAgrupar"
         Me.optAgrupar.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Modelo"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Modelo e Cor")})
-        Me.optAgrupar.Size = New System.Drawing.Size(120, 42)
+        Me.optAgrupar.Size = New System.Drawing.Size(170, 42)
         Me.optAgrupar.TabIndex = 1
         '
         'chkRede
         '
-        Me.chkRede.Location = New System.Drawing.Point(245, 35)
+        Me.chkRede.Location = New System.Drawing.Point(335, 35)
         Me.chkRede.Name = "chkRede"
         Me.chkRede.Properties.Caption = "Vendas da Rede"
         Me.chkRede.Size = New System.Drawing.Size(110, 19)

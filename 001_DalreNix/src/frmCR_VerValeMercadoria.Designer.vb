@@ -114,7 +114,7 @@ Partial Class frmCR_VerValeMercadoria
         Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupControl2.Location = New System.Drawing.Point(392, 2)
         Me.GroupControl2.Name = "GroupControl2"
-        Me.GroupControl2.Size = New System.Drawing.Size(370, 69)
+        Me.GroupControl2.Size = New System.Drawing.Size(420, 69)
         Me.GroupControl2.TabIndex = 1
         Me.GroupControl2.Text = "Período"
         '
@@ -123,13 +123,13 @@ Partial Class frmCR_VerValeMercadoria
         Me.optData.Location = New System.Drawing.Point(5, 24)
         Me.optData.Name = "optData"
         Me.optData.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Vencimento"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Emissão")})
-        Me.optData.Size = New System.Drawing.Size(120, 42)
+        Me.optData.Size = New System.Drawing.Size(170, 42)
         Me.optData.TabIndex = 0
         '
         'dtInicio
         '
         Me.dtInicio.EditValue = Nothing
-        Me.dtInicio.Location = New System.Drawing.Point(130, 33)
+        Me.dtInicio.Location = New System.Drawing.Point(180, 33)
         Me.dtInicio.Name = "dtInicio"
         Me.dtInicio.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtInicio.Properties.Appearance.Options.UseFont = True
@@ -139,7 +139,7 @@ Partial Class frmCR_VerValeMercadoria
         'dtFinal
         '
         Me.dtFinal.EditValue = Nothing
-        Me.dtFinal.Location = New System.Drawing.Point(250, 33)
+        Me.dtFinal.Location = New System.Drawing.Point(300, 33)
         Me.dtFinal.Name = "dtFinal"
         Me.dtFinal.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtFinal.Properties.Appearance.Options.UseFont = True

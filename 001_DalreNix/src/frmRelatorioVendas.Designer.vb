@@ -153,7 +153,7 @@ Partial Class frmRelatorioVendas
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupControl3.Location = New System.Drawing.Point(242, 2)
         Me.GroupControl3.Name = "GroupControl3"
-        Me.GroupControl3.Size = New System.Drawing.Size(340, 69)
+        Me.GroupControl3.Size = New System.Drawing.Size(370, 69)
         Me.GroupControl3.TabIndex = 1
         Me.GroupControl3.Text = "Grupo de Produto"
         '
@@ -163,12 +163,12 @@ Partial Class frmRelatorioVendas
         Me.RadioGroup1.Location = New System.Drawing.Point(2, 22)
         Me.RadioGroup1.Name = "RadioGroup1"
         Me.RadioGroup1.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Escolher"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Todos")})
-        Me.RadioGroup1.Size = New System.Drawing.Size(110, 45)
+        Me.RadioGroup1.Size = New System.Drawing.Size(150, 45)
         Me.RadioGroup1.TabIndex = 0
         '
         'LookUpEdit1
         '
-        Me.LookUpEdit1.Location = New System.Drawing.Point(117, 33)
+        Me.LookUpEdit1.Location = New System.Drawing.Point(157, 33)
         Me.LookUpEdit1.Name = "LookUpEdit1"
         Me.LookUpEdit1.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LookUpEdit1.Properties.Appearance.Options.UseFont = True
@@ -178,7 +178,7 @@ Partial Class frmRelatorioVendas
         Me.LookUpEdit1.Properties.DisplayMember = "descricao"
         Me.LookUpEdit1.Properties.DropDownRows = 15
         Me.LookUpEdit1.Properties.ValueMember = "codigo"
-        Me.LookUpEdit1.Size = New System.Drawing.Size(215, 28)
+        Me.LookUpEdit1.Size = New System.Drawing.Size(205, 28)
         Me.LookUpEdit1.TabIndex = 1
         '
         'SimpleButton5
