@@ -1,41 +1,39 @@
 Option Strict Off
 Option Explicit On
 
-Partial Public Class dsParametros
+Namespace DalreNix
+Partial Public Class dsLocal
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class estacaotbDataTable
-        Inherits Global.System.Data.TypedTableBase(Of estacaotbRow)
+    Partial Public Class parametrosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of parametrosRow)
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event estacaotbRowDeleted As estacaotbRowChangeEventHandler
+        Public Event parametrosRowDeleting As parametrosRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event parametrosRowDeleted As parametrosRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Overloads Sub AddestacaotbRow(ByVal row As estacaotbRow)
+        Public Overloads Sub AddparametrosRow(ByVal row As parametrosRow)
             Me.Rows.Add(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Overloads Function AddestacaotbRow(ByVal estacao As String, ByVal tipo As Integer, ByVal nlicenca As String, ByVal maquina As String, ByVal comunicador As String) As estacaotbRow
-            Dim rowestacaotbRow As estacaotbRow = CType(Me.NewRow,estacaotbRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, estacao, tipo, nlicenca, maquina, comunicador}
-            rowestacaotbRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowestacaotbRow)
-            Return rowestacaotbRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindBychave(ByVal chave As Integer) As estacaotbRow
-            Return CType(Me.Rows.Find(New Object() {chave}),estacaotbRow)
+        Public Overloads Function AddparametrosRow(ByVal banco_local As String, ByVal diretorio_raiz As String, ByVal instancia As String, ByVal tipoconexao As Integer, ByVal usuario_banco As String, ByVal senha_banco As String, ByVal porta_banco As String, ByVal impressora As String, ByVal cor As String, ByVal SAT As Integer, ByVal fabricante As Integer, ByVal marcaimpressora As Integer, ByVal verificarSQL As String, ByVal usaTEF As String, ByVal PDVDARUMA As String, ByVal duasinstancias As String) As parametrosRow
+            Dim rowparametrosRow As parametrosRow = CType(Me.NewRow,parametrosRow)
+            Dim columnValuesArray() As Object = New Object() {banco_local, diretorio_raiz, instancia, tipoconexao, usuario_banco, senha_banco, porta_banco, impressora, cor, SAT, fabricante, marcaimpressora, verificarSQL, usaTEF, PDVDARUMA, duasinstancias}
+            rowparametrosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowparametrosRow)
+            Return rowparametrosRow
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As estacaotbDataTable = CType(MyBase.Clone,estacaotbDataTable)
+            Dim cln As parametrosDataTable = CType(MyBase.Clone,parametrosDataTable)
             cln.InitVars
             Return cln
         End Function
@@ -43,72 +41,91 @@ Partial Public Class dsParametros
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New estacaotbDataTable()
+            Return New parametrosDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub InitVars()
-            Me.columnchave = Me.Columns("chave")
-            Me.columnestacao = Me.Columns("estacao")
-            Me.columntipo = Me.Columns("tipo")
-            Me.columnnlicenca = Me.Columns("nlicenca")
-            Me.columnmaquina = Me.Columns("maquina")
-            Me.columncomunicador = Me.Columns("comunicador")
+            Me.columnbanco_local = MyBase.Columns("banco_local")
+            Me.columndiretorio_raiz = MyBase.Columns("diretorio_raiz")
+            Me.columninstancia = MyBase.Columns("instancia")
+            Me.columntipoconexao = MyBase.Columns("tipoconexao")
+            Me.columnusuario_banco = MyBase.Columns("usuario_banco")
+            Me.columnsenha_banco = MyBase.Columns("senha_banco")
+            Me.columnporta_banco = MyBase.Columns("porta_banco")
+            Me.columnimpressora = MyBase.Columns("impressora")
+            Me.columncor = MyBase.Columns("cor")
+            Me.columnSAT = MyBase.Columns("SAT")
+            Me.columnfabricante = MyBase.Columns("fabricante")
+            Me.columnmarcaimpressora = MyBase.Columns("marcaimpressora")
+            Me.columnverificarSQL = MyBase.Columns("verificarSQL")
+            Me.columnusaTEF = MyBase.Columns("usaTEF")
+            Me.columnPDVDARUMA = MyBase.Columns("PDVDARUMA")
+            Me.columnduasinstancias = MyBase.Columns("duasinstancias")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnchave = New Global.System.Data.DataColumn("chave", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.columnchave)
-            Me.columnestacao = New Global.System.Data.DataColumn("estacao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.columnestacao)
-            Me.columntipo = New Global.System.Data.DataColumn("tipo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.columntipo)
-            Me.columnnlicenca = New Global.System.Data.DataColumn("nlicenca", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.columnnlicenca)
-            Me.columnmaquina = New Global.System.Data.DataColumn("maquina", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.columnmaquina)
-            Me.columncomunicador = New Global.System.Data.DataColumn("comunicador", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.columncomunicador)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnchave}, true))
-            Me.columnchave.AutoIncrement = true
-            Me.columnchave.AutoIncrementSeed = -1
-            Me.columnchave.AutoIncrementStep = -1
-            Me.columnchave.AllowDBNull = false
-            Me.columnchave.Unique = true
-            Me.columnestacao.MaxLength = 5
-            Me.columnnlicenca.MaxLength = 10
-            Me.columnmaquina.MaxLength = 50
-            Me.columncomunicador.DefaultValue = CType("",String)
-            Me.columncomunicador.MaxLength = 1
+            Me.columnbanco_local = New Global.System.Data.DataColumn("banco_local", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbanco_local)
+            Me.columndiretorio_raiz = New Global.System.Data.DataColumn("diretorio_raiz", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndiretorio_raiz)
+            Me.columninstancia = New Global.System.Data.DataColumn("instancia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columninstancia)
+            Me.columntipoconexao = New Global.System.Data.DataColumn("tipoconexao", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntipoconexao)
+            Me.columnusuario_banco = New Global.System.Data.DataColumn("usuario_banco", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnusuario_banco)
+            Me.columnsenha_banco = New Global.System.Data.DataColumn("senha_banco", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsenha_banco)
+            Me.columnporta_banco = New Global.System.Data.DataColumn("porta_banco", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnporta_banco)
+            Me.columnimpressora = New Global.System.Data.DataColumn("impressora", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnimpressora)
+            Me.columncor = New Global.System.Data.DataColumn("cor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncor)
+            Me.columnSAT = New Global.System.Data.DataColumn("SAT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSAT)
+            Me.columnfabricante = New Global.System.Data.DataColumn("fabricante", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfabricante)
+            Me.columnmarcaimpressora = New Global.System.Data.DataColumn("marcaimpressora", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmarcaimpressora)
+            Me.columnverificarSQL = New Global.System.Data.DataColumn("verificarSQL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnverificarSQL)
+            Me.columnusaTEF = New Global.System.Data.DataColumn("usaTEF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnusaTEF)
+            Me.columnPDVDARUMA = New Global.System.Data.DataColumn("PDVDARUMA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPDVDARUMA)
+            Me.columnduasinstancias = New Global.System.Data.DataColumn("duasinstancias", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnduasinstancias)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewestacaotbRow() As estacaotbRow
-            Return CType(Me.NewRow,estacaotbRow)
+        Public Function NewparametrosRow() As parametrosRow
+            Return CType(Me.NewRow,parametrosRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New estacaotbRow(builder)
+            Return New parametrosRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(estacaotbRow)
+            Return GetType(parametrosRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.estacaotbRowChangedEvent) Is Nothing) Then
-                RaiseEvent estacaotbRowChanged(Me, New estacaotbRowChangeEvent(CType(e.Row,estacaotbRow), e.Action))
+            If (Not (Me.parametrosRowChangedEvent) Is Nothing) Then
+                RaiseEvent parametrosRowChanged(Me, New parametrosRowChangeEvent(CType(e.Row,parametrosRow), e.Action))
             End If
         End Sub
         
@@ -116,8 +133,8 @@ Partial Public Class dsParametros
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.estacaotbRowChangingEvent) Is Nothing) Then
-                RaiseEvent estacaotbRowChanging(Me, New estacaotbRowChangeEvent(CType(e.Row,estacaotbRow), e.Action))
+            If (Not (Me.parametrosRowChangingEvent) Is Nothing) Then
+                RaiseEvent parametrosRowChanging(Me, New parametrosRowChangeEvent(CType(e.Row,parametrosRow), e.Action))
             End If
         End Sub
         
@@ -125,8 +142,8 @@ Partial Public Class dsParametros
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.estacaotbRowDeletedEvent) Is Nothing) Then
-                RaiseEvent estacaotbRowDeleted(Me, New estacaotbRowChangeEvent(CType(e.Row,estacaotbRow), e.Action))
+            If (Not (Me.parametrosRowDeletedEvent) Is Nothing) Then
+                RaiseEvent parametrosRowDeleted(Me, New parametrosRowChangeEvent(CType(e.Row,parametrosRow), e.Action))
             End If
         End Sub
         
@@ -134,14 +151,14 @@ Partial Public Class dsParametros
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.estacaotbRowDeletingEvent) Is Nothing) Then
-                RaiseEvent estacaotbRowDeleting(Me, New estacaotbRowChangeEvent(CType(e.Row,estacaotbRow), e.Action))
+            If (Not (Me.parametrosRowDeletingEvent) Is Nothing) Then
+                RaiseEvent parametrosRowDeleting(Me, New parametrosRowChangeEvent(CType(e.Row,parametrosRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveestacaotbRow(ByVal row As estacaotbRow)
+        Public Sub RemoveparametrosRow(ByVal row As parametrosRow)
             Me.Rows.Remove(row)
         End Sub
         
@@ -150,7 +167,7 @@ Partial Public Class dsParametros
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As dsParametros = New dsParametros()
+            Dim ds As dsLocal = New dsLocal()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -168,7 +185,7 @@ Partial Public Class dsParametros
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
             attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "estacaotbDataTable"
+            attribute2.FixedValue = "parametrosDataTable"
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
@@ -212,23 +229,16 @@ Partial Public Class dsParametros
         End Function
     End Class
     
-    '''<summary>
-    '''Represents the strongly named DataTable class.
-    '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class licenca_tipoDataTable
-        Inherits Global.System.Data.TypedTableBase(Of licenca_tipoRow)
-        
-        Private columncodigo As Global.System.Data.DataColumn
-        
-        Private columndescricao As Global.System.Data.DataColumn
+    Partial Public Class parametros_swedaDataTable
+        Inherits Global.System.Data.TypedTableBase(Of parametros_swedaRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "licenca_tipo"
+            Me.TableName = "parametros_sweda"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -261,17 +271,97 @@ Partial Public Class dsParametros
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public ReadOnly Property codigoColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property pastasatColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columncodigo
+                Return Me.columnpastasat
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public ReadOnly Property descricaoColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property numeroserieColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columndescricao
+                Return Me.columnnumeroserie
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property codigoativacaoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncodigoativacao
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property cnpjvelmerexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncnpjvelmerex
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property signacColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsignac
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property numerocaixaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnumerocaixa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property cnpjclienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncnpjcliente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ieclienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniecliente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ultimosatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnultimosat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property tipoultimosatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntipoultimosat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property cpfultimosatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncpfultimosat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property previewColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpreview
             End Get
         End Property
         
@@ -286,140 +376,17 @@ Partial Public Class dsParametros
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As licenca_tipoRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As parametros_swedaRow
             Get
-                Return CType(Me.Rows(index),licenca_tipoRow)
+                Return CType(Me.Rows(index),parametros_swedaRow)
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event licenca_tipoRowChanging As licenca_tipoRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event licenca_tipoRowChanged As licenca_tipoRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event licenca_tipoRowDeleting As licenca_tipoRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event licenca_tipoRowDeleted As licenca_tipoRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Overloads Sub Addlicenca_tipoRow(ByVal row As licenca_tipoRow)
+        Public Overloads Sub Addparametros_swedaRow(ByVal row As parametros_swedaRow)
             Me.Rows.Add(row)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Overloads Function Addlicenca_tipoRow(ByVal codigo As Integer, ByVal descricao As String) As licenca_tipoRow
-            Dim rowlicenca_tipoRow As licenca_tipoRow = CType(Me.NewRow,licenca_tipoRow)
-            Dim columnValuesArray() As Object = New Object() {codigo, descricao}
-            rowlicenca_tipoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowlicenca_tipoRow)
-            Return rowlicenca_tipoRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindBycodigo(ByVal codigo As Integer) As licenca_tipoRow
-            Return CType(Me.Rows.Find(New Object() {codigo}),licenca_tipoRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As licenca_tipoDataTable = CType(MyBase.Clone,licenca_tipoDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New licenca_tipoDataTable()
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub InitVars()
-            Me.columncodigo = Me.Columns("codigo")
-            Me.columndescricao = Me.Columns("descricao")
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Private Sub InitClass()
-            Me.columncodigo = New Global.System.Data.DataColumn("codigo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.columncodigo)
-            Me.columndescricao = New Global.System.Data.DataColumn("descricao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.columndescricao)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columncodigo}, true))
-            Me.columncodigo.AllowDBNull = false
-            Me.columncodigo.Unique = true
-            Me.columndescricao.MaxLength = 15
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function Newlicenca_tipoRow() As licenca_tipoRow
-            Return CType(Me.NewRow,licenca_tipoRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New licenca_tipoRow(builder)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(licenca_tipoRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            If (Not (Me.licenca_tipoRowChangedEvent) Is Nothing) Then
-                RaiseEvent licenca_tipoRowChanged(Me, New licenca_tipoRowChangeEvent(CType(e.Row,licenca_tipoRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            If (Not (Me.licenca_tipoRowChangingEvent) Is Nothing) Then
-                RaiseEvent licenca_tipoRowChanging(Me, New licenca_tipoRowChangeEvent(CType(e.Row,licenca_tipoRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            If (Not (Me.licenca_tipoRowDeletedEvent) Is Nothing) Then
-                RaiseEvent licenca_tipoRowDeleted(Me, New licenca_tipoRowChangeEvent(CType(e.Row,licenca_tipoRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            If (Not (Me.licenca_tipoRowDeletingEvent) Is Nothing) Then
-                RaiseEvent licenca_tipoRowDeleting(Me, New licenca_tipoRowChangeEvent(CType(e.Row,licenca_tipoRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub Removelicenca_tipoRow(ByVal row As licenca_tipoRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
     End Class
-    
 End Class
+End Namespace
