@@ -1,0 +1,1009 @@
+' Stand-in for DevExpress WinForms (XtraEditors): value editors built on a WinForms input control inside a container.
+Imports System.ComponentModel
+Imports System.Globalization
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+
+Namespace DevExpress.XtraEditors
+
+    Public Class BaseEdit
+        Inherits ContainerControl
+        Protected Friend Inner As Control
+        Protected P As RepositoryItem
+        Private _v As Object
+        Protected Busy As Boolean
+        Private _fromInner As Boolean
+        Public Event EditValueChanged As EventHandler
+        Public Property EnterMoveNextControl As Boolean
+        Public Property AllowHtmlTextInToolTip As DefaultBoolean
+        Public Property MenuManager As Object
+
+        Public Sub New()
+            P = CreateItem()
+            P.Owner = Me
+            Inner = CreateInner()
+            Inner.Dock = DockStyle.Fill
+            Controls.Add(Inner)
+            Hook(Inner)
+            Size = New Size(100, 20)
+        End Sub
+
+        Protected Overridable Function CreateItem() As RepositoryItem
+            Return New RepositoryItem
+        End Function
+
+        Protected Overridable Function CreateInner() As Control
+            Return New TextBox
+        End Function
+
+        Friend Sub SetItem(item As RepositoryItem)
+            P = item
+            P.Owner = Me
+            Sync()
+        End Sub
+
+        Public ReadOnly Property Properties As RepositoryItem
+            Get
+                Return P
+            End Get
+        End Property
+
+        ' Wires the inner control's input events to this editor's own events.
+        Protected Sub Hook(c As Control)
+            AddHandler c.KeyDown, Sub(s, e)
+                                      OnKeyDown(e)
+                                  End Sub
+            AddHandler c.KeyUp, Sub(s, e) OnKeyUp(e)
+            AddHandler c.KeyPress, Sub(s, e)
+                                       OnKeyPress(e)
+                                       If Not e.Handled AndAlso e.KeyChar = ChrW(13) AndAlso EnterMoveNextControl AndAlso Parent IsNot Nothing Then
+                                           e.Handled = True
+                                           Parent.SelectNextControl(Me, True, True, True, True)
+                                       End If
+                                   End Sub
+            AddHandler c.Click, Sub(s, e) OnClick(e)
+            AddHandler c.DoubleClick, Sub(s, e) OnDoubleClick(e)
+            AddHandler c.GotFocus, Sub(s, e) Relay(True, e)
+            AddHandler c.LostFocus, Sub(s, e) Relay(False, e)
+        End Sub
+
+        Private Sub Relay(got As Boolean, e As EventArgs)
+            _fromInner = True
+            Try
+                If got Then OnGotFocus(e) Else OnLostFocus(e)
+            Finally
+                _fromInner = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            If _fromInner Then
+                MyBase.OnGotFocus(e)
+            ElseIf Inner.CanFocus Then
+                Inner.Focus()
+            End If
+        End Sub
+
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            If _fromInner Then MyBase.OnLostFocus(e)
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            P.RaiseKeyDown(Me, e)
+        End Sub
+
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            P.RaiseKeyPress(Me, e)
+        End Sub
+
+        Public Overrides Property Text As String
+            Get
+                Return If(Inner Is Nothing, MyBase.Text, Inner.Text)
+            End Get
+            Set(value As String)
+                If Inner Is Nothing Then MyBase.Text = value Else Inner.Text = value
+            End Set
+        End Property
+
+        <Browsable(False)>
+        Public Overridable Property EditValue As Object
+            Get
+                Return _v
+            End Get
+            Set(value As Object)
+                value = Coerce(value)
+                Dim eq = Same(_v, value)
+                _v = value
+                Busy = True
+                Try
+                    ShowValue()
+                Finally
+                    Busy = False
+                End Try
+                If Not eq Then OnEditValueChanged()
+            End Set
+        End Property
+
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return P.ReadOnly
+            End Get
+            Set(value As Boolean)
+                P.ReadOnly = value
+            End Set
+        End Property
+
+        Public ReadOnly Property IsEditorActive As Boolean
+            Get
+                Return Inner.ContainsFocus
+            End Get
+        End Property
+
+        ' Called when the user changed the inner control: reads the new value from it.
+        Protected Sub UserChanged()
+            If Busy Then Return
+            Dim v = Coerce(ReadValue())
+            If Same(_v, v) Then Return
+            _v = v
+            OnEditValueChanged()
+        End Sub
+
+        Protected Overridable Sub OnEditValueChanged()
+            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            P.RaiseEditValueChanged(Me)
+        End Sub
+
+        Protected Overridable Function Coerce(v As Object) As Object
+            Return v
+        End Function
+
+        Protected Overridable Sub ShowValue()
+            Inner.Text = FormatValue(_v)
+        End Sub
+
+        Protected Overridable Function ReadValue() As Object
+            Return Inner.Text
+        End Function
+
+        Protected Overridable Function FormatValue(v As Object) As String
+            If IsNull(v) Then Return ""
+            Dim f = DisplayFormatString()
+            If f <> "" AndAlso TypeOf v Is IFormattable Then Return DirectCast(v, IFormattable).ToString(f, Nothing)
+            Return Convert.ToString(v)
+        End Function
+
+        Protected Overridable Function DisplayFormatString() As String
+            Return ""
+        End Function
+
+        Friend Shared Function IsNull(v As Object) As Boolean
+            Return v Is Nothing OrElse TypeOf v Is DBNull
+        End Function
+
+        Friend Shared Function Same(a As Object, b As Object) As Boolean
+            If IsNull(a) OrElse IsNull(b) Then Return IsNull(a) AndAlso IsNull(b)
+            Return a.Equals(b)
+        End Function
+
+        ' Loose key comparison: numbers by value, everything else by text.
+        Friend Shared Function KeyEquals(a As Object, b As Object) As Boolean
+            If IsNull(a) OrElse IsNull(b) Then Return IsNull(a) AndAlso IsNull(b)
+            Dim x, y As Decimal
+            If Decimal.TryParse(Convert.ToString(a, CultureInfo.InvariantCulture), NumberStyles.Number, CultureInfo.InvariantCulture, x) AndAlso
+               Decimal.TryParse(Convert.ToString(b, CultureInfo.InvariantCulture), NumberStyles.Number, CultureInfo.InvariantCulture, y) Then Return x = y
+            Return String.Equals(Convert.ToString(a), Convert.ToString(b))
+        End Function
+
+        Friend Shared Function ToDec(v As Object) As Decimal
+            If IsNull(v) Then Return 0D
+            If TypeOf v Is String Then
+                Dim d As Decimal
+                Decimal.TryParse(CStr(v), NumberStyles.Number Or NumberStyles.AllowCurrencySymbol, CultureInfo.CurrentCulture, d)
+                Return d
+            End If
+            Try
+                Return Convert.ToDecimal(v)
+            Catch
+                Return 0D
+            End Try
+        End Function
+
+        ' Applies the repository item's settings to the inner control.
+        Friend Overridable Sub Sync()
+            Dim a = P.Appearance
+            If P.ReadOnly AndAlso P.AppearanceReadOnly.Options.UseBackColor Then a = P.AppearanceReadOnly
+            Look.Apply(P.Appearance, Me)
+            If Not a.BackColor.IsEmpty Then Inner.BackColor = a.BackColor
+            If Not a.ForeColor.IsEmpty Then Inner.ForeColor = a.ForeColor
+            Look.Align(P.Appearance, Inner)
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            Sync()
+        End Sub
+
+        Protected Overrides Sub OnBackColorChanged(e As EventArgs)
+            MyBase.OnBackColorChanged(e)
+            Inner.BackColor = BackColor
+        End Sub
+
+        Protected Overrides Sub OnForeColorChanged(e As EventArgs)
+            MyBase.OnForeColorChanged(e)
+            Inner.ForeColor = ForeColor
+        End Sub
+    End Class
+
+    Public Class TextEdit
+        Inherits BaseEdit
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemTextEdit
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemTextEdit
+        End Function
+
+        Protected Overrides Function CreateInner() As Control
+            Dim t As New TextBox With {.BorderStyle = BorderStyle.FixedSingle}
+            AddHandler t.TextChanged, Sub(s, e) UserChanged()
+            AddHandler t.Leave, Sub(s, e) If IsNumeric Then EditValue = EditValue
+            Return t
+        End Function
+
+        Protected ReadOnly Property Box As TextBox
+            Get
+                Return TryCast(Inner, TextBox)
+            End Get
+        End Property
+
+        Protected Overridable ReadOnly Property IsNumeric As Boolean
+            Get
+                Return Properties.Mask.MaskType = Mask.MaskType.Numeric
+            End Get
+        End Property
+
+        Protected Overrides Function Coerce(v As Object) As Object
+            If IsNumeric AndAlso Not IsNull(v) Then Return ToDec(v)
+            Return v
+        End Function
+
+        Protected Overrides Function ReadValue() As Object
+            If IsNumeric Then Return ToDec(Inner.Text)
+            Return Inner.Text
+        End Function
+
+        Protected Overrides Function DisplayFormatString() As String
+            Dim f = Properties.DisplayFormat.FormatString
+            If f = "" AndAlso IsNumeric Then f = Properties.MaskText()
+            Return f
+        End Function
+
+        Friend Overrides Sub Sync()
+            MyBase.Sync()
+            Dim t = Box
+            If t Is Nothing Then Return
+            Dim r = Properties
+            t.MaxLength = If(r.MaxLength > 0, r.MaxLength, 32767)
+            t.CharacterCasing = r.CharacterCasing
+            t.PasswordChar = r.PasswordChar
+            t.ReadOnly = r.ReadOnly
+        End Sub
+
+        Public Property SelectionStart As Integer
+            Get
+                Return Box.SelectionStart
+            End Get
+            Set(value As Integer)
+                Box.SelectionStart = value
+            End Set
+        End Property
+
+        Public Property SelectionLength As Integer
+            Get
+                Return Box.SelectionLength
+            End Get
+            Set(value As Integer)
+                Box.SelectionLength = value
+            End Set
+        End Property
+
+        Public Sub SelectAll()
+            Box?.SelectAll()
+        End Sub
+    End Class
+
+    Public Class MemoEdit
+        Inherits TextEdit
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemMemoEdit
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemMemoEdit
+        End Function
+
+        Protected Overrides Function CreateInner() As Control
+            Dim t = DirectCast(MyBase.CreateInner(), TextBox)
+            t.Multiline = True
+            t.AcceptsReturn = True
+            t.ScrollBars = ScrollBars.Vertical
+            Return t
+        End Function
+    End Class
+
+    Public Class ButtonEdit
+        Inherits TextEdit
+        Public Event ButtonClick As ButtonPressedEventHandler
+        Private ReadOnly _btns As New List(Of Button)
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemButtonEdit
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemButtonEdit
+        End Function
+
+        ' Only the plain ButtonEdit draws its buttons; the others have their own drop-down control.
+        Protected Overridable ReadOnly Property ShowsButtons As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+        Friend Overrides Sub Sync()
+            MyBase.Sync()
+            If Box IsNot Nothing Then Box.ReadOnly = Properties.ReadOnly OrElse Properties.TextEditStyle = TextEditStyles.DisableTextEditor
+            If Not ShowsButtons Then Return
+            For Each b In _btns
+                Controls.Remove(b)
+                b.Dispose()
+            Next
+            _btns.Clear()
+            For Each eb In Properties.Buttons
+                If Not eb.Visible Then Continue For
+                Dim b As New Button With {.Dock = DockStyle.Right, .Width = If(eb.Width > 0, eb.Width, 22), .TabStop = False, .Enabled = eb.Enabled,
+                    .Text = If(eb.Caption <> "", eb.Caption, eb.Symbol), .FlatStyle = FlatStyle.Flat, .Tag = eb}
+                AddHandler b.Click, Sub(s, e) PerformClick(DirectCast(DirectCast(s, Button).Tag, EditorButton))
+                If eb.IsLeft Then b.Dock = DockStyle.Left
+                _btns.Add(b)
+                Controls.Add(b)
+            Next
+        End Sub
+
+        Public Sub PerformClick(button As EditorButton)
+            Dim e As New ButtonPressedEventArgs(button)
+            RaiseEvent ButtonClick(Me, e)
+            Properties.RaiseButtonClick(Me, e)
+        End Sub
+    End Class
+
+    Public Class CalcEdit
+        Inherits ButtonEdit
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemCalcEdit
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemCalcEdit
+        End Function
+
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property IsNumeric As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+        Public Property Value As Decimal
+            Get
+                Return ToDec(EditValue)
+            End Get
+            Set(value As Decimal)
+                EditValue = value
+            End Set
+        End Property
+    End Class
+
+    Public Class SpinEdit
+        Inherits ButtonEdit
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemSpinEdit
+        End Function
+
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property IsNumeric As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+        Protected Overrides Function Coerce(v As Object) As Object
+            If IsNull(v) Then Return v
+            Dim d = ToDec(v), r = Properties
+            If r.MaxValue > r.MinValue Then d = Math.Min(Math.Max(d, r.MinValue), r.MaxValue)
+            Return d
+        End Function
+
+        Public Property Value As Decimal
+            Get
+                Return ToDec(EditValue)
+            End Get
+            Set(value As Decimal)
+                EditValue = value
+            End Set
+        End Property
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.Handled OrElse Properties.ReadOnly Then Return
+            If e.KeyCode = Keys.Up Then Value += Properties.Increment : e.Handled = True
+            If e.KeyCode = Keys.Down Then Value -= Properties.Increment : e.Handled = True
+        End Sub
+    End Class
+
+    Public Class DateEdit
+        Inherits ButtonEdit
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemDateEdit
+        End Function
+
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Private ReadOnly Property Picker As DateTimePicker
+            Get
+                Return Inner
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInner() As Control
+            Dim d As New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .CustomFormat = " "}
+            AddHandler d.ValueChanged, Sub(s, e) UserChanged()
+            AddHandler d.CloseUp, Sub(s, e) If IsNull(EditValue) Then UserChanged()
+            AddHandler d.KeyDown, Sub(s, e) If e.KeyCode = Keys.Delete AndAlso Not Properties.ReadOnly Then EditValue = Nothing
+            Return d
+        End Function
+
+        Private Function Fmt() As String
+            Dim f = Properties.DisplayFormat.FormatString
+            If f = "" Then f = Properties.Mask.EditMask
+            If f = "" OrElse f.Length = 1 Then f = CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
+            Return f
+        End Function
+
+        Protected Overrides Function Coerce(v As Object) As Object
+            If IsNull(v) Then Return Nothing
+            If TypeOf v Is Date Then Return v
+            Dim d As Date
+            If Date.TryParse(Convert.ToString(v), d) Then Return d
+            Return Nothing
+        End Function
+
+        Protected Overrides Sub ShowValue()
+            Dim v = EditValue
+            If IsNull(v) OrElse CDate(v) < DateTimePicker.MinimumDateTime OrElse CDate(v) > DateTimePicker.MaximumDateTime Then
+                Picker.CustomFormat = " "
+            Else
+                Picker.CustomFormat = Fmt()
+                Picker.Value = CDate(v)
+            End If
+        End Sub
+
+        Protected Overrides Function ReadValue() As Object
+            Picker.CustomFormat = Fmt()
+            Return If(Fmt().Contains("H"), Picker.Value, Picker.Value.Date)
+        End Function
+
+        Friend Overrides Sub Sync()
+            MyBase.Sync()
+            Picker.Enabled = Not Properties.ReadOnly
+        End Sub
+
+        Public Property DateTime As Date
+            Get
+                Return If(TypeOf EditValue Is Date, CDate(EditValue), Date.MinValue)
+            End Get
+            Set(value As Date)
+                EditValue = If(value = Date.MinValue, Nothing, CObj(value))
+            End Set
+        End Property
+
+        Public Overrides Property Text As String
+            Get
+                Return FormatValue(EditValue)
+            End Get
+            Set(value As String)
+                EditValue = value
+            End Set
+        End Property
+
+        Protected Overrides Function FormatValue(v As Object) As String
+            Return If(IsNull(v), "", CDate(v).ToString(Fmt()))
+        End Function
+    End Class
+
+    Public Class ComboBoxEdit
+        Inherits ButtonEdit
+        Public Event SelectedIndexChanged As EventHandler
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemComboBox
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemComboBox
+        End Function
+
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Protected ReadOnly Property Combo As ComboBox
+            Get
+                Return Inner
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInner() As Control
+            Dim c As New ComboBox With {.FlatStyle = FlatStyle.Flat}
+            AddHandler c.TextChanged, Sub(s, e) UserChanged()
+            AddHandler c.SelectedIndexChanged, Sub(s, e)
+                                                   UserChanged()
+                                                   If Not Busy Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+                                               End Sub
+            AddHandler c.KeyPress, Sub(s, e)
+                                       If Properties.CharacterCasing = CharacterCasing.Upper Then e.KeyChar = Char.ToUpper(e.KeyChar)
+                                       If Properties.CharacterCasing = CharacterCasing.Lower Then e.KeyChar = Char.ToLower(e.KeyChar)
+                                   End Sub
+            Return c
+        End Function
+
+        Protected Overrides Function ReadValue() As Object
+            Return If(Combo.SelectedIndex >= 0, Combo.SelectedItem, Combo.Text)
+        End Function
+
+        Protected Overrides Sub ShowValue()
+            Dim i = Properties.Items.IndexOf(EditValue)
+            If i < 0 Then i = Properties.Items.FindIndex(Function(x) KeyEquals(x, EditValue))
+            If i >= 0 AndAlso i < Combo.Items.Count Then Combo.SelectedIndex = i : Return
+            If Combo.DropDownStyle = ComboBoxStyle.DropDownList Then Combo.SelectedIndex = -1 Else Combo.SelectedIndex = -1 : Combo.Text = FormatValue(EditValue)
+        End Sub
+
+        Friend Overrides Sub Sync()
+            MyBase.Sync()
+            Busy = True
+            Try
+                Combo.DropDownStyle = If(Properties.TextEditStyle = TextEditStyles.DisableTextEditor, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
+                Combo.Items.Clear()
+                For Each o In Properties.Items
+                    Combo.Items.Add(o)
+                Next
+                If Properties.DropDownRows > 0 Then Combo.MaxDropDownItems = Properties.DropDownRows
+                Combo.MaxLength = Properties.MaxLength
+                Combo.Enabled = Not Properties.ReadOnly
+                ShowValue()
+            Finally
+                Busy = False
+            End Try
+        End Sub
+
+        Public Property SelectedIndex As Integer
+            Get
+                Return Combo.SelectedIndex
+            End Get
+            Set(value As Integer)
+                EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value), Nothing)
+            End Set
+        End Property
+
+        Public Property SelectedItem As Object
+            Get
+                Return Combo.SelectedItem
+            End Get
+            Set(value As Object)
+                EditValue = value
+            End Set
+        End Property
+    End Class
+
+    Public Class CheckedComboBoxEdit
+        Inherits ButtonEdit
+        Private _drop As ToolStripDropDown
+        Private _list As CheckedListBox
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemCheckedComboBoxEdit
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemCheckedComboBoxEdit
+        End Function
+
+        Friend Overrides Sub Sync()
+            MyBase.Sync()
+            Box.ReadOnly = True
+            If Not Busy Then EditValue = Join()
+        End Sub
+
+        Private Function Join() As String
+            Return String.Join(Properties.SeparatorChar & " ", Properties.Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) Convert.ToString(i.Value)))
+        End Function
+
+        ' Any button (and Alt+Down / F4) opens a checked list of the items.
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then ShowPopup()
+        End Sub
+
+        Public Shadows Sub PerformClick(button As EditorButton)
+            ShowPopup()
+        End Sub
+
+        Public Sub ShowPopup()
+            If _drop Is Nothing Then
+                _list = New CheckedListBox With {.CheckOnClick = True, .BorderStyle = BorderStyle.None}
+                _drop = New ToolStripDropDown With {.Padding = Padding.Empty}
+                _drop.Items.Add(New ToolStripControlHost(_list) With {.AutoSize = False})
+                AddHandler _drop.Closed, Sub(s, e)
+                                             For i = 0 To Math.Min(_list.Items.Count, Properties.Items.Count) - 1
+                                                 Properties.Items(i).CheckState = _list.GetItemCheckState(i)
+                                             Next
+                                             EditValue = Join()
+                                         End Sub
+            End If
+            _list.Items.Clear()
+            For Each i In Properties.Items
+                _list.Items.Add(If(i.Description, Convert.ToString(i.Value)), i.CheckState)
+            Next
+            _list.Size = New Size(Width, Math.Min(200, Math.Max(1, _list.Items.Count) * _list.ItemHeight + 6))
+            _drop.Items(0).Size = _list.Size
+            _drop.Show(Me, New Point(0, Height))
+        End Sub
+    End Class
+
+    Public Class LookUpEdit
+        Inherits ButtonEdit
+        Private _rows As IList
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEdit
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemLookUpEdit
+        End Function
+
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Private ReadOnly Property Combo As ComboBox
+            Get
+                Return Inner
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInner() As Control
+            Dim c As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .FlatStyle = FlatStyle.Flat}
+            AddHandler c.SelectedIndexChanged, Sub(s, e) UserChanged()
+            Return c
+        End Function
+
+        Friend Overrides Sub Sync()
+            MyBase.Sync()
+            Busy = True
+            Try
+                _rows = Properties.Rows()
+                Combo.Items.Clear()
+                If _rows IsNot Nothing Then
+                    For Each r In _rows
+                        Combo.Items.Add(Properties.DisplayText(r))
+                    Next
+                End If
+                If Properties.DropDownRows > 0 Then Combo.MaxDropDownItems = Properties.DropDownRows
+                Combo.Enabled = Not Properties.ReadOnly
+                ShowValue()
+            Finally
+                Busy = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub ShowValue()
+            Dim i = ItemIndex
+            If i < Combo.Items.Count Then Combo.SelectedIndex = i
+        End Sub
+
+        Protected Overrides Function ReadValue() As Object
+            Dim i = Combo.SelectedIndex
+            If _rows Is Nothing OrElse i < 0 OrElse i >= _rows.Count Then Return Nothing
+            Return Properties.KeyOf(_rows(i))
+        End Function
+
+        Protected Overrides Function Coerce(v As Object) As Object
+            Return v
+        End Function
+
+        Public Property ItemIndex As Integer
+            Get
+                Return Properties.IndexOfKey(EditValue)
+            End Get
+            Set(value As Integer)
+                EditValue = If(_rows IsNot Nothing AndAlso value >= 0 AndAlso value < _rows.Count, Properties.KeyOf(_rows(value)), Nothing)
+            End Set
+        End Property
+
+        Public Function GetColumnValue(fieldName As String) As Object
+            Dim i = ItemIndex
+            If i < 0 Then Return Nothing
+            Return RepositoryItemLookUpEdit.Field(_rows(i), fieldName)
+        End Function
+
+        Public Function GetSelectedDataRow() As Object
+            Dim i = ItemIndex
+            Return If(i < 0, Nothing, _rows(i))
+        End Function
+    End Class
+
+    Public Class CheckEdit
+        Inherits BaseEdit
+        Public Event CheckedChanged As EventHandler
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemCheckEdit
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemCheckEdit
+        End Function
+
+        Protected Overrides Function CreateInner() As Control
+            Dim c As New CheckBox
+            AddHandler c.CheckedChanged, Sub(s, e) UserChanged()
+            Return c
+        End Function
+
+        Protected Overrides Function Coerce(v As Object) As Object
+            If IsNull(v) Then Return False
+            If TypeOf v Is Boolean Then Return v
+            If TypeOf v Is String Then Return CStr(v).Trim().ToUpper() Like "[TS1]*"
+            Return ToDec(v) <> 0
+        End Function
+
+        Protected Overrides Sub ShowValue()
+            DirectCast(Inner, CheckBox).Checked = CBool(EditValue)
+        End Sub
+
+        Protected Overrides Function ReadValue() As Object
+            Return DirectCast(Inner, CheckBox).Checked
+        End Function
+
+        Protected Overrides Sub OnEditValueChanged()
+            MyBase.OnEditValueChanged()
+            RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Friend Overrides Sub Sync()
+            MyBase.Sync()
+            If Properties.Caption IsNot Nothing Then Inner.Text = Properties.Caption
+            Inner.Enabled = Not Properties.ReadOnly
+        End Sub
+
+        Public Property Checked As Boolean
+            Get
+                Return CBool(Coerce(EditValue))
+            End Get
+            Set(value As Boolean)
+                EditValue = value
+            End Set
+        End Property
+    End Class
+
+    Public Class RadioGroup
+        Inherits BaseEdit
+        Public Event SelectedIndexChanged As EventHandler
+        Private ReadOnly _rbs As New List(Of RadioButton)
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemRadioGroup
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemRadioGroup
+        End Function
+
+        Protected Overrides Function CreateInner() As Control
+            Dim p As New Panel
+            AddHandler p.Resize, Sub(s, e) Arrange()
+            Return p
+        End Function
+
+        Friend Overrides Sub Sync()
+            MyBase.Sync()
+            Busy = True
+            Try
+                For Each rb In _rbs
+                    Inner.Controls.Remove(rb)
+                    rb.Dispose()
+                Next
+                _rbs.Clear()
+                For Each it In Properties.Items
+                    Dim rb As New RadioButton With {.Text = it.Description, .Enabled = it.Enabled AndAlso Not Properties.ReadOnly, .AutoCheck = True}
+                    AddHandler rb.CheckedChanged, Sub(s, e) If DirectCast(s, RadioButton).Checked Then UserChanged()
+                    Hook(rb)
+                    _rbs.Add(rb)
+                    Inner.Controls.Add(rb)
+                Next
+                Arrange()
+                ShowValue()
+            Finally
+                Busy = False
+            End Try
+        End Sub
+
+        ' Items go in Properties.Columns columns; without it, side by side when the box is wider than tall.
+        Private Sub Arrange()
+            Dim n = _rbs.Count
+            If n = 0 Then Return
+            Dim cols = Properties.Columns
+            If cols <= 0 Then cols = If(Inner.Height >= n * 20 AndAlso Inner.Width < Inner.Height * n, 1, n)
+            Dim rows = CInt(Math.Ceiling(n / cols))
+            Dim w = Inner.Width \ cols, h = Inner.Height \ rows
+            For i = 0 To n - 1
+                _rbs(i).SetBounds((i Mod cols) * w + 2, (i \ cols) * h, w - 2, h)
+            Next
+        End Sub
+
+        Protected Overrides Sub ShowValue()
+            Dim i = SelectedIndex
+            For j = 0 To _rbs.Count - 1
+                _rbs(j).Checked = (j = i)
+            Next
+        End Sub
+
+        Protected Overrides Function ReadValue() As Object
+            Dim i = _rbs.FindIndex(Function(r) r.Checked)
+            Return If(i >= 0 AndAlso i < Properties.Items.Count, Properties.Items(i).Value, Nothing)
+        End Function
+
+        Protected Overrides Sub OnEditValueChanged()
+            MyBase.OnEditValueChanged()
+            RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            Dim rb = _rbs.FirstOrDefault(Function(r) r.Checked)
+            If rb Is Nothing Then rb = _rbs.FirstOrDefault()
+            If rb IsNot Nothing AndAlso Not rb.Focused Then rb.Focus() Else MyBase.OnGotFocus(e)
+        End Sub
+
+        Public Property SelectedIndex As Integer
+            Get
+                Dim v = EditValue
+                Return Properties.Items.FindIndex(Function(it) Same(it.Value, v) OrElse (Not IsNull(v) AndAlso KeyEquals(it.Value, v)))
+            End Get
+            Set(value As Integer)
+                EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value).Value, Nothing)
+            End Set
+        End Property
+    End Class
+
+    Public Class ProgressBarControl
+        Inherits BaseEdit
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemProgressBar
+            Get
+                Return P
+            End Get
+        End Property
+
+        Protected Overrides Function CreateItem() As RepositoryItem
+            Return New RepositoryItemProgressBar
+        End Function
+
+        Protected Overrides Function CreateInner() As Control
+            Return New ProgressBar
+        End Function
+
+        Private ReadOnly Property Bar As ProgressBar
+            Get
+                Return Inner
+            End Get
+        End Property
+
+        Friend Overrides Sub Sync()
+            MyBase.Sync()
+            Bar.Minimum = Properties.Minimum
+            Bar.Maximum = Math.Max(Properties.Minimum, Properties.Maximum)
+            Bar.Step = Properties.Step
+            ShowValue()
+        End Sub
+
+        Protected Overrides Function Coerce(v As Object) As Object
+            Return CInt(Math.Min(Math.Max(ToDec(v), Properties.Minimum), Math.Max(Properties.Minimum, Properties.Maximum)))
+        End Function
+
+        Protected Overrides Sub ShowValue()
+            Bar.Value = Math.Min(Math.Max(CInt(EditValue), Bar.Minimum), Bar.Maximum)
+        End Sub
+
+        Public Property Position As Integer
+            Get
+                Return CInt(EditValue)
+            End Get
+            Set(value As Integer)
+                EditValue = value
+            End Set
+        End Property
+
+        Public Sub PerformStep()
+            Position += Properties.Step
+        End Sub
+
+        Public Sub Increment(value As Integer)
+            Position += value
+        End Sub
+    End Class
+End Namespace
