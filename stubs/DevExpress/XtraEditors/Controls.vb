@@ -20,7 +20,7 @@ Namespace DevExpress.XtraEditors.Controls
             OnChanged()
         End Sub
 
-        Public Function FindIndex(match As Predicate(Of T)) As Integer
+        Friend Function FindIndex(match As Predicate(Of T)) As Integer
             For i = 0 To Count - 1
                 If match(Me(i)) Then Return i
             Next
@@ -55,18 +55,11 @@ Namespace DevExpress.XtraEditors.Controls
     Public Enum ButtonPredefines
         Ellipsis
         Delete
-        OK
         Plus
-        Minus
-        Redo
-        Undo
         Down
         Up
-        Left
-        Right
         Combo
         DropDown
-        Close
         Clear
         Glyph
         DownFocused
@@ -87,7 +80,6 @@ Namespace DevExpress.XtraEditors.Controls
     Public Enum TextEditStyles
         Standard
         DisableTextEditor
-        HideTextEditor
     End Enum
 
     Public Class EditorButtonImageOptions
@@ -102,7 +94,7 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Width As Integer = -1
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
-        Public Property IsLeft As Boolean
+        Friend IsLeft As Boolean
         Public Property Tag As Object
         Public Property ToolTip As String
         Public Property ImageOptions As New EditorButtonImageOptions
@@ -133,11 +125,9 @@ Namespace DevExpress.XtraEditors.Controls
             Get
                 Select Case Kind
                     Case ButtonPredefines.Ellipsis : Return "..."
-                    Case ButtonPredefines.Delete, ButtonPredefines.Clear, ButtonPredefines.Close : Return "X"
+                    Case ButtonPredefines.Delete, ButtonPredefines.Clear : Return "X"
                     Case ButtonPredefines.Plus : Return "+"
-                    Case ButtonPredefines.Minus : Return "-"
                     Case ButtonPredefines.Up : Return "^"
-                    Case ButtonPredefines.OK : Return "OK"
                     Case ButtonPredefines.Glyph : Return ""
                     Case Else : Return "v"
                 End Select
@@ -192,8 +182,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Width As Integer = 20
         Public Property FormatString As String = ""
         Public Property Visible As Boolean = True
-        Public Property FormatType As FormatType
-        Public Property Alignment As HorzAlignment
 
         Public Sub New()
         End Sub
@@ -207,10 +195,8 @@ Namespace DevExpress.XtraEditors.Controls
                        alignment As HorzAlignment, Optional sortOrder As Object = Nothing, Optional allowSort As Object = Nothing)
             Me.New(fieldName, caption)
             Me.Width = width
-            Me.FormatType = formatType
             Me.FormatString = formatString
             Me.Visible = visible
-            Me.Alignment = alignment
         End Sub
     End Class
 
@@ -266,10 +252,6 @@ Namespace DevExpress.XtraEditors.Mask
         DateTimeAdvancingCaret
         Numeric
         RegEx
-        Regular
-        Simple
-        Custom
-        TimeSpan
     End Enum
 End Namespace
 

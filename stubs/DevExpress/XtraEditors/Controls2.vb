@@ -43,7 +43,6 @@ Namespace DevExpress.XtraEditors
         Inherits Form
         Public ReadOnly Property IconOptions As New FormIconOptions
         Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel(Me)
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             If Not IconOptions.ShowIcon Then ShowIcon = False
@@ -52,40 +51,21 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Class XtraUserControl
-        Inherits UserControl
-        Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel(Me)
-    End Class
-
     Public Enum ImageLocation
         [Default]
         TopLeft
         TopCenter
-        TopRight
         MiddleLeft
         MiddleCenter
         MiddleRight
-        BottomLeft
-        BottomCenter
-        BottomRight
         MiddleBottom
     End Enum
 
     Public Enum ImageAlignToText
         None
-        LeftTop
         LeftCenter
-        LeftBottom
-        RightTop
         RightCenter
-        RightBottom
-        TopLeft
         TopCenter
-        TopRight
-        BottomLeft
-        BottomCenter
-        BottomRight
     End Enum
 
     Public Class SimpleButtonImageOptions
@@ -93,8 +73,6 @@ Namespace DevExpress.XtraEditors
         Public Property SvgImage As Svg.SvgImage
         Public Property Location As ImageLocation
         Public Property ImageToTextAlignment As ImageAlignToText
-        Public Property ImageToTextIndent As Integer = -1
-        Public Property SvgImageSize As Size
     End Class
 
     Public Class SimpleButton
@@ -104,10 +82,8 @@ Namespace DevExpress.XtraEditors
         Private _hot As Boolean
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceHovered As New AppearanceObject
-        Public ReadOnly Property AppearancePressed As New AppearanceObject
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject
         Public ReadOnly Property ImageOptions As New SimpleButtonImageOptions
-        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel(Me)
         Public Property ButtonStyle As BorderStyles = BorderStyles.Default
         Public Property AllowFocus As Boolean = True
         Public Property AllowHtmlTextInToolTip As DefaultBoolean
@@ -163,9 +139,9 @@ Namespace DevExpress.XtraEditors
             If MyBase.Image IsNot Nothing Then
                 Dim rel = TextImageRelation.ImageBeforeText
                 Select Case ImageOptions.Location
-                    Case ImageLocation.TopCenter, ImageLocation.TopLeft, ImageLocation.TopRight : rel = TextImageRelation.ImageAboveText
+                    Case ImageLocation.TopCenter, ImageLocation.TopLeft : rel = TextImageRelation.ImageAboveText
                     Case ImageLocation.MiddleRight : rel = TextImageRelation.TextBeforeImage
-                    Case ImageLocation.BottomCenter, ImageLocation.MiddleBottom : rel = TextImageRelation.TextAboveImage
+                    Case ImageLocation.MiddleBottom : rel = TextImageRelation.TextAboveImage
                     Case ImageLocation.MiddleCenter : rel = If(Text = "", TextImageRelation.Overlay, TextImageRelation.ImageBeforeText)
                 End Select
                 If TextImageRelation <> rel Then TextImageRelation = rel
@@ -201,7 +177,6 @@ Namespace DevExpress.XtraEditors
         Private _mode As LabelAutoSizeMode
         Private _bs As BorderStyles = BorderStyles.Default
         Public ReadOnly Property Appearance As New AppearanceObject
-        Public Property AllowHtmlString As Boolean
 
         Public Sub New()
             AutoSize = True
@@ -279,7 +254,6 @@ Namespace DevExpress.XtraEditors
         Implements ISupportInitialize
         Private _bs As BorderStyles = BorderStyles.Default
         Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel(Me)
         Public Property ContentImage As Image
         Public Property ContentImageAlignment As ContentAlignment = ContentAlignment.MiddleCenter
 
@@ -434,12 +408,7 @@ Namespace DevExpress.XtraEditors
         None
         Equal
         NotEqual
-        Between
-        NotBetween
         Less
-        Greater
-        GreaterOrEqual
-        LessOrEqual
         Expression
     End Enum
 
@@ -452,7 +421,6 @@ Namespace DevExpress.XtraEditors
         Inherits FormatConditionRuleBase
         Public Property Condition As FormatCondition
         Public Property Value1 As Object
-        Public Property Value2 As Object
         Public Property Expression As String = ""
     End Class
 

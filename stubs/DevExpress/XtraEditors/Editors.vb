@@ -153,7 +153,6 @@ Namespace DevExpress.XtraEditors
 
         Protected Overridable Sub OnEditValueChanged()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            P.RaiseEditValueChanged(Me)
         End Sub
 
         Protected Overridable Function Coerce(v As Object) As Object
@@ -313,10 +312,6 @@ Namespace DevExpress.XtraEditors
                 Box.SelectionLength = value
             End Set
         End Property
-
-        Public Sub SelectAll()
-            Box?.SelectAll()
-        End Sub
     End Class
 
     Public Class MemoEdit
@@ -383,7 +378,7 @@ Namespace DevExpress.XtraEditors
             Next
         End Sub
 
-        Public Sub PerformClick(button As EditorButton)
+        Public Overridable Sub PerformClick(button As EditorButton)
             Dim e As New ButtonPressedEventArgs(button)
             RaiseEvent ButtonClick(Me, e)
             Properties.RaiseButtonClick(Me, e)
@@ -469,8 +464,8 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If e.Handled OrElse Properties.ReadOnly Then Return
-            If e.KeyCode = Keys.Up Then Value += Properties.Increment : e.Handled = True
-            If e.KeyCode = Keys.Down Then Value -= Properties.Increment : e.Handled = True
+            If e.KeyCode = Keys.Up Then Value += 1 : e.Handled = True
+            If e.KeyCode = Keys.Down Then Value -= 1 : e.Handled = True
         End Sub
     End Class
 
@@ -606,7 +601,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Function ReadValue() As Object
-            Return If(Combo.SelectedIndex >= 0, Combo.SelectedItem, Combo.Text)
+            Return If(Combo.SelectedIndex >= 0 AndAlso Combo.Text = Convert.ToString(Combo.SelectedItem), Combo.SelectedItem, Combo.Text)
         End Function
 
         Protected Overrides Sub ShowValue()
@@ -642,15 +637,6 @@ Namespace DevExpress.XtraEditors
                 EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value), Nothing)
             End Set
         End Property
-
-        Public Property SelectedItem As Object
-            Get
-                Return Combo.SelectedItem
-            End Get
-            Set(value As Object)
-                EditValue = value
-            End Set
-        End Property
     End Class
 
     Public Class CheckedComboBoxEdit
@@ -675,7 +661,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Function Join() As String
-            Return String.Join(Properties.SeparatorChar & " ", Properties.Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) Convert.ToString(i.Value)))
+            Return String.Join(", ", Properties.Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) Convert.ToString(i.Value)))
         End Function
 
         ' Any button (and Alt+Down / F4) opens a checked list of the items.
@@ -690,11 +676,11 @@ Namespace DevExpress.XtraEditors
             If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then ShowPopup()
         End Sub
 
-        Public Shadows Sub PerformClick(button As EditorButton)
+        Public Overrides Sub PerformClick(button As EditorButton)
             ShowPopup()
         End Sub
 
-        Public Sub ShowPopup()
+        Private Sub ShowPopup()
             If _drop Is Nothing Then
                 _list = New CheckedListBox With {.CheckOnClick = True, .BorderStyle = BorderStyle.None}
                 _drop = New ToolStripDropDown With {.Padding = Padding.Empty}
@@ -790,17 +776,6 @@ Namespace DevExpress.XtraEditors
                 EditValue = If(_rows IsNot Nothing AndAlso value >= 0 AndAlso value < _rows.Count, Properties.KeyOf(_rows(value)), Nothing)
             End Set
         End Property
-
-        Public Function GetColumnValue(fieldName As String) As Object
-            Dim i = ItemIndex
-            If i < 0 Then Return Nothing
-            Return RepositoryItemLookUpEdit.Field(_rows(i), fieldName)
-        End Function
-
-        Public Function GetSelectedDataRow() As Object
-            Dim i = ItemIndex
-            Return If(i < 0, Nothing, _rows(i))
-        End Function
     End Class
 
     Public Class CheckEdit
@@ -905,6 +880,7 @@ Namespace DevExpress.XtraEditors
 
         ' Items go in Properties.Columns columns; without it, side by side when the box is wider than tall.
         Private Sub Arrange()
+            If _rbs Is Nothing Then Return
             Dim n = _rbs.Count
             If n = 0 Then Return
             Dim cols = Properties.Columns
@@ -1000,10 +976,6 @@ Namespace DevExpress.XtraEditors
 
         Public Sub PerformStep()
             Position += Properties.Step
-        End Sub
-
-        Public Sub Increment(value As Integer)
-            Position += value
         End Sub
     End Class
 End Namespace

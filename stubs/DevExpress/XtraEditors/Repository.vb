@@ -12,7 +12,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private _ro As Boolean
         Public Event KeyDown As KeyEventHandler
         Public Event KeyPress As KeyPressEventHandler
-        Public Event EditValueChanged As EventHandler
         Public Property Name As String
         Public Property AutoHeight As Boolean = True
         Public Property AllowFocused As Boolean = True
@@ -20,7 +19,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject
         Public ReadOnly Property AppearanceReadOnly As New AppearanceObject
-        Public ReadOnly Property AppearanceFocused As New AppearanceObject
 
         Public Property [ReadOnly] As Boolean
             Get
@@ -51,10 +49,6 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent KeyPress(sender, e)
         End Sub
 
-        Friend Sub RaiseEditValueChanged(sender As Object)
-            RaiseEvent EditValueChanged(sender, EventArgs.Empty)
-        End Sub
-
         ' A new editor control working on these settings (for grids and bars that host the item).
         Public Overridable Function CreateEditor() As BaseEdit
             Dim e As New TextEdit
@@ -71,7 +65,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class MaskProperties
         Public Property EditMask As String = ""
         Public Property MaskType As Mask.MaskType
-        Public Property UseMaskAsDisplayFormat As Boolean
     End Class
 
     Public Class MaskSettings
@@ -81,7 +74,7 @@ Namespace DevExpress.XtraEditors.Repository
             _d(name) = value
         End Sub
 
-        Public Function [Get](name As String) As Object
+        Friend Function [Get](name As String) As Object
             Dim v As Object = Nothing
             _d.TryGetValue(name, v)
             Return v
@@ -190,8 +183,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
-        Public Property Increment As Decimal = 1D
-        Public Property IsFloatValue As Boolean = True
 
         Public Overrides Function CreateEditor() As BaseEdit
             Return Bind(New SpinEdit)
@@ -224,7 +215,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemCheckedComboBoxEdit
         Inherits RepositoryItemPopupBase
         Public ReadOnly Property Items As New CheckedListBoxItemCollection(AddressOf Changed)
-        Public Property SeparatorChar As Char = ","c
 
         Public Overrides Function CreateEditor() As BaseEdit
             Return Bind(New CheckedComboBoxEdit)
@@ -306,16 +296,6 @@ Namespace DevExpress.XtraEditors.Repository
                 If BaseEdit.KeyEquals(KeyOf(l(i)), key) Then Return i
             Next
             Return -1
-        End Function
-
-        Public Function GetDataSourceRowByKeyValue(keyValue As Object) As Object
-            Dim i = IndexOfKey(keyValue)
-            Return If(i < 0, Nothing, Rows()(i))
-        End Function
-
-        Public Function GetDisplayValueByKeyValue(keyValue As Object) As Object
-            Dim i = IndexOfKey(keyValue)
-            Return If(i < 0, Nothing, Field(Rows()(i), If(_dm <> "", _dm, _vm)))
         End Function
 
         Public Overrides Function CreateEditor() As BaseEdit

@@ -7,7 +7,6 @@ Namespace DevExpress.XtraEditors
 
     Public Enum TileItemSize
         [Default]
-        Small
         Medium
         Wide
         Large
@@ -15,22 +14,14 @@ Namespace DevExpress.XtraEditors
 
     Public Enum TileItemContentAlignment
         [Default]
-        TopLeft
         TopCenter
-        TopRight
-        MiddleLeft
         MiddleCenter
-        MiddleRight
-        BottomLeft
         BottomCenter
-        BottomRight
-        Manual
     End Enum
 
     Public Enum TileItemCheckMode
         None
         [Single]
-        Multiple
     End Enum
 
     Public Class TileItemAppearances
@@ -173,8 +164,8 @@ Namespace DevExpress.XtraEditors
                 For Each it In g.Items
                     it.Control = Me
                     If Not it.Visible Then Continue For
-                    Dim w = If(it.ItemSize = TileItemSize.Wide OrElse it.ItemSize = TileItemSize.Large, s * 2 + gap, If(it.ItemSize = TileItemSize.Small, s \ 2, s))
-                    Dim h = If(it.ItemSize = TileItemSize.Large, s * 2 + gap, If(it.ItemSize = TileItemSize.Small, s \ 2, s))
+                    Dim w = If(it.ItemSize = TileItemSize.Wide OrElse it.ItemSize = TileItemSize.Large, s * 2 + gap, s)
+                    Dim h = If(it.ItemSize = TileItemSize.Large, s * 2 + gap, s)
                     Dim b As New Button With {.Text = String.Join(Environment.NewLine, it.Elements.Select(Function(x) x.Text)), .Size = New Size(w, h),
                         .Margin = New Padding(gap \ 2), .FlatStyle = FlatStyle.Flat, .Tag = it, .TextAlign = ContentAlignment.BottomCenter}
                     Dim img = it.Elements.Select(Function(x) x.ImageOptions.Image).FirstOrDefault(Function(x) x IsNot Nothing)
