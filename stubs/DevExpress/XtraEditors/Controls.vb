@@ -191,8 +191,8 @@ Namespace DevExpress.XtraEditors.Controls
             Me.Caption = caption
         End Sub
 
-        Public Sub New(fieldName As String, caption As String, width As Integer, formatType As FormatType, formatString As String, visible As Boolean,
-                       alignment As HorzAlignment, Optional sortOrder As Object = Nothing, Optional allowSort As Object = Nothing)
+        Public Sub New(fieldName As String, caption As String, width As Integer, formatType As Object, formatString As String, visible As Boolean,
+                       alignment As Object, Optional sortOrder As Object = Nothing, Optional allowSort As Object = Nothing)
             Me.New(fieldName, caption)
             Me.Width = width
             Me.FormatString = formatString

@@ -1,6 +1,7 @@
 ' Stand-in for DevExpress WinForms (XtraEditors): value editors built on a WinForms input control inside a container.
 Imports System.ComponentModel
 Imports System.Globalization
+Imports System.Text.RegularExpressions
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
@@ -218,6 +219,7 @@ Namespace DevExpress.XtraEditors
             If Not a.BackColor.IsEmpty Then Inner.BackColor = a.BackColor
             If Not a.ForeColor.IsEmpty Then Inner.ForeColor = a.ForeColor
             Look.Align(P.Appearance, Inner)
+            Inner.TabStop = P.AllowFocused
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -276,6 +278,71 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function ReadValue() As Object
             If IsNumeric Then Return ToDec(Inner.Text)
             Return Inner.Text
+        End Function
+
+        ' Masks: numbers take digits, sign and one decimal separator; simple regular expressions take matching
+        ' characters and get their literals (".", "-", "/", "(") typed in for the user.
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            Dim t = Box, c = e.KeyChar
+            If e.Handled OrElse t Is Nothing OrElse t.ReadOnly OrElse Char.IsControl(c) Then Return
+            If IsNumeric Then
+                Dim sep = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+                If c = "."c OrElse c = ","c Then e.KeyChar = sep(0) : c = sep(0)
+                e.Handled = Not (Char.IsDigit(c) OrElse c = "-"c OrElse (c = sep(0) AndAlso Not t.Text.Contains(sep)))
+                Return
+            End If
+            Dim tk = MaskTokens()
+            If tk Is Nothing OrElse t.SelectionStart < t.TextLength Then Return
+            Dim p = t.TextLength, ins = ""
+            While p < tk.Count AndAlso tk(p).StartsWith("L") AndAlso tk(p)(1) <> c
+                ins &= tk(p)(1)
+                p += 1
+            End While
+            If p >= tk.Count AndAlso tk.Count > 0 AndAlso tk(tk.Count - 1).StartsWith("+") Then p = tk.Count - 1
+            e.Handled = True
+            If p >= tk.Count Then Return
+            Dim pat = tk(p).Substring(1)
+            If tk(p).StartsWith("L") Then pat = Regex.Escape(pat)
+            If Not Regex.IsMatch(c.ToString(), "^" & pat & "$") Then Return
+            t.AppendText(ins & c)
+        End Sub
+
+        ' One token per character position: "L" + literal, "C" + one-character pattern, "+" + pattern repeated to the end.
+        Private Function MaskTokens() As List(Of String)
+            Dim r = Properties, m = r.MaskText()
+            If m = "" OrElse Not (r.Mask.MaskType = Mask.MaskType.RegEx OrElse Convert.ToString(r.MaskSettings.Get("MaskManagerType")).Contains("RegExp")) Then Return Nothing
+            Dim tk As New List(Of String), i = 0
+            While i < m.Length
+                Dim ch = m(i), tok As String
+                If ch = "\"c AndAlso i + 1 < m.Length Then
+                    i += 1
+                    tok = If(m(i) = "d"c, "C\d", "L" & m(i))
+                ElseIf ch = "["c AndAlso m.IndexOf("]"c, i) > 0 Then
+                    Dim j = m.IndexOf("]"c, i)
+                    tok = "C" & m.Substring(i, j - i + 1)
+                    i = j
+                ElseIf "(|)*?.".Contains(ch) Then
+                    Return Nothing
+                ElseIf ch = "{"c AndAlso tk.Count > 0 AndAlso m.IndexOf("}"c, i) > 0 Then
+                    Dim j = m.IndexOf("}"c, i), n As Integer
+                    If Not Integer.TryParse(m.Substring(i + 1, j - i - 1), n) Then Return Nothing
+                    For k = 2 To n
+                        tk.Add(tk(tk.Count - 1))
+                    Next
+                    i = j + 1
+                    Continue While
+                ElseIf ch = "+"c AndAlso tk.Count > 0 Then
+                    tk(tk.Count - 1) = "+" & tk(tk.Count - 1).Substring(1)
+                    i += 1
+                    Continue While
+                Else
+                    tok = "L" & ch
+                End If
+                tk.Add(tok)
+                i += 1
+            End While
+            Return tk
         End Function
 
         Protected Overrides Function DisplayFormatString() As String
