@@ -83,7 +83,6 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
 
     Public Class EditorButtonImageOptions
-        Public Property Image As Image
         Public Property SvgImage As Svg.SvgImage
         Public Property AllowGlyphSkinning As DefaultBoolean
     End Class

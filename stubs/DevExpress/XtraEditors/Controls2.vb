@@ -35,8 +35,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class FormIconOptions
         Public Property ShowIcon As Boolean = True
-        Public Property Image As Image
-        Public Property SvgImage As Svg.SvgImage
     End Class
 
     Public Class XtraForm
@@ -291,7 +289,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class GroupCaptionImageOptions
         Public Property Image As Image
-        Public Property SvgImage As Svg.SvgImage
     End Class
 
     ' A panel with a caption bar; header buttons are real buttons laid out in the bar.

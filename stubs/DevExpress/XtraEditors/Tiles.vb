@@ -32,7 +32,6 @@ Namespace DevExpress.XtraEditors
     End Class
 
     Public Class TileItemElementImageOptions
-        Public Property Image As Image
         Public Property SvgImage As Svg.SvgImage
         Public Property ImageAlignment As TileItemContentAlignment
     End Class
@@ -168,8 +167,6 @@ Namespace DevExpress.XtraEditors
                     Dim h = If(it.ItemSize = TileItemSize.Large, s * 2 + gap, s)
                     Dim b As New Button With {.Text = String.Join(Environment.NewLine, it.Elements.Select(Function(x) x.Text)), .Size = New Size(w, h),
                         .Margin = New Padding(gap \ 2), .FlatStyle = FlatStyle.Flat, .Tag = it, .TextAlign = ContentAlignment.BottomCenter}
-                    Dim img = it.Elements.Select(Function(x) x.ImageOptions.Image).FirstOrDefault(Function(x) x IsNot Nothing)
-                    If img IsNot Nothing Then b.Image = img : b.TextImageRelation = TextImageRelation.ImageAboveText
                     Look.Apply(AppearanceText, b, True)
                     Look.Apply(AppearanceItem.Normal, b, True)
                     Look.Apply(it.AppearanceItem.Normal, b, True)
