@@ -22,7 +22,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             P = CreateItem()
-            P.Owner = Me
+            P.Owners.Add(Me)
             Inner = CreateInner()
             Inner.Dock = DockStyle.Fill
             Controls.Add(Inner)
@@ -39,8 +39,9 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Friend Sub SetItem(item As RepositoryItem)
+            P.Owners.Remove(Me)
             P = item
-            P.Owner = Me
+            P.Owners.Add(Me)
             Sync()
         End Sub
 
@@ -225,6 +226,11 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             Sync()
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then P.Owners.Remove(Me)
+            MyBase.Dispose(disposing)
         End Sub
 
         Protected Overrides Sub OnBackColorChanged(e As EventArgs)
@@ -771,7 +777,7 @@ Namespace DevExpress.XtraEditors
 
     Public Class LookUpEdit
         Inherits ButtonEdit
-        Private _rows As IList
+        Private _rows As IList, _ver As Integer = -1
 
         Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEdit
             Get
@@ -798,29 +804,31 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function CreateInner() As Control
             Dim c As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .FlatStyle = FlatStyle.Flat}
             AddHandler c.SelectedIndexChanged, Sub(s, e) UserChanged()
+            AddHandler c.DropDown, Sub(s, e) If _ver <> Properties.Version Then EditValue = EditValue
             Return c
         End Function
 
         Friend Overrides Sub Sync()
             MyBase.Sync()
+            _ver = -1
+            If Properties.DropDownRows > 0 Then Combo.MaxDropDownItems = Properties.DropDownRows
+            Combo.Enabled = Not Properties.ReadOnly
             Busy = True
             Try
-                _rows = Properties.Rows()
-                Combo.Items.Clear()
-                If _rows IsNot Nothing Then
-                    For Each r In _rows
-                        Combo.Items.Add(Properties.DisplayText(r))
-                    Next
-                End If
-                If Properties.DropDownRows > 0 Then Combo.MaxDropDownItems = Properties.DropDownRows
-                Combo.Enabled = Not Properties.ReadOnly
                 ShowValue()
             Finally
                 Busy = False
             End Try
         End Sub
 
+        ' The list is refilled from the data source when it has changed since the last fill.
         Protected Overrides Sub ShowValue()
+            If _ver <> Properties.Version Then
+                _ver = Properties.Version
+                _rows = Properties.Rows()
+                Combo.Items.Clear()
+                If _rows IsNot Nothing Then Combo.Items.AddRange(_rows.Cast(Of Object).Select(Function(r) CObj(Properties.DisplayText(r))).ToArray())
+            End If
             Dim i = ItemIndex
             If i < Combo.Items.Count Then Combo.SelectedIndex = i
         End Sub

@@ -8,7 +8,7 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItem
         Inherits Component
         Implements ISupportInitialize
-        Friend Owner As BaseEdit
+        Friend ReadOnly Owners As New List(Of BaseEdit)
         Private _ro As Boolean
         Public Event KeyDown As KeyEventHandler
         Public Event KeyPress As KeyPressEventHandler
@@ -38,7 +38,9 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
 
         Protected Friend Sub Changed()
-            Owner?.Sync()
+            For Each o In Owners.ToArray()
+                o.Sync()
+            Next
         End Sub
 
         Friend Sub RaiseKeyDown(sender As Object, e As KeyEventArgs)
@@ -237,6 +239,7 @@ Namespace DevExpress.XtraEditors.Repository
                 _ds = value
                 _bl = TryCast(Rows(), IBindingList)
                 If _bl IsNot Nothing Then AddHandler _bl.ListChanged, AddressOf ListChanged
+                Version += 1
                 Changed()
             End Set
         End Property
@@ -247,6 +250,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(value As String)
                 _dm = value
+                Version += 1
                 Changed()
             End Set
         End Property
@@ -257,12 +261,15 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(value As String)
                 _vm = value
+                Version += 1
                 Changed()
             End Set
         End Property
 
+        Friend Version As Integer
+
         Private Sub ListChanged(sender As Object, e As ListChangedEventArgs)
-            Changed()
+            Version += 1
         End Sub
 
         Friend Function Rows() As IList
