@@ -42,6 +42,11 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property IconOptions As New FormIconOptions
         Public ReadOnly Property Appearance As New AppearanceObject
 
+        ' The vendor's controls draw in Tahoma 8.25 unless told otherwise; the forms were laid out with it.
+        Public Sub New()
+            Font = New Font("Tahoma", 8.25F)
+        End Sub
+
         Protected Overrides Sub OnLoad(e As EventArgs)
             If Not IconOptions.ShowIcon Then ShowIcon = False
             Look.Apply(Appearance, Me, True)
@@ -146,6 +151,11 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
 
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            ApplyLook()
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             ApplyLook()
             MyBase.OnPaint(e)
@@ -216,14 +226,19 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
+            ApplyLook()
             FitHeight()
         End Sub
 
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+        Private Sub ApplyLook()
             Look.Apply(Appearance, Me, True)
             Dim al = Look.Alignment(Appearance)
             If TextAlign <> al Then TextAlign = al
-            MyBase.OnPaint(e)
+        End Sub
+
+        Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
+            ApplyLook()
+            MyBase.OnPaintBackground(e)
         End Sub
     End Class
 
@@ -277,8 +292,17 @@ Namespace DevExpress.XtraEditors
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
             Look.Apply(Appearance, Me, True)
+        End Sub
+
+        Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
+            Look.Apply(Appearance, Me, True)
+            MyBase.OnPaintBackground(e)
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If ContentImage Is Nothing Then Return
             Dim r = ClientRectangle, s = ContentImage.Size, i = CInt(Math.Log(ContentImageAlignment, 2))

@@ -233,15 +233,26 @@ Namespace DevExpress.XtraEditors
             MyBase.Dispose(disposing)
         End Sub
 
-        Protected Overrides Sub OnBackColorChanged(e As EventArgs)
-            MyBase.OnBackColorChanged(e)
-            Inner.BackColor = BackColor
-        End Sub
+        ' Colours set on the editor itself go to the input control (a parent's colour does not).
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = value
+                Inner.BackColor = value
+            End Set
+        End Property
 
-        Protected Overrides Sub OnForeColorChanged(e As EventArgs)
-            MyBase.OnForeColorChanged(e)
-            Inner.ForeColor = ForeColor
-        End Sub
+        Public Overrides Property ForeColor As Color
+            Get
+                Return MyBase.ForeColor
+            End Get
+            Set(value As Color)
+                MyBase.ForeColor = value
+                Inner.ForeColor = value
+            End Set
+        End Property
     End Class
 
     Public Class TextEdit
