@@ -92,7 +92,7 @@ Namespace DevExpress.XtraEditors
         Public Property AllowHtmlTextInToolTip As DefaultBoolean
 
         Public Sub New()
-            UseVisualStyleBackColor = True
+            BackColor = SystemColors.Control
         End Sub
 
         Public Shadows Property Image As Image
@@ -168,7 +168,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnMouseLeave(e As EventArgs)
             _hot = False
-            If Not Appearance.BackColor.IsEmpty Then BackColor = Appearance.BackColor Else If Not AppearanceHovered.BackColor.IsEmpty Then ResetBackColor()
+            BackColor = If(Appearance.BackColor.IsEmpty, SystemColors.Control, Appearance.BackColor)
             MyBase.OnMouseLeave(e)
         End Sub
     End Class

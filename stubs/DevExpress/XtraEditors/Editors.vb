@@ -214,11 +214,10 @@ Namespace DevExpress.XtraEditors
 
         ' Applies the repository item's settings to the inner control.
         Friend Overridable Sub Sync()
-            Dim a = P.Appearance
-            If P.ReadOnly AndAlso P.AppearanceReadOnly.Options.UseBackColor Then a = P.AppearanceReadOnly
+            Dim a = If(P.ReadOnly AndAlso Not P.AppearanceReadOnly.BackColor.IsEmpty, P.AppearanceReadOnly, P.Appearance)
             Look.Apply(P.Appearance, Me)
-            If Not a.BackColor.IsEmpty Then Inner.BackColor = a.BackColor
-            If Not a.ForeColor.IsEmpty Then Inner.ForeColor = a.ForeColor
+            If a.BackColor.IsEmpty Then Inner.ResetBackColor() Else Inner.BackColor = a.BackColor
+            If a.ForeColor.IsEmpty Then Inner.ResetForeColor() Else Inner.ForeColor = a.ForeColor
             Look.Align(P.Appearance, Inner)
             Inner.TabStop = P.AllowFocused
         End Sub
@@ -233,24 +232,24 @@ Namespace DevExpress.XtraEditors
             MyBase.Dispose(disposing)
         End Sub
 
-        ' Colours set on the editor itself go to the input control (a parent's colour does not).
+        ' Colours set on the editor are its appearance's colours (a parent's colour does not reach the input control).
         Public Overrides Property BackColor As Color
             Get
-                Return MyBase.BackColor
+                Return If(P Is Nothing OrElse P.Appearance.BackColor.IsEmpty, MyBase.BackColor, P.Appearance.BackColor)
             End Get
             Set(value As Color)
-                MyBase.BackColor = value
-                Inner.BackColor = value
+                P.Appearance.BackColor = value
+                If Inner IsNot Nothing Then Sync()
             End Set
         End Property
 
         Public Overrides Property ForeColor As Color
             Get
-                Return MyBase.ForeColor
+                Return If(P Is Nothing OrElse P.Appearance.ForeColor.IsEmpty, MyBase.ForeColor, P.Appearance.ForeColor)
             End Get
             Set(value As Color)
-                MyBase.ForeColor = value
-                Inner.ForeColor = value
+                P.Appearance.ForeColor = value
+                If Inner IsNot Nothing Then Sync()
             End Set
         End Property
     End Class
