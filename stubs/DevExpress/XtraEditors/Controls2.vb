@@ -369,7 +369,7 @@ Namespace DevExpress.XtraEditors
             _hb.Clear()
             For Each ib In CustomHeaderButtons
                 Dim bb = ib
-                Dim b As New Button With {.FlatStyle = FlatStyle.Flat, .TabStop = False, .AutoSize = True, .Tag = ib}
+                Dim b As New Button With {.FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = ib, .TextImageRelation = TextImageRelation.ImageBeforeText}
                 b.FlatAppearance.BorderSize = 0
                 AddHandler b.Click, Sub(s, e) RaiseEvent CustomButtonClick(Me, New XtraBars.Docking2010.BaseButtonEventArgs(bb))
                 ib.Properties.Changed = AddressOf PlaceButtons
@@ -391,6 +391,7 @@ Namespace DevExpress.XtraEditors
                 b.Enabled = p.Enabled
                 b.Font = Font
                 b.Height = Math.Max(16, CaptionHeight - 4)
+                b.Width = TextRenderer.MeasureText(If(p.Caption, ""), Font).Width + 12 + If(b.Image Is Nothing, 0, b.Image.Width + 4)
                 b.Location = New Point(x, 2)
                 If b.Visible Then x += b.Width + 4
             Next

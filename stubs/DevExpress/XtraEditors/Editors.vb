@@ -670,7 +670,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Protected Overrides Function CreateInner() As Control
-            Dim c As New ComboBox With {.FlatStyle = FlatStyle.Flat}
+            Dim c As New ComboBox
             AddHandler c.TextChanged, Sub(s, e) UserChanged()
             AddHandler c.SelectedIndexChanged, Sub(s, e)
                                                    UserChanged()
@@ -812,7 +812,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Protected Overrides Function CreateInner() As Control
-            Dim c As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .FlatStyle = FlatStyle.Flat}
+            Dim c As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
             AddHandler c.SelectedIndexChanged, Sub(s, e) UserChanged()
             AddHandler c.DropDown, Sub(s, e) If _ver <> Properties.Version Then EditValue = EditValue
             Return c
