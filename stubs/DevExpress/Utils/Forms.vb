@@ -51,6 +51,8 @@ Namespace DevExpress.XtraSplashScreen
         Private Shared frm As Form
 
         Public Shared Sub ShowForm(formType As Type)
+            Dim ui = If(Application.OpenForms.Count > 0, Application.OpenForms(0), Nothing)
+            If ui IsNot Nothing AndAlso ui.InvokeRequired Then ui.Invoke(New Action(Of Type)(AddressOf ShowForm), formType) : Return
             If frm IsNot Nothing AndAlso Not frm.IsDisposed Then Throw New InvalidOperationException("Splash form is already displayed.")
             frm = CType(Activator.CreateInstance(formType), Form)
             frm.Show()
