@@ -119,6 +119,17 @@ Namespace DevExpress.Utils
         Inherits AppearanceObject
     End Class
 
+    Public Class AppearanceObjectEx
+        Inherits AppearanceObject
+    End Class
+
+    Public Class HyperlinkClickEventArgs
+        Inherits EventArgs
+        Public Property Text As String
+        Public Property Link As String
+        Public Property MouseArgs As MouseEventArgs
+    End Class
+
     Public Class FormatInfo
         Public Property FormatType As FormatType
         Public Property FormatString As String = ""
