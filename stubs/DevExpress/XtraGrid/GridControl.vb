@@ -1,0 +1,162 @@
+' Stand-in for DevExpress WinForms (XtraGrid): GridControl, a panel hosting a DataGridView bound to the data source, with a summary footer.
+Imports System.ComponentModel
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Views.Grid
+
+Namespace DevExpress.XtraGrid
+    Public Class GridControl
+        Inherits Panel
+        Implements ISupportInitialize
+        Public Const InvalidRowHandle As Integer = Integer.MinValue
+        Friend ReadOnly Grid As New GridGrid
+        Private ReadOnly footer As New Panel With {.Dock = DockStyle.Bottom, .Visible = False}
+        Private src As Object, mem As String = "", view As BaseView, initing As Boolean, dirty As Boolean
+        Private ownCtx As BindingContext, cmHooked As CurrencyManager
+        Public ReadOnly Property ViewCollection As New List(Of BaseView)
+        Public ReadOnly Property RepositoryItems As New List(Of DevExpress.XtraEditors.Repository.RepositoryItem)
+
+        Public Sub New()
+            Grid.Dock = DockStyle.Fill
+            Controls.Add(Grid) : Controls.Add(footer)
+            AddHandler Grid.Click, Sub(s, e) OnClick(e)
+            AddHandler Grid.DoubleClick, Sub(s, e)
+                                             OnDoubleClick(e)
+                                             If view IsNot Nothing Then view.RaiseDoubleClick(e)
+                                         End Sub
+            AddHandler Grid.CellFormatting, Sub(s, e)
+                                                Dim v = TryCast(view, GridView)
+                                                If v IsNot Nothing Then v.FormatCell(Grid, e)
+                                            End Sub
+            AddHandler Grid.CellValueChanged, Sub(s, e)
+                                                  If e.RowIndex >= 0 Then dirty = True
+                                                  footer.Invalidate()
+                                              End Sub
+            AddHandler Grid.RowValidated, Sub(s, e)
+                                              Dim v = TryCast(view, GridView)
+                                              If dirty AndAlso v IsNot Nothing Then dirty = False : v.RaiseRowUpdated(e.RowIndex)
+                                          End Sub
+            AddHandler Grid.CurrentCellDirtyStateChanged, Sub(s, e)
+                                                              If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                                                          End Sub
+            AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler Grid.Scroll, Sub(s, e) footer.Invalidate()
+            AddHandler Grid.ColumnWidthChanged, Sub(s, e) footer.Invalidate()
+            AddHandler footer.Paint, AddressOf PaintFooter
+        End Sub
+
+        Public Property DataSource As Object
+            Get
+                Return src
+            End Get
+            Set(v As Object)
+                src = If(TypeOf v Is DBNull, Nothing, v) : Relayout()
+            End Set
+        End Property
+        Public Property DataMember As String
+            Get
+                Return mem
+            End Get
+            Set(v As String)
+                mem = If(v, "") : Relayout()
+            End Set
+        End Property
+        Public Property MainView As BaseView
+            Get
+                Return view
+            End Get
+            Set(v As BaseView)
+                view = v
+                If v IsNot Nothing AndAlso v.GridControl IsNot Me Then v.GridControl = Me
+                Relayout()
+            End Set
+        End Property
+        Public Shadows Function Focus() As Boolean
+            Return Grid.Focus()
+        End Function
+
+        Friend Function Cm() As CurrencyManager
+            If src Is Nothing Then Return Nothing
+            Dim ctx = BindingContext
+            If ctx Is Nothing Then
+                If ownCtx Is Nothing Then ownCtx = New BindingContext
+                ctx = ownCtx
+            End If
+            Return TryCast(ctx(src, mem), CurrencyManager)
+        End Function
+
+        Friend Sub Relayout()
+            Dim v = TryCast(view, GridView)
+            If initing OrElse v Is Nothing OrElse v.Initializing Then Return
+            Dim m = Cm()
+            If cmHooked IsNot m Then
+                If cmHooked IsNot Nothing Then RemoveHandler cmHooked.ListChanged, AddressOf DataChanged
+                cmHooked = m
+                If m IsNot Nothing Then AddHandler m.ListChanged, AddressOf DataChanged
+            End If
+            If m IsNot Nothing AndAlso v.Columns.Count = 0 Then
+                v.Initializing = True : v.PopulateColumns() : v.Initializing = False
+            End If
+            Grid.DataSource = Nothing
+            v.BuildColumns(Grid)
+            v.ApplySortFilter()
+            Grid.DataMember = mem
+            Grid.DataSource = src
+            footer.Visible = v.OptionsView.ShowFooter
+            Dim a = v.Appearance.FooterPanel
+            footer.Font = If(a.Options.UseFont AndAlso a.Font IsNot Nothing, a.Font, Grid.Font)
+            footer.ForeColor = If(a.ForeColor.IsEmpty, Grid.ForeColor, a.ForeColor)
+            footer.Height = footer.Font.Height + 10
+            footer.Invalidate()
+        End Sub
+        Private Sub DataChanged(s As Object, e As ListChangedEventArgs)
+            footer.Invalidate()
+        End Sub
+
+        Private Sub PaintFooter(s As Object, e As PaintEventArgs)
+            Dim v = TryCast(view, GridView)
+            If v Is Nothing Then Return
+            For Each dc As DataGridViewColumn In Grid.Columns
+                Dim c = TryCast(dc.Tag, GridColumn)
+                If c Is Nothing OrElse c.Summary.Count = 0 Then Continue For
+                Dim r = Grid.GetColumnDisplayRectangle(dc.Index, False)
+                If r.Width = 0 Then Continue For
+                Dim t = String.Join(" ", c.Summary.Select(Function(x) v.SummaryText(x, c)))
+                Dim h = v.Appearance.FooterPanel.TextOptions.HAlignment.ToString
+                Dim fl = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or If(h = "Center", TextFormatFlags.HorizontalCenter, If(h = "Near", TextFormatFlags.Left, TextFormatFlags.Right))
+                TextRenderer.DrawText(e.Graphics, t, footer.Font, New Rectangle(r.X + 2, 0, r.Width - 4, footer.Height), footer.ForeColor, fl)
+            Next
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            initing = True
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            initing = False : Relayout()
+        End Sub
+        Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+            MyBase.OnBindingContextChanged(e)
+            If ownCtx IsNot Nothing Then ownCtx = Nothing : Relayout()
+        End Sub
+    End Class
+
+    Friend Class GridGrid
+        Inherits DataGridView
+        Public Sub New()
+            AutoGenerateColumns = False
+            AllowUserToAddRows = False
+            AllowUserToDeleteRows = False
+            AllowUserToResizeRows = False
+            AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+            SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            BackgroundColor = SystemColors.Window
+            RowHeadersWidth = 24
+            RowTemplate.Height = 22
+        End Sub
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            Dim v = TryCast(CType(Parent, GridControl).MainView, GridView)
+            If keyData = Keys.Enter AndAlso v IsNot Nothing AndAlso v.OptionsNavigation.EnterMoveNextColumn Then Return ProcessTabKey(keyData)
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
+    End Class
+End Namespace
