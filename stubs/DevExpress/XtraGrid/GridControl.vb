@@ -11,8 +11,8 @@ Namespace DevExpress.XtraGrid
         Public Const InvalidRowHandle As Integer = Integer.MinValue
         Friend ReadOnly Grid As New GridGrid
         Private ReadOnly footer As New Panel With {.Dock = DockStyle.Bottom, .Visible = False}
-        Private src As Object, mem As String = "", view As BaseView, initing As Boolean, dirty As Boolean
-        Private ownCtx As BindingContext, cmHooked As CurrencyManager
+        Private src As Object, mem As String = "", view As BaseView, initing As Boolean, pending As Boolean, dirty As Integer = -1
+        Private ownCtx As BindingContext, cmHooked As CurrencyManager, lastSig As String
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
         Public ReadOnly Property RepositoryItems As New List(Of DevExpress.XtraEditors.Repository.RepositoryItem)
 
@@ -29,13 +29,12 @@ Namespace DevExpress.XtraGrid
                                                 If v IsNot Nothing Then v.FormatCell(Grid, e)
                                             End Sub
             AddHandler Grid.CellValueChanged, Sub(s, e)
-                                                  If e.RowIndex >= 0 Then dirty = True
+                                                  If e.RowIndex >= 0 Then dirty = e.RowIndex
                                                   footer.Invalidate()
                                               End Sub
-            AddHandler Grid.RowValidated, Sub(s, e)
-                                              Dim v = TryCast(view, GridView)
-                                              If dirty AndAlso v IsNot Nothing Then dirty = False : v.RaiseRowUpdated(e.RowIndex)
-                                          End Sub
+            AddHandler Grid.RowLeave, Sub(s, e)
+                                          If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf RowDone)) Else RowDone()
+                                      End Sub
             AddHandler Grid.CurrentCellDirtyStateChanged, Sub(s, e)
                                                               If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
                                                           End Sub
@@ -50,7 +49,7 @@ Namespace DevExpress.XtraGrid
                 Return src
             End Get
             Set(v As Object)
-                src = If(TypeOf v Is DBNull, Nothing, v) : Relayout()
+                src = If(TypeOf v Is DBNull, Nothing, v) : Relayout(True)
             End Set
         End Property
         Public Property DataMember As String
@@ -58,7 +57,7 @@ Namespace DevExpress.XtraGrid
                 Return mem
             End Get
             Set(v As String)
-                mem = If(v, "") : Relayout()
+                mem = If(v, "") : Relayout(True)
             End Set
         End Property
         Public Property MainView As BaseView
@@ -68,7 +67,7 @@ Namespace DevExpress.XtraGrid
             Set(v As BaseView)
                 view = v
                 If v IsNot Nothing AndAlso v.GridControl IsNot Me Then v.GridControl = Me
-                Relayout()
+                Relayout(True)
             End Set
         End Property
         Public Shadows Function Focus() As Boolean
@@ -85,7 +84,7 @@ Namespace DevExpress.XtraGrid
             Return TryCast(ctx(src, mem), CurrencyManager)
         End Function
 
-        Friend Sub Relayout()
+        Friend Sub Relayout(Optional populate As Boolean = False)
             Dim v = TryCast(view, GridView)
             If initing OrElse v Is Nothing OrElse v.Initializing Then Return
             Dim m = Cm()
@@ -94,12 +93,23 @@ Namespace DevExpress.XtraGrid
                 cmHooked = m
                 If m IsNot Nothing Then AddHandler m.ListChanged, AddressOf DataChanged
             End If
-            If m IsNot Nothing AndAlso v.Columns.Count = 0 Then
+            If populate AndAlso m IsNot Nothing AndAlso v.Columns.Count = 0 Then
                 v.Initializing = True : v.PopulateColumns() : v.Initializing = False
             End If
+            v.ApplySortFilter()
+            If Not IsHandleCreated Then
+                Rebuild()
+            ElseIf Not pending Then
+                pending = True : BeginInvoke(New MethodInvoker(AddressOf Rebuild))
+            End If
+        End Sub
+        Private Sub Rebuild()
+            pending = False
+            Dim v = TryCast(view, GridView)
+            If v Is Nothing Then Return
+            lastSig = Sig()
             Grid.DataSource = Nothing
             v.BuildColumns(Grid)
-            v.ApplySortFilter()
             Grid.DataMember = mem
             Grid.DataSource = src
             footer.Visible = v.OptionsView.ShowFooter
@@ -109,7 +119,19 @@ Namespace DevExpress.XtraGrid
             footer.Height = footer.Font.Height + 10
             footer.Invalidate()
         End Sub
+        Private Sub RowDone()
+            Dim v = TryCast(view, GridView), h = dirty
+            dirty = -1
+            If h >= 0 AndAlso v IsNot Nothing Then v.RaiseRowUpdated(h)
+        End Sub
+        Private Function Sig() As String
+            Dim m = Cm()
+            Return If(m Is Nothing, "", String.Join(",", m.GetItemProperties().Cast(Of PropertyDescriptor).Select(Function(p) p.Name)))
+        End Function
         Private Sub DataChanged(s As Object, e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType >= ListChangedType.PropertyDescriptorAdded Then
+                If Sig() <> lastSig Then Relayout(True)
+            End If
             footer.Invalidate()
         End Sub
 
@@ -132,7 +154,7 @@ Namespace DevExpress.XtraGrid
             initing = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            initing = False : Relayout()
+            initing = False : Relayout(True)
         End Sub
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
             MyBase.OnBindingContextChanged(e)

@@ -95,6 +95,7 @@ Namespace DevExpress.XtraVerticalGrid
                     c.ReadOnly = p.IsReadOnly OrElse Not r.Properties.AllowEdit OrElse Not r.OptionsRow.AllowFocus
                 Next
             Next
+            g.ClearSelection()
             busy = False
         End Sub
 

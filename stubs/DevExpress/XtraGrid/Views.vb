@@ -47,7 +47,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Initializing = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            Initializing = False : Changed()
+            Initializing = False
+            If gc IsNot Nothing AndAlso gc.MainView Is Me Then gc.Relayout(True)
         End Sub
         Public Function Focus() As Boolean
             Return gc IsNot Nothing AndAlso gc.Focus()
@@ -283,13 +284,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Try
                 If TypeOf m.List Is DataView Then
                     With CType(m.List, DataView)
-                        If s <> "" Then .Sort = s
-                        If f IsNot Nothing Then .RowFilter = f
+                        If s <> "" AndAlso .Sort <> s Then .Sort = s
+                        If f IsNot Nothing AndAlso .RowFilter <> f Then .RowFilter = f
                     End With
                 ElseIf TypeOf m.List Is BindingSource Then
                     With CType(m.List, BindingSource)
-                        If s <> "" Then .Sort = s
-                        If f IsNot Nothing Then .Filter = If(f = "", Nothing, f)
+                        If s <> "" AndAlso .Sort <> s Then .Sort = s
+                        If f IsNot Nothing AndAlso If(.Filter, "") <> f Then .Filter = If(f = "", Nothing, f)
                     End With
                 End If
             Catch
@@ -313,7 +314,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dc.FillWeight = Math.Max(c.Width, 1)
                 If c.OptionsColumn.FixedWidth Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
                 dc.SortMode = If(OptionsCustomization.AllowSort AndAlso c.OptionsColumn.AllowSort <> DefaultBoolean.False, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
-                If Type.GetTypeCode(ty) >= TypeCode.SByte AndAlso Type.GetTypeCode(ty) <= TypeCode.Decimal Then dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                If ri = "" AndAlso Type.GetTypeCode(ty) >= TypeCode.SByte AndAlso Type.GetTypeCode(ty) <= TypeCode.Decimal Then dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 If ri.Contains("MemoEdit") Then dc.DefaultCellStyle.WrapMode = DataGridViewTriState.True
                 Style(dc.DefaultCellStyle, c.AppearanceCell)
                 Style(dc.HeaderCell.Style, c.AppearanceHeader)
