@@ -1,4 +1,4 @@
-' Stand-in for DevExpress WinForms (XtraGrid): GridControl, a panel hosting a DataGridView bound to the data source, with a summary footer.
+' Stand-in for DevExpress WinForms (XtraGrid): GridControl, a panel hosting a DataGridView bound to the data source, with an auto-filter row and a summary footer.
 Imports System.ComponentModel
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
@@ -11,6 +11,7 @@ Namespace DevExpress.XtraGrid
         Public Const InvalidRowHandle As Integer = Integer.MinValue
         Friend ReadOnly Grid As New GridGrid
         Private ReadOnly footer As New Panel With {.Dock = DockStyle.Bottom, .Visible = False}
+        Private ReadOnly filterBar As New Panel With {.Dock = DockStyle.Top, .Visible = False}
         Private src As Object, mem As String = "", view As BaseView, initing As Boolean, pending As Boolean, dirty As Integer = -1
         Private ownCtx As BindingContext, cmHooked As CurrencyManager, lastSig As String
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
@@ -18,7 +19,7 @@ Namespace DevExpress.XtraGrid
 
         Public Sub New()
             Grid.Dock = DockStyle.Fill
-            Controls.Add(Grid) : Controls.Add(footer)
+            Controls.Add(Grid) : Controls.Add(footer) : Controls.Add(filterBar)
             AddHandler Grid.Click, Sub(s, e) OnClick(e)
             AddHandler Grid.DoubleClick, Sub(s, e)
                                              OnDoubleClick(e)
@@ -39,8 +40,9 @@ Namespace DevExpress.XtraGrid
                                                               If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
                                                           End Sub
             AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
-            AddHandler Grid.Scroll, Sub(s, e) footer.Invalidate()
-            AddHandler Grid.ColumnWidthChanged, Sub(s, e) footer.Invalidate()
+            AddHandler Grid.Scroll, Sub(s, e) Arrange()
+            AddHandler Grid.ColumnWidthChanged, Sub(s, e) Arrange()
+            AddHandler Grid.SizeChanged, Sub(s, e) Arrange()
             AddHandler footer.Paint, AddressOf PaintFooter
         End Sub
 
@@ -117,7 +119,36 @@ Namespace DevExpress.XtraGrid
             footer.Font = If(a.Options.UseFont AndAlso a.Font IsNot Nothing, a.Font, Grid.Font)
             footer.ForeColor = If(a.ForeColor.IsEmpty, Grid.ForeColor, a.ForeColor)
             footer.Height = footer.Font.Height + 10
+            Dim old = filterBar.Controls.Cast(Of Control).ToDictionary(Function(x) x.Tag, Function(x) x.Text)
+            filterBar.Controls.Clear()
+            For Each dc As DataGridViewColumn In Grid.Columns
+                Dim c = CType(dc.Tag, GridColumn), tb As New TextBox With {.Tag = c}
+                If dc.DataPropertyName = "" OrElse Not c.OptionsFilter.AllowAutoFilter OrElse TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit Then Continue For
+                If old.ContainsKey(c) Then tb.Text = old(c)
+                AddHandler tb.TextChanged, AddressOf AutoFilter
+                filterBar.Controls.Add(tb)
+            Next
+            filterBar.Height = New TextBox().Height
+            filterBar.Visible = v.OptionsView.ShowAutoFilterRow
+            Arrange()
+        End Sub
+        Private Sub Arrange()
+            For Each tb As Control In filterBar.Controls
+                Dim dc = Grid.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) x.Tag Is tb.Tag)
+                Dim r = If(dc Is Nothing, Rectangle.Empty, Grid.GetColumnDisplayRectangle(dc.Index, False))
+                tb.Visible = r.Width > 0
+                tb.SetBounds(r.X, 0, r.Width, filterBar.Height)
+            Next
             footer.Invalidate()
+        End Sub
+        Private Sub AutoFilter(s As Object, e As EventArgs)
+            Dim v = TryCast(view, GridView)
+            If v Is Nothing Then Return
+            v.AutoFilter = String.Join(" AND ", filterBar.Controls.Cast(Of Control).Where(Function(x) x.Text <> "").Select(Function(x)
+                Dim t = x.Text.Replace("'", "''").Replace("[", "[[]").Replace("*", "[*]").Replace("%", "[%]")
+                Return "Convert([" & CType(x.Tag, GridColumn).FieldName & "], 'System.String') LIKE '%" & t & "%'"
+            End Function))
+            v.ApplySortFilter()
         End Sub
         Private Sub RowDone()
             Dim v = TryCast(view, GridView), h = dirty

@@ -23,7 +23,7 @@ Namespace DevExpress.XtraVerticalGrid
         Public Sub New()
             Controls.Add(g)
             AddHandler g.CellFormatting, Sub(s, e)
-                                             Dim r = TryCast(g.Rows(e.RowIndex).Tag, BaseRow)
+                                             Dim r = If(e.RowIndex < 0, Nothing, TryCast(g.Rows(e.RowIndex).Tag, BaseRow))
                                              If e.ColumnIndex > 0 AndAlso r IsNot Nothing Then e.Value = GridView.FormatValue(e.Value, r.Properties.Format.FormatString) : e.FormattingApplied = True
                                          End Sub
             AddHandler g.CellValueChanged, AddressOf Push

@@ -4,6 +4,7 @@ Imports System.Text.RegularExpressions
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraGrid.Views.Base
     Public Enum ShowFilterPanelMode
@@ -128,6 +129,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits Base.ColumnView
         Private rh As Integer = -1, gcount As Integer, filter As String
         Private ReadOnly evals As New Dictionary(Of String, DataTable)
+        Friend AutoFilter As String
         Public ReadOnly Property Appearance As New GridViewAppearances
         Public ReadOnly Property AppearancePrint As New GridViewAppearances
         Public ReadOnly Property OptionsView As New GridOptionsView With {.View = Me}
@@ -280,7 +282,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim ps = m.GetItemProperties()
             Dim s = String.Join(", ", SortInfo.Where(Function(x) x.Column IsNot Nothing AndAlso x.SortOrder <> DevExpress.Data.ColumnSortOrder.None AndAlso ps.Find(x.Column.FieldName, True) IsNot Nothing).
                                       Select(Function(x) ps.Find(x.Column.FieldName, True).Name & If(x.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, " DESC", " ASC")))
-            Dim f = If(filter Is Nothing, Nothing, filter.Replace("==", "="))
+            Dim f = If(filter Is Nothing AndAlso AutoFilter Is Nothing, Nothing, String.Join(" AND ", {filter, AutoFilter}.Where(Function(x) x <> "").Select(Function(x) "(" & x.Replace("==", "=") & ")")))
             Try
                 If TypeOf m.List Is DataView Then
                     With CType(m.List, DataView)
@@ -303,8 +305,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For Each c In Columns.Where(Function(x) x.Visible OrElse grp.Contains(x)).OrderBy(Function(x) If(grp.Contains(x), grp.IndexOf(x) - 1000, x.VisibleIndex))
                 Dim p = If(ps Is Nothing OrElse c.FieldName = "" OrElse c.UnboundExpression <> "", Nothing, ps.Find(c.FieldName, True))
                 Dim ty = If(p Is Nothing, GetType(Object), If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType))
-                Dim ri = If(c.ColumnEdit Is Nothing, "", c.ColumnEdit.GetType().Name)
-                Dim dc As DataGridViewColumn = If(ri.Contains("CheckEdit") OrElse (ri = "" AndAlso ty Is GetType(Boolean)), New DataGridViewCheckBoxColumn, New DataGridViewTextBoxColumn)
+                Dim ri = c.ColumnEdit
+                Dim dc As DataGridViewColumn = If(TypeOf ri Is RepositoryItemCheckEdit OrElse (ri Is Nothing AndAlso ty Is GetType(Boolean)), New DataGridViewCheckBoxColumn, New DataGridViewTextBoxColumn)
                 dc.Tag = c
                 dc.Name = c.Name
                 If p IsNot Nothing Then dc.DataPropertyName = p.Name
@@ -314,8 +316,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dc.FillWeight = Math.Max(c.Width, 1)
                 If c.OptionsColumn.FixedWidth Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
                 dc.SortMode = If(OptionsCustomization.AllowSort AndAlso c.OptionsColumn.AllowSort <> DefaultBoolean.False, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
-                If ri = "" AndAlso Type.GetTypeCode(ty) >= TypeCode.SByte AndAlso Type.GetTypeCode(ty) <= TypeCode.Decimal Then dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-                If ri.Contains("MemoEdit") Then dc.DefaultCellStyle.WrapMode = DataGridViewTriState.True
+                If TypeOf ri IsNot RepositoryItemLookUpEdit AndAlso Type.GetTypeCode(ty) >= TypeCode.SByte AndAlso Type.GetTypeCode(ty) <= TypeCode.Decimal Then dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                If TypeOf ri Is RepositoryItemMemoEdit Then dc.DefaultCellStyle.WrapMode = DataGridViewTriState.True
                 Style(dc.DefaultCellStyle, c.AppearanceCell)
                 Style(dc.HeaderCell.Style, c.AppearanceHeader)
                 g.Columns.Add(dc)
@@ -342,7 +344,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If c Is Nothing OrElse h < 0 Then Return
             If TypeOf g.Columns(e.ColumnIndex) IsNot DataGridViewCheckBoxColumn Then
                 Dim v = If(c.UnboundExpression <> "", GetRowCellValue(h, c), e.Value)
-                If c.ColumnEdit IsNot Nothing AndAlso c.ColumnEdit.GetType().Name.Contains("LookUp") Then v = Lookup(c.ColumnEdit, v)
+                If TypeOf c.ColumnEdit Is RepositoryItemLookUpEdit Then v = Lookup(c.ColumnEdit, v)
                 e.Value = FormatValue(v, c.DisplayFormat.FormatString) : e.FormattingApplied = True
             End If
             For Each fc In FormatConditions
@@ -352,7 +354,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim r As Object = fr.Rule
                 If r Is Nothing OrElse Not (fr.ApplyToRow OrElse If(fr.ColumnApplyTo, fr.Column) Is c) Then Continue For
                 Dim ok As Boolean
-                If r.GetType().Name = "FormatConditionRuleExpression" Then
+                If TypeOf r Is DevExpress.XtraEditors.FormatConditionRuleExpression Then
                     ok = Truthy(Eval(h, r.Expression))
                 Else
                     ok = Match(r.Condition.ToString, h, If(fr.Column Is Nothing, Nothing, GetRowCellValue(h, fr.Column)), r.Value1, r.Expression)
