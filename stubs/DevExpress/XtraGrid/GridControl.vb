@@ -9,36 +9,22 @@ Namespace DevExpress.XtraGrid
         Inherits Panel
         Implements ISupportInitialize
         Public Const InvalidRowHandle As Integer = Integer.MinValue
-        Friend ReadOnly Grid As New GridGrid
+        Friend ReadOnly Grid As New GridGrid With {.Dock = DockStyle.Fill}
         Private ReadOnly footer As New Panel With {.Dock = DockStyle.Bottom, .Visible = False}
         Private ReadOnly filterBar As New Panel With {.Dock = DockStyle.Top, .Visible = False}
         Private src As Object, mem As String = "", view As BaseView, initing As Boolean, pending As Boolean, dirty As Integer = -1
-        Private ownCtx As BindingContext, cmHooked As CurrencyManager, lastSig As String
+        Private cmHooked As CurrencyManager, lastSig As String
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
         Public ReadOnly Property RepositoryItems As New List(Of DevExpress.XtraEditors.Repository.RepositoryItem)
 
         Public Sub New()
-            Grid.Dock = DockStyle.Fill
             Controls.Add(Grid) : Controls.Add(footer) : Controls.Add(filterBar)
             AddHandler Grid.Click, Sub(s, e) OnClick(e)
-            AddHandler Grid.DoubleClick, Sub(s, e)
-                                             OnDoubleClick(e)
-                                             If view IsNot Nothing Then view.RaiseDoubleClick(e)
-                                         End Sub
-            AddHandler Grid.CellFormatting, Sub(s, e)
-                                                Dim v = TryCast(view, GridView)
-                                                If v IsNot Nothing Then v.FormatCell(Grid, e)
-                                            End Sub
-            AddHandler Grid.CellValueChanged, Sub(s, e)
-                                                  If e.RowIndex >= 0 Then dirty = e.RowIndex
-                                                  footer.Invalidate()
-                                              End Sub
-            AddHandler Grid.RowLeave, Sub(s, e)
-                                          If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf RowDone)) Else RowDone()
-                                      End Sub
-            AddHandler Grid.CurrentCellDirtyStateChanged, Sub(s, e)
-                                                              If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
-                                                          End Sub
+            AddHandler Grid.DoubleClick, Sub(s, e) OnDoubleClick(e)
+            AddHandler Grid.CellFormatting, Sub(s, e) If GV IsNot Nothing Then GV.FormatCell(Grid, e)
+            AddHandler Grid.CellValueChanged, Sub(s, e) If e.RowIndex >= 0 Then dirty = e.RowIndex
+            AddHandler Grid.RowLeave, Sub(s, e) If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf RowDone)) Else RowDone()
+            AddHandler Grid.CurrentCellDirtyStateChanged, Sub(s, e) If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
             AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Grid.Scroll, Sub(s, e) Arrange()
             AddHandler Grid.ColumnWidthChanged, Sub(s, e) Arrange()
@@ -72,33 +58,39 @@ Namespace DevExpress.XtraGrid
                 Relayout(True)
             End Set
         End Property
+        Private ReadOnly Property GV As GridView
+            Get
+                Return TryCast(view, GridView)
+            End Get
+        End Property
         Public Shadows Function Focus() As Boolean
             Return Grid.Focus()
         End Function
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            MyBase.OnDoubleClick(e)
+            If view IsNot Nothing Then view.RaiseDoubleClick(e)
+        End Sub
 
         Friend Function Cm() As CurrencyManager
-            If src Is Nothing Then Return Nothing
-            Dim ctx = BindingContext
-            If ctx Is Nothing Then
-                If ownCtx Is Nothing Then ownCtx = New BindingContext
-                ctx = ownCtx
-            End If
-            Return TryCast(ctx(src, mem), CurrencyManager)
+            Return If(src Is Nothing OrElse BindingContext Is Nothing, Nothing, TryCast(BindingContext(src, mem), CurrencyManager))
+        End Function
+        Private Function Sig() As String
+            Dim m = Cm()
+            Return If(m Is Nothing, "", String.Join(",", m.GetItemProperties().Cast(Of PropertyDescriptor).Select(Function(p) p.Name)))
         End Function
 
         Friend Sub Relayout(Optional populate As Boolean = False)
-            Dim v = TryCast(view, GridView)
-            If initing OrElse v Is Nothing OrElse v.Initializing Then Return
+            If initing OrElse GV Is Nothing OrElse GV.Initializing Then Return
             Dim m = Cm()
             If cmHooked IsNot m Then
                 If cmHooked IsNot Nothing Then RemoveHandler cmHooked.ListChanged, AddressOf DataChanged
                 cmHooked = m
                 If m IsNot Nothing Then AddHandler m.ListChanged, AddressOf DataChanged
             End If
-            If populate AndAlso m IsNot Nothing AndAlso v.Columns.Count = 0 Then
-                v.Initializing = True : v.PopulateColumns() : v.Initializing = False
+            If populate AndAlso m IsNot Nothing AndAlso GV.Columns.Count = 0 Then
+                GV.Initializing = True : GV.PopulateColumns() : GV.Initializing = False
             End If
-            v.ApplySortFilter()
+            GV.ApplySortFilter(True)
             If Not IsHandleCreated Then
                 Rebuild()
             ElseIf Not pending Then
@@ -107,15 +99,14 @@ Namespace DevExpress.XtraGrid
         End Sub
         Private Sub Rebuild()
             pending = False
-            Dim v = TryCast(view, GridView)
-            If v Is Nothing Then Return
+            If GV Is Nothing Then Return
             lastSig = Sig()
             Grid.DataSource = Nothing
-            v.BuildColumns(Grid)
+            GV.BuildColumns(Grid)
             Grid.DataMember = mem
             Grid.DataSource = src
-            footer.Visible = v.OptionsView.ShowFooter
-            Dim a = v.Appearance.FooterPanel
+            Dim a = GV.Appearance.FooterPanel
+            footer.Visible = GV.OptionsView.ShowFooter
             footer.Font = If(a.Options.UseFont AndAlso a.Font IsNot Nothing, a.Font, Grid.Font)
             footer.ForeColor = If(a.ForeColor.IsEmpty, Grid.ForeColor, a.ForeColor)
             footer.Height = footer.Font.Height + 10
@@ -129,7 +120,7 @@ Namespace DevExpress.XtraGrid
                 filterBar.Controls.Add(tb)
             Next
             filterBar.Height = New TextBox().Height
-            filterBar.Visible = v.OptionsView.ShowAutoFilterRow
+            filterBar.Visible = GV.OptionsView.ShowAutoFilterRow
             Arrange()
         End Sub
         Private Sub Arrange()
@@ -142,41 +133,30 @@ Namespace DevExpress.XtraGrid
             footer.Invalidate()
         End Sub
         Private Sub AutoFilter(s As Object, e As EventArgs)
-            Dim v = TryCast(view, GridView)
-            If v Is Nothing Then Return
-            v.AutoFilter = String.Join(" AND ", filterBar.Controls.Cast(Of Control).Where(Function(x) x.Text <> "").Select(Function(x)
-                Dim t = x.Text.Replace("'", "''").Replace("[", "[[]").Replace("*", "[*]").Replace("%", "[%]")
-                Return "Convert([" & CType(x.Tag, GridColumn).FieldName & "], 'System.String') LIKE '%" & t & "%'"
-            End Function))
-            v.ApplySortFilter()
+            If GV Is Nothing Then Return
+            GV.AutoFilter = String.Join(" AND ", filterBar.Controls.Cast(Of Control).Where(Function(x) x.Text <> "").Select(
+                Function(x) "Convert([" & CType(x.Tag, GridColumn).FieldName & "], 'System.String') LIKE '%" &
+                    x.Text.Replace("'", "''").Replace("[", "[[]").Replace("*", "[*]").Replace("%", "[%]") & "%'"))
+            GV.ApplySortFilter(False)
         End Sub
         Private Sub RowDone()
-            Dim v = TryCast(view, GridView), h = dirty
+            Dim h = dirty
             dirty = -1
-            If h >= 0 AndAlso v IsNot Nothing Then v.RaiseRowUpdated(h)
+            If h >= 0 AndAlso GV IsNot Nothing Then GV.RaiseRowUpdated(h)
         End Sub
-        Private Function Sig() As String
-            Dim m = Cm()
-            Return If(m Is Nothing, "", String.Join(",", m.GetItemProperties().Cast(Of PropertyDescriptor).Select(Function(p) p.Name)))
-        End Function
         Private Sub DataChanged(s As Object, e As ListChangedEventArgs)
-            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType >= ListChangedType.PropertyDescriptorAdded Then
-                If Sig() <> lastSig Then Relayout(True)
-            End If
+            If (e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType >= ListChangedType.PropertyDescriptorAdded) AndAlso Sig() <> lastSig Then Relayout(True)
             footer.Invalidate()
         End Sub
 
         Private Sub PaintFooter(s As Object, e As PaintEventArgs)
-            Dim v = TryCast(view, GridView)
-            If v Is Nothing Then Return
+            If GV Is Nothing Then Return
+            Dim h = GV.Appearance.FooterPanel.TextOptions.HAlignment.ToString
+            Dim fl = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or If(h = "Center", TextFormatFlags.HorizontalCenter, If(h = "Near", TextFormatFlags.Left, TextFormatFlags.Right))
             For Each dc As DataGridViewColumn In Grid.Columns
-                Dim c = TryCast(dc.Tag, GridColumn)
-                If c Is Nothing OrElse c.Summary.Count = 0 Then Continue For
-                Dim r = Grid.GetColumnDisplayRectangle(dc.Index, False)
-                If r.Width = 0 Then Continue For
-                Dim t = String.Join(" ", c.Summary.Select(Function(x) v.SummaryText(x, c)))
-                Dim h = v.Appearance.FooterPanel.TextOptions.HAlignment.ToString
-                Dim fl = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or If(h = "Center", TextFormatFlags.HorizontalCenter, If(h = "Near", TextFormatFlags.Left, TextFormatFlags.Right))
+                Dim c = CType(dc.Tag, GridColumn), r = Grid.GetColumnDisplayRectangle(dc.Index, False)
+                If c.Summary.Count = 0 OrElse r.Width = 0 Then Continue For
+                Dim t = String.Join(" ", c.Summary.Select(Function(x) GV.SummaryText(x, c)))
                 TextRenderer.DrawText(e.Graphics, t, footer.Font, New Rectangle(r.X + 2, 0, r.Width - 4, footer.Height), footer.ForeColor, fl)
             Next
         End Sub
@@ -189,7 +169,7 @@ Namespace DevExpress.XtraGrid
         End Sub
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
             MyBase.OnBindingContextChanged(e)
-            If ownCtx IsNot Nothing Then ownCtx = Nothing : Relayout()
+            Relayout(True)
         End Sub
     End Class
 

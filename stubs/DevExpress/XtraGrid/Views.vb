@@ -172,14 +172,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Return If(filter, "")
             End Get
             Set(v As String)
-                filter = If(v, "") : ApplySortFilter()
+                filter = If(v, "") : ApplySortFilter(False)
             End Set
         End Property
 
         Private Function Cm() As CurrencyManager
             Return If(GridControl Is Nothing, Nothing, GridControl.Cm())
         End Function
-        Friend Function Props() As PropertyDescriptorCollection
+        Private Function Props() As PropertyDescriptorCollection
             Dim m = Cm()
             Return If(m Is Nothing, Nothing, m.GetItemProperties())
         End Function
@@ -196,7 +196,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property FocusedRowHandle As Integer
             Get
                 Dim m = Cm()
-                Return If(m Is Nothing OrElse m.Count = 0 OrElse m.Position < 0, GridControl.InvalidRowHandle, m.Position)
+                Return If(m Is Nothing OrElse m.Count = 0 OrElse m.Position < 0, Integer.MinValue, m.Position)
             End Get
             Set(v As Integer)
                 Dim m = Cm()
@@ -275,7 +275,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If Not GetType(IList).IsAssignableFrom(p.PropertyType) Then Columns.Add(New GridColumn With {.FieldName = p.Name, .Caption = p.Name, .Name = "col" & p.Name, .VisibleIndex = Columns.Count})
             Next
         End Sub
-        Friend Sub ApplySortFilter()
+        Friend Sub ApplySortFilter(sorting As Boolean)
             evals.Clear()
             Dim m = Cm()
             If m Is Nothing Then Return
@@ -286,12 +286,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Try
                 If TypeOf m.List Is DataView Then
                     With CType(m.List, DataView)
-                        If s <> "" AndAlso .Sort <> s Then .Sort = s
+                        If sorting AndAlso s <> "" AndAlso .Sort <> s Then .Sort = s
                         If f IsNot Nothing AndAlso .RowFilter <> f Then .RowFilter = f
                     End With
                 ElseIf TypeOf m.List Is BindingSource Then
                     With CType(m.List, BindingSource)
-                        If s <> "" AndAlso .Sort <> s Then .Sort = s
+                        If sorting AndAlso s <> "" AndAlso .Sort <> s Then .Sort = s
                         If f IsNot Nothing AndAlso If(.Filter, "") <> f Then .Filter = If(f = "", Nothing, f)
                     End With
                 End If
@@ -325,7 +325,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Style(g.ColumnHeadersDefaultCellStyle, Appearance.HeaderPanel)
             If rh > 0 Then g.RowTemplate.Height = rh
             If ColumnPanelRowHeight > 0 Then g.ColumnHeadersHeight = ColumnPanelRowHeight
-            g.AutoSizeRowsMode = If(OptionsView.RowAutoHeight OrElse rh = -1 AndAlso Columns.Any(Function(x) x.AppearanceCell.TextOptions.WordWrap = WordWrap.Wrap), DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
+            g.AutoSizeRowsMode = If(OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
             g.MultiSelect = OptionsSelection.MultiSelect
         End Sub
 
