@@ -8,7 +8,6 @@ Namespace DevExpress.XtraGrid
     Public Class GridControl
         Inherits Panel
         Implements ISupportInitialize
-        Public Const InvalidRowHandle As Integer = Integer.MinValue
         Friend ReadOnly Grid As New GridGrid With {.Dock = DockStyle.Fill}
         Private ReadOnly footer As New Panel With {.Dock = DockStyle.Bottom, .Visible = False}
         Private ReadOnly filterBar As New Panel With {.Dock = DockStyle.Top, .Visible = False}

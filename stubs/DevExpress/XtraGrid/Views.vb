@@ -304,7 +304,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim ps = Props(), grp = GroupedColumns()
             For Each c In Columns.Where(Function(x) x.Visible OrElse grp.Contains(x)).OrderBy(Function(x) If(grp.Contains(x), grp.IndexOf(x) - 1000, x.VisibleIndex))
                 Dim p = If(ps Is Nothing OrElse c.FieldName = "" OrElse c.UnboundExpression <> "", Nothing, ps.Find(c.FieldName, True))
-                Dim ty = If(p Is Nothing, GetType(Object), If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType))
+                Dim ty = If(p Is Nothing, If(c.UnboundExpression = "", GetType(Object), GetType(Decimal)), If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType))
                 Dim ri = c.ColumnEdit
                 Dim dc As DataGridViewColumn = If(TypeOf ri Is RepositoryItemCheckEdit OrElse (ri Is Nothing AndAlso ty Is GetType(Boolean)), New DataGridViewCheckBoxColumn, New DataGridViewTextBoxColumn)
                 dc.Tag = c
