@@ -125,7 +125,7 @@ Namespace DevExpress.XtraGrid.Columns
                 Return ColumnByFieldName(fieldName)
             End Get
         End Property
-        Public Function ColumnByFieldName(fieldName As String) As GridColumn
+        Friend Function ColumnByFieldName(fieldName As String) As GridColumn
             Return If(Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)),
                       Me.FirstOrDefault(Function(c) String.Equals(c.Name, fieldName, StringComparison.OrdinalIgnoreCase)))
         End Function

@@ -9,7 +9,6 @@ Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraGrid.Views.Base
     Public Enum ShowFilterPanelMode
         [Default]
-        ShowAlways
         Never
     End Enum
 
