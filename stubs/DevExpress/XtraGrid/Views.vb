@@ -384,6 +384,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
         Friend Shared Function FormatValue(v As Object, f As String) As String
             If v Is Nothing OrElse IsDBNull(v) Then Return ""
+            f = If(f, "")
             If f = "" AndAlso TypeOf v Is Date Then f = "d"
             If f.Contains("{") Then Return String.Format(f, v)
             If f <> "" AndAlso TypeOf v Is IFormattable Then Return CType(v, IFormattable).ToString(f, Nothing)
