@@ -72,14 +72,6 @@ Namespace DevExpress.Drawing
         Public Sub New(name As String, size As Single, Optional style As DXFontStyle = DXFontStyle.Regular, Optional unit As DXGraphicsUnit = DXGraphicsUnit.Point, Optional additionalProperties As DXFontAdditionalProperty() = Nothing)
             Me.Name = name : Me.Size = size : Me.Style = style : Me.Unit = unit
         End Sub
-
-        Public Shared Widening Operator CType(f As DXFont) As Font
-            Return If(f Is Nothing, Nothing, New Font(f.Name, f.Size, CType(f.Style, FontStyle), CType(f.Unit, GraphicsUnit)))
-        End Operator
-
-        Public Shared Widening Operator CType(f As Font) As DXFont
-            Return If(f Is Nothing, Nothing, New DXFont(f.Name, f.Size, CType(f.Style, DXFontStyle), CType(f.Unit, DXGraphicsUnit)))
-        End Operator
     End Class
 
     Public Class DXMargins

@@ -14,8 +14,6 @@ Namespace DevExpress.XtraWaitForm
         End Sub
         Public Overridable Sub SetDescription(description As String)
         End Sub
-        Public Overridable Sub ProcessCommand(cmd As [Enum], arg As Object)
-        End Sub
     End Class
 
     Public Class ProgressPanel
@@ -28,8 +26,7 @@ Namespace DevExpress.XtraWaitForm
         Public Property ImageHorzOffset As Integer
 
         Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
-            AddHandler Appearance.Changed, Sub() If Appearance.Options.UseBackColor Then BackColor = Appearance.BackColor
+            SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)

@@ -79,10 +79,8 @@ Namespace DevExpress.Utils
 
     Public Class AppearanceObject
         Private mFont As Font, mFore As Color, mBack As Color
-        Public Event Changed As EventHandler
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
-        Public Property BackColor2 As Color
         Public Property BorderColor As Color
         Public Property LinkColor As Color
         Public Property Image As Image
@@ -92,7 +90,7 @@ Namespace DevExpress.Utils
                 Return If(mFont, Control.DefaultFont)
             End Get
             Set(value As Font)
-                mFont = value : Options.UseFont = value IsNot Nothing : RaiseEvent Changed(Me, EventArgs.Empty)
+                mFont = value : Options.UseFont = value IsNot Nothing
             End Set
         End Property
 
@@ -101,7 +99,7 @@ Namespace DevExpress.Utils
                 Return mFore
             End Get
             Set(value As Color)
-                mFore = value : Options.UseForeColor = Not value.IsEmpty : RaiseEvent Changed(Me, EventArgs.Empty)
+                mFore = value : Options.UseForeColor = Not value.IsEmpty
             End Set
         End Property
 
@@ -110,7 +108,7 @@ Namespace DevExpress.Utils
                 Return mBack
             End Get
             Set(value As Color)
-                mBack = value : Options.UseBackColor = Not value.IsEmpty : RaiseEvent Changed(Me, EventArgs.Empty)
+                mBack = value : Options.UseBackColor = Not value.IsEmpty
             End Set
         End Property
     End Class
@@ -133,14 +131,6 @@ Namespace DevExpress.Utils
     Public Class FormatInfo
         Public Property FormatType As FormatType
         Public Property FormatString As String = ""
-
-        Public Function GetDisplayText(value As Object) As String
-            If value Is Nothing OrElse IsDBNull(value) Then Return ""
-            If String.IsNullOrEmpty(FormatString) Then Return value.ToString()
-            If FormatString.Contains("{") Then Return String.Format(FormatString, value)
-            If TypeOf value Is IFormattable Then Return DirectCast(value, IFormattable).ToString(FormatString, Nothing)
-            Return value.ToString()
-        End Function
     End Class
 
     Public Structure PointFloat
@@ -169,7 +159,6 @@ Namespace DevExpress.Utils
     End Class
 
     Public Class SuperToolTip
-        Public ReadOnly Property Items As New List(Of ToolTipItem)
     End Class
 
 End Namespace
