@@ -1,0 +1,6 @@
+Namespace DalreNix
+' AlviLin product label.
+Public Class rptAlviLin
+    Inherits rptEtiquetaProduto
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace DalreNix
+' Bravalio product label.
+Public Class rptBravalio
+    Inherits rptEtiquetaProduto
+End Class
+End Namespace

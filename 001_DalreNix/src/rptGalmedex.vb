@@ -1,0 +1,6 @@
+Namespace DalreNix
+' Galmedex product label.
+Public Class rptGalmedex
+    Inherits rptEtiquetaProduto
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace DalreNix
+' LIS product label.
+Public Class rptLIS1
+    Inherits rptEtiquetaProduto
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace DalreNix
+' Melbenia window card.
+Public Class rptMelbeniaVitrine
+    Inherits rptEtiquetaVitrine
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace DalreNix
+' Raldatro window card.
+Public Class rptRaldatroVitrine
+    Inherits rptEtiquetaVitrine
+End Class
+End Namespace

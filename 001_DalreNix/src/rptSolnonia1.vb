@@ -1,0 +1,6 @@
+Namespace DalreNix
+' Solnonia product label.
+Public Class rptSolnonia1
+    Inherits rptEtiquetaProduto
+End Class
+End Namespace

@@ -1,0 +1,11 @@
+Namespace DalreNix
+' Versao tag.
+Public Class rptVersaoTag
+    Inherits rptEtiquetaProduto
+
+    Public Sub New()
+        rpt_etiqueta(Me, Detail, 400, 340)
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace DalreNix
+' Zalbemex product label.
+Public Class rptZalbemex1
+    Inherits rptEtiquetaProduto
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace DalreNix
+' Zalbemex window card.
+Public Class rptZalbemexVitrine1
+    Inherits rptEtiquetaVitrine
+End Class
+End Namespace
