@@ -44,16 +44,18 @@ Module RotinasRelatorio
         Return cel
     End Function
 
-    Public Function rpt_tabela(nome As String, x As Single, y As Single, w As Single, h As Single, ParamArray linhas As XRTableCell()()) As XRTable
+    Public Function rpt_linha(ParamArray celulas() As XRTableCell) As XRTableRow
+        Dim lin As New XRTableRow
+        lin.Dpi = 254.0!
+        lin.Weight = 1
+        lin.Cells.AddRange(celulas)
+        Return lin
+    End Function
+
+    Public Function rpt_tabela(nome As String, x As Single, y As Single, w As Single, h As Single, ParamArray linhas() As XRTableRow) As XRTable
         Dim tab As New XRTable
         rpt_posicionar(tab, nome, x, y, w, h)
-        For Each celulas In linhas
-            Dim lin As New XRTableRow
-            lin.Dpi = 254.0!
-            lin.Weight = 1
-            lin.Cells.AddRange(celulas)
-            tab.Rows.AddRange(New XRTableRow() {lin})
-        Next
+        tab.Rows.AddRange(linhas)
         Return tab
     End Function
 
