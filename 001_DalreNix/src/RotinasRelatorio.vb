@@ -98,5 +98,20 @@ Module RotinasRelatorio
         rpt.ReportPrintOptions.DetailCountOnEmptyDataSource = 0
     End Sub
 
+    ' A label type may be flagged for product labels (etiquetas) or other labels (etiquetas_outras); when the
+    ' caller filled the other table, the controls are bound to its columns (campos of that table, "" = none).
+    Public Sub rpt_tabela_etiqueta(rpt As XtraReport, controles() As XRControl, etiquetas() As String, outras() As String)
+        Dim ds = TryCast(rpt.DataSource, DataSet)
+        If ds Is Nothing OrElse Not ds.Tables.Contains(rpt.DataMember) OrElse ds.Tables(rpt.DataMember).Rows.Count > 0 Then Exit Sub
+        Dim tabela = If(rpt.DataMember = "etiquetas", "etiquetas_outras", "etiquetas")
+        If Not ds.Tables.Contains(tabela) OrElse ds.Tables(tabela).Rows.Count = 0 Then Exit Sub
+        Dim campos = If(tabela = "etiquetas", etiquetas, outras)
+        rpt.DataMember = tabela
+        For i = 0 To controles.Length - 1
+            controles(i).DataBindings.Clear()
+            If campos(i) <> "" Then rpt_ligar(controles(i), tabela & "." & campos(i))
+        Next
+    End Sub
+
 End Module
 End Namespace

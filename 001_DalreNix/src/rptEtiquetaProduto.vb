@@ -19,5 +19,12 @@ Public Class rptEtiquetaProduto
         lblReais.Visible = campo = "precousar3"
     End Sub
 
+    Public Shadows Sub ShowPreview()
+        rpt_tabela_etiqueta(Me, {lblSigla, lblMarca, lblModelo, lblCor, XrBarCode1, lblTamanho, lblTamanhoPQ, lblPreco, lblPrecoPor, lblPrecoUnico, lblData1, lblCNPJ},
+            {"sigla", "marca", "modelo", "cor_categoria", "codigo", "tamanhounico", "tamanhounico", "preco_de", "preco_por", "preco_unico", "data", "cnpj"},
+            {"", "marca", "modelo", "cor", "", "grade_vitrine", "grade_vitrine", "", "", "precoatual", "", ""})
+        DirectCast(Me, XtraReport).ShowPreview()
+    End Sub
+
 End Class
 End Namespace
