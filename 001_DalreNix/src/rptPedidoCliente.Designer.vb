@@ -38,7 +38,7 @@ Partial Class rptPedidoCliente
         lblUnitario = rpt_rotulo("lblUnitario", 505, 70, 120, 30, , I & "unitario", , , D)
         lblTotal = rpt_rotulo("lblTotal", 625, 70, 150, 30, , I & "total", , , D)
         lblLinhaDesconto = rpt_rotulo("lblLinhaDesconto", 25, 100, 750, 30, , I & "linhadesconto", 7)
-        detItens = rpt_faixa(Of DetailBand)("detItens", 135,
+        detItens = rpt_faixa(Of DetailBand)("detItens", 130,
             rpt_rotulo("lblCodigo", 25, 0, 250, 35, , I & "codigo"),
             rpt_rotulo("lblFornecedor", 275, 0, 500, 35, , I & "fornecedor"),
             rpt_rotulo("lblModelo", 25, 35, 750, 35, , I & "modelo", , True),
