@@ -142,5 +142,13 @@ Partial Module RotinasComunicacao
         Return retorno_funcao
     End Function
 
+    ' The answers of validar_data_servidor.
+    Public Enum vbRmtValidarData
+        iDivergente = 0
+        iValido = 1
+        iErro = 2
+        iOffline = 3
+    End Enum
+
 End Module
 End Namespace

@@ -640,14 +640,6 @@ Partial Public Class frmIncial
         chamar_formulario(0, 80, 0)
     End Sub
 
-    Private Sub SimpleButton1_Click_1(sender As Object, e As EventArgs)
-        RibbonForm1.ShowDialog()
-    End Sub
-
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
-        RibbonForm1.ShowDialog()
-    End Sub
-
     Private Sub BarButtonItem97_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem97.ItemClick
 
         'Verifica se pode alterar o usuário e senha

@@ -398,5 +398,6 @@ End Namespace
 Namespace DevExpress.XtraBars.Ribbon.Internal
     Public Class RepositoryItemRibbonSearchEdit
         Inherits DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+        Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
     End Class
 End Namespace

@@ -205,6 +205,15 @@ Namespace DevExpress.XtraReports.UI
         End Function
     End Class
 
+    Public Class XRPictureBox
+        Inherits XRPanel
+        Public Property Image As Image
+        Friend Overrides Function Paint(g As Graphics, r As RectangleF, s As String, k As Single) As String
+            If Image IsNot Nothing Then g.DrawImage(Image, r)
+            Return Nothing
+        End Function
+    End Class
+
     Public Class XRTableRow
         Inherits XRPanel
         Public ReadOnly Property Cells As XRControlCollection(Of XRTableCell)
@@ -301,6 +310,10 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class ReportHeaderBand
+        Inherits Band
+    End Class
+
+    Public Class PageHeaderBand
         Inherits Band
     End Class
 
@@ -470,6 +483,7 @@ Namespace DevExpress.XtraReports.UI
             _ctx.Stack.Add(New KeyValuePair(Of String, Object)(rb.DataMember, If(rows.Count > 0, rows(0), Nothing)))
             Dim top = _ctx.Stack.Count - 1
             PrintBand(BandOf(Of ReportHeaderBand)(rb))
+            PrintBand(BandOf(Of PageHeaderBand)(rb))
             For Each b In rb.Bands.OfType(Of GroupHeaderBand)()
                 PrintBand(b)
             Next
