@@ -37,9 +37,6 @@ Module VariaveisPublicas
     Public wc_verificarSQL As String
     Public wc_usaTEF As String
     Public wc_PDVDARUMA As String
-    ' Fiscal device of the legacy SAT/ECF path (parametros.xml SAT and fabricante).
-    Public wn_sat As Integer
-    Public wn_fabricante As Integer
     Public wc_stringcodigostef As String
     Public wc_nomebanco As String
 
