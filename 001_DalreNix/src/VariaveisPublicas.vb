@@ -617,6 +617,7 @@ Module VariaveisPublicas
         Public vicmspedido As Single
 
         Public tiporecebimento As Integer
+        Public diferencaCalcnfe As Single
 
     End Structure
     Public Structure StructureRepositorio
