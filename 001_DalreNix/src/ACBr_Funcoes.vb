@@ -411,7 +411,7 @@ Module ACBr_Funcoes
     ''' Always returns True. Lines are joined with CRLF, and only the first line has no line break
     ''' before it.
     ''' </summary>
-    Public Function criar_linha_nfeini(ByRef wc_textocompleto As String, wc_parametro As String, wc_valor As String, Optional wl_inserir_igual As Boolean = False) As Boolean
+    Public Function criar_linha_nfeini(ByRef wc_textocompleto As String, wc_parametro As String, Optional wc_valor As String = "", Optional wl_inserir_igual As Boolean = False) As Boolean
         'Exemplo: Var ref=a1, wc_parametro=Versao, wc_valor=2.0
         '         Resultado em wc_textocompleto=Versao=2.0
         If wc_textocompleto = "" Then

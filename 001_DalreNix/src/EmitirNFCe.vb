@@ -1682,7 +1682,7 @@ Module EmitirNFCe
         Try
             ' NFCeDetalhada limits the queue to the current CNPJ; otherwise all rows are taken.
             If Not stNFCe.NFCeDetalhada Then
-                tbNFCe_offline = carrega_cadastro_padrao("nfce_offline", "codigo")
+                tbNFCe_offline = carrega_cadastro_padrao("nfce_offline", "codigo", "")
             Else
                 tbNFCe_offline = carrega_cadastro_padrao_string("nfce_offline", "cnpjemissor", stNFCe.cnpj)
             End If
@@ -1755,7 +1755,7 @@ Module EmitirNFCe
 
         Try
             If Not stNFCe.NFCeDetalhada Then
-                tbLimbo = carrega_cadastro_padrao("nfce_limbo", "codigo")
+                tbLimbo = carrega_cadastro_padrao("nfce_limbo", "codigo", "")
             Else
                 tbLimbo = carrega_cadastro_padrao_string("nfce_limbo", "cnpjemissor", stNFCe.cnpj)
             End If

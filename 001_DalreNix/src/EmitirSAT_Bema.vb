@@ -1,9 +1,20 @@
 Imports System.Runtime.InteropServices
+Imports DalreNix.DeclaraBema
 
 Namespace DalreNix
 Module EmitirSAT_Bema
     'Adicionei Função que emite Cupom com DataSet
     Dim str_Parametro As String = ""
+    ' SAT makers by their wn_fabricante code (OutrasFuncoes.reemitir_cupom_fiscal); MFE, Control iD and Swebra have no code there.
+    Enum eSAT_fabricante
+        Elgin = 7
+        Tanca = 8
+        Dimep = 10
+        Bematech = 11
+        MFE = 12
+        Control_iD = 13
+        Swebra = 14
+    End Enum
     Function emitirCupomSAT_completo_Bema(ByVal dsCupom As DataSet, ByVal wl_teste As Boolean) As Boolean
         Dim strRetornoSAT As String = ""
         Dim wc_envioCupom_resulta_string As String = ""
@@ -58,7 +69,7 @@ Module EmitirSAT_Bema
             .Columns.Add("valoribpt", GetType(String))
         End With
 
-        carregar_dsECF(dsCupom, dsSAT)
+        OutrasFuncoes.carregar_dsECF(dsCupom, dsSAT)
         'Declaro aqui variáveis para passar ao programa e facilitar a leitura
         'critica e depuração.
         Dim wn_i1 As Integer

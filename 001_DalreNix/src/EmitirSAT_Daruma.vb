@@ -53,7 +53,7 @@ Module EmitirSAT_Daruma
 
         '------------------------------------------------------------------
         'carrega os dataset para o impressao
-        carregar_dsECF(dsCupom, dsCupomAux)
+        OutrasFuncoes.carregar_dsECF(dsCupom, dsCupomAux)
 
         Dim j As Integer
         Dim k As Integer

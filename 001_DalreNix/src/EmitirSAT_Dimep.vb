@@ -616,7 +616,7 @@ Namespace DalreNix
             frmIncial.DsLocal.parametros_dimep.Rows.Clear()
 
             Try
-                frmIncial.DsLocal.parametros_dimep.ReadXml(CurDir() & "\parametros_Dimep.xml")
+                frmIncial.DsLocal.parametros_dimep.ReadXml(CurDir() & "\parametros_dimep.xml")
             Catch ex As Exception
                 erro_comum("Erro ao ler arquivo de configuração do SAT Dimep (parametros_Dimep.xml).")
                 Return False

@@ -1,3 +1,4 @@
+Imports DalreNix.DeclaraTanca
 Namespace DalreNix
 Module EmitirSAT_Tanca
 

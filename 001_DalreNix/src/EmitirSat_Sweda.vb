@@ -1,3 +1,4 @@
+Imports DalreNix.DeclaraSweda
 Namespace DalreNix
 Module EmitirSAT_Sweda
 
@@ -71,7 +72,7 @@ Module EmitirSAT_Sweda
 
         ' 3-Carrega os dados do DATASET DsCupom (gerado após a venda) para o DsECFAUX
         ' pois agora iremos preparar as tags que alimentarão o XML
-        carregar_dsECF(dsCupom, dsECFAux)
+        OutrasFuncoes.carregar_dsECF(dsCupom, dsECFAux)
 
         Dim n_i, n_n As Integer
         Dim c_strvltotal, c_cpfusuario, c_nomeusuario As String

@@ -1,3 +1,5 @@
+Imports DalreNix.BemaFI32Class
+Imports DalreNix.DeclaraDarumaFrameWork
 Namespace DalreNix
 ''' <summary>
 ''' Back-office dialog for fiscal receipt devices. Every action branches on wn_fabricante, and codes

@@ -1,3 +1,4 @@
+Imports DalreNix.DeclaraEpson
 Namespace DalreNix
 Module ImpressaoEpson
     ''' <summary>

@@ -837,7 +837,7 @@ Module RotinasNFCe
     ''' Stores an offline NFC-e. When wc_chavelimbo is given, it also links the matching limbo row
     ''' to the new key, and both writes share one transaction.
     ''' </summary>
-    Public Function incluir_nfce_offline(ByVal wn_numeronfce As Integer, ByVal wn_serienfce As Integer, ByVal wc_cnpjemissor As String, ByVal wc_chaveacesso As String, ByVal wc_xmlnfe As String, ByVal wc_chavelimbo As String) As Boolean
+    Public Function incluir_nfce_offline(ByVal wn_numeronfce As Integer, ByVal wn_serienfce As Integer, ByVal wc_cnpjemissor As String, ByVal wc_chaveacesso As String, ByVal wc_xmlnfe As String, Optional ByVal wc_chavelimbo As String = "") As Boolean
         ' Declaracoes de acesso ao banco de dados 
         Dim cmSQLIns As New SqlClient.SqlCommand
         Dim cmSQLUp As New SqlClient.SqlCommand

@@ -37,6 +37,8 @@ Module VariaveisPublicas
     Public wc_verificarSQL As String
     Public wc_usaTEF As String
     Public wc_PDVDARUMA As String
+    Public wn_sat As Integer
+    Public wn_fabricante As Integer
     Public wc_stringcodigostef As String
     Public wc_nomebanco As String
 
@@ -289,6 +291,7 @@ Module VariaveisPublicas
         Public vervalorpdv As String
         Public bloqueiavenda As String
         Public obsSAT As String
+        Public cancelamentointegrado As String
         Public estoquetransferencia As Boolean
         Public fechacaixaliberado As Boolean
         Public tipocomanda As Integer
