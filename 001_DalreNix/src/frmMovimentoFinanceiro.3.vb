@@ -133,7 +133,7 @@ Partial Public Class frmMovimentoFinanceiro
             Exit Sub
         End If
 
-        If reemitir_cupom_fiscal(dr("codigo")) = True Then
+        If EmitirNFCe.reemitir_cupom_fiscal(dr("codigo")) = True Then
             ' The local row is marked as emitted and accepted, so it is not treated as a pending
             ' edit. If mudar_tiposn then fails, the NFC-e still exists and the row stays marked.
             tbMovimento.Rows(wn_linhadev(GridView1))("tiposn") = False

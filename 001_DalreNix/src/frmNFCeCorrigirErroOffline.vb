@@ -159,7 +159,7 @@ Public Class frmNFCeCorrigirErroOffLine
         dsECF.Tables("fecha").Columns.Add("ibpt", GetType(String))
         dsECF.Tables("fecha").Columns.Add("valoribpt", GetType(String))
 
-        If carregar_dsECF(dsCupom, dsECF) = False Then
+        If EmitirNFCe.carregar_dsECF(dsCupom, dsECF) = False Then
             Exit Sub
         End If
 
