@@ -1,0 +1,88 @@
+' Test helpers: a fresh SQL Server stand-in per test class, a working folder with parametros.xml,
+' and answering the dialogs the programs open.
+Imports System.Data.SqlClient
+Imports System.IO
+
+Public Class Servidores
+    Implements IDisposable
+    Private Shared ReadOnly Raiz As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
+    Private Shared _porta As Integer = 14400 + (Process.GetCurrentProcess().Id Mod 200) * 2
+    Private ReadOnly _sql, _adm As Process
+    Public ReadOnly Porta As Integer, Pasta As String
+
+    Public Sub New()
+        _porta += 2
+        Porta = _porta
+        Pasta = Path.Combine(Path.GetTempPath(), "testes" & Porta & "_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(Pasta, "dados"))
+        _sql = Iniciar("stubs/SqlServer/bin/Debug/net48/SqlServer.exe", Porta & " " & Path.Combine(Pasta, "dados"))
+        _adm = Iniciar("stubs/AdmServiceNV/bin/Debug/net48/AdmServiceNV.exe", (Porta + 1) & " 127.0.0.1," & Porta)
+        ' The programs read parametros.xml from the working folder; this one points at the stand-in.
+        File.WriteAllText(Path.Combine(Pasta, "parametros.xml"), File.ReadAllText(Path.Combine(Raiz, "run/parametros.xml")).Replace("14330", Porta.ToString()))
+        For i = 1 To 100
+            Try
+                Using cn As New SqlConnection(Conexao("master"))
+                    cn.Open()
+                End Using
+                Exit For
+            Catch ex As SqlException
+                Threading.Thread.Sleep(200)
+            End Try
+        Next
+        Directory.SetCurrentDirectory(Pasta)
+    End Sub
+
+    Private Shared Function Iniciar(exe As String, args As String) As Process
+        Dim p As New ProcessStartInfo("mono", Path.Combine(Raiz, exe) & " " & args) With {.UseShellExecute = False}
+        Return Process.Start(p)
+    End Function
+
+    Public Function Conexao(banco As String) As String
+        Return "User ID=sa;PWD=sa;Initial Catalog=" & banco & ";Connect Timeout=10;Data Source=127.0.0.1," & Porta
+    End Function
+
+    Public Function Executar(banco As String, sql As String, ParamArray valores() As Object) As Integer
+        Using cn As New SqlConnection(Conexao(banco)), cm As New SqlCommand(sql, cn)
+            For i = 0 To valores.Length - 1
+                cm.Parameters.AddWithValue("p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cm.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Public Function Tabela(banco As String, sql As String, ParamArray valores() As Object) As DataTable
+        Dim tb As New DataTable
+        Using da As New SqlDataAdapter(sql, Conexao(banco))
+            For i = 0 To valores.Length - 1
+                da.SelectCommand.Parameters.AddWithValue("p" & i, valores(i))
+            Next
+            da.Fill(tb)
+        End Using
+        Return tb
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each p In {_sql, _adm}
+            Try
+                p.Kill()
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+End Class
+
+Public Module Dialogos
+    ' Runs acao on the first open form of type T once it is shown (inside the caller's ShowDialog loop).
+    Public Sub AoAbrir(Of T As Form)(acao As Action(Of T))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                If f Is Nothing Then Return
+                                tm.Stop()
+                                tm.Dispose()
+                                acao(f)
+                            End Sub
+        tm.Start()
+    End Sub
+End Module
