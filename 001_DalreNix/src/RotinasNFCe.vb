@@ -481,6 +481,80 @@ Module RotinasNFCe
         End If
     End Function
 
+    ' Gate of Fechar Venda (wl_inicializacao False) and load at start-up (True): fills stNFCe from
+    ' loja, parametros and the nfce_emissor row of this till (the single row unless NFC-e is
+    ' detailed per till); the gate then checks the NFC-e files, start-up warns about the certificate.
+    Public Function verificar_caixa_ini_variaveis(ByVal wl_inicializacao As Boolean) As Boolean
+        Dim tbLoja As DataTable = carrega_cadastro_padrao_campos("loja", "NFCeDetalhada", "chave", "")
+        Dim tbParametros As DataTable = carrega_cadastro_padrao_campos("parametros", "fase_reforma_tributaria", "id", "")
+        Dim tbEmissor As DataTable = carrega_cadastro_padrao("nfce_emissor", "codigo", "")
+        If tb_Vazia(tbLoja) Or tb_Vazia(tbParametros) Or tb_Vazia(tbEmissor) Then
+            If Not wl_inicializacao Then erro_comum("Não foi possível carregar as configurações de NFC-e.")
+            Return False
+        End If
+        stNFCe.NFCeDetalhada = tbLoja.Rows.Count <> 0 AndAlso tbLoja.Rows(0)("NFCeDetalhada") IsNot DBNull.Value AndAlso tbLoja.Rows(0)("NFCeDetalhada")
+        If tbParametros.Rows.Count <> 0 AndAlso Not IsDBNull(tbParametros.Rows(0)("fase_reforma_tributaria")) Then stNFCe.fase_reforma = tbParametros.Rows(0)("fase_reforma_tributaria")
+        stNFCe.tipoestacao = stLoja.tipoestacao
+
+        Dim dr As DataRow = Nothing
+        For Each drEmissor As DataRow In tbEmissor.Rows
+            If Not stNFCe.NFCeDetalhada OrElse Trim(drEmissor("caixaestacao") & "") = Trim(stLoja.estacao) Then
+                dr = drEmissor
+                Exit For
+            End If
+        Next
+        If dr Is Nothing Then
+            If Not wl_inicializacao Then mensagem("Atenção!", "Emissor de NFC-e não configurado para o caixa " & stLoja.estacao & ".")
+            Return False
+        End If
+        Dim tx = Function(c As String) Trim(dr(c) & "")
+        Dim nu = Function(c As String) If(IsDBNull(dr(c)), 0, dr(c))
+        With stNFCe
+            .caixaestacao = tx("caixaestacao")
+            .cod_regime = nu("cod_regime")
+            .razaonfe = tx("razaonfe")
+            .cnpj = tx("cnpj")
+            .ie = tx("ie")
+            .cep = tx("cep")
+            .tipologradouro = tx("tipologradouro")
+            .logradouro = tx("logradouro")
+            .numero = tx("numero")
+            .complemento = tx("complemento")
+            .bairro = tx("bairro")
+            .cidade = tx("cidade")
+            .estado = tx("estado")
+            .cidadeibge = nu("cidadeibge")
+            .linkqrcode = tx("linkqrcode")
+            .ibgeUF = nu("ibgeUF")
+            ' Without a date the certificate warnings stay silent.
+            .validadePFX = If(IsDBNull(dr("validadePFX")), Date.MaxValue, dr("validadePFX"))
+            .icms_cst = tx("icms_cst")
+            .icms_aliquota = nu("icms_aliquota")
+            .pis_cst = tx("pis_cst")
+            .pis_aliquota = nu("pis_aliquota")
+            .cofins_cst = tx("cofins_cst")
+            .cofins_aliquota = nu("cofins_aliquota")
+            .cfop = tx("cfop")
+            .icms_cstST = tx("icms_cstST")
+            .icms_aliquotaST = nu("icms_aliquotaST")
+            .pis_cstST = tx("pis_cstST")
+            .pis_aliquotaST = nu("pis_aliquotaST")
+            .cofins_cstST = tx("cofins_cstST")
+            .cofins_aliquotaST = nu("cofins_aliquotaST")
+            .cfopST = tx("cfopST")
+            .obsSAT = tx("obsSAT")
+            .arquivoINI = dr("arquivoINI") & ""
+        End With
+
+        If wl_inicializacao Then
+            mensagem_validade_certificado()
+            Return True
+        End If
+        ' Support (VELMEREX) already accepted the missing files in frmMensagemNFCe.
+        If stNFCe.loginvelmerexpendencias Then Return True
+        Return verificar_entrada_caixa_nfce()
+    End Function
+
     Public Function verificar_arquivo_existe(ByVal wc_caminho As String, ByVal wc_arquivo As String) As Boolean
         Dim fi As New System.IO.FileInfo(wc_caminho + "\" + wc_arquivo)
         If fi.Exists = False Then
