@@ -26,7 +26,6 @@ Partial Class frmNFCeListaPedidosCancelamento
         Me.colchave = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colmotivo = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.cmdCancelar = New DevExpress.XtraEditors.SimpleButton()
-        Me.cmdLiberar = New DevExpress.XtraEditors.SimpleButton()
         Me.cmdSair = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -141,14 +140,6 @@ Partial Class frmNFCeListaPedidosCancelamento
         Me.cmdCancelar.TabIndex = 2
         Me.cmdCancelar.Text = "Cancelar NFC-e"
         '
-        'cmdLiberar
-        '
-        Me.cmdLiberar.Location = New System.Drawing.Point(156, 342)
-        Me.cmdLiberar.Name = "cmdLiberar"
-        Me.cmdLiberar.Size = New System.Drawing.Size(140, 34)
-        Me.cmdLiberar.TabIndex = 3
-        Me.cmdLiberar.Text = "Liberar (Suporte)"
-        '
         'cmdSair
         '
         Me.cmdSair.Location = New System.Drawing.Point(752, 342)
@@ -164,7 +155,6 @@ Partial Class frmNFCeListaPedidosCancelamento
         Me.Controls.Add(Me.LabelControl1)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.cmdCancelar)
-        Me.Controls.Add(Me.cmdLiberar)
         Me.Controls.Add(Me.cmdSair)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -190,7 +180,6 @@ Partial Class frmNFCeListaPedidosCancelamento
     Friend WithEvents colchave As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colmotivo As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents cmdCancelar As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents cmdLiberar As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdSair As DevExpress.XtraEditors.SimpleButton
 End Class
 End Namespace

@@ -68,18 +68,6 @@ Public Class frmNFCeListaPedidosCancelamento
         End If
     End Sub
 
-    Private Sub cmdLiberar_Click(sender As Object, e As EventArgs) Handles cmdLiberar.Click
-        ' -1 lists only the VELMEREX user, and the current login is kept.
-        stUsuario.confirma = False
-        stUsuario.cod_tipo_maximo = -1
-        stUsuario.permitecancelar = True
-        frmTecladoVirtual.ShowDialog()
-        If Not stUsuario.confirma Or stUsuario.nomeultimaautorizacao <> "VELMEREX" Then Exit Sub
-        If Not confirma("Liberar", "Fechar o caixa com NFC-e pendentes de cancelamento ?") Then Exit Sub
-        stNFCe.permitefecharcaixa = True
-        Me.Dispose()
-    End Sub
-
     Private Sub cmdSair_Click(sender As Object, e As EventArgs) Handles cmdSair.Click
         Me.Dispose()
     End Sub

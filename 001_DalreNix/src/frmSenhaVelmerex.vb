@@ -1,23 +1,27 @@
 Namespace DalreNix
-' Second check for VELMEREX at a customer's store: the support desk answers the random challenge
-' with six digits taken from the MD5 of challenge and customer registry.
+' Second check for VELMEREX at a customer's store: the vendor's admin service gives the
+' counter-password for the random number shown (webvelmerex_auxiliarsenha).
 Public Class frmSenhaVelmerex
-    Private wc_desafio As String
+    Private wn_auxsenha As Integer
 
     Private Sub frmSenhaVelmerex_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Randomize()
-        wc_desafio = strzeron(CInt(Int(Rnd() * 900000)) + 100000, 6)
-        lblDesafio.Text = "Desafio: " & wc_desafio
+        wn_auxsenha = CInt(Int(Rnd() * 900000)) + 100000
+        lblDesafio.Text = "Desafio: " & wn_auxsenha
         txtSenha.Text = ""
     End Sub
 
-    Private Function contrasenha(ByVal wc_desafio As String, ByVal wn_registro As Integer) As String
-        Dim hash() As Byte = Senhas.calculaMD5(wc_desafio & wn_registro)
-        Return strzeron(BitConverter.ToUInt32(hash, 0) Mod 1000000, 6)
-    End Function
-
     Private Sub cmdConfirma_Click(sender As Object, e As EventArgs) Handles cmdConfirma.Click
-        If Trim(txtSenha.Text) <> contrasenha(wc_desafio, wn_registrocliente) Then
+        Dim wc_contrasenha As String = ""
+        Try
+            Dim webADM As New webAdmLordaNor.AdmServiceNVSoapClient
+            webADM.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebVelmerex)
+            wc_contrasenha = webADM.webvelmerex_auxiliarsenha(wn_wregcliente, wn_auxsenha)
+        Catch ex As Exception
+            erro_comum(ex.Message)
+            Exit Sub
+        End Try
+        If wc_contrasenha = "" Or Trim(txtSenha.Text) <> wc_contrasenha Then
             mensagem("Login", "Contra-senha inválida.")
             txtSenha.Text = ""
             txtSenha.Focus()
