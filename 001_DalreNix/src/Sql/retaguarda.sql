@@ -258,7 +258,7 @@ create table clientes_configura (
     fonecom varchar(20),
     foneres varchar(20),
     nascimento date,
-    obs varchar(150)
+    obs varchar(max)
 )
 GO
 
@@ -462,10 +462,10 @@ GO
 
 create table cred_parametros (
     codigo int identity(1,1) primary key,
-    vliniciocontagem decimal(10,2),
     vlmulta decimal(10,2),
+    vldiasmulta decimal(10,2),
     imppagtolojaseparado bit,
-    vldiasmulta decimal(10,2)
+    vliniciocontagem decimal(10,2)
 )
 GO
 
@@ -486,23 +486,23 @@ create table cred_parcela (
     hrpagamento time,
     vljuros decimal(10,2),
     codlojapagto int,
-    codigo_parcela int,
-    codigo_contrato int,
     codloja int,
-    descricaoprotesto varchar(100),
-    marcar bit
+    codigo_parcela int,
+    marcar bit,
+    codigo_contrato int,
+    descricaoprotesto varchar(100)
 )
 GO
 
 create table cred_planos (
     codigo int identity(1,1) primary key,
-    descricao varchar(15)
+    descricao varchar(100)
 )
 GO
 
 create table cred_planosacordo (
     codigo int identity(1,1) primary key,
-    descricao varchar(15)
+    descricao varchar(100)
 )
 GO
 
@@ -604,8 +604,8 @@ GO
 create table digital_fotos (
     codigo int identity(1,1) primary key,
     cod_modelo int,
-    cod_modelocor int,
-    extensao varchar(10)
+    extensao varchar(10),
+    cod_modelocor int
 )
 GO
 
@@ -616,8 +616,8 @@ GO
 
 create table digital_parametros (
     codigo int identity(1,1) primary key,
-    pastafotos varchar(200),
-    flagfotos bit
+    flagfotos bit,
+    pastafotos varchar(200)
 )
 GO
 
@@ -654,7 +654,7 @@ GO
 
 create table formapagto (
     codigo int identity(1,1) primary key,
-    descricao varchar(15)
+    descricao varchar(100)
 )
 GO
 
@@ -676,8 +676,8 @@ GO
 create table fornecedor_endereco (
     chave int identity(1,1) primary key,
     cod_fornecedor int,
-    razao varchar(60),
-    cnpj varchar(18)
+    razao varchar(100),
+    cnpj varchar(20)
 )
 GO
 
@@ -695,13 +695,13 @@ GO
 
 create table func_funcao (
     codigo int identity(1,1) primary key,
-    descricao varchar(15)
+    descricao varchar(100)
 )
 GO
 
 create table func_pd (
     codigo int identity(1,1) primary key,
-    descricao varchar(15),
+    descricao varchar(100),
     idPD varchar(100),
     cod_subgrupo int,
     cod_formapagto int,
@@ -792,7 +792,6 @@ create table log_velmerex (
 GO
 
 create table logs (
-    chave int primary key,
     cod_tipo int,
     cod_origem int,
     cod_loja int,
@@ -800,6 +799,7 @@ create table logs (
     data date,
     hora varchar(8),
     ndocumento varchar(100),
+    chave int,
     obs varchar(max)
 )
 GO
@@ -913,7 +913,7 @@ create table loja_atualiza (
     chave_atualiza int identity(1,1) primary key,
     cod_loja int,
     loja int,
-    operacao varchar(100),
+    operacao varchar(1),
     deletar bit
 )
 GO
@@ -941,7 +941,7 @@ create table marca_atualiza (
     chave_atualiza int identity(1,1) primary key,
     loja int,
     cod_marca int,
-    operacao varchar(100),
+    operacao varchar(1),
     deletar bit
 )
 GO
@@ -985,7 +985,7 @@ create table modelo_atualiza (
     chave_atualiza int identity(1,1) primary key,
     loja int,
     cod_modelo int,
-    operacao varchar(100),
+    operacao varchar(1),
     deletar bit
 )
 GO
@@ -995,13 +995,13 @@ create table modelo_cor (
     cor_aux varchar(20),
     cod_modelo int,
     precovenda decimal(10,2),
+    precocusto decimal(10,2),
     dtrecebeult date,
     precovendainicial decimal(10,2),
     precoparcelado decimal(10,2),
-    precocusto decimal(10,2),
+    cod_cor int,
     pontos int,
     dtrecebepri date,
-    cod_cor int,
     precoatacado decimal(10,2),
     cod_modelocor int,
     precoanterior decimal(10,2),
@@ -1014,14 +1014,14 @@ create table modelo_cor_atualiza (
     chave_atualiza int identity(1,1) primary key,
     loja int,
     cod_modelo_cor int,
-    operacao varchar(100),
+    operacao varchar(1),
     deletar bit
 )
 GO
 
 create table modelo_cor_fotos (
-    cod_modelocor int identity(1,1) primary key,
-    codigo int,
+    codigo int identity(1,1) primary key,
+    cod_modelocor int,
     linkimg01 varchar(750),
     linkimg02 varchar(750),
     linkimg03 varchar(750),
@@ -1039,7 +1039,7 @@ create table modelo_cor_fotos_atualiza (
     cod_modelo_cor int,
     deletar bit,
     loja int,
-    operacao varchar(100)
+    operacao varchar(1)
 )
 GO
 
@@ -1246,37 +1246,37 @@ GO
 
 create table nfe_cfop (
     codigo int identity(1,1) primary key,
-    Sub_icms_aliquota decimal(10,2),
-    Sub_pis_cst varchar(3),
-    S_icms_aliquota decimal(10,2),
-    Sub_pis_aliquota decimal(10,2),
     natureza varchar(60),
-    N_icms_cst varchar(3),
-    S_ipi_cst varchar(3),
-    N_ipi_cstreducao varchar(3),
-    optICMSTabelaSimples int,
-    Sub_ipi_cst varchar(3),
-    optICMSTabelaNormal int,
-    optICMSTabelaSub int,
-    Sub_icms_cst varchar(3),
+    N_pis_aliquota decimal(10,2),
     Sub_cofins_cst varchar(3),
     Sub_ipi_aliquota decimal(10,2),
-    S_pis_aliquota decimal(10,2),
-    S_cofins_cst varchar(3),
-    N_pis_cst varchar(3),
-    N_ipi_cst varchar(3),
-    Sub_cofins_aliquota decimal(10,2),
+    optICMSTabelaSub int,
+    Sub_ipi_cst varchar(3),
     S_icms_cst varchar(3),
-    N_ipi_aliquota decimal(10,2),
-    Sub_ipi_cstreducao varchar(3),
-    S_ipi_aliquota decimal(10,2),
-    N_pis_aliquota decimal(10,2),
-    S_pis_cst varchar(3),
-    devolucao bit,
-    N_icms_aliquota decimal(10,2),
+    N_ipi_cstreducao varchar(3),
     S_cofins_aliquota decimal(10,2),
+    N_pis_cst varchar(3),
+    Sub_pis_aliquota decimal(10,2),
+    Sub_icms_aliquota decimal(10,2),
+    S_pis_aliquota decimal(10,2),
+    N_ipi_cst varchar(3),
     N_cofins_aliquota decimal(10,2),
-    N_cofins_cst varchar(3)
+    Sub_icms_cst varchar(3),
+    S_ipi_aliquota decimal(10,2),
+    optICMSTabelaNormal int,
+    N_cofins_cst varchar(3),
+    S_cofins_cst varchar(3),
+    N_icms_cst varchar(3),
+    Sub_pis_cst varchar(3),
+    N_ipi_aliquota decimal(10,2),
+    optICMSTabelaSimples int,
+    S_icms_aliquota decimal(10,2),
+    Sub_cofins_aliquota decimal(10,2),
+    N_icms_aliquota decimal(10,2),
+    S_ipi_cst varchar(3),
+    devolucao bit,
+    Sub_ipi_cstreducao varchar(3),
+    S_pis_cst varchar(3)
 )
 GO
 
@@ -1362,7 +1362,7 @@ create table pedcompra (
     codigo int identity(1,1) primary key,
     cod_fornecedor int,
     cod_formapagto int,
-    codigopedido int,
+    codigopedido varchar(100),
     dtemissao smalldatetime,
     dtentrega date,
     cod_status int,
@@ -1683,7 +1683,7 @@ create table produto_atualiza (
     cod_produto int,
     deletar bit,
     loja int,
-    operacao varchar(100)
+    operacao varchar(1)
 )
 GO
 
@@ -1695,12 +1695,12 @@ create table repositorio_nfe (
     serienf varchar(3),
     valornf decimal(10,2),
     emissaonf date,
-    cnpj varchar(18),
+    cnpj varchar(20),
     valoricms decimal(10,2),
     xped varchar(100),
     vDesc decimal(10,2),
     cod_status int,
-    razao varchar(60),
+    razao varchar(100),
     cod_lojaconcilia int
 )
 GO
@@ -1708,9 +1708,9 @@ GO
 create table repositorio_nfe_dup (
     codigo int identity(1,1) primary key,
     cod_cabec int,
-    vDup decimal(10,2),
+    nDup varchar(20),
     dVenc date,
-    nDup varchar(20)
+    vDup decimal(10,2)
 )
 GO
 
@@ -1727,15 +1727,15 @@ create table repositorio_nfe_prod (
     vUnCom decimal(10,2),
     id varchar(100),
     controle varchar(100),
-    cProd varchar(60),
-    cod_modelo int,
-    precocusto decimal(10,2),
     cod_produto int,
     precovenda decimal(10,2),
-    vDesc decimal(10,2),
-    uCom varchar(6),
+    cProd varchar(60),
+    qtde int,
+    cod_modelo int,
+    precocusto decimal(10,2),
     cod_pedcompra int,
-    qtde int
+    uCom varchar(6),
+    vDesc decimal(10,2)
 )
 GO
 
@@ -1847,7 +1847,7 @@ GO
 create table status_geral (
     codigo int identity(1,1) primary key,
     descricao varchar(30),
-    sim_nao varchar(100)
+    sim_nao varchar(10)
 )
 GO
 
@@ -1912,7 +1912,7 @@ GO
 
 create table transferencia_motorista (
     codigo int identity(1,1) primary key,
-    descricao varchar(15),
+    descricao varchar(100),
     ativo int
 )
 GO
@@ -1992,7 +1992,7 @@ GO
 
 create table valepresenteoperacao (
     codigo int identity(1,1) primary key,
-    descricao varchar(15)
+    descricao varchar(100)
 )
 GO
 
@@ -2030,7 +2030,7 @@ GO
 
 create table valetrocastatus (
     codigo int identity(1,1) primary key,
-    descricao varchar(15)
+    descricao varchar(100)
 )
 GO
 
@@ -2042,16 +2042,16 @@ create table venda_cabec (
     codcliente int,
     tiposn bit,
     bccomissao decimal(10,2),
+    cod_vendedor int,
     cod_tipo int,
+    vlliquido decimal(10,2),
     cod_usuario int,
     cod_usuariodesconto int,
     cod_usuariotroca int,
-    cod_vendedor int,
     cod_caixa int,
     estacao varchar(5),
     hrvenda time,
     vldesconto decimal(10,2),
-    vlliquido decimal(10,2),
     comissao decimal(10,2),
     cpfcnpj varchar(20),
     valemercadoria bit,
@@ -2061,7 +2061,6 @@ create table venda_cabec (
     usouatacado bit,
     pontos int,
     usadocashback bit,
-    marcar bit,
     cod_vendatipo int,
     cod_vendamovimento int,
     cod_pedido int,
@@ -2074,34 +2073,25 @@ create table venda_cabec (
     cod_status int,
     chaveretaguarda int,
     chaveauxiliar int,
+    descontoforma bit,
     sat_chaveacesso varchar(44),
     sat_chaveacessocancela varchar(44),
-    cnpjemissor varchar(18),
-    cod_modelo int,
-    cod_movimento int,
-    cod_pedidomp int,
-    cod_produto int,
-    desconto_v decimal(10,2),
-    dtvendastring date,
-    nfcenumero int,
-    nfceserie int,
-    operacao varchar(1),
-    precoliquido decimal(10,2),
-    precopadrao decimal(10,2),
-    qtde int,
-    xmlsat varchar(max),
-    descontoforma bit,
     sat_extrato varchar(10),
     sat_extratocancela varchar(10),
     sat_nserie varchar(12),
     sat_nseriecancela varchar(12),
+    xmlsat varchar(max),
     xmlsatcancela varchar(max),
     dtcancela date,
     hrcancela varchar(8),
     motivocancela varchar(50),
+    cod_pedidomp int,
     codigocashgerado int,
     primeirode2pedidos int,
-    nfe_cuponadaemitida bit
+    nfe_cuponadaemitida bit,
+    cnpjemissor varchar(18),
+    nfcenumero int,
+    nfceserie int
 )
 GO
 
@@ -2188,10 +2178,10 @@ create table venda_item (
     precoliquido decimal(10,2),
     cod_venda int,
     cod_produto int,
+    precocusto decimal(10,2),
     cod_operacao int,
     precopadrao decimal(10,2),
     desconto_v decimal(10,2),
-    precocusto decimal(10,2),
     usouatacado bit,
     precototal decimal(10,2),
     operacao varchar(1),
@@ -2235,10 +2225,10 @@ GO
 
 create table venda_pagto (
     codigo int identity(1,1) primary key,
+    cod_grupo int,
     IDpagto varchar(2),
     descricao varchar(20),
     descricao_cupom varchar(30),
-    cod_grupo int,
     ativo int,
     pagacomissao varchar(1),
     descontoforma decimal(6,2),
@@ -2332,7 +2322,7 @@ GO
 insert into cb_parametros (permiteparcial,UtilizacaoMultipla,diasvencidoreativa,liberausomesmodia,usuario,senha,enviosmslocal,percentualminreativado,canalpadrao,validadediasreativado) values (0,0,0,0,'','',0,0,0,0)
 GO
 
-insert into cred_parametros (vliniciocontagem,vlmulta,imppagtolojaseparado,vldiasmulta) values (0,0,0,0)
+insert into cred_parametros (vlmulta,vldiasmulta,imppagtolojaseparado,vliniciocontagem) values (0,0,0,0)
 GO
 
 insert into mp_parametros (cod_lojavirtual,PedidosEntreLojas,MargemPadraoLojas,MargemDiferenciadaLojas,CanalLojas,lojarecusatransferencia,motivorecusa) values (0,0,0,0,0,0,0)
