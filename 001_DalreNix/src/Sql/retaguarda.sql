@@ -167,9 +167,15 @@ create table cb_parametros (
     usuario varchar(100),
     senha varchar(50),
     enviosmslocal bit,
-    percentualminreativado decimal(10,2),
     canalpadrao int,
-    validadediasreativado int
+    validadediasreativado int,
+    percentualminreativado decimal(10,2),
+    considerarvendadesconto varchar(100),
+    percentualmin decimal(10,2),
+    permitirparafuncionario varchar(100),
+    validadedias varchar(100),
+    vlcashmin decimal(10,2),
+    vlvendamin decimal(10,2)
 )
 GO
 
@@ -463,9 +469,9 @@ GO
 create table cred_parametros (
     codigo int identity(1,1) primary key,
     vlmulta decimal(10,2),
-    vldiasmulta decimal(10,2),
     imppagtolojaseparado bit,
-    vliniciocontagem decimal(10,2)
+    vliniciocontagem decimal(10,2),
+    vldiasmulta decimal(10,2)
 )
 GO
 
@@ -486,10 +492,10 @@ create table cred_parcela (
     hrpagamento time,
     vljuros decimal(10,2),
     codlojapagto int,
-    codloja int,
-    codigo_parcela int,
-    marcar bit,
     codigo_contrato int,
+    codigo_parcela int,
+    codloja int,
+    marcar bit,
     descricaoprotesto varchar(100)
 )
 GO
@@ -532,8 +538,8 @@ create table defeito (
     analisecliente int,
     motivo varchar(100),
     valorcredito decimal(10,2),
-    cod_statusanalise int,
     cod_statuspagamento int,
+    cod_statusanalise int,
     cod_lojauso int
 )
 GO
@@ -604,8 +610,8 @@ GO
 create table digital_fotos (
     codigo int identity(1,1) primary key,
     cod_modelo int,
-    extensao varchar(10),
-    cod_modelocor int
+    cod_modelocor int,
+    extensao varchar(10)
 )
 GO
 
@@ -949,14 +955,20 @@ GO
 create table metas_loja (
     mes int,
     ano int,
-    cod_loja int
+    cod_loja int,
+    meta_loja varchar(100),
+    segundameta varchar(100),
+    terceirameta varchar(100),
+    meta_vendedor varchar(100)
 )
 GO
 
 create table metas_loja_vendedor (
     mes int,
     ano int,
-    cod_loja int
+    cod_loja int,
+    cod_vendedor int,
+    meta_vendedor varchar(100)
 )
 GO
 
@@ -1057,7 +1069,8 @@ GO
 
 create table mp_fretepedidointerno (
     faixainicio decimal(10,2),
-    faixafinal decimal(10,2)
+    faixafinal decimal(10,2),
+    valorfrete decimal(10,2)
 )
 GO
 
@@ -1246,37 +1259,37 @@ GO
 
 create table nfe_cfop (
     codigo int identity(1,1) primary key,
-    natureza varchar(60),
-    N_pis_aliquota decimal(10,2),
-    Sub_cofins_cst varchar(3),
-    Sub_ipi_aliquota decimal(10,2),
-    optICMSTabelaSub int,
-    Sub_ipi_cst varchar(3),
     S_icms_cst varchar(3),
+    devolucao bit,
     N_ipi_cstreducao varchar(3),
-    S_cofins_aliquota decimal(10,2),
-    N_pis_cst varchar(3),
-    Sub_pis_aliquota decimal(10,2),
-    Sub_icms_aliquota decimal(10,2),
-    S_pis_aliquota decimal(10,2),
     N_ipi_cst varchar(3),
-    N_cofins_aliquota decimal(10,2),
-    Sub_icms_cst varchar(3),
-    S_ipi_aliquota decimal(10,2),
     optICMSTabelaNormal int,
+    N_icms_aliquota decimal(10,2),
+    Sub_ipi_aliquota decimal(10,2),
+    natureza varchar(60),
+    Sub_ipi_cst varchar(3),
+    N_cofins_aliquota decimal(10,2),
+    Sub_cofins_cst varchar(3),
+    optICMSTabelaSimples int,
+    Sub_ipi_cstreducao varchar(3),
+    Sub_cofins_aliquota decimal(10,2),
+    N_pis_cst varchar(3),
+    S_pis_aliquota decimal(10,2),
+    S_icms_aliquota decimal(10,2),
+    Sub_pis_aliquota decimal(10,2),
+    S_ipi_cst varchar(3),
+    Sub_icms_cst varchar(3),
     N_cofins_cst varchar(3),
+    S_pis_cst varchar(3),
+    N_pis_aliquota decimal(10,2),
     S_cofins_cst varchar(3),
     N_icms_cst varchar(3),
+    S_ipi_aliquota decimal(10,2),
+    Sub_icms_aliquota decimal(10,2),
     Sub_pis_cst varchar(3),
-    N_ipi_aliquota decimal(10,2),
-    optICMSTabelaSimples int,
-    S_icms_aliquota decimal(10,2),
-    Sub_cofins_aliquota decimal(10,2),
-    N_icms_aliquota decimal(10,2),
-    S_ipi_cst varchar(3),
-    devolucao bit,
-    Sub_ipi_cstreducao varchar(3),
-    S_pis_cst varchar(3)
+    optICMSTabelaSub int,
+    S_cofins_aliquota decimal(10,2),
+    N_ipi_aliquota decimal(10,2)
 )
 GO
 
@@ -1708,9 +1721,9 @@ GO
 create table repositorio_nfe_dup (
     codigo int identity(1,1) primary key,
     cod_cabec int,
-    nDup varchar(20),
+    vDup decimal(10,2),
     dVenc date,
-    vDup decimal(10,2)
+    nDup varchar(20)
 )
 GO
 
@@ -1727,15 +1740,15 @@ create table repositorio_nfe_prod (
     vUnCom decimal(10,2),
     id varchar(100),
     controle varchar(100),
-    cod_produto int,
     precovenda decimal(10,2),
-    cProd varchar(60),
-    qtde int,
+    cod_produto int,
     cod_modelo int,
     precocusto decimal(10,2),
+    vDesc decimal(10,2),
+    qtde int,
     cod_pedcompra int,
-    uCom varchar(6),
-    vDesc decimal(10,2)
+    cProd varchar(60),
+    uCom varchar(6)
 )
 GO
 
@@ -1986,7 +1999,8 @@ create table valepresentehistorico (
     data date,
     cod_loja int,
     cod_usuario int,
-    valor decimal(10,2)
+    valor decimal(10,2),
+    codcancela varchar(100)
 )
 GO
 
@@ -2319,10 +2333,10 @@ GO
 insert into parametros (estoque_geral,diavale,maxparcelasvale,extensaovale,ImpComprovanteFunc,margem_recebimento,customediaponderada,nomerede,oportunidade_markup,tiporecebimentocompra,LancaPagarConciliacao,sacoladias,controle_pontos,sms_api,versaoloja,link_atualizacao,stringcodigostef,recebimentocompleto,tipoentradaCD,restricao_consulta_loja,BuscaClienteNome,tipofotoproduto,diascupomtroca,TransfCaixaMesmoDia,margem_modelocor) values (0,0,0,0,0,0,0,'',0,0,'N',0,0,0,'','','','N',0,0,'N',0,0,'N',0)
 GO
 
-insert into cb_parametros (permiteparcial,UtilizacaoMultipla,diasvencidoreativa,liberausomesmodia,usuario,senha,enviosmslocal,percentualminreativado,canalpadrao,validadediasreativado) values (0,0,0,0,'','',0,0,0,0)
+insert into cb_parametros (permiteparcial,UtilizacaoMultipla,diasvencidoreativa,liberausomesmodia,usuario,senha,enviosmslocal,canalpadrao,validadediasreativado,percentualminreativado,considerarvendadesconto,percentualmin,permitirparafuncionario,validadedias,vlcashmin,vlvendamin) values (0,0,0,0,'','',0,0,0,0,'',0,'','',0,0)
 GO
 
-insert into cred_parametros (vlmulta,vldiasmulta,imppagtolojaseparado,vliniciocontagem) values (0,0,0,0)
+insert into cred_parametros (vlmulta,imppagtolojaseparado,vliniciocontagem,vldiasmulta) values (0,0,0,0)
 GO
 
 insert into mp_parametros (cod_lojavirtual,PedidosEntreLojas,MargemPadraoLojas,MargemDiferenciadaLojas,CanalLojas,lojarecusatransferencia,motivorecusa) values (0,0,0,0,0,0,0)
