@@ -132,9 +132,9 @@ create table cb_cabec (
     ultimoenvio date,
     cod_lojacb int,
     vlemissaoinicial decimal(10,2),
-    vlvenda decimal(10,2),
+    vlvenda decimal(10,2) default 0,
     dtefetiva date,
-    vldescontoefetivocupom decimal(10,2),
+    vldescontoefetivocupom decimal(10,2) default 0,
     cashbackreativado int
 )
 GO
@@ -167,9 +167,9 @@ create table cb_parametros (
     usuario varchar(100),
     senha varchar(50),
     enviosmslocal bit,
+    percentualminreativado decimal(10,2),
     canalpadrao int,
     validadediasreativado int,
-    percentualminreativado decimal(10,2),
     considerarvendadesconto varchar(100),
     percentualmin decimal(10,2),
     permitirparafuncionario varchar(100),
@@ -492,11 +492,11 @@ create table cred_parcela (
     hrpagamento time,
     vljuros decimal(10,2),
     codlojapagto int,
-    codigo_contrato int,
+    descricaoprotesto varchar(100),
     codigo_parcela int,
     codloja int,
-    marcar bit,
-    descricaoprotesto varchar(100)
+    codigo_contrato int,
+    marcar bit
 )
 GO
 
@@ -595,7 +595,7 @@ create table desconto_aprovacao (
     vldesconto decimal(10,2),
     vlliquido decimal(10,2),
     pedidointeiro bit,
-    aprovacao varchar(100)
+    aprovacao varchar(100) default ''
 )
 GO
 
@@ -622,8 +622,8 @@ GO
 
 create table digital_parametros (
     codigo int identity(1,1) primary key,
-    flagfotos bit,
-    pastafotos varchar(200)
+    pastafotos varchar(200),
+    flagfotos bit
 )
 GO
 
@@ -1259,37 +1259,37 @@ GO
 
 create table nfe_cfop (
     codigo int identity(1,1) primary key,
-    S_icms_cst varchar(3),
-    devolucao bit,
     N_ipi_cstreducao varchar(3),
-    N_ipi_cst varchar(3),
-    optICMSTabelaNormal int,
-    N_icms_aliquota decimal(10,2),
-    Sub_ipi_aliquota decimal(10,2),
-    natureza varchar(60),
-    Sub_ipi_cst varchar(3),
-    N_cofins_aliquota decimal(10,2),
-    Sub_cofins_cst varchar(3),
-    optICMSTabelaSimples int,
-    Sub_ipi_cstreducao varchar(3),
-    Sub_cofins_aliquota decimal(10,2),
-    N_pis_cst varchar(3),
     S_pis_aliquota decimal(10,2),
-    S_icms_aliquota decimal(10,2),
-    Sub_pis_aliquota decimal(10,2),
-    S_ipi_cst varchar(3),
-    Sub_icms_cst varchar(3),
-    N_cofins_cst varchar(3),
     S_pis_cst varchar(3),
-    N_pis_aliquota decimal(10,2),
-    S_cofins_cst varchar(3),
-    N_icms_cst varchar(3),
-    S_ipi_aliquota decimal(10,2),
-    Sub_icms_aliquota decimal(10,2),
-    Sub_pis_cst varchar(3),
     optICMSTabelaSub int,
+    N_ipi_aliquota decimal(10,2),
+    Sub_pis_aliquota decimal(10,2),
+    S_icms_aliquota decimal(10,2),
+    S_ipi_cst varchar(3),
+    Sub_cofins_cst varchar(3),
+    N_pis_cst varchar(3),
+    N_cofins_cst varchar(3),
+    Sub_icms_cst varchar(3),
+    natureza varchar(60),
+    Sub_ipi_aliquota decimal(10,2),
+    devolucao bit,
+    N_cofins_aliquota decimal(10,2),
+    N_pis_aliquota decimal(10,2),
+    optICMSTabelaNormal int,
+    Sub_icms_aliquota decimal(10,2),
+    N_ipi_cst varchar(3),
+    Sub_ipi_cst varchar(3),
     S_cofins_aliquota decimal(10,2),
-    N_ipi_aliquota decimal(10,2)
+    S_ipi_aliquota decimal(10,2),
+    S_cofins_cst varchar(3),
+    Sub_cofins_aliquota decimal(10,2),
+    optICMSTabelaSimples int,
+    N_icms_aliquota decimal(10,2),
+    Sub_pis_cst varchar(3),
+    Sub_ipi_cstreducao varchar(3),
+    S_icms_cst varchar(3),
+    N_icms_cst varchar(3)
 )
 GO
 
@@ -1713,17 +1713,17 @@ create table repositorio_nfe (
     xped varchar(100),
     vDesc decimal(10,2),
     cod_status int,
-    razao varchar(100),
-    cod_lojaconcilia int
+    cod_lojaconcilia int,
+    razao varchar(100)
 )
 GO
 
 create table repositorio_nfe_dup (
     codigo int identity(1,1) primary key,
     cod_cabec int,
+    nDup varchar(20),
     vDup decimal(10,2),
-    dVenc date,
-    nDup varchar(20)
+    dVenc date
 )
 GO
 
@@ -1740,15 +1740,15 @@ create table repositorio_nfe_prod (
     vUnCom decimal(10,2),
     id varchar(100),
     controle varchar(100),
-    precovenda decimal(10,2),
-    cod_produto int,
     cod_modelo int,
-    precocusto decimal(10,2),
-    vDesc decimal(10,2),
+    uCom varchar(6),
     qtde int,
+    precovenda decimal(10,2),
     cod_pedcompra int,
+    vDesc decimal(10,2),
+    cod_produto int,
     cProd varchar(60),
-    uCom varchar(6)
+    precocusto decimal(10,2)
 )
 GO
 
@@ -1824,7 +1824,8 @@ GO
 create table script_atualiza (
     chave_atualiza int identity(1,1) primary key,
     deletar bit,
-    loja int
+    loja int,
+    script varchar(max)
 )
 GO
 
@@ -1907,7 +1908,7 @@ create table transferencia (
     usuario_saida int,
     dtsaida date,
     qtde_total int,
-    mpgrupo int,
+    mpgrupo int default 0,
     dtentrada date,
     usuario_entrada int,
     cod_motorista int
@@ -2333,7 +2334,7 @@ GO
 insert into parametros (estoque_geral,diavale,maxparcelasvale,extensaovale,ImpComprovanteFunc,margem_recebimento,customediaponderada,nomerede,oportunidade_markup,tiporecebimentocompra,LancaPagarConciliacao,sacoladias,controle_pontos,sms_api,versaoloja,link_atualizacao,stringcodigostef,recebimentocompleto,tipoentradaCD,restricao_consulta_loja,BuscaClienteNome,tipofotoproduto,diascupomtroca,TransfCaixaMesmoDia,margem_modelocor) values (0,0,0,0,0,0,0,'',0,0,'N',0,0,0,'','','','N',0,0,'N',0,0,'N',0)
 GO
 
-insert into cb_parametros (permiteparcial,UtilizacaoMultipla,diasvencidoreativa,liberausomesmodia,usuario,senha,enviosmslocal,canalpadrao,validadediasreativado,percentualminreativado,considerarvendadesconto,percentualmin,permitirparafuncionario,validadedias,vlcashmin,vlvendamin) values (0,0,0,0,'','',0,0,0,0,'',0,'','',0,0)
+insert into cb_parametros (permiteparcial,UtilizacaoMultipla,diasvencidoreativa,liberausomesmodia,usuario,senha,enviosmslocal,percentualminreativado,canalpadrao,validadediasreativado,considerarvendadesconto,percentualmin,permitirparafuncionario,validadedias,vlcashmin,vlvendamin) values (0,0,0,0,'','',0,0,0,0,'',0,'','',0,0)
 GO
 
 insert into cred_parametros (vlmulta,imppagtolojaseparado,vliniciocontagem,vldiasmulta) values (0,0,0,0)
