@@ -504,6 +504,7 @@ Class Session
         End Using
         CheckFn()
         Dim st = tr.ResultTypes()
+        If Environment.GetEnvironmentVariable("TDSDBG") <> "" Then Console.Error.WriteLine("SQL: " & sql & " | static: " & If(st Is Nothing, "-", String.Join(";", st.Select(Function(x) If(x Is Nothing, "?", x.ToString())))))
         If st IsNot Nothing AndAlso st.Count <> rs.Names.Length Then st = Nothing
         For i = 0 To rs.Names.Length - 1
             Dim t = If(TType.Parse(decl(i)), If(st IsNot Nothing, st(i), Nothing)), fromDecl = TType.Parse(decl(i)) IsNot Nothing
@@ -592,7 +593,7 @@ Class Session
                     Case "table" : AlterTable(tr)
                     Case "index"
                         Dim o = tr.Find(2, t.Count - 1, "on")
-                        If o < 0 OrElse Not tr.Scope.Any(Function(s) s(1) = t(o + 1).U) Then Throw New SqlErr("Cannot find the object because it does not exist.", 1088)
+                        If o < 0 OrElse Not Schema().ContainsKey(t(o + 1).U) Then Throw New SqlErr("Cannot find the object because it does not exist.", 1088)
                     Case "procedure", "proc" : Proc(tr, True)
                     Case "database"
                     Case Else : Throw New SqlErr("Incorrect syntax near '" & t(1).T & "'.", 102)
@@ -714,15 +715,15 @@ Class Session
         While t(o).T <> "(" : o += 1 : End While
         Dim parts As New List(Of String), found = False
         For Each d In tr.Split(o + 1, tr.M(o) - 1)
-            Dim raw = Enumerable.Range(d(0), d(1) - d(0) + 1).Select(Function(x) t(x).T).ToList()
+            Dim raw = sql.Substring(t(d(0)).P, t(d(1)).E - t(d(0)).P)
             If t(d(0)).U = col.ToLowerInvariant() AndAlso (t(d(0)).K = "w"c OrElse t(d(0)).K = "q"c) Then
                 found = True
-                If raw.Count > 1 AndAlso raw(1) = "INTEGER" AndAlso ty IsNot Nothing Then Throw New SqlErr("Cannot alter column '" & col & "' because it is an IDENTITY column.", 4928)
+                If d(1) > d(0) AndAlso t(d(0) + 1).T = "INTEGER" AndAlso ty IsNot Nothing Then Throw New SqlErr("Cannot alter column '" & col & "' because it is an IDENTITY column.", 4928)
                 Dim s = "", k = d(0) + 1
                 If k <= d(1) AndAlso t(k).U.StartsWith("t_") Then
                     Dim e = k
                     If e + 1 <= d(1) AndAlso t(e + 1).T = "(" Then e = tr.M(e + 1)
-                    s = If(ty IsNot Nothing, "t_" & ty.Replace("(max)", "_max"), tr.Txt(k, e))
+                    s = If(ty IsNot Nothing, "t_" & ty.Replace("(max)", "_max"), sql.Substring(t(k).P, t(e).E - t(k).P))
                     k = e + 1
                 End If
                 While k <= d(1)
@@ -732,7 +733,7 @@ Class Session
                     ElseIf ty IsNot Nothing AndAlso (u = "collate" OrElse (u = "not" AndAlso tr.IsWord(k + 1, "null"))) Then
                         k += 1
                     ElseIf Not (ty IsNot Nothing AndAlso u = "null") Then
-                        s &= " " & t(k).T
+                        s &= " " & sql.Substring(t(k).P, t(k).E - t(k).P)
                     End If
                     k += 1
                 End While
@@ -743,11 +744,11 @@ Class Session
                 If dflt IsNot Nothing Then s &= " DEFAULT (" & dflt & ")"
                 parts.Add(t(d(0)).T & " " & s)
             Else
-                parts.Add(String.Join(" ", raw))
+                parts.Add(raw)
             End If
         Next
         If Not found Then Throw New SqlErr("Invalid column name '" & col & "'.", 207)
-        Dim ns = String.Join(" ", Enumerable.Range(0, o).Select(Function(x) t(x).T)) & " (" & String.Join(", ", parts) & ")"
+        Dim ns = sql.Substring(0, t(o).P) & "(" & String.Join(", ", parts) & ")"
         Dim ver = CLng(Scalar("PRAGMA schema_version"))
         Exec("PRAGMA writable_schema=ON")
         Try

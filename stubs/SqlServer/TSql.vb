@@ -64,7 +64,7 @@ End Class
 
 ' K: w word, q quoted name, s string, n number, p @parameter, o operator
 Class Tok
-    Public K As Char, T As String, U As String
+    Public K As Char, T As String, U As String, P As Integer, E As Integer
     Sub New(k As Char, t As String, Optional u As String = Nothing)
         Me.K = k : Me.T = t : Me.U = If(u, t.ToLowerInvariant())
     End Sub
@@ -116,6 +116,7 @@ Module Lexer
                 If {"<=", ">=", "<>", "!=", "!<", "!>", "||"}.Contains(two) Then j = i + 2
                 r.Add(New Tok("o"c, sql.Substring(i, j - i)))
             End If
+            If r.Count > 0 AndAlso r(r.Count - 1).E = 0 Then r(r.Count - 1).P = i : r(r.Count - 1).E = j
             i = j
         End While
         Return r
@@ -135,7 +136,7 @@ Class Tr
     Shared ReadOnly Kw As New HashSet(Of String)({"where", "inner", "left", "right", "full", "outer", "cross", "join", "on", "group", "order", "having", "union", "set", "values", "select", "from", "with", "as", "and", "or", "not", "into", "except", "intersect", "default", "output", "end", "else", "when", "then", "limit", "is", "in", "like", "between", "exists", "case", "null", "by", "asc", "desc", "top", "distinct", "all"})
 
     Sub New(toks As List(Of Tok), sch As Dictionary(Of String, List(Of String())), pars As Dictionary(Of String, Object()), dbs As IEnumerable(Of String))
-        T = toks : Sch = sch : Pars = pars
+        T = toks : Me.Sch = sch : Me.Pars = pars
         Dim n = T.Count
         ReDim M(n - 1), Skip(n - 1), Pre(n - 1), Post(n - 1), Rep(n - 1), Jmp(n - 1)
         Dim st As New Stack(Of Integer)
@@ -607,6 +608,7 @@ Class Tr
         Dim tablePk = defs.Any(Function(d) IsWord(d(0), "primary") OrElse (IsWord(d(0), "constraint") AndAlso IsWord(d(0) + 2, "primary")))
         Dim r As New List(Of String)
         For Each d In defs
+            If d(0) > d(1) Then Continue For
             If IsWord(d(0), "constraint", "primary", "foreign", "unique", "check") Then
                 For k = d(0) To d(1)
                     If IsWord(k, "clustered", "nonclustered") Then Skip(k) = True
