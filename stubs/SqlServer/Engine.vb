@@ -7,7 +7,7 @@ Module Engine
 
     Sub Init()
         SqliteFunction.RegisterFunction(GetType(TFn))
-        If Not File.Exists(DbPath("master")) Then Using c = OpenDb("master") : End Using
+        If Not File.Exists(DbPath("master")) Then Using c = OpenDb("master", True) : End Using
     End Sub
 
     Function DbPath(name As String) As String
@@ -24,10 +24,10 @@ Module Engine
         Return r
     End Function
 
-    Function OpenDb(name As String) As SqliteConnection
-        Dim c As New SqliteConnection("Data Source=" & DbPath(name) & ";Version=3")
+    Function OpenDb(name As String, Optional create As Boolean = False) As SqliteConnection
+        Dim c As New SqliteConnection("Data Source=" & DbPath(name) & ";Version=3;Journal Mode=WAL")
         c.Open()
-        For Each p In {"PRAGMA journal_mode=WAL", "PRAGMA foreign_keys=ON", "PRAGMA busy_timeout=30000"}
+        For Each p In {"PRAGMA busy_timeout=30000", "PRAGMA foreign_keys=ON", If(create, "PRAGMA user_version=1", "PRAGMA cache_size=-8000")}
             Using cm = c.CreateCommand() : cm.CommandText = p : cm.ExecuteNonQuery() : End Using
         Next
         Return c
@@ -118,7 +118,7 @@ Module Engine
         If TypeOf x Is DBNull Then Return Nothing
         Select Case t.Fam()
             Case "i"c : Return If(TypeOf x Is Boolean, If(CBool(x), 1L, 0L), x)
-            Case "d"c : Return CDbl(Decimal.Round(CDec(x), Math.Min(28, t.S)))
+            Case "d"c : Return CDbl(Decimal.Round(CDec(x), Math.Min(28, t.S), MidpointRounding.AwayFromZero))
             Case "s"c
                 Dim s = CStr(x)
                 If t.N = "char" Then s = s.TrimEnd(" "c)
@@ -655,7 +655,7 @@ Class Session
         If Not ValidName(nm) Then Throw New SqlErr("Incorrect database name '" & nm & "'.", 102)
         SyncLock DbLock
             If File.Exists(DbPath(nm)) Then Throw New SqlErr("Database '" & nm & "' already exists. Choose a different database name.", 1801)
-            Using x = OpenDb(nm) : End Using
+            Using x = OpenDb(nm, True) : End Using
         End SyncLock
     End Sub
 

@@ -378,7 +378,7 @@ Class Conn
                 Case "float" : w.Write(CByte(8)) : w.Write(CDbl(v))
                 Case "real" : w.Write(CByte(4)) : w.Write(CSng(v))
                 Case "decimal"
-                    Dim d = Decimal.Round(CDec(v), t.S) + New Decimal(0, 0, 0, False, CByte(t.S)), b = Decimal.GetBits(d)
+                    Dim d = Decimal.Round(CDec(v), Math.Min(28, t.S), MidpointRounding.AwayFromZero) + New Decimal(0, 0, 0, False, CByte(t.S)), b = Decimal.GetBits(d)
                     w.Write(CByte(17)) : w.Write(CByte(If(d < 0, 0, 1))) : w.Write(b(0)) : w.Write(b(1)) : w.Write(b(2)) : w.Write(0)
                 Case "date" : w.Write(CByte(3)) : Write3(CDate(v).Ticks \ TimeSpan.TicksPerDay)
                 Case "time" : w.Write(CByte(5)) : Write5(CType(v, TimeSpan).Ticks)
