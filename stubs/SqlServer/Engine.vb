@@ -552,6 +552,7 @@ Class Session
     End Sub
 
     Function NonQuery(sql As String, tr As Tr, pars As Dictionary(Of String, Object())) As Integer
+        If Environment.GetEnvironmentVariable("TDSDBG") <> "" Then Console.Error.WriteLine("EXEC: " & sql)
         Using cm = Cmd(sql, tr, pars)
             Dim n = cm.ExecuteNonQuery()
             CheckFn()

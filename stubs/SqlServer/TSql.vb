@@ -180,6 +180,8 @@ Class Tr
                         If Not Lim.ContainsKey(e) Then Lim(e) = New List(Of Integer())
                         Lim(e).Add({a, b})
                     End If
+                ElseIf u = "order" AndAlso nx = "by" Then
+                    OrderBy(i)
                 ElseIf (u = "sys" AndAlso nx = ".") OrElse u = "sysobjects" Then
                     Dim what = If(u = "sys", If(i + 2 < n, T(i + 2).U, ""), "objects")
                     If u = "sys" Then Skip(i + 1) = True : Skip(i + 2) = True
@@ -190,18 +192,66 @@ Class Tr
                     End If
                 End If
                 Dim pv = If(i > 0, T(i - 1).U, "")
-                If (tk.K = "w"c OrElse tk.K = "q"c) AndAlso Sch.ContainsKey(u) AndAlso nx <> "(" AndAlso nx <> "." AndAlso
-                        ({"from", "join", "into", "update", "table"}.Contains(pv) OrElse (pv = "," AndAlso lastKw = "from")) Then
+                If (tk.K = "w"c OrElse tk.K = "q"c) AndAlso Sch.ContainsKey(u) AndAlso (nx <> "(" OrElse pv = "into") AndAlso nx <> "." AndAlso
+                        ({"from", "join", "into", "update", "table"}.Contains(pv) OrElse ((pv = "," OrElse pv = "(") AndAlso lastKw = "from")) Then
                     Dim al = u
-                    If nx = "as" AndAlso i + 2 < n Then al = T(i + 2).U Else If i + 1 < n AndAlso (T(i + 1).K = "w"c OrElse T(i + 1).K = "q"c) AndAlso Not Kw.Contains(nx) Then al = nx
+                    If nx = "as" AndAlso i + 2 < n Then al = T(i + 2).U Else If i + 1 < n AndAlso (T(i + 1).K = "w"c OrElse T(i + 1).K = "q"c) AndAlso Not Kw.Contains(nx) AndAlso pv <> "table" Then al = nx
                     Scope.Add({al, u, depth, True})
                     If al <> u Then Scope.Add({u, u, depth, False})
                 End If
             ElseIf tk.K = "q"c AndAlso Sch.ContainsKey(u) AndAlso nx <> "." Then
                 Dim pv = If(i > 0, T(i - 1).U, "")
-                If {"from", "join", "into", "update", "table"}.Contains(pv) OrElse (pv = "," AndAlso lastKw = "from") Then Scope.Add({u, u, depth, True})
+                If {"from", "join", "into", "update", "table"}.Contains(pv) OrElse ((pv = "," OrElse pv = "(") AndAlso lastKw = "from") Then Scope.Add({u, u, depth, True})
             End If
         Next
+        If Scope.Count > 0 Then MarkComparisons()
+    End Sub
+
+    ' a string compared with a date/time column is read as a date/time, as SQL Server converts it
+    Sub MarkComparisons()
+        For i = 1 To T.Count - 2
+            If T(i).K = "o"c AndAlso {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(T(i).T) Then
+                Dim a = OpStart(i - 1), b = OpEnd(i + 1)
+                If T(i).T = "=" AndAlso IsWord(0, "update") AndAlso a > 0 AndAlso (T(a - 1).T = "," OrElse IsWord(a - 1, "set")) Then Continue For
+                DateSide(a, i - 1, i + 1, b)
+                DateSide(i + 1, b, a, i - 1)
+            ElseIf IsWord(i, "between") Then
+                Dim a = OpStart(i - 1), e1 = OpEnd(i + 1)
+                If Not IsWord(e1 + 1, "and") Then Continue For
+                DateSide(a, i - 1, i + 1, e1)
+                DateSide(a, i - 1, e1 + 2, OpEnd(e1 + 2))
+            End If
+        Next
+    End Sub
+
+    Sub DateSide(a As Integer, b As Integer, c As Integer, d As Integer)
+        Dim x = TypeOf_(a, b)
+        If x Is Nothing OrElse x.Fam() <> "t"c Then Return
+        Dim y = TypeOf_(c, d)
+        If y IsNot Nothing AndAlso y.Fam() = "s"c Then Wrap(c, d, x)
+    End Sub
+
+    ' ORDER BY name, where name is the implicit name of a select item t.name: SQL Server takes the item, SQLite would find the name ambiguous
+    Sub OrderBy(o As Integer)
+        Dim s = o - 1, d = 0
+        While s >= 0 AndAlso Not (d = 0 AndAlso IsWord(s, "select"))
+            If T(s).T = ")" Then d += 1
+            If T(s).T = "(" Then d -= 1
+            If d < 0 Then Return
+            s -= 1
+        End While
+        If s < 0 Then Return
+        Dim its = Items(s), k = o + 2
+        While k < T.Count AndAlso (T(k).K = "w"c OrElse T(k).K = "q"c) AndAlso Not Kw.Contains(T(k).U)
+            If k + 1 >= T.Count OrElse T(k + 1).T <> "." Then
+                For Each it In its
+                    If it(1) = it(0) + 2 AndAlso T(it(0) + 1).T = "." AndAlso T(it(1)).U = T(k).U Then Rep(k) = T(it(0)).T & "." & T(it(1)).T
+                Next
+            End If
+            While k < T.Count AndAlso T(k).T <> "," AndAlso T(k).T <> ")" : k += 1 : End While
+            If k >= T.Count OrElse T(k).T = ")" Then Return
+            k += 1
+        End While
     End Sub
 
     Function IsWord(i As Integer, ParamArray w As String()) As Boolean
