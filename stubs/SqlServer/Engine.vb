@@ -338,9 +338,8 @@ Class Session
     End Function
 
     Shared Function Msg(ex As Exception) As String
-        Dim m = ex.Message
-        If m.StartsWith("SQLite error") Then m = m.Substring(12).Trim()
-        Return m.Replace(vbCr, " ").Replace(vbLf, " ").Trim()
+        Dim m = ex.Message.Replace(vbCr, "").Trim(), nl = m.IndexOf(vbLf)
+        Return If(nl > 0, m.Substring(nl + 1), m).Replace(vbLf, " ")
     End Function
 
     Sub Exec(sql As String, ParamArray p As Object())
@@ -379,7 +378,7 @@ Class Session
     End Function
 
     Function NewTr(t As List(Of Tok), pars As Dictionary(Of String, Object())) As Tr
-        Return New Tr(t, Schema(), pars, DbList())
+        Return New Tr(t, Schema(), pars)
     End Function
 
     Sub Execute(sql As String, pars As Dictionary(Of String, Object()), c As Conn)
@@ -506,6 +505,9 @@ Class Session
         Dim st = tr.ResultTypes()
         If Environment.GetEnvironmentVariable("TDSDBG") <> "" Then Console.Error.WriteLine("SQL: " & sql & " | static: " & If(st Is Nothing, "-", String.Join(";", st.Select(Function(x) If(x Is Nothing, "?", x.ToString())))))
         If st IsNot Nothing AndAlso st.Count <> rs.Names.Length Then st = Nothing
+        If st IsNot Nothing Then
+            For Each k In tr.Anon : rs.Names(k) = "" : Next
+        End If
         For i = 0 To rs.Names.Length - 1
             Dim t = If(TType.Parse(decl(i)), If(st IsNot Nothing, st(i), Nothing)), fromDecl = TType.Parse(decl(i)) IsNot Nothing
             Dim conv As Object() = Nothing
@@ -711,7 +713,7 @@ Class Session
     ' changes a column's declared type or default in the table's stored CREATE TABLE text (SQLite keeps no other record of either)
     Sub SetCol(tb As String, col As String, ty As String, dflt As String, Optional notNull As Boolean = False)
         Dim sql = CStr(Scalar("SELECT sql FROM sqlite_master WHERE type='table' AND name=@p0 COLLATE NOCASE", tb))
-        Dim tr As New Tr(Lex(sql), New Dictionary(Of String, List(Of String())), Nothing, {})
+        Dim tr As New Tr(Lex(sql), New Dictionary(Of String, List(Of String())), Nothing)
         Dim t = tr.T, o = 0
         While t(o).T <> "(" : o += 1 : End While
         Dim parts As New List(Of String), found = False

@@ -135,7 +135,7 @@ Class Tr
     Public Const NowSql = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
     Shared ReadOnly Kw As New HashSet(Of String)({"where", "inner", "left", "right", "full", "outer", "cross", "join", "on", "group", "order", "having", "union", "set", "values", "select", "from", "with", "as", "and", "or", "not", "into", "except", "intersect", "default", "output", "end", "else", "when", "then", "limit", "is", "in", "like", "between", "exists", "case", "null", "by", "asc", "desc", "top", "distinct", "all"})
 
-    Sub New(toks As List(Of Tok), sch As Dictionary(Of String, List(Of String())), pars As Dictionary(Of String, Object()), dbs As IEnumerable(Of String))
+    Sub New(toks As List(Of Tok), sch As Dictionary(Of String, List(Of String())), pars As Dictionary(Of String, Object()))
         T = toks : Me.Sch = sch : Me.Pars = pars
         Dim n = T.Count
         ReDim M(n - 1), Skip(n - 1), Pre(n - 1), Post(n - 1), Rep(n - 1), Jmp(n - 1)
@@ -186,7 +186,7 @@ Class Tr
                     Dim what = If(u = "sys", If(i + 2 < n, T(i + 2).U, ""), "objects")
                     If u = "sys" Then Skip(i + 1) = True : Skip(i + 2) = True
                     If what = "databases" Then
-                        Rep(i) = "(" & String.Join(" UNION ALL ", dbs.Select(Function(x, k) "SELECT '" & x & "' COLLATE NOCASE AS name, " & (k + 1) & " AS database_id")) & ")"
+                        Rep(i) = "(" & String.Join(" UNION ALL ", DbList().Select(Function(x, k) "SELECT '" & x & "' COLLATE NOCASE AS name, " & (k + 1) & " AS database_id")) & ")"
                     Else
                         Rep(i) = "(SELECT name COLLATE NOCASE AS name, 'U' AS xtype, 'U' AS type, rootpage AS id FROM sqlite_master WHERE type='table' AND name NOT LIKE 'sqlite%' AND name NOT LIKE '\_\_%' ESCAPE '\')"
                     End If
@@ -534,7 +534,7 @@ Class Tr
         If b > a + 1 AndAlso T(a + 1).T = "=" AndAlso (T(a).K = "w"c OrElse T(a).K = "q"c) Then Return {a + 2, b}
         If b > a AndAlso IsWord(b - 1, "as") Then Return {a, b - 2}
         If b > a AndAlso (T(b).K = "w"c OrElse T(b).K = "q"c OrElse T(b).K = "s"c) AndAlso T(b - 1).T <> "." AndAlso T(b).U <> "end" AndAlso
-                (T(b - 1).K <> "o"c OrElse T(b - 1).T = ")") AndAlso Not (T(b - 1).K = "w"c AndAlso Kw.Contains(T(b - 1).U) AndAlso T(b - 1).U <> "end") Then Return {a, b - 1}
+                (T(b - 1).K <> "o"c OrElse T(b - 1).T = ")") AndAlso Not (T(b - 1).K = "w"c AndAlso Kw.Contains(T(b - 1).U) AndAlso T(b - 1).U <> "end" AndAlso T(b - 1).U <> "null") Then Return {a, b - 1}
         Return {a, b}
     End Function
 
@@ -547,6 +547,8 @@ Class Tr
     End Function
 
     ' the static types of the result columns of this SELECT statement (Nothing for unknown ones), or Nothing when they can't be lined up
+    Public Anon As New List(Of Integer)
+
     Function ResultTypes() As List(Of TType)
         Dim s = 0
         While s < T.Count AndAlso Not IsWord(s, "select") : s += 1 : End While
@@ -562,6 +564,8 @@ Class Tr
             Else
                 Dim e = ItemExpr(it)
                 r.Add(TypeOf_(e(0), e(1)))
+                Dim colRef = (e(0) = e(1) AndAlso (T(e(0)).K = "w"c OrElse T(e(0)).K = "q"c) AndAlso T(e(0)).U <> "null") OrElse (e(1) = e(0) + 2 AndAlso T(e(0) + 1).T = ".")
+                If e(0) = it(0) AndAlso e(1) = it(1) AndAlso Not colRef Then Anon.Add(r.Count - 1)
             End If
         Next
         Return r
