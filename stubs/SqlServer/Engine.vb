@@ -378,7 +378,7 @@ Class Session
     End Function
 
     Function NewTr(t As List(Of Tok), pars As Dictionary(Of String, Object())) As Tr
-        Return New Tr(t, Schema(), pars)
+        Return New Tr(t, Schema(), pars) With {.DbName = Db}
     End Function
 
     Sub Execute(sql As String, pars As Dictionary(Of String, Object()), c As Conn)

@@ -350,6 +350,7 @@ Class Tr
             Case "count_big" : Return "count(" & Arg(ar, 0) & ")"
             Case "scope_identity" : Return "last_insert_rowid()"
             Case "newid" : Return "upper(hex(randomblob(16)))"
+            Case "db_name" : Return "'" & DbName & "'"
             Case "cast"
                 Dim x = Find(ar(0)(0), ar(0)(1), "as")
                 If x < 0 Then Return Nothing
@@ -507,7 +508,7 @@ Class Tr
                 Case "dateadd" : Return If(ar.Count > 2, TypeOf_(ar(2)(0), ar(2)(1)), Nothing)
                 Case "upper", "lower", "ltrim", "rtrim", "trim", "substring", "left", "right", "replace", "replicate", "reverse"
                     Return If(a0 IsNot Nothing AndAlso a0.Fam() = "s"c, a0, New TType("varchar", 4000))
-                Case "str", "space", "concat", "newid" : Return New TType("varchar", 4000)
+                Case "str", "space", "concat", "newid", "db_name" : Return New TType("varchar", 128)
                 Case "scope_identity" : Return New TType("decimal", 38, 0)
             End Select
             Return Nothing
@@ -547,7 +548,7 @@ Class Tr
     End Function
 
     ' the static types of the result columns of this SELECT statement (Nothing for unknown ones), or Nothing when they can't be lined up
-    Public Anon As New List(Of Integer)
+    Public Anon As New List(Of Integer), DbName As String
 
     Function ResultTypes() As List(Of TType)
         Dim s = 0

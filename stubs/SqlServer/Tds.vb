@@ -14,12 +14,31 @@ Module Program
         Dim l As New TcpListener(IPAddress.Loopback, CInt(args(0)))
         l.Start()
         Console.WriteLine("SqlServer stand-in listening on 127.0.0.1:" & args(0) & ", data in " & DataDir)
+        Dim b As New Thread(Sub() Browser(CInt(args(0))))
+        b.IsBackground = True
+        b.Start()
         Do
             Dim c = l.AcceptTcpClient()
             Dim t As New Thread(AddressOf New Conn(c).Run)
             t.IsBackground = True
             t.Start()
         Loop
+    End Sub
+
+    ' SQL Browser (UDP 1434): any instance name asked for (Data Source=host\NAME) is told this listener's port
+    Sub Browser(port As Integer)
+        Try
+            Dim u As New UdpClient(New IPEndPoint(IPAddress.Loopback, 1434))
+            Do
+                Dim ep As IPEndPoint = Nothing, q = u.Receive(ep)
+                If q.Length = 0 OrElse q(0) < 2 OrElse q(0) > 4 Then Continue Do
+                Dim inst = If(q(0) = 4, Encoding.ASCII.GetString(q, 1, q.Length - 1).TrimEnd(ChrW(0)), "MSSQLSERVER")
+                Dim r = Encoding.ASCII.GetBytes("ServerName;" & Environment.MachineName & ";InstanceName;" & inst & ";IsClustered;No;Version;15.0.2000.5;tcp;" & port & ";;")
+                u.Send(New Byte() {5, CByte(r.Length And 255), CByte(r.Length >> 8)}.Concat(r).ToArray(), r.Length + 3, ep)
+            Loop
+        Catch ex As SocketException
+            Console.Error.WriteLine("SQL Browser not started (UDP 1434): " & ex.Message)
+        End Try
     End Sub
 End Module
 
