@@ -304,7 +304,7 @@ Class Session
         Return Cns(Db)
     End Function
 
-    Sub Reset(c As Conn)
+    Sub Reset()
         If TranCn IsNot Nothing Then Tran("rollback")
         Db = LoginDb
     End Sub
@@ -752,6 +752,7 @@ Class Session
         Next
         If Not found Then Throw New SqlErr("Invalid column name '" & col & "'.", 207)
         Dim ns = sql.Substring(0, t(o).P) & "(" & String.Join(", ", parts) & ")"
+        If dflt IsNot Nothing Then Exec("UPDATE [" & tb & "] SET [" & col & "]=[" & col & "]")
         Dim ver = CLng(Scalar("PRAGMA schema_version"))
         Exec("PRAGMA writable_schema=ON")
         Try

@@ -154,11 +154,13 @@ Class Tr
             Dim tk = T(i), u = tk.U, nx = If(i + 1 < n, T(i + 1).U, "")
             If tk.T = "(" Then depth += 1
             If tk.T = ")" Then depth -= 1
+            If u = "dbo" AndAlso nx = "." AndAlso (tk.K = "w"c OrElse tk.K = "q"c) Then
+                Skip(i) = True : Skip(i + 1) = True
+                If i >= 2 AndAlso T(i - 1).T = "." AndAlso T(i - 2).K <> "o"c Then Skip(i - 1) = True : Skip(i - 2) = True
+            End If
             If tk.K = "w"c Then
                 If {"from", "where", "select", "on", "group", "order", "set", "values", "having"}.Contains(u) Then lastKw = u
-                If u = "dbo" AndAlso nx = "." Then
-                    Skip(i) = True : Skip(i + 1) = True
-                    If i >= 2 AndAlso T(i - 1).T = "." AndAlso T(i - 2).K <> "o"c Then Skip(i - 1) = True : Skip(i - 2) = True
+                If u = "dbo" Then
                 ElseIf nx = "." AndAlso i + 2 < n AndAlso T(i + 2).T = "." Then
                     Skip(i) = True : Skip(i + 1) = True : Skip(i + 2) = True
                 ElseIf u = "collate" AndAlso i + 1 < n Then
@@ -505,7 +507,9 @@ Class Tr
                     Return If(x < 0, Nothing, TType.Parse(Txt(x + 1, b - 1)))
                 Case "convert" : Return TType.Parse(Txt(ar(0)(0), ar(0)(1)))
                 Case "getdate", "sysdatetime", "getutcdate" : Return New TType("datetime")
-                Case "dateadd" : Return If(ar.Count > 2, TypeOf_(ar(2)(0), ar(2)(1)), Nothing)
+                Case "dateadd"
+                    Dim x = If(ar.Count > 2, TypeOf_(ar(2)(0), ar(2)(1)), Nothing)
+                    Return If(x IsNot Nothing AndAlso x.Fam() = "t"c, x, New TType("datetime"))
                 Case "upper", "lower", "ltrim", "rtrim", "trim", "substring", "left", "right", "replace", "replicate", "reverse"
                     Return If(a0 IsNot Nothing AndAlso a0.Fam() = "s"c, a0, New TType("varchar", 4000))
                 Case "str", "space", "concat", "newid", "db_name" : Return New TType("varchar", 128)

@@ -70,18 +70,24 @@ Class Conn
                 Dim m = ReadMsg(typ, st)
                 If m Is Nothing Then Exit Do
                 Dim r As New BinaryReader(New MemoryStream(m), Encoding.Unicode)
-                If (st And &H18) <> 0 AndAlso Ses IsNot Nothing Then Ses.Reset(Me) : EnvBytes(18, {}, {})
-                Select Case typ
-                    Case &H12 : PreLogin()
-                    Case &H10 : Login(r)
-                    Case 1
-                        SkipHeaders(r)
-                        InProc = False
-                        Ses.Execute(Encoding.Unicode.GetString(m, CInt(r.BaseStream.Position), m.Length - CInt(r.BaseStream.Position)), Nothing, Me)
-                    Case 3 : Rpc(r)
-                    Case &HE : Tm(r)
-                    Case 6 : Done(&H20, 0, 0, &HFD)
-                End Select
+                Try
+                    If (st And &H18) <> 0 AndAlso Ses IsNot Nothing Then Ses.Reset() : EnvBytes(18, {}, {})
+                    Select Case typ
+                        Case &H12 : PreLogin()
+                        Case &H10 : Login(r)
+                        Case 1
+                            SkipHeaders(r)
+                            InProc = False
+                            Ses.Execute(Encoding.Unicode.GetString(m, CInt(r.BaseStream.Position), m.Length - CInt(r.BaseStream.Position)), Nothing, Me)
+                        Case 3 : Rpc(r)
+                        Case &HE : Tm(r)
+                        Case 6 : Done(&H20, 0, 0, &HFD)
+                    End Select
+                Catch ex As Exception When Not TypeOf ex Is IOException
+                    o.SetLength(0)
+                    ErrorTok(50000, ex.Message, 16)
+                    Done(2, 0, 0, &HFD)
+                End Try
                 Flush()
             Loop
         Catch ex As IOException
