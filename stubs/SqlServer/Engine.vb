@@ -4,6 +4,7 @@ Imports System.Data
 Module Engine
     Public ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     Public ReadOnly DbLock As New Object
+    Public ReadOnly Trace As Boolean = Environment.GetEnvironmentVariable("SQLSTANDIN_TRACE") <> ""
 
     Sub Init()
         SqliteFunction.RegisterFunction(GetType(TFn))
@@ -146,6 +147,7 @@ Module Engine
         If TypeOf v Is TimeSpan Then Return New Date(1900, 1, 1) + CType(v, TimeSpan)
         If TypeOf v Is Long OrElse TypeOf v Is Double Then Return New Date(1900, 1, 1).AddDays(CDbl(v))
         Dim d As Date
+        If TypeOf v Is String AndAlso CStr(v).Trim() = "" Then Return New Date(1900, 1, 1)
         If TypeOf v Is String AndAlso Date.TryParseExact(CStr(v).Trim(), Fmts, Inv, DateTimeStyles.NoCurrentDateDefault, d) Then
             Return If(d.Year = 1, New Date(1900, 1, 1) + d.TimeOfDay, d)
         End If
@@ -503,7 +505,7 @@ Class Session
         End Using
         CheckFn()
         Dim st = tr.ResultTypes()
-        If Environment.GetEnvironmentVariable("TDSDBG") <> "" Then Console.Error.WriteLine("SQL: " & sql & " | static: " & If(st Is Nothing, "-", String.Join(";", st.Select(Function(x) If(x Is Nothing, "?", x.ToString())))))
+        If Trace Then Console.Error.WriteLine("query: " & sql & " | types: " & If(st Is Nothing, "-", String.Join(";", st.Select(Function(x) If(x Is Nothing, "?", x.ToString())))))
         If st IsNot Nothing AndAlso st.Count <> rs.Names.Length Then st = Nothing
         If st IsNot Nothing Then
             For Each k In tr.Anon : rs.Names(k) = "" : Next
@@ -554,7 +556,7 @@ Class Session
     End Sub
 
     Function NonQuery(sql As String, tr As Tr, pars As Dictionary(Of String, Object())) As Integer
-        If Environment.GetEnvironmentVariable("TDSDBG") <> "" Then Console.Error.WriteLine("EXEC: " & sql)
+        If Trace Then Console.Error.WriteLine("exec: " & sql)
         Using cm = Cmd(sql, tr, pars)
             Dim n = cm.ExecuteNonQuery()
             CheckFn()
