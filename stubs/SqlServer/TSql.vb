@@ -160,8 +160,7 @@ Class Tr
             End If
             If tk.K = "w"c Then
                 If {"from", "where", "select", "on", "group", "order", "set", "values", "having"}.Contains(u) Then lastKw = u
-                If u = "dbo" Then
-                ElseIf nx = "." AndAlso i + 2 < n AndAlso T(i + 2).T = "." Then
+                If nx = "." AndAlso i + 2 < n AndAlso T(i + 2).T = "." Then
                     Skip(i) = True : Skip(i + 1) = True : Skip(i + 2) = True
                 ElseIf u = "collate" AndAlso i + 1 < n Then
                     Skip(i) = True : Skip(i + 1) = True
@@ -193,17 +192,14 @@ Class Tr
                         Rep(i) = "(SELECT name COLLATE NOCASE AS name, 'U' AS xtype, 'U' AS type, rootpage AS id FROM sqlite_master WHERE type='table' AND name NOT LIKE 'sqlite%' AND name NOT LIKE '\_\_%' ESCAPE '\')"
                     End If
                 End If
-                Dim pv = If(i > 0, T(i - 1).U, "")
-                If (tk.K = "w"c OrElse tk.K = "q"c) AndAlso Sch.ContainsKey(u) AndAlso (nx <> "(" OrElse pv = "into") AndAlso nx <> "." AndAlso
-                        ({"from", "join", "into", "update", "table"}.Contains(pv) OrElse ((pv = "," OrElse pv = "(") AndAlso lastKw = "from")) Then
-                    Dim al = u
-                    If nx = "as" AndAlso i + 2 < n Then al = T(i + 2).U Else If i + 1 < n AndAlso (T(i + 1).K = "w"c OrElse T(i + 1).K = "q"c) AndAlso Not Kw.Contains(nx) AndAlso pv <> "table" Then al = nx
-                    Scope.Add({al, u, depth, True})
-                    If al <> u Then Scope.Add({u, u, depth, False})
-                End If
-            ElseIf tk.K = "q"c AndAlso Sch.ContainsKey(u) AndAlso nx <> "." Then
-                Dim pv = If(i > 0, T(i - 1).U, "")
-                If {"from", "join", "into", "update", "table"}.Contains(pv) OrElse ((pv = "," OrElse pv = "(") AndAlso lastKw = "from") Then Scope.Add({u, u, depth, True})
+            End If
+            Dim pv = If(i > 0, T(i - 1).U, "")
+            If (tk.K = "w"c OrElse tk.K = "q"c) AndAlso Sch.ContainsKey(u) AndAlso (nx <> "(" OrElse pv = "into") AndAlso nx <> "." AndAlso
+                    ({"from", "join", "into", "update", "table"}.Contains(pv) OrElse ((pv = "," OrElse pv = "(") AndAlso lastKw = "from")) Then
+                Dim al = u
+                If nx = "as" AndAlso i + 2 < n Then al = T(i + 2).U Else If i + 1 < n AndAlso (T(i + 1).K = "w"c OrElse T(i + 1).K = "q"c) AndAlso Not Kw.Contains(nx) AndAlso pv <> "table" Then al = nx
+                Scope.Add({al, u, depth, True})
+                If al <> u Then Scope.Add({u, u, depth, False})
             End If
         Next
         If Scope.Count > 0 Then MarkComparisons()
