@@ -34,8 +34,14 @@ Module Engine
         Return c
     End Function
 
-    Function Ansi(b As Byte()) As String
-        Return Encoding.GetEncoding(28591).GetString(b)
+    Public ReadOnly Cp As Encoding = GetCp()
+
+    Function GetCp() As Encoding
+        Try
+            Return Encoding.GetEncoding(1252)
+        Catch
+            Return Encoding.GetEncoding(28591)
+        End Try
     End Function
 
     ' ---- conversions: SQLite or parameter value -> .NET value of T-SQL type t ----
@@ -85,7 +91,7 @@ Module Engine
                 ElseIf TypeOf v Is Boolean Then
                     s = If(CBool(v), "1", "0")
                 ElseIf TypeOf v Is Byte() Then
-                    s = Ansi(CType(v, Byte()))
+                    s = Cp.GetString(CType(v, Byte()))
                 ElseIf TypeOf v Is Date Then
                     s = DateStr(CDate(v))
                 ElseIf TypeOf v Is TimeSpan Then
@@ -107,7 +113,7 @@ Module Engine
                 Return d
             Case Else
                 If TypeOf v Is Byte() Then Return v
-                If TypeOf v Is String Then Return Encoding.GetEncoding(28591).GetBytes(CStr(v))
+                If TypeOf v Is String Then Return Cp.GetBytes(CStr(v))
                 Throw New SqlErr("Implicit conversion from data type " & v.GetType().Name & " to varbinary is not allowed.", 257)
         End Select
     End Function
@@ -330,7 +336,14 @@ Class Session
                 TranCn = Nothing
                 Using cm = c.CreateCommand()
                     cm.CommandText = op.ToUpperInvariant()
-                    cm.ExecuteNonQuery()
+                    Try
+                        cm.ExecuteNonQuery()
+                    Catch ex As SqliteException
+                        If op = "rollback" Then Return ""
+                        cm.CommandText = "ROLLBACK"
+                        Try : cm.ExecuteNonQuery() : Catch : End Try
+                        Throw
+                    End Try
                 End Using
             End If
             Return ""

@@ -46,7 +46,6 @@ Class Conn
     ReadOnly cl As TcpClient, ns As NetworkStream
     ReadOnly o As New MemoryStream
     ReadOnly w As New BinaryWriter(o, Encoding.Unicode)
-    Shared ReadOnly Ansi As Encoding = GetAnsi()
     Dim pkt As Integer = 4096
     Public Ses As Session
     Public InProc As Boolean
@@ -54,14 +53,6 @@ Class Conn
     Sub New(c As TcpClient)
         cl = c : ns = c.GetStream() : c.NoDelay = True
     End Sub
-
-    Shared Function GetAnsi() As Encoding
-        Try
-            Return Encoding.GetEncoding(1252)
-        Catch
-            Return Encoding.GetEncoding(28591)
-        End Try
-    End Function
 
     Sub Run()
         Try
@@ -261,7 +252,7 @@ Class Conn
                     b = If(n = &HFFFF, Nothing, r.ReadBytes(n))
                 End If
                 If b Is Nothing Then Return DBNull.Value
-                Return If(bin, b, If(uni, Encoding.Unicode.GetString(b), CObj(Ansi.GetString(b))))
+                Return If(bin, b, If(uni, Encoding.Unicode.GetString(b), CObj(Cp.GetString(b))))
             Case &H22, &H23, &H63
                 r.ReadInt32()
                 If t <> &H22 Then r.ReadBytes(5)
@@ -269,7 +260,7 @@ Class Conn
                 n = r.ReadInt32()
                 If n = -1 Then Return DBNull.Value
                 Dim b = r.ReadBytes(n)
-                Return If(t = &H22, b, If(t = &H63, Encoding.Unicode.GetString(b), CObj(Ansi.GetString(b))))
+                Return If(t = &H22, b, If(t = &H63, Encoding.Unicode.GetString(b), CObj(Cp.GetString(b))))
         End Select
         Throw New NotSupportedException("parameter type 0x" & Hex(t))
     End Function
