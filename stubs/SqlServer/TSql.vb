@@ -452,7 +452,7 @@ Class Tr
                 Case "n"c
                     If tk.T.StartsWith("X'") Then Return New TType("varbinary", -1)
                     If tk.U.Contains("e") Then Return New TType("float")
-                    If tk.T.Contains(".") Then Return New TType("decimal", Math.Max(1, tk.T.Replace(".", "").TrimStart("0"c).Length), tk.T.Length - tk.T.IndexOf("."c) - 1)
+                    If tk.T.Contains(".") Then Return New TType("decimal", Math.Max(tk.T.Length - tk.T.IndexOf("."c), tk.T.Replace(".", "").TrimStart("0"c).Length), tk.T.Length - tk.T.IndexOf("."c) - 1)
                     Dim v As Long
                     If Long.TryParse(tk.T, v) Then Return New TType(If(v > Integer.MaxValue, "bigint", "int"))
                     Return New TType("decimal", 38, 0)
@@ -659,11 +659,17 @@ Class Tr
         Dim o = 3
         While o < T.Count AndAlso T(o).T <> "(" : o += 1 : End While
         If o >= T.Count Then Throw New SqlErr("Incorrect syntax near the table name.")
-        Dim defs = Split(o + 1, M(o) - 1)
-        Dim tablePk = defs.Any(Function(d) IsWord(d(0), "primary") OrElse (IsWord(d(0), "constraint") AndAlso IsWord(d(0) + 2, "primary")))
+        Dim defs = Split(o + 1, M(o) - 1).Where(Function(d) d(0) <= d(1)).ToList()
+        Dim pkDef = defs.FirstOrDefault(Function(d) IsWord(d(0), "primary") OrElse (IsWord(d(0), "constraint") AndAlso IsWord(d(0) + 2, "primary")))
+        Dim tablePk = pkDef IsNot Nothing
+        If tablePk Then
+            Dim p = pkDef(0)
+            While T(p).T <> "(" : p += 1 : End While
+            Dim c = T(p + 1).U
+            If (M(p) = p + 2 OrElse (M(p) = p + 3 AndAlso IsWord(p + 2, "asc", "desc"))) AndAlso defs.Any(Function(d) T(d(0)).U = c AndAlso Find(d(0), d(1), "identity") > 0) Then defs.Remove(pkDef) : tablePk = False
+        End If
         Dim r As New List(Of String)
         For Each d In defs
-            If d(0) > d(1) Then Continue For
             If IsWord(d(0), "constraint", "primary", "foreign", "unique", "check") Then
                 For k = d(0) To d(1)
                     If IsWord(k, "clustered", "nonclustered") Then Skip(k) = True

@@ -360,7 +360,7 @@ Class Conn
                 Case "int" : w.Write(New Byte() {&H26, 4})
                 Case "bigint" : w.Write(New Byte() {&H26, 8})
                 Case "bit" : w.Write(New Byte() {&H68, 1})
-                Case "decimal" : w.Write(New Byte() {&H6A, 17, CByte(t.L), CByte(t.S)})
+                Case "decimal" : w.Write(New Byte() {&H6A, 17, 38, CByte(Math.Min(28, t.S))})
                 Case "float" : w.Write(New Byte() {&H6D, 8})
                 Case "real" : w.Write(New Byte() {&H6D, 4})
                 Case "date" : w.Write(CByte(&H28))
@@ -394,7 +394,7 @@ Class Conn
                 Case "float" : w.Write(CByte(8)) : w.Write(CDbl(v))
                 Case "real" : w.Write(CByte(4)) : w.Write(CSng(v))
                 Case "decimal"
-                    Dim d = Decimal.Round(CDec(v), Math.Min(28, t.S), MidpointRounding.AwayFromZero) + New Decimal(0, 0, 0, False, CByte(t.S)), b = Decimal.GetBits(d)
+                    Dim d = Decimal.Round(CDec(v), Math.Min(28, t.S), MidpointRounding.AwayFromZero) + New Decimal(0, 0, 0, False, CByte(Math.Min(28, t.S))), b = Decimal.GetBits(d)
                     w.Write(CByte(17)) : w.Write(CByte(If(d < 0, 0, 1))) : w.Write(b(0)) : w.Write(b(1)) : w.Write(b(2)) : w.Write(0)
                 Case "date" : w.Write(CByte(3)) : Write3(CDate(v).Ticks \ TimeSpan.TicksPerDay)
                 Case "time" : w.Write(CByte(5)) : Write5(CType(v, TimeSpan).Ticks)
