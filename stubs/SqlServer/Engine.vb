@@ -597,10 +597,10 @@ Class Session
                     Case "table" : NonQuery(tr.CreateTable(), tr, pars)
                     Case "database" : CreateDb(t(2).U)
                     Case "index"
-                        Dim o = tr.Find(k, t.Count - 1, "on"), p = o + 2
-                        While p < t.Count AndAlso t(p).T <> "(" : p += 1 : End While
-                        If o < 0 OrElse p >= t.Count Then Throw New SqlErr("Incorrect syntax near 'INDEX'.", 102)
-                        Exec("CREATE " & If(k > 1 AndAlso W(t, 1) = "unique", "UNIQUE ", "") & "INDEX [" & t(o + 1).U & "__" & t(k + 1).U & "] ON " & tr.Sql(o + 1, tr.M(p)))
+                        Dim o = tr.Find(k, t.Count - 1, "on"), p = o + 1
+                        While p < t.Count AndAlso tr.Skip(p) : p += 1 : End While
+                        If o < 0 OrElse p + 1 >= t.Count OrElse t(p + 1).T <> "(" Then Throw New SqlErr("Incorrect syntax near 'INDEX'.", 102)
+                        Exec("CREATE " & If(k > 1 AndAlso W(t, 1) = "unique", "UNIQUE ", "") & "INDEX [" & t(p).U & "__" & t(k + 1).U & "] ON " & tr.Sql(p, tr.M(p + 1)))
                     Case "procedure", "proc" : Proc(tr, False)
                     Case "view" : NonQuery(tr.Sql(), tr, pars)
                     Case Else : Throw New SqlErr("Incorrect syntax near '" & t(k).T & "'.", 102)
