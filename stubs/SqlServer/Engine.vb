@@ -4,6 +4,7 @@ Imports System.Data
 Module Engine
     Public ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     Public ReadOnly DbLock As New Object
+    Public ReadOnly Trace As Boolean = Environment.GetEnvironmentVariable("SQLSTANDIN_TRACE") <> ""
 
     Sub Init()
         SqliteFunction.RegisterFunction(GetType(TFn))
@@ -33,8 +34,14 @@ Module Engine
         Return c
     End Function
 
-    Function Ansi(b As Byte()) As String
-        Return Encoding.GetEncoding(28591).GetString(b)
+    Public ReadOnly Cp As Encoding = GetCp()
+
+    Function GetCp() As Encoding
+        Try
+            Return Encoding.GetEncoding(1252)
+        Catch
+            Return Encoding.GetEncoding(28591)
+        End Try
     End Function
 
     ' ---- conversions: SQLite or parameter value -> .NET value of T-SQL type t ----
@@ -84,7 +91,7 @@ Module Engine
                 ElseIf TypeOf v Is Boolean Then
                     s = If(CBool(v), "1", "0")
                 ElseIf TypeOf v Is Byte() Then
-                    s = Ansi(CType(v, Byte()))
+                    s = Cp.GetString(CType(v, Byte()))
                 ElseIf TypeOf v Is Date Then
                     s = DateStr(CDate(v))
                 ElseIf TypeOf v Is TimeSpan Then
@@ -106,7 +113,7 @@ Module Engine
                 Return d
             Case Else
                 If TypeOf v Is Byte() Then Return v
-                If TypeOf v Is String Then Return Encoding.GetEncoding(28591).GetBytes(CStr(v))
+                If TypeOf v Is String Then Return Cp.GetBytes(CStr(v))
                 Throw New SqlErr("Implicit conversion from data type " & v.GetType().Name & " to varbinary is not allowed.", 257)
         End Select
     End Function
@@ -146,6 +153,7 @@ Module Engine
         If TypeOf v Is TimeSpan Then Return New Date(1900, 1, 1) + CType(v, TimeSpan)
         If TypeOf v Is Long OrElse TypeOf v Is Double Then Return New Date(1900, 1, 1).AddDays(CDbl(v))
         Dim d As Date
+        If TypeOf v Is String AndAlso CStr(v).Trim() = "" Then Return New Date(1900, 1, 1)
         If TypeOf v Is String AndAlso Date.TryParseExact(CStr(v).Trim(), Fmts, Inv, DateTimeStyles.NoCurrentDateDefault, d) Then
             Return If(d.Year = 1, New Date(1900, 1, 1) + d.TimeOfDay, d)
         End If
@@ -304,7 +312,7 @@ Class Session
         Return Cns(Db)
     End Function
 
-    Sub Reset(c As Conn)
+    Sub Reset()
         If TranCn IsNot Nothing Then Tran("rollback")
         Db = LoginDb
     End Sub
@@ -328,7 +336,14 @@ Class Session
                 TranCn = Nothing
                 Using cm = c.CreateCommand()
                     cm.CommandText = op.ToUpperInvariant()
-                    cm.ExecuteNonQuery()
+                    Try
+                        cm.ExecuteNonQuery()
+                    Catch ex As SqliteException
+                        If op = "rollback" Then Return ""
+                        cm.CommandText = "ROLLBACK"
+                        Try : cm.ExecuteNonQuery() : Catch : End Try
+                        Throw
+                    End Try
                 End Using
             End If
             Return ""
@@ -338,9 +353,8 @@ Class Session
     End Function
 
     Shared Function Msg(ex As Exception) As String
-        Dim m = ex.Message
-        If m.StartsWith("SQLite error") Then m = m.Substring(12).Trim()
-        Return m.Replace(vbCr, " ").Replace(vbLf, " ").Trim()
+        Dim m = ex.Message.Replace(vbCr, "").Trim(), nl = m.IndexOf(vbLf)
+        Return If(nl > 0, m.Substring(nl + 1), m).Replace(vbLf, " ")
     End Function
 
     Sub Exec(sql As String, ParamArray p As Object())
@@ -379,7 +393,7 @@ Class Session
     End Function
 
     Function NewTr(t As List(Of Tok), pars As Dictionary(Of String, Object())) As Tr
-        Return New Tr(t, Schema(), pars, DbList())
+        Return New Tr(t, Schema(), pars) With {.DbName = Db}
     End Function
 
     Sub Execute(sql As String, pars As Dictionary(Of String, Object()), c As Conn)
@@ -504,8 +518,11 @@ Class Session
         End Using
         CheckFn()
         Dim st = tr.ResultTypes()
-        If Environment.GetEnvironmentVariable("TDSDBG") <> "" Then Console.Error.WriteLine("SQL: " & sql & " | static: " & If(st Is Nothing, "-", String.Join(";", st.Select(Function(x) If(x Is Nothing, "?", x.ToString())))))
+        If Trace Then Console.Error.WriteLine("query: " & sql & " | types: " & If(st Is Nothing, "-", String.Join(";", st.Select(Function(x) If(x Is Nothing, "?", x.ToString())))))
         If st IsNot Nothing AndAlso st.Count <> rs.Names.Length Then st = Nothing
+        If st IsNot Nothing Then
+            For Each k In tr.Anon : rs.Names(k) = "" : Next
+        End If
         For i = 0 To rs.Names.Length - 1
             Dim t = If(TType.Parse(decl(i)), If(st IsNot Nothing, st(i), Nothing)), fromDecl = TType.Parse(decl(i)) IsNot Nothing
             Dim conv As Object() = Nothing
@@ -552,6 +569,7 @@ Class Session
     End Sub
 
     Function NonQuery(sql As String, tr As Tr, pars As Dictionary(Of String, Object())) As Integer
+        If Trace Then Console.Error.WriteLine("exec: " & sql)
         Using cm = Cmd(sql, tr, pars)
             Dim n = cm.ExecuteNonQuery()
             CheckFn()
@@ -579,10 +597,10 @@ Class Session
                     Case "table" : NonQuery(tr.CreateTable(), tr, pars)
                     Case "database" : CreateDb(t(2).U)
                     Case "index"
-                        Dim o = tr.Find(k, t.Count - 1, "on"), p = o + 2
-                        While p < t.Count AndAlso t(p).T <> "(" : p += 1 : End While
-                        If o < 0 OrElse p >= t.Count Then Throw New SqlErr("Incorrect syntax near 'INDEX'.", 102)
-                        Exec("CREATE " & If(k > 1 AndAlso W(t, 1) = "unique", "UNIQUE ", "") & "INDEX [" & t(o + 1).U & "__" & t(k + 1).U & "] ON " & tr.Sql(o + 1, tr.M(p)))
+                        Dim o = tr.Find(k, t.Count - 1, "on"), p = o + 1
+                        While p < t.Count AndAlso tr.Skip(p) : p += 1 : End While
+                        If o < 0 OrElse p + 1 >= t.Count OrElse t(p + 1).T <> "(" Then Throw New SqlErr("Incorrect syntax near 'INDEX'.", 102)
+                        Exec("CREATE " & If(k > 1 AndAlso W(t, 1) = "unique", "UNIQUE ", "") & "INDEX [" & t(p).U & "__" & t(k + 1).U & "] ON " & tr.Sql(p, tr.M(p + 1)))
                     Case "procedure", "proc" : Proc(tr, False)
                     Case "view" : NonQuery(tr.Sql(), tr, pars)
                     Case Else : Throw New SqlErr("Incorrect syntax near '" & t(k).T & "'.", 102)
@@ -710,7 +728,7 @@ Class Session
     ' changes a column's declared type or default in the table's stored CREATE TABLE text (SQLite keeps no other record of either)
     Sub SetCol(tb As String, col As String, ty As String, dflt As String, Optional notNull As Boolean = False)
         Dim sql = CStr(Scalar("SELECT sql FROM sqlite_master WHERE type='table' AND name=@p0 COLLATE NOCASE", tb))
-        Dim tr As New Tr(Lex(sql), New Dictionary(Of String, List(Of String())), Nothing, {})
+        Dim tr As New Tr(Lex(sql), New Dictionary(Of String, List(Of String())), Nothing)
         Dim t = tr.T, o = 0
         While t(o).T <> "(" : o += 1 : End While
         Dim parts As New List(Of String), found = False
@@ -749,6 +767,7 @@ Class Session
         Next
         If Not found Then Throw New SqlErr("Invalid column name '" & col & "'.", 207)
         Dim ns = sql.Substring(0, t(o).P) & "(" & String.Join(", ", parts) & ")"
+        If dflt IsNot Nothing Then Exec("UPDATE [" & tb & "] SET [" & col & "]=[" & col & "]")
         Dim ver = CLng(Scalar("PRAGMA schema_version"))
         Exec("PRAGMA writable_schema=ON")
         Try

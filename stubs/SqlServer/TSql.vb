@@ -135,7 +135,7 @@ Class Tr
     Public Const NowSql = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
     Shared ReadOnly Kw As New HashSet(Of String)({"where", "inner", "left", "right", "full", "outer", "cross", "join", "on", "group", "order", "having", "union", "set", "values", "select", "from", "with", "as", "and", "or", "not", "into", "except", "intersect", "default", "output", "end", "else", "when", "then", "limit", "is", "in", "like", "between", "exists", "case", "null", "by", "asc", "desc", "top", "distinct", "all"})
 
-    Sub New(toks As List(Of Tok), sch As Dictionary(Of String, List(Of String())), pars As Dictionary(Of String, Object()), dbs As IEnumerable(Of String))
+    Sub New(toks As List(Of Tok), sch As Dictionary(Of String, List(Of String())), pars As Dictionary(Of String, Object()))
         T = toks : Me.Sch = sch : Me.Pars = pars
         Dim n = T.Count
         ReDim M(n - 1), Skip(n - 1), Pre(n - 1), Post(n - 1), Rep(n - 1), Jmp(n - 1)
@@ -154,12 +154,13 @@ Class Tr
             Dim tk = T(i), u = tk.U, nx = If(i + 1 < n, T(i + 1).U, "")
             If tk.T = "(" Then depth += 1
             If tk.T = ")" Then depth -= 1
+            If u = "dbo" AndAlso nx = "." AndAlso (tk.K = "w"c OrElse tk.K = "q"c) Then
+                Skip(i) = True : Skip(i + 1) = True
+                If i >= 2 AndAlso T(i - 1).T = "." AndAlso T(i - 2).K <> "o"c Then Skip(i - 1) = True : Skip(i - 2) = True
+            End If
             If tk.K = "w"c Then
                 If {"from", "where", "select", "on", "group", "order", "set", "values", "having"}.Contains(u) Then lastKw = u
-                If u = "dbo" AndAlso nx = "." Then
-                    Skip(i) = True : Skip(i + 1) = True
-                    If i >= 2 AndAlso T(i - 1).T = "." AndAlso T(i - 2).K <> "o"c Then Skip(i - 1) = True : Skip(i - 2) = True
-                ElseIf nx = "." AndAlso i + 2 < n AndAlso T(i + 2).T = "." Then
+                If nx = "." AndAlso i + 2 < n AndAlso T(i + 2).T = "." Then
                     Skip(i) = True : Skip(i + 1) = True : Skip(i + 2) = True
                 ElseIf u = "collate" AndAlso i + 1 < n Then
                     Skip(i) = True : Skip(i + 1) = True
@@ -180,28 +181,75 @@ Class Tr
                         If Not Lim.ContainsKey(e) Then Lim(e) = New List(Of Integer())
                         Lim(e).Add({a, b})
                     End If
+                ElseIf u = "order" AndAlso nx = "by" Then
+                    OrderBy(i)
                 ElseIf (u = "sys" AndAlso nx = ".") OrElse u = "sysobjects" Then
                     Dim what = If(u = "sys", If(i + 2 < n, T(i + 2).U, ""), "objects")
                     If u = "sys" Then Skip(i + 1) = True : Skip(i + 2) = True
                     If what = "databases" Then
-                        Rep(i) = "(" & String.Join(" UNION ALL ", dbs.Select(Function(x, k) "SELECT '" & x & "' COLLATE NOCASE AS name, " & (k + 1) & " AS database_id")) & ")"
+                        Rep(i) = "(" & String.Join(" UNION ALL ", DbList().Select(Function(x, k) "SELECT '" & x & "' COLLATE NOCASE AS name, " & (k + 1) & " AS database_id")) & ")"
                     Else
                         Rep(i) = "(SELECT name COLLATE NOCASE AS name, 'U' AS xtype, 'U' AS type, rootpage AS id FROM sqlite_master WHERE type='table' AND name NOT LIKE 'sqlite%' AND name NOT LIKE '\_\_%' ESCAPE '\')"
                     End If
                 End If
-                Dim pv = If(i > 0, T(i - 1).U, "")
-                If (tk.K = "w"c OrElse tk.K = "q"c) AndAlso Sch.ContainsKey(u) AndAlso nx <> "(" AndAlso nx <> "." AndAlso
-                        ({"from", "join", "into", "update", "table"}.Contains(pv) OrElse (pv = "," AndAlso lastKw = "from")) Then
-                    Dim al = u
-                    If nx = "as" AndAlso i + 2 < n Then al = T(i + 2).U Else If i + 1 < n AndAlso (T(i + 1).K = "w"c OrElse T(i + 1).K = "q"c) AndAlso Not Kw.Contains(nx) Then al = nx
-                    Scope.Add({al, u, depth, True})
-                    If al <> u Then Scope.Add({u, u, depth, False})
-                End If
-            ElseIf tk.K = "q"c AndAlso Sch.ContainsKey(u) AndAlso nx <> "." Then
-                Dim pv = If(i > 0, T(i - 1).U, "")
-                If {"from", "join", "into", "update", "table"}.Contains(pv) OrElse (pv = "," AndAlso lastKw = "from") Then Scope.Add({u, u, depth, True})
+            End If
+            Dim pv = If(i > 0, T(i - 1).U, "")
+            If (tk.K = "w"c OrElse tk.K = "q"c) AndAlso Sch.ContainsKey(u) AndAlso (nx <> "(" OrElse pv = "into") AndAlso nx <> "." AndAlso
+                    ({"from", "join", "into", "update", "table"}.Contains(pv) OrElse ((pv = "," OrElse pv = "(") AndAlso lastKw = "from")) Then
+                Dim al = u
+                If nx = "as" AndAlso i + 2 < n Then al = T(i + 2).U Else If i + 1 < n AndAlso (T(i + 1).K = "w"c OrElse T(i + 1).K = "q"c) AndAlso Not Kw.Contains(nx) AndAlso pv <> "table" Then al = nx
+                Scope.Add({al, u, depth, True})
+                If al <> u Then Scope.Add({u, u, depth, False})
             End If
         Next
+        If Scope.Count > 0 Then MarkComparisons()
+    End Sub
+
+    ' a string compared with a date/time column is read as a date/time, as SQL Server converts it
+    Sub MarkComparisons()
+        For i = 1 To T.Count - 2
+            If T(i).K = "o"c AndAlso {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(T(i).T) Then
+                Dim a = OpStart(i - 1), b = OpEnd(i + 1)
+                If T(i).T = "=" AndAlso IsWord(0, "update") AndAlso a > 0 AndAlso (T(a - 1).T = "," OrElse IsWord(a - 1, "set")) Then Continue For
+                DateSide(a, i - 1, i + 1, b)
+                DateSide(i + 1, b, a, i - 1)
+            ElseIf IsWord(i, "between") Then
+                Dim a = OpStart(i - 1), e1 = OpEnd(i + 1)
+                If Not IsWord(e1 + 1, "and") Then Continue For
+                DateSide(a, i - 1, i + 1, e1)
+                DateSide(a, i - 1, e1 + 2, OpEnd(e1 + 2))
+            End If
+        Next
+    End Sub
+
+    Sub DateSide(a As Integer, b As Integer, c As Integer, d As Integer)
+        Dim x = TypeOf_(a, b)
+        If x Is Nothing OrElse x.Fam() <> "t"c Then Return
+        Dim y = TypeOf_(c, d)
+        If y IsNot Nothing AndAlso y.Fam() = "s"c Then Wrap(c, d, x)
+    End Sub
+
+    ' ORDER BY name, where name is the implicit name of a select item t.name: SQL Server takes the item, SQLite would find the name ambiguous
+    Sub OrderBy(o As Integer)
+        Dim s = o - 1, d = 0
+        While s >= 0 AndAlso Not (d = 0 AndAlso IsWord(s, "select"))
+            If T(s).T = ")" Then d += 1
+            If T(s).T = "(" Then d -= 1
+            If d < 0 Then Return
+            s -= 1
+        End While
+        If s < 0 Then Return
+        Dim its = Items(s), k = o + 2
+        While k < T.Count AndAlso (T(k).K = "w"c OrElse T(k).K = "q"c) AndAlso Not Kw.Contains(T(k).U)
+            If k + 1 >= T.Count OrElse T(k + 1).T <> "." Then
+                For Each it In its
+                    If it(1) = it(0) + 2 AndAlso T(it(0) + 1).T = "." AndAlso T(it(1)).U = T(k).U Then Rep(k) = T(it(0)).T & "." & T(it(1)).T
+                Next
+            End If
+            While k < T.Count AndAlso T(k).T <> "," AndAlso T(k).T <> ")" : k += 1 : End While
+            If k >= T.Count OrElse T(k).T = ")" Then Return
+            k += 1
+        End While
     End Sub
 
     Function IsWord(i As Integer, ParamArray w As String()) As Boolean
@@ -300,6 +348,7 @@ Class Tr
             Case "count_big" : Return "count(" & Arg(ar, 0) & ")"
             Case "scope_identity" : Return "last_insert_rowid()"
             Case "newid" : Return "upper(hex(randomblob(16)))"
+            Case "db_name" : Return "'" & DbName & "'"
             Case "cast"
                 Dim x = Find(ar(0)(0), ar(0)(1), "as")
                 If x < 0 Then Return Nothing
@@ -403,7 +452,7 @@ Class Tr
                 Case "n"c
                     If tk.T.StartsWith("X'") Then Return New TType("varbinary", -1)
                     If tk.U.Contains("e") Then Return New TType("float")
-                    If tk.T.Contains(".") Then Return New TType("decimal", Math.Max(1, tk.T.Replace(".", "").TrimStart("0"c).Length), tk.T.Length - tk.T.IndexOf("."c) - 1)
+                    If tk.T.Contains(".") Then Return New TType("decimal", Math.Max(tk.T.Length - tk.T.IndexOf("."c), tk.T.Replace(".", "").TrimStart("0"c).Length), tk.T.Length - tk.T.IndexOf("."c) - 1)
                     Dim v As Long
                     If Long.TryParse(tk.T, v) Then Return New TType(If(v > Integer.MaxValue, "bigint", "int"))
                     Return New TType("decimal", 38, 0)
@@ -454,10 +503,12 @@ Class Tr
                     Return If(x < 0, Nothing, TType.Parse(Txt(x + 1, b - 1)))
                 Case "convert" : Return TType.Parse(Txt(ar(0)(0), ar(0)(1)))
                 Case "getdate", "sysdatetime", "getutcdate" : Return New TType("datetime")
-                Case "dateadd" : Return If(ar.Count > 2, TypeOf_(ar(2)(0), ar(2)(1)), Nothing)
+                Case "dateadd"
+                    Dim x = If(ar.Count > 2, TypeOf_(ar(2)(0), ar(2)(1)), Nothing)
+                    Return If(x IsNot Nothing AndAlso x.Fam() = "t"c, x, New TType("datetime"))
                 Case "upper", "lower", "ltrim", "rtrim", "trim", "substring", "left", "right", "replace", "replicate", "reverse"
                     Return If(a0 IsNot Nothing AndAlso a0.Fam() = "s"c, a0, New TType("varchar", 4000))
-                Case "str", "space", "concat", "newid" : Return New TType("varchar", 4000)
+                Case "str", "space", "concat", "newid", "db_name" : Return New TType("varchar", 128)
                 Case "scope_identity" : Return New TType("decimal", 38, 0)
             End Select
             Return Nothing
@@ -484,7 +535,7 @@ Class Tr
         If b > a + 1 AndAlso T(a + 1).T = "=" AndAlso (T(a).K = "w"c OrElse T(a).K = "q"c) Then Return {a + 2, b}
         If b > a AndAlso IsWord(b - 1, "as") Then Return {a, b - 2}
         If b > a AndAlso (T(b).K = "w"c OrElse T(b).K = "q"c OrElse T(b).K = "s"c) AndAlso T(b - 1).T <> "." AndAlso T(b).U <> "end" AndAlso
-                (T(b - 1).K <> "o"c OrElse T(b - 1).T = ")") AndAlso Not (T(b - 1).K = "w"c AndAlso Kw.Contains(T(b - 1).U) AndAlso T(b - 1).U <> "end") Then Return {a, b - 1}
+                (T(b - 1).K <> "o"c OrElse T(b - 1).T = ")") AndAlso Not (T(b - 1).K = "w"c AndAlso Kw.Contains(T(b - 1).U) AndAlso T(b - 1).U <> "end" AndAlso T(b - 1).U <> "null") Then Return {a, b - 1}
         Return {a, b}
     End Function
 
@@ -497,6 +548,8 @@ Class Tr
     End Function
 
     ' the static types of the result columns of this SELECT statement (Nothing for unknown ones), or Nothing when they can't be lined up
+    Public Anon As New List(Of Integer), DbName As String
+
     Function ResultTypes() As List(Of TType)
         Dim s = 0
         While s < T.Count AndAlso Not IsWord(s, "select") : s += 1 : End While
@@ -512,6 +565,8 @@ Class Tr
             Else
                 Dim e = ItemExpr(it)
                 r.Add(TypeOf_(e(0), e(1)))
+                Dim colRef = (e(0) = e(1) AndAlso (T(e(0)).K = "w"c OrElse T(e(0)).K = "q"c) AndAlso T(e(0)).U <> "null") OrElse (e(1) = e(0) + 2 AndAlso T(e(0) + 1).T = ".")
+                If e(0) = it(0) AndAlso e(1) = it(1) AndAlso Not colRef Then Anon.Add(r.Count - 1)
             End If
         Next
         Return r
@@ -604,11 +659,17 @@ Class Tr
         Dim o = 3
         While o < T.Count AndAlso T(o).T <> "(" : o += 1 : End While
         If o >= T.Count Then Throw New SqlErr("Incorrect syntax near the table name.")
-        Dim defs = Split(o + 1, M(o) - 1)
-        Dim tablePk = defs.Any(Function(d) IsWord(d(0), "primary") OrElse (IsWord(d(0), "constraint") AndAlso IsWord(d(0) + 2, "primary")))
+        Dim defs = Split(o + 1, M(o) - 1).Where(Function(d) d(0) <= d(1)).ToList()
+        Dim pkDef = defs.FirstOrDefault(Function(d) IsWord(d(0), "primary") OrElse (IsWord(d(0), "constraint") AndAlso IsWord(d(0) + 2, "primary")))
+        Dim tablePk = pkDef IsNot Nothing
+        If tablePk Then
+            Dim p = pkDef(0)
+            While T(p).T <> "(" : p += 1 : End While
+            Dim c = T(p + 1).U
+            If (M(p) = p + 2 OrElse (M(p) = p + 3 AndAlso IsWord(p + 2, "asc", "desc"))) AndAlso defs.Any(Function(d) T(d(0)).U = c AndAlso Find(d(0), d(1), "identity") > 0) Then defs.Remove(pkDef) : tablePk = False
+        End If
         Dim r As New List(Of String)
         For Each d In defs
-            If d(0) > d(1) Then Continue For
             If IsWord(d(0), "constraint", "primary", "foreign", "unique", "check") Then
                 For k = d(0) To d(1)
                     If IsWord(k, "clustered", "nonclustered") Then Skip(k) = True

@@ -14,6 +14,9 @@ Module Program
         Dim l As New TcpListener(IPAddress.Loopback, CInt(args(0)))
         l.Start()
         Console.WriteLine("SqlServer stand-in listening on 127.0.0.1:" & args(0) & ", data in " & DataDir)
+        Dim b As New Thread(Sub() Browser(CInt(args(0))))
+        b.IsBackground = True
+        b.Start()
         Do
             Dim c = l.AcceptTcpClient()
             Dim t As New Thread(AddressOf New Conn(c).Run)
@@ -21,13 +24,28 @@ Module Program
             t.Start()
         Loop
     End Sub
+
+    ' SQL Browser (UDP 1434): any instance name asked for (Data Source=host\NAME) is told this listener's port
+    Sub Browser(port As Integer)
+        Try
+            Dim u As New UdpClient(New IPEndPoint(IPAddress.Loopback, 1434))
+            Do
+                Dim ep As IPEndPoint = Nothing, q = u.Receive(ep)
+                If q.Length = 0 OrElse q(0) < 2 OrElse q(0) > 4 Then Continue Do
+                Dim inst = If(q(0) = 4, Encoding.ASCII.GetString(q, 1, q.Length - 1).TrimEnd(ChrW(0)), "MSSQLSERVER")
+                Dim r = Encoding.ASCII.GetBytes("ServerName;" & Environment.MachineName & ";InstanceName;" & inst & ";IsClustered;No;Version;15.0.2000.5;tcp;" & port & ";;")
+                u.Send(New Byte() {5, CByte(r.Length And 255), CByte(r.Length >> 8)}.Concat(r).ToArray(), r.Length + 3, ep)
+            Loop
+        Catch ex As SocketException
+            Console.Error.WriteLine("SQL Browser not started (UDP 1434): " & ex.Message)
+        End Try
+    End Sub
 End Module
 
 Class Conn
     ReadOnly cl As TcpClient, ns As NetworkStream
     ReadOnly o As New MemoryStream
     ReadOnly w As New BinaryWriter(o, Encoding.Unicode)
-    Shared ReadOnly Ansi As Encoding = GetAnsi()
     Dim pkt As Integer = 4096
     Public Ses As Session
     Public InProc As Boolean
@@ -36,14 +54,6 @@ Class Conn
         cl = c : ns = c.GetStream() : c.NoDelay = True
     End Sub
 
-    Shared Function GetAnsi() As Encoding
-        Try
-            Return Encoding.GetEncoding(1252)
-        Catch
-            Return Encoding.GetEncoding(28591)
-        End Try
-    End Function
-
     Sub Run()
         Try
             Do
@@ -51,18 +61,24 @@ Class Conn
                 Dim m = ReadMsg(typ, st)
                 If m Is Nothing Then Exit Do
                 Dim r As New BinaryReader(New MemoryStream(m), Encoding.Unicode)
-                If (st And &H18) <> 0 AndAlso Ses IsNot Nothing Then Ses.Reset(Me) : EnvBytes(18, {}, {})
-                Select Case typ
-                    Case &H12 : PreLogin()
-                    Case &H10 : Login(r)
-                    Case 1
-                        SkipHeaders(r)
-                        InProc = False
-                        Ses.Execute(Encoding.Unicode.GetString(m, CInt(r.BaseStream.Position), m.Length - CInt(r.BaseStream.Position)), Nothing, Me)
-                    Case 3 : Rpc(r)
-                    Case &HE : Tm(r)
-                    Case 6 : Done(&H20, 0, 0, &HFD)
-                End Select
+                Try
+                    If (st And &H18) <> 0 AndAlso Ses IsNot Nothing Then Ses.Reset() : EnvBytes(18, {}, {})
+                    Select Case typ
+                        Case &H12 : PreLogin()
+                        Case &H10 : Login(r)
+                        Case 1
+                            SkipHeaders(r)
+                            InProc = False
+                            Ses.Execute(Encoding.Unicode.GetString(m, CInt(r.BaseStream.Position), m.Length - CInt(r.BaseStream.Position)), Nothing, Me)
+                        Case 3 : Rpc(r)
+                        Case &HE : Tm(r)
+                        Case 6 : Done(&H20, 0, 0, &HFD)
+                    End Select
+                Catch ex As Exception When Not TypeOf ex Is IOException
+                    o.SetLength(0)
+                    ErrorTok(50000, ex.Message, 16)
+                    Done(2, 0, 0, &HFD)
+                End Try
                 Flush()
             Loop
         Catch ex As IOException
@@ -236,7 +252,7 @@ Class Conn
                     b = If(n = &HFFFF, Nothing, r.ReadBytes(n))
                 End If
                 If b Is Nothing Then Return DBNull.Value
-                Return If(bin, b, If(uni, Encoding.Unicode.GetString(b), CObj(Ansi.GetString(b))))
+                Return If(bin, b, If(uni, Encoding.Unicode.GetString(b), CObj(Cp.GetString(b))))
             Case &H22, &H23, &H63
                 r.ReadInt32()
                 If t <> &H22 Then r.ReadBytes(5)
@@ -244,7 +260,7 @@ Class Conn
                 n = r.ReadInt32()
                 If n = -1 Then Return DBNull.Value
                 Dim b = r.ReadBytes(n)
-                Return If(t = &H22, b, If(t = &H63, Encoding.Unicode.GetString(b), CObj(Ansi.GetString(b))))
+                Return If(t = &H22, b, If(t = &H63, Encoding.Unicode.GetString(b), CObj(Cp.GetString(b))))
         End Select
         Throw New NotSupportedException("parameter type 0x" & Hex(t))
     End Function
@@ -344,7 +360,7 @@ Class Conn
                 Case "int" : w.Write(New Byte() {&H26, 4})
                 Case "bigint" : w.Write(New Byte() {&H26, 8})
                 Case "bit" : w.Write(New Byte() {&H68, 1})
-                Case "decimal" : w.Write(New Byte() {&H6A, 17, CByte(t.L), CByte(t.S)})
+                Case "decimal" : w.Write(New Byte() {&H6A, 17, 38, CByte(Math.Min(28, t.S))})
                 Case "float" : w.Write(New Byte() {&H6D, 8})
                 Case "real" : w.Write(New Byte() {&H6D, 4})
                 Case "date" : w.Write(CByte(&H28))
@@ -378,7 +394,7 @@ Class Conn
                 Case "float" : w.Write(CByte(8)) : w.Write(CDbl(v))
                 Case "real" : w.Write(CByte(4)) : w.Write(CSng(v))
                 Case "decimal"
-                    Dim d = Decimal.Round(CDec(v), Math.Min(28, t.S), MidpointRounding.AwayFromZero) + New Decimal(0, 0, 0, False, CByte(t.S)), b = Decimal.GetBits(d)
+                    Dim d = Decimal.Round(CDec(v), Math.Min(28, t.S), MidpointRounding.AwayFromZero) + New Decimal(0, 0, 0, False, CByte(Math.Min(28, t.S))), b = Decimal.GetBits(d)
                     w.Write(CByte(17)) : w.Write(CByte(If(d < 0, 0, 1))) : w.Write(b(0)) : w.Write(b(1)) : w.Write(b(2)) : w.Write(0)
                 Case "date" : w.Write(CByte(3)) : Write3(CDate(v).Ticks \ TimeSpan.TicksPerDay)
                 Case "time" : w.Write(CByte(5)) : Write5(CType(v, TimeSpan).Ticks)
