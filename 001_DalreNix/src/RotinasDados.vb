@@ -39,7 +39,7 @@ Module RotinasDados
     End Function
     Public Function enviar_sms_zenvia_api_local(wc_fone As String, wc_msg As String, wc_token As String, wc_remetente As String) As String
         enviar_sms_zenvia_api_local = ""
-        Dim apiUrl As String = "https://api.zenvia.com/v2/channels/sms/messages"
+        Dim apiUrl As String = If(Configuration.ConfigurationManager.AppSettings("urlZenvia"), "https://api.zenvia.com/v2/channels/sms/messages")
         Dim apiToken As String = Trim(wc_token)
         Dim remetente As String = Trim(wc_remetente)
         Dim destinatario As String = wc_fone
@@ -80,7 +80,7 @@ Module RotinasDados
     End Function
     Public Function enviar_sms_comtele_api_local(wc_fone As String, wc_msg As String, wc_token As String, wc_remetente As String) As String
         enviar_sms_comtele_api_local = ""
-        Dim apiUrl As String = "https://sms.comtele.com.br/api/v2/send"
+        Dim apiUrl As String = If(Configuration.ConfigurationManager.AppSettings("urlComtele"), "https://sms.comtele.com.br/api/v2/send")
         Dim apiToken As String = Trim(wc_token)
         Dim remetente As String = Trim(wc_remetente)
         Dim destinatario As String = wc_fone

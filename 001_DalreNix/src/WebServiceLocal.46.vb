@@ -155,7 +155,7 @@ Partial Module WebServiceLocal
         wn_registo = wn_registo - 1357924
         Try
             Dim wc_retorno As String = ""
-            wc_retorno = "User ID=sa;PWD=<password>;Initial Catalog=DB" & wn_registo & ";Connect Timeout=10;Data Source=localhost\LORDANOR"
+            wc_retorno = "User ID=sa;PWD=<password>;Initial Catalog=DB" & wn_registo & ";Connect Timeout=10;Data Source=" & If(Configuration.ConfigurationManager.AppSettings("servidorRetaguarda"), "localhost\LORDANOR")
             Return wc_retorno
         Catch ex As Exception
             Return ""
