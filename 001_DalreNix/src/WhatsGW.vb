@@ -16,7 +16,7 @@ Module WhatsGW
         wc_fone = Rotinas.conteudo_string_caracteres_validos(wc_fone, "0123456789")
         wc_fone = "55" & wc_fone
         Try
-            Dim url As String = If(Configuration.ConfigurationManager.AppSettings("urlWhatsGW"), "https://app.whatsgw.com.br/api/WhatsGw/Send")
+            Dim url As String = If(System.Configuration.ConfigurationManager.AppSettings("urlWhatsGW"), "https://app.whatsgw.com.br/api/WhatsGw/Send")
             Dim request As WebClient = New WebClient
             request.Headers.Add("Content-Type", "application/json")
             Dim dados As String = "{""apikey"" : """ & wc_apikey & """," &
