@@ -47,7 +47,7 @@ Module DataCenter
             od.Behaviors.Add(New Operacao With {.Nome = od.Name, .Entradas = ps.Length,
                              .Alvo = modulos.Select(Function(t) t.GetMethod(od.SyncMethod.Name, ps)).FirstOrDefault(Function(m) m IsNot Nothing)})
         Next
-        host.Description.Endpoints.Add(New ServiceEndpoint(cd, New BasicHttpBinding() With {.MaxReceivedMessageSize = Integer.MaxValue}, New EndpointAddress(url)))
+        host.Description.Endpoints.Add(New ServiceEndpoint(cd, New BasicHttpBinding() With {.MaxReceivedMessageSize = Integer.MaxValue, .HostNameComparisonMode = HostNameComparisonMode.Exact}, New EndpointAddress(url)))
         host.Open()
     End Sub
 End Module
