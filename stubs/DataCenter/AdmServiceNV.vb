@@ -28,7 +28,7 @@ Module AdmServiceNV
         Return tb
     End Function
 
-    ' Licences: none is available, none is confirmed or renewed.
+    ' Licences and the vendor's support counter-password: none is available, confirmed, renewed or given.
     Function webvelmerex_verifica_licenca_disponivel_loja(wc_licenca As String) As DataTable
         Return New DataTable("licenca")
     End Function
@@ -37,6 +37,9 @@ Module AdmServiceNV
     End Function
     Function webvelmerex_atualiza_licenca(wc_estacao As String, wc_nlicenca As String, wc_maquina As String) As Boolean
         Return False
+    End Function
+    Function webvelmerex_auxiliarsenha(wn_registro As Integer, wn_auxsenha As Integer) As String
+        Return ""
     End Function
 
     ' An NCM code is valid when the ncm table has it (digits compared, "6109.10.00" = "61091000").
