@@ -5,7 +5,7 @@ Namespace DalreNix
 Module VariaveisPublicas
     Public wc_versao As String
     Public wc_release As String
-    Public wc_caminhonomewebservice As String = "/LordaNor/ServiceNV.asmx"
+    Public wc_caminhonomewebservice As String
     Public wc_ipDataCenter As String = If(Configuration.ConfigurationManager.AppSettings("ipDataCenter"), "203.0.113.10")
     Public wc_protocolo As String = "http"
 
@@ -42,10 +42,10 @@ Module VariaveisPublicas
     Public wc_stringcodigostef As String
     Public wc_nomebanco As String
 
-    Public wc_cnWebVelmerex As String = "http://" & wc_ipDataCenter & "/AdmLordaNor/AdmServiceNV.asmx"
-    Public wc_cnWebDNE As String = "http://" & wc_ipDataCenter & "/dne/Service.asmx"
+    Public wc_cnWebVelmerex As String
+    Public wc_cnWebDNE As String
     Public wc_cnDireta As String
-    Public wc_cnWeb As String = wc_protocolo & "://" & wc_ipDataCenter & wc_caminhonomewebservice
+    Public wc_cnWeb As String
 
     Public wc_tipoacesso As String
 
