@@ -1,7 +1,7 @@
 ' Stand-in for the data centre's web server: hosts on 127.0.0.1 the SOAP services the store programs call,
 ' head office ServiceNV (each operation runs WebServiceLocal's function of the same name against the client's
-' head-office database, on the SQL Server named by the setting servidorRetaguarda), the vendor's AdmServiceNV
-' and the CEP look-up webdne. Usage: DataCenter.exe <port> [tables.xml: rows of cep, ncm, etiquetasclientes]
+' head-office database DB<registration>), the vendor's AdmServiceNV and the CEP look-up webdne.
+' Usage: DataCenter.exe <port> <SQL Server, e.g. 127.0.0.1,14330> [tables.xml: rows of cep, ncm, etiquetasclientes]
 Imports System.Reflection
 Imports System.ServiceModel
 Imports System.ServiceModel.Channels
@@ -17,7 +17,16 @@ Module DataCenter
         Return Retaguarda.GetMethod("retorna_string_conexao").Invoke(Nothing, {wn_registro})
     End Function
 
-    Sub Main(args() As String)
+    Function Main(args() As String) As Integer
+        ' WebServiceLocal.retorna_string_conexao reads the SQL Server from the setting servidorRetaguarda, so the
+        ' services run in a second application domain whose configuration holds the server given here.
+        If AppDomain.CurrentDomain.IsDefaultAppDomain() Then
+            Dim cfg = IO.Path.GetTempFileName()
+            IO.File.WriteAllText(cfg, "<configuration><appSettings><add key=""servidorRetaguarda"" value=""" & System.Security.SecurityElement.Escape(args(1)) & """/></appSettings></configuration>")
+            Return AppDomain.CreateDomain("DataCenter", Nothing, New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, .ConfigurationFile = cfg}).ExecuteAssembly(GetType(DataCenter).Assembly.Location, args)
+        End If
+        Dim servidor = System.Configuration.ConfigurationManager.AppSettings("servidorRetaguarda")
+        IO.File.Delete(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
         With Dados.Tables.Add("cep")
             .Columns.Add("cep", GetType(Integer))
             For Each c In {"tipologradouro", "logradouro", "bairro", "cidade", "estado"} : .Columns.Add(c) : Next
@@ -29,14 +38,15 @@ Module DataCenter
         With Dados.Tables.Add("etiquetasclientes")
             .Columns.Add("codigo", GetType(Integer)) : .Columns.Add("descricao")
         End With
-        If args.Length > 1 Then Dados.ReadXml(args(1), XmlReadMode.IgnoreSchema)
+        If args.Length > 2 Then Dados.ReadXml(args(2), XmlReadMode.IgnoreSchema)
         Dim raiz = "http://127.0.0.1:" & args(0)
         Hospedar(GetType(DalreNix.webLordaNor.ServiceNVSoap), raiz & "/LordaNor/ServiceNV.asmx", Retaguarda, GetType(ServiceNV))
         Hospedar(GetType(DalreNix.webAdmLordaNor.AdmServiceNVSoap), raiz & "/AdmLordaNor/AdmServiceNV.asmx", GetType(AdmServiceNV))
         Hospedar(GetType(DalreNix.webdne.ServiceSoap), raiz & "/dne/Service.asmx", GetType(Dne))
-        Console.WriteLine("Data centre stand-in listening on " & raiz)
+        Console.WriteLine("Data centre stand-in listening on " & raiz & ", head office databases on " & servidor)
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
-    End Sub
+        Return 0
+    End Function
 
     ' Each operation of the contract runs the Shared function of the same name and parameter types in the given modules.
     Sub Hospedar(contrato As Type, url As String, ParamArray modulos() As Type)
