@@ -336,7 +336,7 @@ Module RotinasDados
 
         'certificado
         frmIncial.fraAvisoCertificado.Visible = False
-        If Not IsDBNull(stNFCe.validadePFX) Then
+        If stNFCe.validadePFX <> Nothing Then
             ' Days until the certificate expires. From 0 to 15 days shows "Vence dia"; below 0
             ' shows "Venceu dia". For example, expiring in 10 days shows the upcoming date.
             Dim wn_dias As Integer = DateDiff(DateInterval.Day, Today, stNFCe.validadePFX)

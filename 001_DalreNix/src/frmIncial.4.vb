@@ -128,6 +128,7 @@ Partial Public Class frmIncial
     End Function
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If stLoja.emcomunicacao Then Exit Sub
 
         If stLoja.comunicador = "S" Then
 
