@@ -13,24 +13,23 @@ Namespace DalreNix
 Partial Public Class frmIncial
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private wl_iniciado As Boolean
+
     Private Sub frmIncial_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim wl_ok As Boolean = False
         Try
-            wl_ok = iniciar_sistema()
+            wl_iniciado = iniciar_sistema()
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
         End Try
-        ' Any failed step has already shown its error; the program ends here.
-        If Not wl_ok Then
-            Me.Dispose()
-            Application.Exit()
-        End If
+        ' Any failed step has already shown its error. The close is posted, because a form disposed
+        ' inside its own Load is still shown when Load returns, which throws.
+        If Not wl_iniciado Then BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 
     ' The notices read Visible of the panel buttons, which is only true once the form is on screen.
     Private Sub frmIncial_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        If IsDisposed Then Exit Sub
+        If Not wl_iniciado Then Exit Sub
         pctLogo710x355.Visible = carregar_logo(campo("loja", "logo", DBNull.Value))
         acerta_barra_fila()
         exibir_aviso_preco(verifica_alteracao_preco)
