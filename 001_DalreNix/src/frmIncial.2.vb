@@ -30,7 +30,7 @@ Partial Public Class frmIncial
     ' The notices read Visible of the panel buttons, which is only true once the form is on screen.
     Private Sub frmIncial_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If Not wl_iniciado Then Exit Sub
-        pctLogo710x355.Visible = carregar_logo(campo("loja", "logo", DBNull.Value))
+        carregar_logo(campo("loja", "logo", DBNull.Value))
         acerta_barra_fila()
         exibir_aviso_preco(verifica_alteracao_preco)
         exibir_aviso_transferencia(verifica_transferencia)
