@@ -85,4 +85,15 @@ Public Module Dialogos
                             End Sub
         tm.Start()
     End Sub
+
+    ' Runs acao from the message loop after the current handler (and the dialog it closes) has returned.
+    Public Sub Depois(acao As Action)
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                tm.Stop()
+                                tm.Dispose()
+                                acao()
+                            End Sub
+        tm.Start()
+    End Sub
 End Module

@@ -76,16 +76,18 @@ Public Class Testes002
                                    c.txtUsuario.Text = "sa"
                                    c.txtSenha.Text = "sa"
                                    ' A wrong check digit is refused, then the right number is saved.
-                                   AoAbrir(Of DalreNix.frmMensagem)(Sub(m)
+                                   AoAbrir(Of Global.DrariTra.DalreNix.frmMensagem)(Sub(m)
                                                                         avisos.Add(m.LabelControl1.Text)
                                                                         m.SimpleButton1.PerformClick()
-                                                                        c.txtRegistro.Text = Registro.ToString()
-                                                                        c.cmdSalvar.PerformClick()
+                                                                        Depois(Sub()
+                                                                                   c.txtRegistro.Text = Registro.ToString()
+                                                                                   c.cmdSalvar.PerformClick()
+                                                                               End Sub)
                                                                     End Sub)
                                    c.cmdSalvar.PerformClick()
                                End Sub)
         ' Then the never-activated store asks to be initialized: answered No, the program ends.
-        AoAbrir(Of DalreNix.frmConfirma)(Sub(m) m.cmdNao.PerformClick())
+        AoAbrir(Of Global.DrariTra.DalreNix.frmConfirma)(Sub(m) m.cmdNao.PerformClick())
         Dim f = Iniciar()
         Assert.Equal({"Número de Registro do Cliente inválido."}, avisos)
         Dim cx = S.Tabela("dalrenix", "select * from conexao").Rows(0)
@@ -100,14 +102,14 @@ Public Class Testes002
         LojaAtivada()
         S.Executar("dalrenix", "delete from controle")
         Dim aviso As String = Nothing
-        AoAbrir(Of DalreNix.frmConfirma)(Sub(m) m.cmdSim.PerformClick())
+        AoAbrir(Of Global.DrariTra.DalreNix.frmConfirma)(Sub(m) m.cmdSim.PerformClick())
         AoAbrir(Of frmInicializaLoja)(Sub(i)
                                           i.TextEdit1.Text = "LJ1"
-                                          i.TextEdit2.Text = "1234567890"
-                                          AoAbrir(Of DalreNix.frmMensagem)(Sub(m)
+                                          i.TextEdit2.Text = "1234567891"
+                                          AoAbrir(Of Global.DrariTra.DalreNix.frmMensagem)(Sub(m)
                                                                                aviso = m.LabelControl1.Text
                                                                                m.SimpleButton1.PerformClick()
-                                                                               i.SimpleButton2.PerformClick()
+                                                                               Depois(AddressOf i.SimpleButton2.PerformClick)
                                                                            End Sub)
                                           i.SimpleButton1.PerformClick()
                                       End Sub)
@@ -145,16 +147,16 @@ Public Class Testes002
         Dim aviso As String = Nothing
         AoAbrir(Of frmInicializarEstacao)(Sub(i)
                                               i.TextEdit1.Text = "CX2"
-                                              i.TextEdit2.Text = "1234567890"
-                                              AoAbrir(Of DalreNix.frmMensagem)(Sub(m)
+                                              i.TextEdit2.Text = "1234567891"
+                                              AoAbrir(Of Global.DrariTra.DalreNix.frmMensagem)(Sub(m)
                                                                                    aviso = m.LabelControl1.Text
                                                                                    m.SimpleButton1.PerformClick()
-                                                                                   i.SimpleButton4.PerformClick()
+                                                                                   Depois(AddressOf i.SimpleButton4.PerformClick)
                                                                                End Sub)
                                               i.SimpleButton3.PerformClick()
                                           End Sub)
         f.SimpleButton1.PerformClick()
-        Assert.NotNull(aviso)
+        Assert.Equal("Número de Licença inválido.", aviso)
         Assert.Equal(3, Estacoes().Rows.Count)
         f.Dispose()
     End Sub
@@ -164,7 +166,7 @@ Public Class Testes002
         LojaAtivada()
         Dim f = Iniciar()
         f.GridView1.FocusedRowHandle = Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) f.GridView1.GetRowCellValue(i, "estacao") = "ADM")
-        AoAbrir(Of DalreNix.frmConfirma)(Sub(m) m.cmdSim.PerformClick())
+        AoAbrir(Of Global.DrariTra.DalreNix.frmConfirma)(Sub(m) m.cmdSim.PerformClick())
         f.SimpleButton2.PerformClick()
         Dim adm = Estacoes().Select("nlicenca='5550001114'")(0)
         Assert.Equal("", adm("estacao"))
@@ -182,7 +184,7 @@ Public Class Testes002
                                               Assert.Equal("5550001115", i.TextEdit2.Text)
                                               i.TextEdit1.Text = "PDV1"
                                               i.TextEdit3.Text = "MAQ3"
-                                              AoAbrir(Of DalreNix.frmConfirma)(Sub(m) m.cmdSim.PerformClick())
+                                              AoAbrir(Of Global.DrariTra.DalreNix.frmConfirma)(Sub(m) m.cmdSim.PerformClick())
                                               i.SimpleButton3.PerformClick()
                                               aberto = Not i.IsDisposed
                                               i.SimpleButton4.PerformClick()
@@ -198,7 +200,7 @@ Public Class Testes002
         LojaAtivada()
         Dim f = Iniciar()
         f.GridView1.FocusedRowHandle = Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) f.GridView1.GetRowCellValue(i, "estacao") = "ADM")
-        AoAbrir(Of DalreNix.frmConfirma)(Sub(m) m.cmdSim.PerformClick())
+        AoAbrir(Of Global.DrariTra.DalreNix.frmConfirma)(Sub(m) m.cmdSim.PerformClick())
         f.SimpleButton5.PerformClick()
         Dim tb = Estacoes()
         Assert.Equal("S", tb.Select("estacao='ADM'")(0)("comunicador"))

@@ -47,10 +47,29 @@ Namespace DevExpress.XtraEditors
             Font = New Font("Tahoma", 8.25F)
         End Sub
 
+        Private _carregando, _fechar As Boolean
+
         Protected Overrides Sub OnLoad(e As EventArgs)
             If Not IconOptions.ShowIcon Then ShowIcon = False
             Look.Apply(Appearance, Me, True)
-            MyBase.OnLoad(e)
+            _carregando = True
+            Try
+                MyBase.OnLoad(e)
+            Finally
+                _carregando = False
+            End Try
+            If _fechar Then BeginInvoke(New MethodInvoker(AddressOf Close))
+        End Sub
+
+        ' WinForms on Mono can't dispose a form inside its own Load, nor end a modal loop by Dispose:
+        ' the first closes the form once Load returns, the second closes it before disposing.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso _carregando Then
+                _fechar = True
+                Return
+            End If
+            If disposing AndAlso Modal AndAlso Visible Then Close()
+            MyBase.Dispose(disposing)
         End Sub
     End Class
 
@@ -257,7 +276,10 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            If Not Font.Underline Then Font = New Font(Font, Font.Style Or FontStyle.Underline)
+            If Not Font.Underline Then
+                Appearance.Font = New Font(Font, Font.Style Or FontStyle.Underline)
+                Font = Appearance.Font
+            End If
             MyBase.OnPaint(e)
         End Sub
     End Class
