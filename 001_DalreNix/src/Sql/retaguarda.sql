@@ -787,7 +787,7 @@ GO
 
 create table licenca (
     licenca varchar(100),
-    serie int,
+    serie varchar(50),
     cod_loja int
 )
 GO
