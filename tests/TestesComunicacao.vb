@@ -79,4 +79,22 @@ Public Class TestesComunicacao
         Dim log = S.Tabela("dalrenix", "select evento from log_transmissao order by codigo").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToArray()
         Assert.Equal({"Início da comunicação (manual).", "Fim da comunicação - envio: OK - recebimento: OK."}, log)
     End Sub
+
+    <Fact>
+    Public Sub Sem_o_banco_da_retaguarda_a_comunicacao_avisa_e_registra_o_erro()
+        ' The connection names a head-office database that does not exist.
+        LojaAtivada(S, 999, "S")
+        S.Executar("dalrenix", "update parametros set pausa_comunicacao='N'")
+        S.Executar("dalrenix", "delete from log_transmissao")
+        Login("4711")
+        Dim f = Iniciar()
+        Dim avisos As New List(Of String)
+        AoAbrir(Of frmConfirma)(Sub(c) c.cmdSim.PerformClick())
+        Mensagens(avisos)
+        f.cmdComunicacao.PerformClick()
+        Assert.True(f.cmdComunicacao.Enabled)
+        f.Dispose()
+        Assert.Equal({"Comunicação não foi concluída. Verifique o LOG de comunicação."}, avisos)
+        Assert.Contains("Fim da comunicação - envio: OK - recebimento: ERRO.", S.Tabela("dalrenix", "select evento from log_transmissao").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+    End Sub
 End Class
