@@ -19,6 +19,7 @@ Public Class LojaComRetaguarda
 End Class
 
 Public Class TestesComunicacao
+    Inherits Inicio001
     Implements IClassFixture(Of LojaComRetaguarda)
     Private ReadOnly S As Servidores, HQ As String
 

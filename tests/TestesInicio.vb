@@ -1,12 +1,12 @@
 ' 001_DalreNix start-up: frmIncial's Load and Shown, as the program runs them (its default instance, shown).
-Imports System.Data.SqlClient
 Imports System.Drawing
 Imports System.IO
 Imports DalreNix
 
-Public Module Inicio
+' What the 001 test classes share: starting the program, the rows of an activated store, the login.
+Public MustInherit Class Inicio001
     ' Shows frmIncial as the program does and pumps messages until its start has finished (shown or closed).
-    Public Function Iniciar() As frmIncial
+    Protected Shared Function Iniciar() As frmIncial
         Dim f = Global.My.MyProject.Forms.frmIncial
         f.Show()
         For i = 1 To 20
@@ -17,7 +17,7 @@ Public Module Inicio
     End Function
 
     ' The rows activation and the station registration leave: this machine licensed as station ADM.
-    Public Sub LojaAtivada(S As Servidores, registro As Integer, comunicador As String)
+    Protected Shared Sub LojaAtivada(S As Servidores, registro As Integer, comunicador As String)
         For Each t In {"conexao", "controle", "estacao", "usuario", "loja"}
             S.Executar("dalrenix", "delete from " & t)
         Next
@@ -29,7 +29,7 @@ Public Module Inicio
     End Sub
 
     ' Answers frmTecladoVirtual with the password typed on the keys that show each digit.
-    Public Sub Login(senha As String)
+    Protected Shared Sub Login(senha As String)
         AoAbrir(Of frmTecladoVirtual)(Sub(t)
                                           For Each d In senha
                                               Dim tecla = Enumerable.Range(0, 5).First(Function(k) t.DsApoio.tecladovirtual.Rows(k)("n1").ToString() = d OrElse t.DsApoio.tecladovirtual.Rows(k)("n2").ToString() = d)
@@ -39,17 +39,17 @@ Public Module Inicio
                                       End Sub)
     End Sub
 
-    ' Collects the text of each frmMensagem the code opens and closes it.
-    Public Sub Mensagens(lista As List(Of String), Optional vezes As Integer = 1)
+    ' Collects the text of the next frmMensagem the code opens and closes it.
+    Protected Shared Sub Mensagens(lista As List(Of String))
         AoAbrir(Of frmMensagem)(Sub(m)
                                     lista.Add(m.LabelControl1.Text)
                                     m.SimpleButton1.PerformClick()
-                                    If vezes > 1 Then Depois(Sub() Mensagens(lista, vezes - 1))
                                 End Sub)
     End Sub
-End Module
+End Class
 
 Public Class TestesInicioSemBanco
+    Inherits Inicio001
     Implements IClassFixture(Of Servidores)
     Private ReadOnly S As Servidores
 
@@ -88,6 +88,7 @@ Public Class TestesInicioSemBanco
 End Class
 
 Public Class TestesInicio
+    Inherits Inicio001
     Implements IClassFixture(Of BancoDaLoja)
     Private ReadOnly S As Servidores
 
