@@ -67,6 +67,10 @@ Public Class TestesComunicacao
         Assert.Equal(3, CInt(venda("cod_loja")))
         Assert.Equal(199.8D, CDec(venda("vlliquido")))
         Assert.Equal(41, CInt(venda("pedido")))
+        ' The sale went up after its till and points at the till's head-office key.
+        Dim caixa = S.Tabela("dalrenix", "select chaveretaguarda from venda_caixa where codigo=1").Rows(0)(0)
+        Assert.NotEqual(0, CInt(caixa))
+        Assert.Equal(caixa, venda("cod_caixa"))
         Assert.Equal(2, CInt(S.Tabela(HQ, "select qtde from venda_item where cod_venda=@p0", venda("codigo")).Rows(0)(0)))
         Assert.Equal(0, S.Tabela("dalrenix", "select * from venda_fila").Rows.Count)
         Assert.Equal(venda("codigo"), S.Tabela("dalrenix", "select chaveretaguarda from venda_cabec where codigo=1").Rows(0)(0))
