@@ -66,13 +66,6 @@ Public Class TestesUI
         Assert.Equal({"Esta estação não é um caixa."}, avisos)
         f.Dispose()
     End Sub
-    ' A fault of the resources, the stand-ins or the framework; not a handler of the program finding what its
-    ' (skipped) Load should have set.
-    Private Shared Function Falha(e As Exception) As Boolean
-        If TypeOf e Is TargetInvocationException Then e = e.InnerException
-        Return TypeOf e Is Resources.MissingManifestResourceException OrElse Not {" DalreNix.", " DrariTra."}.Any(Function(n) (e.StackTrace & "").Contains(n))
-    End Function
-
     ' Every form and report of both programs builds from its .resx (InitializeComponent); each form is then shown
     ' and closed with its Load, Shown and Activated handlers taken off (they read databases and open dialogs).
     <Fact>
@@ -81,7 +74,7 @@ Public Class TestesUI
         Dim chaves = GetType(Form).GetFields(BindingFlags.NonPublic Or BindingFlags.Static).Where(Function(x) {"load", "shown", "activated"}.Contains(x.Name.ToLower().Replace("event_", "").Replace("event", ""))).Select(Function(x) x.GetValue(Nothing)).ToList()
         Assert.Equal(3, chaves.Count)
         Dim eventos = GetType(System.ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Dim erro As Threading.ThreadExceptionEventHandler = Sub(o, a) If Falha(a.Exception) Then falhas.Add(nome & ": " & a.Exception.ToString())
+        Dim erro As Threading.ThreadExceptionEventHandler = Sub(o, a) falhas.Add(nome & ": " & a.Exception.ToString())
         AddHandler Application.ThreadException, erro
         ' A dialog some other handler opens is noted and closed, so nothing waits on it.
         Dim vigia As New Timer With {.Interval = 200}
@@ -117,7 +110,7 @@ Public Class TestesUI
                 End If
                 o.Dispose()
             Catch ex As Exception
-                If Falha(ex) Then falhas.Add(nome & " Show: " & ex.ToString())
+                falhas.Add(nome & " Show: " & ex.ToString())
             End Try
         Next
         vigia.Stop()

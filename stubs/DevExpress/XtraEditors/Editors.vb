@@ -996,7 +996,6 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             Dim rb = _rbs.FirstOrDefault(Function(r) r.Checked)
-            If rb Is Nothing Then rb = _rbs.FirstOrDefault()
             If rb IsNot Nothing AndAlso Not rb.Focused Then rb.Focus() Else MyBase.OnGotFocus(e)
         End Sub
 
