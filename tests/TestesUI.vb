@@ -66,6 +66,7 @@ Public Class TestesUI
         Assert.Equal({"Esta estação não é um caixa."}, avisos)
         f.Dispose()
     End Sub
+
     ' Every form and report of both programs builds from its .resx (InitializeComponent); each form is then shown
     ' and closed with its Load, Shown and Activated handlers taken off (they read databases and open dialogs).
     <Fact>
