@@ -4,6 +4,7 @@ Imports System.Reflection
 Imports DalreNix
 
 Public Class TestesUI
+    Inherits Inicio001
     Implements IClassFixture(Of BancoDaLoja)
     Private ReadOnly S As Servidores
 
@@ -20,27 +21,9 @@ Public Class TestesUI
     <Fact>
     Public Sub Faixa_da_janela_principal_mostra_as_paginas_e_o_clique_chega_ao_menu()
         ' A started store: this machine licensed as station ADM (not a till), a manager who logs in.
-        For Each t In {"conexao", "controle", "estacao", "usuario"}
-            S.Executar("dalrenix", "delete from " & t)
-        Next
-        S.Executar("dalrenix", "insert into conexao (tipo_conexao,endereco_banco,porta_banco,nome_banco,usuario_banco,senha_banco) values (0,'127.0.0.1',@p0,1000640,'sa',@p1)", S.Porta.ToString(), Senhas.criptografa("sa", ""))
-        S.Executar("dalrenix", "insert into controle (codigocliente,codigoloja,nlicenca) values (77,3,'5550001112')")
-        S.Executar("dalrenix", "insert into estacao (estacao,tipo,nlicenca,maquina,comunicador) values ('ADM',3,'5550001114',@p0,'N')", SystemInformation.ComputerName)
-        S.Executar("dalrenix", "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (12,10,'GERENTE',@p0,0,1,1,0)", Senhas.criptografa("4711", "0012"))
-        S.Executar("dalrenix", "update parametros set fecha_mes=@p0, versao_servidor='9.40'", Today.ToString("MMyyyy"))
-        AoAbrir(Of frmTecladoVirtual)(Sub(t)
-                                          For Each d In "4711"
-                                              Dim k = Enumerable.Range(0, 5).First(Function(i) t.DsApoio.tecladovirtual.Rows(i)("n1").ToString() = d OrElse t.DsApoio.tecladovirtual.Rows(i)("n2").ToString() = d)
-                                              CType(t.Controls.Find("bt0" & (k + 1), True)(0), Button).PerformClick()
-                                          Next
-                                          t.cmdConfirma.PerformClick()
-                                      End Sub)
-        Dim f = Global.My.MyProject.Forms.frmIncial
-        f.Show()
-        For i = 1 To 20
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Next
+        LojaAtivada(S, 1000640, "N")
+        Login("4711")
+        Dim f = Iniciar()
         Assert.True(f.Visible)
         Dim abas = f.RibbonControl1.Controls.OfType(Of TabControl)().Single()
         Assert.Equal({"Caixa", "Gerencial", "PDV", "Manutenção"}, abas.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text))
@@ -58,10 +41,7 @@ Public Class TestesUI
         Assert.All(pagina.Controls.Cast(Of Control)(), Sub(g) Assert.True(g.Bottom <= altura))
         ' Abrir Caixa runs chamar_formulario(10,20), which turns a station that is not a till away.
         Dim avisos As New List(Of String)
-        AoAbrir(Of frmMensagem)(Sub(m)
-                                    avisos.Add(m.LabelControl1.Text)
-                                    m.SimpleButton1.PerformClick()
-                                End Sub)
+        Mensagens(avisos)
         itens.First(Function(i) i.Text.Replace(vbLf, " ") = "Abrir Caixa").PerformClick()
         Assert.Equal({"Esta estação não é um caixa."}, avisos)
         f.Dispose()
