@@ -1,0 +1,189 @@
+' 001_DalreNix printing and devices: receipts and labels through the XtraReports stand-in, Fechar Venda and TEF without devices.
+Imports System.Data.SqlClient
+Imports System.IO
+Imports DalreNix
+
+' A till station (CX1, type 4) of an activated store with its catalogue, an open till and the head office's databases.
+Public Class LojaCaixa
+    Implements IDisposable
+    Public ReadOnly S As New Servidores()
+    Private ReadOnly _retaguardas As New HashSet(Of Integer)
+
+    Public Sub New()
+        Dim fim = "127.0.0.1," & S.Porta
+        Assert.Equal(0, criar_banco_loja.verificar_dalrenixexiste("sa", "sa", fim))
+        Assert.Equal(1, criar_banco_loja.criar_banco_de_dados_dalrenix("sa", "sa", fim))
+        Assert.Equal(1, criar_banco_loja.criar_tabelas_dalrenix("sa", "sa", fim))
+        For Each cmd In {
+            "insert into controle (codigocliente,codigoloja,nlicenca) values (77,3,'5550001112')",
+            "insert into estacao (estacao,tipo,nlicenca,maquina,comunicador) values ('CX1',4,'5550001113',@p0,'N')",
+            "insert into loja (siglaloja,nomeetiqueta,fantasia,razao,titulo_pedido,subtitulo_pedido,vias_pedido) values ('LJ7','MODAS','MODAS CENTRO','MODAS CENTRO LTDA','PEDIDO DE VENDA','LOJA CENTRO',1)",
+            "update parametros set tiposenha='D',fecha_mes=@p1,pausa_comunicacao='S',nomevendedorpedido='S',senhavaletroca='N'",
+            "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (5,60,'MARIA',@p2,0,1,1,0)",
+            "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (9,10,'VELMEREX',@p3,0,1,1,0)",
+            "insert into vendedor (codigo,descricao,cod_loja,ativo) values (4,'JOANA',3,1)",
+            "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo) values (1,'DINHEIRO','DINHEIRO',1,1)",
+            "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo,cod_tef) values (5,'CREDITO TEF','CREDITO',3,1,'00001')",
+            "insert into venda_caixa (cod_usuario,cod_status,estacao,dtabre,hrabre) values (5,0,'CX1',@p4,'08:00')",
+            "insert into nfce_emissor (caixaestacao,cod_regime,razaonfe,cnpj,arquivoINI) values ('CX1',1,'MODAS CENTRO LTDA','11222333000181','[Principal]')",
+            "insert into marca (codigo,descricao,cnpj) values (1,'SOLARIS','11.222.333/0001-81')",
+            "insert into grupo (codigo,descricao) values (1,'CALCADOS')",
+            "insert into genero (codigo,descricao) values (1,'FEMININO')",
+            "insert into categoria (codigo,descricao) values (1,'SANDALIAS')",
+            "insert into subcategoria (codigo,descricao) values (1,'RASTEIRA')",
+            "insert into colecao (codigo,descricao) values (1,'VERAO')",
+            "insert into tamanho (codigo,descricao,ordem) values (1,'37',1)",
+            "insert into unidade (codigo,descricao,fracionado) values (1,'PR',0)",
+            "insert into modelo (codigo,descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,cod_subcategoria,cod_colecao,cod_unidade,ativo,grade_vitrine) values (10,'AURORA 220',1,1,1,1,1,1,1,1,'34/39')",
+            "insert into modelo_cor (codigo,cod_modelo,cod_cor,cor_aux,precovenda,precovendainicial,precoanterior,precoparcelado) values (100,10,1,'CARAMELO',89.9,120,99.9,0)",
+            "insert into produto (codigo,cod_modelocor,cod_tamanho,codbarras,codproprio) values (1000,100,1,'7891234567895','AUR37')",
+            "insert into etiquetas (codigo,descricao,ativo,outras) values (2,'BLOCO 30X95',1,0)",
+            "insert into etiquetas (codigo,descricao,ativo,outras) values (28,'ZALBEMEX',1,0)",
+            "insert into venda_movimento (codigo,descricao,cod_tipo,ativo,IDmovimento) values (7,'REFORCO',5,1,'')",
+            "insert into pedido_cabec (codigo,data,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,tipoautorizatroca,cod_pedidomp,horapedido) values (501,@p4,'ANA PAULA',4,1,1,99.8,10,89.8,0,0,'10:15')",
+            "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (501,1000,2,49.9,5,44.9,89.8,'V',0)",
+            "insert into pedido_cabec (codigo,data,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,tipoautorizatroca,cod_pedidomp,horapedido) values (502,@p4,'',4,1,2,-49.9,0,-49.9,0,0,'11:30')",
+            "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (502,1000,1,49.9,0,49.9,49.9,'T',0)"}
+            S.Executar("dalrenix", cmd, SystemInformation.ComputerName, Today.ToString("MMyyyy"), Senhas.criptografa("4321", "0005"), Senhas.criptografa("8642", "0009"), Today)
+        Next
+    End Sub
+
+    ' The head office's database DB<registro> from its script (once per registration).
+    Public Sub Retaguarda(registro As Integer)
+        If Not _retaguardas.Add(registro) Then Return
+        S.Executar("master", "create database DB" & registro)
+        Dim script = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../001_DalreNix/src/Sql/retaguarda.sql"))
+        For Each lote In Text.RegularExpressions.Regex.Split(script, "^GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+            If lote.Trim() <> "" Then S.Executar("DB" & registro, lote)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        S.Dispose()
+    End Sub
+End Class
+
+Public Class TestesImpressao
+    Implements IClassFixture(Of LojaCaixa), IDisposable
+    Private ReadOnly L As LojaCaixa, S As Servidores
+    Private ReadOnly Avisos As New List(Of String)
+    Private Const Registro As Integer = 1000640
+    Private ReadOnly _respostas As New Timer With {.Interval = 100}
+
+    Public Sub New(l As LojaCaixa)
+        Me.L = l : S = l.S
+        Directory.SetCurrentDirectory(S.Pasta)
+        If Directory.Exists("Relatorios") Then Directory.Delete("Relatorios", True)
+        VariaveisPublicas.wc_ipDataCenter = "127.0.0.1:" & (S.Porta + 1)
+        ' The program's messages are read and closed as they come; confirmations are answered Yes.
+        AddHandler _respostas.Tick, Sub()
+                                        For Each m In Application.OpenForms.OfType(Of frmMensagem)().Where(Function(x) x.Visible).ToList()
+                                            Avisos.Add(m.LabelControl1.Text)
+                                            m.SimpleButton1.PerformClick()
+                                        Next
+                                        For Each c In Application.OpenForms.OfType(Of frmConfirma)().Where(Function(x) x.Visible).ToList()
+                                            Avisos.Add(c.LabelControl1.Text)
+                                            c.cmdSim.PerformClick()
+                                        Next
+                                    End Sub
+        _respostas.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _respostas.Dispose()
+        For Each f In Application.OpenForms.OfType(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    ' Starts the store program as the user does (frmIncial, login of MARIA) for the store registered as registro.
+    Private Function Iniciar(registro As Integer, Optional usaTEF As String = "N") As frmIncial
+        S.Executar("dalrenix", "delete from conexao")
+        S.Executar("dalrenix", "insert into conexao (tipo_conexao,endereco_banco,porta_banco,nome_banco,usuario_banco,senha_banco) values (0,'127.0.0.1',@p0,@p1,'sa',@p2)", S.Porta.ToString(), registro, Senhas.criptografa("sa", ""))
+        Dim px = File.ReadAllText(Path.Combine(S.Pasta, "parametros.xml"))
+        px = Text.RegularExpressions.Regex.Replace(px, "<usaTEF>.</usaTEF>", "<usaTEF>" & usaTEF & "</usaTEF>").Replace("<duasinstancias>N<", "<duasinstancias>S<")
+        File.WriteAllText(Path.Combine(S.Pasta, "parametros.xml"), px)
+        File.WriteAllText(Path.Combine(S.Pasta, "parametros_tef.xml"), "<dsLocal><parametros_tef><host>127.0.0.1</host><loja>00000000</loja><terminal>SE000001</terminal><cnpjvelmerex>11222333000181</cnpjvelmerex><cnpjcliente>11222333000181</cnpjcliente><tipo>2</tipo><adm>1</adm></parametros_tef></dsLocal>")
+        AoAbrir(Of frmTecladoVirtual)(Sub(t)
+                                          t.LookUpEdit1.EditValue = 5
+                                          t.txtSenha.Text = "4321"
+                                          t.cmdConfirma.PerformClick()
+                                      End Sub)
+        Dim f = Global.My.MyProject.Forms.frmIncial
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' Clicks the on-screen button the stand-in shows for a nav link or a tile.
+    Private Shared Sub Clicar(raiz As Control, item As Object)
+        Dim nav = TryCast(item, DevExpress.XtraNavBar.NavBarItem)
+        Dim b = Botoes(raiz).First(Function(x) x.Tag Is item OrElse (nav IsNot Nothing AndAlso x.Text = nav.Caption.Replace("&", "&&")))
+        b.PerformClick()
+    End Sub
+
+    Private Shared Function Botoes(c As Control) As IEnumerable(Of Button)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {DirectCast(x, Button)}, Botoes(x)))
+    End Function
+
+    ' The preview the program opened: its Imprimir button writes the pages, then it is closed.
+    Private Shared Sub ImprimirVisualizacao()
+        Dim v = Application.OpenForms.OfType(Of Form)().Last(Function(x) x.Name = "ReportPreview")
+        v.Controls.OfType(Of ToolStrip)().First().Items("btnImprimir").PerformClick()
+        v.Dispose()
+    End Sub
+
+    ' Text of the last print of a report class (stand-in output: Relatorios\<class>_NNN.txt).
+    Private Function Impresso(relatorio As String) As String
+        Dim arq = Directory.GetFiles(Path.Combine(S.Pasta, "Relatorios"), relatorio & "_*.txt").OrderBy(Function(x) x).LastOrDefault()
+        Assert.True(arq IsNot Nothing, relatorio & " não foi impresso; avisos: " & String.Join(" | ", Avisos))
+        Return File.ReadAllText(arq)
+    End Function
+
+    <Fact>
+    Public Sub Recibos_pedido_de_venda_e_vale_troca_saem_com_os_dados_do_caixa()
+        L.Retaguarda(Registro)
+        S.Executar("DB" & Registro, "delete from valetrocaparametros")
+        S.Executar("DB" & Registro, "insert into valetrocaparametros (tipoperiodo,periodo) values (1,30)")
+        Dim f = Iniciar(Registro)
+        ' Pedidos › Consulta: the sale's order is printed (customer's copy).
+        AoAbrir(Of frmConsultaPedidoCliente)(Sub(c)
+                                                 c.GridView1.FocusedRowHandle = Enumerable.Range(0, c.GridView1.RowCount).First(Function(r) c.GridView1.GetRowCellValue(r, "codigo") = 501)
+                                                 AoAbrir(Of frmImprimePedidoCliente)(Sub(i) i.cmdImprimir.PerformClick())
+                                                 Clicar(c, c.navImprimir)
+                                                 Clicar(c, c.navSair)
+                                             End Sub)
+        chamar_formulario(30, 20)
+        Dim pedido = Impresso("rptPedidoCliente")
+        For Each t In {"LJ7", "PEDIDO DE VENDA", "N. 501", Format(Today, "d"), "ANA PAULA", "JOANA", "AURORA 220", "SOLARIS", "CARAMELO 37", "7891234567895", Format(49.9, "n2"), Format(99.8, "n2"), Format(10, "n2"), Format(89.8, "n2")}
+            Assert.Contains(t, pedido)
+        Next
+        ' Caixa › Vale & Troca › Emitir: the exchange order 502 is picked in the look-up, the customer is typed.
+        AoAbrir(Of frmValeTrocaEmitir)(Sub(v)
+                                           AoAbrir(Of frmConsultaPedidoCliente)(Sub(c)
+                                                                                    c.GridView1.FocusedRowHandle = Enumerable.Range(0, c.GridView1.RowCount).First(Function(r) c.GridView1.GetRowCellValue(r, "codigo") = 502)
+                                                                                    Clicar(c, c.navSelecionar)
+                                                                                End Sub)
+                                           v.SimpleButton1.PerformClick()
+                                           v.txtCliente.Text = "CARLA NUNES"
+                                           v.txtCPF.Text = "123.456.789-09"
+                                           v.cmdConfirma.PerformClick()
+                                       End Sub)
+        chamar_formulario(10, 50, 1)
+        ImprimirVisualizacao()
+        Dim vale = Impresso("rptValeTroca")
+        Dim numero = S.Tabela("DB" & Registro, "select numero from valetroca").Rows(0)(0)
+        For Each t In {"VALE TROCA", "MODAS CENTRO", numero.ToString(), "R$ " & Format(49.9, "n2"), "CARLA NUNES", "123.*****-09", "JOANA", Format(Today.AddDays(30), "d")}
+            Assert.Contains(t, vale)
+        Next
+        Assert.True(2 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=502").Rows(0)(0)), String.Join(" | ", Avisos))
+    End Sub
+
+    <Fact>
+    Public Sub Rascunho()
+        Dim f = Iniciar(1000640)
+        Assert.False(f.IsDisposed)
+        Assert.Equal("MARIA", stUsuario.descricao)
+        f.Dispose()
+    End Sub
+End Class
