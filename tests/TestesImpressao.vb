@@ -180,10 +180,31 @@ Public Class TestesImpressao
     End Sub
 
     <Fact>
-    Public Sub Rascunho()
-        Dim f = Iniciar(1000640)
-        Assert.False(f.IsDisposed)
-        Assert.Equal("MARIA", stUsuario.descricao)
-        f.Dispose()
+    Public Sub Etiquetas_de_duas_lojas_saem_cada_uma_no_seu_layout()
+        ' Registration, label type chosen, report class and the store's de/por wording (Impressao.gerar_tabela_etiquetas).
+        For Each loja In {Tuple.Create(2073730, 2, "rptEtiquetaBloco30x95", "de R$ ", "por R$ "), Tuple.Create(2054000, 28, "rptZalbemex1", "DE R$ ", "POR R$ ")}
+            L.Retaguarda(loja.Item1)
+            Dim f = Iniciar(loja.Item1)
+            ' Gerencial › Impressão › Etiquetas de Produtos: two labels of one product, the store's layout chosen.
+            AoAbrir(Of frmImprimeEtiquetaVariado)(Sub(e)
+                                                      e.txtProduto.Text = "7891234567895"
+                                                      e.spQtd.Value = 2
+                                                      e.cmdIncluirProduto.PerformClick()
+                                                      AoAbrir(Of frmSelecionarTipoEtiqueta)(Sub(t)
+                                                                                                t.LookUpEdit1.EditValue = loja.Item2
+                                                                                                t.cmdConfirma.PerformClick()
+                                                                                            End Sub)
+                                                      Clicar(e, e.navImprimirA4)
+                                                      ImprimirVisualizacao()
+                                                      Clicar(e, e.navSair)
+                                                  End Sub)
+            chamar_formulario(20, 60)
+            Dim etiquetas = Impresso(loja.Item3)
+            For Each t In {"LJ7", "AURORA 220", "SOLARIS", loja.Item4 & Format(120, "n2"), loja.Item5 & Format(89.9, "n2")}
+                Assert.Contains(t, etiquetas)
+            Next
+            Assert.Equal(2, Split(etiquetas, "AURORA 220").Length - 1)
+            f.Dispose()
+        Next
     End Sub
 End Class
