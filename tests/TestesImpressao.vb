@@ -103,7 +103,7 @@ Public Class TestesImpressao
         Dim px = File.ReadAllText(Path.Combine(S.Pasta, "parametros.xml"))
         px = Text.RegularExpressions.Regex.Replace(px, "<usaTEF>.</usaTEF>", "<usaTEF>" & usaTEF & "</usaTEF>").Replace("<duasinstancias>N<", "<duasinstancias>S<")
         File.WriteAllText(Path.Combine(S.Pasta, "parametros.xml"), px)
-        File.WriteAllText(Path.Combine(S.Pasta, "parametros_tef.xml"), "<dsLocal><parametros_tef><host>127.0.0.1</host><loja>00000000</loja><terminal>SE000001</terminal><cnpjvelmerex>11222333000181</cnpjvelmerex><cnpjcliente>11222333000181</cnpjcliente><tipo>2</tipo><adm>1</adm></parametros_tef></dsLocal>")
+        File.WriteAllText(Path.Combine(S.Pasta, "parametros_tef.xml"), "<dsLocal xmlns=""http://tempuri.org/dsLocal.xsd""><parametros_tef><host>127.0.0.1</host><loja>00000000</loja><terminal>SE000001</terminal><cnpjvelmerex>11222333000181</cnpjvelmerex><cnpjcliente>11222333000181</cnpjcliente><tipo>2</tipo><adm>1</adm></parametros_tef></dsLocal>")
         AoAbrir(Of frmTecladoVirtual)(Sub(t)
                                           t.LookUpEdit1.EditValue = 5
                                           t.txtSenha.Text = "4321"
@@ -112,6 +112,7 @@ Public Class TestesImpressao
         Dim f = Global.My.MyProject.Forms.frmIncial
         f.Show()
         Application.DoEvents()
+        Assert.False(f.IsDisposed, String.Join(" | ", Avisos))
         Return f
     End Function
 
@@ -206,5 +207,55 @@ Public Class TestesImpressao
             Assert.Equal(2, Split(etiquetas, "AURORA 220").Length - 1)
             f.Dispose()
         Next
+    End Sub
+    <Fact>
+    Public Sub Fechar_Venda_sem_a_biblioteca_NFCe_termina_na_mensagem_do_programa()
+        ' A store registered above 2999999, whose support user (VELMEREX) logs in without the vendor's counter-password.
+        Dim f = Iniciar(5000890)
+        Dim faltas As String = Nothing
+        ' Caixa › Fechar Venda: the till's NFC-e files are missing; support accepts and carries on.
+        AoAbrir(Of frmMensagemNFCe)(Sub(m)
+                                        faltas = m.lblTexto.Text
+                                        AoAbrir(Of frmTecladoVirtual)(Sub(t)
+                                                                          t.LookUpEdit1.EditValue = 9
+                                                                          t.txtSenha.Text = "8642"
+                                                                          t.cmdConfirma.PerformClick()
+                                                                      End Sub)
+                                        m.cmdVelmerex.PerformClick()
+                                    End Sub)
+        chamar_formulario(10, 10)
+        Assert.Contains("Arquivo DLL de configuração da biblioteca NFC-e não encontrado.", faltas)
+        ' The sale screen starts the NFC-e library first; without it the program says so and the screen closes.
+        Assert.Contains(Avisos, Function(a) a.Contains("ACBrNFe32"))
+        Assert.DoesNotContain(Application.OpenForms.OfType(Of frmFecharVenda)(), Function(x) x.Visible)
+        f.Dispose()
+    End Sub
+    <Fact>
+    Public Sub Cartao_pelo_TEF_chega_ao_SiTef_e_a_falha_aparece_na_tela_do_TEF()
+        Dim f = Iniciar(Registro, "S")
+        Dim erro As String = Nothing
+        ' Caixa › Outras Operações › Recebimento of 50,00 paid by credit card through TEF (SiTef).
+        AoAbrir(Of frmOperacoesCaixaTipo)(Sub(t) Clicar(t, t.til2))
+        AoAbrir(Of frmOperacoesCaixa)(Sub(o)
+                                          o.CalcEdit1.Value = 50
+                                          o.TextEdit1.Text = "REFORCO DE CAIXA"
+                                          AoAbrir(Of frmEscolherFormaPagto)(Sub(e)
+                                                                                AoAbrir(Of frmTEFValoresVelmerex)(Sub(t)
+                                                                                                                      t.optDC.EditValue = "C"
+                                                                                                                      t.cmdConfirma.PerformClick()
+                                                                                                                      If t.pnlErro.Visible Then erro = t.lblErroTEF.Text
+                                                                                                                      t.SimpleButton1.PerformClick()
+                                                                                                                  End Sub)
+                                                                                e.cmdTEF.PerformClick()
+                                                                                e.cmdSair.PerformClick()
+                                                                            End Sub)
+                                          o.SimpleButton2.PerformClick()
+                                          o.SimpleButton6.PerformClick()
+                                      End Sub)
+        chamar_formulario(10, 40)
+        Assert.True(erro IsNot Nothing, String.Join(" | ", Avisos))
+        Assert.Contains("CliSiTef32I", erro)
+        Assert.Equal(0, S.Tabela("dalrenix", "select * from venda_cabec").Rows.Count)
+        f.Dispose()
     End Sub
 End Class
