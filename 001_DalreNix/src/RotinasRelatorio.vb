@@ -12,9 +12,10 @@ Module RotinasRelatorio
         ctl.SizeF = New SizeF(w, h)
     End Sub
 
-    Public Sub rpt_ligar(ctl As XRControl, campo As String)
+    ' formato: money and dates on bindings ("{0:n2}", "{0:d}").
+    Public Sub rpt_ligar(ctl As XRControl, campo As String, Optional formato As String = "")
         ctl.DataBindings.Clear()
-        ctl.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, campo)})
+        ctl.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, campo, formato)})
     End Sub
 
     Public Function rpt_fonte(tamanho As Single, negrito As Boolean) As DevExpress.Drawing.DXFont
@@ -22,14 +23,14 @@ Module RotinasRelatorio
     End Function
 
     ' campo ("tabela.coluna") binds the text; otherwise texto is printed as it is.
-    Public Function rpt_rotulo(nome As String, x As Single, y As Single, w As Single, h As Single, Optional texto As String = "", Optional campo As String = "", Optional tamanho As Single = 8, Optional negrito As Boolean = False, Optional alinhamento As TextAlignment = TextAlignment.MiddleLeft) As XRLabel
+    Public Function rpt_rotulo(nome As String, x As Single, y As Single, w As Single, h As Single, Optional texto As String = "", Optional campo As String = "", Optional tamanho As Single = 8, Optional negrito As Boolean = False, Optional alinhamento As TextAlignment = TextAlignment.MiddleLeft, Optional formato As String = "") As XRLabel
         Dim lbl As New XRLabel
         rpt_posicionar(lbl, nome, x, y, w, h)
         lbl.Font = rpt_fonte(tamanho, negrito)
         lbl.TextAlignment = alinhamento
         lbl.Multiline = True
         lbl.Text = texto
-        If campo <> "" Then rpt_ligar(lbl, campo)
+        If campo <> "" Then rpt_ligar(lbl, campo, formato)
         Return lbl
     End Function
 

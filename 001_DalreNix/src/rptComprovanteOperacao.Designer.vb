@@ -18,7 +18,7 @@ Partial Class rptComprovanteOperacao
             rpt_rotulo("lblDataHora", 25, 90, 750, 35, , C & "datahora", , , TextAlignment.MiddleCenter),
             rpt_rotulo("lblCapEstacao", 25, 130, 200, 35, "ESTAÇÃO", , , True), rpt_rotulo("lblEstacao", 225, 130, 550, 35, , C & "estacao"),
             rpt_rotulo("lblCapUsuario", 25, 165, 200, 35, "OPERADOR", , , True), rpt_rotulo("lblUsuario", 225, 165, 550, 35, , C & "usuario"),
-            rpt_rotulo("lblCapAbertura", 25, 200, 200, 35, "ABERTURA", , , True), rpt_rotulo("lblAbertura", 225, 200, 350, 35, , C & "dtabre"),
+            rpt_rotulo("lblCapAbertura", 25, 200, 200, 35, "ABERTURA", , , True), rpt_rotulo("lblAbertura", 225, 200, 350, 35, , C & "dtabre", formato:="{0:d}"),
             rpt_rotulo("lblHoraAbertura", 575, 200, 200, 35, , C & "hrabre", , , TextAlignment.MiddleRight),
             rpt_rotulo("lblCapGrupo", 25, 260, 200, 40, "OPERAÇÃO", , , True), lblGrupo,
             rpt_rotulo("lblCapSubGrupo", 25, 300, 200, 40, "MOVIMENTO", , , True), lblSubGrupo,

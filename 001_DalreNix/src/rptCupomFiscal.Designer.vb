@@ -33,7 +33,7 @@ Partial Class rptCupomFiscal
             rpt_faixa(Of GroupHeaderBand)("cabFormas", 45, rpt_rotulo("lblCabForma", 25, 5, 500, 35, "FORMA DE PAGAMENTO", , 7, True),
                 rpt_rotulo("lblCabValor", 525, 5, 250, 35, "VALOR PAGO R$", , 7, True, D)),
             rpt_faixa(Of DetailBand)("detFormas", 40, rpt_rotulo("lblForma", 25, 0, 500, 40, , F & "descricao", 7),
-                rpt_rotulo("lblValorForma", 525, 0, 250, 40, , F & "valor", 7, , D)))
+                rpt_rotulo("lblValorForma", 525, 0, 250, 40, , F & "valor", 7, , D, formato:="{0:n2}")))
         lblCapTotal = rpt_rotulo("lblCapTotal", 25, 5, 450, 45, "TOTAL R$", , 10, True)
         grupoTotal = rpt_faixa(Of GroupFooterBand)("grupoTotal", 55, lblCapTotal, rpt_rotulo("lblTotal", 475, 5, 300, 45, , C & "totalcupom", 10, True, D))
         obsBand = rpt_faixa(Of GroupFooterBand)("obsBand", 110, rpt_rotulo("lblObs", 25, 5, 750, 100, , C & "obssat", 7))

@@ -28,13 +28,13 @@ Partial Class rptPagtoParcela01
             rpt_faixa(Of GroupHeaderBand)("GroupHeader1", 90, lblParcelaTitulo, rpt_rotulo("lblCapContrato", 25, 50, 300, 35, "Contrato / Parcela", , 7, True),
                 rpt_rotulo("lblCapVencimento", 325, 50, 200, 35, "Vencimento", , 7, True), rpt_rotulo("lblCapValor", 525, 50, 250, 35, "Valor R$", , 7, True, D)),
             rpt_faixa(Of DetailBand)("Detail3", 75, rpt_rotulo("lblContrato", 25, 0, 300, 75, , "carne01.ncontrato"),
-                rpt_rotulo("lblVencimento", 325, 0, 200, 40, , "carne01.vencimento"), rpt_rotulo("lblValor", 525, 0, 250, 40, , "carne01.valor", , , D)))
+                rpt_rotulo("lblVencimento", 325, 0, 200, 40, , "carne01.vencimento"), rpt_rotulo("lblValor", 525, 0, 250, 40, , "carne01.valor", , , D, formato:="{0:n2}")))
 
         XrTableCell13 = rpt_celula("XrTableCell13", "Formas de Pagamento", 2, True)
         DetailReport2 = rpt_subrelatorio("DetailReport2", "formaspagamento",
             rpt_faixa(Of GroupHeaderBand)("GroupHeader2", 55, rpt_tabela("XrTable3", 25, 10, 750, 40, rpt_linha(XrTableCell13, rpt_celula("XrTableCell14", "Valor R$", 1, True, D)))),
             rpt_faixa(Of DetailBand)("Detail4", 40, rpt_rotulo("lblForma", 25, 0, 500, 40, , "formaspagamento.descricao"),
-                rpt_rotulo("lblValorForma", 525, 0, 250, 40, , "formaspagamento.valor", , , D)))
+                rpt_rotulo("lblValorForma", 525, 0, 250, 40, , "formaspagamento.valor", , , D, formato:="{0:n2}")))
 
         Bands.AddRange(New Band() {ReportHeader, Detail, DetailReport1, DetailReport2})
         DataMember = "capaparcela"

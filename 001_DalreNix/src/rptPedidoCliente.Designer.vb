@@ -35,8 +35,8 @@ Partial Class rptPedidoCliente
         Detail = rpt_faixa(Of DetailBand)("Detail", 45, rpt_rotulo("lblCabProduto", 25, 0, 400, 40, "Produto", , , True),
             rpt_rotulo("lblCabQtd", 425, 0, 80, 40, "Qtd", , , True, D), lblCabUnitario, lblCabTotal)
 
-        lblUnitario = rpt_rotulo("lblUnitario", 505, 70, 120, 30, , I & "unitario", , , D)
-        lblTotal = rpt_rotulo("lblTotal", 625, 70, 150, 30, , I & "total", , , D)
+        lblUnitario = rpt_rotulo("lblUnitario", 505, 70, 120, 30, , I & "unitario", , , D, formato:="{0:n2}")
+        lblTotal = rpt_rotulo("lblTotal", 625, 70, 150, 30, , I & "total", , , D, formato:="{0:n2}")
         lblLinhaDesconto = rpt_rotulo("lblLinhaDesconto", 25, 100, 750, 30, , I & "linhadesconto", 7)
         detItens = rpt_faixa(Of DetailBand)("detItens", 130,
             rpt_rotulo("lblCodigo", 25, 0, 250, 35, , I & "codigo"),
@@ -57,11 +57,11 @@ Partial Class rptPedidoCliente
         GroupFooter2 = rpt_faixa(Of GroupFooterBand)("GroupFooter2", 90, rpt_rotulo("lblAutoriza", 25, 20, 750, 60, "Troca autorizada por: ______________________", , , , M))
 
         lblCapBruto = rpt_rotulo("lblCapBruto", 25, 45, 450, 35, "Valor bruto R$")
-        lblValorBruto = rpt_rotulo("lblValorBruto", 475, 45, 300, 35, , C & "valorbruto", , , D)
+        lblValorBruto = rpt_rotulo("lblValorBruto", 475, 45, 300, 35, , C & "valorbruto", , , D, formato:="{0:n2}")
         lblCapDesconto = rpt_rotulo("lblCapDesconto", 25, 80, 450, 35, "Desconto R$")
-        lblDesconto = rpt_rotulo("lblDesconto", 475, 80, 300, 35, , C & "vldesconto", , , D)
+        lblDesconto = rpt_rotulo("lblDesconto", 475, 80, 300, 35, , C & "vldesconto", , , D, formato:="{0:n2}")
         lblCapTotal = rpt_rotulo("lblCapTotal", 25, 115, 450, 45, "Total R$", , 10, True)
-        lblValorTotal = rpt_rotulo("lblValorTotal", 475, 115, 300, 45, , C & "vltotal", 10, True, D)
+        lblValorTotal = rpt_rotulo("lblValorTotal", 475, 115, 300, 45, , C & "vltotal", 10, True, D, formato:="{0:n2}")
         GroupFooter3 = rpt_faixa(Of GroupFooterBand)("GroupFooter3", 170, rpt_rotulo("lblCapPecas", 25, 5, 450, 35, "Peças"),
             rpt_rotulo("lblPecas", 475, 5, 300, 35, , C & "qtdtotal", , , D), lblCapBruto, lblValorBruto, lblCapDesconto, lblDesconto, lblCapTotal, lblValorTotal)
         GroupFooter5 = rpt_faixa(Of GroupFooterBand)("GroupFooter5", 130, rpt_rotulo("lblObs", 25, 10, 750, 110, , C & "ObsPedidoVenda", 7))
@@ -73,7 +73,7 @@ Partial Class rptPedidoCliente
             rpt_rotulo("lblCep", 25, 180, 750, 35, , C & "cepcliente"),
             rpt_rotulo("lblCelular", 25, 215, 750, 35, , C & "celularcliente"))
         GroupFooter7 = rpt_faixa(Of GroupFooterBand)("GroupFooter7", 90, rpt_rotulo("lblPecas7", 25, 5, 750, 35, , C & "qtdtotal"),
-            rpt_rotulo("lblCapTotal7", 25, 40, 450, 45, "Total R$", , 10, True), rpt_rotulo("lblTotal7", 475, 40, 300, 45, , C & "vltotal", 10, True, D))
+            rpt_rotulo("lblCapTotal7", 25, 40, 450, 45, "Total R$", , 10, True), rpt_rotulo("lblTotal7", 475, 40, 300, 45, , C & "vltotal", 10, True, D, formato:="{0:n2}"))
         For Each faixa In {GroupFooter1, GroupFooter2, GroupFooter6, GroupFooter7}
             faixa.Visible = False
         Next

@@ -22,8 +22,8 @@ Partial Class rptPedidoCompra
             rpt_rotulo("lblCapCusto", 2465, 0, 170, 40, "Custo", , , True, D), rpt_rotulo("lblCapTotal", 2635, 0, 290, 40, "Total", , , True, D))
         detItens = rpt_faixa(Of DetailBand)("detItens", 85, rpt_rotulo("lblModelo", 25, 0, 550, 80, , "item.modelo"),
             rpt_rotulo("lblCor", 575, 0, 300, 80, , "item.cor"), rpt_rotulo("lblQtd", 2175, 0, 120, 80, , "item.qtd", , , D),
-            rpt_rotulo("lblBruto", 2295, 0, 170, 80, , "item.precobruto", , , D), rpt_rotulo("lblCusto", 2465, 0, 170, 80, , "item.precocusto", , , D),
-            rpt_rotulo("lblTotal", 2635, 0, 290, 80, , "item.precototal", , , D))
+            rpt_rotulo("lblBruto", 2295, 0, 170, 80, , "item.precobruto", , , D, formato:="{0:n2}"), rpt_rotulo("lblCusto", 2465, 0, 170, 80, , "item.precocusto", , , D, formato:="{0:n2}"),
+            rpt_rotulo("lblTotal", 2635, 0, 290, 80, , "item.precototal", , , D, formato:="{0:n2}"))
         For t = 1 To 20
             Dim col = Format(t, "00")
             detItens.Controls.AddRange(New XRControl() {rpt_rotulo("lblN" & col, 810 + t * 65, 0, 65, 40, , "item.n" & col, 7, True, M),

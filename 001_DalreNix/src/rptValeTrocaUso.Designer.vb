@@ -12,7 +12,7 @@ Partial Class rptValeTrocaUso
         lblCapValor = rpt_rotulo("lblCapValor", 25, 125, 300, 40, "Valor do vale:")
         ReportHeader = rpt_faixa(Of ReportHeaderBand)("ReportHeader", 500, lblTitulo,
             rpt_rotulo("lblCapNumeroUso", 25, 85, 300, 40, "Vale nº:"), rpt_rotulo("lblNumeroUso", 325, 85, 450, 40, , V & "numerouso", 10, True),
-            lblCapValor, rpt_rotulo("lblValor", 325, 125, 450, 40, , V & "valor", 10, True),
+            lblCapValor, rpt_rotulo("lblValor", 325, 125, 450, 40, , V & "valor", 10, True, formato:="{0:n2}"),
             rpt_rotulo("lblCapValorUso", 25, 165, 300, 40, "Valor utilizado:"), rpt_rotulo("lblValorUso", 325, 165, 450, 40, , V & "valoruso", 10, True),
             rpt_rotulo("lblCapEmissao", 25, 205, 300, 40, "Emissão:"), rpt_rotulo("lblEmissao", 325, 205, 450, 40, , V & "emissao"),
             rpt_rotulo("lblCapValidadeUso", 25, 245, 300, 40, "Validade:"), rpt_rotulo("lblValidadeUso", 325, 245, 450, 40, , V & "validadeuso"),
