@@ -170,6 +170,11 @@ Namespace DevExpress.XtraPrinting
                 Dim client As New RectangleF(m.Left * k, m.Top * k, w - (m.Left + m.Right) * k, h - (m.Top + m.Bottom) * k)
                 Dim chart = TryCast(Component, DevExpress.XtraCharts.ChartControl)
                 If ctl Is Nothing Then Return
+                Dim dg = Grade(ctl)
+                If dg IsNot Nothing Then
+                    PrintGrid(g, dg, client, CInt(w), CInt(h))
+                    Return
+                End If
                 Dim sz = ctl.Size
                 If chart Is Nothing OrElse chart.OptionsPrint.SizeMode = DevExpress.XtraCharts.Printing.PrintSizeMode.Stretch Then sz = New Size(CInt(client.Width * 96 / PrintingSystem.Dpi), CInt(client.Height * 96 / PrintingSystem.Dpi))
                 Using b As New Bitmap(Math.Max(1, sz.Width), Math.Max(1, sz.Height))
@@ -185,6 +190,38 @@ Namespace DevExpress.XtraPrinting
                 End Using
             End Using
         End Sub
+        ' A grid (a GridControl holds a DataGridView) prints as a table: its visible columns and the rows shown, page after page.
+        Private Shared Function Grade(c As Control) As DataGridView
+            Return If(TryCast(c, DataGridView), c.Controls.Cast(Of Control)().Select(AddressOf Grade).FirstOrDefault(Function(x) x IsNot Nothing))
+        End Function
+
+        Private Sub PrintGrid(g As Graphics, d As DataGridView, client As RectangleF, w As Integer, h As Integer)
+            Dim cols = d.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+            Dim tw = Math.Max(1, cols.Sum(Function(c) c.Width)), y = client.Y, extra As New List(Of Graphics)
+            Using f As New Font(d.Font.FontFamily, d.Font.SizeInPoints * PrintingSystem.Dpi / 72, GraphicsUnit.Pixel), fb As New Font(f, FontStyle.Bold)
+                Dim rh = f.GetHeight(g) * 1.4F
+                Dim linha = Sub(textos As String(), fonte As Font)
+                                If y + rh > client.Bottom AndAlso y > client.Y Then
+                                    g = _ps.AddPage(w, h) : extra.Add(g) : y = client.Y
+                                End If
+                                Dim x = client.X
+                                For i = 0 To cols.Count - 1
+                                    Dim r As New RectangleF(x, y, client.Width * cols(i).Width / tw, rh)
+                                    XpDraw.Borders(g, r, BorderSide.All, Color.Black)
+                                    XpDraw.Text(g, textos(i), fonte, RectangleF.Inflate(r, -4, 0), TextAlignment.MiddleLeft, False, 0, Color.Black)
+                                    x += r.Width
+                                Next
+                                _ps.AddText(String.Join(" | ", textos))
+                                y += rh
+                            End Sub
+                linha(cols.Select(Function(c) c.HeaderText).ToArray(), fb)
+                For Each row As DataGridViewRow In d.Rows
+                    If Not row.IsNewRow AndAlso row.Visible Then linha(cols.Select(Function(c) Convert.ToString(row.Cells(c.Index).FormattedValue)).ToArray(), f)
+                Next
+            End Using
+            extra.ForEach(Sub(x) x.Dispose())
+        End Sub
+
         Public Sub ShowPreview()
             If _ps.Pages.Count = 0 Then CreateDocument()
             _ps.ShowPreview()
