@@ -4,7 +4,7 @@ Imports System.IO
 Imports DalreNix
 
 ' A till station (CX1, type 4) of an activated store with its catalogue, an open till and the head office's databases.
-Public Class LojaCaixa
+Public Class LojaParaImpressao
     Implements IDisposable
     Public ReadOnly S As New Servidores()
     Private ReadOnly _retaguardas As New HashSet(Of Integer)
@@ -64,16 +64,17 @@ Public Class LojaCaixa
 End Class
 
 Public Class TestesImpressao
-    Implements IClassFixture(Of LojaCaixa), IDisposable
-    Private ReadOnly L As LojaCaixa, S As Servidores
+    Implements IClassFixture(Of LojaParaImpressao), IDisposable
+    Private ReadOnly L As LojaParaImpressao, S As Servidores
     Private ReadOnly Avisos As New List(Of String)
     Private Const Registro As Integer = 1000640
     Private ReadOnly _respostas As New Timer With {.Interval = 100}
 
-    Public Sub New(l As LojaCaixa)
+    Public Sub New(l As LojaParaImpressao)
         Me.L = l : S = l.S
         Directory.SetCurrentDirectory(S.Pasta)
         If Directory.Exists("Relatorios") Then Directory.Delete("Relatorios", True)
+        S.Executar("dalrenix", "update pedido_cabec set cod_status=1")
         VariaveisPublicas.wc_ipDataCenter = "127.0.0.1:" & (S.Porta + 1)
         ' The program's messages are read and closed as they come; confirmations are answered Yes.
         AddHandler _respostas.Tick, Sub()
@@ -91,6 +92,7 @@ Public Class TestesImpressao
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _respostas.Dispose()
+        stNFCe.loginvelmerexpendencias = False
         For Each f In Application.OpenForms.OfType(Of Form)().ToList()
             f.Dispose()
         Next
@@ -127,6 +129,20 @@ Public Class TestesImpressao
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {DirectCast(x, Button)}, Botoes(x)))
     End Function
 
+    ' Picks order codigo in the order look-up the program opens next (Selecionar, or Imprimir for a print).
+    Private Shared Sub EscolherPedido(codigo As Integer, Optional imprimir As Boolean = False)
+        AoAbrir(Of frmConsultaPedidoCliente)(Sub(c)
+                                                 c.GridView1.FocusedRowHandle = Enumerable.Range(0, c.GridView1.RowCount).First(Function(r) c.GridView1.GetRowCellValue(r, "codigo") = codigo)
+                                                 If Not imprimir Then
+                                                     Clicar(c, c.navSelecionar)
+                                                     Return
+                                                 End If
+                                                 AoAbrir(Of frmImprimePedidoCliente)(Sub(i) i.cmdImprimir.PerformClick())
+                                                 Clicar(c, c.navImprimir)
+                                                 Clicar(c, c.navSair)
+                                             End Sub)
+    End Sub
+
     ' The preview the program opened: its Imprimir button writes the pages, then it is closed.
     Private Shared Sub ImprimirVisualizacao()
         Dim v = Application.OpenForms.OfType(Of Form)().Last(Function(x) x.Name = "ReportPreview")
@@ -148,12 +164,7 @@ Public Class TestesImpressao
         S.Executar("DB" & Registro, "insert into valetrocaparametros (tipoperiodo,periodo) values (1,30)")
         Dim f = Iniciar(Registro)
         ' Pedidos › Consulta: the sale's order is printed (customer's copy).
-        AoAbrir(Of frmConsultaPedidoCliente)(Sub(c)
-                                                 c.GridView1.FocusedRowHandle = Enumerable.Range(0, c.GridView1.RowCount).First(Function(r) c.GridView1.GetRowCellValue(r, "codigo") = 501)
-                                                 AoAbrir(Of frmImprimePedidoCliente)(Sub(i) i.cmdImprimir.PerformClick())
-                                                 Clicar(c, c.navImprimir)
-                                                 Clicar(c, c.navSair)
-                                             End Sub)
+        EscolherPedido(501, True)
         chamar_formulario(30, 20)
         Dim pedido = Impresso("rptPedidoCliente")
         For Each t In {"LJ7", "PEDIDO DE VENDA", "N. 501", Format(Today, "d"), "ANA PAULA", "JOANA", "AURORA 220", "SOLARIS", "CARAMELO 37", "7891234567895", Format(49.9, "n2"), Format(99.8, "n2"), Format(10, "n2"), Format(89.8, "n2")}
@@ -161,10 +172,7 @@ Public Class TestesImpressao
         Next
         ' Caixa › Vale & Troca › Emitir: the exchange order 502 is picked in the look-up, the customer is typed.
         AoAbrir(Of frmValeTrocaEmitir)(Sub(v)
-                                           AoAbrir(Of frmConsultaPedidoCliente)(Sub(c)
-                                                                                    c.GridView1.FocusedRowHandle = Enumerable.Range(0, c.GridView1.RowCount).First(Function(r) c.GridView1.GetRowCellValue(r, "codigo") = 502)
-                                                                                    Clicar(c, c.navSelecionar)
-                                                                                End Sub)
+                                           EscolherPedido(502)
                                            v.SimpleButton1.PerformClick()
                                            v.txtCliente.Text = "CARLA NUNES"
                                            v.txtCPF.Text = "123.456.789-09"
@@ -178,6 +186,30 @@ Public Class TestesImpressao
             Assert.Contains(t, vale)
         Next
         Assert.True(2 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=502").Rows(0)(0)), String.Join(" | ", Avisos))
+    End Sub
+
+    <Fact>
+    Public Sub Vale_troca_recusado_sem_saldo_ou_com_CPF_invalido_nao_grava_nem_imprime()
+        L.Retaguarda(Registro)
+        Dim vales = S.Tabela("DB" & Registro, "select * from valetroca").Rows.Count
+        Dim f = Iniciar(Registro)
+        AoAbrir(Of frmValeTrocaEmitir)(Sub(v)
+                                           ' A sale (positive total) leaves nothing to exchange; the exchange order then gets a bad CPF.
+                                           EscolherPedido(501)
+                                           v.SimpleButton1.PerformClick()
+                                           EscolherPedido(502)
+                                           v.SimpleButton1.PerformClick()
+                                           v.txtCliente.Text = "CARLA NUNES"
+                                           v.txtCPF.Text = "123.456.789-00"
+                                           v.cmdConfirma.PerformClick()
+                                           v.SimpleButton6.PerformClick()
+                                       End Sub)
+        chamar_formulario(10, 50, 1)
+        Assert.Equal({"Pedido não tem Saldo para Emitir Vale Troca.", "CPF inválido."}, Avisos)
+        Assert.Equal(vales, S.Tabela("DB" & Registro, "select * from valetroca").Rows.Count)
+        Assert.True(1 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=502").Rows(0)(0)))
+        Assert.False(Directory.Exists(Path.Combine(S.Pasta, "Relatorios")))
+        f.Dispose()
     End Sub
 
     <Fact>
