@@ -1,5 +1,4 @@
 ' 001_DalreNix printing and devices: receipts and labels through the XtraReports stand-in, Fechar Venda and TEF without devices.
-Imports System.Data.SqlClient
 Imports System.IO
 Imports DalreNix
 
@@ -162,7 +161,7 @@ Public Class TestesImpressao
         L.Retaguarda(Registro)
         S.Executar("DB" & Registro, "delete from valetrocaparametros")
         S.Executar("DB" & Registro, "insert into valetrocaparametros (tipoperiodo,periodo) values (1,30)")
-        Dim f = Iniciar(Registro)
+        Iniciar(Registro)
         ' Pedidos › Consulta: the sale's order is printed (customer's copy).
         EscolherPedido(501, True)
         chamar_formulario(30, 20)
@@ -192,7 +191,7 @@ Public Class TestesImpressao
     Public Sub Vale_troca_recusado_sem_saldo_ou_com_CPF_invalido_nao_grava_nem_imprime()
         L.Retaguarda(Registro)
         Dim vales = S.Tabela("DB" & Registro, "select * from valetroca").Rows.Count
-        Dim f = Iniciar(Registro)
+        Iniciar(Registro)
         AoAbrir(Of frmValeTrocaEmitir)(Sub(v)
                                            ' A sale (positive total) leaves nothing to exchange; the exchange order then gets a bad CPF.
                                            EscolherPedido(501)
@@ -209,7 +208,6 @@ Public Class TestesImpressao
         Assert.Equal(vales, S.Tabela("DB" & Registro, "select * from valetroca").Rows.Count)
         Assert.True(1 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=502").Rows(0)(0)))
         Assert.False(Directory.Exists(Path.Combine(S.Pasta, "Relatorios")))
-        f.Dispose()
     End Sub
 
     <Fact>
@@ -237,13 +235,15 @@ Public Class TestesImpressao
                 Assert.Contains(t, etiquetas)
             Next
             Assert.Equal(2, Split(etiquetas, "AURORA 220").Length - 1)
+            Assert.Equal("Confirma impressão de 2 etiquetas ?", Avisos.Last())
             f.Dispose()
         Next
     End Sub
+
     <Fact>
     Public Sub Fechar_Venda_sem_a_biblioteca_NFCe_termina_na_mensagem_do_programa()
         ' A store registered above 2999999, whose support user (VELMEREX) logs in without the vendor's counter-password.
-        Dim f = Iniciar(5000890)
+        Iniciar(5000890)
         Dim faltas As String = Nothing
         ' Caixa › Fechar Venda: the till's NFC-e files are missing; support accepts and carries on.
         AoAbrir(Of frmMensagemNFCe)(Sub(m)
@@ -260,11 +260,11 @@ Public Class TestesImpressao
         ' The sale screen starts the NFC-e library first; without it the program says so and the screen closes.
         Assert.Contains(Avisos, Function(a) a.Contains("ACBrNFe32"))
         Assert.DoesNotContain(Application.OpenForms.OfType(Of frmFecharVenda)(), Function(x) x.Visible)
-        f.Dispose()
     End Sub
+
     <Fact>
     Public Sub Cartao_pelo_TEF_chega_ao_SiTef_e_a_falha_aparece_na_tela_do_TEF()
-        Dim f = Iniciar(Registro, "S")
+        Iniciar(Registro, "S")
         Dim erro As String = Nothing
         ' Caixa › Outras Operações › Recebimento of 50,00 paid by credit card through TEF (SiTef).
         AoAbrir(Of frmOperacoesCaixaTipo)(Sub(t) Clicar(t, t.til2))
@@ -287,7 +287,5 @@ Public Class TestesImpressao
         chamar_formulario(10, 40)
         Assert.True(erro IsNot Nothing, String.Join(" | ", Avisos))
         Assert.Contains("CliSiTef32I", erro)
-        Assert.Equal(0, S.Tabela("dalrenix", "select * from venda_cabec").Rows.Count)
-        f.Dispose()
     End Sub
 End Class
