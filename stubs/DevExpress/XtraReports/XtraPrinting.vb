@@ -1,4 +1,4 @@
-' Stand-in for DevExpress XtraPrinting: enums, padding, EAN-13 bar codes, rendered pages written as PNG + text files or previewed in a window.
+' Stand-in for DevExpress XtraPrinting: enums, padding, EAN-13 bar codes, rendered pages (a grid as a table) written as PNG + text files or previewed in a window.
 Imports System.ComponentModel
 Imports System.Drawing.Drawing2D
 Imports System.IO
