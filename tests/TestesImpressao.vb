@@ -1,0 +1,291 @@
+' 001_DalreNix printing and devices: receipts and labels through the XtraReports stand-in, Fechar Venda and TEF without devices.
+Imports System.IO
+Imports DalreNix
+
+' A till station (CX1, type 4) of an activated store with its catalogue, an open till and the head office's databases.
+Public Class LojaParaImpressao
+    Implements IDisposable
+    Public ReadOnly S As New Servidores()
+    Private ReadOnly _retaguardas As New HashSet(Of Integer)
+
+    Public Sub New()
+        Dim fim = "127.0.0.1," & S.Porta
+        Assert.Equal(0, criar_banco_loja.verificar_dalrenixexiste("sa", "sa", fim))
+        Assert.Equal(1, criar_banco_loja.criar_banco_de_dados_dalrenix("sa", "sa", fim))
+        Assert.Equal(1, criar_banco_loja.criar_tabelas_dalrenix("sa", "sa", fim))
+        For Each cmd In {
+            "insert into controle (codigocliente,codigoloja,nlicenca) values (77,3,'5550001112')",
+            "insert into estacao (estacao,tipo,nlicenca,maquina,comunicador) values ('CX1',4,'5550001113',@p0,'N')",
+            "insert into loja (siglaloja,nomeetiqueta,fantasia,razao,titulo_pedido,subtitulo_pedido,vias_pedido) values ('LJ7','MODAS','MODAS CENTRO','MODAS CENTRO LTDA','PEDIDO DE VENDA','LOJA CENTRO',1)",
+            "update parametros set tiposenha='D',fecha_mes=@p1,pausa_comunicacao='S',nomevendedorpedido='S',senhavaletroca='N'",
+            "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (5,60,'MARIA',@p2,0,1,1,0)",
+            "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (9,10,'VELMEREX',@p3,0,1,1,0)",
+            "insert into vendedor (codigo,descricao,cod_loja,ativo) values (4,'JOANA',3,1)",
+            "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo) values (1,'DINHEIRO','DINHEIRO',1,1)",
+            "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo,cod_tef) values (5,'CREDITO TEF','CREDITO',3,1,'00001')",
+            "insert into venda_caixa (cod_usuario,cod_status,estacao,dtabre,hrabre) values (5,0,'CX1',@p4,'08:00')",
+            "insert into nfce_emissor (caixaestacao,cod_regime,razaonfe,cnpj,arquivoINI) values ('CX1',1,'MODAS CENTRO LTDA','11222333000181','[Principal]')",
+            "insert into marca (codigo,descricao,cnpj) values (1,'SOLARIS','11.222.333/0001-81')",
+            "insert into grupo (codigo,descricao) values (1,'CALCADOS')",
+            "insert into genero (codigo,descricao) values (1,'FEMININO')",
+            "insert into categoria (codigo,descricao) values (1,'SANDALIAS')",
+            "insert into subcategoria (codigo,descricao) values (1,'RASTEIRA')",
+            "insert into colecao (codigo,descricao) values (1,'VERAO')",
+            "insert into tamanho (codigo,descricao,ordem) values (1,'37',1)",
+            "insert into unidade (codigo,descricao,fracionado) values (1,'PR',0)",
+            "insert into modelo (codigo,descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,cod_subcategoria,cod_colecao,cod_unidade,ativo,grade_vitrine) values (10,'AURORA 220',1,1,1,1,1,1,1,1,'34/39')",
+            "insert into modelo_cor (codigo,cod_modelo,cod_cor,cor_aux,precovenda,precovendainicial,precoanterior,precoparcelado) values (100,10,1,'CARAMELO',89.9,120,99.9,0)",
+            "insert into produto (codigo,cod_modelocor,cod_tamanho,codbarras,codproprio) values (1000,100,1,'7891234567895','AUR37')",
+            "insert into etiquetas (codigo,descricao,ativo,outras) values (2,'BLOCO 30X95',1,0)",
+            "insert into etiquetas (codigo,descricao,ativo,outras) values (28,'ZALBEMEX',1,0)",
+            "insert into venda_movimento (codigo,descricao,cod_tipo,ativo,IDmovimento) values (7,'REFORCO',5,1,'')",
+            "insert into pedido_cabec (codigo,data,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,tipoautorizatroca,cod_pedidomp,horapedido) values (501,@p4,'ANA PAULA',4,1,1,99.8,10,89.8,0,0,'10:15')",
+            "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (501,1000,2,49.9,5,44.9,89.8,'V',0)",
+            "insert into pedido_cabec (codigo,data,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,tipoautorizatroca,cod_pedidomp,horapedido) values (502,@p4,'',4,1,2,-49.9,0,-49.9,0,0,'11:30')",
+            "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (502,1000,1,49.9,0,49.9,49.9,'T',0)"}
+            S.Executar("dalrenix", cmd, SystemInformation.ComputerName, Today.ToString("MMyyyy"), Senhas.criptografa("4321", "0005"), Senhas.criptografa("8642", "0009"), Today)
+        Next
+    End Sub
+
+    ' The head office's database DB<registro> from its script (once per registration).
+    Public Sub Retaguarda(registro As Integer)
+        If Not _retaguardas.Add(registro) Then Return
+        S.Executar("master", "create database DB" & registro)
+        Dim script = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../001_DalreNix/src/Sql/retaguarda.sql"))
+        For Each lote In Text.RegularExpressions.Regex.Split(script, "^GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+            If lote.Trim() <> "" Then S.Executar("DB" & registro, lote)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        S.Dispose()
+    End Sub
+End Class
+
+Public Class TestesImpressao
+    Implements IClassFixture(Of LojaParaImpressao), IDisposable
+    Private ReadOnly L As LojaParaImpressao, S As Servidores
+    Private ReadOnly Avisos As New List(Of String)
+    Private Const Registro As Integer = 1000640
+    Private ReadOnly _respostas As New Timer With {.Interval = 100}
+
+    Public Sub New(l As LojaParaImpressao)
+        Me.L = l : S = l.S
+        Directory.SetCurrentDirectory(S.Pasta)
+        If Directory.Exists("Relatorios") Then Directory.Delete("Relatorios", True)
+        S.Executar("dalrenix", "update pedido_cabec set cod_status=1")
+        VariaveisPublicas.wc_ipDataCenter = "127.0.0.1:" & (S.Porta + 1)
+        ' The program's messages are read and closed as they come; confirmations are answered Yes.
+        AddHandler _respostas.Tick, Sub()
+                                        For Each m In Application.OpenForms.OfType(Of frmMensagem)().Where(Function(x) x.Visible).ToList()
+                                            Avisos.Add(m.LabelControl1.Text)
+                                            m.SimpleButton1.PerformClick()
+                                        Next
+                                        For Each c In Application.OpenForms.OfType(Of frmConfirma)().Where(Function(x) x.Visible).ToList()
+                                            Avisos.Add(c.LabelControl1.Text)
+                                            c.cmdSim.PerformClick()
+                                        Next
+                                    End Sub
+        _respostas.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _respostas.Dispose()
+        stNFCe.loginvelmerexpendencias = False
+        For Each f In Application.OpenForms.OfType(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    ' Starts the store program as the user does (frmIncial, login of MARIA) for the store registered as registro.
+    Private Function Iniciar(registro As Integer, Optional usaTEF As String = "N") As frmIncial
+        S.Executar("dalrenix", "delete from conexao")
+        S.Executar("dalrenix", "insert into conexao (tipo_conexao,endereco_banco,porta_banco,nome_banco,usuario_banco,senha_banco) values (0,'127.0.0.1',@p0,@p1,'sa',@p2)", S.Porta.ToString(), registro, Senhas.criptografa("sa", ""))
+        Dim px = File.ReadAllText(Path.Combine(S.Pasta, "parametros.xml"))
+        px = Text.RegularExpressions.Regex.Replace(px, "<usaTEF>.</usaTEF>", "<usaTEF>" & usaTEF & "</usaTEF>").Replace("<duasinstancias>N<", "<duasinstancias>S<")
+        File.WriteAllText(Path.Combine(S.Pasta, "parametros.xml"), px)
+        File.WriteAllText(Path.Combine(S.Pasta, "parametros_tef.xml"), "<dsLocal xmlns=""http://tempuri.org/dsLocal.xsd""><parametros_tef><host>127.0.0.1</host><loja>00000000</loja><terminal>SE000001</terminal><cnpjvelmerex>11222333000181</cnpjvelmerex><cnpjcliente>11222333000181</cnpjcliente><tipo>2</tipo><adm>1</adm></parametros_tef></dsLocal>")
+        AoAbrir(Of frmTecladoVirtual)(Sub(t)
+                                          t.LookUpEdit1.EditValue = 5
+                                          t.txtSenha.Text = "4321"
+                                          t.cmdConfirma.PerformClick()
+                                      End Sub)
+        Dim f = Global.My.MyProject.Forms.frmIncial
+        f.Show()
+        Application.DoEvents()
+        Assert.False(f.IsDisposed, String.Join(" | ", Avisos))
+        Return f
+    End Function
+
+    ' Clicks the on-screen button the stand-in shows for a nav link or a tile.
+    Private Shared Sub Clicar(raiz As Control, item As Object)
+        Dim nav = TryCast(item, DevExpress.XtraNavBar.NavBarItem)
+        Dim b = Botoes(raiz).First(Function(x) x.Tag Is item OrElse (nav IsNot Nothing AndAlso x.Text = nav.Caption.Replace("&", "&&")))
+        b.PerformClick()
+    End Sub
+
+    Private Shared Function Botoes(c As Control) As IEnumerable(Of Button)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {DirectCast(x, Button)}, Botoes(x)))
+    End Function
+
+    ' Picks order codigo in the order look-up the program opens next (Selecionar, or Imprimir for a print).
+    Private Shared Sub EscolherPedido(codigo As Integer, Optional imprimir As Boolean = False)
+        AoAbrir(Of frmConsultaPedidoCliente)(Sub(c)
+                                                 c.GridView1.FocusedRowHandle = Enumerable.Range(0, c.GridView1.RowCount).First(Function(r) c.GridView1.GetRowCellValue(r, "codigo") = codigo)
+                                                 If Not imprimir Then
+                                                     Clicar(c, c.navSelecionar)
+                                                     Return
+                                                 End If
+                                                 AoAbrir(Of frmImprimePedidoCliente)(Sub(i) i.cmdImprimir.PerformClick())
+                                                 Clicar(c, c.navImprimir)
+                                                 Clicar(c, c.navSair)
+                                             End Sub)
+    End Sub
+
+    ' The preview the program opened: its Imprimir button writes the pages, then it is closed.
+    Private Shared Sub ImprimirVisualizacao()
+        Dim v = Application.OpenForms.OfType(Of Form)().Last(Function(x) x.Name = "ReportPreview")
+        v.Controls.OfType(Of ToolStrip)().First().Items("btnImprimir").PerformClick()
+        v.Dispose()
+    End Sub
+
+    ' Text of the last print of a report class (stand-in output: Relatorios\<class>_NNN.txt).
+    Private Function Impresso(relatorio As String) As String
+        Dim arq = Directory.GetFiles(Path.Combine(S.Pasta, "Relatorios"), relatorio & "_*.txt").OrderBy(Function(x) x).LastOrDefault()
+        Assert.True(arq IsNot Nothing, relatorio & " não foi impresso; avisos: " & String.Join(" | ", Avisos))
+        Return File.ReadAllText(arq)
+    End Function
+
+    <Fact>
+    Public Sub Recibos_pedido_de_venda_e_vale_troca_saem_com_os_dados_do_caixa()
+        L.Retaguarda(Registro)
+        S.Executar("DB" & Registro, "delete from valetrocaparametros")
+        S.Executar("DB" & Registro, "insert into valetrocaparametros (tipoperiodo,periodo) values (1,30)")
+        Iniciar(Registro)
+        ' Pedidos › Consulta: the sale's order is printed (customer's copy).
+        EscolherPedido(501, True)
+        chamar_formulario(30, 20)
+        Dim pedido = Impresso("rptPedidoCliente")
+        For Each t In {"LJ7", "PEDIDO DE VENDA", "N. 501", Format(Today, "d"), "ANA PAULA", "JOANA", "AURORA 220", "SOLARIS", "CARAMELO 37", "7891234567895", Format(49.9, "n2"), Format(99.8, "n2"), Format(10, "n2"), Format(89.8, "n2")}
+            Assert.Contains(t, pedido)
+        Next
+        ' Caixa › Vale & Troca › Emitir: the exchange order 502 is picked in the look-up, the customer is typed.
+        AoAbrir(Of frmValeTrocaEmitir)(Sub(v)
+                                           EscolherPedido(502)
+                                           v.SimpleButton1.PerformClick()
+                                           v.txtCliente.Text = "CARLA NUNES"
+                                           v.txtCPF.Text = "123.456.789-09"
+                                           v.cmdConfirma.PerformClick()
+                                       End Sub)
+        chamar_formulario(10, 50, 1)
+        ImprimirVisualizacao()
+        Dim vale = Impresso("rptValeTroca")
+        Dim numero = S.Tabela("DB" & Registro, "select numero from valetroca").Rows(0)(0)
+        For Each t In {"VALE TROCA", "MODAS CENTRO", numero.ToString(), "R$ " & Format(49.9, "n2"), "CARLA NUNES", "123.*****-09", "JOANA", Format(Today.AddDays(30), "d")}
+            Assert.Contains(t, vale)
+        Next
+        Assert.True(2 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=502").Rows(0)(0)), String.Join(" | ", Avisos))
+    End Sub
+
+    <Fact>
+    Public Sub Vale_troca_recusado_sem_saldo_ou_com_CPF_invalido_nao_grava_nem_imprime()
+        L.Retaguarda(Registro)
+        Dim vales = S.Tabela("DB" & Registro, "select * from valetroca").Rows.Count
+        Iniciar(Registro)
+        AoAbrir(Of frmValeTrocaEmitir)(Sub(v)
+                                           ' A sale (positive total) leaves nothing to exchange; the exchange order then gets a bad CPF.
+                                           EscolherPedido(501)
+                                           v.SimpleButton1.PerformClick()
+                                           EscolherPedido(502)
+                                           v.SimpleButton1.PerformClick()
+                                           v.txtCliente.Text = "CARLA NUNES"
+                                           v.txtCPF.Text = "123.456.789-00"
+                                           v.cmdConfirma.PerformClick()
+                                           v.SimpleButton6.PerformClick()
+                                       End Sub)
+        chamar_formulario(10, 50, 1)
+        Assert.Equal({"Pedido não tem Saldo para Emitir Vale Troca.", "CPF inválido."}, Avisos)
+        Assert.Equal(vales, S.Tabela("DB" & Registro, "select * from valetroca").Rows.Count)
+        Assert.True(1 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=502").Rows(0)(0)))
+        Assert.False(Directory.Exists(Path.Combine(S.Pasta, "Relatorios")))
+    End Sub
+
+    <Fact>
+    Public Sub Etiquetas_de_duas_lojas_saem_cada_uma_no_seu_layout()
+        ' Registration, label type chosen, report class and the store's de/por wording (Impressao.gerar_tabela_etiquetas).
+        For Each loja In {Tuple.Create(2073730, 2, "rptEtiquetaBloco30x95", "de R$ ", "por R$ "), Tuple.Create(2054000, 28, "rptZalbemex1", "DE R$ ", "POR R$ ")}
+            L.Retaguarda(loja.Item1)
+            Dim f = Iniciar(loja.Item1)
+            ' Gerencial › Impressão › Etiquetas de Produtos: two labels of one product, the store's layout chosen.
+            AoAbrir(Of frmImprimeEtiquetaVariado)(Sub(e)
+                                                      e.txtProduto.Text = "7891234567895"
+                                                      e.spQtd.Value = 2
+                                                      e.cmdIncluirProduto.PerformClick()
+                                                      AoAbrir(Of frmSelecionarTipoEtiqueta)(Sub(t)
+                                                                                                t.LookUpEdit1.EditValue = loja.Item2
+                                                                                                t.cmdConfirma.PerformClick()
+                                                                                            End Sub)
+                                                      Clicar(e, e.navImprimirA4)
+                                                      ImprimirVisualizacao()
+                                                      Clicar(e, e.navSair)
+                                                  End Sub)
+            chamar_formulario(20, 60)
+            Dim etiquetas = Impresso(loja.Item3)
+            For Each t In {"LJ7", "AURORA 220", "SOLARIS", loja.Item4 & Format(120, "n2"), loja.Item5 & Format(89.9, "n2")}
+                Assert.Contains(t, etiquetas)
+            Next
+            Assert.Equal(2, Split(etiquetas, "AURORA 220").Length - 1)
+            Assert.Equal("Confirma impressão de 2 etiquetas ?", Avisos.Last())
+            f.Dispose()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Fechar_Venda_sem_a_biblioteca_NFCe_termina_na_mensagem_do_programa()
+        ' A store registered above 2999999, whose support user (VELMEREX) logs in without the vendor's counter-password.
+        Iniciar(5000890)
+        Dim faltas As String = Nothing
+        ' Caixa › Fechar Venda: the till's NFC-e files are missing; support accepts and carries on.
+        AoAbrir(Of frmMensagemNFCe)(Sub(m)
+                                        faltas = m.lblTexto.Text
+                                        AoAbrir(Of frmTecladoVirtual)(Sub(t)
+                                                                          t.LookUpEdit1.EditValue = 9
+                                                                          t.txtSenha.Text = "8642"
+                                                                          t.cmdConfirma.PerformClick()
+                                                                      End Sub)
+                                        m.cmdVelmerex.PerformClick()
+                                    End Sub)
+        chamar_formulario(10, 10)
+        Assert.Contains("Arquivo DLL de configuração da biblioteca NFC-e não encontrado.", faltas)
+        ' The sale screen starts the NFC-e library first; without it the program says so and the screen closes.
+        Assert.Contains(Avisos, Function(a) a.Contains("ACBrNFe32"))
+        Assert.DoesNotContain(Application.OpenForms.OfType(Of frmFecharVenda)(), Function(x) x.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Cartao_pelo_TEF_chega_ao_SiTef_e_a_falha_aparece_na_tela_do_TEF()
+        Iniciar(Registro, "S")
+        Dim erro As String = Nothing
+        ' Caixa › Outras Operações › Recebimento of 50,00 paid by credit card through TEF (SiTef).
+        AoAbrir(Of frmOperacoesCaixaTipo)(Sub(t) Clicar(t, t.til2))
+        AoAbrir(Of frmOperacoesCaixa)(Sub(o)
+                                          o.CalcEdit1.Value = 50
+                                          o.TextEdit1.Text = "REFORCO DE CAIXA"
+                                          AoAbrir(Of frmEscolherFormaPagto)(Sub(e)
+                                                                                AoAbrir(Of frmTEFValoresVelmerex)(Sub(t)
+                                                                                                                      t.optDC.EditValue = "C"
+                                                                                                                      t.cmdConfirma.PerformClick()
+                                                                                                                      If t.pnlErro.Visible Then erro = t.lblErroTEF.Text
+                                                                                                                      t.SimpleButton1.PerformClick()
+                                                                                                                  End Sub)
+                                                                                e.cmdTEF.PerformClick()
+                                                                                e.cmdSair.PerformClick()
+                                                                            End Sub)
+                                          o.SimpleButton2.PerformClick()
+                                          o.SimpleButton6.PerformClick()
+                                      End Sub)
+        chamar_formulario(10, 40)
+        Assert.True(erro IsNot Nothing, String.Join(" | ", Avisos))
+        Assert.Contains("CliSiTef32I", erro)
+    End Sub
+End Class
