@@ -265,6 +265,8 @@ Public Class TestesImpressao
     <Fact>
     Public Sub Cartao_pelo_TEF_chega_ao_SiTef_e_a_falha_aparece_na_tela_do_TEF()
         Iniciar(Registro, "S")
+        ' The start configures SiTef once (TEF_inicializa): without the library it says so and goes on.
+        Assert.Contains(Avisos, Function(a) a.Contains("CliSiTef32I"))
         Dim erro As String = Nothing
         ' Caixa › Outras Operações › Recebimento of 50,00 paid by credit card through TEF (SiTef).
         AoAbrir(Of frmOperacoesCaixaTipo)(Sub(t) Clicar(t, t.til2))

@@ -197,6 +197,8 @@ Partial Public Class frmIncial
                 erro_comum("Erro ao ler arquivo de configuração do TEF (parametros_tef.xml).")
                 Return False
             End Try
+            ' SiTef (type 2) is configured once a start, through the form's TEFClasse; a failure shows its error.
+            If stParametrosTEF.tipo = 2 Then TEFClasse.TEF_inicializa()
         End If
 
         ' Only a till keeps the NFC-e emitter (and its library INI) in memory.
