@@ -251,20 +251,20 @@ GO
 
 create table clientes_configura (
     codigo int identity(1,1) primary key,
-    codecivil int,
-    codgrupo1 int,
-    codgrupo2 int,
-    codsexo int,
+    codecivil varchar(1),
+    codgrupo1 varchar(1),
+    codgrupo2 varchar(1),
+    codsexo varchar(1),
     descricaogrupo1 varchar(30),
     descricaogrupo2 varchar(30),
-    diames varchar(100),
-    email varchar(100),
+    diames varchar(1),
+    email varchar(1),
     endereco varchar(1),
-    fonecelular varchar(20),
-    fonecom varchar(20),
-    foneres varchar(20),
-    nascimento date,
-    obs varchar(max)
+    fonecelular varchar(1),
+    fonecom varchar(1),
+    foneres varchar(1),
+    nascimento varchar(1),
+    obs varchar(1)
 )
 GO
 
