@@ -25,6 +25,12 @@ Public Class Retaguarda
                 lote.Clear()
             End If
         Next
+        ' The head office's store (code 1) and the customer register's settings and lists.
+        For Each c In {"loja (fantasia,ativo,siglaloja) values ('CENTRO',1,'CEN')", "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')",
+                       "clientes_configura (codsexo,codecivil,nascimento,diames,codgrupo1,codgrupo2,fonecelular,foneres,fonecom,email,endereco,obs,descricaogrupo1,descricaogrupo2) values ('N','N','N','N','N','N','S','N','N','N','S','N','','')",
+                       "clientes_grupo1 (descricao) values ('GERAL')", "clientes_grupo2 (descricao) values ('GERAL')", "a_estado (sigla) values ('SP')", "a_estado (sigla) values ('RJ')"}
+            S.Executar(Banco, "insert into " & c)
+        Next
         If String.IsNullOrEmpty(Log) Then
             Log = Path.Combine(S.Pasta, "mensagens.log")
             _apis = Process.Start(New ProcessStartInfo("mono", Path.Combine(Raiz, "stubs/WebApis/bin/Debug/net48/WebApis.exe") & " 8732 " & Path.Combine(Raiz, "run/rpe.json") & " " & Log) With {.UseShellExecute = False})
@@ -74,26 +80,34 @@ Public Class TestesWeb
         VariaveisPublicas.stLoja.codigo = 1
         VariaveisPublicas.stLoja.tipoestacao = 4
         Global.My.MyProject.Forms.frmIncial.dsInicial = RotinasDados.carrega_tabelas_form_inicial("")
-        If S.Tabela(Retaguarda.Banco, "select * from loja").Rows.Count = 0 Then
-            S.Executar(Retaguarda.Banco, "insert into loja (fantasia,ativo,siglaloja) values ('CENTRO',1,'CEN')")
-        End If
+    End Sub
+
+    ' A registered customer with her mobile; returns her code.
+    Private Function Cliente(cpf As String, nome As String) As Integer
+        S.Executar(Retaguarda.Banco, "insert into clientes (nome,codpessoa,cpf,cnpj,codsexo,codecivil,codgrupo1,codgrupo2,diames,cep,tipologradouro,logradouro,numero,complemento,bairro,cidade,estado," &
+                   "fonecelular,foneres,fonecom,email,obs,datacadastro,cod_lojacadastro,exclusaoLGPD) values (@p0,1,@p1,'',1,1,1,1,'','01310-100','AVENIDA','PAULISTA','1000','','BELA VISTA','SAO PAULO','SP'," &
+                   "'(11) 98888-7777','','','','',@p2,1,0)", nome, cpf, Today)
+        Return S.Tabela(Retaguarda.Banco, "select codigo from clientes where cpf=@p0", cpf).Rows(0)(0)
+    End Function
+
+    ' Clicks a navigation item of a form as a user does: its link button in the navigation pane.
+    Private Shared Sub Clicar(f As Control, item As DevExpress.XtraNavBar.NavBarItem)
+        For Each c As Control In f.Controls
+            If TypeOf c Is Button AndAlso c.Text = item.Caption.Replace("&", "&&") Then CType(c, Button).PerformClick() : Return
+            Clicar(c, item)
+        Next
     End Sub
 
     <Fact>
     Public Sub J1_cadastro_de_cliente_busca_o_CEP_e_preenche_o_endereco()
         Loja("W")
-        For Each c In {"clientes_configura (codsexo,codecivil,nascimento,diames,codgrupo1,codgrupo2,fonecelular,foneres,fonecom,email,endereco,obs,descricaogrupo1,descricaogrupo2) values ('N','N','N','N','N','N','S','N','N','N','S','N','','')",
-                       "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')", "clientes_grupo1 (descricao) values ('GERAL')",
-                       "clientes_grupo2 (descricao) values ('GERAL')", "a_estado (sigla) values ('SP')", "a_estado (sigla) values ('RJ')"}
-            S.Executar(Retaguarda.Banco, "insert into " & c)
-        Next
         Dim avisos As New List(Of String), endereco As String() = Nothing
         AoAbrir(Of frmCadastroCliente)(Sub(c)
                                            c.txtCPF.Text = "529.982.247-25"
                                            c.cmdAvancar.PerformClick()
                                            c.txtCEP.Text = "01310-100"
                                            c.SimpleButton7.PerformClick()
-                                           endereco = {c.cmbTipoLogradouro.Text, c.txtLogradouro.Text, c.txtBairro.Text, c.txtCidade.Text, c.cmbEstado.EditValue}
+                                           endereco = {c.cmbTipoLogradouro.Text, c.txtLogradouro.Text, c.txtBairro.Text, c.txtCidade.Text, CStr(c.cmbEstado.EditValue)}
                                            ' An unknown CEP is told.
                                            AoAbrir(Of frmMensagem)(Sub(m)
                                                                        avisos.Add(m.LabelControl1.Text)
@@ -106,5 +120,44 @@ Public Class TestesWeb
         chamada_formularios.chamar_formulario(0, 30)
         Assert.Equal({"AVENIDA", "PAULISTA", "BELA VISTA", "SÃO PAULO", "SP"}, endereco)
         Assert.Equal({"CEP não encontrado."}, avisos)
+    End Sub
+
+    <Fact>
+    Public Sub J1_cashback_do_cliente_e_enviado_por_WhatsApp_com_o_texto_do_programa_e_por_SMS_sem_WhatsApp()
+        Loja("W")
+        Dim cod = Cliente("111.444.777-35", "JOANA PEREIRA LIMA")
+        S.Executar(Retaguarda.Banco, "update cb_parametros set canalpadrao=2,liberausomesmodia=1,usuario='LOJA',senha='TOKEN-Z',enviosmslocal=1")
+        S.Executar(Retaguarda.Banco, "update parametros set sms_api=1")
+        S.Executar(Retaguarda.Banco, "insert into cb_wa (apikey,fonekey) values ('KEY-WA','5511955554444')")
+        S.Executar(Retaguarda.Banco, "update loja set cod_wa=(select max(codigo) from cb_wa)")
+        S.Executar(Retaguarda.Banco, "insert into cb_tipomensagem (texto) values ('Ola CBNOME, seu cashback de R$ CBVALOR vale ate CBVALIDADE. Use o codigo CBCODIGO.')")
+        Dim msg As Integer = S.Tabela(Retaguarda.Banco, "select max(codigo) from cb_tipomensagem").Rows(0)(0), validade = Today.AddDays(30)
+        S.Executar(Retaguarda.Banco, "insert into cb_cabec (cod_tipo,codigocb,celatual,vlemissao,dtvalidade,dtemissao,cod_tipomsg,percentualmincabec,cod_cliente,cod_status) values (1,'CB7781','(11) 98888-7777',25.5,@p0,@p1,@p2,100,@p3,1)",
+                   validade, Today, msg, cod)
+        Dim avisos As New List(Of String), linhas = If(File.Exists(R.Log), File.ReadAllLines(R.Log).Length, 0)
+        AoAbrir(Of frmCadastroCliente)(Sub(c)
+                                           c.txtCPF.Text = "111.444.777-35"
+                                           c.cmdAvancar.PerformClick()
+                                           For Each item In {"navSMS", "navNAOTEMWA"}
+                                               AoAbrir(Of frmCB_Exibir)(Sub(e)
+                                                                            AoAbrir(Of frmConfirma)(Sub(m) m.cmdSim.PerformClick())
+                                                                            AoAbrir(Of frmMensagem)(Sub(m)
+                                                                                                        avisos.Add(m.LabelControl1.Text)
+                                                                                                        m.SimpleButton1.PerformClick()
+                                                                                                    End Sub)
+                                                                            Clicar(e, If(item = "navSMS", e.navSMS, e.navNAOTEMWA))
+                                                                        End Sub)
+                                               c.cmdCashback.PerformClick()
+                                           Next
+                                           c.Dispose()
+                                       End Sub)
+        chamada_formularios.chamar_formulario(0, 30)
+        Assert.Equal({"Mensagem enviada com sucesso!", "Mensagem enviada com sucesso!"}, avisos)
+        Dim enviadas = File.ReadAllLines(R.Log).Skip(linhas).Select(Function(l) Newtonsoft.Json.Linq.JObject.Parse(l)).Select(Function(j) {CStr(j("servico")), CStr(j("de")), CStr(j("para")), CStr(j("texto"))}).ToList()
+        Assert.Equal({"whatsgw", "5511955554444", "5511988887777", "Ola JOANA, seu cashback de R$ " & Format(25.5, "n2") & " vale ate " & validade.ToString("dd'/'MM'/'yy") & ". Use o codigo CB7781."},
+                     enviadas(0))
+        Assert.Equal({"zenvia", "LOJA", "5511988887777", "CODIGO DE RESGATE: CB7781"}, enviadas(1))
+        ' Each send is recorded at head office.
+        Assert.Equal(2, S.Tabela(Retaguarda.Banco, "select * from cb_mensagem where cod_cabec=(select codigo from cb_cabec where codigocb='CB7781')").Rows.Count)
     End Sub
 End Class
