@@ -160,4 +160,30 @@ Public Class TestesWeb
         ' Each send is recorded at head office.
         Assert.Equal(2, S.Tabela(Retaguarda.Banco, "select * from cb_mensagem where cod_cabec=(select codigo from cb_cabec where codigocb='CB7781')").Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub J1_fatura_e_limite_do_cartao_RPE_pelo_CPF()
+        Loja("W")
+        S.Executar(Retaguarda.Banco, "delete from rpe_parametros")
+        S.Executar(Retaguarda.Banco, "insert into rpe_parametros (dns,rpe_u,rpe_p,rpe_b) values ('http://127.0.0.1:8732/','loja','rpe123','Basic bG9qYTpycGUxMjM=')")
+        S.Executar(Retaguarda.Banco, "insert into rpe_parcelamento (cod_loja,qtdparcelas,cod_rpe) values (1,1,1)")
+        Dim avisos As New List(Of String), tela As String() = Nothing
+        AoAbrir(Of frmRPE_Fatura)(Sub(f)
+                                      ' A CPF with no card is told by the API's message.
+                                      AoAbrir(Of frmMensagem)(Sub(m)
+                                                                  avisos.Add(m.LabelControl1.Text)
+                                                                  m.SimpleButton1.PerformClick()
+                                                              End Sub)
+                                      f.txtCPF.Text = "111.444.777-35"
+                                      f.cmdAvancar.PerformClick()
+                                      f.txtCPF.Text = "529.982.247-25"
+                                      f.cmdAvancar.PerformClick()
+                                      tela = {f.lblCliente.Text, f.lblVenceFechada.Text, f.lblValorFechada.Text, f.lblVenceFutura.Text, f.lblValorFutura.Text, f.lblLimite.Text, f.lblDisponivel.Text, f.lblDevedor.Text}
+                                      f.SimpleButton2.PerformClick()
+                                  End Sub)
+        chamada_formularios.chamar_formulario(10, 66, 1)
+        Assert.Equal({"Nenhum cartão encontrado para o CPF informado."}, avisos)
+        ' run/rpe.json's holder: closed invoice 250.35, next 120.00, future instalments 80.50, limit 1500.00.
+        Assert.Equal({"MARIA DA SILVA", Format(#6/10/2024#, "d"), Format(250.35, "n2"), Format(#7/10/2024#, "d"), Format(120, "n2"), Format(1500, "n2"), Format(1049.15, "n2"), Format(450.85, "n2")}, tela)
+    End Sub
 End Class
