@@ -35,12 +35,13 @@ Public Class Retaguarda
             Log = Path.Combine(S.Pasta, "mensagens.log")
             _apis = Process.Start(New ProcessStartInfo("mono", Path.Combine(Raiz, "stubs/WebApis/bin/Debug/net48/WebApis.exe") & " 8732 " & Path.Combine(Raiz, "run/rpe.json") & " " & Log) With {.UseShellExecute = False})
             For i = 1 To 50
+                Threading.Thread.Sleep(200)
+                If _apis.HasExited Then Throw New InvalidOperationException("WebApis could not listen on port 8732 (busy?)")
                 Try
                     Using c As New Net.Sockets.TcpClient("127.0.0.1", 8732)
                     End Using
                     Exit For
                 Catch ex As Net.Sockets.SocketException
-                    Threading.Thread.Sleep(200)
                 End Try
             Next
         End If
@@ -185,5 +186,51 @@ Public Class TestesWeb
         Assert.Equal({"Nenhum cartão encontrado para o CPF informado."}, avisos)
         ' run/rpe.json's holder: closed invoice 250.35, next 120.00, future instalments 80.50, limit 1500.00.
         Assert.Equal({"MARIA DA SILVA", Format(#6/10/2024#, "d"), Format(250.35, "n2"), Format(#7/10/2024#, "d"), Format(120, "n2"), Format(1500, "n2"), Format(1049.15, "n2"), Format(450.85, "n2")}, tela)
+    End Sub
+
+    ' Inserts a head-office row and returns its code.
+    Private Function Novo(tabela As String, colunas As String, ParamArray valores() As Object) As Integer
+        S.Executar(Retaguarda.Banco, "insert into " & tabela & " (" & colunas & ") values (" & String.Join(",", valores.Select(Function(v, k) "@p" & k)) & ")", valores)
+        Return S.Tabela(Retaguarda.Banco, "select max(codigo) from " & tabela).Rows(0)(0)
+    End Function
+
+    <Fact>
+    Public Sub J1_consulta_de_estoque_em_acesso_web_mostra_cada_cor_por_loja_e_tamanho()
+        Loja("W")
+        VariaveisPublicas.stLoja.usar_codigo_proprio = "N"
+        VariaveisPublicas.stLoja.usar_codigo_EAN = "N"
+        VariaveisPublicas.stLoja.estoquetransferencia = False
+        ' Head office: a second store, sizes P and M, a model in two colours, and stock in both stores.
+        Dim norte = Novo("loja", "fantasia,ativo,siglaloja", "NORTE", True, "NOR")
+        Dim p = Novo("tamanho", "descricao,ordem", "P", 1), m = Novo("tamanho", "descricao,ordem", "M", 2)
+        Dim modelo = Novo("modelo", "descricao,cod_marca,cod_categoria,cod_unidade,ativo", "CAMISA POLO", 1, 1, 1, 1)
+        Dim azul = Novo("modelo_cor", "cor_aux,cod_modelo,precovenda", "AZUL", modelo, 89.9), branco = Novo("modelo_cor", "cor_aux,cod_modelo,precovenda", "BRANCO", modelo, 89.9)
+        Dim azulP = Novo("produto", "codbarras,cod_modelocor,cod_tamanho", "7891000000017", azul, p), azulM = Novo("produto", "codbarras,cod_modelocor,cod_tamanho", "7891000000024", azul, m)
+        Dim brancoM = Novo("produto", "codbarras,cod_modelocor,cod_tamanho", "7891000000031", branco, m)
+        For Each e In {({1, azulP, 3}), ({1, azulM, 5}), ({norte, brancoM, 2})}
+            Novo("estoque", "cod_modelo,cod_loja,cod_produto,qtde", modelo, e(0), e(1), e(2))
+        Next
+        S.Executar(Retaguarda.Banco, "update parametros set estoque_geral=1")
+        ' The store's copy of the product tables (as the download leaves them).
+        For Each c In {"marca (codigo,descricao) values (1,'POLO')", "unidade (codigo,descricao) values (1,'UN')", "categoria (codigo,descricao) values (1,'CAMISA')",
+                       "tamanho (codigo,descricao,ordem) values (@p0,'P',1)", "modelo (codigo,descricao,cod_marca,cod_categoria,cod_unidade,ativo) values (@p1,'CAMISA POLO',1,1,1,1)",
+                       "modelo_cor (codigo,cod_modelo,cor_aux,precovenda,precovendainicial,precoanterior,precoatacado) values (@p2,@p1,'AZUL',89.9,89.9,0,0)",
+                       "produto (codigo,cod_modelocor,cod_tamanho,codbarras,codproprio) values (@p3,@p2,@p0,'7891000000017','')"}
+            S.Executar("dalrenix", "insert into " & c, p, modelo, azul, azulP)
+        Next
+        Dim estoque As DataTable = Nothing, titulo As String = Nothing
+        AoAbrir(Of frmSolicitaCodigoProduto)(Sub(f)
+                                                 f.txtProduto.Text = "7891000000017"
+                                                 f.cmOk.PerformClick()
+                                             End Sub)
+        AoAbrir(Of frmEstoque)(Sub(f)
+                                   titulo = f.LabelControl1.Text
+                                   estoque = CType(f.GridControl1.DataSource, DataTable).Copy()
+                                   Clicar(f, f.navSair)
+                               End Sub)
+        chamada_formularios.chamar_formulario(0, 10)
+        Assert.Equal("CAMISA POLO", titulo)
+        Assert.Equal({"AZUL CENTRO 3 5", "AZUL NORTE 0 0", "BRANCO CENTRO 0 0", "BRANCO NORTE 0 2"},
+                     estoque.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("cor_aux") & " " & r("fantasia") & " " & r("COL" & p) & " " & r("COL" & m))).OrderBy(Function(x) x))
     End Sub
 End Class
