@@ -26,7 +26,7 @@ Public Class Retaguarda
             End If
         Next
         ' The head office's store (code 1) and the customer register's settings and lists.
-        For Each c In {"loja (fantasia,ativo,siglaloja) values ('CENTRO',1,'CEN')", "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')",
+        For Each c In {"loja (fantasia,ativo,siglaloja,usaestoquemp) values ('CENTRO',1,'CEN',0)", "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')",
                        "clientes_configura (codsexo,codecivil,nascimento,diames,codgrupo1,codgrupo2,fonecelular,foneres,fonecom,email,endereco,obs,descricaogrupo1,descricaogrupo2) values ('N','N','N','N','N','N','S','N','N','N','S','N','','')",
                        "clientes_grupo1 (descricao) values ('GERAL')", "clientes_grupo2 (descricao) values ('GERAL')", "a_estado (sigla) values ('SP')", "a_estado (sigla) values ('RJ')"}
             S.Executar(Banco, "insert into " & c)
@@ -232,5 +232,156 @@ Public Class TestesWeb
         Assert.Equal("CAMISA POLO", titulo)
         Assert.Equal({"AZUL CENTRO 3 5", "AZUL NORTE 0 0", "BRANCO CENTRO 0 0", "BRANCO NORTE 0 2"},
                      estoque.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("cor_aux") & " " & r("fantasia") & " " & r("COL" & p) & " " & r("COL" & m))).OrderBy(Function(x) x))
+    End Sub
+
+    ' The shape the head-office functions return when their SQL failed: no tables, no columns, vf/ok False, False, 0.
+    Private Shared Function Falha(r As Object) As String
+        If TypeOf r Is DataSet Then Return If(CType(r, DataSet).Tables.Count = 0, "no tables", Nothing)
+        Dim t = TryCast(r, DataTable)
+        If t IsNot Nothing AndAlso t.Columns.Count = 0 Then Return "no columns"
+        For Each c In {"vf", "ok"}
+            If t IsNot Nothing AndAlso t.Columns.Contains(c) AndAlso t.Rows.Count > 0 AndAlso Not CBool(t.Rows(0)(c)) Then Return c & " False " & If(t.Columns.Contains("mensagem"), t.Rows(0)("mensagem"), "")
+        Next
+        Return If(r Is Nothing OrElse r.Equals(False) OrElse r.Equals(0), "returned " & If(r, "Nothing").ToString(), Nothing)
+    End Function
+
+    <Fact>
+    Public Sub J2_funcoes_da_retaguarda_dos_menus_rodam_no_banco_do_script_sem_erro_de_SQL()
+        Loja("D")
+        Dim reg = VariaveisPublicas.wn_wregcliente, erros As New List(Of String)
+        Dim ok = Function(nome As String, r As Object) As Object
+                     Dim f = Falha(r)
+                     If f IsNot Nothing Then erros.Add(nome & ": " & f)
+                     Return r
+                 End Function
+        ' A head office with two stores, a user, a product in stock, a supplier's purchase order and its invoice, a customer
+        ' with cashback and a credit contract, and the settings rows the jobs read.
+        Dim norte = Novo("loja", "fantasia,ativo,siglaloja,usaestoquemp", "NORTE", True, "NOR", False)
+        Dim usuario = Novo("usuario", "descricao,cod_tipo,cod_loja,ativo", "GERENTE", 50, 1, 1)
+        For i = 1 To 30
+            Novo("logs_tipo", "ativo", True)
+        Next
+        For Each d In {"ABERTA", "PENDENTE", "ENVIADA", "RECEBIDA"}
+            Novo("transferencia_status", "descricao", d)
+            Novo("valetrocastatus", "descricao", d)
+        Next
+        Novo("transferencia_origem", "descricao", "LOJA")
+        Novo("transferencia_motorista", "descricao,ativo", "JOSE", 1)
+        S.Executar(Retaguarda.Banco, "insert into valetrocaparametros (tipoperiodo,periodo) values (1,90)")
+        Dim tam = Novo("tamanho", "descricao,ordem", "G", 3), marca = Novo("marca", "descricao,cnpj", "POLO", "12.345.678/0001-90")
+        Dim modelo = Novo("modelo", "descricao,cod_marca,cod_categoria,cod_unidade,ativo,ncm", "BERMUDA", marca, 1, 1, 1, "62034200")
+        Dim cor = Novo("modelo_cor", "cor_aux,cod_modelo,precovenda,precocusto", "PRETO", modelo, 79.9, 35)
+        Dim produto = Novo("produto", "codbarras,cod_modelocor,cod_tamanho,codproprio,codEAN", "7892000000016", cor, tam, "", "")
+        Novo("estoque", "cod_modelo,cod_loja,cod_produto,qtde", modelo, 1, produto, 10)
+        Dim fornecedor = Novo("fornecedor", "fantasia,razao,indefinido,usarpedcompra", "POLO", "POLO CONFECCOES LTDA", 0, True)
+        Dim pedido = Novo("pedcompra", "cod_fornecedor,codigopedido,dtemissao,dtentrega,cod_status,cod_statusrecebe,qtde,recebido,saldo", fornecedor, "5001", Today, Today, 1, 1, 12, 0, 12)
+        Novo("pedcompra_item", "cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,qtde,recebido,saldo,precocusto,precovenda", pedido, 1, modelo, cor, produto, 12, 0, 12, 35, 79.9)
+        Dim chave = "35240612345678000190550010000012341000012345"
+        Dim nfe = Novo("repositorio_nfe", "chaveacessonfe,numeronf,serienf,valornf,emissaonf,cnpj,valoricms,xped,vDesc,cod_status,razao", chave, 1234, "1", 420, Today, "12345678000190", 0, "5001", 0, 1, "POLO CONFECCOES LTDA")
+        Novo("repositorio_nfe_prod", "cod_cabec,xPed,xProd,cean,ncm,qCom,vUnCom,cProd,uCom", nfe, "5001", "BERMUDA PRETO G", "7892000000016", "62034200", 12, 35, "B1", "UN")
+        Dim recebe = Novo("pedcompra_recebecabec", "cod_pedcompra,cod_loja,data,numeronf,valornf,emissaonf,chaveacessonfe,usuario", pedido, 1, Today, 1234, 420, Today, chave, usuario)
+        S.Executar(Retaguarda.Banco, "insert into pedcompra_recebeitens (cod_recebecabec,cod_produto,recebido,precocusto,precovenda) values (@p0,@p1,12,35,79.9)", recebe, produto)
+        Dim cliente = Me.Cliente("529.982.247-25", "MARIA DA SILVA")
+        Dim msg = Novo("cb_tipomensagem", "texto", "CBNOME CBVALOR")
+        Dim cashback = Novo("cb_cabec", "cod_tipo,codigocb,celatual,vlemissao,dtvalidade,dtemissao,cod_tipomsg,percentualmincabec,cod_cliente,cod_status,cashbackreativado", 1, "CB9", "(11) 98888-7777", 10, Today.AddDays(-5), Today.AddDays(-40), msg, 100, cliente, 1, 0)
+        S.Executar(Retaguarda.Banco, "update cb_parametros set diasvencidoreativa=30,percentualminreativado=50,validadediasreativado=15,liberausomesmodia=1")
+        Dim plano = Novo("cred_planos", "descricao", "3X")
+        Dim contrato = Novo("cred_contrato", "codplano,codstatus,codusuario,ncontrato,codcli,codloja,tipoacordo,dtemissao,qtdparcelas,vlcompra,vlentrada,vlsaldo,vltotal", plano, 1, usuario, "C-77", cliente, 1, 0, Today.AddMonths(-2), 3, 300, 0, 300, 300)
+        Dim parcela = 0
+        For n = 1 To 3
+            parcela = Novo("cred_parcela", "codcontrato,nparcela,descrparcela,dtvencimento,valor,liberamulta,liberajuros,codstatus,protesto,valorprotesto,codloja", contrato, n, n & "/3", Today.AddMonths(n - 2), 100, False, False, 1, 0, 0, 1)
+        Next
+        Dim acordo = Novo("cred_contrato", "codplano,codstatus,codusuario,ncontrato,codcli,codloja,tipoacordo,dtemissao,qtdparcelas,vlcompra,vlentrada,vlsaldo,vltotal", plano, 1, usuario, "A-78", cliente, 1, 1, Today, 1, 100, 0, 100, 100)
+        S.Executar(Retaguarda.Banco, "insert into cred_acordo (codparcela,codcontratonovo) values (@p0,@p1)", parcela, acordo)
+
+        ' Stock look-up.
+        ok("consultar_estoque", WebServiceLocal.consultar_estoque(reg, modelo))
+        ok("consultar_estoque_transferencias", WebServiceLocal.consultar_estoque_transferencias(reg, modelo))
+        ok("consultar_estoque_produto_loja", WebServiceLocal.consultar_estoque_produto_loja(reg, produto, 1))
+        ' Transfers: a store-to-store transfer made, listed and received; a request from the other store shipped.
+        ok("carregar_tabelas_basicas_transferencias_servidor", WebServiceLocal.carregar_tabelas_basicas_transferencias_servidor(reg))
+        Dim itens As New DataTable
+        itens.Columns.Add("cod_produto", GetType(Integer)) : itens.Columns.Add("cod_modelo", GetType(Integer)) : itens.Columns.Add("transferir", GetType(Integer)) : itens.Columns.Add("conferido", GetType(Integer))
+        itens.Rows.Add(produto, modelo, 2, 2)
+        Dim transf As Integer = ok("efetivar_transferencia_servidor", WebServiceLocal.efetivar_transferencia_servidor(reg, "I", 0, usuario, 1, norte, itens))
+        For Each tipo In {0, 1, 2, 3}
+            ok("carregar_transferencias_servidor " & tipo, WebServiceLocal.carregar_transferencias_servidor(reg, 1, tipo, transf))
+        Next
+        ok("carregar_transferencias_pentrada_servidor", WebServiceLocal.carregar_transferencias_pentrada_servidor(reg, norte))
+        ok("carregar_itens_transferencia_servidor", WebServiceLocal.carregar_itens_transferencia_servidor(reg, transf))
+        ok("carregar_motoristas_servidor", WebServiceLocal.carregar_motoristas_servidor(reg))
+        ok("efetivar_entrada_transferencia_servidor", WebServiceLocal.efetivar_entrada_transferencia_servidor(reg, transf, norte, usuario, 1, 1, norte, 1, itens, norte, 0))
+        Dim pedidoLoja = Novo("transferencia", "cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,dtemissao,usuario_emissao,qtde_total,cod_pedidomp", 1, norte, 2, 1, Today, usuario, 1, 0)
+        S.Executar(Retaguarda.Banco, "insert into transferencia_item (cod_transferencia,cod_produto,qtde_original,qtde) values (@p0,@p1,1,1)", pedidoLoja, produto)
+        ok("carregar_transferencias_psaida_servidor", WebServiceLocal.carregar_transferencias_psaida_servidor(reg, 1))
+        Dim separados = CType(ok("carregar_itens_transferencia_servidor pedido", WebServiceLocal.carregar_itens_transferencia_servidor(reg, pedidoLoja)), DataTable)
+        If Not separados.Columns.Contains("conferido") Then separados.Columns.Add("conferido", GetType(Integer))
+        For Each r As DataRow In separados.Rows
+            r("conferido") = 1
+        Next
+        ok("efetivar_saida_transferencia_servidor", WebServiceLocal.efetivar_saida_transferencia_servidor(reg, pedidoLoja, 1, usuario, True, separados, 0, norte))
+        ok("excluir_transferencia_servidor", WebServiceLocal.excluir_transferencia_servidor(reg, transf))
+        ' Receiving: the purchase order found, its items, labels and print, the invoice and the receipt history.
+        ok("pedidos_filtro_geral", WebServiceLocal.pedidos_filtro_geral(reg, 1, 1, fornecedor, fornecedor, Today, Today, ""))
+        ok("pedidos_filtro_numero", WebServiceLocal.pedidos_filtro_numero(reg, "5001"))
+        ok("carregar_pedido_receber", WebServiceLocal.carregar_pedido_receber(reg, 1, pedido, fornecedor))
+        ok("carregar_pedido_receber_consistencia", WebServiceLocal.carregar_pedido_receber_consistencia(reg, 1, pedido))
+        ok("carregar_pedido_receber_etiquetas", WebServiceLocal.carregar_pedido_receber_etiquetas(reg, 1, pedido))
+        ok("carrega_pedido_compra_impressao", WebServiceLocal.carrega_pedido_compra_impressao(reg, 1, pedido))
+        ok("buscar_chaveacesso_repositorio", WebServiceLocal.buscar_chaveacesso_repositorio(reg, chave))
+        ok("recebimento_conciliado_select_tabelas", WebServiceLocal.recebimento_conciliado_select_tabelas(reg, chave))
+        ok("carregar_pedido_conciliado_etiquetas", WebServiceLocal.carregar_pedido_conciliado_etiquetas(reg, nfe))
+        ok("historico_recebimento_pedido_cabec", WebServiceLocal.historico_recebimento_pedido_cabec(reg, 1, pedido))
+        ok("historico_recebimento_pedido_itens", WebServiceLocal.historico_recebimento_pedido_itens(reg, recebe))
+        ok("web_pegar_data_servidor", WebServiceLocal.web_pegar_data_servidor(reg))
+        ok("dsPagar_InformaNotaFiscal", WebServiceLocal.dsPagar_InformaNotaFiscal(reg, 1234, 1))
+        ok("dsPagar_TabelasGerais", WebServiceLocal.dsPagar_TabelasGerais(reg, 1, fornecedor, 1234, 420, Today, chave))
+        ok("dsPagar_VerificarNotaLancada", WebServiceLocal.dsPagar_VerificarNotaLancada(reg, fornecedor, 1234))
+        ok("dsPagar_VerificarNotaLancadaPelaChaveAcesso", WebServiceLocal.dsPagar_VerificarNotaLancadaPelaChaveAcesso(reg, chave))
+        ' Customer register: saved, found by name, cashback shown, resent and renewed, LGPD check.
+        Dim ficha As New DataTable
+        For Each c In {"codigo", "codpessoa", "codsexo", "codecivil", "codgrupo1", "codgrupo2"}
+            ficha.Columns.Add(c, GetType(Integer))
+        Next
+        For Each c In {"nome", "cpf", "cnpj", "diames", "cep", "tipologradouro", "logradouro", "numero", "complemento", "bairro", "cidade", "estado", "fonecelular", "foneres", "fonecom", "email", "obs"}
+            ficha.Columns.Add(c)
+        Next
+        ficha.Columns.Add("nascimento", GetType(Date))
+        ficha.Rows.Add(0, 1, 1, 1, 1, 1, "ANA SOUZA", "111.444.777-35", "", "10/05", "20040-002", "RUA", "DA ASSEMBLEIA", "10", "", "CENTRO", "RIO DE JANEIRO", "RJ", "(21) 97777-6666", "", "", "ana@example.com", "", #5/10/1990#)
+        ok("frmClientes_SalvarCadastro", WebServiceLocal.frmClientes_SalvarCadastro(reg, 1, usuario, ficha))
+        ok("buscar_cliente_nome", WebServiceLocal.buscar_cliente_nome(reg, "MARIA"))
+        ok("buscar_cashback_cliente", WebServiceLocal.buscar_cashback_cliente(reg, cliente))
+        ok("buscar_cashback_vencido", WebServiceLocal.buscar_cashback_vencido(reg, cliente, 30))
+        ok("CB_RegistrarNovaMensagem", WebServiceLocal.CB_RegistrarNovaMensagem(reg, cashback, "(11) 98888-7777", msg))
+        ok("CB_RenegociarCashback", WebServiceLocal.CB_RenegociarCashback(reg, cashback, 15, 50))
+        ok("cliente_bloqueio_exclusao_LGPD", WebServiceLocal.cliente_bloqueio_exclusao_LGPD(reg, cliente))
+        ' Credit: the customer by CPF and by contract, her contracts and open instalments, one paid, an agreement made.
+        ok("frmCredBuscarCodigoCliente", WebServiceLocal.frmCredBuscarCodigoCliente(reg, "", "529.982.247-25", False))
+        ok("frmCredBuscarCodigoCliente contrato", WebServiceLocal.frmCredBuscarCodigoCliente(reg, "C-77", "", False))
+        ok("frmCredCarregaContratosCliente", WebServiceLocal.frmCredCarregaContratosCliente(reg, cliente))
+        ok("frmCredContratosDoAcordo", WebServiceLocal.frmCredContratosDoAcordo(reg, acordo))
+        Dim abertas = CType(ok("frmCredCarregaParcelasAbertoCliente", WebServiceLocal.frmCredCarregaParcelasAbertoCliente(reg, cliente, 1)), DataSet)
+        Dim paga As New DataTable, doContrato As New DataTable
+        For Each c In {"codigo", "codlojapagto"}
+            paga.Columns.Add(c, GetType(Integer))
+        Next
+        paga.Columns.Add("vljuros", GetType(Decimal)) : paga.Columns.Add("vlpago", GetType(Decimal))
+        paga.Rows.Add(parcela - 2, 1, 0, 100)
+        doContrato.Columns.Add("codigo", GetType(Integer)) : doContrato.Rows.Add(contrato)
+        ok("frmCredBaixarParcela", WebServiceLocal.frmCredBaixarParcela(reg, paga, doContrato))
+        ok("frmCredAcordosParaEfetivar", WebServiceLocal.frmCredAcordosParaEfetivar(reg, cliente))
+        ok("frmCredEfetivarAcordoCaixa", WebServiceLocal.frmCredEfetivarAcordoCaixa(reg, acordo))
+        ' Vale-troca: issued for a returned item, found by number and CPF, reprint released.
+        Dim devolvidos As New DataTable
+        For Each c In {"cod_modelo", "cod_produto", "qtde"}
+            devolvidos.Columns.Add(c, GetType(Integer))
+        Next
+        devolvidos.Rows.Add(modelo, produto, 1)
+        Dim vale = CType(ok("frmValeTrocaEmitir_salvar", WebServiceLocal.frmValeTrocaEmitir_salvar(reg, 1, usuario, 79.9, "MARIA DA SILVA", "529.982.247-25", devolvidos, 1, 1, 0)), DataTable)
+        ok("carregar_lojas_resumo_servidor", WebServiceLocal.carregar_lojas_resumo_servidor(reg))
+        Dim emitido = CType(ok("carregar_vale_troca", WebServiceLocal.carregar_vale_troca(reg, If(vale.Columns.Count = 0, 0, vale.Rows(0)("numero")), "")), DataTable)
+        ok("carregar_vale_troca cpf", WebServiceLocal.carregar_vale_troca(reg, 0, "529.982.247-25"))
+        ok("frmValeTroca_impressao", WebServiceLocal.frmValeTroca_impressao(reg, If(emitido.Rows.Count = 0, 0, emitido.Rows(0)("codigo")), "I"))
+        Assert.True(erros.Count = 0, String.Join(vbLf, erros))
     End Sub
 End Class
