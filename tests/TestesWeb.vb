@@ -25,8 +25,8 @@ Public Class Retaguarda
                 lote.Clear()
             End If
         Next
-        ' The head office's store (code 1) and the customer register's settings and lists.
-        For Each c In {"loja (fantasia,ativo,siglaloja,usaestoquemp) values ('CENTRO',1,'CEN',0)", "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')",
+        ' The head office's stores (codes 1 and 2) and the customer register's settings and lists.
+        For Each c In {"loja (fantasia,ativo,siglaloja,usaestoquemp) values ('CENTRO',1,'CEN',0)", "loja (fantasia,ativo,siglaloja,usaestoquemp) values ('NORTE',1,'NOR',0)", "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')",
                        "clientes_configura (codsexo,codecivil,nascimento,diames,codgrupo1,codgrupo2,fonecelular,foneres,fonecom,email,endereco,obs,descricaogrupo1,descricaogrupo2) values ('N','N','N','N','N','N','S','N','N','N','S','N','','')",
                        "clientes_grupo1 (descricao) values ('GERAL')", "clientes_grupo2 (descricao) values ('GERAL')", "a_estado (sigla) values ('SP')", "a_estado (sigla) values ('RJ')"}
             S.Executar(Banco, "insert into " & c)
@@ -100,34 +100,48 @@ Public Class TestesWeb
     End Sub
 
     <Fact>
-    Public Sub J1_cadastro_de_cliente_busca_o_CEP_e_preenche_o_endereco()
+    Public Sub J1_cadastro_de_cliente_busca_o_CEP_preenche_o_endereco_e_o_grava()
         Loja("W")
-        Dim avisos As New List(Of String), endereco As String() = Nothing
+        Dim avisos As New List(Of String), endereco As String() = Nothing, lido As String() = Nothing
+        Dim aviso = Sub() AoAbrir(Of frmMensagem)(Sub(m)
+                                                      avisos.Add(m.LabelControl1.Text)
+                                                      m.SimpleButton1.PerformClick()
+                                                  End Sub)
         AoAbrir(Of frmCadastroCliente)(Sub(c)
-                                           c.txtCPF.Text = "529.982.247-25"
+                                           c.txtCPF.Text = "347.066.048-42"
                                            c.cmdAvancar.PerformClick()
+                                           ' An unknown CEP is told; a known one fills the address.
+                                           aviso()
+                                           c.txtCEP.Text = "99999-999"
+                                           c.SimpleButton7.PerformClick()
                                            c.txtCEP.Text = "01310-100"
                                            c.SimpleButton7.PerformClick()
                                            endereco = {c.cmbTipoLogradouro.Text, c.txtLogradouro.Text, c.txtBairro.Text, c.txtCidade.Text, CStr(c.cmbEstado.EditValue)}
-                                           ' An unknown CEP is told.
-                                           AoAbrir(Of frmMensagem)(Sub(m)
-                                                                       avisos.Add(m.LabelControl1.Text)
-                                                                       m.SimpleButton1.PerformClick()
-                                                                       Depois(AddressOf c.Dispose)
-                                                                   End Sub)
-                                           c.txtCEP.Text = "99999-999"
-                                           c.SimpleButton7.PerformClick()
+                                           c.txtNome.Text = "CARLOS ALVES"
+                                           c.txtNumero.Text = "1500"
+                                           aviso()
+                                           Clicar(c, c.navAtualizar)
+                                           c.Dispose()
+                                       End Sub)
+        chamada_formularios.chamar_formulario(0, 30)
+        ' Opened again, the customer comes back with that address.
+        AoAbrir(Of frmCadastroCliente)(Sub(c)
+                                           c.txtCPF.Text = "347.066.048-42"
+                                           c.cmdAvancar.PerformClick()
+                                           lido = {c.txtNome.Text, c.txtCEP.Text, c.cmbTipoLogradouro.Text, c.txtLogradouro.Text, c.txtNumero.Text, c.txtBairro.Text, c.txtCidade.Text, CStr(c.cmbEstado.EditValue)}
+                                           c.Dispose()
                                        End Sub)
         chamada_formularios.chamar_formulario(0, 30)
         Assert.Equal({"AVENIDA", "PAULISTA", "BELA VISTA", "SÃO PAULO", "SP"}, endereco)
-        Assert.Equal({"CEP não encontrado."}, avisos)
+        Assert.Equal({"CEP não encontrado.", "Cadastro efetuado com sucesso."}, avisos)
+        Assert.Equal({"CARLOS ALVES", "01310-100", "AVENIDA", "PAULISTA", "1500", "BELA VISTA", "SÃO PAULO", "SP"}, lido)
     End Sub
 
     <Fact>
     Public Sub J1_cashback_do_cliente_e_enviado_por_WhatsApp_com_o_texto_do_programa_e_por_SMS_sem_WhatsApp()
         Loja("W")
         Dim cod = Cliente("111.444.777-35", "JOANA PEREIRA LIMA")
-        S.Executar(Retaguarda.Banco, "update cb_parametros set canalpadrao=2,liberausomesmodia=1,usuario='LOJA',senha='TOKEN-Z',enviosmslocal=1")
+        S.Executar(Retaguarda.Banco, "update cb_parametros set canalpadrao=2,diasvencidoreativa=0,liberausomesmodia=1,usuario='LOJA',senha='TOKEN-Z',enviosmslocal=1")
         S.Executar(Retaguarda.Banco, "update parametros set sms_api=1")
         S.Executar(Retaguarda.Banco, "insert into cb_wa (apikey,fonekey) values ('KEY-WA','5511955554444')")
         S.Executar(Retaguarda.Banco, "update loja set cod_wa=(select max(codigo) from cb_wa)")
@@ -200,8 +214,8 @@ Public Class TestesWeb
         VariaveisPublicas.stLoja.usar_codigo_proprio = "N"
         VariaveisPublicas.stLoja.usar_codigo_EAN = "N"
         VariaveisPublicas.stLoja.estoquetransferencia = False
-        ' Head office: a second store, sizes P and M, a model in two colours, and stock in both stores.
-        Dim norte = Novo("loja", "fantasia,ativo,siglaloja", "NORTE", True, "NOR")
+        ' Head office: sizes P and M, a model in two colours, and stock in both stores.
+        Dim norte = 2
         Dim p = Novo("tamanho", "descricao,ordem", "P", 1), m = Novo("tamanho", "descricao,ordem", "M", 2)
         Dim modelo = Novo("modelo", "descricao,cod_marca,cod_categoria,cod_unidade,ativo", "CAMISA POLO", 1, 1, 1, 1)
         Dim azul = Novo("modelo_cor", "cor_aux,cod_modelo,precovenda", "AZUL", modelo, 89.9), branco = Novo("modelo_cor", "cor_aux,cod_modelo,precovenda", "BRANCO", modelo, 89.9)
@@ -254,9 +268,9 @@ Public Class TestesWeb
                      If f IsNot Nothing Then erros.Add(nome & ": " & f)
                      Return r
                  End Function
-        ' A head office with two stores, a user, a product in stock, a supplier's purchase order and its invoice, a customer
+        ' A head office with a user, a product in stock, a supplier's purchase order and its invoice, a customer
         ' with cashback and a credit contract, and the settings rows the jobs read.
-        Dim norte = Novo("loja", "fantasia,ativo,siglaloja,usaestoquemp", "NORTE", True, "NOR", False)
+        Dim norte = 2
         Dim usuario = Novo("usuario", "descricao,cod_tipo,cod_loja,ativo", "GERENTE", 50, 1, 1)
         For i = 1 To 30
             Novo("logs_tipo", "ativo", True)
@@ -347,7 +361,7 @@ Public Class TestesWeb
             ficha.Columns.Add(c)
         Next
         ficha.Columns.Add("nascimento", GetType(Date))
-        ficha.Rows.Add(0, 1, 1, 1, 1, 1, "ANA SOUZA", "111.444.777-35", "", "10/05", "20040-002", "RUA", "DA ASSEMBLEIA", "10", "", "CENTRO", "RIO DE JANEIRO", "RJ", "(21) 97777-6666", "", "", "ana@example.com", "", #5/10/1990#)
+        ficha.Rows.Add(0, 1, 1, 1, 1, 1, "ANA SOUZA", "390.533.447-05", "", "10/05", "20040-002", "RUA", "DA ASSEMBLEIA", "10", "", "CENTRO", "RIO DE JANEIRO", "RJ", "(21) 97777-6666", "", "", "ana@example.com", "", #5/10/1990#)
         ok("frmClientes_SalvarCadastro", WebServiceLocal.frmClientes_SalvarCadastro(reg, 1, usuario, ficha))
         ok("buscar_cliente_nome", WebServiceLocal.buscar_cliente_nome(reg, "MARIA"))
         ok("buscar_cashback_cliente", WebServiceLocal.buscar_cashback_cliente(reg, cliente))

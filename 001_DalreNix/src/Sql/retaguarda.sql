@@ -221,7 +221,7 @@ create table clientes (
     obs varchar(max),
     cod_usuariocadastro int,
     bloqueiosms bit,
-    exclusaoLGPD int,
+    exclusaoLGPD int default 0,
     rg_numero varchar(20),
     rg_data date,
     rg_orgao varchar(20),
