@@ -256,7 +256,17 @@ Public Class TestesWeb
         For Each c In {"vf", "ok"}
             If t IsNot Nothing AndAlso t.Columns.Contains(c) AndAlso t.Rows.Count > 0 AndAlso Not CBool(t.Rows(0)(c)) Then Return c & " False " & If(t.Columns.Contains("mensagem"), t.Rows(0)("mensagem"), "")
         Next
-        Return If(r Is Nothing OrElse r.Equals(False) OrElse r.Equals(0), "returned " & If(r, "Nothing").ToString(), Nothing)
+        Return If(r Is Nothing OrElse r.Equals(False) OrElse r.Equals(0) OrElse (TypeOf r Is String AndAlso r <> ""), "returned " & If(r, "Nothing").ToString(), Nothing)
+    End Function
+
+    ' A one-row table of the given columns (typed by the values), as the forms send them.
+    Private Shared Function Linha(colunas As String, ParamArray valores() As Object) As DataTable
+        Dim t As New DataTable, nomes = colunas.Split(","c)
+        For i = 0 To nomes.Length - 1
+            t.Columns.Add(nomes(i), valores(i).GetType())
+        Next
+        t.Rows.Add(valores)
+        Return t
     End Function
 
     <Fact>
@@ -314,9 +324,7 @@ Public Class TestesWeb
         ok("consultar_estoque_produto_loja", WebServiceLocal.consultar_estoque_produto_loja(reg, produto, 1))
         ' Transfers: a store-to-store transfer made, listed and received; a request from the other store shipped.
         ok("carregar_tabelas_basicas_transferencias_servidor", WebServiceLocal.carregar_tabelas_basicas_transferencias_servidor(reg))
-        Dim itens As New DataTable
-        itens.Columns.Add("cod_produto", GetType(Integer)) : itens.Columns.Add("cod_modelo", GetType(Integer)) : itens.Columns.Add("transferir", GetType(Integer)) : itens.Columns.Add("conferido", GetType(Integer))
-        itens.Rows.Add(produto, modelo, 2, 2)
+        Dim itens = Linha("cod_produto,cod_modelo,transferir,conferido", produto, modelo, 2, 2)
         Dim transf As Integer = ok("efetivar_transferencia_servidor", WebServiceLocal.efetivar_transferencia_servidor(reg, "I", 0, usuario, 1, norte, itens))
         For Each tipo In {0, 1, 2, 3}
             ok("carregar_transferencias_servidor " & tipo, WebServiceLocal.carregar_transferencias_servidor(reg, 1, tipo, transf))
@@ -335,9 +343,16 @@ Public Class TestesWeb
         Next
         ok("efetivar_saida_transferencia_servidor", WebServiceLocal.efetivar_saida_transferencia_servidor(reg, pedidoLoja, 1, usuario, True, separados, 0, norte))
         ok("excluir_transferencia_servidor", WebServiceLocal.excluir_transferencia_servidor(reg, transf))
-        ' Receiving: the purchase order found, its items, labels and print, the invoice and the receipt history.
+        ' A marketplace order's reservations: one accepted by this store, one refused by the other.
+        Dim mp = Novo("mp_pedido", "cod_canal,cod_status,dtcompra,vltotal,fnome", 1, 2, Today, 79.9, "MARIA DA SILVA")
+        Dim reservas = {1, norte}.Select(Function(l) Novo("transferencia", "cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,dtemissao,usuario_emissao,qtde_total,cod_pedidomp,mpgrupo", l, 3 - l, 2, 1, Today, usuario, 1, mp, 9)).ToList()
+        ok("aceitar_reserva_marketplace_servidor", WebServiceLocal.aceitar_reserva_marketplace_servidor(reg, reservas(0), 1, norte, usuario, mp))
+        ok("recusar_saida_transferencia_servidor", WebServiceLocal.recusar_saida_transferencia_servidor(reg, reservas(1), usuario, mp, "SEM ESTOQUE", norte))
+        ' Receiving: the purchase order found, its items, labels and print, the invoice and the receipt history; goods without an order.
         ok("pedidos_filtro_geral", WebServiceLocal.pedidos_filtro_geral(reg, 1, 1, fornecedor, fornecedor, Today, Today, ""))
         ok("pedidos_filtro_numero", WebServiceLocal.pedidos_filtro_numero(reg, "5001"))
+        ok("pedidos_filtro_numero_varios", WebServiceLocal.pedidos_filtro_numero_varios(reg, Linha("codigopedido", "5001")))
+        ok("CarregarCoresModelo_Dibs", WebServiceLocal.CarregarCoresModelo_Dibs(reg, Linha("cod_modelo", modelo)))
         ok("carregar_pedido_receber", WebServiceLocal.carregar_pedido_receber(reg, 1, pedido, fornecedor))
         ok("carregar_pedido_receber_consistencia", WebServiceLocal.carregar_pedido_receber_consistencia(reg, 1, pedido))
         ok("carregar_pedido_receber_etiquetas", WebServiceLocal.carregar_pedido_receber_etiquetas(reg, 1, pedido))
@@ -348,20 +363,15 @@ Public Class TestesWeb
         ok("historico_recebimento_pedido_cabec", WebServiceLocal.historico_recebimento_pedido_cabec(reg, 1, pedido))
         ok("historico_recebimento_pedido_itens", WebServiceLocal.historico_recebimento_pedido_itens(reg, recebe))
         ok("web_pegar_data_servidor", WebServiceLocal.web_pegar_data_servidor(reg))
+        ok("recebimento_sem_pedido", WebServiceLocal.recebimento_sem_pedido(reg, Linha("cod_loja,cod_lojafeito,cod_usuario,qtdtotal,dtdocumento,vldocumento,nrdocumento,obsmarca", 1, 1, usuario, 3, Today, 105D, "NF 88", ""),
+                                                                       Linha("cod_produto,cod_modelo,qtd", produto, modelo, 3), Linha("cod_modelocor,precocusto,precovenda,novoprecocusto,novoprecovenda", cor, 35D, 79.9D, 36D, 84.9D)))
         ok("dsPagar_InformaNotaFiscal", WebServiceLocal.dsPagar_InformaNotaFiscal(reg, 1234, 1))
         ok("dsPagar_TabelasGerais", WebServiceLocal.dsPagar_TabelasGerais(reg, 1, fornecedor, 1234, 420, Today, chave))
         ok("dsPagar_VerificarNotaLancada", WebServiceLocal.dsPagar_VerificarNotaLancada(reg, fornecedor, 1234))
         ok("dsPagar_VerificarNotaLancadaPelaChaveAcesso", WebServiceLocal.dsPagar_VerificarNotaLancadaPelaChaveAcesso(reg, chave))
-        ' Customer register: saved, found by name, cashback shown, resent and renewed, LGPD check.
-        Dim ficha As New DataTable
-        For Each c In {"codigo", "codpessoa", "codsexo", "codecivil", "codgrupo1", "codgrupo2"}
-            ficha.Columns.Add(c, GetType(Integer))
-        Next
-        For Each c In {"nome", "cpf", "cnpj", "diames", "cep", "tipologradouro", "logradouro", "numero", "complemento", "bairro", "cidade", "estado", "fonecelular", "foneres", "fonecom", "email", "obs"}
-            ficha.Columns.Add(c)
-        Next
-        ficha.Columns.Add("nascimento", GetType(Date))
-        ficha.Rows.Add(0, 1, 1, 1, 1, 1, "ANA SOUZA", "390.533.447-05", "", "10/05", "20040-002", "RUA", "DA ASSEMBLEIA", "10", "", "CENTRO", "RIO DE JANEIRO", "RJ", "(21) 97777-6666", "", "", "ana@example.com", "", #5/10/1990#)
+        ' Customer register: saved, found by name, cashback shown, resent and renewed, LGPD check and erasure.
+        Dim ficha = Linha("codigo,codpessoa,codsexo,codecivil,codgrupo1,codgrupo2,nome,cpf,cnpj,diames,cep,tipologradouro,logradouro,numero,complemento,bairro,cidade,estado,fonecelular,foneres,fonecom,email,obs,nascimento",
+                          0, 1, 1, 1, 1, 1, "ANA SOUZA", "390.533.447-05", "", "10/05", "20040-002", "RUA", "DA ASSEMBLEIA", "10", "", "CENTRO", "RIO DE JANEIRO", "RJ", "(21) 97777-6666", "", "", "ana@example.com", "", #5/10/1990#)
         ok("frmClientes_SalvarCadastro", WebServiceLocal.frmClientes_SalvarCadastro(reg, 1, usuario, ficha))
         ok("buscar_cliente_nome", WebServiceLocal.buscar_cliente_nome(reg, "MARIA"))
         ok("buscar_cashback_cliente", WebServiceLocal.buscar_cashback_cliente(reg, cliente))
@@ -369,29 +379,18 @@ Public Class TestesWeb
         ok("CB_RegistrarNovaMensagem", WebServiceLocal.CB_RegistrarNovaMensagem(reg, cashback, "(11) 98888-7777", msg))
         ok("CB_RenegociarCashback", WebServiceLocal.CB_RenegociarCashback(reg, cashback, 15, 50))
         ok("cliente_bloqueio_exclusao_LGPD", WebServiceLocal.cliente_bloqueio_exclusao_LGPD(reg, cliente))
+        ok("excluir_cliente_LGPD", WebServiceLocal.excluir_cliente_LGPD(reg, S.Tabela(Retaguarda.Banco, "select codigo from clientes where cpf='390.533.447-05'").Rows(0)(0), "EXCLUIDO"))
         ' Credit: the customer by CPF and by contract, her contracts and open instalments, one paid, an agreement made.
         ok("frmCredBuscarCodigoCliente", WebServiceLocal.frmCredBuscarCodigoCliente(reg, "", "529.982.247-25", False))
         ok("frmCredBuscarCodigoCliente contrato", WebServiceLocal.frmCredBuscarCodigoCliente(reg, "C-77", "", False))
         ok("frmCredCarregaContratosCliente", WebServiceLocal.frmCredCarregaContratosCliente(reg, cliente))
         ok("frmCredContratosDoAcordo", WebServiceLocal.frmCredContratosDoAcordo(reg, acordo))
         Dim abertas = CType(ok("frmCredCarregaParcelasAbertoCliente", WebServiceLocal.frmCredCarregaParcelasAbertoCliente(reg, cliente, 1)), DataSet)
-        Dim paga As New DataTable, doContrato As New DataTable
-        For Each c In {"codigo", "codlojapagto"}
-            paga.Columns.Add(c, GetType(Integer))
-        Next
-        paga.Columns.Add("vljuros", GetType(Decimal)) : paga.Columns.Add("vlpago", GetType(Decimal))
-        paga.Rows.Add(parcela - 2, 1, 0, 100)
-        doContrato.Columns.Add("codigo", GetType(Integer)) : doContrato.Rows.Add(contrato)
-        ok("frmCredBaixarParcela", WebServiceLocal.frmCredBaixarParcela(reg, paga, doContrato))
+        ok("frmCredBaixarParcela", WebServiceLocal.frmCredBaixarParcela(reg, Linha("codigo,codlojapagto,vljuros,vlpago", parcela - 2, 1, 0D, 100D), Linha("codigo", contrato)))
         ok("frmCredAcordosParaEfetivar", WebServiceLocal.frmCredAcordosParaEfetivar(reg, cliente))
         ok("frmCredEfetivarAcordoCaixa", WebServiceLocal.frmCredEfetivarAcordoCaixa(reg, acordo))
         ' Vale-troca: issued for a returned item, found by number and CPF, reprint released.
-        Dim devolvidos As New DataTable
-        For Each c In {"cod_modelo", "cod_produto", "qtde"}
-            devolvidos.Columns.Add(c, GetType(Integer))
-        Next
-        devolvidos.Rows.Add(modelo, produto, 1)
-        Dim vale = CType(ok("frmValeTrocaEmitir_salvar", WebServiceLocal.frmValeTrocaEmitir_salvar(reg, 1, usuario, 79.9, "MARIA DA SILVA", "529.982.247-25", devolvidos, 1, 1, 0)), DataTable)
+        Dim vale = CType(ok("frmValeTrocaEmitir_salvar", WebServiceLocal.frmValeTrocaEmitir_salvar(reg, 1, usuario, 79.9, "MARIA DA SILVA", "529.982.247-25", Linha("cod_modelo,cod_produto,qtde", modelo, produto, 1), 1, 1, 0)), DataTable)
         ok("carregar_lojas_resumo_servidor", WebServiceLocal.carregar_lojas_resumo_servidor(reg))
         Dim emitido = CType(ok("carregar_vale_troca", WebServiceLocal.carregar_vale_troca(reg, If(vale.Columns.Count = 0, 0, vale.Rows(0)("numero")), "")), DataTable)
         ok("carregar_vale_troca cpf", WebServiceLocal.carregar_vale_troca(reg, 0, "529.982.247-25"))
