@@ -5,12 +5,14 @@ Imports System.IO
 
 Public Class Servidores
     Implements IDisposable
-    Private Shared ReadOnly Raiz As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
+    Public Shared ReadOnly Raiz As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
     Private Shared _porta As Integer = 14400 + (Process.GetCurrentProcess().Id Mod 200) * 2
     Private ReadOnly _sql, _adm As Process
     Public ReadOnly Porta As Integer, Pasta As String
 
     Public Sub New()
+        ' As the programs' start does (My/Application.Designer.vb): synchronous SOAP calls from forms on Mono.
+        WindowsFormsSynchronizationContext.AutoInstall = False
         _porta += 2
         Porta = _porta
         Pasta = Path.Combine(Path.GetTempPath(), "testes" & Porta & "_" & Guid.NewGuid().ToString("N"))
@@ -50,6 +52,14 @@ Public Class Servidores
             Return cm.ExecuteNonQuery()
         End Using
     End Function
+
+    ' A head-office database made from the program's script (Sql/retaguarda.sql), batch by batch on its GO lines.
+    Public Sub CriarRetaguarda(banco As String)
+        Executar("master", "create database " & banco)
+        For Each lote In Text.RegularExpressions.Regex.Split(File.ReadAllText(Path.Combine(Raiz, "001_DalreNix/src/Sql/retaguarda.sql")), "^GO\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
+            If lote.Trim() <> "" Then Executar(banco, lote)
+        Next
+    End Sub
 
     Public Function Tabela(banco As String, sql As String, ParamArray valores() As Object) As DataTable
         Dim tb As New DataTable

@@ -1,6 +1,5 @@
 ' 001_DalreNix sync with head office: the Comunicar button on the main window, in direct mode, against DB<registro>.
 Imports System.IO
-Imports System.Text.RegularExpressions
 Imports DalreNix
 
 Public Class LojaComRetaguarda
@@ -10,11 +9,7 @@ Public Class LojaComRetaguarda
 
     ' The head-office database as its script makes it, batch by batch.
     Public Sub New()
-        S.Executar("master", "create database " & Banco)
-        Dim raiz = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
-        For Each lote In Regex.Split(File.ReadAllText(Path.Combine(raiz, "001_DalreNix/src/Sql/retaguarda.sql")), "^GO\s*$", RegexOptions.Multiline)
-            If lote.Trim() <> "" Then S.Executar(Banco, lote)
-        Next
+        S.CriarRetaguarda(Banco)
     End Sub
 End Class
 

@@ -50,11 +50,7 @@ Public Class LojaParaImpressao
     ' The head office's database DB<registro> from its script (once per registration).
     Public Sub Retaguarda(registro As Integer)
         If Not _retaguardas.Add(registro) Then Return
-        S.Executar("master", "create database DB" & registro)
-        Dim script = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../001_DalreNix/src/Sql/retaguarda.sql"))
-        For Each lote In Text.RegularExpressions.Regex.Split(script, "^GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
-            If lote.Trim() <> "" Then S.Executar("DB" & registro, lote)
-        Next
+        S.CriarRetaguarda("DB" & registro)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -8,23 +8,11 @@ Imports DalreNix
 Public Class Retaguarda
     Implements IDisposable
     Public Const Registro As Integer = 1000640, Banco As String = "DB1000640"
-    Public Shared ReadOnly Raiz As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
     Public ReadOnly L As New BancoDaLoja(), S As Servidores = L.S, Log As String = Environment.GetEnvironmentVariable("WEBAPIS_LOG")
     Private ReadOnly _apis As Process
 
     Public Sub New()
-        ' As the programs' My.Application does: no WinForms synchronization context (Mono's SOAP calls hang under it).
-        WindowsFormsSynchronizationContext.AutoInstall = False
-        S.Executar("master", "create database " & Banco)
-        Dim lote As New Text.StringBuilder
-        For Each linha In File.ReadAllLines(Path.Combine(Raiz, "001_DalreNix/src/Sql/retaguarda.sql"))
-            If linha.Trim().ToUpper() <> "GO" Then
-                lote.AppendLine(linha)
-            ElseIf lote.ToString().Trim() <> "" Then
-                S.Executar(Banco, lote.ToString())
-                lote.Clear()
-            End If
-        Next
+        S.CriarRetaguarda(Banco)
         ' The head office's stores (codes 1 and 2) and the customer register's settings and lists.
         For Each c In {"loja (fantasia,ativo,siglaloja,usaestoquemp) values ('CENTRO',1,'CEN',0)", "loja (fantasia,ativo,siglaloja,usaestoquemp) values ('NORTE',1,'NOR',0)", "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')",
                        "clientes_configura (codsexo,codecivil,nascimento,diames,codgrupo1,codgrupo2,fonecelular,foneres,fonecom,email,endereco,obs,descricaogrupo1,descricaogrupo2) values ('N','N','N','N','N','N','S','N','N','N','S','N','','')",
@@ -33,7 +21,7 @@ Public Class Retaguarda
         Next
         If String.IsNullOrEmpty(Log) Then
             Log = Path.Combine(S.Pasta, "mensagens.log")
-            _apis = Process.Start(New ProcessStartInfo("mono", Path.Combine(Raiz, "stubs/WebApis/bin/Debug/net48/WebApis.exe") & " 8732 " & Path.Combine(Raiz, "run/rpe.json") & " " & Log) With {.UseShellExecute = False})
+            _apis = Process.Start(New ProcessStartInfo("mono", Path.Combine(Servidores.Raiz, "stubs/WebApis/bin/Debug/net48/WebApis.exe") & " 8732 " & Path.Combine(Servidores.Raiz, "run/rpe.json") & " " & Log) With {.UseShellExecute = False})
             For i = 1 To 50
                 Threading.Thread.Sleep(200)
                 If _apis.HasExited Then Throw New InvalidOperationException("WebApis could not listen on port 8732 (busy?)")
