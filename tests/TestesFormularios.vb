@@ -33,13 +33,16 @@ Public Class LojaComRetaguarda
 End Class
 
 Public Class TestesFormularios
-    Implements IClassFixture(Of LojaComRetaguarda)
+    Implements IClassFixture(Of LojaComRetaguarda), IDisposable
     Private ReadOnly S As Servidores
     Private ReadOnly Avisos As New List(Of String)
 
     Public Sub New(b As LojaComRetaguarda)
         S = b.S
         Directory.SetCurrentDirectory(S.Pasta)
+        For Each t In {"venda_financeiro", "venda_item", "venda_fila", "venda_cabec", "venda_movimento", "venda_pagto", "pedido_item", "pedido_cabec", "produto", "modelo_cor", "modelo", "marca", "tamanho", "unidade", "categoria"}
+            S.Executar("dalrenix", "delete from " & t)
+        Next
         If b.Iniciado Then Return
         ' More than one mono process runs here (the stand-ins), so the single-instance check is off.
         File.WriteAllText("parametros.xml", File.ReadAllText("parametros.xml").Replace("<duasinstancias>N<", "<duasinstancias>S<"))
@@ -60,14 +63,37 @@ Public Class TestesFormularios
                                       End Sub)
     End Sub
 
-    ' Answers the next message (frmMensagem) with OK, keeping its text.
-    Private Sub Aviso(Optional apos As Action = Nothing)
-        AoAbrir(Of frmMensagem)(Sub(m)
-                                    Avisos.Add(m.LabelControl1.Text)
-                                    m.SimpleButton1.PerformClick()
-                                    If apos IsNot Nothing Then Depois(apos)
-                                End Sub)
+    ' Every message is answered OK and kept (then the next queued action runs); every confirmation is kept and
+    ' answered with the next queued answer (No when none is queued).
+    Private WithEvents Vigia As New Timer With {.Interval = 100, .Enabled = True}
+    Private ReadOnly AposAviso As New Queue(Of Action), Respostas As New Queue(Of Boolean), Confirmacoes As New List(Of String)
+
+    Private Sub Vigia_Tick(sender As Object, e As EventArgs) Handles Vigia.Tick
+        For Each m In Application.OpenForms.OfType(Of frmMensagem)().Where(Function(x) x.Visible).ToList()
+            Avisos.Add(m.LabelControl1.Text)
+            m.SimpleButton1.PerformClick()
+            If AposAviso.Count > 0 Then Depois(AposAviso.Dequeue())
+        Next
+        For Each c In Application.OpenForms.OfType(Of frmConfirma)().Where(Function(x) x.Visible).ToList()
+            Confirmacoes.Add(c.LabelControl1.Text)
+            If Respostas.Count > 0 AndAlso Respostas.Dequeue() Then c.cmdSim.PerformClick() Else c.cmdNao.PerformClick()
+        Next
     End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Vigia.Dispose()
+    End Sub
+
+    ' A tile is clicked through the button that shows it.
+    Private Shared Sub Clicar(c As Control, item As DevExpress.XtraEditors.TileItem)
+        Dim b = Botao(c, item)
+        b.PerformClick()
+    End Sub
+
+    Private Shared Function Botao(c As Control, item As Object) As Button
+        If TypeOf c Is Button AndAlso c.Tag Is item Then Return c
+        Return c.Controls.Cast(Of Control)().Select(Function(x) Botao(x, item)).FirstOrDefault(Function(x) x IsNot Nothing)
+    End Function
 
     ' A product: model 40 (marca, tamanho, unidade, categoria) in two colours, the first with barcode 0000000001234.
     Private Sub Produto()
@@ -99,5 +125,28 @@ Public Class TestesFormularios
         chamar_formulario(0, 20)
         Assert.Equal({"DALRE - POLO LISA", "AZUL 89.90", "VERDE 79.90"}, cores)
         Assert.Equal(40, stModelo.cod_modelo)
+    End Sub
+
+    <Fact>
+    Public Sub Outras_Operacoes_sangria_em_dinheiro_grava_a_saida_do_caixa()
+        S.Executar("dalrenix", "insert into venda_movimento (codigo,descricao,cod_tipo,ativo,IDmovimento) values (21,'DEPOSITO BANCO',4,1,'')")
+        S.Executar("dalrenix", "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto) values (1,'DINHEIRO',1,1,'')")
+        AoAbrir(Of frmOperacoesCaixaTipo)(Sub(t) Clicar(t, t.til1))
+        AoAbrir(Of frmOperacoesCaixaDinheiro)(Sub(d)
+                                                  d.CalcEdit1.Value = 50.456D
+                                                  d.TextEdit1.Text = "Deposito do dia"
+                                                  Respostas.Enqueue(True)
+                                                  AposAviso.Enqueue(AddressOf d.SimpleButton6.PerformClick)
+                                                  d.cmdConfirma.PerformClick()
+                                              End Sub)
+        chamar_formulario(10, 40)
+        Assert.Equal({"Confirma SANGRIA de R$ 50.46 ?"}, Confirmacoes)
+        Assert.Equal({"Lançamento efetuado com sucesso!"}, Avisos)
+        Dim v = S.Tabela("dalrenix", "select * from venda_cabec").Rows(0)
+        Assert.Equal({4, 21, 12, stLoja.codigocaixa}, {v("cod_vendatipo"), v("cod_vendamovimento"), v("cod_usuario"), v("cod_caixaloja")})
+        Assert.Equal(-50.46D, CDec(v("vlliquido")))
+        Dim f = S.Tabela("dalrenix", "select * from venda_financeiro where cod_venda=@p0", v("codigo")).Rows(0)
+        Assert.Equal({1D, -50.46D}, {CDec(f("cod_vendapagto")), CDec(f("valor"))})
+        Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_fila where tiporegistro=3 and chave=@p0", v("codigo")).Rows.Count)
     End Sub
 End Class
