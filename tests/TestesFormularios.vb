@@ -85,15 +85,30 @@ Public Class TestesFormularios
     End Sub
 
     ' A tile is clicked through the button that shows it.
-    Private Shared Sub Clicar(c As Control, item As DevExpress.XtraEditors.TileItem)
-        Dim b = Botao(c, item)
-        b.PerformClick()
+    ' A tile or a navigation-bar item is clicked through the button that shows it.
+    Private Shared Sub Clicar(c As Control, item As ComponentModel.Component)
+        Botao(c, Function(b) b.Tag Is item OrElse (TypeOf item Is DevExpress.XtraNavBar.NavBarItem AndAlso b.Text = CType(item, DevExpress.XtraNavBar.NavBarItem).Caption)).PerformClick()
     End Sub
 
-    Private Shared Function Botao(c As Control, item As Object) As Button
-        If TypeOf c Is Button AndAlso c.Tag Is item Then Return c
-        Return c.Controls.Cast(Of Control)().Select(Function(x) Botao(x, item)).FirstOrDefault(Function(x) x IsNot Nothing)
+    Private Shared Function Botao(c As Control, p As Func(Of Button, Boolean)) As Button
+        If TypeOf c Is Button AndAlso p(c) Then Return c
+        Return c.Controls.Cast(Of Control)().Select(Function(x) Botao(x, p)).FirstOrDefault(Function(x) x IsNot Nothing)
     End Function
+
+    ' The rows a grid shows, the given columns joined by spaces.
+    Private Shared Function Linhas(g As DevExpress.XtraGrid.Views.Grid.GridView, ParamArray colunas() As String) As String()
+        Return Enumerable.Range(0, g.RowCount).Select(Function(i) String.Join(" ", colunas.Select(Function(c) g.GetRowCellValue(i, c) & ""))).ToArray()
+    End Function
+
+    ' A sale of today-1 (item and cash payment, seller ANA) and a withdrawal of today, on the open till.
+    Private Sub Movimento()
+        S.Executar("dalrenix", "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto) values (1,'DINHEIRO',1,1,'')")
+        S.Executar("dalrenix", "insert into venda_cabec (codigo,cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,cliente,data,hora,vldesconto,vlliquido,cod_status,chaveretaguarda,tiposn,cpfcnpj,cod_pedidomp) values (71,1,0,12,5,310,@p0,'CX1','MARIA',@p1,'10:00:00',10,90,2,0,0,'',0)", stLoja.codigocaixa, Today.AddDays(-1))
+        S.Executar("dalrenix", "insert into venda_item (cod_venda,cod_produto,qtde,precopadrao,desconto_v,precoliquido) values (71,4012,1,100,10,90)")
+        S.Executar("dalrenix", "insert into venda_financeiro (cod_venda,cod_vendapagto,valor,parcelas,NSU,TEF,codbandeira) values (71,1,90,1,'',0,'')")
+        S.Executar("dalrenix", "insert into venda_cabec (codigo,cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,data,hora,vldesconto,vlliquido,cod_status,chaveretaguarda,tiposn,cpfcnpj,cod_pedidomp) values (72,4,0,12,0,0,@p0,'CX1',@p1,'11:00:00',0,-30,2,0,0,'',0)", stLoja.codigocaixa, Today)
+        S.Executar("dalrenix", "insert into venda_financeiro (cod_venda,cod_vendapagto,valor,parcelas,NSU,TEF,codbandeira) values (72,1,-30,1,'',0,'')")
+    End Sub
 
     ' A product: model 40 (marca, tamanho, unidade, categoria) in two colours, the first with barcode 0000000001234.
     Private Sub Produto()
@@ -148,5 +163,73 @@ Public Class TestesFormularios
         Dim f = S.Tabela("dalrenix", "select * from venda_financeiro where cod_venda=@p0", v("codigo")).Rows(0)
         Assert.Equal({1D, -50.46D}, {CDec(f("cod_vendapagto")), CDec(f("valor"))})
         Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_fila where tiporegistro=3 and chave=@p0", v("codigo")).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Movimento_do_Caixa_filtra_o_periodo_mostra_detalhe_e_resumo()
+        Produto()
+        Movimento()
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
+                                               vistos.AddRange(Linhas(m.GridView1, "codigo"))
+                                               AoAbrir(Of frmPegaData)(Sub(p)
+                                                                           p.dtInicio.DateTime = Today.AddDays(-1)
+                                                                           p.cmdConfirma.PerformClick()
+                                                                       End Sub)
+                                               m.cmdFiltrar.PerformClick()
+                                               vistos.AddRange(Linhas(m.GridView1, "codigo"))
+                                               m.GridView1.FocusedRowHandle = 0
+                                               AoAbrir(Of frmMovimentoFinanceiroDetalhe)(Sub(d)
+                                                                                             vistos.Add(d.lblCabecalho.Text)
+                                                                                             vistos.AddRange(Linhas(d.GridView1, "codbarras", "descricao_modelo", "cor_aux", "precoliquido"))
+                                                                                             vistos.AddRange(Linhas(d.GridView2, "descricao", "valor"))
+                                                                                             d.cmdSair.PerformClick()
+                                                                                         End Sub)
+                                               m.BarButtonItem2.PerformClick()
+                                               AoAbrir(Of frmResumoVendasMovimento)(Sub(r)
+                                                                                        vistos.AddRange(Linhas(r.GridView1, "descricao", "qtde", "valor"))
+                                                                                        vistos.AddRange(Linhas(r.GridView2, "descricao", "qtde", "valor"))
+                                                                                        r.cmdSair.PerformClick()
+                                                                                    End Sub)
+                                               m.BarButtonItem16.PerformClick()
+                                               m.BarButtonItem12.PerformClick()
+                                           End Sub)
+        chamar_formulario(10, 120)
+        Assert.Equal({"72", "71", "72"}, vistos.Take(3))
+        Assert.Equal("Lançamento nº 71   Data: " & Format(Today.AddDays(-1), "d") & " 10:00:00   Estação: CX1" & vbNewLine &
+                     "Operação: VENDA   Pedido nº 310   Vendedor: ANA" & vbNewLine & "Cliente: MARIA   CPF/CNPJ: " & vbNewLine &
+                     "Desconto: R$ 10.00   Valor: R$ 90.00   Status: EMITIDO", vistos(3))
+        Assert.Equal({"0000000001234 POLO LISA AZUL 90.00", "DINHEIRO 90.00", "VENDA 1 90.00", "SANGRIA 1 -30.00", "DINHEIRO 2 60.00"}, vistos.Skip(4))
+        Assert.Empty(Avisos)
+    End Sub
+
+    <Fact>
+    Public Sub Codigos_de_Cancelamento_marca_a_despesa_na_retaguarda_e_mostra_o_codigo()
+        Dim hq = "DB" & LojaComRetaguarda.Registro
+        S.Executar(hq, "delete from func_pdfuncionario")
+        S.Executar(hq, "insert into func_cadastro (nome) values ('JOAO')")
+        S.Executar(hq, "insert into func_pd (descricao) values ('VALE ALMOCO')")
+        S.Executar(hq, "insert into func_pdfuncionario (codfunc,cod_pd,cod_lojalanca,emissao,valor) values ((select max(codigo) from func_cadastro),(select max(codigo) from func_pd),3,@p0,-25)", Today)
+        Dim codigo As String = Nothing, lista As String() = Nothing
+        AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
+                                               AoAbrir(Of frmCodigosCancelamentoFuncionario)(Sub(c)
+                                                                                                 lista = Linhas(c.GridView1, "nome", "descricao_pd", "valor")
+                                                                                                 Respostas.Enqueue(True)
+                                                                                                 AoAbrir(Of frmMostrarCodigoCancelamento)(Sub(k)
+                                                                                                                                              codigo = k.txtCodigo.Text
+                                                                                                                                              k.cmdOk.PerformClick()
+                                                                                                                                          End Sub)
+                                                                                                 Clicar(c, c.navCancelar)
+                                                                                                 Clicar(c, c.navSair)
+                                                                                             End Sub)
+                                               Senha("4711")
+                                               m.BarButtonItem15.PerformClick()
+                                               m.BarButtonItem12.PerformClick()
+                                           End Sub)
+        chamar_formulario(10, 120)
+        Assert.Equal({"JOAO VALE ALMOCO 25.00"}, lista)
+        Assert.Equal({"Pode gerar código de cancelamento para o lançamento ?"}, Confirmacoes)
+        Assert.Matches("^[1-9][0-9]*$", codigo)
+        Assert.Equal(codigo, S.Tabela(hq, "select codcancela from func_pdfuncionario").Rows(0)(0))
     End Sub
 End Class
