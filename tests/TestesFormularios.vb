@@ -43,6 +43,7 @@ Public Class TestesFormularios
         For Each t In {"venda_financeiro", "venda_item", "venda_fila", "venda_cabec", "venda_movimento", "venda_pagto", "pedido_item", "pedido_cabec", "produto", "modelo_cor", "modelo", "marca", "tamanho", "unidade", "categoria"}
             S.Executar("dalrenix", "delete from " & t)
         Next
+        If Directory.Exists("Relatorios") Then Directory.Delete("Relatorios", True)
         If b.Iniciado Then Return
         ' More than one mono process runs here (the stand-ins), so the single-instance check is off.
         File.WriteAllText("parametros.xml", File.ReadAllText("parametros.xml").Replace("<duasinstancias>N<", "<duasinstancias>S<"))
@@ -231,5 +232,54 @@ Public Class TestesFormularios
         Assert.Equal({"Pode gerar código de cancelamento para o lançamento ?"}, Confirmacoes)
         Assert.Matches("^[1-9][0-9]*$", codigo)
         Assert.Equal(codigo, S.Tabela(hq, "select codcancela from func_pdfuncionario").Rows(0)(0))
+    End Sub
+
+    ' An open order (seller ANA, one product of 120.00) flagged as vale mercadoria or not.
+    Private Sub Pedido(codigo As Integer, vale As Boolean)
+        S.Executar("dalrenix", "insert into pedido_cabec (codigo,data,horapedido,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,valemercadoria,cod_sacolagerou,cod_pedidomp,codpessoa,nome) values (@p0,@p1,'09:00',@p3,5,1,1,120,0,120,@p2,0,0,1,@p3)", codigo, Today, vale, "CLIENTE " & codigo)
+        S.Executar("dalrenix", "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (@p0,4012,1,120,0,120,120,'V',0)", codigo)
+    End Sub
+
+    <Fact>
+    Public Sub Efetivar_Vale_Mercadoria_escolhe_o_vale_aberto_lanca_as_parcelas_e_imprime_os_vales()
+        Dim hq = "DB" & LojaComRetaguarda.Registro
+        Produto()
+        Pedido(500, True)
+        Pedido(501, False)
+        S.Executar("dalrenix", "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto,pagacomissao) values (9,'VALE MERCADORIA',9,1,'VM','N')")
+        S.Executar(hq, "delete from func_pdfuncionario")
+        S.Executar(hq, "update parametros set maxparcelasvale=3,extensaovale=40")
+        S.Executar(hq, "insert into func_funcao (descricao) values ('VENDEDOR')")
+        S.Executar(hq, "insert into func_cadastro (nome,optBloqueioVM,VMlimite,cod_funcao,cod_lojatrabalho,cod_status) values ('CARLA',0,0,(select max(codigo) from func_funcao),3,1)")
+        S.Executar(hq, "insert into func_pd (descricao,idPD,pd,lojavisualiza) values ('VALE MERCADORIA','VM','D',1)")
+        S.Executar(hq, "insert into venda_pagto (cod_grupo,IDpagto,descricao,ativo,pagacomissao) values (9,'VM','VALE MERCADORIA',1,'N')")
+        Dim funcionario = S.Tabela(hq, "select max(codigo) from func_cadastro").Rows(0)(0)
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmSelecionarVMAberto)(Sub(v)
+                                              vistos.AddRange(Linhas(v.GridView1, "codigo", "cliente", "vltotal"))
+                                              v.cmdConfirma.PerformClick()
+                                          End Sub)
+        AoAbrir(Of frmEfetivarValeMercadoria)(Sub(e)
+                                                  e.cmbFuncionario.EditValue = funcionario
+                                                  e.SpinEdit1.EditValue = 2
+                                                  Respostas.Enqueue(True)
+                                                  Clicar(e, e.navFecharVenda)
+                                              End Sub)
+        AoAbrir(Of frmImprimePedidoCliente)(Sub(i)
+                                                vistos.Add(i.GroupControl1.Text)
+                                                i.cmdImprimir.PerformClick()
+                                            End Sub)
+        chamar_formulario(10, 110)
+        Assert.Equal({"500 CLIENTE 500 120.00", "Pedido nº 500"}, vistos)
+        Assert.Equal({"Confirma efetivação do Vale Mercadoria ?"}, Confirmacoes)
+        Assert.Empty(Avisos)
+        Dim p = S.Tabela("dalrenix", "select * from pedido_cabec where codigo=500").Rows(0)
+        Assert.Equal({"2", "True", "CARLA", "2", "60.00"}, {p("cod_status"), p("valemercadoriaefetivado"), p("vale_nome"), p("vale_qtdparcelas"), p("vale_vlparcelas")}.Select(Function(x) x.ToString()))
+        Assert.Equal(2, S.Tabela(hq, "select * from func_pdfuncionario where codfunc=@p0 and valor=60", funcionario).Rows.Count)
+        ' One slip a parcel, each with its number.
+        Dim vales = Directory.GetFiles("Relatorios", "rptPedidoCliente_*.txt").Select(Function(a) File.ReadAllText(a)).ToList()
+        Assert.Equal(2, vales.Count)
+        Assert.Contains("1/2", vales(0))
+        Assert.Contains("2/2", vales(1))
     End Sub
 End Class
