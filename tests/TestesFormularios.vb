@@ -282,4 +282,41 @@ Public Class TestesFormularios
         Assert.Contains("1/2", vales(0))
         Assert.Contains("2/2", vales(1))
     End Sub
+
+    <Fact>
+    Public Sub Fechar_Caixa_so_segue_sem_NFCe_cancelada_pendente_na_SEFAZ()
+        S.Executar("dalrenix", "insert into venda_cabec (codigo,cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,data,hora,vldesconto,vlliquido,cod_status,chaveretaguarda,tiposn,sat_chaveacesso,nfcenumero,motivocancela) values (81,1,0,12,5,0,@p0,'CX1',@p1,'09:30:00',0,45,3,0,0,'35261211222333000181650010000001231000001234',123,'DESISTENCIA')", stLoja.codigocaixa, Today)
+        Dim passos As New List(Of String)
+        AoAbrir(Of frmNFCeListaPedidosCancelamento)(Sub(l)
+                                                        passos.AddRange(Linhas(l.GridView1, "codigo", "nfcenumero", "motivocancela"))
+                                                        l.cmdSair.PerformClick()
+                                                    End Sub)
+        AoAbrir(Of frmFechaCaixa)(Sub(f)
+                                      passos.Add(f.lblEstacao.Text & " " & f.lblUsuario.Text)
+                                      f.SimpleButton6.PerformClick()
+                                  End Sub)
+        chamar_formulario(10, 30)
+        passos.Add(stNFCe.permitefecharcaixa.ToString())
+        ' Once the NFC-e is cancelled at SEFAZ the list lets the till close at once.
+        S.Executar("dalrenix", "update venda_cabec set sat_chaveacessocancela=sat_chaveacesso where codigo=81")
+        chamar_formulario(10, 30)
+        Assert.Equal({"81 123 DESISTENCIA", "False", "CX1 GERENTE"}, passos)
+        Assert.True(stNFCe.permitefecharcaixa)
+        Assert.Empty(Avisos)
+    End Sub
+
+    <Fact>
+    Public Sub Fechar_Venda_para_no_portao_de_NFCe_quando_faltam_os_arquivos_da_biblioteca()
+        Dim aviso As String = Nothing
+        AoAbrir(Of frmMensagemNFCe)(Sub(m)
+                                        aviso = m.lblTexto.Text
+                                        m.SimpleButton22.PerformClick()
+                                    End Sub)
+        stNFCe.cnpj = ""
+        chamar_formulario(10, 10)
+        Assert.StartsWith("Arquivo DLL de configuração da biblioteca NFC-e não encontrado.", aviso)
+        Assert.Contains("Pasta C:\NFCeArquivos não encontrada.", aviso)
+        ' The emitter of this till was loaded for the sale.
+        Assert.Equal({"11222333000181", "LOJA TRES LTDA", "[NFe]"}, {stNFCe.cnpj, stNFCe.razaonfe, stNFCe.arquivoINI})
+    End Sub
 End Class
