@@ -319,4 +319,29 @@ Public Class TestesFormularios
         ' The emitter of this till was loaded for the sale.
         Assert.Equal({"11222333000181", "LOJA TRES LTDA", "[NFe]"}, {stNFCe.cnpj, stNFCe.razaonfe, stNFCe.arquivoINI})
     End Sub
+
+    <Fact>
+    Public Sub Trocar_de_Usuario_VELMEREX_pede_contra_senha_que_o_servico_do_fornecedor_nao_da()
+        Dim desafio As String = Nothing
+        AoAbrir(Of frmTecladoVirtual)(Sub(t)
+                                          t.LookUpEdit1.EditValue = 99
+                                          t.txtSenha.Text = "9090"
+                                          AoAbrir(Of frmSenhaVelmerex)(Sub(v)
+                                                                           desafio = v.lblDesafio.Text
+                                                                           v.txtSenha.Text = "123456"
+                                                                           AposAviso.Enqueue(AddressOf v.cmdCancela.PerformClick)
+                                                                           v.cmdConfirma.PerformClick()
+                                                                       End Sub)
+                                          t.cmdConfirma.PerformClick()
+                                          ' Refused, the keyboard stays open for another user.
+                                          t.LookUpEdit1.EditValue = 12
+                                          t.txtSenha.Text = "4711"
+                                          t.cmdConfirma.PerformClick()
+                                      End Sub)
+        chamar_formulario(0, 80)
+        Assert.Matches("^Desafio: [1-9][0-9]{5}$", desafio)
+        Assert.Equal({"Contra-senha inválida."}, Avisos)
+        Assert.Equal("GERENTE | ADMINISTRADOR MASTER", Global.My.MyProject.Forms.frmIncial.lblUsuario.Text)
+        Assert.Equal(12, stUsuario.codigo)
+    End Sub
 End Class
