@@ -71,12 +71,12 @@ Public Class TestesFormularios
 
     Private Sub Vigia_Tick(sender As Object, e As EventArgs) Handles Vigia.Tick
         For Each m In Application.OpenForms.OfType(Of frmMensagem)().Where(Function(x) x.Visible).ToList()
-            Avisos.Add(m.LabelControl1.Text)
+            Avisos.Add(m.LabelControl1.Text) : Console.Error.WriteLine("AVISO " & m.LabelControl1.Text)
             m.SimpleButton1.PerformClick()
             If AposAviso.Count > 0 Then Depois(AposAviso.Dequeue())
         Next
         For Each c In Application.OpenForms.OfType(Of frmConfirma)().Where(Function(x) x.Visible).ToList()
-            Confirmacoes.Add(c.LabelControl1.Text)
+            Confirmacoes.Add(c.LabelControl1.Text) : Console.Error.WriteLine("CONF " & c.LabelControl1.Text)
             If Respostas.Count > 0 AndAlso Respostas.Dequeue() Then c.cmdSim.PerformClick() Else c.cmdNao.PerformClick()
         Next
     End Sub
@@ -343,5 +343,72 @@ Public Class TestesFormularios
         Assert.Equal({"Contra-senha inválida."}, Avisos)
         Assert.Equal("GERENTE | ADMINISTRADOR MASTER", Global.My.MyProject.Forms.frmIncial.lblUsuario.Text)
         Assert.Equal(12, stUsuario.codigo)
+    End Sub
+
+    <Fact>
+    Public Sub Transferencias_separa_a_saida_imprime_e_recebe_a_entrada_com_o_motorista()
+        Dim hq = "DB" & LojaComRetaguarda.Registro
+        For Each q In {"delete from transferencia_item", "delete from transferencia", "delete from loja", "delete from transferencia_status", "delete from transferencia_origem", "delete from transferencia_motorista", "delete from produto", "delete from modelo_cor", "delete from modelo", "delete from marca", "delete from tamanho", "delete from categoria",
+                       "update mp_parametros set lojarecusatransferencia=0,motivorecusa=0",
+                       "insert into loja (codigo,fantasia,siglaloja,usaestoquemp) values (3,'LOJA TRES','LJ3',0)", "insert into loja (codigo,fantasia,siglaloja,usaestoquemp) values (4,'LOJA QUATRO','LJ4',0)",
+                       "insert into transferencia_status (codigo,descricao) values (1,'PENDENTE')", "insert into transferencia_status (codigo,descricao) values (2,'AUTORIZADO')",
+                       "insert into transferencia_status (codigo,descricao) values (3,'ENVIADO')", "insert into transferencia_status (codigo,descricao) values (4,'RECEBIDO')",
+                       "insert into transferencia_origem (codigo,descricao) values (2,'LOJA')", "insert into transferencia_motorista (descricao,ativo) values ('PEDRO',1)",
+                       "insert into marca (codigo,descricao) values (7,'DALRE')", "insert into tamanho (codigo,descricao) values (2,'M')", "insert into categoria (codigo,descricao) values (1,'CAMISA')",
+                       "insert into modelo (codigo,descricao,cod_marca,cod_categoria) values (40,'POLO LISA',7,1)", "insert into modelo_cor (codigo,cod_modelo,cor_aux,precovenda) values (401,40,'AZUL',89.9)",
+                       "insert into produto (codigo,codbarras,cod_modelocor,cod_tamanho) values (4012,'0000000001234',401,2)",
+                       "insert into transferencia (codigo,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total,mpgrupo) values (1,3,4,2,2,2,0)",
+                       "insert into transferencia (codigo,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total,mpgrupo) values (2,4,3,3,2,1,0)",
+                       "insert into transferencia_item (cod_transferencia,cod_produto,qtde,qtde_original) values (1,4012,2,2)",
+                       "insert into transferencia_item (cod_transferencia,cod_produto,qtde,qtde_original) values (2,4012,1,1)"}
+            S.Executar(hq, q)
+        Next
+        Dim vistos As New List(Of String)
+        Dim motorista = S.Tabela(hq, "select codigo from transferencia_motorista").Rows(0)(0)
+        AoAbrir(Of frmTransferencias)(Sub(t)
+                                          vistos.AddRange(Linhas(t.GridView3, "codigo"))
+                                          vistos.AddRange(Linhas(t.GridView5, "codigo"))
+                                          ' Exit of transfer 1: each piece read by its barcode, then printed.
+                                          AoAbrir(Of frmTransferenciaSeparar)(Sub(x)
+                                                                                  vistos.Add(x.Text & ": " & x.LabelControl1.Text & " > " & x.LabelControl2.Text)
+                                                                                  For i = 1 To 2
+                                                                                      x.txtProduto.Text = "1234"
+                                                                                      x.cmdIncluirProduto.PerformClick()
+                                                                                  Next
+                                                                                  vistos.AddRange(Linhas(x.GridView1, "codbarras", "transferir", "conferido"))
+                                                                                  Respostas.Enqueue(True)
+                                                                                  Respostas.Enqueue(True)
+                                                                                  Clicar(x, x.navEfetivar)
+                                                                              End Sub)
+                                          t.GridView3.FocusedRowHandle = 0
+                                          t.BarButtonItem3.PerformClick()
+                                          Dim previa = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Name = "ReportPreview")
+                                          previa.Controls.OfType(Of ToolStrip)().First().Items("btnImprimir").PerformClick()
+                                          previa.Close()
+                                          ' Entry of transfer 2: the driver first, then everything checked at once.
+                                          AoAbrir(Of frmTransferenciaMotorista)(Sub(m)
+                                                                                    m.LookUpEdit1.EditValue = motorista
+                                                                                    m.cmdConfirma.PerformClick()
+                                                                                End Sub)
+                                          AoAbrir(Of frmTransferenciaSeparar)(Sub(x)
+                                                                                  vistos.Add(x.Text)
+                                                                                  Respostas.Enqueue(True)
+                                                                                  Clicar(x, x.navConferirTudo)
+                                                                                  Respostas.Enqueue(True)
+                                                                                  Clicar(x, x.navEfetivar)
+                                                                              End Sub)
+                                          t.GridView5.FocusedRowHandle = 0
+                                          t.BarButtonItem39.PerformClick()
+                                          vistos.Add(t.GridView3.RowCount & " " & t.GridView5.RowCount)
+                                          t.cmdSair.PerformClick()
+                                      End Sub)
+        chamar_formulario(20, 10)
+        Assert.Equal({"1", "2", "Separar Transferência (Saída): LOJA TRES > LOJA QUATRO", "0000000001234 2 2", "Receber Transferência (Entrada)", "0 0"}, vistos)
+        Assert.Equal({"Pode efetivar a saída da transferência ?", "Pode imprimir transferência ?", "Marcar todos os itens como conferidos ?", "Pode efetivar a entrada da transferência ?"}, Confirmacoes)
+        Assert.Equal({"Transferência efetivada com sucesso.", "Transferência efetivada com sucesso."}, Avisos)
+        Dim tr = S.Tabela(hq, "select codigo,cod_status,cod_motorista from transferencia order by codigo")
+        Assert.Equal(3, CInt(tr.Rows(0)("cod_status")))
+        Assert.Equal({4, CInt(motorista)}, {CInt(tr.Rows(1)("cod_status")), CInt(tr.Rows(1)("cod_motorista"))})
+        Assert.Contains("Transferência nº 1" & vbNewLine & "Origem: LOJA TRES - Destino: LOJA QUATRO", File.ReadAllText(Directory.GetFiles("Relatorios", "*.txt").Single()))
     End Sub
 End Class
