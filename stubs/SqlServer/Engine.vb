@@ -642,6 +642,42 @@ Class Session
                 Cn()
                 c.EnvChange(1, nm, old)
                 c.Done(1, 0, 0)
+            Case "exec", "execute"
+                Dim q As List(Of Tok), np = pars, i = 0
+                If t(1).T = "(" Then
+                    ' EXEC ('text') runs the text the expression gives.
+                    Dim tx = NewTr(t.GetRange(2, t.Count - 3), pars)
+                    q = Lex(CStr(Query("SELECT " & tx.Sql(), tx, pars).Rows(0)(0)))
+                Else
+                    ' EXEC name args: the stored body runs with the procedure's parameters bound in order.
+                    Dim k = 1
+                    While k + 2 < t.Count AndAlso t(k + 1).T = "." : k += 2 : End While
+                    Dim body = If(Schema().ContainsKey("__procs"), Scalar("SELECT body FROM __procs WHERE name=@p0", t(k).U), Nothing)
+                    If body Is Nothing Then Throw New SqlErr("Could not find stored procedure '" & t(k).T & "'.", 2812)
+                    q = Lex(CStr(body))
+                    i = q.FindIndex(Function(x) x.U = "as") + 1
+                    Dim ps = q.Take(i).Where(Function(x) x.K = "p"c).ToList(), a = NewTr(t.GetRange(k + 1, t.Count - k - 1), pars)
+                    np = New Dictionary(Of String, Object())(StringComparer.OrdinalIgnoreCase)
+                    For Each it In If(a.T.Count = 0, New List(Of Integer()), a.Split(0, a.T.Count - 1)).Select(Function(r, j) {r(0), r(1), j})
+                        Dim v = NewTr(a.T.GetRange(it(0), it(1) - it(0) + 1), pars)
+                        np(ps(it(2)).U) = {Query("SELECT " & v.Sql(), v, pars).Rows(0)(0), q(q.IndexOf(ps(it(2))) + 1).U}
+                    Next
+                End If
+                While i < q.Count : i = Run(q, i, np, c, True) : End While
+                c.Done(1, 0, 0)
+            Case "backup"
+                ' BACKUP DATABASE name TO DISK = 'file': a copy of the database in that file.
+                Dim f = t.First(Function(x) x.K = "s"c).T
+                Dim tmp = Path.Combine(DataDir, Guid.NewGuid().ToString("N"))
+                Using x = OpenDb(t(2).U), cm = x.CreateCommand()
+                    cm.CommandText = "VACUUM INTO @f"
+                    cm.Parameters.AddWithValue("@f", tmp)
+                    cm.ExecuteNonQuery()
+                End Using
+                ' The file name is the client's (Windows) path, which the framework maps under MONO_IOMAP.
+                File.Copy(tmp, f.Substring(1, f.Length - 2).Replace("''", "'"), True)
+                File.Delete(tmp)
+                c.Done(1, 0, 0)
             Case "set", "print"
                 c.Done(1, 0, 0)
             Case "truncate"
