@@ -111,6 +111,19 @@ Public Class TestesFormularios
         S.Executar("dalrenix", "insert into venda_financeiro (cod_venda,cod_vendapagto,valor,parcelas,NSU,TEF,codbandeira) values (72,1,-30,1,'',0,'')")
     End Sub
 
+    Private ReadOnly Property Hq As String
+        Get
+            Return "DB" & LojaComRetaguarda.Registro
+        End Get
+    End Property
+
+    ' Statements run in order on the head-office database.
+    Private Sub Retaguarda(ParamArray sql() As String)
+        For Each q In sql
+            S.Executar(Hq, q)
+        Next
+    End Sub
+
     ' A product: model 40 (marca, tamanho, unidade, categoria) in two colours, the first with barcode 0000000001234.
     Private Sub Produto()
         For Each q In {"insert into marca (codigo,descricao) values (7,'DALRE')", "insert into tamanho (codigo,descricao) values (2,'M')",
@@ -410,5 +423,98 @@ Public Class TestesFormularios
         Assert.Equal(3, CInt(tr.Rows(0)("cod_status")))
         Assert.Equal({4, CInt(motorista)}, {CInt(tr.Rows(1)("cod_status")), CInt(tr.Rows(1)("cod_motorista"))})
         Assert.Contains("Transferência nº 1" & vbNewLine & "Origem: LOJA TRES - Destino: LOJA QUATRO", File.ReadAllText(Directory.GetFiles("Relatorios", "*.txt").Single()))
+    End Sub
+
+    <Fact>
+    Public Sub Log_de_Comunicacao_lista_o_log_local_do_mais_novo_ao_mais_antigo()
+        S.Executar("dalrenix", "delete from log_transmissao")
+        S.Executar("dalrenix", "insert into log_transmissao (data,hora,evento) values (@p0,'08:00:00','INICIO DA COMUNICACAO')", Today)
+        S.Executar("dalrenix", "insert into log_transmissao (data,hora,evento) values (@p0,'08:01:00','VENDAS ENVIADAS: 3')", Today)
+        Dim lista As String() = Nothing
+        AoAbrir(Of frmLogComunicacao)(Sub(l)
+                                          lista = Linhas(l.GridView1, "hora", "evento")
+                                          Clicar(l, l.navSair)
+                                      End Sub)
+        chamar_formulario(40, 40)
+        Assert.Equal({"08:01:00 VENDAS ENVIADAS: 3", "08:00:00 INICIO DA COMUNICACAO"}, lista)
+    End Sub
+
+    <Fact>
+    Public Sub Parametros_Gerais_lista_loja_e_parametros_locais_depois_da_senha()
+        Dim lista As String() = Nothing
+        Senha("4711")
+        AoAbrir(Of frmParametros)(Sub(f)
+                                      lista = Linhas(f.GridView1, "tabela", "parametro", "valor")
+                                      Clicar(f, f.navSair)
+                                  End Sub)
+        chamar_formulario(20, 140)
+        Assert.Contains("Loja siglaloja LJ3", lista)
+        Assert.Contains("Parâmetros tiposenha D", lista)
+        Assert.DoesNotContain(lista, Function(x) x.StartsWith("Loja logo "))
+    End Sub
+
+    <Fact>
+    Public Sub Backup_no_servidor_da_loja_grava_o_arquivo_na_pasta_escolhida()
+        Dim pasta = Path.Combine(S.Pasta, "backup")
+        Dim arquivo As String = Nothing
+        stLoja.comunicador = "S"
+        Try
+            Senha("4711")
+            AoAbrir(Of frmBackup)(Sub(b)
+                                      b.txtPasta.Text = pasta
+                                      arquivo = b.lblArquivo.Text
+                                      Respostas.Enqueue(True)
+                                      b.cmdConfirma.PerformClick()
+                                  End Sub)
+            chamar_formulario(40, 110)
+        Finally
+            stLoja.comunicador = "N"
+        End Try
+        Assert.Equal({"Confirma o Backup do Banco de Dados ?"}, Confirmacoes)
+        Assert.Equal({"Backup efetuado com sucesso." & vbNewLine & arquivo}, Avisos)
+        Assert.True(New FileInfo(arquivo).Length > 0)
+    End Sub
+
+    <Fact>
+    Public Sub Entrada_de_Produto_soma_uma_peca_ao_estoque_da_loja_na_retaguarda()
+        Produto()
+        Retaguarda("delete from estoque", "insert into estoque (cod_loja,cod_produto,cod_modelo,qtde) values (3,4012,40,2)")
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmSolicitaCodigoProduto)(Sub(p)
+                                                 p.txtProduto.Text = "1234"
+                                                 p.cmOk.PerformClick()
+                                             End Sub)
+        AoAbrir(Of frmEntradaProduto)(Sub(e)
+                                          vistos.Add(e.lblModelo.Text)
+                                          vistos.Add(e.lblProduto.Text)
+                                          Respostas.Enqueue(True)
+                                          e.cmdConfirma.PerformClick()
+                                      End Sub)
+        chamar_formulario(20, 47)
+        Assert.Equal({"DALRE - POLO LISA", "Cor: AZUL     Tamanho: M"}, vistos)
+        Assert.Equal({"Entrada efetuada com sucesso."}, Avisos)
+        Assert.Equal(3, CInt(S.Tabela(Hq, "select qtde from estoque where cod_loja=3 and cod_produto=4012").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Relacao_de_Vales_Mercadoria_mostra_as_parcelas_do_funcionario_no_periodo()
+        Retaguarda("delete from func_pdfuncionario", "insert into func_funcao (descricao) values ('CAIXA')",
+                   "insert into func_cadastro (nome,optBloqueioVM,VMlimite,cod_funcao,cod_lojatrabalho,cod_status) values ('DORA',0,0,(select max(codigo) from func_funcao),3,1)",
+                   "insert into func_pd (descricao,idPD,pd,lojavisualiza) values ('VALE MERCADORIA','VM','D',1)")
+        Dim funcionario = S.Tabela(Hq, "select max(codigo) from func_cadastro").Rows(0)(0)
+        For Each m In {1, 2, 9}
+            S.Executar(Hq, "insert into func_pdfuncionario (codfunc,cod_pd,cod_lojalanca,emissao,vencimento,valor,obs) values (@p0,(select max(codigo) from func_pd),3,@p1,@p2,40,@p3)", funcionario, Today, Today.AddMonths(m), "VM " & m)
+        Next
+        Dim lista As String() = Nothing
+        Senha("4711")
+        AoAbrir(Of frmCR_VerValeMercadoria)(Sub(v)
+                                                v.cmbFuncionario.EditValue = funcionario
+                                                v.SimpleButton5.PerformClick()
+                                                lista = Linhas(v.GridView1, "obs", "valor")
+                                                Clicar(v, v.navSair)
+                                            End Sub)
+        chamar_formulario(20, 117)
+        ' Due dates from the first day of this month to the end of the sixth month ahead.
+        Assert.Equal({"VM 1 40.00", "VM 2 40.00"}, lista)
     End Sub
 End Class
