@@ -517,4 +517,60 @@ Public Class TestesFormularios
         ' Due dates from the first day of this month to the end of the sixth month ahead.
         Assert.Equal({"VM 1 40.00", "VM 2 40.00"}, lista)
     End Sub
+
+    <Fact>
+    Public Sub Notas_Fiscais_lancadas_mostram_os_titulos_da_nota_escolhida()
+        Retaguarda("delete from cp_titulo", "delete from cp_nota", "delete from usuario", "insert into usuario (codigo,descricao,cod_tipo) values (12,'GERENTE',10)",
+                   "insert into fornecedor (fantasia,indefinido) values ('TECIDOS SUL',0)")
+        S.Executar(Hq, "insert into cp_nota (nota,cod_fornecedor,dtemissao,dtlanca,vlliquido,cod_usuario,cod_lojalanca) values ('4521',(select max(codigo) from fornecedor),@p0,@p0,300,12,3)", Today)
+        For i = 1 To 2
+            S.Executar(Hq, "insert into cp_titulo (cod_nota,nparcela,titulo,cod_status,dtvencimento,vloriginal) values ((select max(codigo) from cp_nota),@p0,@p1,1,@p2,150)", i, "4521-" & i, Today.AddMonths(i))
+        Next
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmNotasLancadas)(Sub(n)
+                                         n.SimpleButton5.PerformClick()
+                                         vistos.AddRange(Linhas(n.GridView1, "nota", "fornecedor_descricao", "vlliquido"))
+                                         AoAbrir(Of frmTitulos)(Sub(t)
+                                                                    vistos.Add(t.lblFornecedor.Text & " | " & t.lblNota.Text)
+                                                                    vistos.AddRange(Linhas(t.GridView1, "nparcela", "titulo", "vloriginal"))
+                                                                    t.cmdSair.PerformClick()
+                                                                End Sub)
+                                         Clicar(n, n.navParcelas)
+                                         Clicar(n, n.navSair)
+                                     End Sub)
+        chamar_formulario(20, 120)
+        Assert.Equal({"4521 TECIDOS SUL 300.00", "TECIDOS SUL | Nota Fiscal: 4521     Valor: 300.00", "1 4521-1 150.00", "2 4521-2 150.00"}, vistos)
+    End Sub
+
+    <Fact>
+    Public Sub Clientes_e_Contratos_mostram_as_parcelas_com_multa_e_juros_do_atraso()
+        Retaguarda("delete from cred_parcela", "delete from cred_contrato", "delete from usuario", "delete from cred_planos", "delete from cred_status", "delete from cred_statusparcela", "delete from cred_faixajuros",
+                   "insert into usuario (codigo,descricao,cod_tipo) values (12,'GERENTE',10)", "delete from loja", "insert into loja (codigo,fantasia) values (3,'LOJA TRES')",
+                   "insert into clientes (nome,codpessoa,cpf) values ('ROSA SILVA',1,'111.444.777-35')", "insert into cred_planos (codigo,descricao) values (1,'2X SEM ENTRADA')",
+                   "insert into cred_status (codigo,descricao) values (1,'ABERTO')", "insert into cred_statusparcela (codigo,descricao) values (1,'EM ABERTO')",
+                   "update cred_parametros set vlmulta=2,vldiasmulta=0,vliniciocontagem=0", "insert into cred_faixajuros (inicio,final,vjuros) values (1,30,3)",
+                   "insert into cred_contrato (codplano,codstatus,codusuario,ncontrato,codcli,codloja,tipoacordo,qtdparcelas,vlcompra,vltotal) values (1,1,12,'3-100',(select max(codigo) from clientes),3,0,2,200,200)")
+        For i = 1 To 2
+            S.Executar(Hq, "insert into cred_parcela (codcontrato,nparcela,descrparcela,dtvencimento,valor,liberamulta,liberajuros,codstatus) values ((select max(codigo) from cred_contrato),@p0,@p1,@p2,100,0,0,1)", i, i & "/2", Today.AddDays(30 * i - 40))
+        Next
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmClientesCrediario)(Sub(c)
+                                             c.optFIltro.EditValue = 3
+                                             c.txtNome.Text = "ROSA"
+                                             c.SimpleButton5.PerformClick()
+                                             vistos.AddRange(Linhas(c.GridView1, "nome"))
+                                             AoAbrir(Of frmCredContratosCliente)(Sub(k)
+                                                                                     vistos.Add(k.lblCliente.Text)
+                                                                                     vistos.AddRange(Linhas(k.GridView1, "ncontrato", "plano_descricao", "status_descricao", "loja_descricao"))
+                                                                                     Clicar(k, k.navParcelas)
+                                                                                     vistos.AddRange(Linhas(k.GridView2, "descrparcela", "diasatraso", "valorcorrigido", "status_descricao"))
+                                                                                     Clicar(k, k.navSair)
+                                                                                 End Sub)
+                                             Clicar(c, c.navContratos)
+                                             Clicar(c, c.navSair)
+                                         End Sub)
+        chamar_formulario(10, 65, 3)
+        ' 10 days late: 2% fine plus 3% a month for 10 days.
+        Assert.Equal({"ROSA SILVA", "ROSA SILVA", "3-100 2X SEM ENTRADA ABERTO LOJA TRES", "1/2 10 103 EM ABERTO", "2/2 0 100 EM ABERTO"}, vistos)
+    End Sub
 End Class
