@@ -124,6 +124,32 @@ Public Class TestesFormularios
         Next
     End Sub
 
+    ' The same products at head office, with model 41 (BERMUDA PRETA, barcode ...4112) beside them.
+    Private Sub ProdutosRetaguarda()
+        Retaguarda("delete from produto", "delete from modelo_cor", "delete from modelo", "delete from marca", "delete from tamanho", "delete from categoria", "delete from genero", "delete from grupo",
+                   "insert into marca (codigo,descricao) values (7,'DALRE')", "insert into tamanho (codigo,descricao) values (2,'M')", "insert into categoria (codigo,descricao) values (1,'CAMISA')",
+                   "insert into genero (codigo,descricao) values (1,'MASCULINO')", "insert into grupo (codigo,descricao) values (1,'CAMISARIA')", "insert into grupo (codigo,descricao) values (2,'BERMUDAS')",
+                   "insert into modelo (codigo,descricao,cod_marca,cod_categoria,cod_genero,cod_grupo) values (40,'POLO LISA',7,1,1,1)",
+                   "insert into modelo (codigo,descricao,cod_marca,cod_categoria,cod_genero,cod_grupo) values (41,'BERMUDA',7,1,1,2)",
+                   "insert into modelo_cor (codigo,cod_modelo,cor_aux,precovenda) values (401,40,'AZUL',89.9)", "insert into modelo_cor (codigo,cod_modelo,cor_aux,precovenda) values (411,41,'PRETA',59.9)",
+                   "insert into produto (codigo,codbarras,cod_modelocor,cod_tamanho) values (4012,'0000000001234',401,2)",
+                   "insert into produto (codigo,codbarras,cod_modelocor,cod_tamanho) values (4112,'0000000004112',411,2)")
+    End Sub
+
+    ' Today's sales of store 3 at head office: ANA 3 polos at 80.00 (cash), BETO 5 bermudas at 50.00 (cash); 7 bermudas in stock.
+    Private Sub VendasRetaguarda()
+        ProdutosRetaguarda()
+        Retaguarda("delete from venda_item", "delete from venda_cabec", "delete from venda_financeiro", "delete from vendedor", "delete from venda_pagto", "delete from estoque", "delete from loja",
+                   "insert into loja (codigo,fantasia,periodorelatorioloja,exibircasaloja) values (3,'LOJA TRES',12,0)",
+                   "insert into vendedor (codigo,cod_tipo,descricao,cod_loja,ativo) values (5,1,'ANA',3,1)", "insert into vendedor (codigo,cod_tipo,descricao,cod_loja,ativo) values (6,1,'BETO',3,1)",
+                   "insert into venda_pagto (codigo,cod_grupo,descricao) values (1,1,'DINHEIRO')", "insert into estoque (cod_modelo,cod_loja,qtde,cod_produto) values (41,3,7,4112)")
+        For Each v In {New Object() {1, 5, 4012, 3, 80}, New Object() {2, 6, 4112, 5, 50}}
+            S.Executar(Hq, "insert into venda_cabec (codigo,dtvenda,cod_loja,tiposn,cod_vendedor,cod_tipo,vlliquido,bccomissao) values (@p0,@p1,3,0,@p2,1,@p3,@p3)", v(0), Today, v(1), v(3) * v(4))
+            S.Executar(Hq, "insert into venda_item (cod_venda,cod_produto,qtde,precoliquido,precocusto) values (@p0,@p1,@p2,@p3,30)", v(0), v(2), v(3), v(4))
+            S.Executar(Hq, "insert into venda_financeiro (cod_origem,cod_pagto,valor,parcelas) values (@p0,1,@p1,1)", v(0), v(3) * v(4))
+        Next
+    End Sub
+
     ' A product: model 40 (marca, tamanho, unidade, categoria) in two colours, the first with barcode 0000000001234.
     Private Sub Produto()
         For Each q In {"insert into marca (codigo,descricao) values (7,'DALRE')", "insert into tamanho (codigo,descricao) values (2,'M')",
@@ -361,21 +387,17 @@ Public Class TestesFormularios
     <Fact>
     Public Sub Transferencias_separa_a_saida_imprime_e_recebe_a_entrada_com_o_motorista()
         Dim hq = "DB" & LojaComRetaguarda.Registro
-        For Each q In {"delete from transferencia_item", "delete from transferencia", "delete from loja", "delete from transferencia_status", "delete from transferencia_origem", "delete from transferencia_motorista", "delete from produto", "delete from modelo_cor", "delete from modelo", "delete from marca", "delete from tamanho", "delete from categoria",
-                       "update mp_parametros set lojarecusatransferencia=0,motivorecusa=0",
-                       "insert into loja (codigo,fantasia,siglaloja,usaestoquemp) values (3,'LOJA TRES','LJ3',0)", "insert into loja (codigo,fantasia,siglaloja,usaestoquemp) values (4,'LOJA QUATRO','LJ4',0)",
-                       "insert into transferencia_status (codigo,descricao) values (1,'PENDENTE')", "insert into transferencia_status (codigo,descricao) values (2,'AUTORIZADO')",
-                       "insert into transferencia_status (codigo,descricao) values (3,'ENVIADO')", "insert into transferencia_status (codigo,descricao) values (4,'RECEBIDO')",
-                       "insert into transferencia_origem (codigo,descricao) values (2,'LOJA')", "insert into transferencia_motorista (descricao,ativo) values ('PEDRO',1)",
-                       "insert into marca (codigo,descricao) values (7,'DALRE')", "insert into tamanho (codigo,descricao) values (2,'M')", "insert into categoria (codigo,descricao) values (1,'CAMISA')",
-                       "insert into modelo (codigo,descricao,cod_marca,cod_categoria) values (40,'POLO LISA',7,1)", "insert into modelo_cor (codigo,cod_modelo,cor_aux,precovenda) values (401,40,'AZUL',89.9)",
-                       "insert into produto (codigo,codbarras,cod_modelocor,cod_tamanho) values (4012,'0000000001234',401,2)",
-                       "insert into transferencia (codigo,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total,mpgrupo) values (1,3,4,2,2,2,0)",
-                       "insert into transferencia (codigo,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total,mpgrupo) values (2,4,3,3,2,1,0)",
-                       "insert into transferencia_item (cod_transferencia,cod_produto,qtde,qtde_original) values (1,4012,2,2)",
-                       "insert into transferencia_item (cod_transferencia,cod_produto,qtde,qtde_original) values (2,4012,1,1)"}
-            S.Executar(hq, q)
-        Next
+        ProdutosRetaguarda()
+        Retaguarda("delete from transferencia_item", "delete from transferencia", "delete from loja", "delete from transferencia_status", "delete from transferencia_origem", "delete from transferencia_motorista",
+                   "update mp_parametros set lojarecusatransferencia=0,motivorecusa=0",
+                   "insert into loja (codigo,fantasia,siglaloja,usaestoquemp) values (3,'LOJA TRES','LJ3',0)", "insert into loja (codigo,fantasia,siglaloja,usaestoquemp) values (4,'LOJA QUATRO','LJ4',0)",
+                   "insert into transferencia_status (codigo,descricao) values (1,'PENDENTE')", "insert into transferencia_status (codigo,descricao) values (2,'AUTORIZADO')",
+                   "insert into transferencia_status (codigo,descricao) values (3,'ENVIADO')", "insert into transferencia_status (codigo,descricao) values (4,'RECEBIDO')",
+                   "insert into transferencia_origem (codigo,descricao) values (2,'LOJA')", "insert into transferencia_motorista (descricao,ativo) values ('PEDRO',1)",
+                   "insert into transferencia (codigo,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total,mpgrupo) values (1,3,4,2,2,2,0)",
+                   "insert into transferencia (codigo,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,qtde_total,mpgrupo) values (2,4,3,3,2,1,0)",
+                   "insert into transferencia_item (cod_transferencia,cod_produto,qtde,qtde_original) values (1,4012,2,2)",
+                   "insert into transferencia_item (cod_transferencia,cod_produto,qtde,qtde_original) values (2,4012,1,1)")
         Dim vistos As New List(Of String)
         Dim motorista = S.Tabela(hq, "select codigo from transferencia_motorista").Rows(0)(0)
         AoAbrir(Of frmTransferencias)(Sub(t)
@@ -572,5 +594,34 @@ Public Class TestesFormularios
         chamar_formulario(10, 65, 3)
         ' 10 days late: 2% fine plus 3% a month for 10 days.
         Assert.Equal({"ROSA SILVA", "ROSA SILVA", "3-100 2X SEM ENTRADA ABERTO LOJA TRES", "1/2 10 103 EM ABERTO", "2/2 0 100 EM ABERTO"}, vistos)
+    End Sub
+
+    <Fact>
+    Public Sub Melhores_Modelos_ordena_pelas_pecas_vendidas_com_o_estoque_da_loja()
+        VendasRetaguarda()
+        Dim lista As String() = Nothing
+        Senha("4711")
+        AoAbrir(Of frmCR_MelhoresModelos)(Sub(m)
+                                              m.SimpleButton5.PerformClick()
+                                              lista = Linhas(m.GridView1, "modelo_descricao", "total_qtde", "total_venda", "total_estoque")
+                                              Clicar(m, m.navSair)
+                                          End Sub)
+        chamar_formulario(20, 115)
+        Assert.Equal({"BERMUDA 5 250.00 7", "POLO LISA 3 240.00 0"}, lista)
+    End Sub
+
+    <Fact>
+    Public Sub Vendas_Acumuladas_por_vendedor_e_por_grupo_de_produtos()
+        VendasRetaguarda()
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmRelatorioVendas)(Sub(r)
+                                           r.SimpleButton5.PerformClick()
+                                           vistos.AddRange(Linhas(r.GridView1, "vendedor_descricao", "qtde_vendas", "qtde_total", "valor_total", "ticket", "pa", "precomedio", "pgrupo1"))
+                                           vistos.AddRange(Linhas(r.GridView2, "descricao", "valor_total", "pgrupo"))
+                                           Clicar(r, r.navSair)
+                                       End Sub)
+        chamar_formulario(20, 90)
+        Assert.Equal({"ANA 1 3 240.00 240 3 80 100", "BETO 1 5 250.00 250 5 50 100", "BERMUDAS 250.00 51.02", "CAMISARIA 240.00 48.98"}, vistos)
+        Assert.Empty(Avisos)
     End Sub
 End Class
