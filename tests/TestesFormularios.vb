@@ -624,4 +624,54 @@ Public Class TestesFormularios
         Assert.Equal({"ANA 1 3 240.00 240 3 80 100", "BETO 1 5 250.00 250 5 50 100", "BERMUDAS 250.00 51.02", "CAMISARIA 240.00 48.98"}, vistos)
         Assert.Empty(Avisos)
     End Sub
+
+    <Fact>
+    Public Sub Corrigir_Forma_de_Pagamento_refaz_o_pagamento_e_as_parcelas_na_retaguarda_e_na_loja()
+        For Each q In {"insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto,pagacomissao,solicitaNSU,descontoforma,descontoacumulado) values (1,'DINHEIRO',1,1,'','S',0,0,0)",
+                       "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto,pagacomissao,solicitaNSU,descontoforma,descontoacumulado) values (3,'VISA CREDITO',3,1,'','S',0,0,0)",
+                       "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto,pagacomissao,solicitaNSU,descontoforma,descontoacumulado) values (4,'ELO DEBITO',4,1,'','S',0,0,0)",
+                       "insert into venda_financeiro (cod_venda,cod_vendapagto,valor,parcelas,NSU,TEF,codbandeira) values (73,3,90,2,'',0,'')"}
+            If q.StartsWith("insert into venda_financeiro") Then S.Executar("dalrenix", "insert into venda_cabec (codigo,cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,data,hora,vldesconto,vlliquido,cod_status,chaveretaguarda,tiposn,cpfcnpj,cod_pedidomp,valemercadoria,descontoforma,bccomissao) values (73,1,0,12,5,0,@p0,'CX1',@p1,'10:00:00',0,90,2,900,0,'',0,0,0,90)", stLoja.codigocaixa, Today)
+            S.Executar("dalrenix", q)
+        Next
+        Retaguarda("delete from loja", "delete from venda_cabec", "delete from venda_financeiro", "delete from venda_parcelas", "delete from venda_pagto", "delete from venda_pagtoparcelas",
+                   "insert into loja (codigo,fantasia,dias_alteracao,permitetrocadinheiro) values (3,'LOJA TRES',5,0)",
+                   "insert into venda_pagto (codigo,cod_grupo,IDpagto,descricao) values (4,4,'','ELO DEBITO')",
+                   "insert into venda_pagtoparcelas (cod_vendapagto,periodicidade,controleativo,taxa,tabeladiferenciada,antecipar,qtdparcelas) values (4,1,1,2,0,0,1)")
+        S.Executar(Hq, "insert into venda_cabec (codigo,dtvenda,cod_loja,vlliquido,bccomissao,cod_tipo) values (900,@p0,3,90,0,1)", Today)
+        S.Executar(Hq, "insert into venda_financeiro (cod_origem,cod_pagto,valor,parcelas,cod_tipo,data,cod_loja,cod_statusconcilia) values (900,3,90,2,1,@p0,3,1)", Today)
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
+                                               m.GridView1.FocusedRowHandle = 0
+                                               AoAbrir(Of frmMovimentoFinanceiroCorrigir)(Sub(c)
+                                                                                              ' The card payment is open to correction: its value is received again, in debit.
+                                                                                              vistos.Add(c.LabelControl1.Text & " " & c.GridView2.RowCount)
+                                                                                              AoAbrir(Of frmEscolherFormaPagto)(Sub(f)
+                                                                                                                                    f.cmdDebito.PerformClick()
+                                                                                                                                    f.GridView1.FocusedRowHandle = 0
+                                                                                                                                    f.cmdReceber.PerformClick()
+                                                                                                                                End Sub)
+                                                                                              c.SimpleButton2.PerformClick()
+                                                                                              Respostas.Enqueue(True)
+                                                                                              c.cmdConfirma.PerformClick()
+                                                                                          End Sub)
+                                               Senha("4711")
+                                               m.BarButtonItem6.PerformClick()
+                                               m.BarButtonItem12.PerformClick()
+                                           End Sub)
+        chamar_formulario(10, 120)
+        Assert.Equal({"R$ 90.00 0"}, vistos)
+        Assert.Equal({"Confirma correção das formas de pagamento ?"}, Confirmacoes)
+        Assert.Equal({"Pagamento corrigido com sucesso."}, Avisos)
+        Dim fin = S.Tabela(Hq, "select cod_pagto,valor,parcelas from venda_financeiro where cod_origem=900")
+        Assert.Equal({"4 90.00 1"}, fin.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+        ' One instalment a day later (Monday when it falls on a weekend), less the 2% fee.
+        Dim venc = Today.AddDays(1)
+        If venc.DayOfWeek = DayOfWeek.Saturday Then venc = venc.AddDays(2)
+        If venc.DayOfWeek = DayOfWeek.Sunday Then venc = venc.AddDays(1)
+        Dim pc = S.Tabela(Hq, "select * from venda_parcelas where cod_venda=900").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({venc, 90D, 88.2D}, {CDate(pc("vencimento")).Date, CDec(pc("valorbruto")), CDec(pc("valorliquido"))})
+        Assert.Equal(90D, CDec(S.Tabela(Hq, "select bccomissao from venda_cabec where codigo=900").Rows(0)(0)))
+        Assert.Equal({"4 90.00 1"}, S.Tabela("dalrenix", "select cod_vendapagto,valor,parcelas from venda_financeiro where cod_venda=73").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+    End Sub
 End Class
