@@ -105,7 +105,7 @@ Public Class TestesFormularios
     Private Sub Movimento()
         S.Executar("dalrenix", "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto) values (1,'DINHEIRO',1,1,'')")
         S.Executar("dalrenix", "insert into venda_cabec (codigo,cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,cliente,data,hora,vldesconto,vlliquido,cod_status,chaveretaguarda,tiposn,cpfcnpj,cod_pedidomp) values (71,1,0,12,5,310,@p0,'CX1','MARIA',@p1,'10:00:00',10,90,2,0,0,'',0)", stLoja.codigocaixa, Today.AddDays(-1))
-        S.Executar("dalrenix", "insert into venda_item (cod_venda,cod_produto,qtde,precopadrao,desconto_v,precoliquido) values (71,4012,1,100,10,90)")
+        S.Executar("dalrenix", "insert into venda_item (cod_venda,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao) values (71,4012,1,100,10,90,90,'S')")
         S.Executar("dalrenix", "insert into venda_financeiro (cod_venda,cod_vendapagto,valor,parcelas,NSU,TEF,codbandeira) values (71,1,90,1,'',0,'')")
         S.Executar("dalrenix", "insert into venda_cabec (codigo,cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,data,hora,vldesconto,vlliquido,cod_status,chaveretaguarda,tiposn,cpfcnpj,cod_pedidomp) values (72,4,0,12,0,0,@p0,'CX1',@p1,'11:00:00',0,-30,2,0,0,'',0)", stLoja.codigocaixa, Today)
         S.Executar("dalrenix", "insert into venda_financeiro (cod_venda,cod_vendapagto,valor,parcelas,NSU,TEF,codbandeira) values (72,1,-30,1,'',0,'')")
@@ -154,7 +154,7 @@ Public Class TestesFormularios
     Private Sub Produto()
         For Each q In {"insert into marca (codigo,descricao) values (7,'DALRE')", "insert into tamanho (codigo,descricao) values (2,'M')",
                        "insert into unidade (codigo,descricao) values (1,'UN')", "insert into categoria (codigo,descricao) values (1,'CAMISA')",
-                       "insert into modelo (codigo,descricao,cod_marca,cod_categoria,cod_unidade,ativo) values (40,'POLO LISA',7,1,1,1)",
+                       "insert into modelo (codigo,descricao,cod_marca,cod_categoria,cod_unidade,ativo,tributos_aproximados,ifederal,iestadual,ncm,cod_regimeentrada) values (40,'POLO LISA',7,1,1,1,0,13.45,18,'61051000',0)",
                        "insert into modelo_cor (codigo,cod_modelo,cor_aux,precovenda,precoatacado) values (401,40,'AZUL',89.9,70)",
                        "insert into modelo_cor (codigo,cod_modelo,cor_aux,precovenda,precoatacado) values (402,40,'VERDE',79.9,60)",
                        "insert into produto (codigo,cod_modelocor,cod_tamanho,codbarras) values (4012,401,2,'0000000001234')"}
@@ -673,5 +673,34 @@ Public Class TestesFormularios
         Assert.Equal({venc, 90D, 88.2D}, {CDate(pc("vencimento")).Date, CDec(pc("valorbruto")), CDec(pc("valorliquido"))})
         Assert.Equal(90D, CDec(S.Tabela(Hq, "select bccomissao from venda_cabec where codigo=900").Rows(0)(0)))
         Assert.Equal({"4 90.00 1"}, S.Tabela("dalrenix", "select cod_vendapagto,valor,parcelas from venda_financeiro where cod_venda=73").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+    End Sub
+
+    <Fact>
+    Public Sub Cupom_SAT_em_teste_mostra_o_XML_e_fechar_nao_envia_ao_aparelho()
+        Produto()
+        Movimento()
+        Dim xml As String = Nothing
+        AoAbrir(Of frmXMLCupomTeste)(Sub(x)
+                                         xml = x.txtXML.Text
+                                         x.cmdFechar.PerformClick()
+                                     End Sub)
+        ' A store with a Bematech SAT (the legacy receipt path, reached only through reemitir_cupom_fiscal), whose
+        ' SAT tax settings no start-up code loads any more.
+        wn_sat = 1
+        wn_fabricante = 11
+        stLoja.cfop = "5102" : stLoja.cfopST = "" : stLoja.icms_cst = "102" : stLoja.pis_cst = "49" : stLoja.cofins_cst = "49"
+        Dim enviado As Boolean
+        Try
+            enviado = OutrasFuncoes.reemitir_cupom_fiscal(71, True)
+        Finally
+            wn_sat = 0
+            wn_fabricante = 0
+        End Try
+        Assert.False(enviado)
+        Assert.False(stCupomFiscal.xmlcupomtestereinviar)
+        Assert.Contains("<CFe>", xml)
+        Assert.Contains("0000000001234", xml)
+        Assert.Contains("<vMP>90.00</vMP>", xml)
+        Assert.Empty(Avisos)
     End Sub
 End Class
