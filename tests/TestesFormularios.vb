@@ -703,4 +703,29 @@ Public Class TestesFormularios
         Assert.Contains("<vMP>90.00</vMP>", xml)
         Assert.Empty(Avisos)
     End Sub
+
+    <Fact>
+    Public Sub Defeitos_comprovante_do_cliente_pergunta_como_imprimir_e_imprime_direto()
+        ProdutosRetaguarda()
+        Retaguarda("delete from defeito_item", "delete from defeito", "delete from defeito_texto", "insert into defeito_texto (texto) values ('Credito valido por 30 dias.')",
+                   "insert into clientes (nome,codpessoa,cpf) values ('LUIZA PRADO',1,'')",
+                   "insert into defeito (codcliente,cod_lojasaida,cod_status,dtemissao,analisecliente,valorcredito,motivo) values ((select max(codigo) from clientes),3,5,'2026-01-10',1,89.9,'COSTURA')",
+                   "insert into defeito_item (qtde,cod_produto,cod_defeito,cod_status) values (1,4012,(select max(codigo) from defeito),1)")
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmDefeitos)(Sub(d)
+                                    vistos.AddRange(Linhas(d.GridView1, "nomecliente", "motivo"))
+                                    d.GridView1.FocusedRowHandle = 0
+                                    AoAbrir(Of frmConfirmaOpcoes)(Sub(o)
+                                                                      vistos.Add(o.LabelControl1.Text.Replace(vbNewLine, " ") & " [" & o.cmdOpcao1.Text & "|" & o.cmdOpcao2.Text & "|" & o.cmdOpcao3.Text & "]")
+                                                                      o.cmdOpcao1.PerformClick()
+                                                                  End Sub)
+                                    d.BarButtonItem5.PerformClick()
+                                    d.cmdSair.PerformClick()
+                                End Sub)
+        chamar_formulario(20, 20)
+        Assert.Equal({"LUIZA PRADO COSTURA", "Análise de Defeito efetuado com sucesso. Deseja imprimir comprovante do cliente ? [Impressão Direta|Exibir na Tela|Cancelar e Sair]"}, vistos)
+        Dim comprovante = File.ReadAllText(Directory.GetFiles("Relatorios", "rptAnaliseDefeito_*.txt").Single())
+        Assert.Contains("LUIZA PRADO", comprovante)
+        Assert.Contains("POLO LISA", comprovante)
+    End Sub
 End Class
