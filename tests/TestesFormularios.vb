@@ -728,4 +728,24 @@ Public Class TestesFormularios
         Assert.Contains("LUIZA PRADO", comprovante)
         Assert.Contains("POLO LISA", comprovante)
     End Sub
+
+    <Fact>
+    Public Sub Troca_no_pedido_pede_o_gerente_e_poe_o_pedido_em_modo_de_troca()
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmPedidoCliente)(Sub(p)
+                                         AoAbrir(Of frmSolicitarGerente)(Sub(g)
+                                                                             ' The manager's password, then the exchange button's own.
+                                                                             Senha("4711")
+                                                                             Senha("4711")
+                                                                             g.cmdTroca.PerformClick()
+                                                                         End Sub)
+                                         p.BarButtonItem2.PerformClick()
+                                         vistos.Add(p.txtProduto.BackColor.Name)
+                                         p.BarButtonItem12.PerformClick()
+                                     End Sub)
+        chamar_formulario(30, 10)
+        Assert.Equal({"Red"}, vistos)
+        Assert.Equal({1, 12}, {stUsuario.tipoautorizatroca, stUsuario.codigoultimotroca})
+        Assert.Empty(Avisos)
+    End Sub
 End Class
