@@ -205,7 +205,7 @@ Class Tr
         If Scope.Count > 0 Then MarkComparisons()
     End Sub
 
-    ' a string compared with a date/time column is read as a date/time, as SQL Server converts it
+    ' a string compared with a date/time or a number is read as that type, as SQL Server converts it
     Sub MarkComparisons()
         For i = 1 To T.Count - 2
             If T(i).K = "o"c AndAlso {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(T(i).T) Then
@@ -224,7 +224,7 @@ Class Tr
 
     Sub DateSide(a As Integer, b As Integer, c As Integer, d As Integer)
         Dim x = TypeOf_(a, b)
-        If x Is Nothing OrElse x.Fam() <> "t"c Then Return
+        If x Is Nothing OrElse x.Fam() = "s"c OrElse x.Fam() = "x"c Then Return
         Dim y = TypeOf_(c, d)
         If y IsNot Nothing AndAlso y.Fam() = "s"c Then Wrap(c, d, x)
     End Sub
@@ -366,7 +366,7 @@ Class Tr
         If i < 0 Then Return 0
         If M(i) >= 0 AndAlso M(i) < i Then
             i = M(i)
-            If T(i).T = "(" AndAlso i > 0 AndAlso T(i - 1).K = "w"c AndAlso Not Kw.Contains(T(i - 1).U) Then i -= 1
+            If T(i).T = "(" AndAlso i > 0 AndAlso T(i - 1).K = "w"c AndAlso (Not Kw.Contains(T(i - 1).U) OrElse IsWord(i - 1, "left", "right")) Then i -= 1
             Return i
         End If
         While i >= 2 AndAlso T(i - 1).T = "." : i -= 2 : End While
