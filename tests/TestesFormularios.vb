@@ -748,4 +748,28 @@ Public Class TestesFormularios
         Assert.Equal({1, 12}, {stUsuario.tipoautorizatroca, stUsuario.codigoultimotroca})
         Assert.Empty(Avisos)
     End Sub
+
+    ' Its caller, Fechar Venda's seller box, needs the NFC-e library (ACBr) loaded, which this system lacks; the
+    ' dialog is opened the way that box opens it.
+    <Fact>
+    Public Sub Venda_de_dois_pedidos_aceita_so_pedidos_abertos_comuns_e_devolve_os_dois_numeros()
+        Produto()
+        Pedido(12045, False)
+        Pedido(500, True)
+        Pedido(501, False)
+        AoAbrir(Of frmVendaDoisPedidos)(Sub(d)
+                                            d.txtPedido1.Text = "45"
+                                            d.txtPedido2.Text = "500"
+                                            AposAviso.Enqueue(Sub()
+                                                                  d.txtPedido2.Text = "501"
+                                                                  d.cmdConfirma.PerformClick()
+                                                              End Sub)
+                                            d.cmdConfirma.PerformClick()
+                                        End Sub)
+        stPedidoCliente.confirma = False
+        Global.My.MyProject.Forms.frmVendaDoisPedidos.ShowDialog()
+        Assert.Equal({"Pedido 500 é de Vale Mercadoria."}, Avisos)
+        Assert.True(stPedidoCliente.confirma)
+        Assert.Equal({12045, 501}, {stPedidoCliente.numero, stPedidoCliente.numerosegundopedido})
+    End Sub
 End Class
