@@ -81,8 +81,10 @@ Public Class TestesFormularios
         Next
     End Sub
 
+    ' Every job closes the wait screen (frmAguardando) it shows while it loads.
     Public Sub Dispose() Implements IDisposable.Dispose
         Vigia.Dispose()
+        Assert.Empty(Application.OpenForms.OfType(Of frmAguardando)())
     End Sub
 
     ' A tile is clicked through the button that shows it.
@@ -771,5 +773,42 @@ Public Class TestesFormularios
         Assert.Equal({"Pedido 500 é de Vale Mercadoria."}, Avisos)
         Assert.True(stPedidoCliente.confirma)
         Assert.Equal({12045, 501}, {stPedidoCliente.numero, stPedidoCliente.numerosegundopedido})
+    End Sub
+
+    <Fact>
+    Public Sub Consulta_Estoque_mostra_o_estoque_e_a_foto_do_marketplace_do_modelo()
+        Produto()
+        ProdutosRetaguarda()
+        Dim foto = Path.Combine(S.Pasta, "polo_azul.png")
+        Using b As New Drawing.Bitmap(40, 30)
+            b.Save(foto, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Retaguarda("delete from loja", "delete from estoque", "delete from digital_parametros", "delete from modelo_cor_fotos", "update parametros set tipofotoproduto=4,estoque_geral=0",
+                   "insert into loja (codigo,fantasia,ativo) values (3,'LOJA TRES',1)", "insert into estoque (cod_modelo,cod_loja,qtde,cod_produto) values (40,3,2,4012)",
+                   "insert into digital_parametros (pastafotos,flagfotos) values ('',0)")
+        S.Executar(Hq, "insert into modelo_cor_fotos (cod_modelocor,linkimg01) values (401,@p0)", foto)
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmSolicitaCodigoProduto)(Sub(p)
+                                                 p.txtProduto.Text = "1234"
+                                                 p.cmOk.PerformClick()
+                                             End Sub)
+        AoAbrir(Of frmEstoque)(Sub(e)
+                                   vistos.AddRange(Linhas(e.GridView1, "cor_aux", "fantasia", "COL2"))
+                                   AoAbrir(Of frmDigitalFotosFTP)(Sub(f)
+                                                                      Dim g = CType(f.GalleryControl1.Gallery.Groups(0), DevExpress.XtraBars.Ribbon.GalleryItemGroup)
+                                                                      vistos.Add(g.Caption & " " & g.Items(0).Caption)
+                                                                      g.Items(0).Checked = True
+                                                                      AoAbrir(Of frmMP_FotosCorVerFoto)(Sub(v)
+                                                                                                            vistos.Add(v.Text & " " & v.PictureBox1.Image.Width)
+                                                                                                            v.cmdFechar.PerformClick()
+                                                                                                        End Sub)
+                                                                      Clicar(f, f.navVisualizar)
+                                                                      Clicar(f, f.navSair)
+                                                                  End Sub)
+                                   Clicar(e, e.navFotos)
+                                   Clicar(e, e.navSair)
+                               End Sub)
+        chamar_formulario(0, 10)
+        Assert.Equal({"AZUL LOJA TRES 2", "AZUL MP0000000101", "Foto - " & foto & " 40"}, vistos)
     End Sub
 End Class
