@@ -59,9 +59,9 @@ Public Class TestesFormularios
     ' Answers the next password prompt (frmTecladoVirtual, typed password) with the first user listed.
     Private Sub Senha(wc_senha As String)
         AoAbrir(Of frmTecladoVirtual)(Sub(t)
-                                          t.txtSenha.Text = wc_senha
-                                          t.cmdConfirma.PerformClick()
-                                      End Sub)
+            t.txtSenha.Text = wc_senha
+            t.cmdConfirma.PerformClick()
+        End Sub)
     End Sub
 
     ' Every message is answered OK and kept (then the next queued action runs); every confirmation is kept and
@@ -87,7 +87,6 @@ Public Class TestesFormularios
         Assert.Empty(Application.OpenForms.OfType(Of frmAguardando)())
     End Sub
 
-    ' A tile is clicked through the button that shows it.
     ' A tile or a navigation-bar item is clicked through the button that shows it.
     Private Shared Sub Clicar(c As Control, item As ComponentModel.Component)
         Botao(c, Function(b) b.Tag Is item OrElse (TypeOf item Is DevExpress.XtraNavBar.NavBarItem AndAlso b.Text = CType(item, DevExpress.XtraNavBar.NavBarItem).Caption)).PerformClick()
@@ -169,16 +168,16 @@ Public Class TestesFormularios
         Produto()
         Dim cores As New List(Of String)
         AoAbrir(Of frmSolicitaCodigoProduto)(Sub(p)
-                                                 p.txtProduto.Text = "1234"
-                                                 AoAbrir(Of frmConsultaPreco)(Sub(c)
-                                                                                  cores.Add(c.lblModelo.Text)
-                                                                                  For i = 0 To c.GridView1.RowCount - 1
-                                                                                      cores.Add(c.GridView1.GetRowCellValue(i, "cor_aux") & " " & c.GridView1.GetRowCellValue(i, "precovenda"))
-                                                                                  Next
-                                                                                  c.cmdSair.PerformClick()
-                                                                              End Sub)
-                                                 p.cmOk.PerformClick()
-                                             End Sub)
+            p.txtProduto.Text = "1234"
+            AoAbrir(Of frmConsultaPreco)(Sub(c)
+                cores.Add(c.lblModelo.Text)
+                For i = 0 To c.GridView1.RowCount - 1
+                    cores.Add(c.GridView1.GetRowCellValue(i, "cor_aux") & " " & c.GridView1.GetRowCellValue(i, "precovenda"))
+                Next
+                c.cmdSair.PerformClick()
+            End Sub)
+            p.cmOk.PerformClick()
+        End Sub)
         chamar_formulario(0, 20)
         Assert.Equal({"DALRE - POLO LISA", "AZUL 89.90", "VERDE 79.90"}, cores)
         Assert.Equal(40, stModelo.cod_modelo)
@@ -190,12 +189,12 @@ Public Class TestesFormularios
         S.Executar("dalrenix", "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto) values (1,'DINHEIRO',1,1,'')")
         AoAbrir(Of frmOperacoesCaixaTipo)(Sub(t) Clicar(t, t.til1))
         AoAbrir(Of frmOperacoesCaixaDinheiro)(Sub(d)
-                                                  d.CalcEdit1.Value = 50.456D
-                                                  d.TextEdit1.Text = "Deposito do dia"
-                                                  Respostas.Enqueue(True)
-                                                  AposAviso.Enqueue(AddressOf d.SimpleButton6.PerformClick)
-                                                  d.cmdConfirma.PerformClick()
-                                              End Sub)
+            d.CalcEdit1.Value = 50.456D
+            d.TextEdit1.Text = "Deposito do dia"
+            Respostas.Enqueue(True)
+            AposAviso.Enqueue(AddressOf d.SimpleButton6.PerformClick)
+            d.cmdConfirma.PerformClick()
+        End Sub)
         chamar_formulario(10, 40)
         Assert.Equal({"Confirma SANGRIA de R$ 50.46 ?"}, Confirmacoes)
         Assert.Equal({"Lançamento efetuado com sucesso!"}, Avisos)
@@ -213,29 +212,29 @@ Public Class TestesFormularios
         Movimento()
         Dim vistos As New List(Of String)
         AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
-                                               vistos.AddRange(Linhas(m.GridView1, "codigo"))
-                                               AoAbrir(Of frmPegaData)(Sub(p)
-                                                                           p.dtInicio.DateTime = Today.AddDays(-1)
-                                                                           p.cmdConfirma.PerformClick()
-                                                                       End Sub)
-                                               m.cmdFiltrar.PerformClick()
-                                               vistos.AddRange(Linhas(m.GridView1, "codigo"))
-                                               m.GridView1.FocusedRowHandle = 0
-                                               AoAbrir(Of frmMovimentoFinanceiroDetalhe)(Sub(d)
-                                                                                             vistos.Add(d.lblCabecalho.Text)
-                                                                                             vistos.AddRange(Linhas(d.GridView1, "codbarras", "descricao_modelo", "cor_aux", "precoliquido"))
-                                                                                             vistos.AddRange(Linhas(d.GridView2, "descricao", "valor"))
-                                                                                             d.cmdSair.PerformClick()
-                                                                                         End Sub)
-                                               m.BarButtonItem2.PerformClick()
-                                               AoAbrir(Of frmResumoVendasMovimento)(Sub(r)
-                                                                                        vistos.AddRange(Linhas(r.GridView1, "descricao", "qtde", "valor"))
-                                                                                        vistos.AddRange(Linhas(r.GridView2, "descricao", "qtde", "valor"))
-                                                                                        r.cmdSair.PerformClick()
-                                                                                    End Sub)
-                                               m.BarButtonItem16.PerformClick()
-                                               m.BarButtonItem12.PerformClick()
-                                           End Sub)
+            vistos.AddRange(Linhas(m.GridView1, "codigo"))
+            AoAbrir(Of frmPegaData)(Sub(p)
+                p.dtInicio.DateTime = Today.AddDays(-1)
+                p.cmdConfirma.PerformClick()
+            End Sub)
+            m.cmdFiltrar.PerformClick()
+            vistos.AddRange(Linhas(m.GridView1, "codigo"))
+            m.GridView1.FocusedRowHandle = 0
+            AoAbrir(Of frmMovimentoFinanceiroDetalhe)(Sub(d)
+                vistos.Add(d.lblCabecalho.Text)
+                vistos.AddRange(Linhas(d.GridView1, "codbarras", "descricao_modelo", "cor_aux", "precoliquido"))
+                vistos.AddRange(Linhas(d.GridView2, "descricao", "valor"))
+                d.cmdSair.PerformClick()
+            End Sub)
+            m.BarButtonItem2.PerformClick()
+            AoAbrir(Of frmResumoVendasMovimento)(Sub(r)
+                vistos.AddRange(Linhas(r.GridView1, "descricao", "qtde", "valor"))
+                vistos.AddRange(Linhas(r.GridView2, "descricao", "qtde", "valor"))
+                r.cmdSair.PerformClick()
+            End Sub)
+            m.BarButtonItem16.PerformClick()
+            m.BarButtonItem12.PerformClick()
+        End Sub)
         chamar_formulario(10, 120)
         Assert.Equal({"72", "71", "72"}, vistos.Take(3))
         Assert.Equal("Lançamento nº 71   Data: " & Format(Today.AddDays(-1), "d") & " 10:00:00   Estação: CX1" & vbNewLine &
@@ -254,20 +253,20 @@ Public Class TestesFormularios
         S.Executar(hq, "insert into func_pdfuncionario (codfunc,cod_pd,cod_lojalanca,emissao,valor) values ((select max(codigo) from func_cadastro),(select max(codigo) from func_pd),3,@p0,-25)", Today)
         Dim codigo As String = Nothing, lista As String() = Nothing
         AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
-                                               AoAbrir(Of frmCodigosCancelamentoFuncionario)(Sub(c)
-                                                                                                 lista = Linhas(c.GridView1, "nome", "descricao_pd", "valor")
-                                                                                                 Respostas.Enqueue(True)
-                                                                                                 AoAbrir(Of frmMostrarCodigoCancelamento)(Sub(k)
-                                                                                                                                              codigo = k.txtCodigo.Text
-                                                                                                                                              k.cmdOk.PerformClick()
-                                                                                                                                          End Sub)
-                                                                                                 Clicar(c, c.navCancelar)
-                                                                                                 Clicar(c, c.navSair)
-                                                                                             End Sub)
-                                               Senha("4711")
-                                               m.BarButtonItem15.PerformClick()
-                                               m.BarButtonItem12.PerformClick()
-                                           End Sub)
+            AoAbrir(Of frmCodigosCancelamentoFuncionario)(Sub(c)
+                lista = Linhas(c.GridView1, "nome", "descricao_pd", "valor")
+                Respostas.Enqueue(True)
+                AoAbrir(Of frmMostrarCodigoCancelamento)(Sub(k)
+                    codigo = k.txtCodigo.Text
+                    k.cmdOk.PerformClick()
+                End Sub)
+                Clicar(c, c.navCancelar)
+                Clicar(c, c.navSair)
+            End Sub)
+            Senha("4711")
+            m.BarButtonItem15.PerformClick()
+            m.BarButtonItem12.PerformClick()
+        End Sub)
         chamar_formulario(10, 120)
         Assert.Equal({"JOAO VALE ALMOCO 25.00"}, lista)
         Assert.Equal({"Pode gerar código de cancelamento para o lançamento ?"}, Confirmacoes)
@@ -297,19 +296,19 @@ Public Class TestesFormularios
         Dim funcionario = S.Tabela(hq, "select max(codigo) from func_cadastro").Rows(0)(0)
         Dim vistos As New List(Of String)
         AoAbrir(Of frmSelecionarVMAberto)(Sub(v)
-                                              vistos.AddRange(Linhas(v.GridView1, "codigo", "cliente", "vltotal"))
-                                              v.cmdConfirma.PerformClick()
-                                          End Sub)
+            vistos.AddRange(Linhas(v.GridView1, "codigo", "cliente", "vltotal"))
+            v.cmdConfirma.PerformClick()
+        End Sub)
         AoAbrir(Of frmEfetivarValeMercadoria)(Sub(e)
-                                                  e.cmbFuncionario.EditValue = funcionario
-                                                  e.SpinEdit1.EditValue = 2
-                                                  Respostas.Enqueue(True)
-                                                  Clicar(e, e.navFecharVenda)
-                                              End Sub)
+            e.cmbFuncionario.EditValue = funcionario
+            e.SpinEdit1.EditValue = 2
+            Respostas.Enqueue(True)
+            Clicar(e, e.navFecharVenda)
+        End Sub)
         AoAbrir(Of frmImprimePedidoCliente)(Sub(i)
-                                                vistos.Add(i.GroupControl1.Text)
-                                                i.cmdImprimir.PerformClick()
-                                            End Sub)
+            vistos.Add(i.GroupControl1.Text)
+            i.cmdImprimir.PerformClick()
+        End Sub)
         chamar_formulario(10, 110)
         Assert.Equal({"500 CLIENTE 500 120.00", "Pedido nº 500"}, vistos)
         Assert.Equal({"Confirma efetivação do Vale Mercadoria ?"}, Confirmacoes)
@@ -329,13 +328,13 @@ Public Class TestesFormularios
         S.Executar("dalrenix", "insert into venda_cabec (codigo,cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,data,hora,vldesconto,vlliquido,cod_status,chaveretaguarda,tiposn,sat_chaveacesso,nfcenumero,motivocancela) values (81,1,0,12,5,0,@p0,'CX1',@p1,'09:30:00',0,45,3,0,0,'35261211222333000181650010000001231000001234',123,'DESISTENCIA')", stLoja.codigocaixa, Today)
         Dim passos As New List(Of String)
         AoAbrir(Of frmNFCeListaPedidosCancelamento)(Sub(l)
-                                                        passos.AddRange(Linhas(l.GridView1, "codigo", "nfcenumero", "motivocancela"))
-                                                        l.cmdSair.PerformClick()
-                                                    End Sub)
+            passos.AddRange(Linhas(l.GridView1, "codigo", "nfcenumero", "motivocancela"))
+            l.cmdSair.PerformClick()
+        End Sub)
         AoAbrir(Of frmFechaCaixa)(Sub(f)
-                                      passos.Add(f.lblEstacao.Text & " " & f.lblUsuario.Text)
-                                      f.SimpleButton6.PerformClick()
-                                  End Sub)
+            passos.Add(f.lblEstacao.Text & " " & f.lblUsuario.Text)
+            f.SimpleButton6.PerformClick()
+        End Sub)
         chamar_formulario(10, 30)
         passos.Add(stNFCe.permitefecharcaixa.ToString())
         ' Once the NFC-e is cancelled at SEFAZ the list lets the till close at once.
@@ -350,9 +349,9 @@ Public Class TestesFormularios
     Public Sub Fechar_Venda_para_no_portao_de_NFCe_quando_faltam_os_arquivos_da_biblioteca()
         Dim aviso As String = Nothing
         AoAbrir(Of frmMensagemNFCe)(Sub(m)
-                                        aviso = m.lblTexto.Text
-                                        m.SimpleButton22.PerformClick()
-                                    End Sub)
+            aviso = m.lblTexto.Text
+            m.SimpleButton22.PerformClick()
+        End Sub)
         stNFCe.cnpj = ""
         chamar_formulario(10, 10)
         Assert.StartsWith("Arquivo DLL de configuração da biblioteca NFC-e não encontrado.", aviso)
@@ -365,20 +364,20 @@ Public Class TestesFormularios
     Public Sub Trocar_de_Usuario_VELMEREX_pede_contra_senha_que_o_servico_do_fornecedor_nao_da()
         Dim desafio As String = Nothing
         AoAbrir(Of frmTecladoVirtual)(Sub(t)
-                                          t.LookUpEdit1.EditValue = 99
-                                          t.txtSenha.Text = "9090"
-                                          AoAbrir(Of frmSenhaVelmerex)(Sub(v)
-                                                                           desafio = v.lblDesafio.Text
-                                                                           v.txtSenha.Text = "123456"
-                                                                           AposAviso.Enqueue(AddressOf v.cmdCancela.PerformClick)
-                                                                           v.cmdConfirma.PerformClick()
-                                                                       End Sub)
-                                          t.cmdConfirma.PerformClick()
-                                          ' Refused, the keyboard stays open for another user.
-                                          t.LookUpEdit1.EditValue = 12
-                                          t.txtSenha.Text = "4711"
-                                          t.cmdConfirma.PerformClick()
-                                      End Sub)
+            t.LookUpEdit1.EditValue = 99
+            t.txtSenha.Text = "9090"
+            AoAbrir(Of frmSenhaVelmerex)(Sub(v)
+                desafio = v.lblDesafio.Text
+                v.txtSenha.Text = "123456"
+                AposAviso.Enqueue(AddressOf v.cmdCancela.PerformClick)
+                v.cmdConfirma.PerformClick()
+            End Sub)
+            t.cmdConfirma.PerformClick()
+            ' Refused, the keyboard stays open for another user.
+            t.LookUpEdit1.EditValue = 12
+            t.txtSenha.Text = "4711"
+            t.cmdConfirma.PerformClick()
+        End Sub)
         chamar_formulario(0, 80)
         Assert.Matches("^Desafio: [1-9][0-9]{5}$", desafio)
         Assert.Equal({"Contra-senha inválida."}, Avisos)
@@ -403,42 +402,42 @@ Public Class TestesFormularios
         Dim vistos As New List(Of String)
         Dim motorista = S.Tabela(hq, "select codigo from transferencia_motorista").Rows(0)(0)
         AoAbrir(Of frmTransferencias)(Sub(t)
-                                          vistos.AddRange(Linhas(t.GridView3, "codigo"))
-                                          vistos.AddRange(Linhas(t.GridView5, "codigo"))
-                                          ' Exit of transfer 1: each piece read by its barcode, then printed.
-                                          AoAbrir(Of frmTransferenciaSeparar)(Sub(x)
-                                                                                  vistos.Add(x.Text & ": " & x.LabelControl1.Text & " > " & x.LabelControl2.Text)
-                                                                                  For i = 1 To 2
-                                                                                      x.txtProduto.Text = "1234"
-                                                                                      x.cmdIncluirProduto.PerformClick()
-                                                                                  Next
-                                                                                  vistos.AddRange(Linhas(x.GridView1, "codbarras", "transferir", "conferido"))
-                                                                                  Respostas.Enqueue(True)
-                                                                                  Respostas.Enqueue(True)
-                                                                                  Clicar(x, x.navEfetivar)
-                                                                              End Sub)
-                                          t.GridView3.FocusedRowHandle = 0
-                                          t.BarButtonItem3.PerformClick()
-                                          Dim previa = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Name = "ReportPreview")
-                                          previa.Controls.OfType(Of ToolStrip)().First().Items("btnImprimir").PerformClick()
-                                          previa.Close()
-                                          ' Entry of transfer 2: the driver first, then everything checked at once.
-                                          AoAbrir(Of frmTransferenciaMotorista)(Sub(m)
-                                                                                    m.LookUpEdit1.EditValue = motorista
-                                                                                    m.cmdConfirma.PerformClick()
-                                                                                End Sub)
-                                          AoAbrir(Of frmTransferenciaSeparar)(Sub(x)
-                                                                                  vistos.Add(x.Text)
-                                                                                  Respostas.Enqueue(True)
-                                                                                  Clicar(x, x.navConferirTudo)
-                                                                                  Respostas.Enqueue(True)
-                                                                                  Clicar(x, x.navEfetivar)
-                                                                              End Sub)
-                                          t.GridView5.FocusedRowHandle = 0
-                                          t.BarButtonItem39.PerformClick()
-                                          vistos.Add(t.GridView3.RowCount & " " & t.GridView5.RowCount)
-                                          t.cmdSair.PerformClick()
-                                      End Sub)
+            vistos.AddRange(Linhas(t.GridView3, "codigo"))
+            vistos.AddRange(Linhas(t.GridView5, "codigo"))
+            ' Exit of transfer 1: each piece read by its barcode, then printed.
+            AoAbrir(Of frmTransferenciaSeparar)(Sub(x)
+                vistos.Add(x.Text & ": " & x.LabelControl1.Text & " > " & x.LabelControl2.Text)
+                For i = 1 To 2
+                    x.txtProduto.Text = "1234"
+                    x.cmdIncluirProduto.PerformClick()
+                Next
+                vistos.AddRange(Linhas(x.GridView1, "codbarras", "transferir", "conferido"))
+                Respostas.Enqueue(True)
+                Respostas.Enqueue(True)
+                Clicar(x, x.navEfetivar)
+            End Sub)
+            t.GridView3.FocusedRowHandle = 0
+            t.BarButtonItem3.PerformClick()
+            Dim previa = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Name = "ReportPreview")
+            previa.Controls.OfType(Of ToolStrip)().First().Items("btnImprimir").PerformClick()
+            previa.Close()
+            ' Entry of transfer 2: the driver first, then everything checked at once.
+            AoAbrir(Of frmTransferenciaMotorista)(Sub(m)
+                m.LookUpEdit1.EditValue = motorista
+                m.cmdConfirma.PerformClick()
+            End Sub)
+            AoAbrir(Of frmTransferenciaSeparar)(Sub(x)
+                vistos.Add(x.Text)
+                Respostas.Enqueue(True)
+                Clicar(x, x.navConferirTudo)
+                Respostas.Enqueue(True)
+                Clicar(x, x.navEfetivar)
+            End Sub)
+            t.GridView5.FocusedRowHandle = 0
+            t.BarButtonItem39.PerformClick()
+            vistos.Add(t.GridView3.RowCount & " " & t.GridView5.RowCount)
+            t.cmdSair.PerformClick()
+        End Sub)
         chamar_formulario(20, 10)
         Assert.Equal({"1", "2", "Separar Transferência (Saída): LOJA TRES > LOJA QUATRO", "0000000001234 2 2", "Receber Transferência (Entrada)", "0 0"}, vistos)
         Assert.Equal({"Pode efetivar a saída da transferência ?", "Pode imprimir transferência ?", "Marcar todos os itens como conferidos ?", "Pode efetivar a entrada da transferência ?"}, Confirmacoes)
@@ -456,9 +455,9 @@ Public Class TestesFormularios
         S.Executar("dalrenix", "insert into log_transmissao (data,hora,evento) values (@p0,'08:01:00','VENDAS ENVIADAS: 3')", Today)
         Dim lista As String() = Nothing
         AoAbrir(Of frmLogComunicacao)(Sub(l)
-                                          lista = Linhas(l.GridView1, "hora", "evento")
-                                          Clicar(l, l.navSair)
-                                      End Sub)
+            lista = Linhas(l.GridView1, "hora", "evento")
+            Clicar(l, l.navSair)
+        End Sub)
         chamar_formulario(40, 40)
         Assert.Equal({"08:01:00 VENDAS ENVIADAS: 3", "08:00:00 INICIO DA COMUNICACAO"}, lista)
     End Sub
@@ -468,9 +467,9 @@ Public Class TestesFormularios
         Dim lista As String() = Nothing
         Senha("4711")
         AoAbrir(Of frmParametros)(Sub(f)
-                                      lista = Linhas(f.GridView1, "tabela", "parametro", "valor")
-                                      Clicar(f, f.navSair)
-                                  End Sub)
+            lista = Linhas(f.GridView1, "tabela", "parametro", "valor")
+            Clicar(f, f.navSair)
+        End Sub)
         chamar_formulario(20, 140)
         Assert.Contains("Loja siglaloja LJ3", lista)
         Assert.Contains("Parâmetros tiposenha D", lista)
@@ -485,11 +484,11 @@ Public Class TestesFormularios
         Try
             Senha("4711")
             AoAbrir(Of frmBackup)(Sub(b)
-                                      b.txtPasta.Text = pasta
-                                      arquivo = b.lblArquivo.Text
-                                      Respostas.Enqueue(True)
-                                      b.cmdConfirma.PerformClick()
-                                  End Sub)
+                b.txtPasta.Text = pasta
+                arquivo = b.lblArquivo.Text
+                Respostas.Enqueue(True)
+                b.cmdConfirma.PerformClick()
+            End Sub)
             chamar_formulario(40, 110)
         Finally
             stLoja.comunicador = "N"
@@ -505,15 +504,15 @@ Public Class TestesFormularios
         Retaguarda("delete from estoque", "insert into estoque (cod_loja,cod_produto,cod_modelo,qtde) values (3,4012,40,2)")
         Dim vistos As New List(Of String)
         AoAbrir(Of frmSolicitaCodigoProduto)(Sub(p)
-                                                 p.txtProduto.Text = "1234"
-                                                 p.cmOk.PerformClick()
-                                             End Sub)
+            p.txtProduto.Text = "1234"
+            p.cmOk.PerformClick()
+        End Sub)
         AoAbrir(Of frmEntradaProduto)(Sub(e)
-                                          vistos.Add(e.lblModelo.Text)
-                                          vistos.Add(e.lblProduto.Text)
-                                          Respostas.Enqueue(True)
-                                          e.cmdConfirma.PerformClick()
-                                      End Sub)
+            vistos.Add(e.lblModelo.Text)
+            vistos.Add(e.lblProduto.Text)
+            Respostas.Enqueue(True)
+            e.cmdConfirma.PerformClick()
+        End Sub)
         chamar_formulario(20, 47)
         Assert.Equal({"DALRE - POLO LISA", "Cor: AZUL     Tamanho: M"}, vistos)
         Assert.Equal({"Entrada efetuada com sucesso."}, Avisos)
@@ -532,11 +531,11 @@ Public Class TestesFormularios
         Dim lista As String() = Nothing
         Senha("4711")
         AoAbrir(Of frmCR_VerValeMercadoria)(Sub(v)
-                                                v.cmbFuncionario.EditValue = funcionario
-                                                v.SimpleButton5.PerformClick()
-                                                lista = Linhas(v.GridView1, "obs", "valor")
-                                                Clicar(v, v.navSair)
-                                            End Sub)
+            v.cmbFuncionario.EditValue = funcionario
+            v.SimpleButton5.PerformClick()
+            lista = Linhas(v.GridView1, "obs", "valor")
+            Clicar(v, v.navSair)
+        End Sub)
         chamar_formulario(20, 117)
         ' Due dates from the first day of this month to the end of the sixth month ahead.
         Assert.Equal({"VM 1 40.00", "VM 2 40.00"}, lista)
@@ -552,16 +551,16 @@ Public Class TestesFormularios
         Next
         Dim vistos As New List(Of String)
         AoAbrir(Of frmNotasLancadas)(Sub(n)
-                                         n.SimpleButton5.PerformClick()
-                                         vistos.AddRange(Linhas(n.GridView1, "nota", "fornecedor_descricao", "vlliquido"))
-                                         AoAbrir(Of frmTitulos)(Sub(t)
-                                                                    vistos.Add(t.lblFornecedor.Text & " | " & t.lblNota.Text)
-                                                                    vistos.AddRange(Linhas(t.GridView1, "nparcela", "titulo", "vloriginal"))
-                                                                    t.cmdSair.PerformClick()
-                                                                End Sub)
-                                         Clicar(n, n.navParcelas)
-                                         Clicar(n, n.navSair)
-                                     End Sub)
+            n.SimpleButton5.PerformClick()
+            vistos.AddRange(Linhas(n.GridView1, "nota", "fornecedor_descricao", "vlliquido"))
+            AoAbrir(Of frmTitulos)(Sub(t)
+                vistos.Add(t.lblFornecedor.Text & " | " & t.lblNota.Text)
+                vistos.AddRange(Linhas(t.GridView1, "nparcela", "titulo", "vloriginal"))
+                t.cmdSair.PerformClick()
+            End Sub)
+            Clicar(n, n.navParcelas)
+            Clicar(n, n.navSair)
+        End Sub)
         chamar_formulario(20, 120)
         Assert.Equal({"4521 TECIDOS SUL 300.00", "TECIDOS SUL | Nota Fiscal: 4521     Valor: 300.00", "1 4521-1 150.00", "2 4521-2 150.00"}, vistos)
     End Sub
@@ -579,20 +578,20 @@ Public Class TestesFormularios
         Next
         Dim vistos As New List(Of String)
         AoAbrir(Of frmClientesCrediario)(Sub(c)
-                                             c.optFIltro.EditValue = 3
-                                             c.txtNome.Text = "ROSA"
-                                             c.SimpleButton5.PerformClick()
-                                             vistos.AddRange(Linhas(c.GridView1, "nome"))
-                                             AoAbrir(Of frmCredContratosCliente)(Sub(k)
-                                                                                     vistos.Add(k.lblCliente.Text)
-                                                                                     vistos.AddRange(Linhas(k.GridView1, "ncontrato", "plano_descricao", "status_descricao", "loja_descricao"))
-                                                                                     Clicar(k, k.navParcelas)
-                                                                                     vistos.AddRange(Linhas(k.GridView2, "descrparcela", "diasatraso", "valorcorrigido", "status_descricao"))
-                                                                                     Clicar(k, k.navSair)
-                                                                                 End Sub)
-                                             Clicar(c, c.navContratos)
-                                             Clicar(c, c.navSair)
-                                         End Sub)
+            c.optFIltro.EditValue = 3
+            c.txtNome.Text = "ROSA"
+            c.SimpleButton5.PerformClick()
+            vistos.AddRange(Linhas(c.GridView1, "nome"))
+            AoAbrir(Of frmCredContratosCliente)(Sub(k)
+                vistos.Add(k.lblCliente.Text)
+                vistos.AddRange(Linhas(k.GridView1, "ncontrato", "plano_descricao", "status_descricao", "loja_descricao"))
+                Clicar(k, k.navParcelas)
+                vistos.AddRange(Linhas(k.GridView2, "descrparcela", "diasatraso", "valorcorrigido", "status_descricao"))
+                Clicar(k, k.navSair)
+            End Sub)
+            Clicar(c, c.navContratos)
+            Clicar(c, c.navSair)
+        End Sub)
         chamar_formulario(10, 65, 3)
         ' 10 days late: 2% fine plus 3% a month for 10 days.
         Assert.Equal({"ROSA SILVA", "ROSA SILVA", "3-100 2X SEM ENTRADA ABERTO LOJA TRES", "1/2 10 103 EM ABERTO", "2/2 0 100 EM ABERTO"}, vistos)
@@ -604,10 +603,10 @@ Public Class TestesFormularios
         Dim lista As String() = Nothing
         Senha("4711")
         AoAbrir(Of frmCR_MelhoresModelos)(Sub(m)
-                                              m.SimpleButton5.PerformClick()
-                                              lista = Linhas(m.GridView1, "modelo_descricao", "total_qtde", "total_venda", "total_estoque")
-                                              Clicar(m, m.navSair)
-                                          End Sub)
+            m.SimpleButton5.PerformClick()
+            lista = Linhas(m.GridView1, "modelo_descricao", "total_qtde", "total_venda", "total_estoque")
+            Clicar(m, m.navSair)
+        End Sub)
         chamar_formulario(20, 115)
         Assert.Equal({"BERMUDA 5 250.00 7", "POLO LISA 3 240.00 0"}, lista)
     End Sub
@@ -617,11 +616,11 @@ Public Class TestesFormularios
         VendasRetaguarda()
         Dim vistos As New List(Of String)
         AoAbrir(Of frmRelatorioVendas)(Sub(r)
-                                           r.SimpleButton5.PerformClick()
-                                           vistos.AddRange(Linhas(r.GridView1, "vendedor_descricao", "qtde_vendas", "qtde_total", "valor_total", "ticket", "pa", "precomedio", "pgrupo1"))
-                                           vistos.AddRange(Linhas(r.GridView2, "descricao", "valor_total", "pgrupo"))
-                                           Clicar(r, r.navSair)
-                                       End Sub)
+            r.SimpleButton5.PerformClick()
+            vistos.AddRange(Linhas(r.GridView1, "vendedor_descricao", "qtde_vendas", "qtde_total", "valor_total", "ticket", "pa", "precomedio", "pgrupo1"))
+            vistos.AddRange(Linhas(r.GridView2, "descricao", "valor_total", "pgrupo"))
+            Clicar(r, r.navSair)
+        End Sub)
         chamar_formulario(20, 90)
         Assert.Equal({"ANA 1 3 240.00 240 3 80 100", "BETO 1 5 250.00 250 5 50 100", "BERMUDAS 250.00 51.02", "CAMISARIA 240.00 48.98"}, vistos)
         Assert.Empty(Avisos)
@@ -644,23 +643,23 @@ Public Class TestesFormularios
         S.Executar(Hq, "insert into venda_financeiro (cod_origem,cod_pagto,valor,parcelas,cod_tipo,data,cod_loja,cod_statusconcilia) values (900,3,90,2,1,@p0,3,1)", Today)
         Dim vistos As New List(Of String)
         AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
-                                               m.GridView1.FocusedRowHandle = 0
-                                               AoAbrir(Of frmMovimentoFinanceiroCorrigir)(Sub(c)
-                                                                                              ' The card payment is open to correction: its value is received again, in debit.
-                                                                                              vistos.Add(c.LabelControl1.Text & " " & c.GridView2.RowCount)
-                                                                                              AoAbrir(Of frmEscolherFormaPagto)(Sub(f)
-                                                                                                                                    f.cmdDebito.PerformClick()
-                                                                                                                                    f.GridView1.FocusedRowHandle = 0
-                                                                                                                                    f.cmdReceber.PerformClick()
-                                                                                                                                End Sub)
-                                                                                              c.SimpleButton2.PerformClick()
-                                                                                              Respostas.Enqueue(True)
-                                                                                              c.cmdConfirma.PerformClick()
-                                                                                          End Sub)
-                                               Senha("4711")
-                                               m.BarButtonItem6.PerformClick()
-                                               m.BarButtonItem12.PerformClick()
-                                           End Sub)
+            m.GridView1.FocusedRowHandle = 0
+            AoAbrir(Of frmMovimentoFinanceiroCorrigir)(Sub(c)
+                ' The card payment is open to correction: its value is received again, in debit.
+                vistos.Add(c.LabelControl1.Text & " " & c.GridView2.RowCount)
+                AoAbrir(Of frmEscolherFormaPagto)(Sub(f)
+                    f.cmdDebito.PerformClick()
+                    f.GridView1.FocusedRowHandle = 0
+                    f.cmdReceber.PerformClick()
+                End Sub)
+                c.SimpleButton2.PerformClick()
+                Respostas.Enqueue(True)
+                c.cmdConfirma.PerformClick()
+            End Sub)
+            Senha("4711")
+            m.BarButtonItem6.PerformClick()
+            m.BarButtonItem12.PerformClick()
+        End Sub)
         chamar_formulario(10, 120)
         Assert.Equal({"R$ 90.00 0"}, vistos)
         Assert.Equal({"Confirma correção das formas de pagamento ?"}, Confirmacoes)
@@ -683,9 +682,9 @@ Public Class TestesFormularios
         Movimento()
         Dim xml As String = Nothing
         AoAbrir(Of frmXMLCupomTeste)(Sub(x)
-                                         xml = x.txtXML.Text
-                                         x.cmdFechar.PerformClick()
-                                     End Sub)
+            xml = x.txtXML.Text
+            x.cmdFechar.PerformClick()
+        End Sub)
         ' A store with a Bematech SAT (the legacy receipt path, reached only through reemitir_cupom_fiscal), whose
         ' SAT tax settings no start-up code loads any more.
         wn_sat = 1
@@ -715,15 +714,15 @@ Public Class TestesFormularios
                    "insert into defeito_item (qtde,cod_produto,cod_defeito,cod_status) values (1,4012,(select max(codigo) from defeito),1)")
         Dim vistos As New List(Of String)
         AoAbrir(Of frmDefeitos)(Sub(d)
-                                    vistos.AddRange(Linhas(d.GridView1, "nomecliente", "motivo"))
-                                    d.GridView1.FocusedRowHandle = 0
-                                    AoAbrir(Of frmConfirmaOpcoes)(Sub(o)
-                                                                      vistos.Add(o.LabelControl1.Text.Replace(vbNewLine, " ") & " [" & o.cmdOpcao1.Text & "|" & o.cmdOpcao2.Text & "|" & o.cmdOpcao3.Text & "]")
-                                                                      o.cmdOpcao1.PerformClick()
-                                                                  End Sub)
-                                    d.BarButtonItem5.PerformClick()
-                                    d.cmdSair.PerformClick()
-                                End Sub)
+            vistos.AddRange(Linhas(d.GridView1, "nomecliente", "motivo"))
+            d.GridView1.FocusedRowHandle = 0
+            AoAbrir(Of frmConfirmaOpcoes)(Sub(o)
+                vistos.Add(o.LabelControl1.Text.Replace(vbNewLine, " ") & " [" & o.cmdOpcao1.Text & "|" & o.cmdOpcao2.Text & "|" & o.cmdOpcao3.Text & "]")
+                o.cmdOpcao1.PerformClick()
+            End Sub)
+            d.BarButtonItem5.PerformClick()
+            d.cmdSair.PerformClick()
+        End Sub)
         chamar_formulario(20, 20)
         Assert.Equal({"LUIZA PRADO COSTURA", "Análise de Defeito efetuado com sucesso. Deseja imprimir comprovante do cliente ? [Impressão Direta|Exibir na Tela|Cancelar e Sair]"}, vistos)
         Dim comprovante = File.ReadAllText(Directory.GetFiles("Relatorios", "rptAnaliseDefeito_*.txt").Single())
@@ -735,16 +734,16 @@ Public Class TestesFormularios
     Public Sub Troca_no_pedido_pede_o_gerente_e_poe_o_pedido_em_modo_de_troca()
         Dim vistos As New List(Of String)
         AoAbrir(Of frmPedidoCliente)(Sub(p)
-                                         AoAbrir(Of frmSolicitarGerente)(Sub(g)
-                                                                             ' The manager's password, then the exchange button's own.
-                                                                             Senha("4711")
-                                                                             Senha("4711")
-                                                                             g.cmdTroca.PerformClick()
-                                                                         End Sub)
-                                         p.BarButtonItem2.PerformClick()
-                                         vistos.Add(p.txtProduto.BackColor.Name)
-                                         p.BarButtonItem12.PerformClick()
-                                     End Sub)
+            AoAbrir(Of frmSolicitarGerente)(Sub(g)
+                ' The manager's password, then the exchange button's own.
+                Senha("4711")
+                Senha("4711")
+                g.cmdTroca.PerformClick()
+            End Sub)
+            p.BarButtonItem2.PerformClick()
+            vistos.Add(p.txtProduto.BackColor.Name)
+            p.BarButtonItem12.PerformClick()
+        End Sub)
         chamar_formulario(30, 10)
         Assert.Equal({"Red"}, vistos)
         Assert.Equal({1, 12}, {stUsuario.tipoautorizatroca, stUsuario.codigoultimotroca})
@@ -760,14 +759,14 @@ Public Class TestesFormularios
         Pedido(500, True)
         Pedido(501, False)
         AoAbrir(Of frmVendaDoisPedidos)(Sub(d)
-                                            d.txtPedido1.Text = "45"
-                                            d.txtPedido2.Text = "500"
-                                            AposAviso.Enqueue(Sub()
-                                                                  d.txtPedido2.Text = "501"
-                                                                  d.cmdConfirma.PerformClick()
-                                                              End Sub)
-                                            d.cmdConfirma.PerformClick()
-                                        End Sub)
+            d.txtPedido1.Text = "45"
+            d.txtPedido2.Text = "500"
+            AposAviso.Enqueue(Sub()
+                d.txtPedido2.Text = "501"
+                d.cmdConfirma.PerformClick()
+            End Sub)
+            d.cmdConfirma.PerformClick()
+        End Sub)
         stPedidoCliente.confirma = False
         Global.My.MyProject.Forms.frmVendaDoisPedidos.ShowDialog()
         Assert.Equal({"Pedido 500 é de Vale Mercadoria."}, Avisos)
@@ -789,25 +788,25 @@ Public Class TestesFormularios
         S.Executar(Hq, "insert into modelo_cor_fotos (cod_modelocor,linkimg01) values (401,@p0)", foto)
         Dim vistos As New List(Of String)
         AoAbrir(Of frmSolicitaCodigoProduto)(Sub(p)
-                                                 p.txtProduto.Text = "1234"
-                                                 p.cmOk.PerformClick()
-                                             End Sub)
+            p.txtProduto.Text = "1234"
+            p.cmOk.PerformClick()
+        End Sub)
         AoAbrir(Of frmEstoque)(Sub(e)
-                                   vistos.AddRange(Linhas(e.GridView1, "cor_aux", "fantasia", "COL2"))
-                                   AoAbrir(Of frmDigitalFotosFTP)(Sub(f)
-                                                                      Dim g = CType(f.GalleryControl1.Gallery.Groups(0), DevExpress.XtraBars.Ribbon.GalleryItemGroup)
-                                                                      vistos.Add(g.Caption & " " & g.Items(0).Caption)
-                                                                      g.Items(0).Checked = True
-                                                                      AoAbrir(Of frmMP_FotosCorVerFoto)(Sub(v)
-                                                                                                            vistos.Add(v.Text & " " & v.PictureBox1.Image.Width)
-                                                                                                            v.cmdFechar.PerformClick()
-                                                                                                        End Sub)
-                                                                      Clicar(f, f.navVisualizar)
-                                                                      Clicar(f, f.navSair)
-                                                                  End Sub)
-                                   Clicar(e, e.navFotos)
-                                   Clicar(e, e.navSair)
-                               End Sub)
+            vistos.AddRange(Linhas(e.GridView1, "cor_aux", "fantasia", "COL2"))
+            AoAbrir(Of frmDigitalFotosFTP)(Sub(f)
+                Dim g = CType(f.GalleryControl1.Gallery.Groups(0), DevExpress.XtraBars.Ribbon.GalleryItemGroup)
+                vistos.Add(g.Caption & " " & g.Items(0).Caption)
+                g.Items(0).Checked = True
+                AoAbrir(Of frmMP_FotosCorVerFoto)(Sub(v)
+                    vistos.Add(v.Text & " " & v.PictureBox1.Image.Width)
+                    v.cmdFechar.PerformClick()
+                End Sub)
+                Clicar(f, f.navVisualizar)
+                Clicar(f, f.navSair)
+            End Sub)
+            Clicar(e, e.navFotos)
+            Clicar(e, e.navSair)
+        End Sub)
         chamar_formulario(0, 10)
         Assert.Equal({"AZUL LOJA TRES 2", "AZUL MP0000000101", "Foto - " & foto & " 40"}, vistos)
     End Sub
