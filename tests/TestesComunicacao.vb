@@ -2,7 +2,7 @@
 Imports System.IO
 Imports DalreNix
 
-Public Class LojaComRetaguarda
+Public Class LojaComunicadora
     Inherits BancoDaLoja
     Public Const Registro As Integer = 1000650
     Public ReadOnly Banco As String = "DB" & Registro
@@ -15,10 +15,10 @@ End Class
 
 Public Class TestesComunicacao
     Inherits Inicio001
-    Implements IClassFixture(Of LojaComRetaguarda)
+    Implements IClassFixture(Of LojaComunicadora)
     Private ReadOnly S As Servidores, HQ As String
 
-    Public Sub New(b As LojaComRetaguarda)
+    Public Sub New(b As LojaComunicadora)
         S = b.S
         HQ = b.Banco
         Directory.SetCurrentDirectory(S.Pasta)
@@ -26,7 +26,7 @@ Public Class TestesComunicacao
 
     <Fact>
     Public Sub Comunicar_sobe_a_venda_da_loja_e_baixa_a_alteracao_de_preco()
-        LojaAtivada(S, LojaComRetaguarda.Registro, "S")
+        LojaAtivada(S, LojaComunicadora.Registro, "S")
         ' Head office: store 3 with this station's licence, and a new price of model/colour 1 queued for it.
         For Each sigla In {"LJA", "LJB", "LJ1"}
             S.Executar(HQ, "insert into loja (fantasia,siglaloja,ativo) values (@p0,@p0,1)", sigla)

@@ -13,11 +13,7 @@ Public Class LojaComRetaguarda
     Public Iniciado As Boolean
 
     Public Sub New()
-        S.Executar("master", "create database DB" & Registro)
-        Dim sql = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../001_DalreNix/src/Sql/retaguarda.sql"))
-        For Each lote In Regex.Split(sql, "^GO\s*$", RegexOptions.Multiline)
-            If lote.Trim() <> "" Then S.Executar("DB" & Registro, lote)
-        Next
+        S.CriarRetaguarda("DB" & Registro)
         Dim l = Sub(q As String, v As Object()) S.Executar("dalrenix", q, v)
         l("insert into conexao (tipo_conexao,endereco_banco,porta_banco,nome_banco,usuario_banco,senha_banco) values (0,'127.0.0.1',@p0,@p1,'sa',@p2)", {S.Porta.ToString(), Registro, Senhas.criptografa("sa", "")})
         l("insert into controle (codigocliente,codigoloja,nlicenca) values (77,3,'5550001112')", {})
