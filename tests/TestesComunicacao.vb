@@ -24,6 +24,16 @@ Public Class TestesComunicacao
         Directory.SetCurrentDirectory(S.Pasta)
     End Sub
 
+    ' Starts the program, logs in and presses Comunicar, confirming and collecting the messages.
+    Private Shared Function Comunicar(avisos As List(Of String)) As frmIncial
+        Login("4711")
+        Dim f = Iniciar()
+        AoAbrir(Of frmConfirma)(Sub(c) c.cmdSim.PerformClick())
+        Mensagens(avisos)
+        f.cmdComunicacao.PerformClick()
+        Return f
+    End Function
+
     <Fact>
     Public Sub Comunicar_sobe_a_venda_da_loja_e_baixa_a_alteracao_de_preco()
         LojaAtivada(S, LojaComunicadora.Registro, "S")
@@ -49,12 +59,8 @@ Public Class TestesComunicacao
         ' A new store starts paused; this one has had its exchange released.
         S.Executar("dalrenix", "update parametros set pausa_comunicacao='N'")
 
-        Login("4711")
-        Dim f = Iniciar()
         Dim avisos As New List(Of String)
-        AoAbrir(Of frmConfirma)(Sub(c) c.cmdSim.PerformClick())
-        Mensagens(avisos)
-        f.cmdComunicacao.PerformClick()
+        Dim f = Comunicar(avisos)
         f.Dispose()
         Assert.Equal({"Comunicação efetuada com sucesso."}, avisos)
         ' Up: the till and the sale reached head office and left the queue.
@@ -86,12 +92,8 @@ Public Class TestesComunicacao
         LojaAtivada(S, 999, "S")
         S.Executar("dalrenix", "update parametros set pausa_comunicacao='N'")
         S.Executar("dalrenix", "delete from log_transmissao")
-        Login("4711")
-        Dim f = Iniciar()
         Dim avisos As New List(Of String)
-        AoAbrir(Of frmConfirma)(Sub(c) c.cmdSim.PerformClick())
-        Mensagens(avisos)
-        f.cmdComunicacao.PerformClick()
+        Dim f = Comunicar(avisos)
         Assert.True(f.cmdComunicacao.Enabled)
         f.Dispose()
         Assert.Equal({"Comunicação não foi concluída. Verifique o LOG de comunicação."}, avisos)
