@@ -175,7 +175,7 @@ Public Class TestesFormularios
             p.cmOk.PerformClick()
         End Sub)
         chamar_formulario(0, 20)
-        Assert.Equal({"DALRE - POLO LISA", "AZUL 89.90", "VERDE 79.90"}, cores)
+        Assert.Equal({"DALRE - POLO LISA", "AZUL 89,90", "VERDE 79,90"}, cores)
         Assert.Equal(40, stModelo.cod_modelo)
     End Sub
 
@@ -192,7 +192,7 @@ Public Class TestesFormularios
             d.cmdConfirma.PerformClick()
         End Sub)
         chamar_formulario(10, 40)
-        Assert.Equal({"Confirma SANGRIA de R$ 50.46 ?"}, Confirmacoes)
+        Assert.Equal({"Confirma SANGRIA de R$ 50,46 ?"}, Confirmacoes)
         Assert.Equal({"Lançamento efetuado com sucesso!"}, Avisos)
         Dim v = S.Tabela("dalrenix", "select * from venda_cabec").Rows(0)
         Assert.Equal({4, 21, 12, stLoja.codigocaixa}, {v("cod_vendatipo"), v("cod_vendamovimento"), v("cod_usuario"), v("cod_caixaloja")})
@@ -235,8 +235,8 @@ Public Class TestesFormularios
         Assert.Equal({"72", "71", "72"}, vistos.Take(3))
         Assert.Equal("Lançamento nº 71   Data: " & Format(Today.AddDays(-1), "d") & " 10:00:00   Estação: CX1" & vbNewLine &
                      "Operação: VENDA   Pedido nº 310   Vendedor: ANA" & vbNewLine & "Cliente: MARIA   CPF/CNPJ: " & vbNewLine &
-                     "Desconto: R$ 10.00   Valor: R$ 90.00   Status: EMITIDO", vistos(3))
-        Assert.Equal({"0000000001234 POLO LISA AZUL 90.00", "DINHEIRO 90.00", "VENDA 1 90.00", "SANGRIA 1 -30.00", "DINHEIRO 2 60.00"}, vistos.Skip(4))
+                     "Desconto: R$ 10,00   Valor: R$ 90,00   Status: EMITIDO", vistos(3))
+        Assert.Equal({"0000000001234 POLO LISA AZUL 90,00", "DINHEIRO 90,00", "VENDA 1 90,00", "SANGRIA 1 -30,00", "DINHEIRO 2 60,00"}, vistos.Skip(4))
         Assert.Empty(Avisos)
     End Sub
 
@@ -264,7 +264,7 @@ Public Class TestesFormularios
             m.BarButtonItem12.PerformClick()
         End Sub)
         chamar_formulario(10, 120)
-        Assert.Equal({"JOAO VALE ALMOCO 25.00"}, lista)
+        Assert.Equal({"JOAO VALE ALMOCO 25,00"}, lista)
         Assert.Equal({"Pode gerar código de cancelamento para o lançamento ?"}, Confirmacoes)
         Assert.Matches("^[1-9][0-9]*$", codigo)
         Assert.Equal(codigo, S.Tabela(hq, "select codcancela from func_pdfuncionario").Rows(0)(0))
@@ -306,11 +306,11 @@ Public Class TestesFormularios
             i.cmdImprimir.PerformClick()
         End Sub)
         chamar_formulario(10, 110)
-        Assert.Equal({"500 CLIENTE 500 120.00", "Pedido nº 500"}, vistos)
+        Assert.Equal({"500 CLIENTE 500 120,00", "Pedido nº 500"}, vistos)
         Assert.Equal({"Confirma efetivação do Vale Mercadoria ?"}, Confirmacoes)
         Assert.Empty(Avisos)
         Dim p = S.Tabela("dalrenix", "select * from pedido_cabec where codigo=500").Rows(0)
-        Assert.Equal({"2", "True", "CARLA", "2", "60.00"}, {p("cod_status"), p("valemercadoriaefetivado"), p("vale_nome"), p("vale_qtdparcelas"), p("vale_vlparcelas")}.Select(Function(x) x.ToString()))
+        Assert.Equal({"2", "True", "CARLA", "2", "60,00"}, {p("cod_status"), p("valemercadoriaefetivado"), p("vale_nome"), p("vale_qtdparcelas"), p("vale_vlparcelas")}.Select(Function(x) x.ToString()))
         Assert.Equal(2, S.Tabela(hq, "select * from func_pdfuncionario where codfunc=@p0 and valor=60", funcionario).Rows.Count)
         ' One slip a parcel, each with its number.
         Dim vales = Directory.GetFiles("Relatorios", "rptPedidoCliente_*.txt").Select(Function(a) File.ReadAllText(a)).ToList()
@@ -534,7 +534,7 @@ Public Class TestesFormularios
         End Sub)
         chamar_formulario(20, 117)
         ' Due dates from the first day of this month to the end of the sixth month ahead.
-        Assert.Equal({"VM 1 40.00", "VM 2 40.00"}, lista)
+        Assert.Equal({"VM 1 40,00", "VM 2 40,00"}, lista)
     End Sub
 
     <Fact>
@@ -558,7 +558,7 @@ Public Class TestesFormularios
             Clicar(n, n.navSair)
         End Sub)
         chamar_formulario(20, 120)
-        Assert.Equal({"4521 TECIDOS SUL 300.00", "TECIDOS SUL | Nota Fiscal: 4521     Valor: 300.00", "1 4521-1 150.00", "2 4521-2 150.00"}, vistos)
+        Assert.Equal({"4521 TECIDOS SUL 300,00", "TECIDOS SUL | Nota Fiscal: 4521     Valor: 300,00", "1 4521-1 150,00", "2 4521-2 150,00"}, vistos)
     End Sub
 
     <Fact>
@@ -604,7 +604,7 @@ Public Class TestesFormularios
             Clicar(m, m.navSair)
         End Sub)
         chamar_formulario(20, 115)
-        Assert.Equal({"BERMUDA 5 250.00 7", "POLO LISA 3 240.00 0"}, lista)
+        Assert.Equal({"BERMUDA 5 250,00 7", "POLO LISA 3 240,00 0"}, lista)
     End Sub
 
     <Fact>
@@ -618,7 +618,7 @@ Public Class TestesFormularios
             Clicar(r, r.navSair)
         End Sub)
         chamar_formulario(20, 90)
-        Assert.Equal({"ANA 1 3 240.00 240 3 80 100", "BETO 1 5 250.00 250 5 50 100", "BERMUDAS 250.00 51.02", "CAMISARIA 240.00 48.98"}, vistos)
+        Assert.Equal({"ANA 1 3 240,00 240 3 80 100", "BETO 1 5 250,00 250 5 50 100", "BERMUDAS 250,00 51,02", "CAMISARIA 240,00 48,98"}, vistos)
         Assert.Empty(Avisos)
     End Sub
 
@@ -657,11 +657,11 @@ Public Class TestesFormularios
             m.BarButtonItem12.PerformClick()
         End Sub)
         chamar_formulario(10, 120)
-        Assert.Equal({"R$ 90.00 0"}, vistos)
+        Assert.Equal({"R$ 90,00 0"}, vistos)
         Assert.Equal({"Confirma correção das formas de pagamento ?"}, Confirmacoes)
         Assert.Equal({"Pagamento corrigido com sucesso."}, Avisos)
         Dim fin = S.Tabela(Hq, "select cod_pagto,valor,parcelas from venda_financeiro where cod_origem=900")
-        Assert.Equal({"4 90.00 1"}, fin.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+        Assert.Equal({"4 90,00 1"}, fin.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
         ' One instalment a day later (Monday when it falls on a weekend), less the 2% fee.
         Dim venc = Today.AddDays(1)
         If venc.DayOfWeek = DayOfWeek.Saturday Then venc = venc.AddDays(2)
@@ -669,7 +669,7 @@ Public Class TestesFormularios
         Dim pc = S.Tabela(Hq, "select * from venda_parcelas where cod_venda=900").Rows.Cast(Of DataRow).Single()
         Assert.Equal({venc, 90D, 88.2D}, {CDate(pc("vencimento")).Date, CDec(pc("valorbruto")), CDec(pc("valorliquido"))})
         Assert.Equal(90D, CDec(S.Tabela(Hq, "select bccomissao from venda_cabec where codigo=900").Rows(0)(0)))
-        Assert.Equal({"4 90.00 1"}, S.Tabela("dalrenix", "select cod_vendapagto,valor,parcelas from venda_financeiro where cod_venda=73").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+        Assert.Equal({"4 90,00 1"}, S.Tabela("dalrenix", "select cod_vendapagto,valor,parcelas from venda_financeiro where cod_venda=73").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
     End Sub
 
     <Fact>
