@@ -17,8 +17,8 @@ Public Class Servidores
         Porta = _porta
         Pasta = Path.Combine(Path.GetTempPath(), "testes" & Porta & "_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(Pasta, "dados"))
-        _sql = Iniciar("stubs/SqlServer/bin/Debug/net48/SqlServer.exe", Porta & " " & Path.Combine(Pasta, "dados"))
-        _adm = Iniciar("stubs/DataCenter/bin/Debug/net48/DataCenter.exe", (Porta + 1) & " 127.0.0.1," & Porta & " " & Path.Combine(Raiz, "run/tabelas.xml"))
+        _sql = Iniciar("stubs/SqlServer/bin/Debug/net48/SqlServer.exe", Porta & " " & Path.Combine(Pasta, "dados") & " sa")
+        _adm = Iniciar("stubs/DataCenter/bin/Debug/net48/DataCenter.exe", (Porta + 1) & " 127.0.0.1," & Porta & ";PWD=sa " & Path.Combine(Raiz, "run/tabelas.xml"))
         ' The programs read parametros.xml from the working folder; this one points at the stand-in.
         File.WriteAllText(Path.Combine(Pasta, "parametros.xml"), File.ReadAllText(Path.Combine(Raiz, "run/parametros.xml")).Replace("14330", Porta.ToString()))
         For i = 1 To 100

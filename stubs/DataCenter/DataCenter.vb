@@ -1,7 +1,8 @@
 ' Stand-in for the data centre's web server: hosts on 127.0.0.1 the SOAP services the store programs call,
 ' head office ServiceNV (each operation runs WebServiceLocal's function of the same name against the client's
 ' head-office database DB<registration>), the vendor's AdmServiceNV and the CEP look-up webdne.
-' Usage: DataCenter.exe <port> <SQL Server, e.g. 127.0.0.1,14330> [tables.xml: rows of cep, ncm, etiquetasclientes]
+' Usage: DataCenter.exe <port> <SQL Server, e.g. "127.0.0.1,14330;PWD=sa": its sa password follows the one the code names>
+'        [tables.xml: rows of cep, ncm, etiquetasclientes]
 Imports System.Reflection
 Imports System.ServiceModel
 Imports System.ServiceModel.Channels

@@ -181,6 +181,12 @@ Class Tr
                         If Not Lim.ContainsKey(e) Then Lim(e) = New List(Of Integer())
                         Lim(e).Add({a, b})
                     End If
+                    ' a select item alias = expression is the expression AS alias
+                    For Each it In Items(i)
+                        If it(1) > it(0) + 1 AndAlso T(it(0) + 1).T = "=" AndAlso (T(it(0)).K = "w"c OrElse T(it(0)).K = "q"c) Then
+                            Skip(it(0)) = True : Skip(it(0) + 1) = True : Post(it(1)) &= "AS " & T(it(0)).T
+                        End If
+                    Next
                 ElseIf u = "order" AndAlso nx = "by" Then
                     OrderBy(i)
                 ElseIf (u = "sys" AndAlso nx = ".") OrElse u = "sysobjects" Then
@@ -208,7 +214,7 @@ Class Tr
     ' a string compared with a date/time or a number is read as that type, as SQL Server converts it
     Sub MarkComparisons()
         For i = 1 To T.Count - 2
-            If T(i).K = "o"c AndAlso {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(T(i).T) Then
+            If T(i).K = "o"c AndAlso Not Skip(i) AndAlso {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(T(i).T) Then
                 Dim a = OpStart(i - 1), b = OpEnd(i + 1)
                 If T(i).T = "=" AndAlso IsWord(0, "update") AndAlso a > 0 AndAlso (T(a - 1).T = "," OrElse IsWord(a - 1, "set")) Then Continue For
                 DateSide(a, i - 1, i + 1, b)

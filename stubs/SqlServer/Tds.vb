@@ -1,14 +1,16 @@
-' Stand-in for SQL Server: the TDS side (PRELOGIN without encryption, LOGIN7, SQL batch, RPC sp_executesql, transactions).
+' Stand-in for SQL Server: the TDS side (PRELOGIN without encryption, LOGIN7 as sa with the password given, SQL batch,
+' RPC sp_executesql, transactions). Usage: SqlServer.exe <port> <datafolder> <sa password>
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
 
 Module Program
-    Public DataDir As String
+    Public DataDir As String, SenhaSa As String
 
     Sub Main(args As String())
-        If args.Length < 2 Then Console.Error.WriteLine("usage: SqlServer.exe <port> <datafolder>") : Environment.Exit(2)
+        If args.Length < 3 Then Console.Error.WriteLine("usage: SqlServer.exe <port> <datafolder> <sa password>") : Environment.Exit(2)
         DataDir = Path.GetFullPath(args(1))
+        SenhaSa = args(2)
         Directory.CreateDirectory(DataDir)
         Engine.Init()
         Dim l As New TcpListener(IPAddress.Loopback, CInt(args(0)))
@@ -145,6 +147,16 @@ Class Conn
         pkt = Math.Max(512, Math.Min(32767, BitConverter.ToInt32(m, 8)))
         Dim db = LStr(m, 68)
         If db = "" Then db = "master"
+        ' The password comes with each byte's halves swapped and XORed with A5; only sa with the password given logs in.
+        Dim pw As Integer = BitConverter.ToUInt16(m, 44)
+        For i = pw To pw + BitConverter.ToUInt16(m, 46) * 2 - 1
+            m(i) = CByte(((m(i) Xor &HA5) >> 4) Or ((m(i) Xor &HA5) << 4 And &HF0))
+        Next
+        If Not LStr(m, 40).Equals("sa", StringComparison.OrdinalIgnoreCase) OrElse LStr(m, 44) <> SenhaSa Then
+            ErrorTok(18456, "Login failed for user '" & LStr(m, 40) & "'.", 14)
+            Done(2, 0, 0, &HFD)
+            Return
+        End If
         Ses = New Session()
         Dim err = Ses.Open(db)
         If err <> "" Then
