@@ -74,22 +74,25 @@ Public Class Testes002
                                    c.txtServidor.Text = "127.0.0.1"
                                    c.txtPorta.Text = S.Porta.ToString()
                                    c.txtUsuario.Text = "sa"
-                                   c.txtSenha.Text = "sa"
-                                   ' A wrong check digit is refused, then the right number is saved.
-                                   AoAbrir(Of Global.DrariTra.DalreNix.frmMensagem)(Sub(m)
-                                                                        avisos.Add(m.LabelControl1.Text)
-                                                                        m.SimpleButton1.PerformClick()
-                                                                        Depois(Sub()
-                                                                                   c.txtRegistro.Text = Registro.ToString()
-                                                                                   c.cmdSalvar.PerformClick()
-                                                                               End Sub)
-                                                                    End Sub)
+                                   c.txtSenha.Text = "errada"
+                                   ' A wrong check digit is refused, then the wrong password; then the right values are saved.
+                                   Dim aviso As Action(Of Global.DrariTra.DalreNix.frmMensagem) = Nothing
+                                   aviso = Sub(m)
+                                               avisos.Add(m.LabelControl1.Text)
+                                               m.SimpleButton1.PerformClick()
+                                               If avisos.Count = 1 Then AoAbrir(aviso)
+                                               Depois(Sub()
+                                                          If avisos.Count = 1 Then c.txtRegistro.Text = Registro.ToString() Else c.txtSenha.Text = "sa"
+                                                          c.cmdSalvar.PerformClick()
+                                                      End Sub)
+                                           End Sub
+                                   AoAbrir(aviso)
                                    c.cmdSalvar.PerformClick()
                                End Sub)
         ' Then the never-activated store asks to be initialized: answered No, the program ends.
         AoAbrir(Of Global.DrariTra.DalreNix.frmConfirma)(Sub(m) m.cmdNao.PerformClick())
         Dim f = Iniciar()
-        Assert.Equal({"Número de Registro do Cliente inválido."}, avisos)
+        Assert.Equal({"Número de Registro do Cliente inválido.", "Os dados informados são inválidos para conexão."}, avisos)
         Dim cx = S.Tabela("dalrenix", "select * from conexao").Rows(0)
         Assert.Equal(0, CInt(cx("tipo_conexao")))
         Assert.Equal(Registro, CInt(cx("nome_banco")))

@@ -806,4 +806,40 @@ Public Class TestesFormularios
         chamar_formulario(0, 10)
         Assert.Equal({"AZUL LOJA TRES 2", "AZUL MP0000000101", "Foto - " & foto & " 40"}, vistos)
     End Sub
+
+    <Fact>
+    Public Sub Recarregar_Vale_Presente_soma_ao_saldo_na_retaguarda_com_historico_e_venda_na_loja()
+        S.Executar("dalrenix", "insert into venda_movimento (codigo,descricao,cod_tipo,ativo,IDmovimento) values (22,'VALE PRESENTE',5,1,'VP')")
+        S.Executar("dalrenix", "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto) values (1,'DINHEIRO',1,1,'')")
+        Retaguarda("delete from loja", "delete from valepresente", "delete from valepresentehistorico", "delete from valepresenteparametros",
+                   "insert into loja (codigo,fantasia) values (3,'LOJA TRES')", "insert into valepresenteparametros (tipoperiodo,periodo) values (2,6)")
+        S.Executar(Hq, "insert into valepresente (numero,cod_loja,dtemissao,valorinicial,valorsaldo,dtvalidade) values ('7001',3,@p0,50,20,@p1)", Today.AddDays(-9), Today.AddDays(3))
+        Dim vistos As New List(Of String)
+        AoAbrir(Of frmVP_Recarga)(Sub(r)
+            r.txtNumero.Text = "7001"
+            r.SimpleButton3.PerformClick()
+            r.calValor.Value = 30
+            vistos.Add(r.lblLoja.Text & " " & r.lblSaldo.Text & " " & r.lblSaldoFinal.Text)
+            AoAbrir(Of frmEscolherFormaPagto)(Sub(f)
+                f.GridView1.FocusedRowHandle = 0
+                f.cmdReceber.PerformClick()
+            End Sub)
+            r.SimpleButton2.PerformClick()
+            Respostas.Enqueue(True)
+            r.cmdConfirma.PerformClick()
+        End Sub)
+        chamar_formulario(10, 60, 2)
+        Assert.Equal({"LOJA TRES 20,00 50,00"}, vistos)
+        Assert.Equal({"Confirma recarga do Vale Presente ?"}, Confirmacoes)
+        ' The new balance is valid six months from today; the history row is the store's sale key.
+        Dim v = S.Tabela(Hq, "select codigo,valorsaldo,dtvalidade from valepresente").Rows(0)
+        Assert.Equal({50D, Today.AddMonths(6)}, {CDec(v("valorsaldo")), CDate(v("dtvalidade"))})
+        Dim h = S.Tabela(Hq, "select * from valepresentehistorico").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({v("codigo"), 2, 3, 12, 30D}, {h("cod_vale"), h("cod_operacao"), h("cod_loja"), h("cod_usuario"), CDec(h("valor"))})
+        Dim c = S.Tabela("dalrenix", "select * from venda_cabec").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({5, 22, 30D, h("codigo")}, {c("cod_vendatipo"), c("cod_vendamovimento"), CDec(c("vlliquido")), c("chaveauxiliar")})
+        Dim pg = S.Tabela("dalrenix", "select * from venda_financeiro where cod_venda=@p0", c("codigo")).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({1D, 30D}, {CDec(pg("cod_vendapagto")), CDec(pg("valor"))})
+        Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_fila where tiporegistro=3 and chave=@p0", c("codigo")).Rows.Count)
+    End Sub
 End Class
