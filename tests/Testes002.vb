@@ -161,6 +161,30 @@ Public Class Testes002
         f.Dispose()
     End Sub
 
+    ' The station type the form saves (tipo = SelectedIndex + 3) is the item picked, though the three items share the
+    ' value Nothing: "Caixa" clicked in Nova Licença is 4, the stored PDV (5) in Usar Licença is 5. No new station row
+    ' is written here, as the licence server stand-in refuses every licence.
+    <Fact>
+    Public Sub J5_J7_tipo_da_estacao_e_o_item_escolhido()
+        LojaAtivada()
+        Dim f = Iniciar()
+        Dim tipos As New List(Of Integer)
+        AoAbrir(Of frmInicializarEstacao)(Sub(i)
+                                              i.RadioGroup1.Controls(0).Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "Caixa").PerformClick()
+                                              tipos.Add(i.RadioGroup1.SelectedIndex + 3)
+                                              i.SimpleButton4.PerformClick()
+                                          End Sub)
+        f.SimpleButton1.PerformClick()
+        f.GridView1.FocusedRowHandle = Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) f.GridView1.GetRowCellValue(i, "nlicenca") = "5550001115")
+        AoAbrir(Of frmInicializarEstacao)(Sub(i)
+                                              tipos.Add(i.RadioGroup1.SelectedIndex + 3)
+                                              i.SimpleButton4.PerformClick()
+                                          End Sub)
+        f.SimpleButton3.PerformClick()
+        Assert.Equal({4, 5}, tipos)
+        f.Dispose()
+    End Sub
+
     <Fact>
     Public Sub J6_liberar_licenca_limpa_a_estacao()
         LojaAtivada()

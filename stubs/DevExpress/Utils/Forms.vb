@@ -46,21 +46,41 @@ Namespace DevExpress.XtraSplashScreen
     Public Class SplashScreenManager
         Inherits Component
         Private Shared frm As Form
+        Private Shared fio As Threading.Thread
 
+        ' The wait form lives on its own thread with its own message loop, so it paints while the caller is busy.
+        ' Returns once the form is on screen.
         Public Shared Sub ShowForm(formType As Type)
-            Dim ui = If(Application.OpenForms.Count > 0, Application.OpenForms(0), Nothing)
-            If ui IsNot Nothing AndAlso ui.InvokeRequired Then ui.Invoke(New Action(Of Type)(AddressOf ShowForm), formType) : Return
-            If frm IsNot Nothing AndAlso Not frm.IsDisposed Then Throw New InvalidOperationException("Splash form is already displayed.")
-            frm = CType(Activator.CreateInstance(formType), Form)
-            frm.Show()
-            frm.Refresh()
+            If fio IsNot Nothing Then Throw New InvalidOperationException("Splash form is already displayed.")
+            Dim pronto As New Threading.ManualResetEvent(False), erro As Exception = Nothing
+            fio = New Threading.Thread(Sub()
+                                           Try
+                                               frm = CType(Activator.CreateInstance(formType), Form)
+                                               AddHandler frm.Shown, Sub() pronto.Set()
+                                               Application.Run(frm)
+                                           Catch ex As Exception
+                                               erro = ex
+                                           Finally
+                                               pronto.Set()
+                                           End Try
+                                       End Sub) With {.IsBackground = True}
+            fio.SetApartmentState(Threading.ApartmentState.STA)
+            fio.Start()
+            pronto.WaitOne()
+            If erro IsNot Nothing Then CloseForm() : Throw erro
         End Sub
 
+        ' Closes the form on its own thread and returns once that thread has ended.
         Public Shared Sub CloseForm()
-            Dim f = frm
+            Dim f = frm, t = fio
+            If t Is Nothing Then Return
+            Try
+                If f IsNot Nothing AndAlso Not f.IsDisposed AndAlso f.IsHandleCreated Then f.Invoke(New MethodInvoker(AddressOf f.Close))
+            Catch ex As ObjectDisposedException
+            End Try
+            t.Join()
             frm = Nothing
-            If f Is Nothing OrElse f.IsDisposed Then Return
-            If f.InvokeRequired Then f.Invoke(New MethodInvoker(AddressOf f.Close)) Else f.Close()
+            fio = Nothing
         End Sub
     End Class
 End Namespace

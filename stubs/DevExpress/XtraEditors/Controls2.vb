@@ -249,6 +249,27 @@ Namespace DevExpress.XtraEditors
             FitHeight()
         End Sub
 
+        ' The control's colours are its appearance's, as in the vendor's controls: the one set last shows.
+        Public Overrides Property ForeColor As Color
+            Get
+                Return MyBase.ForeColor
+            End Get
+            Set(value As Color)
+                If Appearance IsNot Nothing Then Appearance.ForeColor = value
+                MyBase.ForeColor = value
+            End Set
+        End Property
+
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If Appearance IsNot Nothing Then Appearance.BackColor = value
+                MyBase.BackColor = value
+            End Set
+        End Property
+
         Private Sub ApplyLook()
             Look.Apply(Appearance, Me, True)
             Dim al = Look.Alignment(Appearance)
@@ -313,6 +334,27 @@ Namespace DevExpress.XtraEditors
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+
+        ' The control's colours are its appearance's, as in the vendor's controls: the one set last shows.
+        Public Overrides Property ForeColor As Color
+            Get
+                Return MyBase.ForeColor
+            End Get
+            Set(value As Color)
+                If Appearance IsNot Nothing Then Appearance.ForeColor = value
+                MyBase.ForeColor = value
+            End Set
+        End Property
+
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If Appearance IsNot Nothing Then Appearance.BackColor = value
+                MyBase.BackColor = value
+            End Set
+        End Property
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)

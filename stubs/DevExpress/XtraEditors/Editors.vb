@@ -923,6 +923,7 @@ Namespace DevExpress.XtraEditors
         Inherits BaseEdit
         Public Event SelectedIndexChanged As EventHandler
         Private ReadOnly _rbs As New List(Of RadioButton)
+        Private _index As Integer = -1
 
         Public Shadows ReadOnly Property Properties As RepositoryItemRadioGroup
             Get
@@ -951,7 +952,7 @@ Namespace DevExpress.XtraEditors
                 _rbs.Clear()
                 For Each it In Properties.Items
                     Dim rb As New RadioButton With {.Text = it.Description, .Enabled = it.Enabled AndAlso Not Properties.ReadOnly, .AutoCheck = True}
-                    AddHandler rb.CheckedChanged, Sub(s, e) If DirectCast(s, RadioButton).Checked Then UserChanged()
+                    AddHandler rb.CheckedChanged, Sub(s, e) Picked(DirectCast(s, RadioButton))
                     Hook(rb)
                     _rbs.Add(rb)
                     Inner.Controls.Add(rb)
@@ -999,13 +1000,30 @@ Namespace DevExpress.XtraEditors
             If rb IsNot Nothing AndAlso Not rb.Focused Then rb.Focus() Else MyBase.OnGotFocus(e)
         End Sub
 
+        ' The item clicked or set is kept by its place, so items sharing a value stay apart.
+        Private Sub Picked(rb As RadioButton)
+            If Busy OrElse Not rb.Checked Then Return
+            Dim antes = SelectedIndex, v = EditValue
+            _index = _rbs.IndexOf(rb)
+            UserChanged()
+            If Same(v, EditValue) AndAlso antes <> _index Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Private Shared Function Holds(itemValue As Object, v As Object) As Boolean
+            Return Same(itemValue, v) OrElse (Not IsNull(v) AndAlso KeyEquals(itemValue, v))
+        End Function
+
         Public Property SelectedIndex As Integer
             Get
                 Dim v = EditValue
-                Return Properties.Items.FindIndex(Function(it) Same(it.Value, v) OrElse (Not IsNull(v) AndAlso KeyEquals(it.Value, v)))
+                If _index >= 0 AndAlso _index < Properties.Items.Count AndAlso Holds(Properties.Items(_index).Value, v) Then Return _index
+                Return Properties.Items.FindIndex(Function(it) Holds(it.Value, v))
             End Get
             Set(value As Integer)
+                Dim antes = SelectedIndex, v = EditValue
+                _index = value
                 EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value).Value, Nothing)
+                If Same(v, EditValue) AndAlso antes <> SelectedIndex Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
             End Set
         End Property
     End Class
