@@ -70,12 +70,12 @@ Namespace DevExpress.XtraSplashScreen
             If erro IsNot Nothing Then CloseForm() : Throw erro
         End Sub
 
-        ' Closes the form on its own thread and returns once that thread has ended.
+        ' Closes the form on its own thread and returns once that thread has ended (at once if the form was closed already).
         Public Shared Sub CloseForm()
             Dim f = frm, t = fio
             If t Is Nothing Then Return
             Try
-                If f IsNot Nothing AndAlso Not f.IsDisposed AndAlso f.IsHandleCreated Then f.Invoke(New MethodInvoker(AddressOf f.Close))
+                If f IsNot Nothing AndAlso Not f.IsDisposed AndAlso f.IsHandleCreated Then f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
             Catch ex As ObjectDisposedException
             End Try
             t.Join()

@@ -280,6 +280,17 @@ Namespace DevExpress.XtraEditors
             ApplyLook()
             MyBase.OnPaintBackground(e)
         End Sub
+
+        ' Mono's Label leaves out a line taller than the label; the vendor's label draws it, clipped.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim r = New Rectangle(Padding.Left, Padding.Top, ClientSize.Width - Padding.Horizontal, ClientSize.Height - Padding.Vertical)
+            If AutoSize OrElse Text = "" OrElse Font.Height <= r.Height Then Return
+            Dim i = CInt(Math.Log(TextAlign, 2))
+            Using sf As New StringFormat With {.Alignment = CType(i Mod 4, StringAlignment), .LineAlignment = CType(i \ 4, StringAlignment)}, b As New SolidBrush(If(Enabled, ForeColor, SystemColors.GrayText))
+                e.Graphics.DrawString(Text, Font, b, r, sf)
+            End Using
+        End Sub
     End Class
 
     Public Class HyperlinkLabelControl
