@@ -249,6 +249,27 @@ Namespace DevExpress.XtraEditors
             FitHeight()
         End Sub
 
+        ' The control's colours are its appearance's, as in the vendor's controls: the one set last shows.
+        Public Overrides Property ForeColor As Color
+            Get
+                Return MyBase.ForeColor
+            End Get
+            Set(value As Color)
+                If Appearance IsNot Nothing Then Appearance.ForeColor = value
+                MyBase.ForeColor = value
+            End Set
+        End Property
+
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If Appearance IsNot Nothing Then Appearance.BackColor = value
+                MyBase.BackColor = value
+            End Set
+        End Property
+
         Private Sub ApplyLook()
             Look.Apply(Appearance, Me, True)
             Dim al = Look.Alignment(Appearance)
@@ -258,6 +279,17 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
             ApplyLook()
             MyBase.OnPaintBackground(e)
+        End Sub
+
+        ' Mono's Label leaves out a line taller than the label; the vendor's label draws it, clipped.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim r = New Rectangle(Padding.Left, Padding.Top, ClientSize.Width - Padding.Horizontal, ClientSize.Height - Padding.Vertical)
+            If AutoSize OrElse Text = "" OrElse Font.Height <= r.Height Then Return
+            Dim i = CInt(Math.Log(TextAlign, 2))
+            Using sf As New StringFormat With {.Alignment = CType(i Mod 4, StringAlignment), .LineAlignment = CType(i \ 4, StringAlignment)}, b As New SolidBrush(If(Enabled, ForeColor, SystemColors.GrayText))
+                e.Graphics.DrawString(Text, Font, b, r, sf)
+            End Using
         End Sub
     End Class
 
@@ -313,6 +345,27 @@ Namespace DevExpress.XtraEditors
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+
+        ' The control's colours are its appearance's, as in the vendor's controls: the one set last shows.
+        Public Overrides Property ForeColor As Color
+            Get
+                Return MyBase.ForeColor
+            End Get
+            Set(value As Color)
+                If Appearance IsNot Nothing Then Appearance.ForeColor = value
+                MyBase.ForeColor = value
+            End Set
+        End Property
+
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If Appearance IsNot Nothing Then Appearance.BackColor = value
+                MyBase.BackColor = value
+            End Set
+        End Property
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
