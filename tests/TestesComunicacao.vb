@@ -35,7 +35,7 @@ Public Class TestesComunicacao
     End Function
 
     <Fact>
-    Public Sub Comunicar_sobe_a_venda_da_loja_e_baixa_a_alteracao_de_preco()
+    Public Sub Comunicar_sobe_a_venda_da_loja_e_baixa_a_alteracao_de_preco_e_o_emissor_de_NFCe()
         LojaAtivada(S, LojaComunicadora.Registro, "S")
         ' Head office: store 3 with this station's licence, and a new price of model/colour 1 queued for it.
         For Each sigla In {"LJA", "LJB", "LJ1"}
@@ -45,7 +45,11 @@ Public Class TestesComunicacao
         S.Executar(HQ, "insert into modelo_cor (cod_modelo,cod_cor,cor_aux,precovenda,precovendainicial,precoparcelado,precoatacado,precocusto,pontos) values (5,2,'AZUL',129.90,99.90,0,0,40,0)")
         S.Executar(HQ, "insert into produto (cod_modelocor,cod_tamanho,codbarras) values (1,1,'0000000000010')")
         S.Executar(HQ, "insert into modelo_cor_atualiza (loja,cod_modelo_cor,operacao,deletar) values (3,1,'U',0)")
+        ' And a new NFC-e emitter for it.
+        S.Executar(HQ, "insert into nfce_emissor (cod_loja,caixaestacao,razaonfe,cnpj,arquivoINI) values (3,'CX1','LOJA UM LTDA','11222333000181','[NFe]')")
+        S.Executar(HQ, "insert into nfce_atualiza (cod_loja) values (3)")
         ' The store: the same product at its old price, a till opened and a sale closed on it, both queued as the till writes them.
+        S.Executar("dalrenix", "insert into loja (siglaloja,fantasia) values ('LJ1','LOJA UM')")
         S.Executar("dalrenix", "insert into modelo_cor (codigo,cod_modelo,cod_cor,cor_aux,precovenda,precovendainicial,conferido) values (1,5,2,'AZUL',99.90,99.90,'S')")
         S.Executar("dalrenix", "insert into produto (codigo,cod_modelocor,cod_tamanho,codbarras) values (1,1,1,'0000000000010')")
         S.Executar("dalrenix", "insert into venda_caixa (cod_usuario,cod_status,estacao,dtabre,hrabre,chaveretaguarda) values (12,0,'ADM',@p0,'09:00',0)", Today)
@@ -81,8 +85,12 @@ Public Class TestesComunicacao
         Assert.Equal(99.9D, CDec(mc("precoanterior")))
         Assert.Equal("N", mc("conferido"))
         Assert.Equal(0, S.Tabela(HQ, "select * from modelo_cor_atualiza").Rows.Count)
+        ' The comunicador, not a till, holds the new emitter it sends the off-line NFC-e with.
+        Assert.Equal("[NFe]", VariaveisPublicas.stNFCe.arquivoINI)
+        Assert.Equal(0, S.Tabela(HQ, "select * from nfce_atualiza").Rows.Count)
         Assert.Equal(1, S.Tabela("dalrenix", "select * from estacao").Rows.Count)
-        Dim log = S.Tabela("dalrenix", "select evento from log_transmissao order by codigo").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToArray()
+        ' The exchange's own lines (the start also logs that this store has no NFC-e emitter).
+        Dim log = S.Tabela("dalrenix", "select evento from log_transmissao where evento not like 'NFC-e:%' order by codigo").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToArray()
         Assert.Equal({"Início da comunicação (manual).", "Fim da comunicação - envio: OK - recebimento: OK."}, log)
     End Sub
 

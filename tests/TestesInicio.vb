@@ -18,7 +18,7 @@ Public MustInherit Class Inicio001
 
     ' The rows activation and the station registration leave: this machine licensed as station ADM.
     Protected Shared Sub LojaAtivada(S As Servidores, registro As Integer, comunicador As String)
-        For Each t In {"conexao", "controle", "estacao", "usuario", "loja"}
+        For Each t In {"conexao", "controle", "estacao", "usuario", "loja", "modelo_cor", "nfce_emissor"}
             S.Executar("dalrenix", "delete from " & t)
         Next
         S.Executar("dalrenix", "insert into conexao (tipo_conexao,endereco_banco,porta_banco,nome_banco,usuario_banco,senha_banco) values (0,'127.0.0.1',@p0,@p1,'sa',@p2)", S.Porta.ToString(), registro, Senhas.criptografa("sa", ""))
@@ -114,6 +114,38 @@ Public Class TestesInicio
         Assert.Equal("GERENTE | ADMINISTRADOR MASTER", f.lblUsuario.Text)
         Assert.Equal(New Size(8, 4), f.pctLogo710x355.Image.Size)
         Assert.True(f.cmdAvisoPreco.Visible)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Timer1_roda_na_estacao_que_nao_e_o_comunicador_e_mostra_a_alteracao_de_preco_feita_depois_do_login()
+        LojaAtivada(S, 1000640, "N")
+        Login("4711")
+        Dim f = Iniciar()
+        Assert.False(f.cmdAvisoPreco.Visible)
+        S.Executar("dalrenix", "insert into modelo_cor (codigo,conferido) values (1,'N')")
+        f.Timer1.Interval = 50
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
+        Assert.True(f.cmdAvisoPreco.Visible)
+        f.Dispose()
+    End Sub
+
+    ' Any station holds the store's NFC-e emitter (one for the store); the comunicador also sends the off-line NFC-e.
+    <Theory>
+    <InlineData("N", False)>
+    <InlineData("S", True)>
+    Public Sub Estacao_que_nao_e_caixa_carrega_o_emissor_de_NFCe_e_no_comunicador_envia_as_offline(comunicador As String, envia As Boolean)
+        LojaAtivada(S, 1000640, comunicador)
+        S.Executar("dalrenix", "insert into loja (siglaloja,fantasia) values ('LJ1','LOJA UM')")
+        S.Executar("dalrenix", "insert into nfce_emissor (codigo,caixaestacao,razaonfe,cnpj,arquivoINI) values (1,'CX1','LOJA UM LTDA','11222333000181','[NFe]')")
+        VariaveisPublicas.stNFCe.arquivoINI = Nothing
+        Login("4711")
+        Dim f = Iniciar()
+        Assert.Equal("[NFe]", VariaveisPublicas.stNFCe.arquivoINI)
+        Assert.Equal({envia, envia}, {f.TimerNFCeRetornaOnLine.Enabled, f.TimerNFCeTransmiteContingencia.Enabled})
         f.Dispose()
     End Sub
 End Class

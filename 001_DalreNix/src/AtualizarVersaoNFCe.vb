@@ -56,8 +56,9 @@ Module AtualizarVersaoNFCe
         Dim tbConfiguracoes As DataTable = puxar_configuracoes_nfce(wn_detalhado = 2, stLoja.codigo, wl_mensagem)
         If tb_Vazia(tbConfiguracoes) Then Return False
         If Not gravar_configuracoes_nfce_local(tbConfiguracoes, wl_mensagem) Then Return False
-        ' Só um caixa carrega o emissor na memória; as tabelas ficam gravadas para as outras estações.
+        ' Toda estação recarrega o emissor na memória; só num caixa a falta dele é uma falha.
         If stLoja.tipoestacao = 4 Then Return atualizar_ini_e_variaveis(True, wl_mensagem)
+        atualizar_ini_e_variaveis(True, False)
         Return True
     End Function
 

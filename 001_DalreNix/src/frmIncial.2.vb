@@ -39,7 +39,7 @@ Partial Public Class frmIncial
         exibir_aviso_nfependente(verifica_nfe)
         If stLoja.comunicador = "S" Then exibir_aviso_pausa_comunicacao(stLoja.pausa_comunicacao)
         If campo("parametros", "tempocomunicacao", 0) > 0 Then Timer1.Interval = campo("parametros", "tempocomunicacao", 0)
-        Timer1.Enabled = stLoja.comunicador = "S"
+        Timer1.Enabled = True
         ' The offline NFC-e library runs on the comunicador, or on each till when every till has its own emitter.
         TimerNFCeRetornaOnLine.Enabled = stNFCe.arquivoINI <> "" And (stLoja.comunicador = "S" Or stNFCe.NFCeDetalhada)
         TimerNFCeTransmiteContingencia.Enabled = TimerNFCeRetornaOnLine.Enabled
@@ -201,8 +201,8 @@ Partial Public Class frmIncial
             If stParametrosTEF.tipo = 2 Then TEFClasse.TEF_inicializa()
         End If
 
-        ' Only a till keeps the NFC-e emitter (and its library INI) in memory.
-        If stLoja.tipoestacao = 4 Then atualizar_ini_e_variaveis(True, False)
+        ' Every station keeps the NFC-e emitter (and its library INI) in memory; the Shown timers pick who sends off-line.
+        atualizar_ini_e_variaveis(True, False)
         stLoja.obsSAT = stNFCe.obsSAT
 
         verifica_caixa_aberto(stLoja.estacao)
