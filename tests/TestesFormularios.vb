@@ -806,4 +806,28 @@ Public Class TestesFormularios
         chamar_formulario(0, 10)
         Assert.Equal({"AZUL LOJA TRES 2", "AZUL MP0000000101", "Foto - " & foto & " 40"}, vistos)
     End Sub
+
+    ' The order's date is the server's dd/MM/yyyy text read back as a date, which the pt_BR locale reads day first.
+    <Fact>
+    Public Sub Novo_Pedido_grava_o_pedido_de_dois_produtos_com_a_data_de_hoje()
+        Produto()
+        S.Executar("dalrenix", "insert into produto (codigo,cod_modelocor,cod_tamanho,codbarras) values (4022,402,2,'0000000004022')")
+        AoAbrir(Of frmPedidoCliente)(Sub(p)
+            p.cmbVendedor.EditValue = 5
+            For Each codigo In {"1234", "4022"}
+                p.txtProduto.Text = codigo
+                p.cmdIncluirProduto.PerformClick()
+            Next
+            Respostas.Enqueue(True)
+            AoAbrir(Of frmImprimePedidoCliente)(Sub(i) i.cmdSair.PerformClick())
+            p.BarButtonItem1.PerformClick()
+            p.BarButtonItem12.PerformClick()
+        End Sub)
+        chamar_formulario(30, 10)
+        Assert.Equal({"Pode salvar pedido ?"}, Confirmacoes)
+        Assert.Empty(Avisos)
+        Dim pedido = S.Tabela("dalrenix", "select codigo,data from pedido_cabec").Rows.Cast(Of DataRow).Single()
+        Assert.Equal(Today, CDate(pedido("data")))
+        Assert.Equal({"4012 89,90", "4022 79,90"}, S.Tabela("dalrenix", "select cod_produto,precototal from pedido_item where cod_pedido=@p0 order by cod_produto", pedido("codigo")).Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
+    End Sub
 End Class
