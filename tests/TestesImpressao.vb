@@ -1,4 +1,4 @@
-' 001_DalreNix printing and devices: receipts and labels through the XtraReports stand-in, Fechar Venda and TEF without devices.
+' 001_DalreNix printing and devices: receipts and labels through the XtraReports stand-in, Fechar Venda, and TEF through the SiTef stand-in.
 Imports System.IO
 Imports DalreNix
 
@@ -21,8 +21,8 @@ Public Class LojaParaImpressao
             "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (5,60,'MARIA',@p2,0,1,1,0)",
             "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (9,10,'VELMEREX',@p3,0,1,1,0)",
             "insert into vendedor (codigo,descricao,cod_loja,ativo) values (4,'JOANA',3,1)",
-            "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo) values (1,'DINHEIRO','DINHEIRO',1,1)",
-            "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo,cod_tef) values (5,'CREDITO TEF','CREDITO',3,1,'00001')",
+            "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo,cod_tef,cod_sistematef) values (1,'DINHEIRO','DINHEIRO',1,1,'',0)",
+            "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo,cod_tef,cod_sistematef) values (5,'CREDITO TEF','CREDITO',3,1,'00001',1)",
             "insert into venda_caixa (cod_usuario,cod_status,estacao,dtabre,hrabre) values (5,0,'CX1',@p4,'08:00')",
             "insert into nfce_emissor (caixaestacao,cod_regime,razaonfe,cnpj,arquivoINI) values ('CX1',1,'MODAS CENTRO LTDA','11222333000181','[Principal]')",
             "insert into marca (codigo,descricao,cnpj) values (1,'SOLARIS','11.222.333/0001-81')",
@@ -259,12 +259,9 @@ Public Class TestesImpressao
     End Sub
 
     <Fact>
-    Public Sub Cartao_pelo_TEF_chega_ao_SiTef_e_a_falha_aparece_na_tela_do_TEF()
+    Public Sub Cartao_pelo_TEF_aprovado_no_SiTef_grava_o_NSU_imprime_o_comprovante_e_o_menu_do_SiTef_o_cancela()
         Iniciar(Registro, "S")
-        ' The start configures SiTef once (TEF_inicializa): without the library it says so and goes on.
-        Assert.Contains(Avisos, Function(a) a.Contains("CliSiTef32I"))
-        Dim erro As String = Nothing
-        ' Caixa › Outras Operações › Recebimento of 50,00 paid by credit card through TEF (SiTef).
+        ' Caixa › Outras Operações › Recebimento of 50,00 paid by credit card through TEF (SiTef), then saved.
         AoAbrir(Of frmOperacoesCaixaTipo)(Sub(t) Clicar(t, t.til2))
         AoAbrir(Of frmOperacoesCaixa)(Sub(o)
                                           o.CalcEdit1.Value = 50
@@ -273,17 +270,44 @@ Public Class TestesImpressao
                                                                                 AoAbrir(Of frmTEFValoresVelmerex)(Sub(t)
                                                                                                                       t.optDC.EditValue = "C"
                                                                                                                       t.cmdConfirma.PerformClick()
-                                                                                                                      If t.pnlErro.Visible Then erro = t.lblErroTEF.Text
-                                                                                                                      t.SimpleButton1.PerformClick()
                                                                                                                   End Sub)
                                                                                 e.cmdTEF.PerformClick()
-                                                                                e.cmdSair.PerformClick()
                                                                             End Sub)
                                           o.SimpleButton2.PerformClick()
+                                          o.cmdConfirma.PerformClick()
                                           o.SimpleButton6.PerformClick()
                                       End Sub)
         chamar_formulario(10, 40)
-        Assert.True(erro IsNot Nothing, String.Join(" | ", Avisos))
-        Assert.Contains("CliSiTef32I", erro)
+        Dim pago = S.Tabela("dalrenix", "select f.valor, f.NSU, f.TEF, f.codbandeira, f.cod_vendapagto from venda_financeiro f join venda_cabec c on c.codigo=f.cod_venda where c.obs='REFORCO DE CAIXA'")
+        Assert.True(1 = pago.Rows.Count, String.Join(" | ", Avisos))
+        Dim nsu = pago.Rows(0)("NSU").ToString()
+        Assert.Matches("^[0-9]{6}$", nsu)
+        Assert.Equal({Format(50, "n2"), "True", "00001", "5"}, {Format(pago.Rows(0)("valor"), "n2"), CBool(pago.Rows(0)("TEF")).ToString(), pago.Rows(0)("codbandeira").ToString(), pago.Rows(0)("cod_vendapagto").ToString()})
+        ' The store's copy of the SiTef receipt (the customer's is printed first).
+        Dim via = Impresso("rptTEFComprovante")
+        For Each t In {"VIA ESTABELECIMENTO", "CREDITO", "VALOR R$ 50,00", "NSU " & nsu, Format(Today, "dd/MM/yyyy"), "TRANSACAO APROVADA"}
+            Assert.Contains(t, via)
+        Next
+        ' Ferramentas › TEF: SiTef's administrative menu cancels that payment by its NSU.
+        Dim opcoes As String = Nothing
+        AoAbrir(Of frmAdmTEFVelmerex)(Sub(a)
+                                          AoAbrir(Of frmTEF_Opcoes)(Sub(m)
+                                                                        opcoes = String.Join(";", m.optTEF.Properties.Items.Cast(Of DevExpress.XtraEditors.Controls.RadioGroupItem)().Select(Function(i) i.Description))
+                                                                        m.optTEF.EditValue = 2
+                                                                        AoAbrir(Of frmTEF_Valores)(Sub(v)
+                                                                                                       v.txtValor.Text = nsu
+                                                                                                       v.cmdConfirma.PerformClick()
+                                                                                                   End Sub)
+                                                                        m.cmdConfirma.PerformClick()
+                                                                    End Sub)
+                                          a.cmdOpcoes.PerformClick()
+                                          a.SimpleButton2.PerformClick()
+                                      End Sub)
+        chamar_formulario(10, 92)
+        Assert.Contains("Cancelamento", opcoes)
+        via = Impresso("rptTEFComprovante")
+        For Each t In {"VIA ESTABELECIMENTO", "CANCELAMENTO", "VALOR R$ 50,00", "NSU " & nsu, "TRANSACAO CANCELADA"}
+            Assert.Contains(t, via)
+        Next
     End Sub
 End Class
