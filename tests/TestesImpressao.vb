@@ -270,8 +270,10 @@ Public Class TestesImpressao
                                                                                 AoAbrir(Of frmTEFValoresVelmerex)(Sub(t)
                                                                                                                       t.optDC.EditValue = "C"
                                                                                                                       t.cmdConfirma.PerformClick()
+                                                                                                                      If Not t.IsDisposed Then t.SimpleButton1.PerformClick()
                                                                                                                   End Sub)
                                                                                 e.cmdTEF.PerformClick()
+                                                                                If Not e.IsDisposed Then e.cmdSair.PerformClick()
                                                                             End Sub)
                                           o.SimpleButton2.PerformClick()
                                           o.cmdConfirma.PerformClick()

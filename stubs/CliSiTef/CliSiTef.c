@@ -109,7 +109,7 @@ SITEF ContinuaFuncaoSiTefInterativo(int *Comando, int *TipoCampo, int *TamMin, i
         case 0: passo = 1; PERGUNTA(21, 1, 1, "1:Teste de comunicacao;2:Cancelamento de transacao;");
         case 1:
             if (Continua == 1) { ativa = 0; return -2; }
-            if (Buffer[0] == '1' && !Buffer[1]) { passo = 9; DEVOLVE(3, 0, "Comunicacao com o SiTef OK (loja %s terminal %s)", loja, terminal); }
+            if (Buffer[0] == '1' && !Buffer[1]) { passo = 9; DEVOLVE(3, 0, "Teste de comunicacao OK"); }
             if (Buffer[0] != '2' || Buffer[1]) { passo = 0; return ContinuaFuncaoSiTefInterativo(Comando, TipoCampo, TamMin, TamMax, Buffer, TamBuffer, 0); }
             passo = 2; PERGUNTA(30, 1, 6, "Forneca o NSU da transacao");
         case 2:
