@@ -209,7 +209,9 @@ Public Class TestesImpressao
     <Fact>
     Public Sub Etiquetas_de_duas_lojas_saem_cada_uma_no_seu_layout()
         ' Registration, label type chosen, report class and the store's de/por wording (Impressao.gerar_tabela_etiquetas).
-        For Each loja In {Tuple.Create(2073730, 2, "rptEtiquetaBloco30x95", "de R$ ", "por R$ "), Tuple.Create(2054000, 28, "rptZalbemex1", "DE R$ ", "POR R$ ")}
+        ' The A4 sheet (type 1) is started at its third label: two blank labels come first.
+        S.Executar("dalrenix", "insert into etiquetas (codigo,descricao,ativo,outras) values (1,'A4 3X7',1,0)")
+        For Each loja In {Tuple.Create(2073730, 2, "rptEtiquetaBloco30x95", "de R$ ", "por R$ "), Tuple.Create(2054000, 28, "rptZalbemex1", "DE R$ ", "POR R$ "), Tuple.Create(2073730, 1, "rptEtiquetaA4x3x7", "de R$ ", "por R$ ")}
             L.Retaguarda(loja.Item1)
             Dim f = Iniciar(loja.Item1)
             ' Gerencial › Impressão › Etiquetas de Produtos: two labels of one product, the store's layout chosen.
@@ -219,6 +221,7 @@ Public Class TestesImpressao
                                                       e.cmdIncluirProduto.PerformClick()
                                                       AoAbrir(Of frmSelecionarTipoEtiqueta)(Sub(t)
                                                                                                 t.LookUpEdit1.EditValue = loja.Item2
+                                                                                                If loja.Item2 = 1 Then AoAbrir(Of frmEscolherEtiqueta)(Sub(x) x.SimpleButton1.PerformClick())
                                                                                                 t.cmdConfirma.PerformClick()
                                                                                             End Sub)
                                                       Clicar(e, e.navImprimirA4)
@@ -231,6 +234,8 @@ Public Class TestesImpressao
                 Assert.Contains(t, etiquetas)
             Next
             Assert.Equal(2, Split(etiquetas, "AURORA 220").Length - 1)
+            ' A blank label prints only its empty code's bar code.
+            Assert.Equal(If(loja.Item2 = 1, 2, 0), Split(etiquetas, "0000000000000").Length - 1)
             Assert.Equal("Confirma impressão de 2 etiquetas ?", Avisos.Last())
             f.Dispose()
         Next

@@ -530,6 +530,8 @@ Partial Public Class dsImpressao
         
         Private columncolecao As Global.System.Data.DataColumn
         
+        Private columncor_completa As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()

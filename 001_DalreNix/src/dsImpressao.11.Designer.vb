@@ -378,6 +378,14 @@ Partial Public Class dsImpressao
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property cor_completaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncor_completa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -457,9 +465,10 @@ Partial Public Class dsImpressao
                     ByVal codEAN As String,  _
                     ByVal codproprio As String,  _
                     ByVal cod_modelo As Integer,  _
-                    ByVal colecao As String) As etiquetasRow
+                    ByVal colecao As String,  _
+                    ByVal cor_completa As String) As etiquetasRow
             Dim rowetiquetasRow As etiquetasRow = CType(Me.NewRow,etiquetasRow)
-            Dim columnValuesArray() As Object = New Object() {modelo, marca, cor, data, datastring, tamanho, tamanho2, sigla, preco_de, preco_por, logotipo, codigo, marca_ref_grupo, cnpj, preco_unico, grade_vitrine, precoparcelado, modelocurto, mesano, mesanonumerico, somarca, precoatual, cor_categoria, categoria, codbarras, anomes, categoria_genero, precousar, tamanhounico, precoavista, precousar2, preco6x, categoria_sub_genero, categoria_modelo, marca_categoria, nomeamiga, dataformat, precousar3, datahoje, codEAN, codproprio, cod_modelo, colecao}
+            Dim columnValuesArray() As Object = New Object() {modelo, marca, cor, data, datastring, tamanho, tamanho2, sigla, preco_de, preco_por, logotipo, codigo, marca_ref_grupo, cnpj, preco_unico, grade_vitrine, precoparcelado, modelocurto, mesano, mesanonumerico, somarca, precoatual, cor_categoria, categoria, codbarras, anomes, categoria_genero, precousar, tamanhounico, precoavista, precousar2, preco6x, categoria_sub_genero, categoria_modelo, marca_categoria, nomeamiga, dataformat, precousar3, datahoje, codEAN, codproprio, cod_modelo, colecao, cor_completa}
             rowetiquetasRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowetiquetasRow)
             Return rowetiquetasRow
@@ -525,6 +534,7 @@ Partial Public Class dsImpressao
             Me.columncodproprio = MyBase.Columns("codproprio")
             Me.columncod_modelo = MyBase.Columns("cod_modelo")
             Me.columncolecao = MyBase.Columns("colecao")
+            Me.columncor_completa = MyBase.Columns("cor_completa")
         End Sub
         
     End Class

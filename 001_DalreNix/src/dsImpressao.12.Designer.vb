@@ -97,6 +97,8 @@ Partial Public Class dsImpressao
             MyBase.Columns.Add(Me.columncod_modelo)
             Me.columncolecao = New Global.System.Data.DataColumn("colecao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncolecao)
+            Me.columncor_completa = New Global.System.Data.DataColumn("cor_completa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncor_completa)
             Me.columncodigo.DefaultValue = CType("0", String)
         End Sub
         

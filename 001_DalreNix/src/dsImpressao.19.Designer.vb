@@ -250,6 +250,21 @@ Partial Public Class dsImpressao
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property cor_completa() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableetiquetas.cor_completaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("O valor da coluna 'cor_completa' na tabela 'etiquetas' é DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableetiquetas.cor_completaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsmodeloNull() As Boolean
             Return Me.IsNull(Me.tableetiquetas.modeloColumn)
         End Function

@@ -199,6 +199,18 @@ Partial Public Class dsImpressao
         Public Sub SetcolecaoNull()
             Me(Me.tableetiquetas.colecaoColumn) = Global.System.Convert.DBNull
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Iscor_completaNull() As Boolean
+            Return Me.IsNull(Me.tableetiquetas.cor_completaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Setcor_completaNull()
+            Me(Me.tableetiquetas.cor_completaColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
     '''<summary>
