@@ -103,6 +103,7 @@ Public Class frmMovimentoFinanceiroTransferirCaixa
             ' no rows.
             tbVendaCaixa.Columns.Clear()
         End Try
+        fechar_aguardando()
         If tb_Vazia(tbVendaCaixa) Then
             erro_comum("Não foi possível carregar tabelas locais.")
             Return False
