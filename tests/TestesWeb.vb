@@ -120,8 +120,19 @@ Public Class TestesWeb
                                            c.Dispose()
                                        End Sub)
         chamada_formularios.chamar_formulario(0, 30)
+        ' Erased under LGPD (as the erasure dialog calls head office), the CPF typed again is refused.
+        Dim ws As New webLordaNor.ServiceNVSoapClient
+        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
+        ws.excluir_cliente_LGPD(VariaveisPublicas.wn_wregcliente, S.Tabela(Retaguarda.Banco, "select codigo from clientes where cpf='347.066.048-42'").Rows(0)(0), "347.066.048-42 - EXCLUSÃO LGPD")
+        AoAbrir(Of frmCadastroCliente)(Sub(c)
+                                           c.txtCPF.Text = "347.066.048-42"
+                                           aviso()
+                                           c.cmdAvancar.PerformClick()
+                                           c.Dispose()
+                                       End Sub)
+        chamada_formularios.chamar_formulario(0, 30)
         Assert.Equal({"AVENIDA", "PAULISTA", "BELA VISTA", "SÃO PAULO", "SP"}, endereco)
-        Assert.Equal({"CEP não encontrado.", "Cadastro efetuado com sucesso."}, avisos)
+        Assert.Equal({"CEP não encontrado.", "Cadastro efetuado com sucesso.", "Cliente solicitou exclusão de acordo com a LGPD."}, avisos)
         Assert.Equal({"CARLOS ALVES", "01310-100", "AVENIDA", "PAULISTA", "1500", "BELA VISTA", "SÃO PAULO", "SP"}, lido)
     End Sub
 
