@@ -18,10 +18,13 @@ Partial Class frmSenhaVelmerex
         Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
         Me.lblDesafio = New DevExpress.XtraEditors.LabelControl()
         Me.txtSenha = New DevExpress.XtraEditors.TextEdit()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
         Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton()
         Me.cmdCancela = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupControl1.SuspendLayout()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
         CType(Me.txtSenha.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -29,9 +32,10 @@ Partial Class frmSenhaVelmerex
         '
         Me.GroupControl1.Controls.Add(Me.lblDesafio)
         Me.GroupControl1.Controls.Add(Me.txtSenha)
-        Me.GroupControl1.Location = New System.Drawing.Point(5, 5)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 0)
         Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Size = New System.Drawing.Size(260, 110)
+        Me.GroupControl1.Size = New System.Drawing.Size(270, 102)
         Me.GroupControl1.TabIndex = 0
         Me.GroupControl1.Text = "Contra-senha VELMEREX"
         '
@@ -54,20 +58,32 @@ Partial Class frmSenhaVelmerex
         Me.txtSenha.Size = New System.Drawing.Size(236, 30)
         Me.txtSenha.TabIndex = 1
         '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.cmdCancela)
+        Me.PanelControl1.Controls.Add(Me.cmdConfirma)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 102)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(270, 58)
+        Me.PanelControl1.TabIndex = 1
+        '
         'cmdConfirma
         '
-        Me.cmdConfirma.Location = New System.Drawing.Point(5, 122)
+        Me.cmdConfirma.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdConfirma.Location = New System.Drawing.Point(2, 2)
         Me.cmdConfirma.Name = "cmdConfirma"
-        Me.cmdConfirma.Size = New System.Drawing.Size(90, 32)
-        Me.cmdConfirma.TabIndex = 1
+        Me.cmdConfirma.Size = New System.Drawing.Size(90, 54)
+        Me.cmdConfirma.TabIndex = 0
         Me.cmdConfirma.Text = "Confirma"
         '
         'cmdCancela
         '
-        Me.cmdCancela.Location = New System.Drawing.Point(175, 122)
+        Me.cmdCancela.Dock = System.Windows.Forms.DockStyle.Right
+        Me.cmdCancela.Location = New System.Drawing.Point(178, 2)
         Me.cmdCancela.Name = "cmdCancela"
-        Me.cmdCancela.Size = New System.Drawing.Size(90, 32)
-        Me.cmdCancela.TabIndex = 2
+        Me.cmdCancela.Size = New System.Drawing.Size(90, 54)
+        Me.cmdCancela.TabIndex = 1
         Me.cmdCancela.Text = "Cancela"
         '
         'frmSenhaVelmerex
@@ -76,9 +92,8 @@ Partial Class frmSenhaVelmerex
         Me.CancelButton = Me.cmdCancela
         Me.ClientSize = New System.Drawing.Size(270, 160)
         Me.ControlBox = False
+        Me.Controls.Add(Me.PanelControl1)
         Me.Controls.Add(Me.GroupControl1)
-        Me.Controls.Add(Me.cmdConfirma)
-        Me.Controls.Add(Me.cmdCancela)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "frmSenhaVelmerex"
         Me.ShowInTaskbar = False
@@ -86,6 +101,8 @@ Partial Class frmSenhaVelmerex
         Me.Text = "Acesso VELMEREX"
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupControl1.ResumeLayout(False)
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
         CType(Me.txtSenha.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
@@ -94,6 +111,7 @@ Partial Class frmSenhaVelmerex
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents lblDesafio As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtSenha As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdCancela As DevExpress.XtraEditors.SimpleButton
 End Class
