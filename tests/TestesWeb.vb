@@ -298,12 +298,14 @@ Public Class TestesWeb
         Novo("estoque", "cod_modelo,cod_loja,cod_produto,qtde", modelo, 1, produto, 10)
         Dim fornecedor = Novo("fornecedor", "fantasia,razao,indefinido,usarpedcompra", "POLO", "POLO CONFECCOES LTDA", 0, True)
         Dim pedido = Novo("pedcompra", "cod_fornecedor,codigopedido,dtemissao,dtentrega,cod_status,cod_statusrecebe,qtde,recebido,saldo", fornecedor, "5001", Today, Today, 1, 1, 12, 0, 12)
-        Novo("pedcompra_item", "cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,qtde,recebido,saldo,precocusto,precovenda", pedido, 1, modelo, cor, produto, 12, 0, 12, 35, 79.9)
+        Dim item = Novo("pedcompra_item", "cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,qtde,recebido,saldo,precocusto,precovenda", pedido, 1, modelo, cor, produto, 12, 0, 12, 35, 79.9)
         Dim chave = "35240612345678000190550010000012341000012345"
         Dim nfe = Novo("repositorio_nfe", "chaveacessonfe,numeronf,serienf,valornf,emissaonf,cnpj,valoricms,xped,vDesc,cod_status,razao", chave, 1234, "1", 420, Today, "12345678000190", 0, "5001", 0, 1, "POLO CONFECCOES LTDA")
         Novo("repositorio_nfe_prod", "cod_cabec,xPed,xProd,cean,ncm,qCom,vUnCom,cProd,uCom", nfe, "5001", "BERMUDA PRETO G", "7892000000016", "62034200", 12, 35, "B1", "UN")
-        Dim recebe = Novo("pedcompra_recebecabec", "cod_pedcompra,cod_loja,data,numeronf,valornf,emissaonf,chaveacessonfe,usuario", pedido, 1, Today, 1234, 420, Today, chave, usuario)
-        S.Executar(Retaguarda.Banco, "insert into pedcompra_recebeitens (cod_recebecabec,cod_produto,recebido,precocusto,precovenda) values (@p0,@p1,12,35,79.9)", recebe, produto)
+        ' The order received in full with invoice 1234, as Receber Mercadoria (frmReceber) sends it.
+        ok("recebimento_pedido", WebServiceLocal.recebimento_pedido(reg, 1, pedido, usuario, "5001", 1234, 420, Today, Linha("codigo,precovenda,precocusto,precoparcelado,cod_modelo,cod_pedcompra,qtdmodelocor", cor, 79.9F, 35.0F, 0F, modelo, pedido, 12),
+                                                                   Linha("codigo,cod_produto,recebido,cod_modelo,qtdepedida,precocusto_pedido,precovenda_pedido,cod_pedcompra", item, produto, 12, modelo, 12, 35.0F, 79.9F, pedido), New DataTable, True, False, Today, New DataTable, chave, 0, "1", 1, 0, 0))
+        Dim recebe As Integer = S.Tabela(Retaguarda.Banco, "select max(codigo) from pedcompra_recebecabec").Rows(0)(0)
         Dim cliente = Me.Cliente("529.982.247-25", "MARIA DA SILVA")
         Dim msg = Novo("cb_tipomensagem", "texto", "CBNOME CBVALOR")
         Dim cashback = Novo("cb_cabec", "cod_tipo,codigocb,celatual,vlemissao,dtvalidade,dtemissao,cod_tipomsg,percentualmincabec,cod_cliente,cod_status,cashbackreativado", 1, "CB9", "(11) 98888-7777", 10, Today.AddDays(-5), Today.AddDays(-40), msg, 100, cliente, 1, 0)
@@ -364,7 +366,8 @@ Public Class TestesWeb
         ok("web_pegar_data_servidor", WebServiceLocal.web_pegar_data_servidor(reg))
         ok("recebimento_sem_pedido", WebServiceLocal.recebimento_sem_pedido(reg, Linha("cod_loja,cod_lojafeito,cod_usuario,qtdtotal,dtdocumento,vldocumento,nrdocumento,obsmarca", 1, 1, usuario, 3, Today, 105D, "NF 88", ""),
                                                                        Linha("cod_produto,cod_modelo,qtd", produto, modelo, 3), Linha("cod_modelocor,precocusto,precovenda,novoprecocusto,novoprecovenda", cor, 35D, 79.9D, 36D, 84.9D)))
-        ok("dsPagar_InformaNotaFiscal", WebServiceLocal.dsPagar_InformaNotaFiscal(reg, 1234, 1))
+        ' Lançar Nota Fiscal offers that receipt's invoice, not yet launched.
+        If CType(ok("dsPagar_InformaNotaFiscal", WebServiceLocal.dsPagar_InformaNotaFiscal(reg, 1234, 1)), DataTable).Rows.Count <> 1 Then erros.Add("dsPagar_InformaNotaFiscal: the receipt's invoice is not offered")
         ok("dsPagar_TabelasGerais", WebServiceLocal.dsPagar_TabelasGerais(reg, 1, fornecedor, 1234, 420, Today, chave))
         ok("dsPagar_VerificarNotaLancada", WebServiceLocal.dsPagar_VerificarNotaLancada(reg, fornecedor, 1234))
         ok("dsPagar_VerificarNotaLancadaPelaChaveAcesso", WebServiceLocal.dsPagar_VerificarNotaLancadaPelaChaveAcesso(reg, chave))
