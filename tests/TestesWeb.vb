@@ -79,10 +79,10 @@ Public Class TestesWeb
         Return S.Tabela(Retaguarda.Banco, "select codigo from clientes where cpf=@p0", cpf).Rows(0)(0)
     End Function
 
-    ' Clicks a navigation item of a form as a user does: its link button in the navigation pane.
-    Private Shared Sub Clicar(f As Control, item As DevExpress.XtraNavBar.NavBarItem)
+    ' Clicks a navigation or tile item of a form as a user does: the button the stand-in shows for it.
+    Private Shared Sub Clicar(f As Control, item As Object)
         For Each c As Control In f.Controls
-            If TypeOf c Is Button AndAlso c.Text = item.Caption.Replace("&", "&&") Then CType(c, Button).PerformClick() : Return
+            If TypeOf c Is Button AndAlso (c.Tag Is item OrElse (TypeOf item Is DevExpress.XtraNavBar.NavBarItem AndAlso c.Text = item.Caption.Replace("&", "&&"))) Then CType(c, Button).PerformClick() : Return
             Clicar(c, item)
         Next
     End Sub
@@ -201,6 +201,64 @@ Public Class TestesWeb
         Assert.Equal({"MARIA DA SILVA", Format(#6/10/2024#, "d"), Format(250.35, "n2"), Format(#7/10/2024#, "d"), Format(120, "n2"), Format(1500, "n2"), Format(1049.15, "n2"), Format(450.85, "n2")}, tela)
     End Sub
 
+    <Fact>
+    Public Sub J1_receber_mercadoria_com_pedido_e_lancar_a_nota_do_recebimento()
+        Loja("D")
+        VariaveisPublicas.stLoja.usar_codigo_EAN = "N"
+        S.Executar("dalrenix", "insert into loja (siglaloja,fantasia) values ('CEN','CENTRO')")
+        S.Executar("dalrenix", "update parametros set pausa_comunicacao='N'")
+        ' Head office: an approved purchase order 7001 of five jackets, to be received.
+        Dim tam = Novo("tamanho", "descricao,ordem", "GG", 4), marca = Novo("marca", "descricao,cnpj", "ATLAS", "11.222.333/0001-81")
+        Dim modelo = Novo("modelo", "descricao,cod_marca,cod_genero,cod_categoria,cod_unidade,ativo,ncm,picmscompra", "JAQUETA", marca, Novo("genero", "descricao", "MASCULINO"), Novo("categoria", "descricao", "CASACOS"), 1, 1, "62034200", 0)
+        Dim cor = Novo("modelo_cor", "cor_aux,cod_modelo,precovenda,precovendainicial,precoparcelado,precocusto", "VERDE", modelo, 199.9, 199.9, 0, 80)
+        Dim produto = Novo("produto", "codbarras,cod_modelocor,cod_tamanho,codproprio,codEAN", "7893000000015", cor, tam, "", "")
+        Dim fornecedor = Novo("fornecedor", "fantasia,razao,indefinido,usarpedcompra", "ATLAS", "ATLAS MODA LTDA", 0, True)
+        Dim pedido = Novo("pedcompra", "cod_fornecedor,codigopedido,dtemissao,dtentrega,cod_status,cod_statusrecebe,qtde,recebido,saldo", fornecedor, "7001", Today, Today, 1, 2, 5, 0, 5)
+        Novo("pedcompra_item", "cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,qtde,recebido,saldo,precocusto,precovenda,precocompraparcelado", pedido, 1, modelo, cor, produto, 5, 0, 5, 80, 199.9, 0)
+        Dim avisos As New List(Of String), notas = -1
+        Dim respostas As New Timer With {.Interval = 100}
+        AddHandler respostas.Tick, Sub()
+                                       For Each m In Application.OpenForms.OfType(Of frmMensagem)().Where(Function(x) x.Visible).ToList()
+                                           avisos.Add(m.LabelControl1.Text)
+                                           m.SimpleButton1.PerformClick()
+                                       Next
+                                       For Each c In Application.OpenForms.OfType(Of frmConfirma)().Where(Function(x) x.Visible).ToList()
+                                           c.cmdSim.PerformClick()
+                                       Next
+                                   End Sub
+        respostas.Start()
+        ' Caixa › Receber Mercadoria › com pedido: the order found by its number, all of it received with invoice 5678.
+        AoAbrir(Of frmTipoRecebimento2)(Sub(t) t.cmdReceberPedido.PerformClick())
+        AoAbrir(Of frmPedidos)(Sub(p)
+                                   p.txtpedido.Text = "7001"
+                                   p.cmdBuscaNumero.PerformClick()
+                                   AoAbrir(Of frmReceber)(Sub(r)
+                                                              r.cmdReceberTudo.PerformClick()
+                                                              AoAbrir(Of frmReceberDetalhes)(Sub(d)
+                                                                                                 d.txtNota.Text = "5678"
+                                                                                                 d.CalcEdit1.Value = 999.5D
+                                                                                                 d.DateEdit1.EditValue = Today
+                                                                                                 Clicar(d, d.tilCConfirmar)
+                                                                                             End Sub)
+                                                              r.cmdEfetivar.PerformClick()
+                                                          End Sub)
+                                   p.cmdReceber.PerformClick()
+                                   p.cmdSair.PerformClick()
+                               End Sub)
+        chamada_formularios.chamar_formulario(10, 130)
+        ' Caixa › Lançar Nota Fiscal offers that receipt's invoice.
+        AoAbrir(Of frmInformarNota)(Sub(n)
+                                        n.txtNota.Text = "5678"
+                                        n.cmdAvancar.PerformClick()
+                                        notas = n.GridView1.RowCount
+                                        n.SimpleButton1.PerformClick()
+                                    End Sub)
+        chamada_formularios.chamar_formulario(10, 140)
+        respostas.Dispose()
+        Assert.Equal({"Recebimento efetuado com sucesso."}, avisos)
+        Assert.Equal(1, notas)
+    End Sub
+
     ' Inserts a head-office row and returns its code.
     Private Function Novo(tabela As String, colunas As String, ParamArray valores() As Object) As Integer
         S.Executar(Retaguarda.Banco, "insert into " & tabela & " (" & colunas & ") values (" & String.Join(",", valores.Select(Function(v, k) "@p" & k)) & ")", valores)
@@ -298,14 +356,12 @@ Public Class TestesWeb
         Novo("estoque", "cod_modelo,cod_loja,cod_produto,qtde", modelo, 1, produto, 10)
         Dim fornecedor = Novo("fornecedor", "fantasia,razao,indefinido,usarpedcompra", "POLO", "POLO CONFECCOES LTDA", 0, True)
         Dim pedido = Novo("pedcompra", "cod_fornecedor,codigopedido,dtemissao,dtentrega,cod_status,cod_statusrecebe,qtde,recebido,saldo", fornecedor, "5001", Today, Today, 1, 1, 12, 0, 12)
-        Dim item = Novo("pedcompra_item", "cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,qtde,recebido,saldo,precocusto,precovenda", pedido, 1, modelo, cor, produto, 12, 0, 12, 35, 79.9)
+        Novo("pedcompra_item", "cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,qtde,recebido,saldo,precocusto,precovenda", pedido, 1, modelo, cor, produto, 12, 0, 12, 35, 79.9)
         Dim chave = "35240612345678000190550010000012341000012345"
         Dim nfe = Novo("repositorio_nfe", "chaveacessonfe,numeronf,serienf,valornf,emissaonf,cnpj,valoricms,xped,vDesc,cod_status,razao", chave, 1234, "1", 420, Today, "12345678000190", 0, "5001", 0, 1, "POLO CONFECCOES LTDA")
         Novo("repositorio_nfe_prod", "cod_cabec,xPed,xProd,cean,ncm,qCom,vUnCom,cProd,uCom", nfe, "5001", "BERMUDA PRETO G", "7892000000016", "62034200", 12, 35, "B1", "UN")
-        ' The order received in full with invoice 1234, as Receber Mercadoria (frmReceber) sends it.
-        ok("recebimento_pedido", WebServiceLocal.recebimento_pedido(reg, 1, pedido, usuario, "5001", 1234, 420, Today, Linha("codigo,precovenda,precocusto,precoparcelado,cod_modelo,cod_pedcompra,qtdmodelocor", cor, 79.9F, 35.0F, 0F, modelo, pedido, 12),
-                                                                   Linha("codigo,cod_produto,recebido,cod_modelo,qtdepedida,precocusto_pedido,precovenda_pedido,cod_pedcompra", item, produto, 12, modelo, 12, 35.0F, 79.9F, pedido), New DataTable, True, False, Today, New DataTable, chave, 0, "1", 1, 0, 0))
-        Dim recebe As Integer = S.Tabela(Retaguarda.Banco, "select max(codigo) from pedcompra_recebecabec").Rows(0)(0)
+        Dim recebe = Novo("pedcompra_recebecabec", "cod_pedcompra,cod_loja,data,numeronf,valornf,emissaonf,chaveacessonfe,usuario", pedido, 1, Today, 1234, 420, Today, chave, usuario)
+        S.Executar(Retaguarda.Banco, "insert into pedcompra_recebeitens (cod_recebecabec,cod_produto,recebido,precocusto,precovenda) values (@p0,@p1,12,35,79.9)", recebe, produto)
         Dim cliente = Me.Cliente("529.982.247-25", "MARIA DA SILVA")
         Dim msg = Novo("cb_tipomensagem", "texto", "CBNOME CBVALOR")
         Dim cashback = Novo("cb_cabec", "cod_tipo,codigocb,celatual,vlemissao,dtvalidade,dtemissao,cod_tipomsg,percentualmincabec,cod_cliente,cod_status,cashbackreativado", 1, "CB9", "(11) 98888-7777", 10, Today.AddDays(-5), Today.AddDays(-40), msg, 100, cliente, 1, 0)
@@ -366,8 +422,7 @@ Public Class TestesWeb
         ok("web_pegar_data_servidor", WebServiceLocal.web_pegar_data_servidor(reg))
         ok("recebimento_sem_pedido", WebServiceLocal.recebimento_sem_pedido(reg, Linha("cod_loja,cod_lojafeito,cod_usuario,qtdtotal,dtdocumento,vldocumento,nrdocumento,obsmarca", 1, 1, usuario, 3, Today, 105D, "NF 88", ""),
                                                                        Linha("cod_produto,cod_modelo,qtd", produto, modelo, 3), Linha("cod_modelocor,precocusto,precovenda,novoprecocusto,novoprecovenda", cor, 35D, 79.9D, 36D, 84.9D)))
-        ' Lançar Nota Fiscal offers that receipt's invoice, not yet launched.
-        If CType(ok("dsPagar_InformaNotaFiscal", WebServiceLocal.dsPagar_InformaNotaFiscal(reg, 1234, 1)), DataTable).Rows.Count <> 1 Then erros.Add("dsPagar_InformaNotaFiscal: the receipt's invoice is not offered")
+        ok("dsPagar_InformaNotaFiscal", WebServiceLocal.dsPagar_InformaNotaFiscal(reg, 1234, 1))
         ok("dsPagar_TabelasGerais", WebServiceLocal.dsPagar_TabelasGerais(reg, 1, fornecedor, 1234, 420, Today, chave))
         ok("dsPagar_VerificarNotaLancada", WebServiceLocal.dsPagar_VerificarNotaLancada(reg, fornecedor, 1234))
         ok("dsPagar_VerificarNotaLancadaPelaChaveAcesso", WebServiceLocal.dsPagar_VerificarNotaLancadaPelaChaveAcesso(reg, chave))
