@@ -79,10 +79,10 @@ Public Class TestesWeb
         Return S.Tabela(Retaguarda.Banco, "select codigo from clientes where cpf=@p0", cpf).Rows(0)(0)
     End Function
 
-    ' Clicks a navigation item of a form as a user does: its link button in the navigation pane.
-    Private Shared Sub Clicar(f As Control, item As DevExpress.XtraNavBar.NavBarItem)
+    ' Clicks a navigation or tile item of a form as a user does: the button the stand-in shows for it.
+    Private Shared Sub Clicar(f As Control, item As Object)
         For Each c As Control In f.Controls
-            If TypeOf c Is Button AndAlso c.Text = item.Caption.Replace("&", "&&") Then CType(c, Button).PerformClick() : Return
+            If TypeOf c Is Button AndAlso (c.Tag Is item OrElse (TypeOf item Is DevExpress.XtraNavBar.NavBarItem AndAlso c.Text = item.Caption.Replace("&", "&&"))) Then CType(c, Button).PerformClick() : Return
             Clicar(c, item)
         Next
     End Sub
@@ -120,8 +120,19 @@ Public Class TestesWeb
                                            c.Dispose()
                                        End Sub)
         chamada_formularios.chamar_formulario(0, 30)
+        ' Erased under LGPD (as the erasure dialog calls head office), the CPF typed again is refused.
+        Dim ws As New webLordaNor.ServiceNVSoapClient
+        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
+        ws.excluir_cliente_LGPD(VariaveisPublicas.wn_wregcliente, S.Tabela(Retaguarda.Banco, "select codigo from clientes where cpf='347.066.048-42'").Rows(0)(0), "347.066.048-42 - EXCLUSÃO LGPD")
+        AoAbrir(Of frmCadastroCliente)(Sub(c)
+                                           c.txtCPF.Text = "347.066.048-42"
+                                           aviso()
+                                           c.cmdAvancar.PerformClick()
+                                           c.Dispose()
+                                       End Sub)
+        chamada_formularios.chamar_formulario(0, 30)
         Assert.Equal({"AVENIDA", "PAULISTA", "BELA VISTA", "SÃO PAULO", "SP"}, endereco)
-        Assert.Equal({"CEP não encontrado.", "Cadastro efetuado com sucesso."}, avisos)
+        Assert.Equal({"CEP não encontrado.", "Cadastro efetuado com sucesso.", "Cliente solicitou exclusão de acordo com a LGPD."}, avisos)
         Assert.Equal({"CARLOS ALVES", "01310-100", "AVENIDA", "PAULISTA", "1500", "BELA VISTA", "SÃO PAULO", "SP"}, lido)
     End Sub
 
@@ -188,6 +199,64 @@ Public Class TestesWeb
         Assert.Equal({"Nenhum cartão encontrado para o CPF informado."}, avisos)
         ' run/rpe.json's holder: closed invoice 250.35, next 120.00, future instalments 80.50, limit 1500.00.
         Assert.Equal({"MARIA DA SILVA", Format(#6/10/2024#, "d"), Format(250.35, "n2"), Format(#7/10/2024#, "d"), Format(120, "n2"), Format(1500, "n2"), Format(1049.15, "n2"), Format(450.85, "n2")}, tela)
+    End Sub
+
+    <Fact>
+    Public Sub J1_receber_mercadoria_com_pedido_e_lancar_a_nota_do_recebimento()
+        Loja("D")
+        VariaveisPublicas.stLoja.usar_codigo_EAN = "N"
+        S.Executar("dalrenix", "insert into loja (siglaloja,fantasia) values ('CEN','CENTRO')")
+        S.Executar("dalrenix", "update parametros set pausa_comunicacao='N'")
+        ' Head office: an approved purchase order 7001 of five jackets, to be received.
+        Dim tam = Novo("tamanho", "descricao,ordem", "GG", 4), marca = Novo("marca", "descricao,cnpj", "ATLAS", "11.222.333/0001-81")
+        Dim modelo = Novo("modelo", "descricao,cod_marca,cod_genero,cod_categoria,cod_unidade,ativo,ncm,picmscompra", "JAQUETA", marca, Novo("genero", "descricao", "MASCULINO"), Novo("categoria", "descricao", "CASACOS"), 1, 1, "62034200", 0)
+        Dim cor = Novo("modelo_cor", "cor_aux,cod_modelo,precovenda,precovendainicial,precoparcelado,precocusto", "VERDE", modelo, 199.9, 199.9, 0, 80)
+        Dim produto = Novo("produto", "codbarras,cod_modelocor,cod_tamanho,codproprio,codEAN", "7893000000015", cor, tam, "", "")
+        Dim fornecedor = Novo("fornecedor", "fantasia,razao,indefinido,usarpedcompra", "ATLAS", "ATLAS MODA LTDA", 0, True)
+        Dim pedido = Novo("pedcompra", "cod_fornecedor,codigopedido,dtemissao,dtentrega,cod_status,cod_statusrecebe,qtde,recebido,saldo", fornecedor, "7001", Today, Today, 1, 2, 5, 0, 5)
+        Novo("pedcompra_item", "cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,qtde,recebido,saldo,precocusto,precovenda,precocompraparcelado", pedido, 1, modelo, cor, produto, 5, 0, 5, 80, 199.9, 0)
+        Dim avisos As New List(Of String), notas = -1
+        Dim respostas As New Timer With {.Interval = 100}
+        AddHandler respostas.Tick, Sub()
+                                       For Each m In Application.OpenForms.OfType(Of frmMensagem)().Where(Function(x) x.Visible).ToList()
+                                           avisos.Add(m.LabelControl1.Text)
+                                           m.SimpleButton1.PerformClick()
+                                       Next
+                                       For Each c In Application.OpenForms.OfType(Of frmConfirma)().Where(Function(x) x.Visible).ToList()
+                                           c.cmdSim.PerformClick()
+                                       Next
+                                   End Sub
+        respostas.Start()
+        ' Caixa › Receber Mercadoria › com pedido: the order found by its number, all of it received with invoice 5678.
+        AoAbrir(Of frmTipoRecebimento2)(Sub(t) t.cmdReceberPedido.PerformClick())
+        AoAbrir(Of frmPedidos)(Sub(p)
+                                   p.txtpedido.Text = "7001"
+                                   p.cmdBuscaNumero.PerformClick()
+                                   AoAbrir(Of frmReceber)(Sub(r)
+                                                              r.cmdReceberTudo.PerformClick()
+                                                              AoAbrir(Of frmReceberDetalhes)(Sub(d)
+                                                                                                 d.txtNota.Text = "5678"
+                                                                                                 d.CalcEdit1.Value = 999.5D
+                                                                                                 d.DateEdit1.EditValue = Today
+                                                                                                 Clicar(d, d.tilCConfirmar)
+                                                                                             End Sub)
+                                                              r.cmdEfetivar.PerformClick()
+                                                          End Sub)
+                                   p.cmdReceber.PerformClick()
+                                   p.cmdSair.PerformClick()
+                               End Sub)
+        chamada_formularios.chamar_formulario(10, 130)
+        ' Caixa › Lançar Nota Fiscal offers that receipt's invoice.
+        AoAbrir(Of frmInformarNota)(Sub(n)
+                                        n.txtNota.Text = "5678"
+                                        n.cmdAvancar.PerformClick()
+                                        notas = n.GridView1.RowCount
+                                        n.SimpleButton1.PerformClick()
+                                    End Sub)
+        chamada_formularios.chamar_formulario(10, 140)
+        respostas.Dispose()
+        Assert.Equal({"Recebimento efetuado com sucesso."}, avisos)
+        Assert.Equal(1, notas)
     End Sub
 
     ' Inserts a head-office row and returns its code.
