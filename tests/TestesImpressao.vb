@@ -24,7 +24,8 @@ Public Class LojaParaImpressao
             "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo) values (1,'DINHEIRO','DINHEIRO',1,1)",
             "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo,cod_tef) values (5,'CREDITO TEF','CREDITO',3,1,'00001')",
             "insert into venda_caixa (cod_usuario,cod_status,estacao,dtabre,hrabre) values (5,0,'CX1',@p4,'08:00')",
-            "insert into nfce_emissor (caixaestacao,cod_regime,razaonfe,cnpj,arquivoINI) values ('CX1',1,'MODAS CENTRO LTDA','11222333000181','[Principal]')",
+            "insert into nfce_emissor (caixaestacao,cod_regime,razaonfe,cnpj,ie,tipologradouro,logradouro,numero,bairro,cidade,cidadeibge,cep,estado,ibgeUF,cfop,icms_cst,pis_cst,cofins_cst,arquivoINI) values ('CX1',1,'MODAS CENTRO LTDA','11222333000181','111222333444','RUA','DAS FLORES','100','CENTRO','SAO PAULO',3550308,'01001-000','SP',35,'5102','102','49','49','[Principal]')",
+            "insert into nfce_controle (cnpjesquema,ultimanota,serie) values ('11222333000181',122,1)",
             "insert into marca (codigo,descricao,cnpj) values (1,'SOLARIS','11.222.333/0001-81')",
             "insert into grupo (codigo,descricao) values (1,'CALCADOS')",
             "insert into genero (codigo,descricao) values (1,'FEMININO')",
@@ -33,17 +34,24 @@ Public Class LojaParaImpressao
             "insert into colecao (codigo,descricao) values (1,'VERAO')",
             "insert into tamanho (codigo,descricao,ordem) values (1,'37',1)",
             "insert into unidade (codigo,descricao,fracionado) values (1,'PR',0)",
-            "insert into modelo (codigo,descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,cod_subcategoria,cod_colecao,cod_unidade,ativo,grade_vitrine) values (10,'AURORA 220',1,1,1,1,1,1,1,1,'34/39')",
+            "insert into modelo (codigo,descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,cod_subcategoria,cod_colecao,cod_unidade,ativo,grade_vitrine,ncm,tributos_aproximados,ifederal,iestadual,cod_regimeentrada) values (10,'AURORA 220',1,1,1,1,1,1,1,1,'34/39','64029990',31.4,13.5,18,2)",
             "insert into modelo_cor (codigo,cod_modelo,cod_cor,cor_aux,precovenda,precovendainicial,precoanterior,precoparcelado) values (100,10,1,'CARAMELO',89.9,120,99.9,0)",
             "insert into produto (codigo,cod_modelocor,cod_tamanho,codbarras,codproprio) values (1000,100,1,'7891234567895','AUR37')",
             "insert into etiquetas (codigo,descricao,ativo,outras) values (2,'BLOCO 30X95',1,0)",
             "insert into etiquetas (codigo,descricao,ativo,outras) values (28,'ZALBEMEX',1,0)",
             "insert into venda_movimento (codigo,descricao,cod_tipo,ativo,IDmovimento) values (7,'REFORCO',5,1,'')",
             "insert into pedido_cabec (codigo,data,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,tipoautorizatroca,cod_pedidomp,horapedido) values (501,@p4,'ANA PAULA',4,1,1,99.8,10,89.8,0,0,'10:15')",
-            "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (501,1000,2,49.9,5,44.9,89.8,'V',0)",
+            "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (501,1000,2,49.9,5,44.9,89.8,'S',0)",
             "insert into pedido_cabec (codigo,data,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,tipoautorizatroca,cod_pedidomp,horapedido) values (502,@p4,'',4,1,2,-49.9,0,-49.9,0,0,'11:30')",
             "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (502,1000,1,49.9,0,49.9,49.9,'T',0)"}
             S.Executar("dalrenix", cmd, SystemInformation.ComputerName, Today.ToString("MMyyyy"), Senhas.criptografa("4321", "0005"), Senhas.criptografa("8642", "0009"), Today)
+        Next
+        ' The till's NFC-e library (stubs/ACBrNFe, built by tests/run into run/) and the files and folders its check looks for.
+        For Each a In Directory.GetFiles(Path.Combine(Servidores.Raiz, "run"), "*.dll").Where(Function(x) Path.GetFileName(x).StartsWith("ACBrNFe32") OrElse Path.GetFileName(x).StartsWith("lib"))
+            File.Copy(a, Path.Combine(S.Pasta, Path.GetFileName(a)))
+        Next
+        For Each d In {"Schemas", "NFCe", "C:\NFCeArquivos"}
+            Directory.CreateDirectory(d)
         Next
     End Sub
 
@@ -237,25 +245,45 @@ Public Class TestesImpressao
     End Sub
 
     <Fact>
-    Public Sub Fechar_Venda_sem_a_biblioteca_NFCe_termina_na_mensagem_do_programa()
-        ' A store registered above 2999999, whose support user (VELMEREX) logs in without the vendor's counter-password.
-        Iniciar(5000890)
-        Dim faltas As String = Nothing
-        ' Caixa › Fechar Venda: the till's NFC-e files are missing; support accepts and carries on.
-        AoAbrir(Of frmMensagemNFCe)(Sub(m)
-                                        faltas = m.lblTexto.Text
-                                        AoAbrir(Of frmTecladoVirtual)(Sub(t)
-                                                                          t.LookUpEdit1.EditValue = 9
-                                                                          t.txtSenha.Text = "8642"
-                                                                          t.cmdConfirma.PerformClick()
-                                                                      End Sub)
-                                        m.cmdVelmerex.PerformClick()
-                                    End Sub)
+    Public Sub Fechar_Venda_com_cartao_e_dinheiro_com_troco_emite_a_NFCe_grava_a_venda_e_imprime_o_DANFCE()
+        L.Retaguarda(Registro)
+        Iniciar(Registro)
+        ' Caixa › Fechar Venda: order 501 (89,80) paid 50,00 by card, then 50,00 handed over in cash (change 10,20).
+        AoAbrir(Of frmFecharVenda)(Sub(v)
+                                       EscolherPedido(501)
+                                       v.cmdPedido.PerformClick()
+                                       AoAbrir(Of frmEscolherFormaPagto)(Sub(e)
+                                                                             e.cmdCredito.PerformClick()
+                                                                             e.calValor.Value = 50
+                                                                             e.cmdReceber.PerformClick()
+                                                                             AoAbrir(Of frmEscolherFormaPagto)(Sub(d)
+                                                                                                                   d.cmdTroco.PerformClick()
+                                                                                                                   d.calTroco.Value = 50
+                                                                                                                   d.cmdConfirmaTroco.PerformClick()
+                                                                                                               End Sub)
+                                                                         End Sub)
+                                       v.cmdReceber.PerformClick()
+                                       AoAbrir(Of frmCPF)(Sub(c)
+                                                              Clicar(c, c.tilSemCPF)
+                                                              Clicar(c, c.tilConfirma)
+                                                          End Sub)
+                                       v.cmdReceber.PerformClick()
+                                       v.cmdSair.PerformClick()
+                                   End Sub)
         chamar_formulario(10, 10)
-        Assert.Contains("Arquivo DLL de configuração da biblioteca NFC-e não encontrado.", faltas)
-        ' The sale screen starts the NFC-e library first; without it the program says so and the screen closes.
-        Assert.Contains(Avisos, Function(a) a.Contains("ACBrNFe32"))
-        Assert.DoesNotContain(Application.OpenForms.OfType(Of frmFecharVenda)(), Function(x) x.Visible)
+        Assert.True(2 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=501").Rows(0)(0)), String.Join(" | ", Avisos))
+        Dim venda = S.Tabela("dalrenix", "select * from venda_cabec where cod_pedido=501").Rows(0)
+        ' The access key is made from the note: UF 35, year and month, CNPJ, model 65, series 1, number 123, normal emission.
+        Dim chave As String = venda("sat_chaveacesso")
+        Assert.Matches("^35" & Today.ToString("yyMM") & "11222333000181650010000001231\d{9}$", chave)
+        Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_item where cod_venda=@p0", venda("codigo")).Rows.Count)
+        Assert.Equal({"1 " & Format(39.8, "n2"), "5 " & Format(50, "n2")}, S.Tabela("dalrenix", "select cod_vendapagto,valor from venda_financeiro where cod_venda=@p0 order by cod_vendapagto", venda("codigo")).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & Format(r(1), "n2")))
+        Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_fila where tiporegistro=3 and chave=@p0", venda("codigo")).Rows.Count)
+        Dim protocolo = Text.RegularExpressions.Regex.Match(venda("xmlsat"), "<nProt>(\d+)</nProt>").Groups(1).Value
+        Dim danfce = Impresso("rptNFCe")
+        For Each t In {"MODAS CENTRO LTDA", "AURORA 220", "NFC-e nº 123 Série 1", "Protocolo de Autorização Nº " & protocolo, Mid(chave, 1, 4) & " " & Mid(chave, 5, 4), Format(89.8, "n2")}
+            Assert.Contains(t, danfce)
+        Next
     End Sub
 
     <Fact>
