@@ -20,6 +20,7 @@ Public Class LojaParaImpressao
             "update parametros set tiposenha='D',fecha_mes=@p1,pausa_comunicacao='S',nomevendedorpedido='S',senhavaletroca='N'",
             "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (5,60,'MARIA',@p2,0,1,1,0)",
             "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (9,10,'VELMEREX',@p3,0,1,1,0)",
+            "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (12,10,'GERENTE',@p5,0,1,1,0)",
             "insert into vendedor (codigo,descricao,cod_loja,ativo) values (4,'JOANA',3,1)",
             "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo) values (1,'DINHEIRO','DINHEIRO',1,1)",
             "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo,cod_tef) values (5,'CREDITO TEF','CREDITO',3,1,'00001')",
@@ -44,7 +45,7 @@ Public Class LojaParaImpressao
             "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (501,1000,2,49.9,5,44.9,89.8,'S',0)",
             "insert into pedido_cabec (codigo,data,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,tipoautorizatroca,cod_pedidomp,horapedido) values (502,@p4,'',4,1,2,-49.9,0,-49.9,0,0,'11:30')",
             "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (502,1000,1,49.9,0,49.9,49.9,'T',0)"}
-            S.Executar("dalrenix", cmd, SystemInformation.ComputerName, Today.ToString("MMyyyy"), Senhas.criptografa("4321", "0005"), Senhas.criptografa("8642", "0009"), Today)
+            S.Executar("dalrenix", cmd, SystemInformation.ComputerName, Today.ToString("MMyyyy"), Senhas.criptografa("4321", "0005"), Senhas.criptografa("8642", "0009"), Today, Senhas.criptografa("4711", "0012"))
         Next
         ' The till's NFC-e library (stubs/ACBrNFe, built by tests/run into run/) and the files and folders its check looks for.
         For Each a In Directory.GetFiles(Path.Combine(Servidores.Raiz, "run"), "*.dll").Where(Function(x) Path.GetFileName(x).StartsWith("ACBrNFe32") OrElse Path.GetFileName(x).StartsWith("lib"))
@@ -284,6 +285,37 @@ Public Class TestesImpressao
         For Each t In {"MODAS CENTRO LTDA", "AURORA 220", "NFC-e nº 123 Série 1", "Protocolo de Autorização Nº " & protocolo, Mid(chave, 1, 4) & " " & Mid(chave, 5, 4), Format(89.8, "n2")}
             Assert.Contains(t, danfce)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub Cancelar_a_venda_no_Movimento_do_Caixa_cancela_a_NFCe_e_reabre_o_pedido()
+        L.Retaguarda(Registro)
+        S.Executar("DB" & Registro, "delete from loja where codigo=3")
+        S.Executar("DB" & Registro, "insert into loja (codigo,fantasia,ativo,dias_cancelamento) values (3,'MODAS CENTRO',1,1)")
+        Iniciar(Registro)
+        ' Today's sale of order 501 with its authorised NFC-e, as Fechar Venda writes it.
+        Dim chave = "35" & Today.ToString("yyMM") & "11222333000181650010000001241123456786"
+        S.Executar("dalrenix", "insert into venda_cabec (codigo,cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,cliente,data,hora,vldesconto,vlliquido,tiposn,cod_status,chaveretaguarda,sat_chaveacesso,cod_pedidomp,cnpjemissor,nfcenumero,nfceserie) values (90,1,0,5,4,501,@p0,'CX1','ANA PAULA',@p1,'10:20:00',10,89.8,0,2,0,@p2,0,'11222333000181',124,1)", stLoja.codigocaixa, Today, chave)
+        S.Executar("dalrenix", "update pedido_cabec set cod_status=2 where codigo=501")
+        ' Caixa › Movimento do Caixa: the manager cancels the sale (Cancelar Operação).
+        AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
+                                               m.GridView1.FocusedRowHandle = 0
+                                               AoAbrir(Of frmTecladoVirtual)(Sub(t)
+                                                                                 t.LookUpEdit1.EditValue = 12
+                                                                                 t.txtSenha.Text = "4711"
+                                                                                 t.cmdConfirma.PerformClick()
+                                                                             End Sub)
+                                               m.BarButtonItem14.PerformClick()
+                                               m.BarButtonItem12.PerformClick()
+                                           End Sub)
+        chamar_formulario(10, 120)
+        Dim venda = S.Tabela("dalrenix", "select * from venda_cabec where codigo=90").Rows(0)
+        Assert.True(3 = CInt(venda("cod_status")), String.Join(" | ", Avisos))
+        Assert.Equal(chave, venda("sat_chaveacessocancela"))
+        Assert.Contains("<chNFe>" & chave & "</chNFe>", venda("xmlsatcancela").ToString())
+        Assert.Contains("<cStat>135</cStat>", venda("xmlsatcancela").ToString())
+        Assert.True(1 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=501").Rows(0)(0)))
+        Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_fila where tiporegistro=4 and chave=90").Rows.Count)
     End Sub
 
     <Fact>
