@@ -318,6 +318,36 @@ Public Class TestesImpressao
         Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_fila where tiporegistro=4 and chave=90").Rows.Count)
     End Sub
 
+    ' The address the NFC-e internet check opens: the setting urlVerificaInternet, changed where Mono keeps this process's configuration.
+    Private Shared Sub EnderecoVerificacao(url As String)
+        Dim sistema = GetType(Configuration.ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim cfg As Configuration.Configuration = sistema.GetType().GetProperty("Configuration", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(sistema)
+        cfg.AppSettings.Settings("urlVerificaInternet").Value = url
+    End Sub
+
+    <Fact>
+    Public Sub NFCe_off_line_volta_on_line_pelo_relogio_so_quando_o_endereco_da_verificacao_responde()
+        L.Retaguarda(Registro)
+        Dim f = Iniciar(Registro), original = Configuration.ConfigurationManager.AppSettings("urlVerificaInternet")
+        Dim online As New List(Of Boolean), ticks = 0
+        AddHandler f.TimerNFCeRetornaOnLine.Tick, Sub() ticks += 1
+        ' Off line for an hour; a tick of the return-on-line timer with nothing answering, then with the data centre answering.
+        For Each url In {"http://127.0.0.1:1/", "http://127.0.0.1:" & (S.Porta + 1) & "/LordaNor/ServiceNV.asmx"}
+            S.Executar("dalrenix", "update loja set NFCeOffLine=1,NFCeOffLineInicio=@p0", Now.AddHours(-1))
+            EnderecoVerificacao(url)
+            ticks = 0
+            f.TimerNFCeRetornaOnLine.Interval = 10
+            f.TimerNFCeRetornaOnLine.Start()
+            Do While ticks = 0
+                Application.DoEvents()
+            Loop
+            f.TimerNFCeRetornaOnLine.Stop()
+            online.Add(Not AtualizarVersaoNFCe.verificar_se_offline())
+        Next
+        EnderecoVerificacao(original)
+        Assert.Equal({False, True}, online)
+    End Sub
+
     <Fact>
     Public Sub Cartao_pelo_TEF_chega_ao_SiTef_e_a_falha_aparece_na_tela_do_TEF()
         Iniciar(Registro, "S")

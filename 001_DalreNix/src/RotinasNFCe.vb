@@ -1060,7 +1060,7 @@ Module RotinasNFCe
     Public Function EstaConectadoNaInternet() As Boolean
         Try
             Using client As New Net.WebClient()
-                Using stream As Stream = client.OpenRead("https://www.google.com")
+                Using stream As Stream = client.OpenRead(If(System.Configuration.ConfigurationManager.AppSettings("urlVerificaInternet"), "https://www.google.com"))
                     Return True
                 End Using
             End Using
