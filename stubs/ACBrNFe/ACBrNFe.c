@@ -112,15 +112,16 @@ static int write_file(const char *path, const char *text) {
 
 /* --- answers: copied into the caller's buffer (its size in *len), *len gets the whole length --- */
 static intptr_t answer(const char *text, char *buf, int *len) {
-    free(last);
-    last = copy_of(text);
+    char *old = last;
+    last = copy_of(text); /* text may be the last answer itself (UltimoRetorno) */
+    free(old);
+    size_t n = strlen(last);
     if (buf && len && *len > 0) {
-        size_t n = strlen(text);
-        if (n > (size_t)*len - 1) n = *len - 1;
-        memcpy(buf, text, n);
-        buf[n] = 0;
+        size_t m = n > (size_t)*len - 1 ? (size_t)*len - 1 : n;
+        memcpy(buf, last, m);
+        buf[m] = 0;
     }
-    if (len) *len = (int)strlen(text);
+    if (len) *len = (int)n;
     return 0;
 }
 
@@ -202,7 +203,8 @@ static void now_text(char *out) { datetime(out, NULL); }
 static void make_key(char *key, int uf, int yy, int mm, const char *cnpj, int mod, int serie, int nnf, int tpemis, int cnf) {
     char c[32];
     digits(c, cnpj, 14);
-    snprintf(key, 45, "%02d%02d%02d%014lld%02d%03d%09d%d%08d", uf % 100, yy % 100, mm % 100, atoll(c), mod % 100, serie % 1000, nnf % 1000000000, tpemis % 10, cnf % 100000000);
+    snprintf(key, 45, "%02u%02u%02u%014llu%02u%03u%09u%u%08u", (unsigned)uf % 100, (unsigned)yy % 100, (unsigned)mm % 100, strtoull(c, NULL, 10) % 100000000000000ULL,
+             (unsigned)mod % 100, (unsigned)serie % 1000, (unsigned)nnf % 1000000000, (unsigned)tpemis % 10, (unsigned)cnf % 100000000);
     int sum = 0, w = 2;
     for (int i = 42; i >= 0; i--) { sum += (key[i] - '0') * w; w = w == 9 ? 2 : w + 1; }
     int r = sum % 11;
@@ -583,7 +585,7 @@ intptr_t NFE_Inutilizar(const char *ACNPJ, const char *AJustificativa, int Ano, 
     char c[32], prot[16], dh[40], t[512];
     digits(c, ACNPJ, 14);
     now_text(dh);
-    snprintf(prot, sizeof prot, "3%02d%03d%09d", Ano % 100, Serie % 1000, NumeroInicial % 1000000000);
+    snprintf(prot, sizeof prot, "3%02u%03u%09u", (unsigned)Ano % 100, (unsigned)Serie % 1000, (unsigned)NumeroInicial % 1000000000);
     snprintf(t, sizeof t, "<ano>%02d</ano><CNPJ>%s</CNPJ><mod>%d</mod><serie>%d</serie><nNFIni>%d</nNFIni><nNFFin>%d</nNFFin>", Ano % 100, c, Modelo, Serie, NumeroInicial, NumeroFinal);
     Buf b = {0};
     putf(&b, "[Inutilizacao]\nCStat=102\nXMotivo=Inutilizacao de numero homologado\nNProt=%s\nDhRecbto=%s\nXML=", prot, dh);
