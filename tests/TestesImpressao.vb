@@ -20,11 +20,13 @@ Public Class LojaParaImpressao
             "update parametros set tiposenha='D',fecha_mes=@p1,pausa_comunicacao='S',nomevendedorpedido='S',senhavaletroca='N'",
             "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (5,60,'MARIA',@p2,0,1,1,0)",
             "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (9,10,'VELMEREX',@p3,0,1,1,0)",
+            "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (12,10,'GERENTE',@p5,0,1,1,0)",
             "insert into vendedor (codigo,descricao,cod_loja,ativo) values (4,'JOANA',3,1)",
             "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo,cod_tef,cod_sistematef) values (1,'DINHEIRO','DINHEIRO',1,1,'',0)",
             "insert into venda_pagto (codigo,descricao,descricao_cupom,cod_grupo,ativo,cod_tef,cod_sistematef) values (5,'CREDITO TEF','CREDITO',3,1,'00001',1)",
             "insert into venda_caixa (cod_usuario,cod_status,estacao,dtabre,hrabre) values (5,0,'CX1',@p4,'08:00')",
-            "insert into nfce_emissor (caixaestacao,cod_regime,razaonfe,cnpj,arquivoINI) values ('CX1',1,'MODAS CENTRO LTDA','11222333000181','[Principal]')",
+            "insert into nfce_emissor (caixaestacao,cod_regime,razaonfe,cnpj,ie,tipologradouro,logradouro,numero,bairro,cidade,cidadeibge,cep,estado,ibgeUF,cfop,icms_cst,pis_cst,cofins_cst,arquivoINI) values ('CX1',1,'MODAS CENTRO LTDA','11222333000181','111222333444','RUA','DAS FLORES','100','CENTRO','SAO PAULO',3550308,'01001-000','SP',35,'5102','102','49','49','[Principal]')",
+            "insert into nfce_controle (cnpjesquema,ultimanota,serie) values ('11222333000181',122,1)",
             "insert into marca (codigo,descricao,cnpj) values (1,'SOLARIS','11.222.333/0001-81')",
             "insert into grupo (codigo,descricao) values (1,'CALCADOS')",
             "insert into genero (codigo,descricao) values (1,'FEMININO')",
@@ -33,17 +35,24 @@ Public Class LojaParaImpressao
             "insert into colecao (codigo,descricao) values (1,'VERAO')",
             "insert into tamanho (codigo,descricao,ordem) values (1,'37',1)",
             "insert into unidade (codigo,descricao,fracionado) values (1,'PR',0)",
-            "insert into modelo (codigo,descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,cod_subcategoria,cod_colecao,cod_unidade,ativo,grade_vitrine) values (10,'AURORA 220',1,1,1,1,1,1,1,1,'34/39')",
+            "insert into modelo (codigo,descricao,cod_marca,cod_grupo,cod_genero,cod_categoria,cod_subcategoria,cod_colecao,cod_unidade,ativo,grade_vitrine,ncm,tributos_aproximados,ifederal,iestadual,cod_regimeentrada) values (10,'AURORA 220',1,1,1,1,1,1,1,1,'34/39','64029990',31.4,13.5,18,2)",
             "insert into modelo_cor (codigo,cod_modelo,cod_cor,cor_aux,precovenda,precovendainicial,precoanterior,precoparcelado) values (100,10,1,'CARAMELO',89.9,120,99.9,0)",
             "insert into produto (codigo,cod_modelocor,cod_tamanho,codbarras,codproprio) values (1000,100,1,'7891234567895','AUR37')",
             "insert into etiquetas (codigo,descricao,ativo,outras) values (2,'BLOCO 30X95',1,0)",
             "insert into etiquetas (codigo,descricao,ativo,outras) values (28,'ZALBEMEX',1,0)",
             "insert into venda_movimento (codigo,descricao,cod_tipo,ativo,IDmovimento) values (7,'REFORCO',5,1,'')",
             "insert into pedido_cabec (codigo,data,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,tipoautorizatroca,cod_pedidomp,horapedido) values (501,@p4,'ANA PAULA',4,1,1,99.8,10,89.8,0,0,'10:15')",
-            "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (501,1000,2,49.9,5,44.9,89.8,'V',0)",
+            "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (501,1000,2,49.9,5,44.9,89.8,'S',0)",
             "insert into pedido_cabec (codigo,data,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,tipoautorizatroca,cod_pedidomp,horapedido) values (502,@p4,'',4,1,2,-49.9,0,-49.9,0,0,'11:30')",
             "insert into pedido_item (cod_pedido,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,chavebanca) values (502,1000,1,49.9,0,49.9,49.9,'T',0)"}
-            S.Executar("dalrenix", cmd, SystemInformation.ComputerName, Today.ToString("MMyyyy"), Senhas.criptografa("4321", "0005"), Senhas.criptografa("8642", "0009"), Today)
+            S.Executar("dalrenix", cmd, SystemInformation.ComputerName, Today.ToString("MMyyyy"), Senhas.criptografa("4321", "0005"), Senhas.criptografa("8642", "0009"), Today, Senhas.criptografa("4711", "0012"))
+        Next
+        ' The till's NFC-e library (stubs/ACBrNFe, built by tests/run into run/) and the files and folders its check looks for.
+        For Each a In Directory.GetFiles(Path.Combine(Servidores.Raiz, "run"), "*.dll").Where(Function(x) Path.GetFileName(x).StartsWith("ACBrNFe32") OrElse Path.GetFileName(x).StartsWith("lib"))
+            File.Copy(a, Path.Combine(S.Pasta, Path.GetFileName(a)))
+        Next
+        For Each d In {"Schemas", "NFCe", "C:\NFCeArquivos"}
+            Directory.CreateDirectory(d)
         Next
     End Sub
 
@@ -242,25 +251,106 @@ Public Class TestesImpressao
     End Sub
 
     <Fact>
-    Public Sub Fechar_Venda_sem_a_biblioteca_NFCe_termina_na_mensagem_do_programa()
-        ' A store registered above 2999999, whose support user (VELMEREX) logs in without the vendor's counter-password.
-        Iniciar(5000890)
-        Dim faltas As String = Nothing
-        ' Caixa › Fechar Venda: the till's NFC-e files are missing; support accepts and carries on.
-        AoAbrir(Of frmMensagemNFCe)(Sub(m)
-                                        faltas = m.lblTexto.Text
-                                        AoAbrir(Of frmTecladoVirtual)(Sub(t)
-                                                                          t.LookUpEdit1.EditValue = 9
-                                                                          t.txtSenha.Text = "8642"
-                                                                          t.cmdConfirma.PerformClick()
-                                                                      End Sub)
-                                        m.cmdVelmerex.PerformClick()
-                                    End Sub)
+    Public Sub Fechar_Venda_com_cartao_e_dinheiro_com_troco_emite_a_NFCe_grava_a_venda_e_imprime_o_DANFCE()
+        L.Retaguarda(Registro)
+        Iniciar(Registro)
+        ' Caixa › Fechar Venda: order 501 (89,80) paid 50,00 by card, then 50,00 handed over in cash (change 10,20).
+        AoAbrir(Of frmFecharVenda)(Sub(v)
+                                       EscolherPedido(501)
+                                       v.cmdPedido.PerformClick()
+                                       AoAbrir(Of frmEscolherFormaPagto)(Sub(e)
+                                                                             e.cmdCredito.PerformClick()
+                                                                             e.calValor.Value = 50
+                                                                             e.cmdReceber.PerformClick()
+                                                                             AoAbrir(Of frmEscolherFormaPagto)(Sub(d)
+                                                                                                                   d.cmdTroco.PerformClick()
+                                                                                                                   d.calTroco.Value = 50
+                                                                                                                   d.cmdConfirmaTroco.PerformClick()
+                                                                                                               End Sub)
+                                                                         End Sub)
+                                       v.cmdReceber.PerformClick()
+                                       AoAbrir(Of frmCPF)(Sub(c)
+                                                              Clicar(c, c.tilSemCPF)
+                                                              Clicar(c, c.tilConfirma)
+                                                          End Sub)
+                                       v.cmdReceber.PerformClick()
+                                       v.cmdSair.PerformClick()
+                                   End Sub)
         chamar_formulario(10, 10)
-        Assert.Contains("Arquivo DLL de configuração da biblioteca NFC-e não encontrado.", faltas)
-        ' The sale screen starts the NFC-e library first; without it the program says so and the screen closes.
-        Assert.Contains(Avisos, Function(a) a.Contains("ACBrNFe32"))
-        Assert.DoesNotContain(Application.OpenForms.OfType(Of frmFecharVenda)(), Function(x) x.Visible)
+        Assert.True(2 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=501").Rows(0)(0)), String.Join(" | ", Avisos))
+        Dim venda = S.Tabela("dalrenix", "select * from venda_cabec where cod_pedido=501").Rows(0)
+        ' The access key is made from the note: UF 35, year and month, CNPJ, model 65, series 1, number 123, normal emission.
+        Dim chave As String = venda("sat_chaveacesso")
+        Assert.Matches("^35" & Today.ToString("yyMM") & "11222333000181650010000001231\d{9}$", chave)
+        Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_item where cod_venda=@p0", venda("codigo")).Rows.Count)
+        Assert.Equal({"1 " & Format(39.8, "n2"), "5 " & Format(50, "n2")}, S.Tabela("dalrenix", "select cod_vendapagto,valor from venda_financeiro where cod_venda=@p0 order by cod_vendapagto", venda("codigo")).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & Format(r(1), "n2")))
+        Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_fila where tiporegistro=3 and chave=@p0", venda("codigo")).Rows.Count)
+        Dim protocolo = Text.RegularExpressions.Regex.Match(venda("xmlsat"), "<nProt>(\d+)</nProt>").Groups(1).Value
+        Dim danfce = Impresso("rptNFCe")
+        For Each t In {"MODAS CENTRO LTDA", "AURORA 220", "NFC-e nº 123 Série 1", "Protocolo de Autorização Nº " & protocolo, Mid(chave, 1, 4) & " " & Mid(chave, 5, 4), Format(89.8, "n2")}
+            Assert.Contains(t, danfce)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Cancelar_a_venda_no_Movimento_do_Caixa_cancela_a_NFCe_e_reabre_o_pedido()
+        L.Retaguarda(Registro)
+        S.Executar("DB" & Registro, "delete from loja where codigo=3")
+        S.Executar("DB" & Registro, "insert into loja (codigo,fantasia,ativo,dias_cancelamento) values (3,'MODAS CENTRO',1,1)")
+        Iniciar(Registro)
+        ' Today's sale of order 501 with its authorised NFC-e, as Fechar Venda writes it.
+        Dim chave = "35" & Today.ToString("yyMM") & "11222333000181650010000001241123456786"
+        S.Executar("dalrenix", "insert into venda_cabec (codigo,cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,cliente,data,hora,vldesconto,vlliquido,tiposn,cod_status,chaveretaguarda,sat_chaveacesso,cod_pedidomp,cnpjemissor,nfcenumero,nfceserie) values (90,1,0,5,4,501,@p0,'CX1','ANA PAULA',@p1,'10:20:00',10,89.8,0,2,0,@p2,0,'11222333000181',124,1)", stLoja.codigocaixa, Today, chave)
+        S.Executar("dalrenix", "update pedido_cabec set cod_status=2 where codigo=501")
+        ' Caixa › Movimento do Caixa: the manager cancels the sale (Cancelar Operação).
+        AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
+                                               m.GridView1.FocusedRowHandle = 0
+                                               AoAbrir(Of frmTecladoVirtual)(Sub(t)
+                                                                                 t.LookUpEdit1.EditValue = 12
+                                                                                 t.txtSenha.Text = "4711"
+                                                                                 t.cmdConfirma.PerformClick()
+                                                                             End Sub)
+                                               m.BarButtonItem14.PerformClick()
+                                               m.BarButtonItem12.PerformClick()
+                                           End Sub)
+        chamar_formulario(10, 120)
+        Dim venda = S.Tabela("dalrenix", "select * from venda_cabec where codigo=90").Rows(0)
+        Assert.True(3 = CInt(venda("cod_status")), String.Join(" | ", Avisos))
+        Assert.Equal(chave, venda("sat_chaveacessocancela"))
+        Assert.Contains("<chNFe>" & chave & "</chNFe>", venda("xmlsatcancela").ToString())
+        Assert.Contains("<cStat>135</cStat>", venda("xmlsatcancela").ToString())
+        Assert.True(1 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=501").Rows(0)(0)))
+        Assert.Equal(1, S.Tabela("dalrenix", "select * from venda_fila where tiporegistro=4 and chave=90").Rows.Count)
+    End Sub
+
+    ' The address the NFC-e internet check opens: the setting urlVerificaInternet, changed where Mono keeps this process's configuration.
+    Private Shared Sub EnderecoVerificacao(url As String)
+        Dim sistema = GetType(Configuration.ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim cfg As Configuration.Configuration = sistema.GetType().GetProperty("Configuration", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(sistema)
+        cfg.AppSettings.Settings("urlVerificaInternet").Value = url
+    End Sub
+
+    <Fact>
+    Public Sub NFCe_off_line_volta_on_line_pelo_relogio_so_quando_o_endereco_da_verificacao_responde()
+        L.Retaguarda(Registro)
+        Dim f = Iniciar(Registro), original = Configuration.ConfigurationManager.AppSettings("urlVerificaInternet")
+        Dim online As New List(Of Boolean), ticks = 0
+        AddHandler f.TimerNFCeRetornaOnLine.Tick, Sub() ticks += 1
+        ' Off line for an hour; a tick of the return-on-line timer with nothing answering, then with the data centre answering.
+        For Each url In {"http://127.0.0.1:1/", "http://127.0.0.1:" & (S.Porta + 1) & "/LordaNor/ServiceNV.asmx"}
+            S.Executar("dalrenix", "update loja set NFCeOffLine=1,NFCeOffLineInicio=@p0", Now.AddHours(-1))
+            EnderecoVerificacao(url)
+            ticks = 0
+            f.TimerNFCeRetornaOnLine.Interval = 10
+            f.TimerNFCeRetornaOnLine.Start()
+            Do While ticks = 0
+                Application.DoEvents()
+            Loop
+            f.TimerNFCeRetornaOnLine.Stop()
+            online.Add(Not AtualizarVersaoNFCe.verificar_se_offline())
+        Next
+        EnderecoVerificacao(original)
+        Assert.Equal({False, True}, online)
     End Sub
 
     <Fact>
