@@ -580,7 +580,9 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function CreateInner() As Control
             Dim d As New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .CustomFormat = " "}
             AddHandler d.ValueChanged, Sub(s, e) UserChanged()
-            AddHandler d.CloseUp, Sub(s, e) If IsNull(EditValue) Then UserChanged()
+            ' Mono's picker raises no CloseUp, nor ValueChanged for the day it already holds: its drop-down calendar's DateSelected tells of every pick
+            Dim calendar As MonthCalendar = GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+            AddHandler calendar.DateSelected, Sub(s, e) UserChanged()
             AddHandler d.KeyDown, Sub(s, e) If e.KeyCode = Keys.Delete AndAlso Not Properties.ReadOnly Then EditValue = Nothing
             Return d
         End Function
