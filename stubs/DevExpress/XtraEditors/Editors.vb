@@ -580,7 +580,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function CreateInner() As Control
             Dim d As New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .CustomFormat = " "}
             AddHandler d.ValueChanged, Sub(s, e) UserChanged()
-            ' Mono's picker raises no CloseUp, nor ValueChanged for the day it already holds: its drop-down calendar's DateSelected tells of every pick
+            ' Mono's picker raises no CloseUp, nor ValueChanged for the day it already holds (nor repaints on a new CustomFormat): its drop-down calendar's DateSelected tells of every pick
             Dim calendar As MonthCalendar = GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
             AddHandler calendar.DateSelected, Sub(s, e) UserChanged()
             AddHandler d.KeyDown, Sub(s, e) If e.KeyCode = Keys.Delete AndAlso Not Properties.ReadOnly Then EditValue = Nothing
@@ -610,10 +610,12 @@ Namespace DevExpress.XtraEditors
                 Picker.CustomFormat = Fmt()
                 Picker.Value = CDate(v)
             End If
+            Picker.Invalidate()
         End Sub
 
         Protected Overrides Function ReadValue() As Object
             Picker.CustomFormat = Fmt()
+            Picker.Invalidate()
             Return If(Fmt().Contains("H"), Picker.Value, Picker.Value.Date)
         End Function
 
