@@ -1,7 +1,7 @@
 /* Stand-in for the NFC-e library (ACBrNFe32.dll, ACBrNFe32off.dll) and for SEFAZ behind it.
  * A plain Linux shared object, built with gcc and loaded by Mono under both names the store program gives
  * (ACbrClasse.vb, ACbrClasseOff.vb: Cdecl, strings in, answers in a caller's buffer whose size goes in and out
- * by reference). It exports exactly the functions those two classes declare. Each loaded copy keeps its own
+ * by reference). It exports the functions of those two classes that the program calls. Each loaded copy keeps its own
  * settings, notes and events. It answers as when all goes well: the settings given are kept and read back; a
  * note loaded as INI or XML is turned into the note's XML; sending authorises it with an access key and a
  * protocol made from the note's own fields and saves the authorised XML in the working folder's NFCe folder;
@@ -426,12 +426,6 @@ intptr_t NFE_ConfigGravarValor(const char *eSessao, const char *eChave, const ch
     return 0;
 }
 
-intptr_t NFE_ConfigLerValor(const char *eSessao, const char *eChave, char *sValor, int *bufferLen) {
-    if (!started) return -1;
-    const char *v = ini_get(&config, eSessao ? eSessao : "", eChave ? eChave : "");
-    return answer(v ? v : "", sValor, bufferLen);
-}
-
 intptr_t NFE_ConfigGravar(const char *eArqConfig) {
     if (!started) return -1;
     const char *path = eArqConfig && *eArqConfig ? eArqConfig : config_file;
@@ -445,16 +439,6 @@ intptr_t NFE_ConfigGravar(const char *eArqConfig) {
     int r = write_file(path, b.s);
     free(b.s);
     return r;
-}
-
-intptr_t NFE_ConfigLer(const char *eArqConfig) {
-    if (!started) return -1;
-    const char *path = eArqConfig && *eArqConfig ? eArqConfig : config_file;
-    char *text = text_or_file(path, 0);
-    if (!text) return -5;
-    ini_parse(&config, text);
-    free(text);
-    return 0;
 }
 
 intptr_t NFE_StatusServico(char *sResposta, int *bufferLen) {
@@ -522,24 +506,6 @@ intptr_t NFE_GravarXml(int AIndex, const char *eNomeArquivo, const char *ePathAr
     snprintf(file, sizeof file, "%s%s%s%s", ePathArquivo && *ePathArquivo ? ePathArquivo : ".", "/",
              eNomeArquivo && *eNomeArquivo ? eNomeArquivo : notes[AIndex].key, eNomeArquivo && *eNomeArquivo ? "" : "-nfe.xml");
     return write_file(file, notes[AIndex].xml);
-}
-
-intptr_t NFE_GravaIni(int AIndex, const char *eNomeArquivo, const char *ePathArquivo) {
-    if (!started) return -1;
-    if (AIndex < 0 || AIndex >= note_count) return -13;
-    const Ini *ini = &notes[AIndex].ini;
-    if (!ini->n) return -10; /* loaded as XML: there is no INI to write */
-    char file[4200];
-    snprintf(file, sizeof file, "%s/%s", ePathArquivo && *ePathArquivo ? ePathArquivo : ".", eNomeArquivo && *eNomeArquivo ? eNomeArquivo : "nfe.ini");
-    Buf b = {0};
-    put(&b, "");
-    for (int i = 0; i < ini->n; i++) {
-        if (!i || strcasecmp(ini->e[i].sec, ini->e[i - 1].sec)) putf(&b, "[%s]\n", ini->e[i].sec, "");
-        putf(&b, "%s=%s\n", ini->e[i].key, ini->e[i].val);
-    }
-    int r = write_file(file, b.s);
-    free(b.s);
-    return r;
 }
 
 intptr_t NFE_GerarChave(int ACodigoUF, int ACodigoNumerico, int AModelo, int ASerie, int ANumero, int ATpEmi, const char *AEmissao, const char *ACNPJCPF, char *sResposta, int *esTamanho) {
@@ -651,16 +617,3 @@ intptr_t NFE_DistribuicaoDFePorUltNSU(int AcUFAutor, const char *eCNPJCPF, const
     snprintf(t, sizeof t, "[DistribuicaoDFe]\nCStat=137\nXMotivo=Nenhum documento localizado\nultNSU=%s\nmaxNSU=%s\n", eultNSU ? eultNSU : "", eultNSU ? eultNSU : "");
     return answer(t, sResposta, esTamanho);
 }
-
-intptr_t NFE_ObterCertificados(char *sResposta, int *esTamanho) {
-    if (!started) return -1;
-    return answer("", sResposta, esTamanho); /* no certificate here */
-}
-
-/* The program prints its own DANFCE; the library prints nothing. */
-intptr_t NFE_Imprimir(const char *cImpressora, int nNumCopias, const char *cProtocolo, const char *bMostrarPreview, const char *cMarcaDagu, const char *bViaConsumidor, const char *bSimplificado) {
-    (void)cImpressora; (void)nNumCopias; (void)cProtocolo; (void)bMostrarPreview; (void)cMarcaDagu; (void)bViaConsumidor; (void)bSimplificado;
-    return started ? 0 : -1;
-}
-
-intptr_t NFE_ImprimirPDF(void) { return started ? 0 : -1; }
