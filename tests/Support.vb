@@ -2,6 +2,7 @@
 ' and answering the dialogs the programs open.
 Imports System.Data.SqlClient
 Imports System.IO
+Imports DalreNix
 
 Public Class Servidores
     Implements IDisposable
@@ -95,6 +96,24 @@ Public Module Dialogos
                             End Sub
         tm.Start()
     End Sub
+
+    ' Reads and closes each message the program shows (its text goes to avisos) and answers Yes to each confirmation
+    ' (its text goes to confirmacoes, when given). The timer runs until the caller disposes of it.
+    Public Function Responder(avisos As List(Of String), Optional confirmacoes As List(Of String) = Nothing) As Timer
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                For Each m In Application.OpenForms.OfType(Of frmMensagem)().Where(Function(x) x.Visible).ToList()
+                                    avisos.Add(m.LabelControl1.Text)
+                                    m.SimpleButton1.PerformClick()
+                                Next
+                                For Each c In Application.OpenForms.OfType(Of frmConfirma)().Where(Function(x) x.Visible).ToList()
+                                    confirmacoes?.Add(c.LabelControl1.Text)
+                                    c.cmdSim.PerformClick()
+                                Next
+                            End Sub
+        tm.Start()
+        Return tm
+    End Function
 
     ' Runs acao from the message loop after the current handler (and the dialog it closes) has returned.
     Public Sub Depois(acao As Action)

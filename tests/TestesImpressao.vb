@@ -72,7 +72,7 @@ Public Class TestesImpressao
     Private ReadOnly L As LojaParaImpressao, S As Servidores
     Private ReadOnly Avisos As New List(Of String)
     Private Const Registro As Integer = 1000640
-    Private ReadOnly _respostas As New Timer With {.Interval = 100}
+    Private ReadOnly _respostas As Timer
 
     Public Sub New(l As LojaParaImpressao)
         Me.L = l : S = l.S
@@ -81,17 +81,7 @@ Public Class TestesImpressao
         S.Executar("dalrenix", "update pedido_cabec set cod_status=1")
         VariaveisPublicas.wc_ipDataCenter = "127.0.0.1:" & (S.Porta + 1)
         ' The program's messages are read and closed as they come; confirmations are answered Yes.
-        AddHandler _respostas.Tick, Sub()
-                                        For Each m In Application.OpenForms.OfType(Of frmMensagem)().Where(Function(x) x.Visible).ToList()
-                                            Avisos.Add(m.LabelControl1.Text)
-                                            m.SimpleButton1.PerformClick()
-                                        Next
-                                        For Each c In Application.OpenForms.OfType(Of frmConfirma)().Where(Function(x) x.Visible).ToList()
-                                            Avisos.Add(c.LabelControl1.Text)
-                                            c.cmdSim.PerformClick()
-                                        Next
-                                    End Sub
-        _respostas.Start()
+        _respostas = Responder(Avisos, Avisos)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -216,17 +216,7 @@ Public Class TestesWeb
         Dim pedido = Novo("pedcompra", "cod_fornecedor,codigopedido,dtemissao,dtentrega,cod_status,cod_statusrecebe,qtde,recebido,saldo", fornecedor, "7001", Today, Today, 1, 2, 5, 0, 5)
         Novo("pedcompra_item", "cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,qtde,recebido,saldo,precocusto,precovenda,precocompraparcelado", pedido, 1, modelo, cor, produto, 5, 0, 5, 80, 199.9, 0)
         Dim avisos As New List(Of String), notas = -1
-        Dim respostas As New Timer With {.Interval = 100}
-        AddHandler respostas.Tick, Sub()
-                                       For Each m In Application.OpenForms.OfType(Of frmMensagem)().Where(Function(x) x.Visible).ToList()
-                                           avisos.Add(m.LabelControl1.Text)
-                                           m.SimpleButton1.PerformClick()
-                                       Next
-                                       For Each c In Application.OpenForms.OfType(Of frmConfirma)().Where(Function(x) x.Visible).ToList()
-                                           c.cmdSim.PerformClick()
-                                       Next
-                                   End Sub
-        respostas.Start()
+        Dim respostas = Responder(avisos)
         ' Caixa › Receber Mercadoria › com pedido: the order found by its number, all of it received with invoice 5678.
         AoAbrir(Of frmTipoRecebimento2)(Sub(t) t.cmdReceberPedido.PerformClick())
         AoAbrir(Of frmPedidos)(Sub(p)
