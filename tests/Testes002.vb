@@ -126,7 +126,11 @@ Public Class Testes002
     Public Sub J3_J4_login_pelo_teclado_virtual_e_a_lista_de_licencas()
         LojaAtivada()
         S.Executar("dalrenix", "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (12,10,'GERENTE',@p0,0,1,1,0)", Senhas.criptografa("4711", "0012"))
+        ' A store user (cod_loja 3, the store's code) with the same password: first by name, the one picked.
+        S.Executar("dalrenix", "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (13,40,'CAIXA LOJA',@p0,3,1,1,0)", Senhas.criptografa("4711", "0013"))
+        Dim oferecidos As New List(Of String)
         AoAbrir(Of frmTecladoVirtual)(Sub(t)
+                                          oferecidos.AddRange(t.UsuarioBindingSource.List.Cast(Of DataRowView)().Select(Function(r) r("descricao").ToString()))
                                           ' Each digit is typed with the key that shows it.
                                           For Each d In "4711"
                                               Dim tecla = Enumerable.Range(0, 5).First(Function(k) t.DsCadastros.tecladovirtual.Rows(k)("n1").ToString() = d OrElse t.DsCadastros.tecladovirtual.Rows(k)("n2").ToString() = d)
@@ -137,6 +141,8 @@ Public Class Testes002
         Dim f = Iniciar()
         Assert.False(f.IsDisposed)
         Assert.True(stUsuario.confirma)
+        Assert.Equal({"CAIXA LOJA", "GERENTE"}, oferecidos)
+        Assert.Equal(13, stUsuario.codigoultimaautorizacao)
         Assert.Equal("77", f.lblCodigoCliente.Text)
         Assert.Equal("5550001112", f.lblnlicenca.Text)
         Assert.Equal(3, f.GridView1.RowCount)

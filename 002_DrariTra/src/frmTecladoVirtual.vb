@@ -26,6 +26,7 @@ Public Class frmTecladoVirtual
         tbUsuario.Rows.Clear()
         Try
             tbControle = carrega_cadastro_padrao("controle", "", "")
+            If tbControle.Rows.Count > 0 Then stLoja.codigo = tbControle.Rows(0)("codigoloja")
             tbUsuario = carrega_usuario_nivel(stUsuario.cod_tipo_maximo, stLoja.codigo)
             If tb_Vazia(tbControle) Or tb_Vazia(tbUsuario) Then
                 erro_comum("Não foi possível carregar tabelas locais.")
