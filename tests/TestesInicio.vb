@@ -148,4 +148,35 @@ Public Class TestesInicio
         Assert.Equal({envia, envia}, {f.TimerNFCeRetornaOnLine.Enabled, f.TimerNFCeTransmiteContingencia.Enabled})
         f.Dispose()
     End Sub
+
+    ' An office station with no emitter of its own: the start logs no NFC-e error and VELMEREX's Gerar Chave (Suporte) answers.
+    <Fact>
+    Public Sub Estacao_sem_emissor_de_NFCe_gera_a_chave_no_suporte_sem_fechar_o_programa()
+        LojaAtivada(S, 3000005, "N")   ' above 2999999: VELMEREX needs no counter-password
+        S.Executar("dalrenix", "insert into loja (siglaloja,fantasia) values ('LJ1','LOJA UM')")
+        S.Executar("dalrenix", "update usuario set descricao='VELMEREX'")
+        S.Executar("dalrenix", "delete from log_transmissao")
+        Login("4711")
+        Dim f = Iniciar()
+        Dim avisos As New List(Of String), erro As Exception = Nothing, chave As String = Nothing
+        AoAbrir(Of frmSuporte)(Sub(s)
+                                   Try
+                                       s.SimpleButton8.PerformClick()
+                                   Catch ex As Exception
+                                       erro = ex
+                                   End Try
+                                   chave = s.TextEdit1.Text
+                                   s.Close()
+                               End Sub)
+        Using Responder(avisos)
+            chamar_formulario(40, 120)
+        End Using
+        Assert.Null(erro)
+        Assert.Equal("", chave)
+        Assert.Equal("Não foi possível inicializar", avisos.Last())   ' no library in this folder: the program's own answer
+        Assert.False(f.IsDisposed)
+        Assert.True(f.Visible)
+        Assert.Equal(0, S.Tabela("dalrenix", "select * from log_transmissao where evento like '%Emissor de NFC-e%'").Rows.Count)
+        f.Dispose()
+    End Sub
 End Class

@@ -192,6 +192,7 @@ Module AtualizarVersaoNFCe
     ' Carrega em stNFCe o emissor desta estação (com NFCeDetalhada, o da linha caixaestacao = estação;
     ' senão o único da loja). Com wl_ini, monta também o INI da biblioteca com certificado e CSC do emissor.
     Public Function atualizar_ini_e_variaveis(ByVal wl_ini As Boolean, ByVal wl_mensagem As Boolean) As Boolean
+        If wl_ini Then stNFCe.arquivoINI = ""
         If verificar_emissor_detalhado(wl_mensagem) = -1 Then Return False
         Dim tb As DataTable = carrega_cadastro_padrao("nfce_emissor", "codigo", "")
         If tb_Vazia(tb) Then Return falha_nfce("Não foi possível carregar o emissor de NFC-e.", wl_mensagem)
@@ -202,6 +203,8 @@ Module AtualizarVersaoNFCe
                 Exit For
             End If
         Next
+        ' Fora do caixa, a estação sem emissor não é falha: sem mensagem, volta sem registrar no log.
+        If dr Is Nothing AndAlso stLoja.tipoestacao <> 4 AndAlso Not wl_mensagem Then Return False
         If dr Is Nothing Then Return falha_nfce("Emissor de NFC-e não configurado para a estação " & stLoja.estacao & ".", wl_mensagem)
 
         With stNFCe
