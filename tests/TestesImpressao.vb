@@ -209,7 +209,7 @@ Public Class TestesImpressao
     Public Sub Etiquetas_de_duas_lojas_saem_cada_uma_no_seu_layout()
         ' Registration, label type chosen, report class and the store's de/por wording (Impressao.gerar_tabela_etiquetas).
         ' The A4 sheet (type 1) is started at its third label: two blank labels come first.
-        S.Executar("dalrenix", "insert into etiquetas (codigo,descricao,ativo,outras) values (1,'A4 3X7',1,0)")
+        S.Executar("dalrenix", "insert into etiquetas (codigo,descricao,ativo,outras) values (1,'A4 3X7',1,1)")
         For Each loja In {Tuple.Create(2073730, 2, "rptEtiquetaBloco30x95", "de R$ ", "por R$ "), Tuple.Create(2054000, 28, "rptZalbemex1", "DE R$ ", "POR R$ "), Tuple.Create(2073730, 1, "rptEtiquetaA4x3x7", "de R$ ", "por R$ ")}
             L.Retaguarda(loja.Item1)
             Dim f = Iniciar(loja.Item1)
@@ -238,6 +238,27 @@ Public Class TestesImpressao
             Assert.Equal("Confirma impressão de 2 etiquetas ?", Avisos.Last())
             f.Dispose()
         Next
+        ' Gerencial › Impressão › Outras Etiquetas › Vitrine: the same labels from the "outras" list on the A4 sheet, started at its third label.
+        Iniciar(2073730)
+        AoAbrir(Of frmImprimeEtiquetaVariado)(Sub(e)
+                                                  e.txtProduto.Text = "7891234567895"
+                                                  e.spQtd.Value = 2
+                                                  e.cmdIncluirProduto.PerformClick()
+                                                  AoAbrir(Of frmSelecionarTipoEtiqueta)(Sub(t)
+                                                                                            t.LookUpEdit1.EditValue = 1
+                                                                                            AoAbrir(Of frmEscolherEtiqueta)(Sub(x) x.SimpleButton1.PerformClick())
+                                                                                            t.cmdConfirma.PerformClick()
+                                                                                        End Sub)
+                                                  Clicar(e, e.navImprimirA4)
+                                                  ImprimirVisualizacao()
+                                                  Clicar(e, e.navSair)
+                                              End Sub)
+        chamar_formulario(20, 70, 1)
+        Assert.Equal(2, Split(Impresso("rptEtiquetaA4x3x7"), "34/39").Length - 1)
+        ' Two blank labels come first: of the sheet's first row only its third label is printed on.
+        Using p As New Drawing.Bitmap(Directory.GetFiles(Path.Combine(S.Pasta, "Relatorios"), "rptEtiquetaA4x3x7_*_p1.png").Max())
+            Assert.Equal({False, False, True}, {0, 1, 2}.Select(Function(c) Enumerable.Range(c * p.Width \ 3, p.Width \ 3).Any(Function(x) Enumerable.Range(0, p.Height \ 7).Any(Function(y) p.GetPixel(x, y).R < 128))))
+        End Using
     End Sub
 
     <Fact>

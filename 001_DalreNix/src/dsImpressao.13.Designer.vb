@@ -159,6 +159,36 @@ Partial Public Class dsImpressao
         
         Private columnmarca_modelo_norvalor As Global.System.Data.DataColumn
         
+        Private columncodigo As Global.System.Data.DataColumn
+        
+        Private columnsomarca As Global.System.Data.DataColumn
+        
+        Private columnmarca_ref_grupo As Global.System.Data.DataColumn
+        
+        Private columncor_categoria As Global.System.Data.DataColumn
+        
+        Private columncategoria As Global.System.Data.DataColumn
+        
+        Private columndata As Global.System.Data.DataColumn
+        
+        Private columnmesano As Global.System.Data.DataColumn
+        
+        Private columntamanhounico As Global.System.Data.DataColumn
+        
+        Private columntamanho As Global.System.Data.DataColumn
+        
+        Private columntamanho2 As Global.System.Data.DataColumn
+        
+        Private columnsigla As Global.System.Data.DataColumn
+        
+        Private columnlogotipo As Global.System.Data.DataColumn
+        
+        Private columnpreco_unico As Global.System.Data.DataColumn
+        
+        Private columncnpj As Global.System.Data.DataColumn
+        
+        Private columncor_completa As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
@@ -466,6 +496,21 @@ Partial Public Class dsImpressao
             Me.columnmarca_modelo_drameto = MyBase.Columns("marca_modelo_drameto")
             Me.columncor = MyBase.Columns("cor")
             Me.columnmarca_modelo_norvalor = MyBase.Columns("marca_modelo_norvalor")
+            Me.columncodigo = MyBase.Columns("codigo")
+            Me.columnsomarca = MyBase.Columns("somarca")
+            Me.columnmarca_ref_grupo = MyBase.Columns("marca_ref_grupo")
+            Me.columncor_categoria = MyBase.Columns("cor_categoria")
+            Me.columncategoria = MyBase.Columns("categoria")
+            Me.columndata = MyBase.Columns("data")
+            Me.columnmesano = MyBase.Columns("mesano")
+            Me.columntamanhounico = MyBase.Columns("tamanhounico")
+            Me.columntamanho = MyBase.Columns("tamanho")
+            Me.columntamanho2 = MyBase.Columns("tamanho2")
+            Me.columnsigla = MyBase.Columns("sigla")
+            Me.columnlogotipo = MyBase.Columns("logotipo")
+            Me.columnpreco_unico = MyBase.Columns("preco_unico")
+            Me.columncnpj = MyBase.Columns("cnpj")
+            Me.columncor_completa = MyBase.Columns("cor_completa")
         End Sub
         
     End Class
