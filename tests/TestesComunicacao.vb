@@ -24,10 +24,11 @@ Public Class TestesComunicacao
         Directory.SetCurrentDirectory(S.Pasta)
     End Sub
 
-    ' Starts the program, logs in and presses Comunicar, confirming and collecting the messages.
-    Private Shared Function Comunicar(avisos As List(Of String)) As frmIncial
+    ' Starts the program, logs in, runs antes (when given) and presses Comunicar, confirming and collecting the messages.
+    Private Shared Function Comunicar(avisos As List(Of String), Optional antes As Action = Nothing) As frmIncial
         Login("4711")
         Dim f = Iniciar()
+        antes?.Invoke()
         AoAbrir(Of frmConfirma)(Sub(c) c.cmdSim.PerformClick())
         Mensagens(avisos)
         f.cmdComunicacao.PerformClick()
@@ -48,6 +49,12 @@ Public Class TestesComunicacao
         ' And a new NFC-e emitter for it.
         S.Executar(HQ, "insert into nfce_emissor (cod_loja,caixaestacao,razaonfe,cnpj,arquivoINI) values (3,'CX1','LOJA UM LTDA','11222333000181','[NFe]')")
         S.Executar(HQ, "insert into nfce_atualiza (cod_loja) values (3)")
+        ' Cashback messages on for store 3, and the customer register's settings and lists.
+        S.Executar(HQ, "update loja set cod_tipomsg=1 where codigo=3")
+        For Each c In {"clientes_configura (codsexo,codecivil,nascimento,diames,codgrupo1,codgrupo2,fonecelular,foneres,fonecom,email,endereco,obs,descricaogrupo1,descricaogrupo2) values ('N','N','N','N','N','N','S','N','N','N','S','N','','')",
+                       "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')", "clientes_grupo1 (descricao) values ('GERAL')", "clientes_grupo2 (descricao) values ('GERAL')", "a_estado (sigla) values ('SP')"}
+            S.Executar(HQ, "insert into " & c)
+        Next
         ' The store: the same product at its old price, a till opened and a sale closed on it, both queued as the till writes them.
         S.Executar("dalrenix", "insert into loja (siglaloja,fantasia) values ('LJ1','LOJA UM')")
         S.Executar("dalrenix", "insert into modelo_cor (codigo,cod_modelo,cod_cor,cor_aux,precovenda,precovendainicial,conferido) values (1,5,2,'AZUL',99.90,99.90,'S')")
@@ -59,19 +66,33 @@ Public Class TestesComunicacao
         S.Executar("dalrenix", "insert into venda_item (cod_venda,cod_produto,qtde,precopadrao,desconto_v,precoliquido,precototal,operacao,retornobanca,usouatacado) values (1,1,2,99.90,0,99.90,199.80,'S',0,0)")
         S.Executar("dalrenix", "insert into venda_financeiro (cod_venda,cod_vendapagto,valor,parcelas,NSU,TEF,codbandeira) values (1,1,199.80,1,'',0,'')")
         S.Executar("dalrenix", "insert into venda_fila (tiporegistro,chave) values (3,1)")
+        ' The sale is to the customer registered below, by her CPF.
+        S.Executar("dalrenix", "update venda_cabec set cpfcnpj='111.444.777-35'")
         S.Executar("dalrenix", "delete from log_transmissao")
         ' A new store starts paused; this one has had its exchange released.
         S.Executar("dalrenix", "update parametros set pausa_comunicacao='N'")
 
         Dim avisos As New List(Of String)
-        Dim f = Comunicar(avisos)
+        ' Before the exchange, Cadastro de Clientes registers her.
+        Dim f = Comunicar(avisos, Sub()
+                                      AoAbrir(Of frmCadastroCliente)(Sub(c)
+                                                                         c.txtCPF.Text = "111.444.777-35"
+                                                                         c.cmdAvancar.PerformClick()
+                                                                         c.txtNome.Text = "JOANA PEREIRA LIMA"
+                                                                         Mensagens(avisos)
+                                                                         TestesWeb.Clicar(c, c.navAtualizar)
+                                                                         c.Dispose()
+                                                                     End Sub)
+                                      chamada_formularios.chamar_formulario(0, 30)
+                                  End Sub)
         f.Dispose()
-        Assert.Equal({"Comunicação efetuada com sucesso."}, avisos)
+        Assert.Equal({"Cadastro efetuado com sucesso.", "Comunicação efetuada com sucesso."}, avisos)
         ' Up: the till and the sale reached head office and left the queue.
         Dim venda = S.Tabela(HQ, "select * from venda_cabec").Rows.Cast(Of DataRow).Single()
         Assert.Equal(3, CInt(venda("cod_loja")))
         Assert.Equal(199.8D, CDec(venda("vlliquido")))
         Assert.Equal(41, CInt(venda("pedido")))
+        Assert.Equal(S.Tabela(HQ, "select codigo from clientes where cpf='111.444.777-35'").Rows(0)(0), venda("codcliente"))
         ' The sale went up after its till and points at the till's head-office key.
         Dim caixa = S.Tabela("dalrenix", "select chaveretaguarda from venda_caixa where codigo=1").Rows(0)(0)
         Assert.NotEqual(0, CInt(caixa))

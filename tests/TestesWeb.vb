@@ -80,7 +80,7 @@ Public Class TestesWeb
     End Function
 
     ' Clicks a navigation or tile item of a form as a user does: the button the stand-in shows for it.
-    Private Shared Sub Clicar(f As Control, item As Object)
+    Friend Shared Sub Clicar(f As Control, item As Object)
         For Each c As Control In f.Controls
             If TypeOf c Is Button AndAlso (c.Tag Is item OrElse (TypeOf item Is DevExpress.XtraNavBar.NavBarItem AndAlso c.Text = item.Caption.Replace("&", "&&"))) Then CType(c, Button).PerformClick() : Return
             Clicar(c, item)

@@ -220,7 +220,7 @@ create table clientes (
     cod_lojacadastro int,
     obs varchar(max),
     cod_usuariocadastro int,
-    bloqueiosms bit,
+    bloqueiosms bit default 0,
     exclusaoLGPD bit default 0,
     rg_numero varchar(20),
     rg_data date,
