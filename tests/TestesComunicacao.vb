@@ -79,6 +79,7 @@ Public Class TestesComunicacao
                                                                          c.txtCPF.Text = "111.444.777-35"
                                                                          c.cmdAvancar.PerformClick()
                                                                          c.txtNome.Text = "JOANA PEREIRA LIMA"
+                                                                         c.txtFoneCel.Text = "(11) 98765-4321"
                                                                          Mensagens(avisos)
                                                                          TestesWeb.Clicar(c, c.navAtualizar)
                                                                          c.Dispose()

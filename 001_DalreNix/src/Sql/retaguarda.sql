@@ -172,8 +172,8 @@ create table cb_parametros (
     validadediasreativado int,
     considerarvendadesconto varchar(100),
     percentualmin decimal(10,2),
-    permitirparafuncionario varchar(100),
-    validadedias varchar(100),
+    permitirparafuncionario bit,
+    validadedias int,
     vlcashmin decimal(10,2),
     vlvendamin decimal(10,2)
 )
@@ -2334,7 +2334,7 @@ GO
 insert into parametros (estoque_geral,diavale,maxparcelasvale,extensaovale,ImpComprovanteFunc,margem_recebimento,customediaponderada,nomerede,oportunidade_markup,tiporecebimentocompra,LancaPagarConciliacao,sacoladias,controle_pontos,sms_api,versaoloja,link_atualizacao,stringcodigostef,recebimentocompleto,tipoentradaCD,restricao_consulta_loja,BuscaClienteNome,tipofotoproduto,diascupomtroca,TransfCaixaMesmoDia,margem_modelocor) values (0,0,0,0,0,0,0,'',0,0,'N',0,0,0,'','','','N',0,0,'N',0,0,'N',0)
 GO
 
-insert into cb_parametros (permiteparcial,UtilizacaoMultipla,diasvencidoreativa,liberausomesmodia,usuario,senha,enviosmslocal,percentualminreativado,canalpadrao,validadediasreativado,considerarvendadesconto,percentualmin,permitirparafuncionario,validadedias,vlcashmin,vlvendamin) values (0,0,0,0,'','',0,0,0,0,'',0,'','',0,0)
+insert into cb_parametros (permiteparcial,UtilizacaoMultipla,diasvencidoreativa,liberausomesmodia,usuario,senha,enviosmslocal,percentualminreativado,canalpadrao,validadediasreativado,considerarvendadesconto,percentualmin,permitirparafuncionario,validadedias,vlcashmin,vlvendamin) values (0,0,0,0,'','',0,0,0,0,'',0,0,0,0,0)
 GO
 
 insert into cred_parametros (vlmulta,imppagtolojaseparado,vliniciocontagem,vldiasmulta) values (0,0,0,0)
