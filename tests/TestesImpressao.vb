@@ -376,6 +376,8 @@ Public Class TestesImpressao
             Assert.Contains(t, via)
         Next
         ' Ferramentas › TEF: SiTef's administrative menu cancels that payment by its NSU.
+        Dim vias = Function() Directory.GetFiles(Path.Combine(S.Pasta, "Relatorios"), "rptTEFComprovante_*.txt").OrderBy(Function(x) x).ToList()
+        Dim antes = vias().Count
         Dim opcoes As String = Nothing
         AoAbrir(Of frmAdmTEFVelmerex)(Sub(a)
                                           AoAbrir(Of frmTEF_Opcoes)(Sub(m)
@@ -392,6 +394,8 @@ Public Class TestesImpressao
                                       End Sub)
         chamar_formulario(10, 92)
         Assert.Contains("Cancelamento", opcoes)
+        ' Each receipt once: the customer's, then the store's.
+        Assert.Equal({"VIA CLIENTE", "VIA ESTABELECIMENTO"}, vias().Skip(antes).Select(Function(x) If(File.ReadAllText(x).Contains("VIA CLIENTE"), "VIA CLIENTE", "VIA ESTABELECIMENTO")))
         via = Impresso("rptTEFComprovante")
         For Each t In {"VIA ESTABELECIMENTO", "CANCELAMENTO", "VALOR R$ 50,00", "NSU " & nsu, "TRANSACAO CANCELADA"}
             Assert.Contains(t, via)

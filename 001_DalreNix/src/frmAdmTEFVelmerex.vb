@@ -32,14 +32,10 @@ Public Class frmAdmTEFVelmerex
         Dim resultado As Boolean = False
         Select Case stTEF.wn_tipoadm
             Case 1
-                ' Receipts are printed only when the transaction call returns True.
                 resultado = TEFClasse.TEF_recebervalor(110, 0)
             Case 2
                 resultado = TEFClasse.TEF_recebervalor(310, 0)
         End Select
-        If resultado = True Then
-            ImprimirCupomEmSuaImpressoraNaoFiscal()
-        End If
 
 
     End Sub
