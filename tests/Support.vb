@@ -125,4 +125,14 @@ Public Module Dialogos
                             End Sub
         tm.Start()
     End Sub
+
+    ' Clicks a navigation or tile item of a form as a user does: the button the stand-in shows for it.
+    Public Sub Clicar(raiz As Control, item As Object)
+        Dim nav = TryCast(item, DevExpress.XtraNavBar.NavBarItem)
+        Botoes(raiz).First(Function(b) b.Tag Is item OrElse (nav IsNot Nothing AndAlso b.Text = nav.Caption.Replace("&", "&&"))).PerformClick()
+    End Sub
+
+    Private Function Botoes(c As Control) As IEnumerable(Of Button)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {DirectCast(x, Button)}, Botoes(x)))
+    End Function
 End Module

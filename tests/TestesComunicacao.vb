@@ -51,8 +51,7 @@ Public Class TestesComunicacao
         S.Executar(HQ, "insert into nfce_atualiza (cod_loja) values (3)")
         ' Cashback messages on for store 3, and the customer register's settings and lists.
         S.Executar(HQ, "update loja set cod_tipomsg=1 where codigo=3")
-        For Each c In {"clientes_configura (codsexo,codecivil,nascimento,diames,codgrupo1,codgrupo2,fonecelular,foneres,fonecom,email,endereco,obs,descricaogrupo1,descricaogrupo2) values ('N','N','N','N','N','N','S','N','N','N','S','N','','')",
-                       "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')", "clientes_grupo1 (descricao) values ('GERAL')", "clientes_grupo2 (descricao) values ('GERAL')", "a_estado (sigla) values ('SP')"}
+        For Each c In Retaguarda.CadastroDeClientes
             S.Executar(HQ, "insert into " & c)
         Next
         ' The store: the same product at its old price, a till opened and a sale closed on it, both queued as the till writes them.
@@ -81,7 +80,7 @@ Public Class TestesComunicacao
                                                                          c.txtNome.Text = "JOANA PEREIRA LIMA"
                                                                          c.txtFoneCel.Text = "(11) 98765-4321"
                                                                          Mensagens(avisos)
-                                                                         TestesWeb.Clicar(c, c.navAtualizar)
+                                                                         Clicar(c, c.navAtualizar)
                                                                          c.Dispose()
                                                                      End Sub)
                                       chamada_formularios.chamar_formulario(0, 30)

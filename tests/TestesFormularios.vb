@@ -83,16 +83,6 @@ Public Class TestesFormularios
         Assert.Empty(Application.OpenForms.OfType(Of frmAguardando)())
     End Sub
 
-    ' A tile or a navigation-bar item is clicked through the button that shows it.
-    Private Shared Sub Clicar(c As Control, item As ComponentModel.Component)
-        Botao(c, Function(b) b.Tag Is item OrElse (TypeOf item Is DevExpress.XtraNavBar.NavBarItem AndAlso b.Text = CType(item, DevExpress.XtraNavBar.NavBarItem).Caption)).PerformClick()
-    End Sub
-
-    Private Shared Function Botao(c As Control, p As Func(Of Button, Boolean)) As Button
-        If TypeOf c Is Button AndAlso p(c) Then Return c
-        Return c.Controls.Cast(Of Control)().Select(Function(x) Botao(x, p)).FirstOrDefault(Function(x) x IsNot Nothing)
-    End Function
-
     ' The rows a grid shows, the given columns joined by spaces.
     Private Shared Function Linhas(g As DevExpress.XtraGrid.Views.Grid.GridView, ParamArray colunas() As String) As String()
         Return Enumerable.Range(0, g.RowCount).Select(Function(i) String.Join(" ", colunas.Select(Function(c) g.GetRowCellValue(i, c) & ""))).ToArray()

@@ -112,17 +112,6 @@ Public Class TestesImpressao
         Return f
     End Function
 
-    ' Clicks the on-screen button the stand-in shows for a nav link or a tile.
-    Private Shared Sub Clicar(raiz As Control, item As Object)
-        Dim nav = TryCast(item, DevExpress.XtraNavBar.NavBarItem)
-        Dim b = Botoes(raiz).First(Function(x) x.Tag Is item OrElse (nav IsNot Nothing AndAlso x.Text = nav.Caption.Replace("&", "&&")))
-        b.PerformClick()
-    End Sub
-
-    Private Shared Function Botoes(c As Control) As IEnumerable(Of Button)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Button, {DirectCast(x, Button)}, Botoes(x)))
-    End Function
-
     ' Picks order codigo in the order look-up the program opens next (Selecionar, or Imprimir for a print).
     Private Shared Sub EscolherPedido(codigo As Integer, Optional imprimir As Boolean = False)
         AoAbrir(Of frmConsultaPedidoCliente)(Sub(c)
@@ -205,6 +194,24 @@ Public Class TestesImpressao
         Assert.False(Directory.Exists(Path.Combine(S.Pasta, "Relatorios")))
     End Sub
 
+    ' The label screen the program opens next prints two labels of one product on the label type chosen (the A4 sheet, type 1,
+    ' from its third label).
+    Private Shared Sub Imprimir(tipo As Integer)
+        AoAbrir(Of frmImprimeEtiquetaVariado)(Sub(e)
+                                                  e.txtProduto.Text = "7891234567895"
+                                                  e.spQtd.Value = 2
+                                                  e.cmdIncluirProduto.PerformClick()
+                                                  AoAbrir(Of frmSelecionarTipoEtiqueta)(Sub(t)
+                                                                                            t.LookUpEdit1.EditValue = tipo
+                                                                                            If tipo = 1 Then AoAbrir(Of frmEscolherEtiqueta)(Sub(x) x.SimpleButton1.PerformClick())
+                                                                                            t.cmdConfirma.PerformClick()
+                                                                                        End Sub)
+                                                  Clicar(e, e.navImprimirA4)
+                                                  ImprimirVisualizacao()
+                                                  Clicar(e, e.navSair)
+                                              End Sub)
+    End Sub
+
     <Fact>
     Public Sub Etiquetas_de_duas_lojas_saem_cada_uma_no_seu_layout()
         ' Registration, label type chosen, report class and the store's de/por wording (Impressao.gerar_tabela_etiquetas).
@@ -213,20 +220,8 @@ Public Class TestesImpressao
         For Each loja In {Tuple.Create(2073730, 2, "rptEtiquetaBloco30x95", "de R$ ", "por R$ "), Tuple.Create(2054000, 28, "rptZalbemex1", "DE R$ ", "POR R$ "), Tuple.Create(2073730, 1, "rptEtiquetaA4x3x7", "de R$ ", "por R$ ")}
             L.Retaguarda(loja.Item1)
             Dim f = Iniciar(loja.Item1)
-            ' Gerencial › Impressão › Etiquetas de Produtos: two labels of one product, the store's layout chosen.
-            AoAbrir(Of frmImprimeEtiquetaVariado)(Sub(e)
-                                                      e.txtProduto.Text = "7891234567895"
-                                                      e.spQtd.Value = 2
-                                                      e.cmdIncluirProduto.PerformClick()
-                                                      AoAbrir(Of frmSelecionarTipoEtiqueta)(Sub(t)
-                                                                                                t.LookUpEdit1.EditValue = loja.Item2
-                                                                                                If loja.Item2 = 1 Then AoAbrir(Of frmEscolherEtiqueta)(Sub(x) x.SimpleButton1.PerformClick())
-                                                                                                t.cmdConfirma.PerformClick()
-                                                                                            End Sub)
-                                                      Clicar(e, e.navImprimirA4)
-                                                      ImprimirVisualizacao()
-                                                      Clicar(e, e.navSair)
-                                                  End Sub)
+            ' Gerencial › Impressão › Etiquetas de Produtos: the store's layout chosen.
+            Imprimir(loja.Item2)
             chamar_formulario(20, 60)
             Dim etiquetas = Impresso(loja.Item3)
             For Each t In {"LJ7", "AURORA 220", "SOLARIS", loja.Item4 & Format(120, "n2"), loja.Item5 & Format(89.9, "n2")}
@@ -240,19 +235,7 @@ Public Class TestesImpressao
         Next
         ' Gerencial › Impressão › Outras Etiquetas › Vitrine: the same labels from the "outras" list on the A4 sheet, started at its third label.
         Iniciar(2073730)
-        AoAbrir(Of frmImprimeEtiquetaVariado)(Sub(e)
-                                                  e.txtProduto.Text = "7891234567895"
-                                                  e.spQtd.Value = 2
-                                                  e.cmdIncluirProduto.PerformClick()
-                                                  AoAbrir(Of frmSelecionarTipoEtiqueta)(Sub(t)
-                                                                                            t.LookUpEdit1.EditValue = 1
-                                                                                            AoAbrir(Of frmEscolherEtiqueta)(Sub(x) x.SimpleButton1.PerformClick())
-                                                                                            t.cmdConfirma.PerformClick()
-                                                                                        End Sub)
-                                                  Clicar(e, e.navImprimirA4)
-                                                  ImprimirVisualizacao()
-                                                  Clicar(e, e.navSair)
-                                              End Sub)
+        Imprimir(1)
         chamar_formulario(20, 70, 1)
         Assert.Equal(2, Split(Impresso("rptEtiquetaA4x3x7"), "34/39").Length - 1)
         ' Two blank labels come first: of the sheet's first row only its third label is printed on.

@@ -10,13 +10,15 @@ Public Class Retaguarda
     Public Const Registro As Integer = 1000640, Banco As String = "DB1000640"
     Public ReadOnly L As New BancoDaLoja(), S As Servidores = L.S, Log As String = Environment.GetEnvironmentVariable("WEBAPIS_LOG")
     Private ReadOnly _apis As Process
+    ' The head-office rows the customer register reads: its settings and the first row of each list.
+    Public Shared ReadOnly CadastroDeClientes As String() = {"a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')",
+                       "clientes_configura (codsexo,codecivil,nascimento,diames,codgrupo1,codgrupo2,fonecelular,foneres,fonecom,email,endereco,obs,descricaogrupo1,descricaogrupo2) values ('N','N','N','N','N','N','S','N','N','N','S','N','','')",
+                       "clientes_grupo1 (descricao) values ('GERAL')", "clientes_grupo2 (descricao) values ('GERAL')", "a_estado (sigla) values ('SP')"}
 
     Public Sub New()
         S.CriarRetaguarda(Banco)
         ' The head office's stores (codes 1 and 2) and the customer register's settings and lists.
-        For Each c In {"loja (fantasia,ativo,siglaloja,usaestoquemp) values ('CENTRO',1,'CEN',0)", "loja (fantasia,ativo,siglaloja,usaestoquemp) values ('NORTE',1,'NOR',0)", "a_sexo (descricao) values ('FEMININO')", "a_ecivil (descricao) values ('SOLTEIRO')",
-                       "clientes_configura (codsexo,codecivil,nascimento,diames,codgrupo1,codgrupo2,fonecelular,foneres,fonecom,email,endereco,obs,descricaogrupo1,descricaogrupo2) values ('N','N','N','N','N','N','S','N','N','N','S','N','','')",
-                       "clientes_grupo1 (descricao) values ('GERAL')", "clientes_grupo2 (descricao) values ('GERAL')", "a_estado (sigla) values ('SP')", "a_estado (sigla) values ('RJ')"}
+        For Each c In {"loja (fantasia,ativo,siglaloja,usaestoquemp) values ('CENTRO',1,'CEN',0)", "loja (fantasia,ativo,siglaloja,usaestoquemp) values ('NORTE',1,'NOR',0)"}.Concat(CadastroDeClientes).Concat({"a_estado (sigla) values ('RJ')"})
             S.Executar(Banco, "insert into " & c)
         Next
         If String.IsNullOrEmpty(Log) Then
@@ -78,14 +80,6 @@ Public Class TestesWeb
                    "'(11) 98888-7777','','','','',@p2,1,0)", nome, cpf, Today)
         Return S.Tabela(Retaguarda.Banco, "select codigo from clientes where cpf=@p0", cpf).Rows(0)(0)
     End Function
-
-    ' Clicks a navigation or tile item of a form as a user does: the button the stand-in shows for it.
-    Friend Shared Sub Clicar(f As Control, item As Object)
-        For Each c As Control In f.Controls
-            If TypeOf c Is Button AndAlso (c.Tag Is item OrElse (TypeOf item Is DevExpress.XtraNavBar.NavBarItem AndAlso c.Text = item.Caption.Replace("&", "&&"))) Then CType(c, Button).PerformClick() : Return
-            Clicar(c, item)
-        Next
-    End Sub
 
     <Fact>
     Public Sub J1_cadastro_de_cliente_busca_o_CEP_preenche_o_endereco_e_o_grava()
