@@ -348,6 +348,25 @@ Public Class TestesImpressao
     End Sub
 
     <Fact>
+    Public Sub Pagamento_da_Fatura_recusado_sem_cartao_configurado_abre_de_novo_quando_a_retaguarda_o_configura()
+        L.Retaguarda(Registro)
+        S.Executar("DB" & Registro, "delete from rpe_parametros")
+        Iniciar(Registro, "S")
+        ' Cartão › Pagamento da Fatura: refused in its Load while head office has no card parameters.
+        chamar_formulario(10, 66, 3)
+        Assert.Contains("Cartão não configurado.", Avisos)
+        ' Once head office has them, the same menu item in the same run opens the form again, and it stays open.
+        S.Executar("DB" & Registro, "insert into rpe_parametros (dns,rpe_u,rpe_p,rpe_b) values ('http://127.0.0.1:8732/','loja','rpe123','')")
+        Dim aberto As String = Nothing
+        AoAbrir(Of frmAdmTEFVelmerex)(Sub(a) Depois(Sub()
+                                                        aberto = a.Text & If(a.Visible, "", " fechado")
+                                                        a.SimpleButton2.PerformClick()
+                                                    End Sub))
+        chamar_formulario(10, 66, 3)
+        Assert.Equal("Pagamento de Fatura do Cartão", aberto)
+    End Sub
+
+    <Fact>
     Public Sub Cartao_pelo_TEF_aprovado_no_SiTef_grava_o_NSU_imprime_o_comprovante_e_o_menu_do_SiTef_o_cancela()
         Iniciar(Registro, "S")
         ' Caixa › Outras Operações › Recebimento of 50,00 paid by credit card through TEF (SiTef), then saved.

@@ -58,16 +58,18 @@ Namespace DevExpress.XtraEditors
             Finally
                 _carregando = False
             End Try
-            If _fechar Then BeginInvoke(New MethodInvoker(AddressOf Close))
+            If _fechar Then BeginInvoke(New MethodInvoker(AddressOf Dispose))
         End Sub
 
         ' WinForms on Mono can't dispose a form inside its own Load, nor end a modal loop by Dispose:
-        ' the first closes the form once Load returns, the second closes it before disposing.
+        ' the first disposes the form once Load returns (so a default instance is made anew at its next
+        ' call), the second closes it before disposing.
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing AndAlso _carregando Then
                 _fechar = True
                 Return
             End If
+            _fechar = False
             If disposing AndAlso Modal AndAlso Visible Then Close()
             MyBase.Dispose(disposing)
         End Sub
