@@ -463,8 +463,22 @@ namespace DalreNix
                 DataSet dataSet = new DataSet();
                 
                 Rotinas.exibir_aguardando();
-                dataSet.ReadXml(lblArquivo.Text);
+                try
+                {
+                    dataSet.ReadXml(lblArquivo.Text);
+                }
+                catch (Exception)
+                {
+                    Rotinas.fechar_aguardando();
+                    Rotinas.mensagem("Atenção!", "Arquivo XML inválido.");
+                    return;
+                }
                 Rotinas.fechar_aguardando();
+                if (!dataSet.Tables.Contains("loja") || dataSet.Tables["loja"].Rows.Count == 0)
+                {
+                    Rotinas.mensagem("Atenção!", "Arquivo XML inválido.");
+                    return;
+                }
                 if (Operators.ConditionalCompareObjectNotEqual(VariaveisPublicas.stLoja.sigla, dataSet.Tables["loja"].Rows[0]["siglaloja"], false))
                 {
                     Rotinas.mensagem("Atenção!", "Este arquivo não foi gerado para esta loja.");
