@@ -298,7 +298,7 @@ Public Class TestesImpressao
         S.Executar("dalrenix", "update pedido_cabec set cod_status=2 where codigo=501")
         ' Caixa › Movimento do Caixa: the manager cancels the sale (Cancelar Operação).
         AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
-                                               m.GridView1.FocusedRowHandle = 0
+                                               m.GridView1.FocusedRowHandle = Enumerable.Range(0, m.GridView1.RowCount).First(Function(r) m.GridView1.GetRowCellValue(r, "codigo") = 90)
                                                AoAbrir(Of frmTecladoVirtual)(Sub(t)
                                                                                  t.LookUpEdit1.EditValue = 12
                                                                                  t.txtSenha.Text = "4711"
