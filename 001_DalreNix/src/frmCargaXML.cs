@@ -485,25 +485,25 @@ namespace DalreNix
                     return;
                 }
             }
-            bool flag2 = true;
-            bool flag3 = true;
+            bool tabelasApagadas = true;
+            bool tabelasAtualizadas = true;
             if (Rotinas.confirma("Carga Completa XML", "Confirma carga completa do banco de dados ?"))
             {
                 VariaveisPublicas.stLoja.emcomunicacao = true;
                 Rotinas.exibir_aguardando();
-                flag2 = RotinasComunicacao.apagar_tabelas_locais();
-                if (flag2)
+                tabelasApagadas = RotinasComunicacao.apagar_tabelas_locais();
+                if (tabelasApagadas)
                 {
-                    flag3 = RotinasComunicacao.atualizacao_tabelas_servidor(true, lblArquivo.Text);
+                    tabelasAtualizadas = RotinasComunicacao.atualizacao_tabelas_servidor(true, lblArquivo.Text);
                 }
                 Rotinas.fechar_aguardando();
                 VariaveisPublicas.stLoja.emcomunicacao = false;
-                if (!flag2)
+                if (!tabelasApagadas)
                 {
                     Rotinas.erro_comum("Não foi possível deletar as tabelas locais.");
                     return;
                 }
-                if (!flag3)
+                if (!tabelasAtualizadas)
                 {
                     Rotinas.erro_comum("Não foi possível fazer a atualização das tabelas.");
                 }
