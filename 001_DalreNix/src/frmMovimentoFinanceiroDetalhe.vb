@@ -17,19 +17,19 @@ Public Class frmMovimentoFinanceiroDetalhe
             Exit Sub
         End If
 
-        Dim wc As String = "Lançamento nº " & wn_codigo & "   Data: " & Format(dr("data"), "d") & " " & dr("hora") &
+        Dim wc_cabecalho As String = "Lançamento nº " & wn_codigo & "   Data: " & Format(dr("data"), "d") & " " & dr("hora") &
             "   Estação: " & dr("cod_estacao") & vbNewLine &
             "Operação: " & find_dataset(frmMovimentoFinanceiro.tbVendaTipo, "codigo", "descricao", dr("cod_vendatipo"))
-        If tbMov.Rows.Count <> 0 Then wc &= " - " & Trim(tbMov.Rows(0)("descricao"))
-        If dr("cod_pedido") <> 0 Then wc &= "   Pedido nº " & dr("cod_pedido")
-        If tbVendedor.Rows.Count <> 0 Then wc &= "   Vendedor: " & Trim(tbVendedor.Rows(0)("descricao"))
-        wc &= vbNewLine & "Cliente: " & Trim(dr("cliente") & "") & "   CPF/CNPJ: " & Trim(dr("cpfcnpj") & "") & vbNewLine &
+        If tbMov.Rows.Count <> 0 Then wc_cabecalho &= " - " & Trim(tbMov.Rows(0)("descricao"))
+        If dr("cod_pedido") <> 0 Then wc_cabecalho &= "   Pedido nº " & dr("cod_pedido")
+        If tbVendedor.Rows.Count <> 0 Then wc_cabecalho &= "   Vendedor: " & Trim(tbVendedor.Rows(0)("descricao"))
+        wc_cabecalho &= vbNewLine & "Cliente: " & Trim(dr("cliente") & "") & "   CPF/CNPJ: " & Trim(dr("cpfcnpj") & "") & vbNewLine &
             "Desconto: R$ " & Format(dr("vldesconto"), "n2") & "   Valor: R$ " & Format(dr("vlliquido"), "n2") &
             "   Status: " & IIf(dr("cod_status") = 3, "CANCELADO", "EMITIDO")
-        If dr("cod_status") = 3 And Not IsDBNull(dr("dtcancela")) Then wc &= " em " & Format(dr("dtcancela"), "d") & " " & dr("hrcancela") & " - " & Trim(dr("motivocancela") & "")
-        If Trim(dr("sat_chaveacesso") & "") <> "" Then wc &= vbNewLine & "NFC-e: " & dr("sat_chaveacesso")
-        If Trim(dr("obs") & "") <> "" Then wc &= vbNewLine & "Obs.: " & Trim(dr("obs"))
-        lblCabecalho.Text = wc
+        If dr("cod_status") = 3 And Not IsDBNull(dr("dtcancela")) Then wc_cabecalho &= " em " & Format(dr("dtcancela"), "d") & " " & dr("hrcancela") & " - " & Trim(dr("motivocancela") & "")
+        If Trim(dr("sat_chaveacesso") & "") <> "" Then wc_cabecalho &= vbNewLine & "NFC-e: " & dr("sat_chaveacesso")
+        If Trim(dr("obs") & "") <> "" Then wc_cabecalho &= vbNewLine & "Obs.: " & Trim(dr("obs"))
+        lblCabecalho.Text = wc_cabecalho
         dr = Nothing
 
         GridControl1.DataSource = tbItens
