@@ -13,16 +13,16 @@ Public Class frmResumoVendasMovimento
         tbTipo.Columns.Add("descricao", GetType(String))
         tbTipo.Columns.Add("qtde", GetType(Integer))
         tbTipo.Columns.Add("valor", GetType(Decimal))
-        For Each dt As DataRow In frmMovimentoFinanceiro.tbVendaTipo.Rows
+        For Each drTipo As DataRow In frmMovimentoFinanceiro.tbVendaTipo.Rows
             Dim wn_qtde As Integer = 0
             Dim wn_valor As Decimal = 0
             For Each dr As DataRow In frmMovimentoFinanceiro.tbMovimento.Rows
-                If dr("cod_status") = 2 And dr("cod_vendatipo") = dt("codigo") Then
+                If dr("cod_status") = 2 And dr("cod_vendatipo") = drTipo("codigo") Then
                     wn_qtde += 1
                     wn_valor += dr("vlliquido")
                 End If
             Next
-            If wn_qtde <> 0 Then tbTipo.Rows.Add(dt("descricao"), wn_qtde, wn_valor)
+            If wn_qtde <> 0 Then tbTipo.Rows.Add(drTipo("descricao"), wn_qtde, wn_valor)
         Next
 
         Dim tbForma As New DataTable
