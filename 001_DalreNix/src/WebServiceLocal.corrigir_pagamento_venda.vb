@@ -34,25 +34,25 @@ Partial Module WebServiceLocal
             comando_venda(cm, "delete from venda_parcelas where cod_venda=@p0", wn_chaveretaguarda)
             comando_venda(cm, "delete from venda_financeiro where cod_origem=@p0 and cod_tipo<=3", wn_chaveretaguarda)
 
-            For Each fr As DataRow In tbFormas.Rows
+            For Each drForma As DataRow In tbFormas.Rows
                 comando_venda(cm, "insert into venda_financeiro (cod_origem,cod_pagto,valor,parcelas,cod_tipo,cod_movimento,data,cod_loja,NSU,TEF,codbandeira,cod_chavevenda,cod_chaveoperacao) values (@p0,@p1,@p2,@p3,@p4,null,@p5,@p6,@p7,@p8,@p9,@p0,null)",
-                              wn_chaveretaguarda, fr("cod_vendapagto"), fr("valor"), fr("qtde"), wn_codvendatipo, wd_datafinanceiro, wn_codigoloja, fr("NSU"), fr("TEF"), fr("codbandeira"))
+                              wn_chaveretaguarda, drForma("cod_vendapagto"), drForma("valor"), drForma("qtde"), wn_codvendatipo, wd_datafinanceiro, wn_codigoloja, drForma("NSU"), drForma("TEF"), drForma("codbandeira"))
 
                 ' The store's own instalment table wins over the general one.
-                Dim tbRegra As DataTable = tabela_venda(cm, "select periodicidade,controleativo,taxa,tabeladiferenciada,antecipar from venda_pagto inner join venda_pagtoparcelasloja on venda_pagto.codigo=venda_pagtoparcelasloja.cod_vendapagto where venda_pagtoparcelasloja.cod_loja=@p0 and venda_pagto.codigo=@p1 and qtdparcelas=@p2", wn_codigoloja, fr("cod_vendapagto"), fr("qtde"))
+                Dim tbRegra As DataTable = tabela_venda(cm, "select periodicidade,controleativo,taxa,tabeladiferenciada,antecipar from venda_pagto inner join venda_pagtoparcelasloja on venda_pagto.codigo=venda_pagtoparcelasloja.cod_vendapagto where venda_pagtoparcelasloja.cod_loja=@p0 and venda_pagto.codigo=@p1 and qtdparcelas=@p2", wn_codigoloja, drForma("cod_vendapagto"), drForma("qtde"))
                 If tbRegra.Rows.Count = 0 Then
-                    tbRegra = tabela_venda(cm, "select periodicidade,controleativo,taxa,tabeladiferenciada,antecipar from venda_pagto inner join venda_pagtoparcelas on venda_pagto.codigo=venda_pagtoparcelas.cod_vendapagto where venda_pagto.codigo=@p0 and qtdparcelas=@p1", fr("cod_vendapagto"), fr("qtde"))
+                    tbRegra = tabela_venda(cm, "select periodicidade,controleativo,taxa,tabeladiferenciada,antecipar from venda_pagto inner join venda_pagtoparcelas on venda_pagto.codigo=venda_pagtoparcelas.cod_vendapagto where venda_pagto.codigo=@p0 and qtdparcelas=@p1", drForma("cod_vendapagto"), drForma("qtde"))
                 End If
                 If tbRegra.Rows.Count = 0 OrElse tbRegra.Rows(0)("controleativo") = False Then Continue For
 
-                Dim rg As DataRow = tbRegra.Rows(0)
-                Dim wn_taxa As Single = rg("taxa")
+                Dim drRegra As DataRow = tbRegra.Rows(0)
+                Dim wn_taxa As Single = drRegra("taxa")
                 ' First due date: financial date + periodicidade (0), the 7th/15th/22nd/30th of the
                 ' next month by the day's band (1), or the financial date itself.
                 Dim wd_base As Date = wd_datafinanceiro
-                If rg("tabeladiferenciada") = 0 Then
-                    wd_base = wd_datafinanceiro.AddDays(rg("periodicidade"))
-                ElseIf rg("tabeladiferenciada") = 1 Then
+                If drRegra("tabeladiferenciada") = 0 Then
+                    wd_base = wd_datafinanceiro.AddDays(drRegra("periodicidade"))
+                ElseIf drRegra("tabeladiferenciada") = 1 Then
                     Dim wd_mes As Date = wd_datafinanceiro.AddMonths(1)
                     Dim wn_dia As Integer = wd_datafinanceiro.Day
                     wn_dia = If(wn_dia <= 7, 7, If(wn_dia <= 15, 15, If(wn_dia <= 22, 22, 30)))
@@ -60,19 +60,19 @@ Partial Module WebServiceLocal
                 End If
 
                 Dim wn_codfinanceiro As Integer = CInt(comando_venda(cm, "select top 1 codigo from venda_financeiro where cod_tipo=@p0 and cod_origem=@p1 order by codigo desc", wn_codvendatipo, wn_chaveretaguarda))
-                Dim wo_conta As Object = comando_venda(cm, "select cod_conta from cp_contacorrenteconcilia where cod_loja=@p0 and cod_vendapagto=@p1", wn_codigoloja, fr("cod_vendapagto"))
+                Dim wo_conta As Object = comando_venda(cm, "select cod_conta from cp_contacorrenteconcilia where cod_loja=@p0 and cod_vendapagto=@p1", wn_codigoloja, drForma("cod_vendapagto"))
                 If wo_conta Is Nothing Then wo_conta = DBNull.Value
 
                 ' Advance ("antecipar") turns the whole amount into one instalment.
-                Dim wn_parcelas As Integer = If(rg("antecipar"), 1, CInt(fr("qtde")))
+                Dim wn_parcelas As Integer = If(drRegra("antecipar"), 1, CInt(drForma("qtde")))
                 Dim wn_somadias As Integer = 0
                 For j As Integer = 1 To wn_parcelas
-                    Dim wd_venc As Date = If(rg("antecipar"), wd_base, wd_base.AddDays(rg("periodicidade") * (j - 1)))
+                    Dim wd_venc As Date = If(drRegra("antecipar"), wd_base, wd_base.AddDays(drRegra("periodicidade") * (j - 1)))
                     If wd_venc.DayOfWeek = DayOfWeek.Saturday Then wd_venc = wd_venc.AddDays(2)
                     If wd_venc.DayOfWeek = DayOfWeek.Sunday Then wd_venc = wd_venc.AddDays(1)
                     comando_venda(cm, "insert into venda_parcelas (cod_tipooperacao,cod_venda,cod_operacao,cod_financeiro,cod_conta,nparcela,qtdparcelas,vencimento,valorbruto,taxa,valorliquido,NSU) values (1,@p0,null,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9)",
-                                  wn_chaveretaguarda, wn_codfinanceiro, wo_conta, j, wn_parcelas, wd_venc, Math.Round(CDec(fr("valor")) / wn_parcelas, 2), CDec(wn_taxa),
-                                  Math.Round(CDec(fr("valor")) * (1 - CDec(wn_taxa) / 100) / wn_parcelas, 2), fr("NSU"))
+                                  wn_chaveretaguarda, wn_codfinanceiro, wo_conta, j, wn_parcelas, wd_venc, Math.Round(CDec(drForma("valor")) / wn_parcelas, 2), CDec(wn_taxa),
+                                  Math.Round(CDec(drForma("valor")) * (1 - CDec(wn_taxa) / 100) / wn_parcelas, 2), drForma("NSU"))
                     wn_somadias += DateDiff(DateInterval.Day, wd_datafinanceiro, wd_venc)
                 Next
                 If wn_parcelas > 0 Then
