@@ -284,22 +284,22 @@ Module AtualizarVersaoNFCe
 
     ' Define Chave=Valor na seção [wc_secao] do texto INI, criando a linha ou a seção se faltarem.
     Private Function gravar_chave_ini(ByVal wc_ini As String, ByVal wc_secao As String, ByVal wc_chave As String, ByVal wc_valor As String) As String
-        Dim wl_linhas As New List(Of String)(Split(wc_ini.Replace(vbCrLf, vbLf), vbLf))
-        Dim wn_secao As Integer = wl_linhas.FindIndex(Function(l) l.Trim.Equals("[" & wc_secao & "]", StringComparison.OrdinalIgnoreCase))
+        Dim linhas As New List(Of String)(Split(wc_ini.Replace(vbCrLf, vbLf), vbLf))
+        Dim wn_secao As Integer = linhas.FindIndex(Function(l) l.Trim.Equals("[" & wc_secao & "]", StringComparison.OrdinalIgnoreCase))
         If wn_secao = -1 Then
-            wl_linhas.Add("[" & wc_secao & "]")
-            wn_secao = wl_linhas.Count - 1
+            linhas.Add("[" & wc_secao & "]")
+            wn_secao = linhas.Count - 1
         End If
         Dim wn_fim As Integer = wn_secao + 1
-        Do While wn_fim < wl_linhas.Count AndAlso Not wl_linhas(wn_fim).Trim.StartsWith("[")
-            If wl_linhas(wn_fim).Trim.StartsWith(wc_chave & "=", StringComparison.OrdinalIgnoreCase) Then
-                wl_linhas(wn_fim) = wc_chave & "=" & wc_valor
-                Return String.Join(vbCrLf, wl_linhas)
+        Do While wn_fim < linhas.Count AndAlso Not linhas(wn_fim).Trim.StartsWith("[")
+            If linhas(wn_fim).Trim.StartsWith(wc_chave & "=", StringComparison.OrdinalIgnoreCase) Then
+                linhas(wn_fim) = wc_chave & "=" & wc_valor
+                Return String.Join(vbCrLf, linhas)
             End If
             wn_fim += 1
         Loop
-        wl_linhas.Insert(wn_secao + 1, wc_chave & "=" & wc_valor)
-        Return String.Join(vbCrLf, wl_linhas)
+        linhas.Insert(wn_secao + 1, wc_chave & "=" & wc_valor)
+        Return String.Join(vbCrLf, linhas)
     End Function
 
     Private Function falha_nfce(ByVal wc_texto As String, ByVal wl_mensagem As Boolean) As Boolean
