@@ -1,4 +1,4 @@
-' 001_DalreNix: the forms of the issues "missing forms" parts 1 and 2, each reached from its menu item or caller
+' 001_DalreNix: its forms, each reached from its menu item or caller
 ' on a started till (frmIncial shown as the program starts, with a GERENTE logged in).
 Imports System.IO
 Imports System.Text.RegularExpressions
