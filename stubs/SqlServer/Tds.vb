@@ -236,8 +236,7 @@ Class Conn
                 If n = 0 Then Return DBNull.Value
                 Dim neg = r.ReadByte() = 0, b = r.ReadBytes(n - 1)
                 Array.Resize(b, 16)
-                Dim d As New Decimal(BitConverter.ToInt32(b, 0), BitConverter.ToInt32(b, 4), BitConverter.ToInt32(b, 8), neg, CByte(sc))
-                Return d
+                Return New Decimal(BitConverter.ToInt32(b, 0), BitConverter.ToInt32(b, 4), BitConverter.ToInt32(b, 8), neg, CByte(sc))
             Case &H28
                 tn = "date" : n = r.ReadByte()
                 If n = 0 Then Return DBNull.Value
