@@ -341,10 +341,10 @@ Namespace DevExpress.XtraCharts
             For i = 0 To args.Count - 1
                 g.DrawString(args(i), f, Brushes.Black, New RectangleF(plot.X + i * cw, plot.Bottom + 2, cw, f.Height * 2), New StringFormat With {.Alignment = StringAlignment.Center})
             Next
-            Dim barIdx = vis.Where(Function(s) Not TypeOf s.View Is LineSeriesView).ToList(), bw = cw * 0.8F / Math.Max(1, barIdx.Count)
+            Dim barSeries = vis.Where(Function(s) Not TypeOf s.View Is LineSeriesView).ToList(), bw = cw * 0.8F / Math.Max(1, barSeries.Count)
             For Each si In Enumerable.Range(0, vis.Count).OrderBy(Function(i) TypeOf vis(i).View Is LineSeriesView)
                 Dim s = vis(si), c = ColorOf(s), lv = TryCast(s.View, LineSeriesView), prev As PointF? = Nothing
-                Dim bv = TryCast(s.View, SideBySideBarSeriesView), bi = barIdx.IndexOf(s)
+                Dim bv = TryCast(s.View, SideBySideBarSeriesView), bi = barSeries.IndexOf(s)
                 For Each kv In pts(si)
                     Dim ci = args.IndexOf(kv.Key), y1 = yOf(kv.Value), y0 = yOf(0), txt = kv.Value.ToString("#,##0.##")
                     If lv Is Nothing Then
