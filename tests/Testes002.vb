@@ -65,7 +65,7 @@ Public Class Testes002
     End Sub
 
     <Fact>
-    Public Sub J1_sem_conexao_abre_frmConexao_que_testa_e_grava_conexao_direta()
+    Public Sub Sem_conexao_abre_frmConexao_que_testa_e_grava_conexao_direta()
         S.Executar("master", "create database DB" & Registro)
         Dim avisos As New List(Of String)
         AoAbrir(Of frmConexao)(Sub(c)
@@ -101,7 +101,7 @@ Public Class Testes002
     End Sub
 
     <Fact>
-    Public Sub J2_loja_nunca_ativada_tem_a_ativacao_recusada_e_o_programa_termina()
+    Public Sub Loja_nunca_ativada_tem_a_ativacao_recusada_e_o_programa_termina()
         LojaAtivada()
         S.Executar("dalrenix", "delete from controle")
         Dim aviso As String = Nothing
@@ -123,7 +123,7 @@ Public Class Testes002
     End Sub
 
     <Fact>
-    Public Sub J3_J4_login_pelo_teclado_virtual_e_a_lista_de_licencas()
+    Public Sub Login_pelo_teclado_virtual_e_a_lista_de_licencas()
         LojaAtivada()
         S.Executar("dalrenix", "insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (12,10,'GERENTE',@p0,0,1,1,0)", Senhas.criptografa("4711", "0012"))
         ' A store user (cod_loja 3, the store's code) with the same password: first by name, the one picked.
@@ -150,7 +150,7 @@ Public Class Testes002
     End Sub
 
     <Fact>
-    Public Sub J5_nova_licenca_de_estacao_recusada_nao_grava_nada()
+    Public Sub Nova_licenca_de_estacao_recusada_nao_grava_nada()
         LojaAtivada()
         Dim f = Iniciar()
         Dim aviso As String = Nothing
@@ -174,7 +174,7 @@ Public Class Testes002
     ' value Nothing: "Caixa" clicked in Nova Licença is 4, the stored PDV (5) in Usar Licença is 5. No new station row
     ' is written here, as the licence server stand-in refuses every licence.
     <Fact>
-    Public Sub J5_J7_tipo_da_estacao_e_o_item_escolhido()
+    Public Sub Tipo_da_estacao_e_o_item_escolhido()
         LojaAtivada()
         Dim f = Iniciar()
         Dim tipos As New List(Of Integer)
@@ -195,7 +195,7 @@ Public Class Testes002
     End Sub
 
     <Fact>
-    Public Sub J6_liberar_licenca_limpa_a_estacao()
+    Public Sub Liberar_licenca_limpa_a_estacao()
         LojaAtivada()
         Dim f = Iniciar()
         f.GridView1.FocusedRowHandle = Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) f.GridView1.GetRowCellValue(i, "estacao") = "ADM")
@@ -208,7 +208,7 @@ Public Class Testes002
     End Sub
 
     <Fact>
-    Public Sub J7_usar_licenca_liberada_e_recusada_pelo_servidor_de_licencas()
+    Public Sub Usar_licenca_liberada_e_recusada_pelo_servidor_de_licencas()
         LojaAtivada()
         Dim f = Iniciar()
         f.GridView1.FocusedRowHandle = Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) f.GridView1.GetRowCellValue(i, "nlicenca") = "5550001115")
@@ -229,7 +229,7 @@ Public Class Testes002
     End Sub
 
     <Fact>
-    Public Sub J8_definir_comunicador_deixa_um_so()
+    Public Sub Definir_comunicador_deixa_um_so()
         LojaAtivada()
         Dim f = Iniciar()
         f.GridView1.FocusedRowHandle = Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) f.GridView1.GetRowCellValue(i, "estacao") = "ADM")
@@ -238,7 +238,7 @@ Public Class Testes002
         Dim tb = Estacoes()
         Assert.Equal("S", tb.Select("estacao='ADM'")(0)("comunicador"))
         Assert.Equal("N", tb.Select("estacao='CX1'")(0)("comunicador"))
-        ' J9: Sair ends the program.
+        ' Sair ends the program.
         f.SimpleButton4.PerformClick()
         Assert.True(f.IsDisposed)
     End Sub

@@ -82,7 +82,7 @@ Public Class TestesWeb
     End Function
 
     <Fact>
-    Public Sub J1_cadastro_de_cliente_busca_o_CEP_preenche_o_endereco_e_o_grava()
+    Public Sub Cadastro_de_cliente_busca_o_CEP_preenche_o_endereco_e_o_grava()
         Loja("W")
         Dim avisos As New List(Of String), endereco As String() = Nothing, lido As String() = Nothing
         Dim aviso = Sub() AoAbrir(Of frmMensagem)(Sub(m)
@@ -131,7 +131,7 @@ Public Class TestesWeb
     End Sub
 
     <Fact>
-    Public Sub J1_cashback_do_cliente_e_enviado_por_WhatsApp_com_o_texto_do_programa_e_por_SMS_sem_WhatsApp()
+    Public Sub Cashback_do_cliente_e_enviado_por_WhatsApp_com_o_texto_do_programa_e_por_SMS_sem_WhatsApp()
         Loja("W")
         Dim cod = Cliente("111.444.777-35", "JOANA PEREIRA LIMA")
         S.Executar(Retaguarda.Banco, "update cb_parametros set canalpadrao=2,diasvencidoreativa=0,liberausomesmodia=1,usuario='LOJA',senha='TOKEN-Z',enviosmslocal=1")
@@ -170,7 +170,7 @@ Public Class TestesWeb
     End Sub
 
     <Fact>
-    Public Sub J1_fatura_e_limite_do_cartao_RPE_pelo_CPF()
+    Public Sub Fatura_e_limite_do_cartao_RPE_pelo_CPF()
         Loja("W")
         S.Executar(Retaguarda.Banco, "delete from rpe_parametros")
         S.Executar(Retaguarda.Banco, "insert into rpe_parametros (dns,rpe_u,rpe_p,rpe_b) values ('http://127.0.0.1:8732/','loja','rpe123','Basic bG9qYTpycGUxMjM=')")
@@ -196,7 +196,7 @@ Public Class TestesWeb
     End Sub
 
     <Fact>
-    Public Sub J1_receber_mercadoria_com_pedido_e_lancar_a_nota_do_recebimento()
+    Public Sub Receber_mercadoria_com_pedido_e_lancar_a_nota_do_recebimento()
         Loja("D")
         VariaveisPublicas.stLoja.usar_codigo_EAN = "N"
         S.Executar("dalrenix", "insert into loja (siglaloja,fantasia) values ('CEN','CENTRO')")
@@ -250,7 +250,7 @@ Public Class TestesWeb
     End Function
 
     <Fact>
-    Public Sub J1_consulta_de_estoque_em_acesso_web_mostra_cada_cor_por_loja_e_tamanho()
+    Public Sub Consulta_de_estoque_em_acesso_web_mostra_cada_cor_por_loja_e_tamanho()
         Loja("W")
         VariaveisPublicas.stLoja.usar_codigo_proprio = "N"
         VariaveisPublicas.stLoja.usar_codigo_EAN = "N"
@@ -311,7 +311,7 @@ Public Class TestesWeb
     End Function
 
     <Fact>
-    Public Sub J2_funcoes_da_retaguarda_dos_menus_rodam_no_banco_do_script_sem_erro_de_SQL()
+    Public Sub Funcoes_da_retaguarda_dos_menus_rodam_no_banco_do_script_sem_erro_de_SQL()
         Loja("D")
         Dim reg = VariaveisPublicas.wn_wregcliente, erros As New List(Of String)
         Dim ok = Function(nome As String, r As Object) As Object
