@@ -1139,12 +1139,12 @@ Module ACBr_Funcoes
 
         'Verificar o retorno
         Select Case lnRetorno
-            ' The -19 check reads the last response from the offline instance whatever wc_onoff
-            ' is. The -10 check follows wc_onoff.
+            ' The -19 and -10 checks both read the last response from the instance chosen by
+            ' wc_onoff.
             Case -19
                 dtretorno.Rows(0)("XMotivo") = "Erro desconhecido. (" & lnRetorno & ")"
                 'Antes de sair, verificar se é time out
-                If ACBr_TimeOut("off", lnRetorno) Then
+                If ACBr_TimeOut(wc_onoff, lnRetorno) Then
                     dtretorno.Rows(0)("XMotivo") = "Time Out conexão"
                     dtretorno.Rows(0)("offline") = True
                 End If
