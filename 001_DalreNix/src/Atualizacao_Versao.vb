@@ -9,6 +9,7 @@ Module Atualizacao_Versao
             If atualiza_versao_910_920("9.20") = False Then
                 Return False
             End If
+            wc_versaodb = "9.20"
         End If
 
         If wc_versaodb = "9.20" Then
