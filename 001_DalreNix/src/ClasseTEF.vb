@@ -109,11 +109,11 @@ Public Class ClasseTEF
     '--------------------------------------------------------
     '--- Finalizar a transação com o comando TEF ------------
     '--------------------------------------------------------
-    Public Function TEF_finaliza() As Boolean
+    Public Function TEF_finaliza(Optional wn_confirma As Integer = 1) As Boolean
         Dim wl_ok As Boolean = False
 
         Try
-            DeclararSiTef.FinalizaFuncaoSiTefInterativo(1, stTEF.CupomFiscal, stTEF.DatFiscal, stTEF.HoraFiscal, "")
+            DeclararSiTef.FinalizaFuncaoSiTefInterativo(wn_confirma, stTEF.CupomFiscal, stTEF.DatFiscal, stTEF.HoraFiscal, "")
             wl_ok = True
         Catch
             erro_comum(Err.Description)
@@ -184,9 +184,9 @@ Public Class ClasseTEF
                 wn_result = 0 'Resultado padrão continuando no prompt especial com ok
 
                 stTEF.passoTEF = 4
-                ' Bytes above 127 decode as '?'. The text is then cut at the first null byte,
-                ' because the rest of the buffer is zero padding.
-                wc_retorno = System.Text.Encoding.ASCII.GetString(wc_buffer)
+                ' Bytes are decoded as Latin-1 so accented characters are kept. The text is then
+                ' cut at the first null byte, because the rest of the buffer is zero padding.
+                wc_retorno = System.Text.Encoding.GetEncoding("ISO-8859-1").GetString(wc_buffer)
                 If IsDBNull(wc_retorno) Then
                     wc_retorno = ""
                 Else
@@ -446,8 +446,8 @@ Public Class ClasseTEF
         End Try
 
         ' Runs after success, failure and the Catch path alike. The confirmation argument passed
-        ' is always 1.
-        TEF_finaliza() 'Obrigatório no manual
+        ' is 1 on success and 0 otherwise.
+        TEF_finaliza(If(wl_ok, 1, 0)) 'Obrigatório no manual
 
         Return wl_ok
     End Function
@@ -612,16 +612,19 @@ Public Class ClasseTEF
                 rpt.ShowPrintMarginsWarning = False
                 rpt.cellTexto.Text = wc_texto_cliente & wc_texto_loja
                 rpt.Print("")
+                rpt.Dispose()
             Else
                 Dim rpt As rptTEFComprovante = New rptTEFComprovante
                 rpt.ShowPrintMarginsWarning = False
                 rpt.cellTexto.Text = wc_texto_cliente
                 rpt.Print("")
+                rpt.Dispose()
 
                 Dim rpt2 As rptTEFComprovante = New rptTEFComprovante
                 rpt2.ShowPrintMarginsWarning = False
                 rpt2.cellTexto.Text = wc_texto_loja
                 rpt2.Print("")
+                rpt2.Dispose()
             End If
         End If
 
