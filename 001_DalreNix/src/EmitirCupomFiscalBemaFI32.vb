@@ -160,9 +160,9 @@ Module EmitirCupomFiscalBemaFI32
 
         RetFuncao = BemaFI32Class.Bematech_FI_RetornoImpressora(Estado, Erro, Retorno)
 
-        ' Not binds only to Estado = 6. An error is reported when Estado is not 6 and Retorno is
-        ' nonzero; Estado 6 or Retorno 0 counts as success.
-        If Not (Estado = 6) And (Retorno <> 0) Then
+        ' An error is reported when Estado is not 6 or when Erro or Retorno is nonzero; only
+        ' Estado 6 with Erro and Retorno both 0 counts as success.
+        If (Estado <> 6) Or (Erro <> 0) Or (Retorno <> 0) Then
 
             ' Only the highest set bit gives a message. For example, Erro 72 (64 + 8) reports
             ' Pouco Papel and the 8 is ignored.
