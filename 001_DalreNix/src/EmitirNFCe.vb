@@ -843,7 +843,7 @@ Module EmitirNFCe
                         v_auxIfederallocal = v_auxIfederallocal + ((.Item("qtd") * Math.Round(v_desc_v, 2) * Math.Round(.Item("ifederal"), 2)) / 100)
                     End If
 
-                    If IsDBNull(.Item("ifederal")) Then
+                    If IsDBNull(.Item("iestadual")) Then
                         v_auxIEstadual = v_auxIEstadual + ((.Item("qtd") * Math.Round(v_desc_v, 2) * 18) / 100)
                     Else
                         v_auxIEstadual = v_auxIEstadual + ((.Item("qtd") * Math.Round(v_desc_v, 2) * Math.Round(.Item("iestadual"), 2)) / 100)
@@ -1035,7 +1035,7 @@ Module EmitirNFCe
             criar_linha_nfeini(auxIDE, "", "")
 
             criar_linha_nfeini(auxIDE, "[Identificacao]")
-            criar_linha_nfeini(auxIDE, "cUF", stNFCe.estado)
+            criar_linha_nfeini(auxIDE, "cUF", stNFCe.ibgeUF)
             criar_linha_nfeini(auxIDE, "cNF", wn_numeroaleatorio.ToString)
             criar_linha_nfeini(auxIDE, "natOp", "VENDA")
             criar_linha_nfeini(auxIDE, "modelo", "65")
@@ -1618,8 +1618,8 @@ Module EmitirNFCe
     End Function
 
     ''' <summary>
-    ''' Order matters: pending offline notes are sent first, and limbo is handled only if that
-    ''' succeeded and the authority is still reachable. ACBr is finalised on every exit after it was
+    ''' Order matters: pending offline notes are sent first, and limbo is handled only if the queue
+    ''' was empty or sent and the authority is still reachable. ACBr is finalised on every exit after it was
     ''' initialised.
     ''' </summary>
     Function resolver_contingencia() As Boolean
@@ -1644,7 +1644,7 @@ Module EmitirNFCe
         'tentar enviar as notas offline
         '---------------------------------------------------
 
-        If Not enviar_nfce_offline() Then
+        If Not enviar_nfce_offline() AndAlso AtualizarVersaoNFCe.verificar_se_offline() Then
             ACBr_Funcoes.ACBr_Finalizar("off", stNFCe.exibirmensagens)
             Return False 'nao conseguiu enviar as nfce offline e sefaz esta ativa
         End If
