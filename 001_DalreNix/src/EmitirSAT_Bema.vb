@@ -197,7 +197,7 @@ Module EmitirSAT_Bema
                 wc_retorno = wc_retorno & "<CNPJ>" + wc_cpfcnpj + "</CNPJ>"
             End If
         End If
-        If wc_nomecliente <> "" Then wc_retorno = wc_retorno & "<xNome>" + wc_nomecliente + "</xNome>"
+        If wc_nomecliente <> "" Then wc_retorno = wc_retorno & "<xNome>" + System.Security.SecurityElement.Escape(wc_nomecliente) + "</xNome>"
         wc_retorno = wc_retorno & "</dest>"
         Return wc_retorno
     End Function
@@ -245,11 +245,11 @@ Module EmitirSAT_Bema
 
         wc_retorno = wc_retorno & "<det nItem=" & wc_nitem & ">"
         wc_retorno = wc_retorno & "<prod>"
-        wc_retorno = wc_retorno & "<cProd>" & drProduto.Item("codigo") & "</cProd>"
-        wc_retorno = wc_retorno & "<xProd>" & drProduto.Item("descricao") & "</xProd>"
+        wc_retorno = wc_retorno & "<cProd>" & System.Security.SecurityElement.Escape(drProduto.Item("codigo").ToString()) & "</cProd>"
+        wc_retorno = wc_retorno & "<xProd>" & System.Security.SecurityElement.Escape(drProduto.Item("descricao").ToString()) & "</xProd>"
         wc_retorno = wc_retorno & "<NCM>" & drProduto.Item("ncm") & "</NCM>"
         wc_retorno = wc_retorno & "<CFOP>" & wc_cfop & "</CFOP>"
-        wc_retorno = wc_retorno & "<uCom>" & drProduto.Item("unidade") & "</uCom>"
+        wc_retorno = wc_retorno & "<uCom>" & System.Security.SecurityElement.Escape(drProduto.Item("unidade").ToString()) & "</uCom>"
         wc_retorno = wc_retorno & "<qCom>" & drProduto.Item("qtd_c") & "</qCom>"
         wc_retorno = wc_retorno & "<vUnCom>" & drProduto.Item("vlbruto_c") & "</vUnCom>"
         wc_retorno = wc_retorno & "<indRegra>T</indRegra>"
@@ -455,7 +455,7 @@ Module EmitirSAT_Bema
         Return True
     End Function
     Function Bema_grava_arquivo_XML(ByVal wc_arquivoXML As String, ByVal wc_nomearquivopath As String) As Boolean
-        Dim wClArquivo As System.IO.StreamWriter
+        Dim wClArquivo As System.IO.StreamWriter = Nothing
         Try
             ' xmlsat is set before the write, so it holds the content even when the write fails.
             ' The caller clears it if all three attempts fail.
@@ -467,6 +467,10 @@ Module EmitirSAT_Bema
             Return True
         Catch ex As Exception
             stCupomFiscal.mensagemerro = Err.Description
+            Try
+                If wClArquivo IsNot Nothing Then wClArquivo.Close()
+            Catch
+            End Try
             Return False
         End Try
     End Function
@@ -504,7 +508,7 @@ Module EmitirSAT_Bema
             .Rows(0).Item("qrcode") = ""
         End With
         Try
-            Dim wClArquivo As New System.IO.StreamReader(wc_nomedoarquivo)
+            Using wClArquivo As New System.IO.StreamReader(wc_nomedoarquivo)
             Dim linha As String = wClArquivo.ReadLine()
             ' If the first line is not a root tag (for example an XML declaration line), the
             ' second line is checked instead. No further lines are read.
@@ -515,6 +519,7 @@ Module EmitirSAT_Bema
                 dtRetorno.Rows(0).Item("cancelamento") = True
                 dtRetorno.Rows(0).Item("qrcode") = conteudo_linha_entretexto(linha, "<assinaturaQRCODE>", "</assinaturaQRCODE>")
             End If
+            End Using
             dtRetorno.Rows(0).Item("leituraok") = True
         Catch ex As Exception
 
@@ -562,7 +567,7 @@ Module EmitirSAT_Bema
         Return separa(posicao)
     End Function
     Public Function Base64ToString(ByVal base64 As String) As String
-        Dim encoding As New System.Text.ASCIIEncoding()
+        Dim encoding As New System.Text.UTF8Encoding()
         Dim data() As Byte = Convert.FromBase64String(base64)
         base64 = encoding.GetString(data)
         Return base64
