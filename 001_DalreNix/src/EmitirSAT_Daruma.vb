@@ -241,11 +241,11 @@ Module EmitirSAT_Daruma
         With tbProduto.Rows(wn_l)
             'tag principal
             str_xml = str_xml & "<prod>"
-            str_xml = str_xml & "<cProd>" & .Item("codigo") & "</cProd>"
-            str_xml = str_xml & "<xProd>" & .Item("descricao") & "</xProd>"
+            str_xml = str_xml & "<cProd>" & escapar_xml(.Item("codigo")) & "</cProd>"
+            str_xml = str_xml & "<xProd>" & escapar_xml(.Item("descricao")) & "</xProd>"
             str_xml = str_xml & "<NCM>" & .Item("ncm") & "</NCM>"
             str_xml = str_xml & "<CFOP>" & xCFOP & "</CFOP>"
-            str_xml = str_xml & "<uCom>" & .Item("unidade") & "</uCom>"
+            str_xml = str_xml & "<uCom>" & escapar_xml(.Item("unidade")) & "</uCom>"
             str_xml = str_xml & "<qCom>" & .Item("qtd_c") & "</qCom>"
             str_xml = str_xml & "<vUnCom>" & .Item("vlbruto_c") & "</vUnCom>"
             ' With a quantity of 1 the per-unit discount is sent. With more, the line's total
@@ -268,9 +268,8 @@ Module EmitirSAT_Daruma
                 ' Origin is always sent as 0, whatever the product.
                 str_xml = str_xml & "<Orig>0</Orig>"
                 str_xml = str_xml & "<CSOSN>" & xorig_csosn_cst_icms & "</CSOSN>" 'Pode ser "102" ou o correto
-                ' This test reads stLoja.icms_aliquota even when xIcms_Aliquota came from the ST
-                ' rate.
-                If stLoja.icms_aliquota <> 0 Then
+                ' This test reads the same rate, normal or ST, that xIcms_Aliquota came from.
+                If If(xTipoEntrada, stLoja.icms_aliquota, stLoja.icms_aliquotaST) <> 0 Then
                     str_xml = str_xml & "<pICMS>" & xIcms_Aliquota & "</pICMS>"
                 End If
 
@@ -312,6 +311,10 @@ Module EmitirSAT_Daruma
         End With
         Return str_xml
 
+    End Function
+
+    Private Function escapar_xml(ByVal valor As Object) As String
+        Return System.Security.SecurityElement.Escape("" & valor)
     End Function
 
     ''' <summary>
