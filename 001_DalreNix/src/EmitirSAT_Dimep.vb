@@ -209,7 +209,7 @@ Namespace DalreNix
                 End If
             End If
             If wc_nomecliente <> "" Then
-                wc_xmlCFe = wc_xmlCFe & "<xNome>" & wc_nomecliente & "</xNome>"
+                wc_xmlCFe = wc_xmlCFe & "<xNome>" & System.Security.SecurityElement.Escape(wc_nomecliente) & "</xNome>"
             End If
             wc_xmlCFe = wc_xmlCFe & "</dest>"
 
@@ -269,7 +269,7 @@ Namespace DalreNix
                 wc_produto = wc_produto & "<prod>"
 
                 wc_produto = wc_produto & "<cProd>" & .Item("codigo") & "</cProd>"
-                wc_produto = wc_produto & "<xProd>" & .Item("descricao") & "</xProd>"
+                wc_produto = wc_produto & "<xProd>" & System.Security.SecurityElement.Escape(.Item("descricao").ToString) & "</xProd>"
                 wc_produto = wc_produto & "<NCM>" & .Item("ncm") & "</NCM>"
                 wc_produto = wc_produto & "<CFOP>" & wc_cfop & "</CFOP>"
                 wc_produto = wc_produto & "<uCom>" & .Item("unidade") & "</uCom>"
@@ -580,7 +580,7 @@ Namespace DalreNix
 
             Try
 
-                Dim Reader As New StreamReader(wc_nomedoarquivo)
+                Using Reader As New StreamReader(wc_nomedoarquivo)
                 Dim wc_linha As String = Reader.ReadLine()
 
                 ' If the first line is not a root tag, such as an XML declaration, the second line
@@ -594,6 +594,7 @@ Namespace DalreNix
                     ' The QR code is found only if both of its tags sit on that same line.
                     dsRetorno.Rows(0).Item("qrcode") = Rotinas.conteudo_linha_entretexto(wc_linha, "<assinaturaQRCODE>", "</assinaturaQRCODE>")
                 End If
+                End Using
 
                 dsRetorno.Rows(0).Item("leituraok") = True
 
@@ -653,11 +654,11 @@ Namespace DalreNix
             Return util(posicao)
         End Function
         Public Function Base64ToString(ByVal base64 As String) As String
-            Dim encoder As New System.Text.ASCIIEncoding
+            Dim encoder As New System.Text.UTF8Encoding
             ' An invalid Base64 string throws FormatException, which is what the retry loop in
             ' Dimep_grava_imprime_atualiza catches.
             Dim bytArray() As Byte = Convert.FromBase64String(base64)
-            ' Decoded as ASCII: any byte above 127 becomes "?".
+            ' Decoded as UTF-8.
             base64 = encoder.GetString(bytArray)
             Return base64
         End Function
