@@ -224,7 +224,7 @@ Module EmitirSAT_Tanca
         End If
 
         If wc_nomecliente <> "" Then
-            wc_strretorno += "<xNome>" & wc_nomecliente & "</xNome>"
+            wc_strretorno += "<xNome>" & System.Security.SecurityElement.Escape(wc_nomecliente) & "</xNome>"
         End If
 
         wc_strretorno += "</dest>"
@@ -299,15 +299,15 @@ Module EmitirSAT_Tanca
 
             wc_strretorno += "<prod>"
 
-            wc_strretorno += "<cProd>" & .Item("codigo") & "</cProd>"
+            wc_strretorno += "<cProd>" & System.Security.SecurityElement.Escape(.Item("codigo").ToString) & "</cProd>"
 
-            wc_strretorno += "<xProd>" & .Item("descricao") & "</xProd>"
+            wc_strretorno += "<xProd>" & System.Security.SecurityElement.Escape(.Item("descricao").ToString) & "</xProd>"
 
             wc_strretorno += "<NCM>" & .Item("ncm") & "</NCM>"
 
             wc_strretorno += "<CFOP>" & wc_cfop & "</CFOP>"
 
-            wc_strretorno += "<uCom>" & .Item("unidade") & "</uCom>"
+            wc_strretorno += "<uCom>" & System.Security.SecurityElement.Escape(.Item("unidade").ToString) & "</uCom>"
 
             wc_strretorno += "<qCom>" & .Item("qtd_c") & "</qCom>"
 
@@ -620,9 +620,10 @@ Module EmitirSAT_Tanca
 
         Try
             VariaveisPublicas.stFecharVenda.xmlsat = wc_arquivoXML
-            Dim wa_Arq As New IO.StreamWriter(wc_nomearquivopath)
-            wa_Arq.Write(wc_arquivoXML)
-            wa_Arq.Close()
+            Using wa_Arq As New IO.StreamWriter(wc_nomearquivopath)
+                wa_Arq.Write(wc_arquivoXML)
+                wa_Arq.Close()
+            End Using
         Catch
             VariaveisPublicas.stCupomFiscal.mensagemerro = Err.Description
             Return False
@@ -764,12 +765,12 @@ Module EmitirSAT_Tanca
     End Function
 
     ''' <summary>
-    ''' The bytes are read as ASCII, so any byte above 127 becomes '?'. Input that is not valid
+    ''' The bytes are read as UTF-8. Input that is not valid
     ''' Base64 throws FormatException.
     ''' </summary>
     Public Function Base64ToString(base64 As String) As String
 
-        Dim ascii As System.Text.ASCIIEncoding = New System.Text.ASCIIEncoding()
+        Dim ascii As System.Text.Encoding = System.Text.Encoding.UTF8
 
         Dim buffer As Byte() = System.Convert.FromBase64String(base64)
 
