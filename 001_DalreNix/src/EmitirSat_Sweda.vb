@@ -247,7 +247,7 @@ Module EmitirSAT_Sweda
 
         If wc_nomecliente <> "" Then
             'tag SAT.infCFe.dest.xNome   
-            c_str += "<xNome>" + wc_nomecliente + "</xNome>"
+            c_str += "<xNome>" + System.Security.SecurityElement.Escape(wc_nomecliente) + "</xNome>"
         End If
 
         'fecha a tag dest
@@ -313,7 +313,7 @@ Module EmitirSAT_Sweda
             'tag SAT.infCFe.det.prod.cProd	 ---> CÓDIGO DO PRODUTO
             c_str += "<cProd>" & .Item("codigo") & "</cProd>"
             'tag SAT.infCFe.det.prod.xProd	 ---> DESCRIÇÃO DO PRODUTO
-            c_str += "<xProd>" & .Item("descricao") & "</xProd>"
+            c_str += "<xProd>" & System.Security.SecurityElement.Escape(.Item("descricao").ToString) & "</xProd>"
 
             'tag SAT.infCFe.det.prod.NCM
             c_str += "<NCM>" & .Item("ncm") & "</NCM>"
