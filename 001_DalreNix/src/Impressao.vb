@@ -122,13 +122,18 @@ Module Impressao
                 ls_erro = False
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ' The endpoint address is replaced at run time with wc_cnWeb, overriding the
                 ' configured one.
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tbRetorno = ws.carregar_precoporloja_etiquetas(wn_wregcliente, stEtiqueta.codigoloja, tbEnvio)
+                ws.Close()
             Catch ex As Exception
+                If ws IsNot Nothing Then
+                    ws.Abort()
+                End If
                 ls_erro = False
             End Try
         End If
@@ -597,7 +602,7 @@ Module Impressao
                                     ' marca_modelo_drameto reads the list row's descricao,
                                     ' which is filled only when the source table has that column.
                                     If wn_registrocliente = 2048620 Or wn_registrocliente = 5001609 Then
-                                        tbEtiquetas.Rows(wn_registro)("marca_modelo_drameto") = Trim(tbListaProdutos.Rows(x)("descricao"))
+                                        tbEtiquetas.Rows(wn_registro)("marca_modelo_drameto") = Trim(tbListaProdutos.Rows(x)("descricao").ToString())
                                         If .Item("precovenda") >= 179.99 Then
                                             tbEtiquetas.Rows(wn_registro)("r_atual") = ""
                                             tbEtiquetas.Rows(wn_registro)("precoatual") = ""
@@ -847,6 +852,7 @@ Module Impressao
             wn_retorno = cmdVenda.ExecuteScalar
             cnLoja.Close()
         Catch ex As Exception
+            cnLoja.Close()
             wn_retorno = 0
         End Try
 
