@@ -7,7 +7,7 @@ Module ModuleDigital
         Dim len As Long = f.Length
         ' Throws OverflowException for files of 2 GB or more.
         Dim len1 As Long = Convert.ToInt32(len)
-        Dim bytes(len1) As Byte
+        Dim bytes(len1 - 1) As Byte
         Call fs.Read(bytes, 0, len1)
         Call fs.Close()
         Return bytes
