@@ -177,7 +177,7 @@ Module OutrasFuncoes
         ' The rounded difference between the sale total and the payment total goes onto the first
         ' payment row. For example, items summing to 99.99 against payments of 100.00 give an
         ' ajuste of -0.01, so row 0 drops by 0.01. The totals then agree on the device.
-        If Not wn_ajuste = 0 Then
+        If Not wn_ajuste = 0 AndAlso dsECF.Tables("formas").Rows.Count > 0 Then
             wn_ultforma = dsECF.Tables("formas").Rows(0).Item("valor") + wn_ajuste
             wn_ultforma = Math.Round(wn_ultforma, 2)
             dsECF.Tables("formas").Rows(0).Item("valor") = wn_ultforma
@@ -660,19 +660,19 @@ Module OutrasFuncoes
                     wc_endereco = ""
                     ' item2 reads like " 2.000 UN X 19.90". n3 and n2 use the current culture's
                     ' separators.
-                    wc_endereco = wc_endereco & " " & Format(valor_string_single(.Item("qCom")), "n3")
+                    wc_endereco = wc_endereco & " " & Format(Val(.Item("qCom")), "n3")
                     wc_endereco = wc_endereco & " " & .Item("uCom")
                     wc_endereco = wc_endereco & " X"
                     wc_endereco = wc_endereco & " " & Format(valor_string_single(.Item("vUnCom")), "n2")
                     dsCupomFiscal.Tables("itemSAT").Rows(I).Item("item2") = Trim(wc_endereco)
                     wc_endereco = ""
-                    wc_endereco = wc_endereco & " " & Format(valor_string_single(.Item("qCom")), "n3")
+                    wc_endereco = wc_endereco & " " & Format(Val(.Item("qCom")), "n3")
                     wc_endereco = wc_endereco & " " & .Item("uCom")
                     dsCupomFiscal.Tables("itemSAT").Rows(I).Item("item3") = Trim(wc_endereco)
                     wc_endereco = ""
                     ' The line total is recomputed from quantity x unit price. For example, 2 x
                     ' 19.90 = 39.80.
-                    wc_endereco = wc_endereco & " " & Format(valor_string_single(.Item("qCom")) * valor_string_single(.Item("vUnCom")), "n2")
+                    wc_endereco = wc_endereco & " " & Format(Val(.Item("qCom")) * Val(.Item("vUnCom")), "n2")
                     dsCupomFiscal.Tables("itemSAT").Rows(I).Item("totalitem") = Trim(wc_endereco)
                 End With
             Next
@@ -1113,6 +1113,7 @@ Module OutrasFuncoes
                     sweda_grava_imprime_atualiza(wc_aux, "C", "")
                 Catch ex As Exception
                     erro_comum(Err.Description)
+                    Return False
                 End Try
             Case 8, 9
                 If Not atualiza_variaveis_tanca() Then
@@ -1127,6 +1128,7 @@ Module OutrasFuncoes
                     tanca_grava_imprime_atualiza(wc_aux, "C", "")
                 Catch ex As Exception
                     erro_comum(Err.Description)
+                    Return False
                 End Try
             Case 10
                 If Not atualiza_variaveis_Dimep() Then
@@ -1141,6 +1143,7 @@ Module OutrasFuncoes
                     Dimep_grava_imprime_atualiza(wc_aux, "C", "")
                 Catch ex As Exception
                     erro_comum(Err.Description)
+                    Return False
                 End Try
             Case 11
                 If Not atualiza_variaveis_Bema() Then
@@ -1155,6 +1158,7 @@ Module OutrasFuncoes
                     Bema_grava_imprime_atualiza(wc_aux, "C", "")
                 Catch ex As Exception
                     erro_comum(Err.Description)
+                    Return False
                 End Try
         End Select
 
