@@ -1173,7 +1173,7 @@ Module Rotinas
 
 
     Public Function acentos(ByVal wc_stringinicial As String, Optional ByVal wl_upper As Boolean = True) As String
-        Dim wn_pos As Byte
+        Dim wn_pos As Integer
         Dim wc_letra As String
         acentos = ""
         If wl_upper = True Then wc_stringinicial = UCase(wc_stringinicial)
@@ -1286,7 +1286,7 @@ Module Rotinas
             wc_var = Mid(wc_var, 1, wn_minimo)
             Return wc_var
         End If
-        For n1 = n2 To wn_minimo
+        For n1 = n2 + 1 To wn_minimo
             wc_var = wc_var & " "
         Next
         Return wc_var
@@ -1340,7 +1340,7 @@ Module Rotinas
         'sempre retorna o formato com ponto decimal
 
         Dim wc_valor As String = ""
-        wc_valor = Format(Math.Round(wn_valor, 2), "##0.0000")
+        wc_valor = Format(Math.Round(wn_valor, 4), "##0.0000")
         wc_valor = troca_virgula_por_ponto(wc_valor)
         Return wc_valor
     End Function
@@ -1425,7 +1425,7 @@ Module Rotinas
             Case "01"
                 wc_smes = "JAN"
             Case "02"
-                wc_smes = "FER"
+                wc_smes = "FEV"
             Case "03"
                 wc_smes = "MAR"
             Case "04"
@@ -1553,6 +1553,7 @@ Module Rotinas
             End If
             Return True
         Catch ex As Exception
+            fechar_cn(cnLoja)
             Return False
         End Try
     End Function
@@ -2696,7 +2697,7 @@ Module Rotinas
         sql_usuario.Connection = cnLoja
         sql_usuario.CommandText = "select top 1 codigo from usuario where cod_tipo<=40 and ativoloja=1"
 
-        Dim dr_usuario As SqlDataReader
+        Dim dr_usuario As SqlDataReader = Nothing
         Dim wl_existeusuario As Boolean = False
 
         Try
@@ -2708,6 +2709,8 @@ Module Rotinas
 
         Catch ex As Exception
             wl_existeusuario = False
+            If dr_usuario IsNot Nothing Then dr_usuario.Close()
+            fechar_cn(cnLoja)
 
         End Try
 
