@@ -83,6 +83,7 @@ Partial Module RotinasComunicacao
                 Catch ex As Exception
                     gravar_log(Err.Description)
                     erro_comunica_velmerex("Function status_pedido_valetroca_efetivado PARTE 3 - " & Err.Description)
+                    fechar_cn(cnTransmissao)
                     status_pedido_valetroca_efetivado = False
                     Exit Function
                 End Try
@@ -136,6 +137,8 @@ Partial Module RotinasComunicacao
         Catch ex As Exception
             fechar_cn(cnTransmissao)
             erro_comunica_velmerex("Function transmite_nfce_canceladainutilizada - PARTE 1 - " & Err.Description)
+            transmite_nfce_canceladainutilizada = False
+            Exit Function
         End Try
         '==========================================================================================
         resultado = False
@@ -206,6 +209,7 @@ Partial Module RotinasComunicacao
             Catch ex As Exception
                 gravar_log(Err.Description)
                 erro_comunica_velmerex("Function transmite_nfce_canceladainutilizada PARTE 3 - " & Err.Description)
+                fechar_cn(cnTransmissao)
                 transmite_nfce_canceladainutilizada = False
                 Exit Function
             End Try
