@@ -125,14 +125,17 @@ Partial Module RotinasComunicacao
                 retorno_funcao = 3
             End Try
         Else
+            Dim WSN As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim WSN As New webLordaNor.ServiceNVSoapClient
+                WSN = New webLordaNor.ServiceNVSoapClient
                 ' The endpoint address is replaced at run time with wc_cnWeb.
                 WSN.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 retorno_funcao = WSN.data_igual_servidor(wn_wregcliente, dia, mes, ano)
             Catch ex As Exception
                 retorno_funcao = 3
+            Finally
+                If WSN IsNot Nothing Then WSN.Abort()
             End Try
         End If
         ' Reached on both paths because every exception is caught, so the wait display always
