@@ -66,6 +66,7 @@ Partial Module RotinasComunicacao
             gravar_log(Err.Description)
             ' A failed read returns False before anything is sent, and the queue row is kept.
             Call Rotinas.erro_comunica_velmerex("Function atualiza_cabecalho_venda PARTE 1 - " & Err.Description)
+            Call Rotinas.fechar_cn(cnTransmissao)
             Return False
         End Try
 
@@ -81,8 +82,9 @@ Partial Module RotinasComunicacao
                 wbTransmitido = False
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ' The endpoint is replaced with wc_cnWeb on every call, so the address comes from
                 ' wc_cnWeb rather than from the client's configured address.
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
@@ -90,6 +92,8 @@ Partial Module RotinasComunicacao
             Catch ex As Exception
                 Call Rotinas.erro_comunica_velmerex("Function atualiza_cabecalho_venda PARTE 2 - " & Err.Description)
                 wbTransmitido = False
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
 
@@ -124,6 +128,7 @@ Partial Module RotinasComunicacao
             Catch ex As Exception
                 gravar_log(Err.Description)
                 Call Rotinas.erro_comunica_velmerex("Function atualiza_cabecalho_venda PARTE 3 - " & Err.Description)
+                Call Rotinas.fechar_cn(cnTransmissao)
                 Return False
             End Try
             Try
@@ -187,6 +192,7 @@ Partial Module RotinasComunicacao
         Catch ex As Exception
             Call Rotinas.fechar_cn(cnTransmissao)
             Call Rotinas.erro_comunica_velmerex("Function transmite_pedido_venda - PARTE 1 - " & Err.Description)
+            Return False
         End Try
         Dim wlTransmitido As Boolean = False
         ' No local header row means there is nothing to send.
@@ -240,6 +246,7 @@ Partial Module RotinasComunicacao
             Catch ex As Exception
                 gravar_log(Err.Description)
                 Call Rotinas.erro_comunica_velmerex("Function transmite_pedido_venda PARTE 3 - " & Err.Description)
+                Call Rotinas.fechar_cn(cnTransmissao)
                 Return False
             End Try
             Try
@@ -289,6 +296,7 @@ Partial Module RotinasComunicacao
         Catch ex As Exception
             Call Rotinas.fechar_cn(cnTransmissao)
             Call Rotinas.erro_comunica_velmerex("Function atualiza_pedido_cancela - PARTE 1 - " & Err.Description)
+            Return False
         End Try
         Dim wlTransmitido As Boolean = False
         If wtb_pedido_cabec.Rows.Count <> 0 Then
@@ -338,6 +346,7 @@ Partial Module RotinasComunicacao
             Catch ex As Exception
                 gravar_log(Err.Description)
                 Call Rotinas.erro_comunica_velmerex("Function atualiza_pedido_cancela PARTE 3 - " & Err.Description)
+                Call Rotinas.fechar_cn(cnTransmissao)
                 Return False
             End Try
             Try
@@ -385,6 +394,7 @@ Partial Module RotinasComunicacao
             cmm.ExecuteNonQuery()
             Call Rotinas.fechar_cn(cnLog)
         Catch ex As Exception
+            Call Rotinas.fechar_cn(cnLog)
         End Try
         Return True
 
