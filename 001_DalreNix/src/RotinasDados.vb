@@ -57,7 +57,7 @@ Module RotinasDados
         client.Headers.Add("X-API-TOKEN", apiToken)
 
         ' Corpo da solicitação em formato JSON
-        Dim requestBody As String = "{""from"":""" & remetente & """,""to"":""" & destinatario & """,""contents"":[{""type"":""text"",""text"":""" & mensagem & """}]}"
+        Dim requestBody As String = "{""from"":""" & remetente & """,""to"":""" & destinatario & """,""contents"":[{""type"":""text"",""text"":" & Newtonsoft.Json.JsonConvert.ToString(mensagem) & "}]}"
 
         ' Converta o corpo da solicitação em bytes
         Dim requestBodyBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(requestBody)
@@ -98,7 +98,7 @@ Module RotinasDados
         client.Headers.Add("auth-key", apiToken)
 
         ' Corpo da solicitação em formato JSON
-        Dim requestBody As String = "{""Sender"":""" & remetente & """,""Receivers"":""" & destinatario & """,""Content"":""" & wc_msg & """}"
+        Dim requestBody As String = "{""Sender"":""" & remetente & """,""Receivers"":""" & destinatario & """,""Content"":" & Newtonsoft.Json.JsonConvert.ToString(wc_msg) & "}"
 
         ' Converta o corpo da solicitação em bytes
         Dim requestBodyBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(requestBody)
@@ -208,6 +208,7 @@ Module RotinasDados
             gravar_logo = True
         Catch ex As Exception
             Call erro_comum(Err.Description)
+            Call fechar_cn(cnLoja)
             gravar_logo = False
         End Try
 
@@ -220,9 +221,9 @@ Module RotinasDados
         ' Convert.ToInt32 throws OverflowException for files of 2 GB or more, so only smaller
         ' files can be loaded.
         TamanhoArquivo = Convert.ToInt32(LongArquivo)
-        ' VB array bounds are inclusive, so this array has one element more than the file length.
-        ' The last byte is never filled and stays zero.
-        Dim ArquivoByte(TamanhoArquivo) As Byte
+        ' VB array bounds are inclusive, so the upper bound is the file length minus one and the
+        ' array holds exactly the file's bytes.
+        Dim ArquivoByte(TamanhoArquivo - 1) As Byte
         fs.Read(ArquivoByte, 0, TamanhoArquivo)
         fs.Close()
         Return ArquivoByte
@@ -283,6 +284,7 @@ Module RotinasDados
             End If
             Call fechar_cn(cnLoja)
         Catch ex As Exception
+            Call fechar_cn(cnLoja)
         End Try
         If wn_offline <> -1 Then
             ' The bar tops out at 100. For example, 250 queued sales show as 100.
@@ -647,6 +649,7 @@ Module RotinasDados
             If dr.Read Then verifica_base_limpa = False
             Call fechar_cn(cnLoja)
         Catch ex As Exception
+            Call fechar_cn(cnLoja)
             verifica_base_limpa = False
         End Try
     End Function
@@ -665,6 +668,7 @@ Module RotinasDados
             Call fechar_cn(cnLoja)
             pausar_comunicacao = True
         Catch ex As Exception
+            Call fechar_cn(cnLoja)
             pausar_comunicacao = False
         End Try
     End Function
@@ -1582,6 +1586,7 @@ Module RotinasDados
             Call fechar_cn(cnLoja)
         Catch ex As Exception
             Call mensagem("Erro", Err.Description)
+            Call fechar_cn(cnLoja)
             Return False
         End Try
         ' Renumbering is allowed only when ultimopedido has reached 100000 and the lowest stored
@@ -1688,7 +1693,7 @@ Module RotinasDados
             tbItens = itens_pedido_completo(wn_codigopedido)
             tbParametros = carrega_cadastro_padrao_campos("loja", "titulo_pedido,subtitulo_pedido,ObsPedidoVenda,ObsSacolaCliente", "chave", "")
             tbVendedor = carrega_cadastro_padrao_campos("vendedor", "descricao", "codigo", "")
-            tbVendedor = carrega_cadastro_padrao_int("vendedor", "codigo", tbPedido.Rows(0).Item("cod_vendedor"), "codigo", "")
+            If tbPedido.Rows.Count <> 0 Then tbVendedor = carrega_cadastro_padrao_int("vendedor", "codigo", tbPedido.Rows(0).Item("cod_vendedor"), "codigo", "")
             If wl_ok Then
                 ' tb_Vazia covers a failed load; the next check covers an order code that returns
                 ' no rows.
@@ -1807,7 +1812,8 @@ Module RotinasDados
             End If
             ' Customer details are only added for orders linked to a customer; codigocliente 0
             ' marks a slip without one.
-            If Not ds.Tables("pedidocliente_cabec").Rows(0).Item("codigocliente") = 0 Then
+            If Not wl_ok Then ds.Tables.Clear()
+            If wl_ok AndAlso Not ds.Tables("pedidocliente_cabec").Rows(0).Item("codigocliente") = 0 Then
                 ' A customer already loaded in stPedidoCliente is reused without querying again.
                 ' Callers must clear nomecliente before printing for a different customer.
                 If stPedidoCliente.nomecliente = "" Then
