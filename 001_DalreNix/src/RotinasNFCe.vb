@@ -199,14 +199,14 @@ Module RotinasNFCe
                     ' 3ª linha do item - cupom
                     ' quantidade do item e unidade de medida
                     wc_linha1 = ""
-                    wc_linha1 = wc_linha1 + " " + Format(valor_string_single(.Item("qCom")), "n3")
+                    wc_linha1 = wc_linha1 + " " + Format(Val(.Item("qCom")), "n3")
                     wc_linha1 = wc_linha1 + " " & .Item("uCom")
                     ds.Tables("itemSAT").Rows(wn_contitem).Item("item3") = Trim(wc_linha1)
                     ' multiplicacao quantidade por vUnCom
                     wc_linha1 = ""
                     ' The item total is qCom times vUnCom before any discount. For example, 2 x
                     ' 3.50 gives 7.00.
-                    wc_linha1 = wc_linha1 + " " + Format(valor_string_single(.Item("qCom")) * valor_string_single(.Item("vUnCom")), "n2")
+                    wc_linha1 = wc_linha1 + " " + Format(Val(.Item("qCom")) * Val(.Item("vUnCom")), "n2")
                     ds.Tables("itemSAT").Rows(wn_contitem).Item("totalitem") = Trim(wc_linha1)
 
                 End With
@@ -343,7 +343,7 @@ Module RotinasNFCe
         rptCupom.gruCPFconsumidor.Visible = stRelNFCe.gruCPFconsumidor
         rptCupom.obsBand.Visible = stRelNFCe.obsBand
 
-        If ds.Tables("itemSAT").Rows.Count > 15 Then rptCupom.PageHeight = rptCupom.PageHeight + ((ds.Tables("itemSAT").Rows.Count - 30) * 150)
+        If ds.Tables("itemSAT").Rows.Count > 30 Then rptCupom.PageHeight = rptCupom.PageHeight + ((ds.Tables("itemSAT").Rows.Count - 30) * 150)
 
         rptCupom.dtBrutoLiquido.Visible = stRelNFCe.dtBrutoLiquido
         If stRelNFCe.dtBrutoLiquido Then
@@ -655,7 +655,7 @@ Module RotinasNFCe
         wc_apos = conteudo_linha_caracteres_validos_string(wc_apos, "0123456789")
         ' Digits beyond the second decimal place are dropped here, so quantities and prices are
         ' cut to cents before they are formatted.
-        wc_apos = Mid(wc_apos, 1, 2)
+        wc_apos = Mid(wc_apos + "00", 1, 2)
         Dim wn_antes As Integer = CInt(wc_antes)
         Dim wn_apos As Integer = CInt(wc_apos)
         Dim wn_valor As Single = CSng(wn_antes + (wn_apos / 100))
