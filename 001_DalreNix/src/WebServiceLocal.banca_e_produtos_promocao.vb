@@ -23,7 +23,8 @@ Partial Module WebServiceLocal
         Dim oCmd As New SqlCommand
         oCmd.Connection = oCn
         oCmd.CommandText = "insert into banca_cabec (descricao,data,hora,cod_loja,cod_status,cod_usuariopedido,qtde)" _
-                            & " values (@pdescricao,@pdata,@phora,@pcod_loja,@pcod_status,@pcod_usuariopedido,@pqtde)"
+                            & " values (@pdescricao,@pdata,@phora,@pcod_loja,@pcod_status,@pcod_usuariopedido,@pqtde);" _
+                            & " select cast(scope_identity() as int)"
         oCmd.Parameters.Add("pdescricao", SqlDbType.VarChar)
         oCmd.Parameters.Add("pdata", SqlDbType.Date)
         oCmd.Parameters.Add("phora", SqlDbType.Time)
@@ -31,14 +32,6 @@ Partial Module WebServiceLocal
         oCmd.Parameters.Add("pcod_status", SqlDbType.Int)
         oCmd.Parameters.Add("pcod_usuariopedido", SqlDbType.Int)
         oCmd.Parameters.Add("pqtde", SqlDbType.Int)
-        '
-        Dim oCmdUltimo As New SqlCommand
-        oCmdUltimo.Connection = oCn
-        oCmdUltimo.CommandText = "select top 1 codigo from banca_cabec" _
-                           & " where cod_loja=@pcod_loja" _
-                           & " order by codigo desc"
-        oCmdUltimo.Parameters.Add("pcod_loja", SqlDbType.Int)
-        oCmdUltimo.Parameters("pcod_loja").Value = wn_codigoloja
         '
         Dim oCmdItem As New SqlCommand
         oCmdItem.Connection = oCn
@@ -58,7 +51,6 @@ Partial Module WebServiceLocal
             oTrans = oCn.BeginTransaction
             oCmdHora.Transaction = oTrans
             oCmd.Transaction = oTrans
-            oCmdUltimo.Transaction = oTrans
             oCmdItem.Transaction = oTrans
         Catch ex As Exception
             fechar_cn(oCn)
@@ -85,11 +77,9 @@ Partial Module WebServiceLocal
             oCmd.Parameters("pcod_status").Value = 2
             oCmd.Parameters("pcod_usuariopedido").Value = wn_codigousuario
             oCmd.Parameters("pqtde").Value = wn_qtde
-            ' The new header's key is read back as the highest codigo for this store, inside the
-            ' same transaction, and every item row below is linked to that value.
-            oCmd.ExecuteNonQuery()
-            '
-            n_chave_cabec = oCmdUltimo.ExecuteScalar
+            ' The new header's key is read back from the insert itself through scope_identity,
+            ' inside the same transaction, and every item row below is linked to that value.
+            n_chave_cabec = oCmd.ExecuteScalar
             '
             For i = 0 To tbItem.Rows.Count - 1
                 ' An empty tbItem still commits the header with no items. qtde is stored as passed
@@ -160,6 +150,7 @@ Partial Module WebServiceLocal
             oTrans.Commit()
             fechar_cn(oCn)
         Catch ex As Exception
+            If oReader IsNot Nothing Then oReader.Close()
             oTrans.Rollback()
             fechar_cn(oCn)
             wn_status = 0
@@ -199,7 +190,7 @@ Partial Module WebServiceLocal
                         & "  inner join pr_lojas on pr_lojas.cod_cabec=pr_cabec.codigo" _
                         & "  where" _
                         & " pr_cabec.cod_status=2" _
-                        & " and pr_cabec.dtfinal >= getdate()" _
+                        & " and pr_cabec.dtfinal >= cast(getdate() as date)" _
                         & " and pr_lojas.cod_loja=@pcod_loja" _
                         & " and estoque.cod_loja=@pcod_loja" _
                         & " and estoque.qtde >0" _
