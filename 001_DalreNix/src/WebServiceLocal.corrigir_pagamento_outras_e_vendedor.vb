@@ -52,7 +52,7 @@ Partial Module WebServiceLocal
 
         Dim myp As New SqlClient.SqlCommand
         myp.Connection = cn
-        myp.CommandText = "delete from venda_parcelas where cod_operacao=@pcod_operacao"
+        myp.CommandText = "delete from venda_parcelas where cod_operacao=@pcod_operacao and cod_financeiro in (select codigo from venda_financeiro where cod_origem=@pcod_operacao" + s_chaveformapagto + ")"
         myp.Parameters.Add("pcod_operacao", SqlDbType.Int)
         myp.Parameters("pcod_operacao").Value = wn_chaveretaguarda
 
@@ -184,8 +184,8 @@ Partial Module WebServiceLocal
             d_hoje = data_sem_hora(d_hoje)
 
             ' The instalments are deleted before the financial rows they point to through
-            ' cod_financeiro. venda_parcelas is cleared by cod_operacao alone, whatever the type
-            ' group.
+            ' cod_financeiro. venda_parcelas is cleared by cod_operacao, only for the financial
+            ' rows of this type group.
             myp.ExecuteNonQuery()
             my.ExecuteNonQuery()
 
