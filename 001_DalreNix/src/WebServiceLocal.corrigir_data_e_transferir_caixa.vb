@@ -598,6 +598,7 @@ Partial Module WebServiceLocal
             fechar_cn(cn)
 
         Catch ex As Exception
+            If rst IsNot Nothing AndAlso Not rst.IsClosed Then rst.Close()
             tr.Rollback()
             fechar_cn(cn)
             retorno.Columns.Clear()
