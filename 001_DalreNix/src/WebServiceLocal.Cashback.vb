@@ -23,7 +23,7 @@ Partial Module WebServiceLocal
 
         Dim cmdVerifica As New SqlCommand
         cmdVerifica.Connection = cn
-        cmdVerifica.CommandText = "select cod_status from cb_cabec where codigo=@pcodigo"
+        cmdVerifica.CommandText = "select cod_status from cb_cabec with (updlock, rowlock) where codigo=@pcodigo"
         cmdVerifica.Parameters.Add("pcodigo", SqlDbType.Int)
 
         Dim cmd As New SqlCommand
@@ -105,6 +105,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = ex.Message
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -275,7 +276,8 @@ Partial Module WebServiceLocal
         tbRetorno.Rows(0)("vf") = False
 
         ' Time of day as HH:mm:ss, sent to the Time column of the log row.
-        Dim hora As String = strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2) & ":" & strzeron(Second(Now), 2)
+        Dim agora As Date = Now
+        Dim hora As String = strzeron(Hour(agora), 2) & ":" & strzeron(Minute(agora), 2) & ":" & strzeron(Second(agora), 2)
 
         Dim cmd As New SqlCommand
         cmd.Connection = cn
