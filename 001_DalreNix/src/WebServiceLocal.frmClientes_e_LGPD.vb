@@ -34,7 +34,8 @@ Partial Module WebServiceLocal
                 " values " +
                 "(@pnome,@pcodpessoa,@pcpf,@pcnpj,@pcodsexo,@pcodecivil,@pcodgrupo1,@pcodgrupo2," +
                 "@pnascimento,@pdiames,@pcep,@ptipologradouro,@plogradouro,@pnumero,@pcomplemento,@pbairro,@pcidade,@pestado," +
-                "@pfonecelular,@pfoneres,@pfonecom,@pemail,@pdatacadastro,@pcod_lojacadastro,@pobs,@pcod_usuariocadastro)"
+                "@pfonecelular,@pfoneres,@pfonecom,@pemail,@pdatacadastro,@pcod_lojacadastro,@pobs,@pcod_usuariocadastro);" +
+                " select cast(scope_identity() as int)"
         Else
             sqlInsert.CommandText = "update clientes set nome=@pnome,codpessoa=@pcodpessoa,cpf=@pcpf,cnpj=@pcnpj,codsexo=@pcodsexo," +
                 "codecivil=@pcodecivil,codgrupo1=@pcodgrupo1,codgrupo2=@pcodgrupo2," +
@@ -116,12 +117,6 @@ Partial Module WebServiceLocal
             End If
         End With
         '
-        Dim sqlLastID As New SqlCommand
-        sqlLastID.Connection = conSQL
-        ' This runs in the same transaction right after the insert and returns the highest codigo,
-        ' which is taken as the key of the row just added.
-        sqlLastID.CommandText = "select top 1 codigo from clientes order by codigo desc"
-        '
         Dim cmdUp As New SqlCommand
         cmdUp.Connection = conSQL
         ' This links earlier sales made under this CPF or CNPJ that have no customer yet. Sales
@@ -146,11 +141,10 @@ Partial Module WebServiceLocal
         Dim Cmd As SqlTransaction
         Try
             abrir_cnSQL(conSQL)
-            ' All four commands must be given this transaction. A command on a connection with an
+            ' All three commands must be given this transaction. A command on a connection with an
             ' open transaction and no Transaction set fails.
             Cmd = conSQL.BeginTransaction()
             sqlInsert.Transaction = Cmd
-            sqlLastID.Transaction = Cmd
             cmdUp.Transaction = Cmd
             sqlCheck.Transaction = Cmd
         Catch ex As Exception
@@ -178,9 +172,10 @@ Partial Module WebServiceLocal
                 dtRet.Rows(0).Item("vf") = False
             Else
                 '
-                sqlInsert.ExecuteNonQuery()
-                If wc_operacao = "I" Then
-                    wn_codigo = sqlLastID.ExecuteScalar
+                If wc_operacao = "A" Then
+                    sqlInsert.ExecuteNonQuery()
+                Else
+                    wn_codigo = sqlInsert.ExecuteScalar
                     '
                     cmdUp.Parameters("pcodcliente").Value = wn_codigo
                     ' A codpessoa of 1 selects the cpf column and any other value selects cnpj.
@@ -209,6 +204,7 @@ Partial Module WebServiceLocal
             Catch exx As Exception
                 ' This is reached when the rollback itself fails, and the caller gets this generic
                 ' text instead of the first error.
+                fechar_cn(conSQL)
                 dtRet.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRet.Rows(0).Item("codigo") = 0
                 dtRet.Rows(0).Item("vf") = False
@@ -534,6 +530,7 @@ Partial Module WebServiceLocal
                 dtRet.Rows(0).Item("mensagem") = Err.Description
                 dtRet.Rows(0).Item("vf") = False
             Catch exx As Exception
+                fechar_cn(conSQL)
                 dtRet.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRet.Rows(0).Item("vf") = False
             End Try
