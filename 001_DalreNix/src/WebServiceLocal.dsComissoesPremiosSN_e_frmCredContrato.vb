@@ -321,6 +321,7 @@ Partial Module WebServiceLocal
 L1:
             Rotinas.fechar_cn(cn)
         Catch ex As Exception
+            Rotinas.fechar_cn(cn)
             ' All tables are removed, periodoliberado included, so on an error the caller gets a
             ' DataSet with no tables at all.
             reg.Tables.Clear()
@@ -568,6 +569,7 @@ L1:
                 reg.Rows(0).Item("mensagem") = ex.Message
                 reg.Rows(0).Item("vf") = False
             Catch errr As Exception
+                Rotinas.fechar_cn(cn)
                 reg.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique " & _
                                     "sua conexão e tente novamente."
                 reg.Rows(0).Item("vf") = False
