@@ -361,8 +361,9 @@ Partial Module WebServiceLocal
         Dim i As Integer
         ' Date and time are taken once, so every installment in the batch gets the same payment
         ' stamp from this machine's clock.
-        Dim hora As String = Rotinas.strzeron(Hour(Now), 2) & ":" & Rotinas.strzeron(Minute(Now), 2) & ":" & Rotinas.strzeron(Second(Now), 2)
-        Dim hoje As Date = Today
+        Dim agora As Date = Now
+        Dim hora As String = Rotinas.strzeron(Hour(agora), 2) & ":" & Rotinas.strzeron(Minute(agora), 2) & ":" & Rotinas.strzeron(Second(agora), 2)
+        Dim hoje As Date = agora.Date
 
         Try
             Rotinas.abrir_cnSQL(cnSQL)
@@ -422,6 +423,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0).Item("mensagem") = Err.Description
                 dt.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cnSQL)
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
             End Try
@@ -527,10 +529,9 @@ Partial Module WebServiceLocal
 
             vn_valoraberto = CSng(cm2.ExecuteScalar)
 
-            ' The balance is rounded to a whole number, half to even, before the zero test. For
-            ' example 0.40 and 0.50 both round to 0, giving status 4. A balance of 1.50 rounds to
-            ' 2, giving status 2.
-            vn_valoraberto = Math.Round(vn_valoraberto)
+            ' The balance is rounded to cents, half to even, before the zero test. For example
+            ' 0.40 and 0.50 stay non-zero, giving status 2. Only a balance of 0 gives status 4.
+            vn_valoraberto = Math.Round(vn_valoraberto, 2)
 
             If vn_valoraberto = 0 Then
                 cm1.Parameters("pcodstatus").Value = 4
@@ -554,6 +555,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0).Item("mensagem") = Err.Description
                 dt.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cnSQL)
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
             End Try
@@ -624,6 +626,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0).Item("mensagem") = ex.Message
                 dt.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cnSQL)
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("vf") = False
             End Try
