@@ -126,6 +126,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0).Item("mensagem") = Err.Description
                 dt.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 ' If the rollback itself fails, this generic message replaces the original error
                 ' text.
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
@@ -414,6 +415,7 @@ Partial Module WebServiceLocal
                 dt.Rows(0).Item("codigo") = 0
                 dt.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Call fechar_cn(cn)
                 dt.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dt.Rows(0).Item("codigo") = 0
                 dt.Rows(0).Item("vf") = False
