@@ -7,7 +7,8 @@ Partial Module WebServiceLocal
     Public Function atualizar_tabelas_padrao(wn_registro As Integer, tbTabelas As DataTable, tbCampos As DataTable, wc_tabelacodigo As String, wc_campocodigo As String, wn_voltarchave As Integer) As DataTable
         'wc_tabelacodigo/wc_campocodigo: para usar como retorno para o programa principal de algum campo chave
 
-        Dim wc_horaagora As String = strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2) & ":" & strzeron(Second(Now), 2)
+        Dim wd_agora As Date = Now
+        Dim wc_horaagora As String = strzeron(Hour(wd_agora), 2) & ":" & strzeron(Minute(wd_agora), 2) & ":" & strzeron(Second(wd_agora), 2)
 
         Dim n, j As Integer
         Dim c_cn As New SqlClient.SqlConnection
@@ -257,6 +258,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("vf") = False
                 tbRetorno.Rows(0)("codigo") = 0
             Catch ex1 As Exception
+                fechar_cn(c_cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
                 tbRetorno.Rows(0)("codigo") = 0
