@@ -160,7 +160,7 @@ Partial Module WebServiceLocal
                         cm_AtualizarEstoque.Parameters("pcodigo").Value = wn_codestoque
                         cm_AtualizarEstoque.ExecuteNonQuery()
                     End If
-                    cm_InserirMovimentoEstoque.Parameters("pdtmovimento").Value = Today
+                    cm_InserirMovimentoEstoque.Parameters("pdtmovimento").Value = wd_dtsaida
                     cm_InserirMovimentoEstoque.Parameters("pcod_loja").Value = wn_LojaMovEstoque
                     cm_InserirMovimentoEstoque.Parameters("pcod_produto").Value = .Item("cod_produto")
                     cm_InserirMovimentoEstoque.Parameters("pcod_modelo").Value = .Item("cod_modelo")
@@ -353,6 +353,7 @@ Partial Module WebServiceLocal
                 tb_Retorno.Rows(0).Item("mensagem") = EX.Message
                 tb_Retorno.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                Call fechar_cn(cn)
                 tb_Retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_Retorno.Rows(0).Item("vf") = False
             End Try
@@ -438,6 +439,7 @@ Partial Module WebServiceLocal
                 tb_Retorno.Rows(0).Item("mensagem") = EX.Message
                 tb_Retorno.Rows(0).Item("vf") = False
             Catch ex1 As Exception
+                Call fechar_cn(cn)
                 tb_Retorno.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tb_Retorno.Rows(0).Item("vf") = False
             End Try
