@@ -77,7 +77,7 @@ Partial Module WebServiceLocal
         ' The invoice row carries the entry's chave in cod_funcpdfuncionario, which links the
         ' invoice back to the pay entry.
         cmdInsertatuliquidacompra.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_usuario,automatico,obs,chaveacesso,cod_lojalanca,cod_funcpdfuncionario) " &
-                                                "values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_usuario,@pautomatico,@pobs,@pchaveacesso,@pcod_lojalanca,@pcod_funcpdfuncionario)"
+                                                "values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_usuario,@pautomatico,@pobs,@pchaveacesso,@pcod_lojalanca,@pcod_funcpdfuncionario); select cast(scope_identity() as int)"
         cmdInsertatuliquidacompra.Parameters.Add("pnota", SqlDbType.VarChar)
         cmdInsertatuliquidacompra.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cmdInsertatuliquidacompra.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -94,12 +94,6 @@ Partial Module WebServiceLocal
         cmdInsertatuliquidacompra.Parameters.Add("pchaveacesso", SqlDbType.VarChar)
         cmdInsertatuliquidacompra.Parameters.Add("pcod_lojalanca", SqlDbType.Int)
         cmdInsertatuliquidacompra.Parameters.Add("pcod_funcpdfuncionario", SqlDbType.Int)
-
-        Dim cmdSelectCP_Nota As New SqlClient.SqlCommand
-        cmdSelectCP_Nota.Connection = cn
-        ' The invoice code is read back as the highest codigo for the supplier just used.
-        cmdSelectCP_Nota.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cmdSelectCP_Nota.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
 
         Dim cmdInsertatuliquidatitulo As New SqlClient.SqlCommand
         cmdInsertatuliquidatitulo.Connection = cn
@@ -181,7 +175,6 @@ Partial Module WebServiceLocal
             cmdSelectPdFuncionario.Transaction = tr
 
             cmdInsertatuliquidacompra.Transaction = tr
-            cmdSelectCP_Nota.Transaction = tr
             cmdInsertatuliquidatitulo.Transaction = tr
             cmdSelectFornecedorIgnorado.Transaction = tr
             cmdSelectGrupo.Transaction = tr
@@ -286,10 +279,8 @@ Partial Module WebServiceLocal
                         cmdInsertatuliquidacompra.Parameters("pchaveacesso").Value = ""
                         cmdInsertatuliquidacompra.Parameters("pcod_lojalanca").Value = wn_lojalanca
                         cmdInsertatuliquidacompra.Parameters("pcod_funcpdfuncionario").Value = chave
-                        cmdInsertatuliquidacompra.ExecuteNonQuery()
-
-                        cmdSelectCP_Nota.Parameters("pcod_fornecedor").Value = cod_fornecedor
-                        cod_nota = cmdSelectCP_Nota.ExecuteScalar
+                        ' The invoice code is the identity the insert itself returns.
+                        cod_nota = cmdInsertatuliquidacompra.ExecuteScalar
 
                         cmdInsertatuliquidatitulo.Parameters("pcod_nota").Value = cod_nota
                         cmdInsertatuliquidatitulo.Parameters("pnparcela").Value = 1
@@ -336,6 +327,7 @@ Partial Module WebServiceLocal
                 dtRetorno.Rows(0)("codigo") = 0
                 dtRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 dtRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0)("codigo") = 0
                 dtRetorno.Rows(0)("vf") = False
@@ -546,6 +538,7 @@ Partial Module WebServiceLocal
                 dtRetorno.Rows(0)("codigo") = 0
                 dtRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 dtRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dtRetorno.Rows(0)("codigo") = 0
                 dtRetorno.Rows(0)("vf") = False
@@ -571,6 +564,7 @@ Partial Module WebServiceLocal
             vretorno = cmdSelect.ExecuteScalar
             Rotinas.fechar_cn(cn)
         Catch ex As Exception
+            Rotinas.fechar_cn(cn)
             vretorno = ""
         End Try
         Return vretorno
