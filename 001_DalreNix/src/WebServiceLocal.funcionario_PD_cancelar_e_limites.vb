@@ -83,6 +83,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = "Não foi possível excluir despesa."
                 retorno.Rows(0)("vf") = False
             Catch erro As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -176,6 +177,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = ex.Message
                 retorno.Rows(0)("vf") = False
             Catch erro As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
@@ -319,6 +321,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = "Não foi possível cadastrar o Vale Presente. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             Catch erro As Exception
+                fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
