@@ -28,7 +28,7 @@ Partial Module WebServiceLocal
         readFuncPdFuncionario.Connection = cnSQL
         ' A posting counts as a duplicate when id_duplicidade, store and emission date all match.
         ' If one exists, its chave is returned as codigo with vf True and nothing new is written.
-        readFuncPdFuncionario.CommandText = "select top 1 chave from func_pdfuncionario where id_duplicidade=@pid_duplicidade and cod_lojalanca=@pcod_lojalanca and emissao=@pemissao"
+        readFuncPdFuncionario.CommandText = "select top 1 chave from func_pdfuncionario where id_duplicidade=@pid_duplicidade and cod_lojalanca=@pcod_lojalanca and emissao=@pemissao order by chave"
         readFuncPdFuncionario.Parameters.Add("pid_duplicidade", SqlDbType.Int)
         readFuncPdFuncionario.Parameters.Add("pcod_lojalanca", SqlDbType.Int)
         readFuncPdFuncionario.Parameters.Add("pemissao", SqlDbType.Date)
@@ -68,7 +68,7 @@ Partial Module WebServiceLocal
         insertCpNota.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca," + _
                                    "vlbruto,vldesconto,vlliquido,cod_usuario,automatico,obs,chaveacesso,cod_lojalanca,cod_funcpdfuncionario) values (@pnota,@pcod_ccusto," + _
                                     "@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_usuario,@pautomatico,@pobs," + _
-                                    "@pchaveacesso,@pcod_lojalanca,@pcod_funcpdfuncionario)"
+                                    "@pchaveacesso,@pcod_lojalanca,@pcod_funcpdfuncionario); select cast(scope_identity() as int)"
 
         insertCpNota.Parameters.Add("pnota", SqlDbType.VarChar)
         insertCpNota.Parameters.Add("pcod_ccusto", SqlDbType.Int)
@@ -86,11 +86,6 @@ Partial Module WebServiceLocal
         insertCpNota.Parameters.Add("pchaveacesso", SqlDbType.VarChar)
         insertCpNota.Parameters.Add("pcod_lojalanca", SqlDbType.Int)
         insertCpNota.Parameters.Add("pcod_funcpdfuncionario", SqlDbType.Int)
-
-        Dim lastnota As New SqlCommand
-        lastnota.Connection = cnSQL
-        lastnota.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        lastnota.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
 
         Dim insertCpTitulo As New SqlClient.SqlCommand
         insertCpTitulo.Connection = cnSQL
@@ -176,7 +171,6 @@ Partial Module WebServiceLocal
             maxchaveFuncPdFuncionario.Transaction = myTrans
             updateGrupoVM.Transaction = myTrans
             insertCpNota.Transaction = myTrans
-            lastnota.Transaction = myTrans
             insertCpTitulo.Transaction = myTrans
             readFornecedorIndefinido.Transaction = myTrans
             readGrupo.Transaction = myTrans
@@ -288,11 +282,8 @@ Partial Module WebServiceLocal
                         ' Links the note to the group key, the first instalment's chave. The
                         ' delete routine finds the note through this link.
                         insertCpNota.Parameters("pcod_funcpdfuncionario").Value = wn_grupovm
-                        insertCpNota.ExecuteNonQuery()
-                        lastnota.Parameters("pcod_fornecedor").Value = wn_cod_fornecedor
-                        ' The new note's code is read back as the highest code for the undefined
-                        ' supplier, inside the same transaction.
-                        wn_codnota = lastnota.ExecuteScalar
+                        ' The new note's code is the identity the insert itself returns.
+                        wn_codnota = insertCpNota.ExecuteScalar
                         insertCpTitulo.Parameters("pcod_nota").Value = wn_codnota
                         ' A single title in parcel 1 is written already settled: vlpago equals
                         ' vloriginal, and due, payment, settlement and incidence dates all equal
@@ -338,6 +329,7 @@ Partial Module WebServiceLocal
                 dretorno.Rows(0)("codigo") = 0
                 dretorno.Rows(0)("vf") = False
             Catch excep As Exception
+                Call fechar_cn(cnSQL)
                 dretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dretorno.Rows(0)("codigo") = 0
                 dretorno.Rows(0)("vf") = False
@@ -431,6 +423,7 @@ Partial Module WebServiceLocal
                 dretorno.Rows(0)("mensagem") = ex.Message
                 dretorno.Rows(0)("vf") = False
             Catch excep As Exception
+                Call fechar_cn(cnSQL)
                 dretorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 dretorno.Rows(0)("vf") = False
             End Try
