@@ -109,7 +109,8 @@ Partial Module WebServiceLocal
 
         Try
             ' The hour and minute are joined with a colon and stored as the difference's time.
-            mensagem = Rotinas.strzeron(Hour(Now), 2) & ":" & Rotinas.strzeron(Minute(Now), 2)
+            Dim wd_agora As Date = Now
+            mensagem = Rotinas.strzeron(Hour(wd_agora), 2) & ":" & Rotinas.strzeron(Minute(wd_agora), 2)
 
             wn_data = Rotinas.data_sem_hora(wn_data)
 
@@ -197,6 +198,7 @@ Partial Module WebServiceLocal
                 tbRet.Rows(0).Item("mensagem") = ex.Message
                 tbRet.Rows(0).Item("vf") = False
             Catch ex2 As Exception
+                Rotinas.fechar_cn(cn)
                 tbRet.Rows(0).Item("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRet.Rows(0).Item("vf") = False
             End Try
