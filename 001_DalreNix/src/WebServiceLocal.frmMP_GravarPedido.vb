@@ -38,7 +38,7 @@ Partial Module WebServiceLocal
                                       "@pidplugg,@poriginal_id,@pdtcompra,@pdtintegracao,@pcod_canal,@pconta_canal,@pcod_status," & _
                                       "@pvlsubtotal,@pvlfrete,@pvldesconto,@pvloutras,@pvltotal,@pfcpf,@pfnome,@pfendereco,@pfnumero,@pfcomplemento,@pfbairro,@pfcidade,@pfestado,@pfcep,@pfddd,@pffone," & _
                                       "@penome,@peendereco,@penumero,@pecomplemento,@pebairro,@pecidade,@peestado,@pecep,@peddd,@pefone," & _
-                                      "@pcnpj,@pie,@pdescrtipoentrega,@pcod_loja)"
+                                      "@pcnpj,@pie,@pdescrtipoentrega,@pcod_loja); select cast(scope_identity() as int)"
         cmdGravarPedido.Parameters.Add("pidplugg", SqlDbType.VarChar)
         cmdGravarPedido.Parameters.Add("poriginal_id", SqlDbType.VarChar)
         cmdGravarPedido.Parameters.Add("pdtcompra", SqlDbType.Date)
@@ -146,10 +146,8 @@ Partial Module WebServiceLocal
 
         Dim cmdRecuperarCodigoPedido As New SqlClient.SqlCommand
         cmdRecuperarCodigoPedido.Connection = cn
-        ' The new order's code is read back as the highest codigo with cod_status 0, inside the
-        ' same transaction. This finds the row just inserted only when tbPai carries cod_status 0,
-        ' so it must run right after cmdGravarPedido and before anything else that inserts into
-        ' mp_pedido.
+        ' The new order's code is returned by cmdGravarPedido itself through scope_identity, so
+        ' this lookup by the highest codigo with cod_status 0 is not used to find the new order.
         cmdRecuperarCodigoPedido.CommandText = "select top 1 codigo from mp_pedido where cod_status=0 order by codigo desc"
 
         Dim cmdGravarPedidoItem As New SqlClient.SqlCommand
@@ -314,9 +312,7 @@ Partial Module WebServiceLocal
             Dim wn_canal As Integer = cmdVerificarCanal.ExecuteScalar()
 
             cmdGravarPedido.Parameters("pcod_canal").Value = wn_canal
-            cmdGravarPedido.ExecuteNonQuery()
-
-            wn_codigopedido = cmdRecuperarCodigoPedido.ExecuteScalar()
+            wn_codigopedido = cmdGravarPedido.ExecuteScalar()
 
             cmdGravarStatusHistorico.Parameters("pcod_pedido").Value = wn_codigopedido
             cmdGravarStatusHistorico.ExecuteNonQuery()
@@ -393,6 +389,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
                 tbRetorno.Rows(0)("codigo") = 0
+                fechar_cn(cn)
             End Try
 
         End Try
