@@ -76,7 +76,8 @@ Partial Module WebServiceLocal
         End Try
 
         Try
-            rt = cmw1.ExecuteScalar
+            ' A missing order reads as -1 and is refused like any status other than 0.
+            rt = If(cmw1.ExecuteScalar, -1)
             ' Only status 0 may be cancelled. Any other status is refused without writing
             ' anything.
             If rt <> 0 Then
@@ -109,6 +110,7 @@ Partial Module WebServiceLocal
                 retorno.Rows(0)("mensagem") = ex.Message
                 retorno.Rows(0)("vf") = False
             Catch exc As Exception
+                Call fechar_cn(cn)
                 retorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 retorno.Rows(0)("vf") = False
             End Try
