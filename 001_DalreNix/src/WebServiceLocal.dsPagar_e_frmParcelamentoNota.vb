@@ -163,7 +163,7 @@ Partial Module WebServiceLocal
         cm_hora.CommandText = "select getdate()"
         Dim cmNota As New SqlCommand
         cmNota.Connection = cn
-        cmNota.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_pedido,cod_usuario,automatico,obs,cod_lojalanca,chaveacesso,chavecnpj) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs,@pcod_lojalanca,@pchaveacesso,@pchavecnpj)"
+        cmNota.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_pedido,cod_usuario,automatico,obs,cod_lojalanca,chaveacesso,chavecnpj) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs,@pcod_lojalanca,@pchaveacesso,@pchavecnpj); select cast(scope_identity() as int)"
         cmNota.Parameters.Add("pnota", SqlDbType.VarChar)
         cmNota.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cmNota.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -306,13 +306,8 @@ Partial Module WebServiceLocal
                 Else
                     cmNota.Parameters("pchavecnpj").Value = .Item("chavecnpj")
                 End If
-                cmNota.ExecuteNonQuery()
-                'pega o código
-                cmPegaNota.Parameters("pcod_fornecedor").Value = .Item("cod_fornecedor")
-                ' The new note's code is taken as the highest codigo for this supplier. Inside the
-                ' transaction this sees the row just inserted, so it relies on that row being the
-                ' supplier's highest code.
-                wn_codigo = cmPegaNota.ExecuteScalar
+                ' The new note's code is returned by the insert itself through scope_identity.
+                wn_codigo = cmNota.ExecuteScalar
             End With
             cmUpdNota.Parameters("pcodigo").Value = wn_codigo
             cmUpdNota.ExecuteNonQuery()
@@ -355,7 +350,7 @@ Partial Module WebServiceLocal
             Next
             ' Accumulated only over the receipts passed in tbRecebeCabec, after they are marked as
             ' booked within the same transaction.
-            Dim wn_valortotalnota As Single = 0
+            Dim wn_valortotalnota As Decimal = 0
             For i = 0 To tbRecebeCabec.Rows.Count - 1
                 With tbRecebeCabec.Rows(i)
                     cmVerificaValor.Parameters("pcod_recebecabec").Value = .Item("codigo")
@@ -410,6 +405,7 @@ Partial Module WebServiceLocal
                 dtRetorno.Rows(0).Item("vf") = False
                 Return dtRetorno
             Catch ie As Exception
+                Rotinas.fechar_cn(cn)
                 dtRetorno.Rows(0).Item("mensagemerro") = ie.Message
                 dtRetorno.Rows(0).Item("vf") = False
                 Return dtRetorno
