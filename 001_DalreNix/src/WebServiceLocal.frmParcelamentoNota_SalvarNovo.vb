@@ -53,6 +53,7 @@ Partial Module WebServiceLocal
         cm_insCab.Parameters.Add("pcod_lojalanca", SqlDbType.Int)
         cm_insCab.Parameters.Add("pchaveacesso", SqlDbType.VarChar)
         cm_insCab.Parameters.Add("pchavecnpj", SqlDbType.Int)
+        cm_insCab.CommandText = cm_insCab.CommandText & "; select cast(scope_identity() as int)"
 
         Dim cm_sel As New SqlCommand
         cm_sel.Connection = cn
@@ -210,11 +211,9 @@ Partial Module WebServiceLocal
                 Else
                     cm_insCab.Parameters("pchavecnpj").Value = .Item("chavecnpj")
                 End If
-                cm_insCab.ExecuteNonQuery()
-                cm_sel.Parameters("pcod_fornecedor").Value = .Item("cod_fornecedor")
-                ' The new invoice's code is taken as the highest codigo for this supplier. That
-                ' assumes codigo grows with each insert. Every later step keys on this value.
-                wn_codinserido = cm_sel.ExecuteScalar
+                ' The new invoice's code is the identity the insert itself returns. Every later
+                ' step keys on this value.
+                wn_codinserido = cm_insCab.ExecuteScalar
             End With
 
             ' This runs only on the row just inserted. It passes dtemissao through a dd/mm/yyyy
@@ -265,7 +264,7 @@ Partial Module WebServiceLocal
             Next
 
             '//seta difrecebimento//
-            Dim wn_vltotal As Single = 0
+            Dim wn_vltotal As Decimal = 0
             For i = 0 To tbRecebeCabec.Rows.Count - 1
                 With tbRecebeCabec.Rows(i)
                     cm_selRecebeVltotal.Parameters("pcod_recebecabec").Value = .Item("codigo")
@@ -321,6 +320,7 @@ Partial Module WebServiceLocal
                 tbre.Rows(0)("vf") = False
                 Return tbre
             Catch ex1 As Exception
+                Call Rotinas.fechar_cn(cn)
                 tbre.Rows(0)("mensagemerro") = ex1.Message
                 tbre.Rows(0)("vf") = False
                 Return tbre
