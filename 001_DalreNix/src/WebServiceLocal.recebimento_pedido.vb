@@ -410,9 +410,9 @@ Partial Module WebServiceLocal
                         wl_gravarevolucao = True
                     Else
                         ' A history row is written when none exists yet, or when the latest one
-                        ' differs from the row's precocusto or precovenda at two decimals. Equal
+                        ' differs from the stored cost or the row's precovenda at two decimals. Equal
                         ' prices add no row.
-                        If Math.Round(tbVerificaEvolucaoPreco.Rows(0).Item("precocusto"), 2) <> Math.Round(.Item("precocusto"), 2) Then
+                        If Math.Round(tbVerificaEvolucaoPreco.Rows(0).Item("precocusto"), 2) <> Math.Round(wn_precocustoantigo, 2) Then
                             wl_gravarevolucao = True
                         Else
                             If Math.Round(tbVerificaEvolucaoPreco.Rows(0).Item("precovenda"), 2) <> Math.Round(.Item("precovenda"), 2) Then
@@ -604,7 +604,10 @@ Partial Module WebServiceLocal
         Catch ex As Exception
             ' Any failure undoes everything, including the invoice header, stock and sync markers,
             ' and returns False. A receipt is therefore never partially recorded.
-            tran.Rollback()
+            Try
+                tran.Rollback()
+            Catch
+            End Try
             fechar_cn(cn)
             lRetorno = False
         End Try
