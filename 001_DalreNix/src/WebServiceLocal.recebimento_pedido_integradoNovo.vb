@@ -230,7 +230,7 @@ Partial Module WebServiceLocal
 
         Dim cmdInsertNotaFiscal As New SqlClient.SqlCommand
         cmdInsertNotaFiscal.Connection = cn
-        cmdInsertNotaFiscal.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_pedido,cod_usuario,automatico,obs,cod_lojalanca,chaveacesso,chavecnpj) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs,@pcod_lojalanca,@pchaveacesso,@pchavecnpj)"
+        cmdInsertNotaFiscal.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_pedido,cod_usuario,automatico,obs,cod_lojalanca,chaveacesso,chavecnpj) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico,@pobs,@pcod_lojalanca,@pchaveacesso,@pchavecnpj); select cast(scope_identity() as int)"
         cmdInsertNotaFiscal.Parameters.Add("pnota", SqlDbType.VarChar)
         cmdInsertNotaFiscal.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cmdInsertNotaFiscal.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -687,7 +687,7 @@ Partial Module WebServiceLocal
                     Else
                         Dim mrevolucaopreco_verifica As DataRow
                         mrevolucaopreco_verifica = tbevolucaopreco_verifica.Rows(0)
-                        If Math.Round(mrevolucaopreco_verifica("precocusto"), 2) <> Math.Round(mov_DRMODELO("precocusto"), 2) Then
+                        If Math.Round(mrevolucaopreco_verifica("precocusto"), 2) <> Math.Round(PrecoCusto, 2) Then
                             fg_evolucao = True
                         Else
                             If Math.Round(mrevolucaopreco_verifica("precovenda"), 2) <> Math.Round(mov_DRMODELO("precovenda"), 2) Then
@@ -746,6 +746,7 @@ Partial Module WebServiceLocal
                         valor_recebimento_conjunto = 0
                         qtd_pedido_conjunto = 0
                         valor_pedido_conjunto = 0
+                        PrecoCusto = 0
 
                         cmdOPSelRecebimento.Parameters("pcod_modelocor").Value = mov_OP_ModelosCor("cod_modelocor")
                         dr_OP_ModelosCor = cmdOPSelRecebimento.ExecuteReader()
@@ -814,6 +815,7 @@ Partial Module WebServiceLocal
                             Else
                                 dtOutraData = drValores.GetValue(0)
                             End If
+                            PrecoCalcVenda = drValores.GetValue(1)
                         End If
 
                         drValores.Close()
@@ -1056,11 +1058,9 @@ Partial Module WebServiceLocal
                 cmdInsertNotaFiscal.Parameters("pcod_lojalanca").Value = mov_DRCABEC("cod_lojalanca")
                 cmdInsertNotaFiscal.Parameters("pchaveacesso").Value = mov_DRCABEC("chaveacesso")
                 cmdInsertNotaFiscal.Parameters("pchavecnpj").Value = mov_DRCABEC("chavecnpj")
-                cmdInsertNotaFiscal.ExecuteNonQuery()
-                cmdMaxNotaFiscal.Parameters("pcod_fornecedor").Value = mov_DRCABEC("cod_fornecedor")
-                ' The newest cp_nota of this supplier is taken as the one just inserted. Its code
-                ' keys the instalments, the log and the order link below.
-                cod_nota_inserido = cmdMaxNotaFiscal.ExecuteScalar
+                ' The insert returns the new note's identity. Its code keys the instalments, the
+                ' log and the order link below.
+                cod_nota_inserido = cmdInsertNotaFiscal.ExecuteScalar
                 mov_DRCABEC = Nothing
 
                 cmdUpdateNotaFiscal.Parameters("pcodigo").Value = cod_nota_inserido
