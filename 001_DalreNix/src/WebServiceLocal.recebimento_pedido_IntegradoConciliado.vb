@@ -272,7 +272,7 @@ Partial Module WebServiceLocal
         "values " &
         "(@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao," &
         "@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_pedido,@pcod_usuario,@pautomatico," &
-        "@pobs,@pcod_lojalanca,@pchaveacesso,@pchavecnpj)"
+        "@pobs,@pcod_lojalanca,@pchaveacesso,@pchavecnpj); select cast(scope_identity() as int)"
         cmdInsertCP_Nota.Parameters.Add("pnota", SqlDbType.VarChar)
         cmdInsertCP_Nota.Parameters.Add("pcod_ccusto", SqlDbType.Int)
         cmdInsertCP_Nota.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -801,7 +801,7 @@ Partial Module WebServiceLocal
                                 ' at 2 decimals.
                                 If tbULTIMO_Evolucao.Rows.Count = 0 Then
                                     bit_preco_iguais = True
-                                ElseIf Math.Round(tbULTIMO_Evolucao.Rows(0)("precocusto"), 2) <> Math.Round(.Item("precocusto"), 2) Then
+                                ElseIf Math.Round(tbULTIMO_Evolucao.Rows(0)("precocusto"), 2) <> Math.Round(vlcusto_estoque, 2) Then
                                     bit_preco_iguais = True
                                 ElseIf Math.Round(tbULTIMO_Evolucao.Rows(0)("precovenda"), 2) <> Math.Round(.Item("precovenda"), 2) Then
                                     bit_preco_iguais = True
@@ -868,6 +868,7 @@ Partial Module WebServiceLocal
                                 v_loja_oferta_v1 = 0.0
                                 v_total_oferta_q2 = 0
                                 v_total_oferta_v2 = 0.0
+                                v_custo_oportunidade = 0.0
 
                                 ' calculo de oferta
 
@@ -926,6 +927,7 @@ Partial Module WebServiceLocal
                         For b As Integer = 0 To tbOPModelosCor.Rows.Count - 1
                             With tbOPModelosCor.Rows(b)
                                 ' um produto novo na loja ainda
+                                vlvenda = 0
                                 cmdDataPrimeiraCompra.Parameters("pcodigo").Value = .Item("cod_modelocor")
                                 drDataPrimeiraCompra = cmdDataPrimeiraCompra.ExecuteReader()
                                 If drDataPrimeiraCompra.Read Then
@@ -938,6 +940,7 @@ Partial Module WebServiceLocal
                                         dt_primeiracompra = drDataPrimeiraCompra.GetValue(0)
                                     End If
 
+                                    vlvenda = drDataPrimeiraCompra.GetValue(1)
                                 End If
                                 drDataPrimeiraCompra.Close()
 
@@ -1215,15 +1218,9 @@ Partial Module WebServiceLocal
                         cmdInsertCP_Nota.Parameters("pcod_lojalanca").Value = .Item("cod_lojalanca")
                         cmdInsertCP_Nota.Parameters("pchaveacesso").Value = .Item("chaveacesso")
                         cmdInsertCP_Nota.Parameters("pchavecnpj").Value = .Item("chavecnpj")
-                        cmdInsertCP_Nota.ExecuteNonQuery()
-
-
-                        ' pega o ultimo records
-                        cmdCP_ULTIMOcodigo.Parameters("pcod_fornecedor").Value = .Item("cod_fornecedor")
-                        ' This reads back the newest cp_nota of the supplier, which within this
-                        ' transaction is the row just inserted. Everything below keys off
+                        ' The insert returns the new note's identity. Everything below keys off
                         ' codigo_cpnota.
-                        codigo_cpnota = cmdCP_ULTIMOcodigo.ExecuteScalar()
+                        codigo_cpnota = cmdInsertCP_Nota.ExecuteScalar()
 
                     End With
                     ' Style 103 is the dd/mm/yyyy text form; this touches only the note just
