@@ -81,7 +81,7 @@ Partial Module WebServiceLocal
         Dim cInserirCabec As New SqlCommand()
         cInserirCabec.Connection = cn
 
-        cInserirCabec.CommandText = "insert into sacola_cabec (cod_status,cod_loja,cod_usuarios,cod_vendedor,pedidogerou,dtsaida,dtprevisao,valorsaida,qtdsaida,codcliente) values (@pcod_status,@pcod_loja,@pcod_usuarios,@pcod_vendedor,@ppedidogerou,@pdtsaida,@pdtprevisao,@pvalorsaida,@pqtdsaida,@pcodcliente)"
+        cInserirCabec.CommandText = "insert into sacola_cabec (cod_status,cod_loja,cod_usuarios,cod_vendedor,pedidogerou,dtsaida,dtprevisao,valorsaida,qtdsaida,codcliente) values (@pcod_status,@pcod_loja,@pcod_usuarios,@pcod_vendedor,@ppedidogerou,@pdtsaida,@pdtprevisao,@pvalorsaida,@pqtdsaida,@pcodcliente); select cast(scope_identity() as int)"
 
         cInserirCabec.Parameters.Add("pcod_status", SqlDbType.Int)
         cInserirCabec.Parameters.Add("pcod_loja", SqlDbType.Int)
@@ -112,8 +112,6 @@ Partial Module WebServiceLocal
         Dim cPegarID As New SqlCommand()
         cPegarID.Connection = cn
 
-        ' Read inside the same transaction right after the insert: the highest codigo among this
-        ' store's bags is taken as the new bag's code and links the items and movements to it.
         cPegarID.CommandText = "select top 1 codigo from sacola_cabec where cod_loja=@pcod_loja order by codigo desc"
 
         cPegarID.Parameters.Add("pcod_loja", SqlDbType.Int)
@@ -215,10 +213,8 @@ Partial Module WebServiceLocal
             xdias = c0.ExecuteScalar()
 
             cInserirCabec.Parameters("pdtprevisao").Value = Today.AddDays(xdias)
-            cInserirCabec.ExecuteNonQuery()
-
             ' PEGAR O CODIGO DA SACOLA
-            codsacola = cPegarID.ExecuteScalar()
+            codsacola = cInserirCabec.ExecuteScalar()
 
             'PERCORRER OS ITENS QUE VAO PARA A SACOLA
             For i = 0 To tbItens.Rows.Count - 1
@@ -295,11 +291,14 @@ Partial Module WebServiceLocal
 
         Catch ex As Exception
             ' algum erro
-            xtrans.Rollback()
+            Try
+                xtrans.Rollback()
+            Catch
+            End Try
 
             Call fechar_cn(cn)
 
-            tb.Rows(0)("mensagem") = Err.Description
+            tb.Rows(0)("mensagem") = ex.Message
             tb.Rows(0)("vf") = False
 
         End Try
@@ -534,11 +533,14 @@ Partial Module WebServiceLocal
 
         Catch ex As Exception
             ' algum erro
-            xtrans.Rollback()
+            Try
+                xtrans.Rollback()
+            Catch
+            End Try
 
             Call fechar_cn(cn)
 
-            tb.Rows(0)("mensagem") = Err.Description
+            tb.Rows(0)("mensagem") = ex.Message
             tb.Rows(0)("vf") = False
 
         End Try
