@@ -194,6 +194,7 @@ Partial Module WebServiceLocal
                 cmd_log.ExecuteNonQuery()
                 cn_DLL.Close()
             Catch ex_log As Exception
+                cn_DLL.Close()
             End Try
         End Try
         Return dt_retorno
@@ -292,6 +293,7 @@ Partial Module WebServiceLocal
                 cmd_log.ExecuteNonQuery()
                 cn_DLL.Close()
             Catch ex_log As Exception
+                cn_DLL.Close()
             End Try
         End Try
         Return dt_retorno
