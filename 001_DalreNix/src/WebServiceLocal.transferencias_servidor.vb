@@ -150,8 +150,6 @@ Partial Module WebServiceLocal
         comsel.CommandText = "select getdate()"
         Dim comselcod As New SqlCommand
         comselcod.Connection = cn
-        ' The new code is read back as the highest status-3 transfer between the two stores, so
-        ' this has to run after the insert and inside the same transaction.
         comselcod.CommandText = "select top 1 codigo from transferencia where cod_lojasaida=@pcod_lojasaida and cod_lojaentrada=@pcod_lojaentrada and cod_status=3 order by codigo desc"
         comselcod.Parameters.Add("pcod_lojasaida", SqlDbType.Int)
         comselcod.Parameters.Add("pcod_lojaentrada", SqlDbType.Int)
@@ -159,7 +157,7 @@ Partial Module WebServiceLocal
         comselcod.Parameters("pcod_lojaentrada").Value = wn_lojadestino
         Dim cominstransf As New SqlCommand
         cominstransf.Connection = cn
-        cominstransf.CommandText = "insert into transferencia (dtemissao,usuario_emissao,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,usuario_saida,dtsaida,qtde_total) values (@pdtemissao,@pusuario_emissao,@pcod_lojasaida,@pcod_lojaentrada,@pcod_status,@pcod_origem,@pusuario_saida,@pdtsaida,@pqtde_total)"
+        cominstransf.CommandText = "insert into transferencia (dtemissao,usuario_emissao,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,usuario_saida,dtsaida,qtde_total) values (@pdtemissao,@pusuario_emissao,@pcod_lojasaida,@pcod_lojaentrada,@pcod_status,@pcod_origem,@pusuario_saida,@pdtsaida,@pqtde_total); select cast(scope_identity() as int)"
         cominstransf.Parameters.Add("pdtemissao", SqlDbType.Date)
         cominstransf.Parameters.Add("pusuario_emissao", SqlDbType.Int)
         cominstransf.Parameters.Add("pcod_lojasaida", SqlDbType.Int)
@@ -244,10 +242,8 @@ Partial Module WebServiceLocal
             If wc_operacao = "I" Then
                 cominstransf.Parameters("pdtemissao").Value = datahora
                 cominstransf.Parameters("pdtsaida").Value = datahora
-                cominstransf.ExecuteNonQuery()
-                ' Relies on the row just inserted being the newest status-3 transfer for this
-                ' store pair.
-                numtransferencia = comselcod.ExecuteScalar
+                ' The insert returns the code generated for the row it just added.
+                numtransferencia = cominstransf.ExecuteScalar
             Else
                 ' On a rewrite, all item rows are deleted and inserted again, so item codes change
                 ' and qtde_original is reset to the new quantity.
