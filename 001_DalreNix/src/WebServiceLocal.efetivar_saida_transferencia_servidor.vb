@@ -105,8 +105,10 @@ Partial Module WebServiceLocal
 
         Dim cm_VerificarMpGrupoNaoEstaPendente As New SqlCommand
         cm_VerificarMpGrupoNaoEstaPendente.Connection = cn
-        cm_VerificarMpGrupoNaoEstaPendente.CommandText = "select isnull(COUNT(codigo),0) as qtdpendente from transferencia where cod_status <> 4 and mpgrupo = @pmpgrupo"
+        cm_VerificarMpGrupoNaoEstaPendente.CommandText = "select isnull(COUNT(codigo),0) as qtdpendente from transferencia where cod_status <> 4 and mpgrupo = @pmpgrupo and codigo <> @pcodigo"
         cm_VerificarMpGrupoNaoEstaPendente.Parameters.Add("pmpgrupo", SqlDbType.Int)
+        cm_VerificarMpGrupoNaoEstaPendente.Parameters.Add("pcodigo", SqlDbType.Int)
+        cm_VerificarMpGrupoNaoEstaPendente.Parameters("pcodigo").Value = wn_codigotransferencia
 
         Dim cm_NomeLoja As New SqlCommand
         cm_NomeLoja.Connection = cn
@@ -212,8 +214,8 @@ Partial Module WebServiceLocal
                 ' marketplace order.
                 If wn_MpGrupo <> 0 Then
                     cm_VerificarMpGrupoNaoEstaPendente.Parameters("pmpgrupo").Value = wn_MpGrupo
-                    ' The isnull makes this always a number; zero means no transfer in the group
-                    ' has a status other than 4.
+                    ' The isnull makes this always a number; zero means no other transfer in the
+                    ' group has a status other than 4.
                     wn_QtdPendente = cm_VerificarMpGrupoNaoEstaPendente.ExecuteScalar
                     If wn_QtdPendente = 0 Then
                         wl_MpGrupoSoUm = True
