@@ -407,10 +407,14 @@ Partial Module WebServiceLocal
             fechar_cn(cn)
         Catch ex As Exception
             ' Any exception undoes all writes, and its message goes back in mensagem.
-            tran.Rollback()
-            fechar_cn(cn)
             retornoexec.Rows(0)("mensagem") = Err.Description
             retornoexec.Rows(0)("vf") = False
+            Try
+                tran.Rollback()
+            Catch exRollback As Exception
+                ' The server may have already ended the transaction.
+            End Try
+            fechar_cn(cn)
         End Try
         Return retornoexec
     End Function
@@ -602,10 +606,13 @@ Partial Module WebServiceLocal
             End If
             fechar_cn(cn)
         Catch ex As Exception
-            tran.Rollback()
-            fechar_cn(cn)
             retornoexec.Rows(0)("mensagem") = Err.Description
             retornoexec.Rows(0)("vf") = False
+            Try
+                tran.Rollback()
+            Catch exRollback As Exception
+            End Try
+            fechar_cn(cn)
         End Try
         Return retornoexec
     End Function
