@@ -182,9 +182,12 @@ Partial Module WebServiceLocal
         Catch ex As Exception
             ' trans is always assigned here, because a failure before BeginTransaction already
             ' returned from the first Try.
-            trans.Rollback()
+            Try
+                trans.Rollback()
+            Catch ex1 As Exception
+            End Try
             fechar_cn(cn)
-            tabelacc.Rows(0)("mensagem") = Err.Description
+            tabelacc.Rows(0)("mensagem") = ex.Message
             tabelacc.Rows(0)("vf") = False
         End Try
 
@@ -248,9 +251,11 @@ Partial Module WebServiceLocal
 
         Dim cmdmaxcodigovale As New SqlClient.SqlCommand
         cmdmaxcodigovale.Connection = cn
-        cmdmaxcodigovale.CommandText = "select top 1 codigo from valepresente where cod_loja=@pcod_loja order by codigo desc"
+        cmdmaxcodigovale.CommandText = "select top 1 codigo from valepresente where cod_loja=@pcod_loja and numero=@pnumero order by codigo desc"
         cmdmaxcodigovale.Parameters.Add("pcod_loja", SqlDbType.Int)
+        cmdmaxcodigovale.Parameters.Add("pnumero", SqlDbType.VarChar)
         cmdmaxcodigovale.Parameters("pcod_loja").Value = wn_loja
+        cmdmaxcodigovale.Parameters("pnumero").Value = wc_numero
 
         Dim cmdinshist As New SqlClient.SqlCommand
         cmdinshist.Connection = cn
@@ -325,8 +330,8 @@ Partial Module WebServiceLocal
             cmdins.Parameters("pdtvalidade").Value = wd_validade
             cmdins.ExecuteNonQuery()
 
-            ' Runs in the same transaction right after the insert. The highest code for this store
-            ' is taken as the new voucher's code.
+            ' Runs in the same transaction right after the insert. The code of the row with this
+            ' store and voucher number is taken as the new voucher's code.
             wn_codvale = CInt(cmdmaxcodigovale.ExecuteScalar())
             cmdinshist.Parameters("pcod_vale").Value = wn_codvale
             cmdinshist.Parameters("pdata").Value = wd_emissaovale
@@ -363,6 +368,7 @@ Partial Module WebServiceLocal
                 t.Rows(0)("vf") = False
                 t.Rows(0)("codigo") = 0
             Catch ex1 As Exception
+                fechar_cn(cn)
                 t.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 t.Rows(0)("vf") = False
                 t.Rows(0)("codigo") = 0
@@ -510,6 +516,7 @@ Partial Module WebServiceLocal
                 t.Rows(0)("vf") = False
                 t.Rows(0)("codigo") = 0
             Catch ex1 As Exception
+                fechar_cn(cn)
                 t.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 t.Rows(0)("vf") = False
                 t.Rows(0)("codigo") = 0
