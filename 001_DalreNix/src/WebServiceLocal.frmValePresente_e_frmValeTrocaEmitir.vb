@@ -90,6 +90,8 @@ Partial Module WebServiceLocal
                 wTABELA.Rows(0)("vf") = False
                 wTABELA.Rows(0)("codigo") = 0
             Catch exx As Exception
+                Call fechar_cn(cn)
+
                 wTABELA.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 wTABELA.Rows(0)("vf") = False
                 wTABELA.Rows(0)("codigo") = 0
@@ -198,6 +200,8 @@ Partial Module WebServiceLocal
                 wTABELA.Rows(0)("mensagem") = "Não foi possível cadastrar o Vale Presente. Verifique sua conexão e tente novamente."
                 wTABELA.Rows(0)("vf") = False
             Catch exx As Exception
+                Call fechar_cn(cn)
+
                 wTABELA.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 wTABELA.Rows(0)("vf") = False
             End Try
@@ -275,7 +279,10 @@ Partial Module WebServiceLocal
 
             frmValePresente_impressao = True
         Catch ex As Exception
-            tran.Rollback()
+            Try
+                tran.Rollback()
+            Catch exx As Exception
+            End Try
             Call fechar_cn(cn)
 
             frmValePresente_impressao = False
@@ -325,7 +332,8 @@ Partial Module WebServiceLocal
         Dim cmm3 As New SqlCommand
         cmm3.Connection = cn
         cmm3.CommandText = "insert into valetroca (numero,cod_loja,cod_usuario,cod_status,dtemissao,valor,valorusado,dtvalidade,nomecliente,cpfcliente,liberaimp,liberacomp,pedido) values " &
-                           "(@pnumero,@pcod_loja,@pcod_usuario,@pcod_status,@pdtemissao,@pvalor,@pvalorusado,@pdtvalidade,@pnomecliente,@pcpfcliente,0,0,@ppedido)"
+                           "(@pnumero,@pcod_loja,@pcod_usuario,@pcod_status,@pdtemissao,@pvalor,@pvalorusado,@pdtvalidade,@pnomecliente,@pcpfcliente,0,0,@ppedido); " &
+                           "select cast(scope_identity() as int)"
         cmm3.Parameters.Add("pnumero", SqlDbType.Int)
         cmm3.Parameters.Add("pcod_loja", SqlDbType.Int)
         cmm3.Parameters.Add("pcod_usuario", SqlDbType.Int)
@@ -450,12 +458,9 @@ Partial Module WebServiceLocal
 
             ' The number is derived from codigo, which the row has only after this insert. So the
             ' row is written with numero 0 and updated once codigo is known.
-            Call cmm3.ExecuteNonQuery()     'vale troca
-
-            ' The highest codigo of this store is read inside the same transaction and taken as
-            ' the row just inserted. That codigo, not numero, is what links the stock ledger rows
-            ' below.
-            wcodigo = CInt(cmm4.ExecuteScalar)
+            ' The codigo of the row just inserted is returned by the same batch. That codigo, not
+            ' numero, is what links the stock ledger rows below.
+            wcodigo = CInt(cmm3.ExecuteScalar)     'vale troca
             wnumero = codigocompleto_modulo11(wcodigo)
 
             cmm5.Parameters("pnumero").Value = wnumero
@@ -518,7 +523,10 @@ Partial Module WebServiceLocal
 
             frmValeTrocaEmitir_salvar = wTABELA
         Catch ex As Exception
-            tran.Rollback()
+            Try
+                tran.Rollback()
+            Catch exx As Exception
+            End Try
 
             Call fechar_cn(cn)
 
