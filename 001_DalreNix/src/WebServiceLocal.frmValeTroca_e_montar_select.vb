@@ -33,7 +33,7 @@ Partial Module WebServiceLocal
 
         Dim cm_atualiza As New SqlCommand
         cm_atualiza.Connection = cn
-        cm_atualiza.CommandText = "update valetroca set cod_status=2,dtutiliza=@pdtutiliza,valorusado=@pvalorusado,cod_lojauso=@pcod_lojauso where codigo=@pcodigo"
+        cm_atualiza.CommandText = "update valetroca set cod_status=2,dtutiliza=@pdtutiliza,valorusado=@pvalorusado,cod_lojauso=@pcod_lojauso where codigo=@pcodigo and cod_status=1"
         cm_atualiza.Parameters.Add("pdtutiliza", SqlDbType.Date)
         cm_atualiza.Parameters.Add("pvalorusado", SqlDbType.Decimal)
         cm_atualiza.Parameters.Add("pcod_lojauso", SqlDbType.Int)
@@ -51,7 +51,7 @@ Partial Module WebServiceLocal
         Dim cm_insert As New SqlCommand
         cm_insert.Connection = cn
         cm_insert.CommandText = "insert into valetroca (numero,cod_loja,cod_usuario,cod_status,dtemissao,valor,valorusado,dtvalidade,nomecliente,cpfcliente,liberaimp,liberacomp) " +
-                                "values (@pnumero,@pcod_loja,@pcod_usuario,@pcod_status,@pdtemissao,@pvalor,@pvalorusado,@pdtvalidade,@pnomecliente,@pcpfcliente,0,0)"
+                                "values (@pnumero,@pcod_loja,@pcod_usuario,@pcod_status,@pdtemissao,@pvalor,@pvalorusado,@pdtvalidade,@pnomecliente,@pcpfcliente,0,0); select cast(scope_identity() as int)"
         cm_insert.Parameters.Add("pnumero", SqlDbType.Int)
         cm_insert.Parameters.Add("pcod_loja", SqlDbType.Int)
         cm_insert.Parameters.Add("pcod_usuario", SqlDbType.Int)
@@ -113,7 +113,9 @@ Partial Module WebServiceLocal
             ' parameters and validity is counted in whole days.
             dt_base = data_sem_hora(dt_base)
             cm_atualiza.Parameters("pdtutiliza").Value = dt_base
-            cm_atualiza.ExecuteNonQuery()
+            If cm_atualiza.ExecuteNonQuery() = 0 Then
+                Throw New Exception("valetroca")
+            End If
 
             'SE FOR COM VALOR, 
             'SERA PRECISO COLOCAR NA NOVA VALE TROCA
@@ -141,10 +143,9 @@ Partial Module WebServiceLocal
 
                 cm_insert.Parameters("pdtemissao").Value = dt_base
                 cm_insert.Parameters("pdtvalidade").Value = dt_validade
-                cm_insert.ExecuteNonQuery()
 
                 'INVENTA UM NUMERO PARA A NOVA
-                ln_ultimagerada = cm_ultima_gerada.ExecuteScalar
+                ln_ultimagerada = cm_insert.ExecuteScalar
                 ' numero is derived from codigo by Rotinas.codigocompleto_modulo11 and replaces
                 ' the 0 written by the insert; carregar_vale_troca later finds the voucher by this
                 ' numero.
@@ -274,7 +275,7 @@ Partial Module WebServiceLocal
         Dim cm_insert As New SqlCommand
         cm_insert.Connection = cn
         cm_insert.CommandText = "insert into desconto_aprovacao (data,solicitacao,cod_loja,cod_produto,cod_tipo,cod_status,vloriginal,vldesconto,vlliquido,pedidointeiro) " +
-                                "values (@pdata,@psolicitacao,@pcod_loja,@pcod_produto,@pcod_tipo,@pcod_status,@pvloriginal,@pvldesconto,@pvlliquido,@ppedidointeiro)"
+                                "values (@pdata,@psolicitacao,@pcod_loja,@pcod_produto,@pcod_tipo,@pcod_status,@pvloriginal,@pvldesconto,@pvlliquido,@ppedidointeiro); select cast(scope_identity() as int)"
         cm_insert.Parameters.Add("pdata", SqlDbType.Date)
         cm_insert.Parameters.Add("psolicitacao", SqlDbType.VarChar)
         cm_insert.Parameters.Add("pcod_loja", SqlDbType.Int)
@@ -357,16 +358,14 @@ Partial Module WebServiceLocal
                 ' pdata is a Date parameter, so the server time from getdate is stored without its
                 ' hour.
                 cm_insert.Parameters("pdata").Value = dt_data
-                cm_insert.ExecuteNonQuery()
+                wcodcabec = cm_insert.ExecuteScalar
                 wstatus = "CADASTRADO"
                 'SE FOR PEDIDO INTEIRO, GRAVA OS ITENS
                 If wl_pedidointeiro = True Then
                     Dim codigoauxiliar As Integer
                     Dim produtoitem As Integer
-                    ' The header's codigo is taken as the highest codigo for this store, read in
-                    ' the same transaction right after the insert, so this assumes codigo grows
-                    ' with every insert.
-                    codigoauxiliar = cm_ultima_gerada.ExecuteScalar
+                    ' The header's codigo is the identity value returned by the insert itself.
+                    codigoauxiliar = wcodcabec
 
                     ' tbProdutosPedido must have the columns cod_produto, qtde and vlliquido. It
                     ' is read only when wl_pedidointeiro is True. An empty table records the
@@ -387,6 +386,7 @@ Partial Module WebServiceLocal
             fechar_cn(cn)
 
         Catch ex As Exception
+            If dr_existe IsNot Nothing Then dr_existe.Close()
             tr.Rollback()
             fechar_cn(cn)
             ' Header and items are rolled back together, so a header is never left without its
