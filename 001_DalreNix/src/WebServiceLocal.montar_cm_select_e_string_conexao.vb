@@ -183,10 +183,10 @@ Partial Module WebServiceLocal
             wn_vrcompra = Math.Round(wn_vrcompra, 2)
         Else
             ' Purchase amount needed for the cashback to be the given percentage, pushed up to a
-            ' whole number; e.g. value 10 at 30% gives 33.33, then 33.83, then 34.
+            ' whole number; e.g. value 10 at 30% gives 33.33, then 34, and value 10 at 40% stays 25.
             wn_vrcompra = (wn_valor * 100) / wn_percentualmin
-            wn_vrcompra = wn_vrcompra + 0.5
-            wn_vrcompra = Math.Round(wn_vrcompra, 0)
+            wn_vrcompra = Math.Round(wn_vrcompra, 2)
+            wn_vrcompra = CSng(Math.Ceiling(wn_vrcompra))
         End If
         Dim wc_vrcompra As String = Format(wn_vrcompra, "n2")
         Dim wc_datainicio As String
