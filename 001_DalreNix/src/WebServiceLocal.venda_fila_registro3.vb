@@ -82,7 +82,7 @@ Namespace DalreNix
 
             Dim cmInsert As New SqlClient.SqlCommand
             cmInsert.Connection = cn
-            cmInsert.CommandText = "insert into venda_cabec (cod_tipo,cod_loja,cod_usuario,cod_usuariodesconto,cod_usuariotroca,cod_vendedor,cod_caixa,pedido,estacao,dtvenda,hrvenda,vldesconto,vlliquido,tiposn,comissao,bccomissao,cpfcnpj,valemercadoria,cod_funcionario,pagocashback,cod_respositorisattroca,usouatacado) values (@pcod_tipo,@pcod_loja,@pcod_usuario,@pcod_usuariodesconto,@pcod_usuariotroca,@pcod_vendedor,@pcod_caixa,@ppedido,@pestacao,@pdtvenda,@phrvenda,@pvldesconto,@pvlliquido,@ptiposn,@pcomissao,@pbccomissao,@pcpfcnpj,@pvalemercadoria,@pcod_funcionario,@ppagocashback,@pcod_respositorisattroca,@pusouatacado)"
+            cmInsert.CommandText = "insert into venda_cabec (cod_tipo,cod_loja,cod_usuario,cod_usuariodesconto,cod_usuariotroca,cod_vendedor,cod_caixa,pedido,estacao,dtvenda,hrvenda,vldesconto,vlliquido,tiposn,comissao,bccomissao,cpfcnpj,valemercadoria,cod_funcionario,pagocashback,cod_respositorisattroca,usouatacado) values (@pcod_tipo,@pcod_loja,@pcod_usuario,@pcod_usuariodesconto,@pcod_usuariotroca,@pcod_vendedor,@pcod_caixa,@ppedido,@pestacao,@pdtvenda,@phrvenda,@pvldesconto,@pvlliquido,@ptiposn,@pcomissao,@pbccomissao,@pcpfcnpj,@pvalemercadoria,@pcod_funcionario,@ppagocashback,@pcod_respositorisattroca,@pusouatacado); select cast(scope_identity() as int)"
             cmInsert.Parameters.Add("pcod_tipo", SqlDbType.Int)
             cmInsert.Parameters.Add("pcod_loja", SqlDbType.Int)
             cmInsert.Parameters.Add("pcod_usuario", SqlDbType.Int)
@@ -192,7 +192,7 @@ Namespace DalreNix
 
             Dim cmOperacoesCaixa As New SqlClient.SqlCommand
             cmOperacoesCaixa.Connection = cn
-            cmOperacoesCaixa.CommandText = "insert into caixa_operacoes (cod_tipo,cod_movimento,cod_loja,cod_usuario,cod_caixa,estacao,dtoperacao,hroperacao,vlliquido,obs) values (@pcod_tipo,@pcod_movimento,@pcod_loja,@pcod_usuario,@pcod_caixa,@pestacao,@pdtoperacao,@phroperacao,@pvlliquido,@pobs)"
+            cmOperacoesCaixa.CommandText = "insert into caixa_operacoes (cod_tipo,cod_movimento,cod_loja,cod_usuario,cod_caixa,estacao,dtoperacao,hroperacao,vlliquido,obs) values (@pcod_tipo,@pcod_movimento,@pcod_loja,@pcod_usuario,@pcod_caixa,@pestacao,@pdtoperacao,@phroperacao,@pvlliquido,@pobs); select cast(scope_identity() as int)"
             cmOperacoesCaixa.Parameters.Add("pcod_tipo", SqlDbType.Int)
             cmOperacoesCaixa.Parameters.Add("pcod_movimento", SqlDbType.Int)
             cmOperacoesCaixa.Parameters.Add("pcod_loja", SqlDbType.Int)
@@ -378,7 +378,7 @@ Namespace DalreNix
 
             Dim cmINSCPNota As New SqlClient.SqlCommand
             cmINSCPNota.Connection = cn
-            cmINSCPNota.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_usuario,automatico,obs,chaveacesso,cod_lojalanca,cod_caixaoperacoes) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_usuario,@pautomatico,@pobs,@pchaveacesso,@pcod_lojalanca,@pcod_caixaoperacoes)"
+            cmINSCPNota.CommandText = "insert into cp_nota (nota,cod_ccusto,cod_fornecedor,cod_grupo,cod_subgrupo,dtemissao,dtlanca,vlbruto,vldesconto,vlliquido,cod_usuario,automatico,obs,chaveacesso,cod_lojalanca,cod_caixaoperacoes) values (@pnota,@pcod_ccusto,@pcod_fornecedor,@pcod_grupo,@pcod_subgrupo,@pdtemissao,@pdtlanca,@pvlbruto,@pvldesconto,@pvlliquido,@pcod_usuario,@pautomatico,@pobs,@pchaveacesso,@pcod_lojalanca,@pcod_caixaoperacoes); select cast(scope_identity() as int)"
             cmINSCPNota.Parameters.Add("pnota", SqlDbType.VarChar)
             cmINSCPNota.Parameters.Add("pcod_ccusto", SqlDbType.Int)
             cmINSCPNota.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
@@ -739,14 +739,10 @@ Namespace DalreNix
 
                             cmInsert.Parameters("pusouatacado").Value = .Item("usouatacado")
 
-                            cmInsert.ExecuteNonQuery()
-
                             wc_comando = "cmVendaCabecCodigo"
-                            ' This reads back the newest venda_cabec code for this store, the same
-                            ' store used in the insert just above. It has to run right after the
-                            ' insert and on tX1 to see the row just written. Every child row below
-                            ' hangs off this code.
-                            wn_codigovenda = cmCodigoVenda.ExecuteScalar()
+                            ' The insert returns the venda_cabec code it generated, read in the
+                            ' same batch on tX1. Every child row below hangs off this code.
+                            wn_codigovenda = cmInsert.ExecuteScalar()
 
                             cmDataVenda.Parameters("pcodigo").Value = wn_codigovenda
                             wc_comando = "cmDataVenda"
@@ -1403,7 +1399,8 @@ Namespace DalreNix
 
                                 ' hremissao is this machine's local time as hh:mm:ss, read at this
                                 ' point rather than at the start of the call.
-                                Dim wc_wpcodigo As String = strzeron(Hour(Now), 2) & ":" & strzeron(Minute(Now), 2) & ":" & strzeron(Second(Now), 2)
+                                Dim wd_agora As Date = Now
+                                Dim wc_wpcodigo As String = strzeron(Hour(wd_agora), 2) & ":" & strzeron(Minute(wd_agora), 2) & ":" & strzeron(Second(wd_agora), 2)
 
                                 wn_percentualmincaba = dtaux2.Rows(0)("percentualmin")
 
@@ -1500,13 +1497,9 @@ Namespace DalreNix
                             cmOperacoesCaixa.Parameters("pobs").Value = .Item("obs")
 
                             wc_comando = "cmOperacoesCaixa"
-                            cmOperacoesCaixa.ExecuteNonQuery()
-
-                            wc_comando = "cmOperacoesCaixaCodigo"
-                            ' This reads back the newest caixa_operacoes code for this store,
-                            ' which is the one just inserted. Payments, instalments and the
-                            ' payable all link to it through wn_codigovenda.
-                            wn_codigovenda = cmOperacoesCaixaCodigo.ExecuteScalar()
+                            ' The insert returns the caixa_operacoes code it generated. Payments,
+                            ' instalments and the payable all link to it through wn_codigovenda.
+                            wn_codigovenda = cmOperacoesCaixa.ExecuteScalar()
 
                             ' This block repeats the instalment schedule of the sale branch, with
                             ' the same date and value rules. It differs only in the movement code
@@ -1770,13 +1763,10 @@ Namespace DalreNix
                                         ' cod_caixaoperacoes ties the note back to the
                                         ' cash-register operation just inserted.
                                         cmINSCPNota.Parameters("pcod_caixaoperacoes").Value = wn_codigovenda
-                                        cmINSCPNota.ExecuteNonQuery()
-
                                         cmCodCPNota.Parameters("pcod_fornecedor").Value = wn_codigoindefinido
-                                        ' This takes the newest note for the indefinido supplier,
-                                        ' which is the one inserted just above. It must run right
-                                        ' after that insert, on tX1.
-                                        wn_codnota = cmCodCPNota.ExecuteScalar()
+                                        ' The insert returns the code of the note it generated,
+                                        ' read in the same batch on tX1.
+                                        wn_codnota = cmINSCPNota.ExecuteScalar()
 
                                         cmINSTitulo.Parameters("pcod_nota").Value = wn_codnota
                                         cmINSTitulo.Parameters("pnparcela").Value = 1
@@ -1831,7 +1821,10 @@ Namespace DalreNix
                 ' Rolling back undoes the sale or operation and every side effect of it, including
                 ' stock, instalments, the bag, the pending-order deletion and the cashback coupon.
                 ' The returned cashback columns may still hold values set before the failure.
-                tX1.Rollback()
+                Try
+                    tX1.Rollback()
+                Catch exRb As Exception
+                End Try
                 fechar_cn(cn)
 
                 dtRetornoRegistro2.Rows(0)("sucesso") = False
@@ -1839,7 +1832,7 @@ Namespace DalreNix
                 ' row.
                 dtRetornoRegistro2.Rows(0)("chave") = 0
                 ' mensagem carries the description of the exception that reached this Catch block.
-                dtRetornoRegistro2.Rows(0)("mensagem") = Err.Description
+                dtRetornoRegistro2.Rows(0)("mensagem") = ex.Message
 
                 'gravar registro no log para verificacao externa.
                 Try
@@ -1849,10 +1842,12 @@ Namespace DalreNix
                     cnErroLog.Open()
                     ' The log line names the order number and the last labelled step, which
                     ' identifies where the call stopped.
-                    cmLogINS.Parameters("pdescricao").Value = "venda_fila_registro3 - Pedido: " & wc_pedido & " - Comando: " & wc_comando & " - " & Err.Description
+                    cmLogINS.Parameters("pdescricao").Value = "venda_fila_registro3 - Pedido: " & wc_pedido & " - Comando: " & wc_comando & " - " & ex.Message
                     cmLogINS.ExecuteNonQuery()
                     cnErroLog.Close()
                 Catch ex2 As Exception
+                Finally
+                    cnErroLog.Close()
                 End Try
 
             End Try
