@@ -259,7 +259,7 @@ Partial Module WebServiceLocal
 
         Dim c_select_venda_financeiroex As New SqlClient.SqlCommand
         c_select_venda_financeiroex.Connection = cn
-        c_select_venda_financeiroex.CommandText = "select * from venda_financeiro where cod_origem=@pcod_origem and cod_tipo=@pcod_tipo"
+        c_select_venda_financeiroex.CommandText = "select * from venda_financeiro where cod_origem=@pcod_origem" & wc_adic
         c_select_venda_financeiroex.Parameters.Add("pcod_origem", SqlDbType.Int)
         c_select_venda_financeiroex.Parameters.Add("pcod_tipo", SqlDbType.Int)
         c_select_venda_financeiroex.Parameters("pcod_origem").Value = wn_chaveretaguarda
@@ -423,6 +423,7 @@ Partial Module WebServiceLocal
 
         Catch ex As Exception
             fechar_cn(cn)
+            vt.Rows(0).Item("mensagem") = ex.Message
             Return vt
         End Try
 
@@ -503,8 +504,8 @@ Partial Module WebServiceLocal
                 da.Fill(t_venda_cabec)
                 da = New SqlClient.SqlDataAdapter(c_select_venda_itemex)
                 da.Fill(t_venda_item)
-                ' The financial archive copies only rows whose cod_tipo equals wn_codvendatipo
-                ' exactly, while the delete further down uses the range filter built in wc_adic.
+                ' The financial archive copies the same rows the delete further down removes,
+                ' using the range filter built in wc_adic.
                 da = New SqlClient.SqlDataAdapter(c_select_venda_financeiroex)
                 da.Fill(t_venda_financeiro)
 
@@ -707,6 +708,8 @@ Partial Module WebServiceLocal
                 c_insert_log_velmerex.ExecuteNonQuery()
                 cn_aux.Close()
             Catch ex_1 As Exception
+            Finally
+                cn_aux.Close()
             End Try
         End Try
         Return vt
