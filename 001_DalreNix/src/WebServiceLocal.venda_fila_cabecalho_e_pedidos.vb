@@ -165,12 +165,15 @@ Partial Module WebServiceLocal
         Catch ex As Exception
             ' The rollback undoes both header updates as well as any coupon and XML inserts, so
             ' the sale is left as it was.
-            sqltr.Rollback()
+            Try
+                sqltr.Rollback()
+            Catch exr As Exception
+            End Try
             Rotinas.fechar_cn(cn)
             tb_retorno.Rows(0)("chave") = 0
             tb_retorno.Rows(0)("sucesso") = False
-            ' Err.Description holds the message of the exception caught here.
-            tb_retorno.Rows(0)("mensagem") = Err.Description
+            ' ex.Message holds the message of the exception caught here.
+            tb_retorno.Rows(0)("mensagem") = ex.Message
         End Try
         Return tb_retorno
     End Function
@@ -215,7 +218,7 @@ Partial Module WebServiceLocal
         '
         Dim cm_insere As New SqlCommand
         cm_insere.Connection = cn
-        cm_insere.CommandText = "insert into pedido_cabec (codigopedloja,cod_loja,data,horapedido,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,valemercadoria,motivocancela) values (@pcodigopedloja,@pcod_loja,@pdata,@phorapedido,@pcliente,@pcod_vendedor,@pcod_status,@pcod_vendatipo,@pvltotalbruto,@pvldesconto,@pvltotal,@pvalemercadoria,@pmotivocancela)"
+        cm_insere.CommandText = "insert into pedido_cabec (codigopedloja,cod_loja,data,horapedido,cliente,cod_vendedor,cod_status,cod_vendatipo,vltotalbruto,vldesconto,vltotal,valemercadoria,motivocancela) values (@pcodigopedloja,@pcod_loja,@pdata,@phorapedido,@pcliente,@pcod_vendedor,@pcod_status,@pcod_vendatipo,@pvltotalbruto,@pvldesconto,@pvltotal,@pvalemercadoria,@pmotivocancela); select cast(scope_identity() as int)"
         cm_insere.Parameters.Add("pcodigopedloja", SqlDbType.Int)
         cm_insere.Parameters.Add("pcod_loja", SqlDbType.Int)
         cm_insere.Parameters.Add("pdata", SqlDbType.Date)
@@ -229,14 +232,6 @@ Partial Module WebServiceLocal
         cm_insere.Parameters.Add("pvltotal", SqlDbType.Decimal)
         cm_insere.Parameters.Add("pvalemercadoria", SqlDbType.Bit)
         cm_insere.Parameters.Add("pmotivocancela", SqlDbType.VarChar)
-        '
-        Dim cm_selectcodigopedido As New SqlCommand
-        cm_selectcodigopedido.Connection = cn
-        ' The newly inserted header is taken to be the highest codigo for this store. Items are
-        ' then attached to that codigo.
-        cm_selectcodigopedido.CommandText = "select top 1 codigo from pedido_cabec where cod_loja=@pcod_loja order by codigo desc"
-        cm_selectcodigopedido.Parameters.Add("pcod_loja", SqlDbType.Int)
-        cm_selectcodigopedido.Parameters("pcod_loja").Value = wn_codigoloja
         '
         Dim cm_insereitens As New SqlCommand
         cm_insereitens.Connection = cn
@@ -269,7 +264,6 @@ Partial Module WebServiceLocal
             cm_apaga.Transaction = sqltr
             cm_apagaitens.Transaction = sqltr
             cm_insere.Transaction = sqltr
-            cm_selectcodigopedido.Transaction = sqltr
             cm_insereitens.Transaction = sqltr
 
         Catch ex As Exception
@@ -318,10 +312,10 @@ Partial Module WebServiceLocal
             cm_insere.Parameters("pvalemercadoria").Value = rw_ped("valemercadoria")
             ' An uploaded order always starts with an empty cancel reason.
             cm_insere.Parameters("pmotivocancela").Value = ""
-            cm_insere.ExecuteNonQuery()
+            ' The insert returns the new header's codigo; items are attached to it.
+            nCodPed = CInt(cm_insere.ExecuteScalar())
             '
             rw_ped = Nothing
-            nCodPed = CInt(cm_selectcodigopedido.ExecuteScalar())
             '
             For nLinha = 0 To dsPedido.Tables("pedido_item").Rows.Count - 1
                 Dim dr_pedi As DataRow = dsPedido.Tables("pedido_item").Rows(nLinha)
@@ -342,15 +336,18 @@ Partial Module WebServiceLocal
             Rotinas.fechar_cn(cn)
             tb_retorno.Rows(0)("sucesso") = True
         Catch ex As Exception
-            sqltr.Rollback()
+            Try
+                sqltr.Rollback()
+            Catch exr As Exception
+            End Try
             Rotinas.fechar_cn(cn)
             tb_retorno.Rows(0)("sucesso") = False
             tb_retorno.Rows(0)("chave") = 0
-            tb_retorno.Rows(0)("mensagem") = Err.Description
+            tb_retorno.Rows(0)("mensagem") = ex.Message
             Try
                 cn_auxsql.Open()
                 ' nCodPed is still 0 if the failure came before the new header's codigo was read.
-                cminsere_logvelmerex.Parameters("pdescricao").Value = "venda_fila_sobepedido - Pedido: " & nCodPed.ToString & " - " & Err.Description
+                cminsere_logvelmerex.Parameters("pdescricao").Value = "venda_fila_sobepedido - Pedido: " & nCodPed.ToString & " - " & ex.Message
                 cminsere_logvelmerex.ExecuteNonQuery()
                 cn_auxsql.Close()
             Catch ex2 As Exception
