@@ -229,7 +229,7 @@ Partial Module WebServiceLocal
                 cmdNFCE.ExecuteNonQuery()
                 ' The XML row is written only when xmlsatcancela is not empty. The header row is
                 ' inserted either way.
-                If (dsNFCe.Tables("nfce_canceladainutilizada").Rows(0)("xmlsatcancela") <> "") Then
+                If (dsNFCe.Tables("nfce_canceladainutilizada").Rows(0)("xmlsatcancela").ToString() <> "") Then
                     ' This runs inside the same transaction as the insert, so it sees the
                     ' uncommitted row. It takes the highest codigo for this emitter and number.
                     Dim codCabec As Integer = cmdGetCod.ExecuteScalar
