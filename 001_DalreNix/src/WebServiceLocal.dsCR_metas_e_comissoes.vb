@@ -12,7 +12,7 @@ Partial Module WebServiceLocal
         cnSQL.ConnectionString = string_conexao(wn_registro)
 
         Dim dta As DataTable = New DataTable("retorno")
-        Dim wn_vendas As Single = 0
+        Dim wn_vendas As Decimal = 0
         Dim wda As SqlDataAdapter
         Dim wobs As String = "S"
 
@@ -237,6 +237,7 @@ Partial Module WebServiceLocal
             Rotinas.fechar_cn(cnSQL)
 
         Catch ex As Exception
+            Rotinas.fechar_cn(cnSQL)
 
 
             ' Any error returns a DataSet with no tables at all, including periodoliberado, so the
