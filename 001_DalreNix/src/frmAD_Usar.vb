@@ -64,8 +64,14 @@ Public Class frmAD_Usar
         Else
             Try
                 Dim webLordaNor As New webLordaNor.ServiceNVSoapClient
-                webLordaNor.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbDefeito = webLordaNor.buscar_buscar_credito_analise(wn_wregcliente, wn_codigodefeito)
+                Try
+                    webLordaNor.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbDefeito = webLordaNor.buscar_buscar_credito_analise(wn_wregcliente, wn_codigodefeito)
+                    webLordaNor.Close()
+                Catch
+                    webLordaNor.Abort()
+                    Throw
+                End Try
             Catch ex As Exception
                 vl_acessoweb = False
             End Try
@@ -161,8 +167,14 @@ Public Class frmAD_Usar
             Try
 
                 Dim webLordaNor As New webLordaNor.ServiceNVSoapClient
-                webLordaNor.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                vt3 = webLordaNor.frmDefeitosLoja_StatusPagamento(wn_wregcliente, wn_codigodefeito, 5, stLoja.codigo)
+                Try
+                    webLordaNor.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    vt3 = webLordaNor.frmDefeitosLoja_StatusPagamento(wn_wregcliente, wn_codigodefeito, 5, stLoja.codigo)
+                    webLordaNor.Close()
+                Catch
+                    webLordaNor.Abort()
+                    Throw
+                End Try
             Catch ex As Exception
                 erro_comum(Err.Description)
                 vl_retorno = False
