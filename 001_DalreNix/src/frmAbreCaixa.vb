@@ -3,7 +3,7 @@ Imports System.ServiceModel
 Namespace DalreNix
 Public Class frmAbreCaixa
     Dim tbSobraCaixa, tbUltimoCaixa, tbValorSobraCaixa, tbVendaPagto As New DataTable
-    Dim wn_valorultimocaixa As Single
+    Dim wn_valorultimocaixa As Decimal
     Private Sub frmAbreCaixa_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' The value starts at zero, so a missing last register or sum carries nothing.
         wn_valorultimocaixa = 0
@@ -66,6 +66,7 @@ Public Class frmAbreCaixa
                 Return True
             End If
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
