@@ -67,17 +67,20 @@ Public Class frmAdmTEFVelmerex
             rptTEFComprovante.ShowPrintMarginsWarning = False
             rptTEFComprovante.cellTexto.Text = strCupomCliente + strCupomLoja
             rptTEFComprovante.Print()
+            rptTEFComprovante.Dispose()
 
         Else
             Dim rptTEFComprovante1 As New rptTEFComprovante
             rptTEFComprovante1.ShowPrintMarginsWarning = False
             rptTEFComprovante1.cellTexto.Text = strCupomCliente
             rptTEFComprovante1.Print()
+            rptTEFComprovante1.Dispose()
 
             Dim rptTEFComprovante2 As New rptTEFComprovante
             rptTEFComprovante2.ShowPrintMarginsWarning = False
             rptTEFComprovante2.cellTexto.Text = strCupomLoja
             rptTEFComprovante2.Print()
+            rptTEFComprovante2.Dispose()
         End If
 
     End Sub
@@ -107,11 +110,14 @@ Public Class frmAdmTEFVelmerex
                 carrega_parametros_rpe = False
             End Try
         Else
+            Dim prx As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim prx As New webLordaNor.ServiceNVSoapClient
+                prx = New webLordaNor.ServiceNVSoapClient
                 prx.Endpoint.Address = New EndpointAddress(VariaveisPublicas.wc_cnWeb)
                 dt = prx.select_tabelas_padrao_unica(VariaveisPublicas.wn_wregcliente, tb, cp, wh, jn, od, gp)
+                prx.Close()
             Catch ex As Exception
+                If prx IsNot Nothing Then prx.Abort()
                 carrega_parametros_rpe = False
             End Try
         End If
