@@ -64,6 +64,7 @@ Public Class frmAlteracoesPreco
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -149,6 +150,7 @@ Public Class frmAlteracoesPreco
             AlteracaoprecoBindingSource.DataSource = tbAlteracoes
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -288,11 +290,14 @@ Public Class frmAlteracoesPreco
                 wfilial = False
             End Try
         Else
+            Dim wsvc As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim wsvc As New webLordaNor.ServiceNVSoapClient
+                wsvc = New webLordaNor.ServiceNVSoapClient
                 wsvc.Endpoint.Address = New ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                 tbEstoque = wsvc.carregar_estoque_modelocor(VariaveisPublicas.wn_wregcliente, stLoja.codigo, tbItens)
+                wsvc.Close()
             Catch
+                If wsvc IsNot Nothing Then wsvc.Abort()
                 wfilial = False
             End Try
         End If
@@ -367,7 +372,7 @@ Public Class frmAlteracoesPreco
                     If .Item("etiqueta") = True Then
                         ' Labels are de-duplicated by brand and model, so colours of one model
                         ' print a single label carrying the first ticked colour and its prices.
-                        If verificar_ja_incluido(tbImpressao.Tables("etiquetas_outras"), .Item("marca_descricao"), .Item("modelo_descricao")) Then
+                        If verificar_ja_incluido(tbImpressao.Tables("etiquetas_outras"), Trim(.Item("marca_descricao")), .Item("modelo_descricao")) Then
                         Else
                             tbImpressao.Tables("etiquetas_outras").Rows.Add()
                             wy = tbImpressao.Tables("etiquetas_outras").Rows.Count - 1
@@ -448,11 +453,14 @@ Public Class frmAlteracoesPreco
                 wremoto = False
             End Try
         Else
+            Dim wsvc As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim wsvc As New webLordaNor.ServiceNVSoapClient
+                wsvc = New webLordaNor.ServiceNVSoapClient
                 wsvc.Endpoint.Address = New ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                 tbEstoque = wsvc.carregar_estoque_modelocor_agrupado(VariaveisPublicas.wn_wregcliente, stLoja.codigo, tbItens)
+                wsvc.Close()
             Catch
+                If wsvc IsNot Nothing Then wsvc.Abort()
                 wremoto = False
             End Try
         End If
