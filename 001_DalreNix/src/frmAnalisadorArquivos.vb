@@ -63,6 +63,7 @@ Public Class frmAnalisadorArquivos
 
         Catch ex As Exception
 
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
 
