@@ -56,7 +56,7 @@ Public Class frmBancaIncluir
                 ' New promotions start with qtde 0; status and senha are filled by a second update
                 ' in the same transaction.
                 cmm.CommandText = "insert into banca_cabec (data,cod_usuario,descricao,qtde,comautorizacao,confirmauso) " & _
-                          "values (@pdata,@pcod_usuario,@pdescricao,0,@pcomautorizacao,@pconfirmauso)"
+                          "values (@pdata,@pcod_usuario,@pdescricao,0,@pcomautorizacao,@pconfirmauso); select cast(scope_identity() as int)"
                 cmm.Parameters.Add("pdata", SqlDbType.Date)
                 cmm.Parameters.Add("pcod_usuario", SqlDbType.Int)
                 cmm.Parameters.Add("pdescricao", SqlDbType.VarChar)
@@ -108,22 +108,24 @@ Public Class frmBancaIncluir
             cmm_senha.Transaction = tr
         Catch ex As Exception
             fechar_cn(cnLoja)
+            erro_comum(ex.Message)
             Exit Sub
         End Try
 
 
         Try
-            cmm.ExecuteNonQuery()
             If wc_operacao = "I" Then
-                ' The new code is read back as the highest codigo inside the same transaction,
-                ' which is taken to be the row just inserted.
-                wn_cod = cmm_ult_cod.ExecuteScalar
+                ' The new code is returned by the insert batch itself, so it is the row just
+                ' inserted by this session.
+                wn_cod = cmm.ExecuteScalar
                 cmm_senha.Parameters("pstatus").Value = wn_status
                 ' The stored code depends on both the status and the new codigo, so it can only be
                 ' computed after the insert.
                 cmm_senha.Parameters("psenha").Value = criptografa(wn_status, wn_cod)
                 cmm_senha.Parameters("pcodigo").Value = wn_cod
                 cmm_senha.ExecuteNonQuery()
+            Else
+                cmm.ExecuteNonQuery()
             End If
 
             ' The grid row is updated only after the commit succeeds, so a failed save leaves it
@@ -137,7 +139,6 @@ Public Class frmBancaIncluir
                 row("descricao") = TextEdit1.Text
                 row("comautorizacao") = RadioGroup2.EditValue
                 row("confirmauso") = RadioGroup1.EditValue
-                row("status") = wn_status
                 ' AcceptChanges keeps the edited row from showing as a pending change.
                 row.AcceptChanges()
             End If
