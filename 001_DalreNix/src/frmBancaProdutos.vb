@@ -39,6 +39,7 @@ Public Class frmBancaProdutos
         If tbBancaCarregar.Rows.Count <> 0 Then
             If Not carrega_itens() Then
                 Me.Dispose()
+                Exit Sub
             End If
         End If
         GridView1.ExpandAllGroups()
@@ -145,6 +146,7 @@ Public Class frmBancaProdutos
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -225,6 +227,11 @@ Public Class frmBancaProdutos
     ''' the same return codes as typed entry.
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
+        If CalcEdit2.Value <= 0 Then
+            mensagem("Atenção!", "Informe o valor do Produto.")
+            CalcEdit2.Focus()
+            Exit Sub
+        End If
         stModelo.confirma = False
         stModelo.somentelistagem = False
         frmModelos.ShowDialog()
@@ -365,9 +372,9 @@ Public Class frmBancaProdutos
                     .Item("desconto") = Math.Round(tbConsultaProduto.Rows(0)("precovenda") - CalcEdit2.Value, 2)
                     .Item("precoliquido") = CalcEdit2.Value
                     .Item("utilizado") = "N"
-                    ' The seq number continues from the rows already in the grid. The first item
+                    ' The seq number continues from the highest seq already in the grid. The first item
                     ' added after 5 loaded items gets seq 6.
-                    .Item("seq") = DsVenda.banca_exibir.Rows.Count
+                    .Item("seq") = proximo_seq()
                     .Item("codbarras") = tbConsultaProduto.Rows(0)("codbarras")
                     .Item("cod_modelocor") = tbConsultaProduto.Rows(0)("cod_modelocor")
                     .Item("descricao_categoria") = tbConsultaProduto.Rows(0)("descricao_categoria")
@@ -379,6 +386,14 @@ Public Class frmBancaProdutos
         Catch ex As Exception
             Return -2
         End Try
+    End Function
+
+    Private Function proximo_seq() As Integer
+        Dim wn_max As Integer = 0
+        For Each drSeq As DataRow In DsVenda.banca_exibir.Rows
+            If Not IsDBNull(drSeq("seq")) AndAlso CInt(drSeq("seq")) > wn_max Then wn_max = CInt(drSeq("seq"))
+        Next
+        Return wn_max + 1
     End Function
 
     ''' <summary>
@@ -394,8 +409,7 @@ Public Class frmBancaProdutos
         rs.Parameters.Add("pcod_produto", SqlDbType.Int)
         rs.Parameters("pcod_produto").Value = wn_codproduto
 
-        ' -1 means no matching row. A query failure also leaves -1, so the product is then treated
-        ' as not being in another promotion.
+        ' -1 means no matching row. A query failure is passed on to the caller.
         Dim wn_vlr As Single = -1
         Dim dr As SqlClient.SqlDataReader
         Try
@@ -408,6 +422,7 @@ Public Class frmBancaProdutos
             fechar_cn(cnLoja)
         Catch ex As Exception
             fechar_cn(cnLoja)
+            Throw
         End Try
         If wn_vlr = -1 Then Exit Function
         If Math.Round(wn_vlr, 2) <> Math.Round((CalcEdit2.Value), 2) Then
@@ -570,12 +585,15 @@ Public Class frmBancaProdutos
                 wl_conectado = False
             End Try
         Else 'web
+            Dim wslordanor As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 'prepara coneção com Web Service
-                Dim wslordanor As New webLordaNor.ServiceNVSoapClient
+                wslordanor = New webLordaNor.ServiceNVSoapClient
                 wslordanor.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbdtrecebeult = wslordanor.carregar_data_ultimo_recebimento(wn_wregcliente, tbModeloCor)
+                wslordanor.Close()
             Catch ex As Exception
+                If wslordanor IsNot Nothing Then wslordanor.Abort()
                 wl_conectado = False
             End Try
         End If
