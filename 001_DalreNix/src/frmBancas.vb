@@ -69,6 +69,7 @@ Public Class frmBancas
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
 
             Return False
@@ -365,6 +366,7 @@ Public Class frmBancas
                 Exit Sub
             End If
         Catch ex As Exception
+            fechar_cn(cnLoja)
             erro_comum(Err.Description)
             Exit Sub
         End Try
@@ -810,6 +812,7 @@ Public Class frmBancas
                 wn_ret = 0                'ret=0 ERRO PROCEDIMENTO
             End If
         Catch ex As Exception
+            fechar_cn(cnLoja)
             wn_ret = 3
         End Try
 
@@ -847,6 +850,7 @@ Public Class frmBancas
                 End If
             End If
         Catch ex As Exception
+            fechar_cn(cnLoja)
             wc_ret = "X"
         End Try
 
