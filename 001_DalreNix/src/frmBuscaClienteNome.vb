@@ -31,14 +31,17 @@ Public Class frmBuscaClienteNome
             End Try
 
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tbClientes = ws.buscar_cliente_nome(wn_wregcliente, txtNome.Text)
             Catch ex As Exception
                 ' The failed call never replaced the table. It is left with neither rows nor
                 ' columns.
                 tbClientes.Columns.Clear()
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
         fechar_aguardando()
