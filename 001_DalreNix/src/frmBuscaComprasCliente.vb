@@ -23,14 +23,23 @@ Public Class frmBuscaComprasCliente
                 tbCompras.Columns.Clear()
             End Try
         Else
+            Dim wsServer As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim wsServer As New webLordaNor.ServiceNVSoapClient
+                wsServer = New webLordaNor.ServiceNVSoapClient
 
                 ' The address comes from wc_cnWeb, replacing the endpoint read from configuration.
                 wsServer.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tbCompras = wsServer.buscar_compras_cliente(wn_wregcliente, stBuscaCliente.codcliente, optTop.EditValue)
             Catch ex As Exception
                 tbCompras.Columns.Clear()
+            Finally
+                If wsServer IsNot Nothing Then
+                    Try
+                        wsServer.Close()
+                    Catch
+                        wsServer.Abort()
+                    End Try
+                End If
             End Try
         End If
         fechar_aguardando()
