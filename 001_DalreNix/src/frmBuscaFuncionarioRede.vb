@@ -40,12 +40,21 @@ Public Class frmBuscaFuncionarioRede
             End Try
         Else
             ' online.
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws = New webLordaNor.ServiceNVSoapClient()
+                ws = New webLordaNor.ServiceNVSoapClient()
                 ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tb = ws.buscar_funcionario(wn_wregcliente, TextEdit1.Text)
             Catch ex As Exception
                 tudocerto = False
+            Finally
+                If ws IsNot Nothing Then
+                    Try
+                        ws.Close()
+                    Catch
+                        ws.Abort()
+                    End Try
+                End If
             End Try
         End If
         Call fechar_aguardando()
