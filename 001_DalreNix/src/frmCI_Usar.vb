@@ -53,13 +53,16 @@ Public Class frmCI_Usar
                 ok = False
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 dsCrediario = ws.frmCredCarregaContratoCrediario(wn_wregcliente, txtNumero.Text)
 
             Catch ex As Exception
                 ok = False
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
 
@@ -204,13 +207,16 @@ Public Class frmCI_Usar
                 ok = False
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 dtStatus = ws.frmCredStatusContrato_novo(wn_wregcliente, codigo, 2, stLoja.codigo)
             Catch ex As Exception
                 erro_comum(Err.Description)
                 ok = False
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
 
