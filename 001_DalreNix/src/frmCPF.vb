@@ -29,7 +29,7 @@ Public Class frmCPF
             chkNFCeVelmerex.Visible = True
         End If
 
-        txtCPF.Visible = True
+        txtCPF.Visible = tilCPF.Checked
         lblCNPJ.Visible = False
         lblCNPJ.Text = ""
 
@@ -61,6 +61,9 @@ Public Class frmCPF
         fraCPF.Text = ""
         txtCPF.Visible = False
         txtCPF.Text = ""
+        lblCNPJ.Visible = False
+        lblCNPJ.Text = ""
+        stCupomFiscal.cpf = ""
 
     End Sub
 
@@ -244,7 +247,12 @@ prx001:
         stCupomFiscal.cpf = ""
         My.Forms.frmCNPJ.ShowDialog()
 
-        If stCupomFiscal.cpf = "" Then Exit Sub
+        If stCupomFiscal.cpf = "" Then
+            lblCNPJ.Visible = False
+            lblCNPJ.Text = ""
+            txtCPF.Visible = tilCPF.Checked
+            Exit Sub
+        End If
 
         txtCPF.Visible = False
         lblCNPJ.Visible = True
