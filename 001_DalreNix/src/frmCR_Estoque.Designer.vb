@@ -145,7 +145,7 @@ Partial Class frmCR_Estoque
         Me.GridView1.ColumnPanelRowHeight = 40
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.coldescricao, Me.coldescricao1, Me.coldescricao2, Me.coldescricao3, Me.colcor_aux, Me.coltotal_estoque, Me.colprecovenda})
         Me.GridView1.GridControl = Me.GridControl1
-        Me.GridView1.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Count, "total_estoque", Me.coltotal_estoque, "{0:n0}")})
+        Me.GridView1.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_estoque", Me.coltotal_estoque, "{0:n0}")})
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsCustomization.AllowRowSizing = True
         Me.GridView1.OptionsSelection.MultiSelect = True
