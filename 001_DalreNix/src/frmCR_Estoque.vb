@@ -51,6 +51,7 @@ Public Class frmCR_Estoque
 
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -93,15 +94,18 @@ Public Class frmCR_Estoque
                     wlb_ret = False
                 End Try
             Else
+                Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
                 Try
-                    Dim ws As New webLordaNor.ServiceNVSoapClient
+                    ws = New webLordaNor.ServiceNVSoapClient
                     ' Replaces the configured endpoint address with the one in wc_cnWeb.
                     ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                     Me.tbestoque_por_marca = ws.dsCR_estoque_por_marca_loja(
                         VariaveisPublicas.wn_wregcliente, wc_codmarca, VariaveisPublicas.stLoja.codigo)
+                    ws.Close()
 
                 Catch ex As Exception
                     wlb_ret = False
+                    If ws IsNot Nothing Then ws.Abort()
                 End Try
 
             End If
