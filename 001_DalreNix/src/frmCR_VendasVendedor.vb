@@ -97,10 +97,11 @@ Public Class frmCR_VendasVendedor
 
             Try
 
-                Dim mtz As New webLordaNor.ServiceNVSoapClient
+                Using mtz As New webLordaNor.ServiceNVSoapClient
                 mtz.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 tbRestricao = mtz.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "restricao_consulta_loja", "codigo", "")
+                End Using
 
             Catch ex As Exception
                 wl_erro = True
@@ -163,7 +164,7 @@ Public Class frmCR_VendasVendedor
 
             exibir_aguardando()
 
-            Dim mtz As New webLordaNor.ServiceNVSoapClient
+            Using mtz As New webLordaNor.ServiceNVSoapClient
             If wc_tipoacesso <> "D" Then mtz.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
             If wc_tipoacesso = "D" Then
@@ -183,6 +184,7 @@ Public Class frmCR_VendasVendedor
             Else
                 tbVendas_vendedor = mtz.dsCR_vendas_vendedor_maiorvendaSN(wn_wregcliente, dti, dtf, stLoja.codigo, wl_restricaolocal)
             End If
+            End Using
 
             If tb_Vazia(tbVendas_vendedor) = True Then
                 wl_err = True
