@@ -278,9 +278,10 @@ Partial Public Class frmCadastroCliente
         Else
             Try
                 'de mais, chama webservice
-                Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                Me.dsClientes = ws.web_carrega_lista_tabelas_web(wn_wregcliente, tbpedido)
+                Using ws As New webLordaNor.ServiceNVSoapClient
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    Me.dsClientes = ws.web_carrega_lista_tabelas_web(wn_wregcliente, tbpedido)
+                End Using
 
             Catch ex As Exception
                 dsClientes.Tables.Clear()
@@ -387,12 +388,13 @@ Partial Public Class frmCadastroCliente
         Else
             Try
                 'de mais, chama webservice
-                Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                Using ws As New webLordaNor.ServiceNVSoapClient
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
-                'pegando tabelas do banco de dados
-                tbparametro = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "BuscaClienteNome", "codigo", "")
-                tbCBParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "cb_parametros", "diasvencidoreativa", "codigo", "")
+                    'pegando tabelas do banco de dados
+                    tbparametro = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "BuscaClienteNome", "codigo", "")
+                    tbCBParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "cb_parametros", "diasvencidoreativa", "codigo", "")
+                End Using
 
             Catch ex As Exception
                 dsClientes.Tables.Clear()
@@ -497,14 +499,13 @@ Partial Public Class frmCadastroCliente
 
         Dim wn_calculo As Single
 
-        ' Rounds the minimum up by adding 0.5 and then applying Math.Round, which rounds halves to
-        ' even. For example, 12.30 cashback at 25% gives 49.2, then 49.7, then 50. An exact 50.0
-        ' becomes 50.5, which rounds to 50, while 75.0 becomes 76. A percentage of 0 gives
-        ' infinity in Single arithmetic instead of raising an exception.
+        ' Rounds the minimum up to the next whole amount with Math.Ceiling. For example, 12.30
+        ' cashback at 25% gives 49.2, then 50. An exact 50.0 or 75.0 stays as it is. A percentage
+        ' of 0 gives infinity in Single arithmetic instead of raising an exception.
         wn_calculo = (wn_valorcashback * 100) / wn_percentualmin
 
-        wn_calculo = wn_calculo + 0.5
-        wn_calculo = Math.Round(wn_calculo, 0)
+        wn_calculo = Math.Round(wn_calculo, 2)
+        wn_calculo = Math.Ceiling(wn_calculo)
 
         Return wn_calculo
 
@@ -544,10 +545,11 @@ Partial Public Class frmCadastroCliente
         Else
             Try
                 'chamar webservice
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                Using ws As New webLordaNor.ServiceNVSoapClient
 
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbCashback = ws.buscar_cashback_cliente(wn_wregcliente, wn_codcliente)
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbCashback = ws.buscar_cashback_cliente(wn_wregcliente, wn_codcliente)
+                End Using
             Catch ex As Exception
                 tbCashback.Columns.Clear()
             End Try
