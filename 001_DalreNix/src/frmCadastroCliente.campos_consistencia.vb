@@ -478,11 +478,14 @@ Partial Public Class frmCadastroCliente
 
     Public Function consiste_dia_mes() As Boolean
 
-        ' Expects the "dd/mm" layout, with the day at positions 1-2 and the month at 4-5. CInt
-        ' throws on non-numeric text there. For example, "31/04" gives day 31 and month 4, which
+        ' Expects the "dd/mm" layout, with the day at positions 1-2 and the month at 4-5.
+        ' Non-numeric text there is rejected. For example, "31/04" gives day 31 and month 4, which
         ' is rejected.
-        Dim wn_dia As Integer = CInt(Microsoft.VisualBasic.Mid(txtDiaMes.Text, 1, 2))
-        Dim wn_mes As Integer = CInt(Microsoft.VisualBasic.Mid(txtDiaMes.Text, 4, 2))
+        Dim wn_dia As Integer
+        Dim wn_mes As Integer
+        If Not Integer.TryParse(Microsoft.VisualBasic.Mid(txtDiaMes.Text, 1, 2), wn_dia) OrElse Not Integer.TryParse(Microsoft.VisualBasic.Mid(txtDiaMes.Text, 4, 2), wn_mes) Then
+            Return False
+        End If
 
         If wn_dia < 1 Or wn_dia > 31 Then
             Return False
