@@ -98,9 +98,10 @@ Partial Public Class frmCadastroCliente
                 Rotinas.fechar_aguardando()
             End Try
         Else
+            Dim wsvc As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 Rotinas.exibir_aguardando()
-                Dim wsvc As New webLordaNor.ServiceNVSoapClient
+                wsvc = New webLordaNor.ServiceNVSoapClient
                 ' Each save builds a new SOAP client aimed at wc_cnWeb.
                 wsvc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 xTabelaRet = wsvc.frmClientes_SalvarCadastro(wn_wregcliente, stLoja.codigo, stUsuario.codigo, xTabelaEnviar)
@@ -108,6 +109,13 @@ Partial Public Class frmCadastroCliente
                 vRet = False
             Finally
                 Rotinas.fechar_aguardando()
+                If wsvc IsNot Nothing Then
+                    Try
+                        If wsvc.State = CommunicationState.Faulted Then wsvc.Abort() Else wsvc.Close()
+                    Catch
+                        wsvc.Abort()
+                    End Try
+                End If
             End Try
         End If
         If Not vRet Then
