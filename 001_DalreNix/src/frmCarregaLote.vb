@@ -95,7 +95,7 @@ Public Class frmCarregaLote
         End If
         wc_nomearquivo = Trim(OpenFileDialog1.FileName)
         wc_nomearquivoresumido = Trim(OpenFileDialog1.SafeFileName)
-        Dim arquivo As StreamReader
+        Dim arquivo As StreamReader = Nothing
         Dim wc_linha As String
         Dim wc_codprod As String
         Dim wc_qtde As String
@@ -231,6 +231,7 @@ Public Class frmCarregaLote
                 wl_carregar = True
             Catch ex As Exception
                 wc_err = Err.Description
+                If arquivo IsNot Nothing Then arquivo.Close()
                 Call erro_comum(Err.Description)
                 wl_carregar = False
             End Try
