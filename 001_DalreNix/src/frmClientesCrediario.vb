@@ -56,7 +56,13 @@ Public Class frmClientesCrediario
 
                 wsWeb.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
 
-                dsTabelas = wsWeb.web_carrega_lista_tabelas_web(wn_wregcliente, wtabelas)
+                Try
+                    dsTabelas = wsWeb.web_carrega_lista_tabelas_web(wn_wregcliente, wtabelas)
+                    wsWeb.Close()
+                Catch
+                    wsWeb.Abort()
+                    Throw
+                End Try
 
             End If
 
@@ -239,9 +245,11 @@ Public Class frmClientesCrediario
 
             exibir_aguardando()
 
+            Dim wtbResultado As DataTable
+
             If wc_tipoacesso = "D" Then
 
-                tbClientes = frmClientesCadastro_Filtrar(wn_wregcliente, wn_tipo, wc_pesquisa)
+                wtbResultado = frmClientesCadastro_Filtrar(wn_wregcliente, wn_tipo, wc_pesquisa)
 
             Else
 
@@ -249,7 +257,13 @@ Public Class frmClientesCrediario
 
                 wsWeb.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
 
-                tbClientes = wsWeb.frmClientesCadastro_Filtrar(wn_wregcliente, wn_tipo, wc_pesquisa)
+                Try
+                    wtbResultado = wsWeb.frmClientesCadastro_Filtrar(wn_wregcliente, wn_tipo, wc_pesquisa)
+                    wsWeb.Close()
+                Catch
+                    wsWeb.Abort()
+                    Throw
+                End Try
 
             End If
 
@@ -257,12 +271,14 @@ Public Class frmClientesCrediario
 
             ' An empty result shows the same message as a failed call, and the grid keeps its
             ' previous rows.
-            If tb_Vazia(tbClientes) = True Then
+            If tb_Vazia(wtbResultado) = True Then
 
                 erro_comum("Não foi possível processar consulta.")
                 Return False
 
             End If
+
+            tbClientes = wtbResultado
 
             ' Replacing the grid source with tbClientes keeps the grid rows and tbClientes rows in
             ' the same order, which the nav handlers rely on.
