@@ -32,9 +32,10 @@ Public Class frmClientesExclusaoLGPD
                 End Try
             Else
                 Try
-                    Dim ws As New webLordaNor.ServiceNVSoapClient
-                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    dt = ws.cliente_bloqueio_exclusao_LGPD(wn_wregcliente, stCliente.codigo)
+                    Using ws As New webLordaNor.ServiceNVSoapClient
+                        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        dt = ws.cliente_bloqueio_exclusao_LGPD(wn_wregcliente, stCliente.codigo)
+                    End Using
                 Catch ex As Exception
                     vOK = False
                 End Try
@@ -138,9 +139,10 @@ Public Class frmClientesExclusaoLGPD
         Else
             Try
                 exibir_aguardando()
-                Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dt = ws.excluir_cliente_LGPD(wn_wregcliente, stCliente.codigo, vMotivo)
+                Using ws As New webLordaNor.ServiceNVSoapClient
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dt = ws.excluir_cliente_LGPD(wn_wregcliente, stCliente.codigo, vMotivo)
+                End Using
             Catch ex As Exception
                 vOK = False
             Finally
