@@ -17,6 +17,7 @@ Public Class frmCodigosCancelamentoFuncionario
                 Dim wsrc As New webLordaNor.ServiceNVSoapClient
                 wsrc.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
                 tbPD = wsrc.frmDespesasFuncionarioDia(wn_wregcliente, stLoja.codigo)
+                wsrc.Close()
             End If
             fechar_aguardando()
             If tbPD.Columns.Count = 0 Then
@@ -34,6 +35,7 @@ Public Class frmCodigosCancelamentoFuncionario
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
+            Return False
         End Try
         Return True
     End Function
@@ -89,6 +91,7 @@ Public Class frmCodigosCancelamentoFuncionario
                 Dim wsrc As New webLordaNor.ServiceNVSoapClient
                 wsrc.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
                 tbConsulta = wsrc.frmPD_GerarCancelamento(wn_wregcliente, wn_cancdespesas, wc_pdfuncionario, wn_grupovm)
+                wsrc.Close()
             Catch ex As Exception
                 wb_retorno = False
             Finally
@@ -120,6 +123,7 @@ Public Class frmCodigosCancelamentoFuncionario
                 Dim coreCliente As New webLordaNor.ServiceNVSoapClient
                 coreCliente.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
                 tbVendaMovel = coreCliente.web_carrega_cadastro_padrao_int(wn_wregcliente, "func_pdfuncionario", "vencimento", "grupovm", wn_grupovm)
+                coreCliente.Close()
             End If
             fechar_aguardando()
             If tbVendaMovel.Columns.Count = 0 Then
