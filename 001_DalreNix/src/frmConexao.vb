@@ -43,6 +43,7 @@ Public Class frmConexao
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -148,6 +149,7 @@ Public Class frmConexao
             Dispose()
             Exit Sub
         Catch ex As Exception
+            If cnLoja.State = ConnectionState.Open Then fechar_cn(cnLoja)
             erro_comum(Err.Description)
             Exit Sub
         End Try
@@ -243,11 +245,13 @@ Public Class frmConexao
             ' The service receives the registration plus 1357924, so 1234567 is sent as 2592491.
             vl_retorno = vl_cn.testar_conexao(vnRegistro + 1357924)
             fechar_aguardando()
+            vl_cn.Close()
 
             ' This is stored whenever the call raises no exception, even when it returns False.
             wc_cnWeb = wc_protocolo & "://" & wc_ipDataCenter & wc_caminhonomewebservice
 
         Catch ex As Exception
+            vl_cn.Abort()
             fechar_aguardando()
             Return False
         End Try
@@ -268,10 +272,12 @@ Public Class frmConexao
             exibir_aguardando()
             vl_retorno = vl_cn.testar_conexao()
             fechar_aguardando()
+            vl_cn.Close()
 
             vl_retorno = True
 
         Catch ex As Exception
+            vl_cn.Abort()
             fechar_aguardando()
             Return False
         End Try
