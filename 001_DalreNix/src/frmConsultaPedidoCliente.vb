@@ -178,6 +178,7 @@ Public Class frmConsultaPedidoCliente
 
             Return True
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -664,7 +665,7 @@ Public Class frmConsultaPedidoCliente
 
 
                 Catch ex As Exception
-                    tran.Rollback()
+                    If tran.Connection IsNot Nothing Then tran.Rollback()
                     fechar_cn(VariaveisPublicas.cnLoja)
                     erro_comum(Err.Description)
                 End Try
@@ -703,6 +704,7 @@ Public Class frmConsultaPedidoCliente
                 svc.Endpoint.Address = New EndpointAddress(VariaveisPublicas.wc_cnWeb)
 
                 tb_P = svc.frmMP_CancelarPedido(VariaveisPublicas.wn_wregcliente, wn_codpedidomp, VariaveisPublicas.stUsuario.codigo)
+                svc.Close()
 
             Catch ex As Exception
                 vf = False
