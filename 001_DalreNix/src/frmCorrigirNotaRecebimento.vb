@@ -47,13 +47,16 @@ Public Class frmCorrigirNotaRecebimento
                     wb_retornows = False
                 End Try
             Else
+                Dim WebServiceNV As webLordaNor.ServiceNVSoapClient = Nothing
                 Try
-                    Dim WebServiceNV As New webLordaNor.ServiceNVSoapClient
+                    WebServiceNV = New webLordaNor.ServiceNVSoapClient
                     WebServiceNV.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                     tbCabecalho = WebServiceNV.dsPagar_CorrigirCabecalho(wn_wregcliente, stLoja.codigo)
+                    WebServiceNV.Close()
 
                 Catch ex As Exception
+                    If WebServiceNV IsNot Nothing Then WebServiceNV.Abort()
                     wb_retornows = False
                 End Try
             End If
@@ -151,15 +154,18 @@ Public Class frmCorrigirNotaRecebimento
                 fechar_aguardando()
             End Try
         Else
+            Dim WebServiceNV As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 exibir_aguardando()
 
-                Dim WebServiceNV As New webLordaNor.ServiceNVSoapClient
+                WebServiceNV = New webLordaNor.ServiceNVSoapClient
                 WebServiceNV.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 wb_resposta = WebServiceNV.frmCorrigirNotaRecebimento_Corrigir(wn_wregcliente, wn_codigonota, wn_numeronf, wn_valornf, wd_emissaonf)
+                WebServiceNV.Close()
 
             Catch ex As Exception
+                If WebServiceNV IsNot Nothing Then WebServiceNV.Abort()
                 wb_retornows = False
             Finally
                 fechar_aguardando()
