@@ -63,8 +63,14 @@ Public Class frmCredAbrirParcelasBaixadas
                 dsTabelas = WebServiceLocal.frmCredCarregaParcelasBaixadas(wn_wregcliente, tbVendaBaixaCrediario)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dsTabelas = ws.frmCredCarregaParcelasBaixadas(wn_wregcliente, tbVendaBaixaCrediario)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dsTabelas = ws.frmCredCarregaParcelasBaixadas(wn_wregcliente, tbVendaBaixaCrediario)
+                    ws.Close()
+                Catch
+                    ws.Abort()
+                    Throw
+                End Try
 
             End If
 
@@ -99,6 +105,7 @@ Public Class frmCredAbrirParcelasBaixadas
 
 
         Catch ex As Exception
+            Call fechar_aguardando()
             erro_comum(ex.Message)
 
             Return False
@@ -162,6 +169,7 @@ Public Class frmCredAbrirParcelasBaixadas
                 Dim ws As New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 dtRetorno = ws.frmCredEstornarParcelasBaixadas(wn_wregcliente, dtParcela, dtContrato)
+                ws.Close()
             Catch
                 vf = False
             Finally
