@@ -99,8 +99,14 @@ Public Class frmCredContratoOuCPF
         Else
             Try
                 Dim webLordaNor As New webLordaNor.ServiceNVSoapClient
-                webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dtCliente = webLordaNor.frmCredBuscarCodigoCliente(wn_wregcliente, wc_contrato, wc_cpf, stCrediario.consultaacordo)
+                Try
+                    webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dtCliente = webLordaNor.frmCredBuscarCodigoCliente(wn_wregcliente, wc_contrato, wc_cpf, stCrediario.consultaacordo)
+                    webLordaNor.Close()
+                Catch
+                    webLordaNor.Abort()
+                    Throw
+                End Try
             Catch ex As Exception
                 wp_confirma = False
             End Try
