@@ -76,6 +76,7 @@ Public Class frmCredEfetivarAcodo
                 Dim wbd As New webLordaNor.ServiceNVSoapClient
                 wbd.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 dsTabelas = wbd.frmCredAcordosParaEfetivar(wn_wregcliente, stCliente.codigo)
+                wbd.Close()
             End If
 
             Rotinas.fechar_aguardando()
@@ -88,6 +89,7 @@ Public Class frmCredEfetivarAcodo
                 Return True
             End If
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
@@ -124,6 +126,7 @@ Public Class frmCredEfetivarAcodo
                 End If
             End If
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
@@ -461,6 +464,7 @@ Public Class frmCredEfetivarAcodo
 
                 wdt_processamento = wbd.frmCredEfetivarAcordoCaixa _
                     (wn_wregcliente, wn_codigocontratoescolhido)
+                wbd.Close()
 
             Catch ex As Exception
                 wb_retorno = False
