@@ -85,6 +85,7 @@ Public Class frmCredReceberParcela
                 TwsLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 dsTabelas = TwsLordaNor.frmCredCarregaParcelasAbertoCliente(wn_wregcliente, stCliente.codigo, stLoja.codigo)
+                fechar_cliente(TwsLordaNor)
 
             End If
 
@@ -126,6 +127,7 @@ Public Class frmCredReceberParcela
 
         Catch ex As Exception
 
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
 
@@ -173,6 +175,7 @@ Public Class frmCredReceberParcela
 
         Catch ex As Exception
 
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
 
@@ -766,6 +769,14 @@ Public Class frmCredReceberParcela
 
     End Sub
 
+    Private Sub fechar_cliente(ByVal cliente As ServiceNVSoapClient)
+        Try
+            cliente.Close()
+        Catch ex As Exception
+            cliente.Abort()
+        End Try
+    End Sub
+
     Public Function efetivar_recebimento_parcela() As DataTable
 
         Dim wl_conectou As Boolean = True
@@ -845,6 +856,7 @@ Public Class frmCredReceberParcela
                 Dim TwsLordaNor As New ServiceNVSoapClient
                 TwsLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wt_parcelaretornada = TwsLordaNor.frmCredBaixarParcela(wn_wregcliente, tbParcelasBaixar, tbContratos)
+                fechar_cliente(TwsLordaNor)
 
             Catch ex As Exception
                 wl_conectou = False
