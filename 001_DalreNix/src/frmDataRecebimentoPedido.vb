@@ -35,12 +35,14 @@ Public Class frmDataRecebimentoPedido
             Catch ex As Exception
             End Try
         Else
+            Dim webnv As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim webnv As New webLordaNor.ServiceNVSoapClient
+                webnv = New webLordaNor.ServiceNVSoapClient
                 webnv.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 mtabela = webnv.web_pegar_data_servidor(wn_wregcliente)
+                webnv.Close()
             Catch ex As Exception
-
+                If webnv IsNot Nothing Then webnv.Abort()
             End Try
         End If
 
