@@ -68,12 +68,15 @@ Public Class frmDefeitoCliente
 
         Else
 
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tb = ws.carregar_itens_defeito_servidor(wn_wregcliente, stDefeito.codigo)
             Catch ex As Exception
                 wl_retorno = False
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
 
         End If
@@ -252,14 +255,17 @@ Public Class frmDefeitoCliente
 
         Else
 
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wl_retorno = ws.efetivar_defeito_cliente( _
                     wn_wregcliente, stDefeito.codigo, wn_clienteescolhido, txtMotivo.Text, wn_valorcredito _
                                                        )
             Catch ex As Exception
                 wl_retorno = False
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
 
         End If
