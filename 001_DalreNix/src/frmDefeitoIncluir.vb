@@ -92,8 +92,14 @@ Public Class frmDefeitoIncluir
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
-                tb = ws.carregar_itens_defeito_servidor(VariaveisPublicas.wn_wregcliente, VariaveisPublicas.stDefeito.codigo)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
+                    tb = ws.carregar_itens_defeito_servidor(VariaveisPublicas.wn_wregcliente, VariaveisPublicas.stDefeito.codigo)
+                    ws.Close()
+                Catch
+                    ws.Abort()
+                    Throw
+                End Try
             Catch ex As Exception
                 ok = False
             End Try
@@ -246,9 +252,9 @@ Public Class frmDefeitoIncluir
                     .Item("cod_produto") = tbProduto.Rows(0).Item("cod_produto")
                     .Item("qtde") = Me.spQtd.Value
                     .Item("descricao_marca") = tbProduto.Rows(0).Item("descricao_marca")
-                    ' seq is the row count after the add, so a new row takes the next number.
+                    ' seq is one above the highest seq in the list, so a new row takes the next number.
                     ' GridView1 sorts seq descending, which puts the newest item on top.
-                    .Item("seq") = tb.Rows.Count
+                    .Item("seq") = Val(tb.Compute("max(seq)", "").ToString) + 1
                 End With
                 tb.AcceptChanges()
             End If
@@ -357,8 +363,14 @@ Public Class frmDefeitoIncluir
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
-                dt = ws.efetivar_defeito_servidor(VariaveisPublicas.wn_wregcliente, VariaveisPublicas.stDefeito.operacao, VariaveisPublicas.stDefeito.codigo, VariaveisPublicas.stUsuario.codigo, VariaveisPublicas.stLoja.codigo, VariaveisPublicas.stDefeito.motivo, dt_wtabela)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
+                    dt = ws.efetivar_defeito_servidor(VariaveisPublicas.wn_wregcliente, VariaveisPublicas.stDefeito.operacao, VariaveisPublicas.stDefeito.codigo, VariaveisPublicas.stUsuario.codigo, VariaveisPublicas.stLoja.codigo, VariaveisPublicas.stDefeito.motivo, dt_wtabela)
+                    ws.Close()
+                Catch
+                    ws.Abort()
+                    Throw
+                End Try
             Catch ex As Exception
                 erro_comum(Err.Description)
             End Try
