@@ -36,16 +36,18 @@ Public Class frmDefeitoStatus
                 Rotinas.fechar_aguardando()
             End Try
         Else
+            Dim servico As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 Rotinas.exibir_aguardando()
 
-                Dim servico As New webLordaNor.ServiceNVSoapClient
+                servico = New webLordaNor.ServiceNVSoapClient
                 servico.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
 
                 tb = servico.frmDefeitosLoja_StatusAnalise(VariaveisPublicas.wn_wregcliente, VariaveisPublicas.stDefeito.codigo, LookUpEdit3.EditValue)
             Catch ex As Exception
                 lRet = False
             Finally
+                If servico IsNot Nothing Then servico.Abort()
                 Rotinas.fechar_aguardando()
             End Try
         End If
