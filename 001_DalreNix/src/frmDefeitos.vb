@@ -67,11 +67,14 @@ Public Class frmDefeitos
                 wl_retorno = False
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tb1 = ws.carregar_defeitos_servidor(wn_wregcliente, stLoja.codigo, wn_tipo, wn_codigo)
+                ws.Close()
             Catch ex As Exception
+                If ws IsNot Nothing Then ws.Abort()
                 wl_retorno = False
             End Try
         End If
@@ -197,6 +200,7 @@ Public Class frmDefeitos
         Dim bt0 As BaseEdit
 
         bt0 = sender
+        If String.IsNullOrEmpty(Convert.ToString(bt0.EditValue)) Then Exit Sub
         ' Type 0 searches for the single number typed in the box.
         Call filtro(0, bt0.EditValue, True)
     End Sub
@@ -280,6 +284,10 @@ Public Class frmDefeitos
         End With
 
         frmDefeitoIncluir.ShowDialog()
+
+        If stDefeito.confirma Then
+            Call filtro(1, 0, True)
+        End If
 
     End Sub
 
