@@ -90,8 +90,9 @@ Public Class frmDescontoAutorizacao
         End If
         regra = Nothing
 
-        lblCodigo.Text = lblCodigo.Text & "." & rotinas.strzeron(Now.Second, 2) & rotinas.strzeron(Now.Minute, 2)
-        wc_codigo = wc_codigo & rotinas.strzeron(Now.Second, 2) & rotinas.strzeron(Now.Minute, 2)
+        Dim wc_auxhora As String = rotinas.strzeron(Now.Second, 2) & rotinas.strzeron(Now.Minute, 2)
+        lblCodigo.Text = lblCodigo.Text & "." & wc_auxhora
+        wc_codigo = wc_codigo & wc_auxhora
 
         lblCodigo.Text = lblCodigo.Text & "." & wn_totalpedido
         wc_codigo = wc_codigo & wn_totalpedido
@@ -304,18 +305,24 @@ Public Class frmDescontoAutorizacao
                 wc_codigoautorizacao = "ERRO"
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As webLordaNor.ServiceNVSoapClient
                 ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wc_codigoautorizacao = ws.solicita_aprovacao_desconto(wn_wregcliente, stLoja.codigo, lblCodigo.Text, wn_codigoproduto, wn_precoinicial, wn_desconto, wn_precofinal, wn_codtipo, wl_pedidointeiro, dtProdutos)
 
-                tbLoja = ws.carrega_cadastro_padrao_int_2order(wn_wregcliente, "loja", "fonesmsdesconto1,fonesmsdesconto2", "codigo", "", "codigo", stLoja.codigo)
+                Try
+                    tbLoja = ws.carrega_cadastro_padrao_int_2order(wn_wregcliente, "loja", "fonesmsdesconto1,fonesmsdesconto2", "codigo", "", "codigo", stLoja.codigo)
 
-                tbCbParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "cb_parametros", "usuario,senha,enviosmslocal", "codigo", "")
-                tbParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "sms_api", "codigo", "")
+                    tbCbParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "cb_parametros", "usuario,senha,enviosmslocal", "codigo", "")
+                    tbParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "sms_api", "codigo", "")
+                Catch exParam As Exception
+                    tbLoja = New DataTable
+                End Try
             Catch ex As Exception
                 wc_codigoautorizacao = "ERRO"
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
         fechar_aguardando()
@@ -375,7 +382,8 @@ Public Class frmDescontoAutorizacao
         Dim wc_cb_senha As String = ""
         Dim wl_enviosmslocal As Boolean = False
 
-        Dim wl_sms_api As Boolean = tbParametros.Rows(0)("sms_api")
+        Dim wl_sms_api As Boolean = False
+        If tbParametros.Rows.Count > 0 AndAlso Not IsDBNull(tbParametros.Rows(0)("sms_api")) Then wl_sms_api = tbParametros.Rows(0)("sms_api")
 
         Dim regra As DataRow = tbLoja.Rows(0)
         If Not IsDBNull(regra("fonesmsdesconto1")) Then
@@ -393,7 +401,9 @@ Public Class frmDescontoAutorizacao
         If Not IsDBNull(regra("senha")) Then
             wc_cb_senha = Trim(regra("senha"))
         End If
-        wl_enviosmslocal = regra("enviosmslocal")
+        If Not IsDBNull(regra("enviosmslocal")) Then
+            wl_enviosmslocal = regra("enviosmslocal")
+        End If
         regra = Nothing
 
         If wc_celular1 = "" And wc_celular2 = "" Then
@@ -424,7 +434,8 @@ Public Class frmDescontoAutorizacao
         Return True
     End Function
     Public Function registrar_mensagem_validacao(wc_celular As String) As Boolean
-        Dim wc_hora As String = rotinas.strzeron(Hour(Now), 2) & ":" & rotinas.strzeron(Minute(Now), 2) & ":" & rotinas.strzeron(Second(Now), 2)
+        Dim wd_agora As Date = Now
+        Dim wc_hora As String = rotinas.strzeron(Hour(wd_agora), 2) & ":" & rotinas.strzeron(Minute(wd_agora), 2) & ":" & rotinas.strzeron(Second(wd_agora), 2)
 
         Dim tbDados As New DataTable("tabelas")
         Dim camposDados As New DataTable("campos")
@@ -447,15 +458,16 @@ Public Class frmDescontoAutorizacao
                 fechar_aguardando()
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 exibir_aguardando()
-                Dim ws As webLordaNor.ServiceNVSoapClient
                 ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wtb = ws.atualizar_tabelas_padrao(wn_wregcliente, tbDados, camposDados, "", "", 0)
             Catch ex As Exception
                 wl_erro = False
             Finally
+                If ws IsNot Nothing Then ws.Abort()
                 fechar_aguardando()
             End Try
         End If
