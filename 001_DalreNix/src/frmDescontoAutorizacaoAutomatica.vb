@@ -109,8 +109,9 @@ Public Class frmDescontoAutorizacaoAutomatica
                     wn_codigoproduto = .Item("cod_produto")
                 End If
             End With
-            lblCodigo.Text = lblCodigo.Text & "." & strzeron(Now.Second, 2) & strzeron(Now.Minute, 2)
-            wc_codigo = wc_codigo & strzeron(Now.Second, 2) & strzeron(Now.Minute, 2)
+            Dim wc_auxhora As String = strzeron(Now.Second, 2) & strzeron(Now.Minute, 2)
+            lblCodigo.Text = lblCodigo.Text & "." & wc_auxhora
+            wc_codigo = wc_codigo & wc_auxhora
             lblCodigo.Text = lblCodigo.Text & "." & wn_auxtemp
             wc_codigo = wc_codigo & wn_auxtemp
             lblCodigo.Text = lblCodigo.Text & "." & IIf(wl_auxdescontopercentual = True, 1, 2)
@@ -293,17 +294,24 @@ Public Class frmDescontoAutorizacaoAutomatica
                 wc_aprovacao = "ERRO"
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wc_aprovacao = ws.solicita_aprovacao_desconto(wn_wregcliente, stLoja.codigo, lblCodigo.Text, wn_codigoproduto, wn_precoinicial, wn_desconto, wn_precofinal, wn_codtipo, wl_pedidointeiro, dtTemplate)
 
-                tbLoja = ws.carrega_cadastro_padrao_int_2order(wn_wregcliente, "loja", "fonesmsdesconto1,fonesmsdesconto2", "codigo", "", "codigo", stLoja.codigo)
-                tbCbParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "cb_parametros", "usuario,senha,enviosmslocal", "codigo", "")
-                tbParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "sms_api", "codigo", "")
+                Try
+                    tbLoja = ws.carrega_cadastro_padrao_int_2order(wn_wregcliente, "loja", "fonesmsdesconto1,fonesmsdesconto2", "codigo", "", "codigo", stLoja.codigo)
+                    tbCbParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "cb_parametros", "usuario,senha,enviosmslocal", "codigo", "")
+                    tbParametros = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "sms_api", "codigo", "")
+                Catch exParam As Exception
+                    tbLoja = New DataTable
+                End Try
 
             Catch ex As Exception
                 wc_aprovacao = "ERRO"
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
         fechar_aguardando()
@@ -359,7 +367,8 @@ Public Class frmDescontoAutorizacaoAutomatica
         Dim wc_usuariosms As String = ""
         Dim wc_senhasms As String = ""
         Dim wl_enviosmslocal As Boolean = False
-        Dim wl_smsapi As Boolean = tbParametros.Rows(0)("sms_api")
+        Dim wl_smsapi As Boolean = False
+        If tbParametros.Rows.Count > 0 AndAlso IsDBNull(tbParametros.Rows(0)("sms_api")) = False Then wl_smsapi = tbParametros.Rows(0)("sms_api")
         Dim wc_descricaomsg As String
 
         With tbLoja.Rows(0)
@@ -369,7 +378,7 @@ Public Class frmDescontoAutorizacaoAutomatica
         With tbCbParametros.Rows(0)
             If IsDBNull(.Item("usuario")) = False Then wc_usuariosms = Trim(.Item("usuario"))
             If IsDBNull(.Item("senha")) = False Then wc_senhasms = Trim(.Item("senha"))
-            wl_enviosmslocal = .Item("enviosmslocal")
+            If IsDBNull(.Item("enviosmslocal")) = False Then wl_enviosmslocal = .Item("enviosmslocal")
         End With
         If wc_fone1 = "" And wc_fone2 = "" Then
             Return False
@@ -399,7 +408,8 @@ Public Class frmDescontoAutorizacaoAutomatica
     Public Function registrar_mensagem_validacao(ByVal wc_celular As String) As Boolean
         Dim wc_hora As String = ""
 
-        wc_hora = strzeron(Hour(Now), 2) + ":" + strzeron(Minute(Now), 2) + ":" + strzeron(Second(Now), 2)
+        Dim wd_agora As Date = Now
+        wc_hora = strzeron(Hour(wd_agora), 2) + ":" + strzeron(Minute(wd_agora), 2) + ":" + strzeron(Second(wd_agora), 2)
 
         Dim dtTabela As DataTable = New DataTable("tabelas")
         Dim dtCampo As DataTable = New DataTable("campos")
