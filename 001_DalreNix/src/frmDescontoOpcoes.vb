@@ -437,10 +437,10 @@ Public Class frmDescontoOpcoes
                         For n = 0 To .DsVenda.pedidovenda.Rows.Count - 1
                             With .DsVenda.pedidovenda.Rows(n)
                                 If .Item("qtd") > 0 Then
-                                    ' Each share is qty × precovenda over the sum of qty × preco
+                                    ' Each share is qty × preco over the sum of qty × preco
                                     ' for lines with qty above zero. Negative-quantity lines get
                                     ' no share and keep their price.
-                                    wn_percentual = .Item("qtd") * .Item("precovenda") / wn_totalpedido
+                                    wn_percentual = .Item("qtd") * .Item("preco") / wn_totalpedido
                                     wn_descontolinha = Me.calDesconto.Value * wn_percentual
                                     wn_descontolinha = Math.Round(wn_descontolinha, 2)
 
@@ -511,12 +511,12 @@ Public Class frmDescontoOpcoes
                                 For n = 0 To .DsVenda.pedidovenda.Rows.Count - 1
                                     With .DsVenda.pedidovenda.Rows(n)
                                         If .Item("qtd") > 0 Then 'pegando desconto no item com qtd maior que 0 que possua desconto maior ou igual ao tentedo retirar
-                                            If wn_desctotal <= .Item("desconto") Then
+                                            If wn_desctotal <= .Item("desconto") * .Item("qtd") Then
                                                 .Item("precovenda") = Math.Round(.Item("precovenda") + wn_desctotal / .Item("qtd"), 2)
                                                 .Item("desconto") = .Item("preco") - .Item("precovenda")
                                                 Exit For
                                             Else
-                                                wn_desctotal = Math.Round(wn_desctotal - .Item("desconto"), 2)
+                                                wn_desctotal = Math.Round(wn_desctotal - .Item("desconto") * .Item("qtd"), 2)
 
                                                 .Item("precovenda") = .Item("preco")
                                                 .Item("desconto") = 0
