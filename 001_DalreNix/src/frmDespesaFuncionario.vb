@@ -68,6 +68,7 @@ Public Class frmDespesaFuncionario
             Return True
 
         Catch ex As Exception
+            Call fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
         End Try
@@ -75,6 +76,7 @@ Public Class frmDespesaFuncionario
     Function carrega_dataset() As Boolean
 
         ds.Tables.Clear()
+        Dim ws As ServiceNVSoapClient = Nothing
 
         Try
             Call exibir_aguardando()
@@ -84,7 +86,7 @@ Public Class frmDespesaFuncionario
             If wc_tipoacesso = "D" Then
                 ds = dsFuncionario_Verba(wn_wregcliente, stLoja.codigo, "")
             Else
-                Dim ws As New ServiceNVSoapClient
+                ws = New ServiceNVSoapClient
                 ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 ds = ws.dsFuncionario_Verba(wn_wregcliente, stLoja.codigo, "")
             End If
@@ -116,6 +118,8 @@ Public Class frmDespesaFuncionario
             fechar_aguardando()
             erro_comum(ex.Message)
             Return False
+        Finally
+            fechar_ws(ws)
         End Try
     End Function
     Function iniciar_campos() As Boolean
@@ -192,9 +196,10 @@ Public Class frmDespesaFuncionario
                 Call fechar_aguardando()
             End Try
         Else
+            Dim ws As ServiceNVSoapClient = Nothing
             Try
                 Call exibir_aguardando()
-                Dim ws As New ServiceNVSoapClient
+                ws = New ServiceNVSoapClient
                 ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbRet = ws.frmPDFuncionarioIncluir(wn_wregcliente, cmbFuncionario.EditValue, cmbDespesa.EditValue, stLoja.codigo, Today, Today,
                        calValor.Value, txtObs.Text, stUsuario.codigo, wn_idduplicidade)
@@ -202,6 +207,7 @@ Public Class frmDespesaFuncionario
                 vl_transmitiu = False
             Finally
                 Call fechar_aguardando()
+                fechar_ws(ws)
             End Try
         End If
         If Not vl_transmitiu Then
@@ -300,6 +306,7 @@ Public Class frmDespesaFuncionario
         Dim tn_idx As Integer
         Dim tn_comprovante As Integer = 0
         Dim tn_vias As Integer
+        Dim vl_gravado As Boolean = False
 
         Try
             Call abrir_cnSQL(cnLoja)
@@ -333,6 +340,7 @@ Public Class frmDespesaFuncionario
 
             ' Commit before printing, so a printing delay does not hold the transaction open.
             myTrans.Commit()
+            vl_gravado = True
             fechar_cn(cnLoja)
 
             Call acerta_barra_fila()
@@ -353,10 +361,10 @@ Public Class frmDespesaFuncionario
             cmbFuncionario.Focus()
             Return True
         Catch ex As Exception
-            myTrans.Rollback()
+            If Not vl_gravado Then myTrans.Rollback()
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
-            Return False
+            Return vl_gravado
         End Try
 
     End Function
@@ -422,15 +430,17 @@ Public Class frmDespesaFuncionario
             End Try
 
         Else
+            Dim ws As ServiceNVSoapClient = Nothing
             Try
                 Call exibir_aguardando()
-                Dim ws As New ServiceNVSoapClient
+                ws = New ServiceNVSoapClient
                 ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbRet = ws.frmPDFuncionarioExcluirDuplicidade(wn_wregcliente, stLoja.codigo, Today, wn_idduplicidade)
             Catch ex As Exception
                 vl_transmitiu = False
             Finally
                 Call fechar_aguardando()
+                fechar_ws(ws)
             End Try
         End If
         If Not vl_transmitiu Then
@@ -445,5 +455,14 @@ Public Class frmDespesaFuncionario
 
         Return True
     End Function
+
+    Private Sub fechar_ws(ws As ServiceNVSoapClient)
+        If ws Is Nothing Then Exit Sub
+        Try
+            If ws.State = CommunicationState.Faulted Then ws.Abort() Else ws.Close()
+        Catch ex As Exception
+            ws.Abort()
+        End Try
+    End Sub
 End Class
 End Namespace
