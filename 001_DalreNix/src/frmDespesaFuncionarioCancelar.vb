@@ -42,9 +42,10 @@ Public Class frmDespesaFuncionarioCancelar
             End Try
         Else
             Try
-                Dim wcn As New webLordaNor.ServiceNVSoapClient
-                wcn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                stCodigo = wcn.pegar_codigo_cancelamento(wn_wregcliente, stVale.codigohistorico)
+                Using wcn As New webLordaNor.ServiceNVSoapClient
+                    wcn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    stCodigo = wcn.pegar_codigo_cancelamento(wn_wregcliente, stVale.codigohistorico)
+                End Using
             Catch ex As Exception
                 executou = False
             End Try
@@ -80,9 +81,10 @@ Public Class frmDespesaFuncionarioCancelar
         Else
             Try
                 exibir_aguardando()
-                Dim wcn As New webLordaNor.ServiceNVSoapClient
-                wcn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dtRetorno = wcn.frmFuncionaroPD_cancelar(wn_wregcliente, txtNumero.Text, stVale.codigohistorico)
+                Using wcn As New webLordaNor.ServiceNVSoapClient
+                    wcn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dtRetorno = wcn.frmFuncionaroPD_cancelar(wn_wregcliente, txtNumero.Text, stVale.codigohistorico)
+                End Using
             Catch ex As Exception
                 executou = False
             Finally
@@ -125,9 +127,10 @@ Public Class frmDespesaFuncionarioCancelar
         Else
             Try
                 exibir_aguardando()
-                Dim wcn As New webLordaNor.ServiceNVSoapClient
-                wcn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dtRetorno = wcn.frmFuncionaroPD_cancelarVelmerex(wn_wregcliente, stVale.codigohistorico)
+                Using wcn As New webLordaNor.ServiceNVSoapClient
+                    wcn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dtRetorno = wcn.frmFuncionaroPD_cancelarVelmerex(wn_wregcliente, stVale.codigohistorico)
+                End Using
             Catch ex As Exception
                 executou = False
             Finally
