@@ -396,13 +396,15 @@ Public Class frmDigitalFotosFTP
                             Dim wc_nomecompletoarquivotemporario As String = CurDir() & "\tempdigital\" & wc_nomearquivocompletofoto
 
                             downloadarquivoprovisorio(wc_nomearquivofotogoogle, wc_nomecompletoarquivotemporario)
-                            Dim FS As New System.IO.FileStream(wc_nomecompletoarquivotemporario, IO.FileMode.Open)
-                            wimage = Image.FromStream(FS)
+                            Using FS As New System.IO.FileStream(wc_nomecompletoarquivotemporario, IO.FileMode.Open)
+                                Using wimagemtemp As Image = Image.FromStream(FS)
+                                    wimage = New Bitmap(wimagemtemp)
+                                End Using
+                            End Using
 
                             GalleryControl1.Gallery.Groups(wn_indicegrupo).Items.Add(New DevExpress.XtraBars.Ribbon.GalleryItem(wimage, wc_nomearquivocompletofoto, ""))
                             ' Any photo that fails to open is skipped without a message, and its
                             ' group may end up empty.
-                            FS.Dispose()
                         Catch ex As Exception
                         End Try
                     End If
