@@ -443,7 +443,7 @@ Partial Class frmEfetivarValeMercadoria
         Me.dteVale.Properties.Appearance.Options.UseFont = True
         Me.dteVale.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.dteVale.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.dteVale.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.dteVale.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTime
         Me.dteVale.Size = New System.Drawing.Size(127, 28)
         Me.dteVale.TabIndex = 6
         '
