@@ -114,6 +114,7 @@ Public Class frmEfetivarValeMercadoria
         wn_anoproximovale = Date.Today.AddMonths(1).Year
         wc_anoproximovale = strzeron(wn_anoproximovale, 4)
 
+        wc_diaproximovale = strzeron(Math.Min(wn_diaproximovale, Date.DaysInMonth(wn_anoproximovale, wn_mesproximovale)), 2)
         wc_data = wc_diaproximovale & "/" & wc_mesproximovale & "/" & wc_anoproximovale
 
         Return Date.ParseExact(wc_data, "dd/MM/yyyy", Nothing)
@@ -138,6 +139,7 @@ Public Class frmEfetivarValeMercadoria
                 Dim xcn As New webLordaNor.ServiceNVSoapClient
                 xcn.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 ds = xcn.dsFuncionario_Verba(wn_wregcliente, stLoja.codigo, "VM")
+                xcn.Close()
             End If
 
             fechar_aguardando()
@@ -407,6 +409,7 @@ Public Class frmEfetivarValeMercadoria
                 Dim xcn As New webLordaNor.ServiceNVSoapClient
                 xcn.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbLimitesFuncionario = xcn.frmLimitesVale(wn_wregcliente, cmbFuncionario.EditValue, wn_coddespesa, wdf_mesinicio, wdf_mesfim)
+                xcn.Close()
             Catch ex As Exception
                 wl_vf = False
             End Try
@@ -498,6 +501,7 @@ Public Class frmEfetivarValeMercadoria
                 Dim xcn As New webLordaNor.ServiceNVSoapClient
                 xcn.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbretorno = xcn.frmPDFuncionarioIncluir_VM_ContasPagar(wn_wregcliente, cmbFuncionario.EditValue, wn_coddespesa, stLoja.codigo, Date.Today, dteVale.DateTime, wn_valorparcela, SpinEdit1.EditValue, wc_obs, stUsuario.codigo, stPedidoCliente.valorpedido, wn_idduplicidade)
+                xcn.Close()
             Catch ex As Exception
                 wl_vf = False
             Finally
@@ -863,6 +867,7 @@ Public Class frmEfetivarValeMercadoria
                 Dim xcn As New webLordaNor.ServiceNVSoapClient
                 xcn.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbRetorno = xcn.frmPDFuncionarioExcluirDuplicidade(wn_wregcliente, stLoja.codigo, Date.Today, wn_idduplicidade)
+                xcn.Close()
             Catch ex As Exception
                 wl_vf = False
             Finally
