@@ -21,6 +21,10 @@ Public Class frmEmitirNFE
     ''' </summary>
     Private tbVendaCabec As New DataTable
     Private tbVendaItem As New DataTable
+    ''' <summary>
+    ''' Full nfe_cfop list as loaded from the server, kept by apagar_cfop_naousada.
+    ''' </summary>
+    Private tbCfopCompleta As DataTable
 #End Region
 
 #Region "ConfiguraulrioTela"
@@ -95,8 +99,13 @@ Public Class frmEmitirNFE
                     Exit Sub
                 Else
                     With dsClientes.Tables("clientes").Rows(0)
-                        txtCPF.Text = .Item("cpf")
-                        txtCPF.Visible = True
+                        If optPessoa.EditValue = 1 Then
+                            txtCPF.Text = .Item("cpf")
+                            txtCPF.Visible = True
+                        Else
+                            txtCNPJ.Text = .Item("cnpj")
+                            txtCNPJ.Visible = True
+                        End If
                     End With
                 End If
             End If
@@ -160,6 +169,7 @@ Public Class frmEmitirNFE
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -511,6 +521,14 @@ Public Class frmEmitirNFE
 #Region "Emitir"
     Function apagar_cfop_naousada(wn_cfop As Integer) As Boolean
         Dim x As Integer
+        ' The full list is kept on the first call and put back on each later call, so a new
+        ' attempt can choose any loaded CFOP.
+        If tbCfopCompleta Is Nothing Then
+            tbCfopCompleta = dsNota.Tables("nfe_cfop").Copy()
+        Else
+            dsNota.Tables("nfe_cfop").Rows.Clear()
+            dsNota.Tables("nfe_cfop").Merge(tbCfopCompleta)
+        End If
         ' Walks backwards so that deleting a row never shifts the index of a row still to be
         ' visited.
         For x = dsNota.Tables("nfe_cfop").Rows.Count - 1 To 0 Step -1
@@ -656,12 +674,13 @@ Public Class frmEmitirNFE
             End If
         End If
 
-        ' Both tables are emptied so that a retry starts from empty tables.
+        ' The header, item and reference tables are emptied so that a retry starts from empty tables.
         ' preencher_dados_basicos_auto calls Rows.Add and then writes to Rows(0), so a leftover
         ' header row would be filled instead of the new one.
         If wl_resposta = False Then
             dsNota.Tables("nfe_cabec").Rows.Clear()
             dsNota.Tables("nfe_itens").Rows.Clear()
+            dsNota.Tables("nfe_ref").Rows.Clear()
             Return False
         End If
 
@@ -695,12 +714,18 @@ Public Class frmEmitirNFE
         End If
 
         If wl_conectou = False Then
+            dsNota.Tables("nfe_cabec").Rows.Clear()
+            dsNota.Tables("nfe_itens").Rows.Clear()
+            dsNota.Tables("nfe_ref").Rows.Clear()
             mensagem("Atenção!", "Não foi possível conectar Servidor.")
             Return False
         End If
 
         ' The reply is read from row 0, which carries vf, mensagem, codigonota and codigo.
         If td_retorno.Rows(0).Item("vf") = False Then
+            dsNota.Tables("nfe_cabec").Rows.Clear()
+            dsNota.Tables("nfe_itens").Rows.Clear()
+            dsNota.Tables("nfe_ref").Rows.Clear()
             erro_comum(td_retorno.Rows(0).Item("mensagem"))
             Return False
         Else
@@ -1144,7 +1169,9 @@ Public Class frmEmitirNFE
                     wn_vbruto = frmFecharVenda.tbPedidoItem.Rows(x).Item("precoliquido") 'Valor sem desconto. Neste caso so existe o precoliquido, nao tem o precobruto
                     ' The IBPT rate is the federal plus the state percentage. Example: 8.5 + 4.95
                     ' = 13.45%.
-                    wn_aliq = frmFecharVenda.tbPedidoItem.Rows(x).Item("ifederal") + frmFecharVenda.tbPedidoItem.Rows(x).Item("iestadual")
+                    With frmFecharVenda.tbPedidoItem.Rows(x)
+                        wn_aliq = IIf(IsDBNull(.Item("ifederal")), 0, .Item("ifederal")) + IIf(IsDBNull(.Item("iestadual")), 0, .Item("iestadual"))
+                    End With
                     wn_v_total += frmFecharVenda.tbPedidoItem.Rows(x).Item("precototal")
 
                     dsNota.Tables("nfe_itens").Rows.Add()
@@ -1212,10 +1239,11 @@ Public Class frmEmitirNFE
         Try
             abrir_cnSQL(cnLoja)
             cn_aux.ExecuteNonQuery()
-            fechar_cn(cnLoja)
         Catch ex As Exception
             erro_comum(Err.Description)
             Return False
+        Finally
+            fechar_cn(cnLoja)
         End Try
 
         Return True
@@ -1313,10 +1341,11 @@ Public Class frmEmitirNFE
         Try
             abrir_cnSQL(cnLoja)
             cn_aux.ExecuteNonQuery()
-            fechar_cn(cnLoja)
         Catch ex As Exception
             erro_comum(Err.Description)
             Return False
+        Finally
+            fechar_cn(cnLoja)
         End Try
 
         Return True
@@ -1340,7 +1369,7 @@ Public Class frmEmitirNFE
                         "modelo_cor.cor_aux," & _
                         "modelo_cor.codigo as codigo_modelocor," & _
                         "modelo_cor.precoanterior,modelo_cor.precovenda,modelo_cor.precovendainicial,modelo_cor.precoatacado," & _
-                        "modelo.descricao as descricao_modelo,modelo.codigo as cod_modelo,modelo.tributos_aproximados,modelo.ifederal,modelo.iestadual,modelo.cod_regimeentrada,modelo.ncm," & _
+                        "modelo.descricao as descricao_modelo,modelo.codigo as cod_modelo,modelo.tributos_aproximados,modelo.cod_regimeentrada,modelo.ncm," & _
                         "modelo.cod_categoria,modelo.cod_marca,modelo.cod_grupo," & _
                         "isnull(ifederal,0) as ifederal,isnull(iestadual,0) as iestadual," & _
                         "marca.descricao as descricao_marca,tamanho.descricao as descricao_tamanho,unidade.descricao as descricao_unidade,categoria.descricao as descricao_categoria " & _
