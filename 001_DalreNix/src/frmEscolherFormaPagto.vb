@@ -175,9 +175,9 @@ Public Class frmEscolherFormaPagto
         stEscolherForma.parcelas = stTEF.parcelas
         stEscolherForma.TEF = True
         stEscolherForma.codigobandeira = stTEF.codigobandeira
-        ' The discount fields are read from the row whose codigo is 5, whatever stTEF.codforma is.
-        stEscolherForma.descontoforma = find_dataset_dec(tbFormas, "codigo", "descontoforma", 5)
-        stEscolherForma.descontoacumulado = find_dataset_bit(tbFormas, "codigo", "descontoacumulado", 5)
+        ' The discount fields are read from the row whose codigo is stTEF.codforma.
+        stEscolherForma.descontoforma = find_dataset_dec(tbFormas, "codigo", "descontoforma", stTEF.codforma)
+        stEscolherForma.descontoacumulado = find_dataset_bit(tbFormas, "codigo", "descontoacumulado", stTEF.codforma)
         ' Disposing closes the dialog. The caller reads its result from stEscolherForma.
         Me.Dispose()
     End Sub
