@@ -523,12 +523,10 @@ Partial Public Class frmFecharVenda
     Function retorna_valor_minimo_compra_cashback(ByVal wn_percentualmin As Single, ByVal wn_valorcashback As Single) As Single
         Dim wn_valormincashback As Single
 
-        ' Worked example: cashback 30 at 20% gives 150, plus 0.5 is 150.5, and Math.Round rounds
-        ' half to even, so the result is 150. Cashback 25 at 30% gives 83.33, then 83.83, then 84.
-        ' An odd whole result such as 151 becomes 151.5 and rounds to 152.
+        ' Worked example: cashback 30 at 20% gives 150. Cashback 25 at 30% gives 83.33, then 84.
         wn_valormincashback = (wn_valorcashback * 100) / wn_percentualmin
-        wn_valormincashback = wn_valormincashback + 0.5
-        wn_valormincashback = Math.Round(wn_valormincashback, 0)
+        wn_valormincashback = Math.Round(wn_valormincashback, 2)
+        wn_valormincashback = Math.Ceiling(wn_valormincashback)
 
         Return wn_valormincashback
 
