@@ -104,7 +104,7 @@ Public Class frmConexao
             wl_confirma = True
             Dispose()
         Catch ex As Exception
-            erro_comum(Err.Description)
+            erro_comum_local(Err.Description)
         End Try
 
     End Sub
@@ -204,6 +204,7 @@ Public Class frmConexao
             ' The service receives the registration number offset by 1357924, e.g. 1234567 is sent
             ' as 2592491.
             testar_conexao_web = webADM2.testar_conexao_cliente(vn_registro + 1357924)
+            webADM2.Close()
             fechar_aguardando()
         Catch ex As Exception
             fechar_aguardando()
