@@ -242,16 +242,16 @@ Public Class frmCB_Exibir
         Select Case wn_codtipo
             Case 1
                 ' CBMAXVALOR is the purchase that uses the whole cashback. At 0% or 100% that is
-                ' the cashback itself. Otherwise it is value*100/percent, plus 0.5, rounded to a
-                ' whole number. Example: 15 at 40% gives 37.5, plus 0.5 is 38.0, so 38. For types
+                ' the cashback itself. Otherwise it is value*100/percent, pushed up to a whole
+                ' number. Example: 15 at 40% gives 37.5, so 38, and 10 at 40% stays 25. For types
                 ' 2 and 3 it stays 0,00.
                 If wn_percentualmin = 100 Or wn_percentualmin = 0 Then
                     wn_valor_cabec = wn_valor
                     wn_valor_cabec = System.Math.Round(wn_valor_cabec, 2)
                 Else
                     wn_valor_cabec = wn_valor * 100 / wn_percentualmin
-                    wn_valor_cabec += 0.5
-                    wn_valor_cabec = System.Math.Round(wn_valor_cabec, 0)
+                    wn_valor_cabec = System.Math.Round(wn_valor_cabec, 2)
+                    wn_valor_cabec = System.Math.Ceiling(wn_valor_cabec)
                 End If
             Case 2
             Case 3
