@@ -256,7 +256,7 @@ Partial Module WebServiceLocal
         Dim cn As New SqlConnection
         cn.ConnectionString = string_conexao(wn_registro)
         Dim rmeta As New DataTable("retorno")
-        Dim lr_resultado As Single = 0
+        Dim lr_resultado As Decimal = 0
         Dim comando As SqlDataAdapter
         ' The window runs from today minus wn_QtdDiasRelatorio days through today, both ends
         ' included. If today is the 10th, 7 gives the 3rd to the 10th, which is eight days.
@@ -353,8 +353,6 @@ Partial Module WebServiceLocal
             ' Only an exact "S" uses the vlliquido total. Any other value uses the bccomissao
             ' total.
             If ls_casaloja = "S" Then
-                ' The decimal sum passes through a Single, about seven significant digits, before
-                ' it is stored in vendas_mes.
                 lr_resultado = cmdsomavenda.ExecuteScalar
             Else
                 lr_resultado = cmd.ExecuteScalar
