@@ -59,7 +59,7 @@ Public Class frmMetaVendaGerente
         ' Days left after today, e.g. 31 - 10 = 21; zero on the last day of the month.
         Dim qtd_dias_faltaram As Integer = dt_ultimo_dia.Day - dia_mes_hoje
 
-        Dim vl_vendas_mes As Single = 0
+        Dim vl_vendas_mes As Decimal = 0
         With DsCR.grafico_loja.Rows
             .Clear()
             .Add()
