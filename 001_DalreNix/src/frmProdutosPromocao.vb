@@ -74,7 +74,7 @@ Public Class frmProdutosPromocao
                 If dtSelecionado("ok") = True Then
                     ' One label per marca and descricao pair; later rows with the same pair are
                     ' skipped.
-                    If Not verificar_ja_incluido(dtImpressao.etiquetas_outras, dtSelecionado("marca"), dtSelecionado("descricao")) Then
+                    If Not verificar_ja_incluido(dtImpressao.etiquetas_outras, Trim(dtSelecionado("marca")), dtSelecionado("descricao")) Then
                         dtImpressao.etiquetas_outras.Rows.Add()
                         ' The row just added is the last one.
                         Dim wn_reg As Integer = dtImpressao.etiquetas_outras.Rows.Count - 1
