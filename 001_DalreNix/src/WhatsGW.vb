@@ -24,7 +24,7 @@ Module WhatsGW
                 """contact_phone_number"" : """ & wc_fone & """," &
                 """message_custom_id"" : ""seuid""," &
                 """message_type"" : ""text""," &
-                """message_body"" : """ & wc_mensagem & """}"
+                """message_body"" : " & JsonConvert.ToString(wc_mensagem) & "}"
             Dim encoding As New System.Text.UTF8Encoding()
             Dim contentBytes As Byte() = encoding.GetBytes(dados)
             Dim resposta As Byte() = request.UploadData(url, "POST", contentBytes)
