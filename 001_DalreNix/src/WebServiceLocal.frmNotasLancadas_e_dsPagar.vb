@@ -195,6 +195,7 @@ Partial Module WebServiceLocal
 
                 retorno = -1
             Catch exc As Exception
+                fechar_cn(cn)
                 retorno = -1
             End Try
 
@@ -350,6 +351,7 @@ Partial Module WebServiceLocal
 
                 retorno = False
             Catch exc As Exception
+                fechar_cn(cn)
                 retorno = False
             End Try
 
@@ -444,6 +446,7 @@ Partial Module WebServiceLocal
 
                 retorno = False
             Catch exc As Exception
+                fechar_cn(cn)
                 retorno = False
             End Try
 
