@@ -206,6 +206,10 @@ Class Tr
                 If nx = "as" AndAlso i + 2 < n Then al = T(i + 2).U Else If i + 1 < n AndAlso (T(i + 1).K = "w"c OrElse T(i + 1).K = "q"c) AndAlso Not Kw.Contains(nx) AndAlso pv <> "table" Then al = nx
                 Scope.Add({al, u, depth, True})
                 If al <> u Then Scope.Add({u, u, depth, False})
+                ' a table hint, with (updlock, holdlock), only locks: SQLite's one writer needs none
+                If nx = "with" AndAlso i + 2 < n AndAlso T(i + 2).T = "(" AndAlso M(i + 2) > 0 Then
+                    For k = i + 1 To M(i + 2) : Skip(k) = True : Next
+                End If
             End If
         Next
         If Scope.Count > 0 Then MarkComparisons()
