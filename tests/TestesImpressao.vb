@@ -244,11 +244,8 @@ Public Class TestesImpressao
         End Using
     End Sub
 
-    <Fact>
-    Public Sub Fechar_Venda_com_cartao_e_dinheiro_com_troco_emite_a_NFCe_grava_a_venda_e_imprime_o_DANFCE()
-        L.Retaguarda(Registro)
-        Iniciar(Registro)
-        ' Caixa › Fechar Venda: order 501 (89,80) paid 50,00 by card, then 50,00 handed over in cash (change 10,20).
+    ' Caixa › Fechar Venda: order 501 (89,80) paid 50,00 by card, then 50,00 handed over in cash (change 10,20).
+    Private Shared Sub FecharVenda501()
         AoAbrir(Of frmFecharVenda)(Sub(v)
                                        EscolherPedido(501)
                                        v.cmdPedido.PerformClick()
@@ -271,6 +268,13 @@ Public Class TestesImpressao
                                        v.cmdSair.PerformClick()
                                    End Sub)
         chamar_formulario(10, 10)
+    End Sub
+
+    <Fact>
+    Public Sub Fechar_Venda_com_cartao_e_dinheiro_com_troco_emite_a_NFCe_grava_a_venda_e_imprime_o_DANFCE()
+        L.Retaguarda(Registro)
+        Iniciar(Registro)
+        FecharVenda501()
         Assert.True(2 = CInt(S.Tabela("dalrenix", "select cod_status from pedido_cabec where codigo=501").Rows(0)(0)), String.Join(" | ", Avisos))
         Dim venda = S.Tabela("dalrenix", "select * from venda_cabec where cod_pedido=501").Rows(0)
         ' The access key is made from the note: UF 35, year and month, CNPJ, model 65, series 1, number 123, normal emission.
@@ -284,6 +288,12 @@ Public Class TestesImpressao
         For Each t In {"MODAS CENTRO LTDA", "AURORA 220", "NFC-e nº 123 Série 1", "Protocolo de Autorização Nº " & protocolo, Mid(chave, 1, 4) & " " & Mid(chave, 5, 4), Format(89.8, "n2")}
             Assert.Contains(t, danfce)
         Next
+        ' The same sale of a model with a federal rate and no state rate: the tax estimate takes 18% for the state and note 124 is authorised.
+        S.Executar("dalrenix", "update pedido_cabec set cod_status=1 where codigo=501")
+        S.Executar("dalrenix", "update modelo set iestadual=null where codigo=10")
+        FecharVenda501()
+        S.Executar("dalrenix", "update modelo set iestadual=18 where codigo=10")
+        Assert.Matches("^35\d{4}11222333000181650010000001241", S.Tabela("dalrenix", "select sat_chaveacesso from venda_cabec where cod_pedido=501 order by codigo desc").Rows(0)(0).ToString())
     End Sub
 
     <Fact>

@@ -167,6 +167,13 @@ Public Class TestesWeb
         Assert.Equal({"zenvia", "LOJA", "5511988887777", "CODIGO DE RESGATE: CB7781"}, enviadas(1))
         ' Each send is recorded at head office.
         Assert.Equal(2, S.Tabela(Retaguarda.Banco, "select * from cb_mensagem where cod_cabec=(select codigo from cb_cabec where codigocb='CB7781')").Rows.Count)
+        ' A message with quotes and a line break reaches WhatsApp as written.
+        Assert.Equal("000", WhatsGW.enviar_whatsapp_gwapi("KEY-WA", "5511955554444", "(11) 98888-7777", "Ola JOANA," & vbLf & "use o codigo ""CB7781""."))
+        Assert.Equal("Ola JOANA," & vbLf & "use o codigo ""CB7781"".", CStr(Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllLines(R.Log).Last())("texto")))
+        ' The purchase that uses the whole cashback, on the register and at the till: 15,10 at 10% is exactly 151,00.
+        Using c As New frmCadastroCliente, v As New frmFecharVenda
+            Assert.Equal({151.0F, 151.0F}, {c.retorna_valor_minimo_compra_cashback(10, 15.1), v.retorna_valor_minimo_compra_cashback(10, 15.1)})
+        End Using
     End Sub
 
     <Fact>
