@@ -108,16 +108,6 @@ Partial Module WebServiceLocal
             cInserirCabec.Parameters("pcodcliente").Value = .Item("codcliente")
         End With
 
-        ' PEGAR O CODIGO GERADO OU IDENTITY
-        Dim cPegarID As New SqlCommand()
-        cPegarID.Connection = cn
-
-        cPegarID.CommandText = "select top 1 codigo from sacola_cabec where cod_loja=@pcod_loja order by codigo desc"
-
-        cPegarID.Parameters.Add("pcod_loja", SqlDbType.Int)
-
-        cPegarID.Parameters("pcod_loja").Value = tbCabec.Rows(0).Item("cod_loja")
-
         ' COMANDO INSERIR ITENS
         Dim cInserirItens As New SqlCommand()
         cInserirItens.Connection = cn
@@ -185,7 +175,6 @@ Partial Module WebServiceLocal
             ' transaction, or SqlClient refuses to run it.
             c0.Transaction = xtrans
             cInserirCabec.Transaction = xtrans
-            cPegarID.Transaction = xtrans
             cInserirItens.Transaction = xtrans
             cVerificarEstoque.Transaction = xtrans
             cInserirEstoque.Transaction = xtrans

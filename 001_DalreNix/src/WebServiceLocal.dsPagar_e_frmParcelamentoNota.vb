@@ -181,10 +181,6 @@ Partial Module WebServiceLocal
         cmNota.Parameters.Add("pcod_lojalanca", SqlDbType.Int)
         cmNota.Parameters.Add("pchaveacesso", SqlDbType.VarChar)
         cmNota.Parameters.Add("pchavecnpj", SqlDbType.Int)
-        Dim cmPegaNota As New SqlCommand
-        cmPegaNota.Connection = cn
-        cmPegaNota.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cmPegaNota.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
         Dim cmUpdNota As New SqlCommand
         cmUpdNota.Connection = cn
         ' Rewrites the stored emission date through style 103 text (dd/mm/yyyy), which keeps only
@@ -260,7 +256,6 @@ Partial Module WebServiceLocal
             tran = cn.BeginTransaction
             cm_hora.Transaction = tran
             cmNota.Transaction = tran
-            cmPegaNota.Transaction = tran
             cmUpdNota.Transaction = tran
             cmTitulo.Transaction = tran
             cmUpdTitulo.Transaction = tran

@@ -144,12 +144,6 @@ Partial Module WebServiceLocal
 
         End With
 
-        Dim cmdRecuperarCodigoPedido As New SqlClient.SqlCommand
-        cmdRecuperarCodigoPedido.Connection = cn
-        ' The new order's code is returned by cmdGravarPedido itself through scope_identity, so
-        ' this lookup by the highest codigo with cod_status 0 is not used to find the new order.
-        cmdRecuperarCodigoPedido.CommandText = "select top 1 codigo from mp_pedido where cod_status=0 order by codigo desc"
-
         Dim cmdGravarPedidoItem As New SqlClient.SqlCommand
         cmdGravarPedidoItem.Connection = cn
         cmdGravarPedidoItem.CommandText = "insert into mp_pedidoitem (cod_pedido,cod_produto,cod_modelo,sku,descricao,qtd,preco,cornet,tamanhonet) values (@pcod_pedido,@pcod_produto,@pcod_modelo,@psku,@pdescricao,@pqtd,@ppreco,@pcornet,@ptamanhonet)"
@@ -290,7 +284,6 @@ Partial Module WebServiceLocal
             tran = cn.BeginTransaction()
             cmdVerificarCanal.Transaction = tran
             cmdGravarPedido.Transaction = tran
-            cmdRecuperarCodigoPedido.Transaction = tran
             cmdGravarPedidoItem.Transaction = tran
             cmdGravarStatusHistorico.Transaction = tran
             cmdRecuperarDadosProduto.Transaction = tran

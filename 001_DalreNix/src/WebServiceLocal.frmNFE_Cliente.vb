@@ -99,10 +99,6 @@ Partial Module WebServiceLocal
             End If
         End With
 
-        Dim comando_ultimo_codigo As New SqlClient.SqlCommand
-        comando_ultimo_codigo.Connection = cn
-        comando_ultimo_codigo.CommandText = "select top 1 codigo from clientes order by codigo desc"
-
         Dim comando_ultima_nota As New SqlClient.SqlCommand
         comando_ultima_nota.Connection = cn
         ' This query and the header insert share the same transaction. The numbering rule is
@@ -278,10 +274,9 @@ Partial Module WebServiceLocal
             Rotinas.abrir_cnSQL(cn)
             Dim transacao As SqlClient.SqlTransaction = cn.BeginTransaction
             ' Every command on this connection must be given the open transaction, or SqlClient
-            ' throws. All seven commands are enlisted here, so a failure at any step rolls back
+            ' throws. All six commands are enlisted here, so a failure at any step rolls back
             ' the customer, header, items and references together.
             comando.Transaction = transacao
-            comando_ultimo_codigo.Transaction = transacao
             comando_ultima_nota.Transaction = transacao
             comando_cabec.Transaction = transacao
             comando_ver_nota.Transaction = transacao

@@ -55,11 +55,6 @@ Partial Module WebServiceLocal
         cm_insCab.Parameters.Add("pchavecnpj", SqlDbType.Int)
         cm_insCab.CommandText = cm_insCab.CommandText & "; select cast(scope_identity() as int)"
 
-        Dim cm_sel As New SqlCommand
-        cm_sel.Connection = cn
-        cm_sel.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cm_sel.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
-
         Dim cm_updCab As New SqlCommand
         cm_updCab.Connection = cn
         cm_updCab.CommandText = "update cp_nota set dtemissao=CONVERT(VARCHAR(12),dtemissao,103) where codigo=@pcodigo"
@@ -151,7 +146,6 @@ Partial Module WebServiceLocal
             tr = cn.BeginTransaction
             cm_datetime.Transaction = tr
             cm_insCab.Transaction = tr
-            cm_sel.Transaction = tr
             cm_updCab.Transaction = tr
             cm_insTit.Transaction = tr
             cm_updTit.Transaction = tr

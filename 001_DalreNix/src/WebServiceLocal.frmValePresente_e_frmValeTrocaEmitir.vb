@@ -355,11 +355,6 @@ Partial Module WebServiceLocal
         cmm3.Parameters("pcpfcliente").Value = wc_cpf
         cmm3.Parameters("ppedido").Value = wn_pedido
 
-        Dim cmm4 As New SqlCommand
-        cmm4.Connection = cn
-        cmm4.CommandText = "select top 1 codigo from valetroca where cod_loja=@pcod_loja order by codigo desc"
-        cmm4.Parameters.Add("pcod_loja", SqlDbType.Int)
-        cmm4.Parameters("pcod_loja").Value = wn_loja
         Dim wcodigo As Integer = 0
         Dim wnumero As Integer = 0
 
@@ -410,7 +405,6 @@ Partial Module WebServiceLocal
             cmm1.Transaction = tran
             cmm2.Transaction = tran
             cmm3.Transaction = tran
-            cmm4.Transaction = tran
             cmm5.Transaction = tran
             cmm6.Transaction = tran
             cmm7.Transaction = tran

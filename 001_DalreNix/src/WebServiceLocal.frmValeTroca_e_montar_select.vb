@@ -72,12 +72,6 @@ Partial Module WebServiceLocal
         cm_insert.Parameters("pnomecliente").Value = wc_cliente
         cm_insert.Parameters("pcpfcliente").Value = wc_cpf
 
-        Dim cm_ultima_gerada As New SqlCommand
-        cm_ultima_gerada.Connection = cn
-        cm_ultima_gerada.CommandText = "select top 1 codigo from valetroca where cod_loja=@pcod_loja order by codigo desc"
-        cm_ultima_gerada.Parameters.Add("pcod_loja", SqlDbType.Int)
-        cm_ultima_gerada.Parameters("pcod_loja").Value = wn_loja
-
         Dim cm_codigoauxiliar As New SqlCommand
         cm_codigoauxiliar.Connection = cn
         cm_codigoauxiliar.CommandText = "update valetroca set numero=@pnumero where codigo=@pcodigo"
@@ -95,7 +89,6 @@ Partial Module WebServiceLocal
             cm_base.Transaction = tr
             cm_parametros.Transaction = tr
             cm_insert.Transaction = tr
-            cm_ultima_gerada.Transaction = tr
             cm_codigoauxiliar.Transaction = tr
         Catch ex As Exception
             fechar_cn(cn)
@@ -297,12 +290,6 @@ Partial Module WebServiceLocal
         cm_insert.Parameters("pvlliquido").Value = wn_vlliquido
         cm_insert.Parameters("ppedidointeiro").Value = wl_pedidointeiro
 
-        Dim cm_ultima_gerada As New SqlCommand
-        cm_ultima_gerada.Connection = cn
-        cm_ultima_gerada.CommandText = "select top 1 codigo from desconto_aprovacao where cod_loja=@pcod_loja order by codigo desc"
-        cm_ultima_gerada.Parameters.Add("pcod_loja", SqlDbType.Int)
-        cm_ultima_gerada.Parameters("pcod_loja").Value = wn_codigoloja
-
 
         'INSERT NOS ITENS DO PEDIDO
         Dim cm_pedido_itens As New SqlCommand
@@ -323,7 +310,6 @@ Partial Module WebServiceLocal
             cm_base.Transaction = tr
             cm_insert.Transaction = tr
             cm_select_existe.Transaction = tr
-            cm_ultima_gerada.Transaction = tr
             cm_pedido_itens.Transaction = tr
         Catch ex As Exception
             fechar_cn(cn)

@@ -291,11 +291,6 @@ Partial Module WebServiceLocal
         cmdInsertCP_Nota.Parameters.Add("pchaveacesso", SqlDbType.VarChar)
         cmdInsertCP_Nota.Parameters.Add("pchavecnpj", SqlDbType.Int)
 
-        Dim cmdCP_ULTIMOcodigo As New SqlClient.SqlCommand
-        cmdCP_ULTIMOcodigo.Connection = cn
-        cmdCP_ULTIMOcodigo.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cmdCP_ULTIMOcodigo.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
-
         Dim cmdUPDATECP_ULTIMA As New SqlClient.SqlCommand
         cmdUPDATECP_ULTIMA.Connection = cn
         cmdUPDATECP_ULTIMA.CommandText = "update cp_nota set dtemissao=CONVERT(VARCHAR(12),dtemissao,103) where codigo=@pcodigo"
@@ -532,7 +527,6 @@ Partial Module WebServiceLocal
             cmdInsertEvolucao.Transaction = tr
             cmdULTIMOevolucaopreco.Transaction = tr
             cmdInsertCP_Nota.Transaction = tr
-            cmdCP_ULTIMOcodigo.Transaction = tr
             cmdUPDATECP_ULTIMA.Transaction = tr
             cmdInsertTituloCP.Transaction = tr
             cmdUPDATECP_TITULO.Transaction = tr

@@ -249,11 +249,6 @@ Partial Module WebServiceLocal
         cmdInsertNotaFiscal.Parameters.Add("pchaveacesso", SqlDbType.VarChar)
         cmdInsertNotaFiscal.Parameters.Add("pchavecnpj", SqlDbType.Int)
 
-        Dim cmdMaxNotaFiscal As New SqlClient.SqlCommand
-        cmdMaxNotaFiscal.Connection = cn
-        cmdMaxNotaFiscal.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-        cmdMaxNotaFiscal.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
-
         Dim cmdUpdateNotaFiscal As New SqlClient.SqlCommand
         cmdUpdateNotaFiscal.Connection = cn
         ' Style 103 is dd/mm/yyyy, and the text is converted back implicitly to the column's type.
@@ -487,7 +482,6 @@ Partial Module WebServiceLocal
             cmdInsertEvolucaoPreco.Transaction = cnTRA
             cmdevolucaopreco_verifica.Transaction = cnTRA
             cmdInsertNotaFiscal.Transaction = cnTRA
-            cmdMaxNotaFiscal.Transaction = cnTRA
             cmdUpdateNotaFiscal.Transaction = cnTRA
             cmdInsertTituloCP.Transaction = cnTRA
             cmdUpdateTituloCP.Transaction = cnTRA

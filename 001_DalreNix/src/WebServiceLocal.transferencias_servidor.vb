@@ -148,13 +148,6 @@ Partial Module WebServiceLocal
         Dim comsel As New SqlCommand
         comsel.Connection = cn
         comsel.CommandText = "select getdate()"
-        Dim comselcod As New SqlCommand
-        comselcod.Connection = cn
-        comselcod.CommandText = "select top 1 codigo from transferencia where cod_lojasaida=@pcod_lojasaida and cod_lojaentrada=@pcod_lojaentrada and cod_status=3 order by codigo desc"
-        comselcod.Parameters.Add("pcod_lojasaida", SqlDbType.Int)
-        comselcod.Parameters.Add("pcod_lojaentrada", SqlDbType.Int)
-        comselcod.Parameters("pcod_lojasaida").Value = wn_lojaorigem
-        comselcod.Parameters("pcod_lojaentrada").Value = wn_lojadestino
         Dim cominstransf As New SqlCommand
         cominstransf.Connection = cn
         cominstransf.CommandText = "insert into transferencia (dtemissao,usuario_emissao,cod_lojasaida,cod_lojaentrada,cod_status,cod_origem,usuario_saida,dtsaida,qtde_total) values (@pdtemissao,@pusuario_emissao,@pcod_lojasaida,@pcod_lojaentrada,@pcod_status,@pcod_origem,@pusuario_saida,@pdtsaida,@pqtde_total); select cast(scope_identity() as int)"
@@ -217,7 +210,6 @@ Partial Module WebServiceLocal
             'abertura transação
             tr = cn.BeginTransaction
             comsel.Transaction = tr
-            comselcod.Transaction = tr
             cominstransf.Transaction = tr
             comalttransf.Transaction = tr
             comdelitens.Transaction = tr

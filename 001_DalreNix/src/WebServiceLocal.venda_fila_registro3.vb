@@ -204,12 +204,6 @@ Namespace DalreNix
             cmOperacoesCaixa.Parameters.Add("pvlliquido", SqlDbType.Decimal)
             cmOperacoesCaixa.Parameters.Add("pobs", SqlDbType.VarChar)
 
-            Dim cmOperacoesCaixaCodigo As New SqlClient.SqlCommand
-            cmOperacoesCaixaCodigo.Connection = cn
-            cmOperacoesCaixaCodigo.CommandText = "select top 1 codigo from caixa_operacoes where cod_loja=@pcod_loja order by codigo desc"
-            cmOperacoesCaixaCodigo.Parameters.Add("pcod_loja", SqlDbType.Int)
-            cmOperacoesCaixaCodigo.Parameters("pcod_loja").Value = wn_codigoloja
-
             Dim cmOperacoesCaixaExiste As New SqlClient.SqlCommand
             cmOperacoesCaixaExiste.Connection = cn
             cmOperacoesCaixaExiste.CommandText = "select top 1 codigo from caixa_operacoes where cod_loja=@pcod_loja and cod_tipo=@pcod_tipo and cod_movimento=@pcod_movimento and cod_caixa=@pcod_caixa and dtoperacao=@pdtoperacao and hroperacao=@phroperacao"
@@ -602,7 +596,6 @@ Namespace DalreNix
                 cmAtualizaEstoque.Transaction = tX1
                 cmEstoqueCC.Transaction = tX1
                 cmOperacoesCaixa.Transaction = tX1
-                cmOperacoesCaixaCodigo.Transaction = tX1
                 cmOperacoesCaixaExiste.Transaction = tX1
                 cmData.Transaction = tX1
                 cmDataSobe.Transaction = tX1
