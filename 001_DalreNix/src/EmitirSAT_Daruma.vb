@@ -241,11 +241,11 @@ Module EmitirSAT_Daruma
         With tbProduto.Rows(wn_l)
             'tag principal
             str_xml = str_xml & "<prod>"
-            str_xml = str_xml & "<cProd>" & escapar_xml(.Item("codigo")) & "</cProd>"
-            str_xml = str_xml & "<xProd>" & escapar_xml(.Item("descricao")) & "</xProd>"
+            str_xml = str_xml & "<cProd>" & System.Security.SecurityElement.Escape(.Item("codigo").ToString) & "</cProd>"
+            str_xml = str_xml & "<xProd>" & System.Security.SecurityElement.Escape(.Item("descricao").ToString) & "</xProd>"
             str_xml = str_xml & "<NCM>" & .Item("ncm") & "</NCM>"
             str_xml = str_xml & "<CFOP>" & xCFOP & "</CFOP>"
-            str_xml = str_xml & "<uCom>" & escapar_xml(.Item("unidade")) & "</uCom>"
+            str_xml = str_xml & "<uCom>" & System.Security.SecurityElement.Escape(.Item("unidade").ToString) & "</uCom>"
             str_xml = str_xml & "<qCom>" & .Item("qtd_c") & "</qCom>"
             str_xml = str_xml & "<vUnCom>" & .Item("vlbruto_c") & "</vUnCom>"
             ' With a quantity of 1 the per-unit discount is sent. With more, the line's total
@@ -311,10 +311,6 @@ Module EmitirSAT_Daruma
         End With
         Return str_xml
 
-    End Function
-
-    Private Function escapar_xml(ByVal valor As Object) As String
-        Return System.Security.SecurityElement.Escape("" & valor)
     End Function
 
     ''' <summary>
