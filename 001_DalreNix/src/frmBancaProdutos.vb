@@ -374,7 +374,7 @@ Public Class frmBancaProdutos
                     .Item("utilizado") = "N"
                     ' The seq number continues from the highest seq already in the grid. The first item
                     ' added after 5 loaded items gets seq 6.
-                    .Item("seq") = proximo_seq()
+                    .Item("seq") = Val(DsVenda.banca_exibir.Compute("max(seq)", "").ToString) + 1
                     .Item("codbarras") = tbConsultaProduto.Rows(0)("codbarras")
                     .Item("cod_modelocor") = tbConsultaProduto.Rows(0)("cod_modelocor")
                     .Item("descricao_categoria") = tbConsultaProduto.Rows(0)("descricao_categoria")
@@ -386,14 +386,6 @@ Public Class frmBancaProdutos
         Catch ex As Exception
             Return -2
         End Try
-    End Function
-
-    Private Function proximo_seq() As Integer
-        Dim wn_max As Integer = 0
-        For Each drSeq As DataRow In DsVenda.banca_exibir.Rows
-            If Not IsDBNull(drSeq("seq")) AndAlso CInt(drSeq("seq")) > wn_max Then wn_max = CInt(drSeq("seq"))
-        Next
-        Return wn_max + 1
     End Function
 
     ''' <summary>
