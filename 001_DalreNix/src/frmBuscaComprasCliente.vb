@@ -33,13 +33,7 @@ Public Class frmBuscaComprasCliente
             Catch ex As Exception
                 tbCompras.Columns.Clear()
             Finally
-                If wsServer IsNot Nothing Then
-                    Try
-                        wsServer.Close()
-                    Catch
-                        wsServer.Abort()
-                    End Try
-                End If
+                If wsServer IsNot Nothing Then wsServer.Abort()
             End Try
         End If
         fechar_aguardando()

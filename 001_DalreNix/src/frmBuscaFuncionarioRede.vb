@@ -48,13 +48,7 @@ Public Class frmBuscaFuncionarioRede
             Catch ex As Exception
                 tudocerto = False
             Finally
-                If ws IsNot Nothing Then
-                    Try
-                        ws.Close()
-                    Catch
-                        ws.Abort()
-                    End Try
-                End If
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
         Call fechar_aguardando()

@@ -109,13 +109,7 @@ Partial Public Class frmCadastroCliente
                 vRet = False
             Finally
                 Rotinas.fechar_aguardando()
-                If wsvc IsNot Nothing Then
-                    Try
-                        If wsvc.State = CommunicationState.Faulted Then wsvc.Abort() Else wsvc.Close()
-                    Catch
-                        wsvc.Abort()
-                    End Try
-                End If
+                If wsvc IsNot Nothing Then wsvc.Abort()
             End Try
         End If
         If Not vRet Then

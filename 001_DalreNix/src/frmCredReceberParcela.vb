@@ -85,7 +85,7 @@ Public Class frmCredReceberParcela
                 TwsLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 dsTabelas = TwsLordaNor.frmCredCarregaParcelasAbertoCliente(wn_wregcliente, stCliente.codigo, stLoja.codigo)
-                fechar_cliente(TwsLordaNor)
+                TwsLordaNor.Abort()
 
             End If
 
@@ -769,14 +769,6 @@ Public Class frmCredReceberParcela
 
     End Sub
 
-    Private Sub fechar_cliente(ByVal cliente As ServiceNVSoapClient)
-        Try
-            cliente.Close()
-        Catch ex As Exception
-            cliente.Abort()
-        End Try
-    End Sub
-
     Public Function efetivar_recebimento_parcela() As DataTable
 
         Dim wl_conectou As Boolean = True
@@ -856,7 +848,7 @@ Public Class frmCredReceberParcela
                 Dim TwsLordaNor As New ServiceNVSoapClient
                 TwsLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wt_parcelaretornada = TwsLordaNor.frmCredBaixarParcela(wn_wregcliente, tbParcelasBaixar, tbContratos)
-                fechar_cliente(TwsLordaNor)
+                TwsLordaNor.Abort()
 
             Catch ex As Exception
                 wl_conectou = False

@@ -119,7 +119,7 @@ Public Class frmDespesaFuncionario
             erro_comum(ex.Message)
             Return False
         Finally
-            fechar_ws(ws)
+            If ws IsNot Nothing Then ws.Abort()
         End Try
     End Function
     Function iniciar_campos() As Boolean
@@ -207,7 +207,7 @@ Public Class frmDespesaFuncionario
                 vl_transmitiu = False
             Finally
                 Call fechar_aguardando()
-                fechar_ws(ws)
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
         If Not vl_transmitiu Then
@@ -440,7 +440,7 @@ Public Class frmDespesaFuncionario
                 vl_transmitiu = False
             Finally
                 Call fechar_aguardando()
-                fechar_ws(ws)
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
         If Not vl_transmitiu Then
@@ -455,14 +455,5 @@ Public Class frmDespesaFuncionario
 
         Return True
     End Function
-
-    Private Sub fechar_ws(ws As ServiceNVSoapClient)
-        If ws Is Nothing Then Exit Sub
-        Try
-            If ws.State = CommunicationState.Faulted Then ws.Abort() Else ws.Close()
-        Catch ex As Exception
-            ws.Abort()
-        End Try
-    End Sub
 End Class
 End Namespace
