@@ -33,6 +33,7 @@ Public Class frmEstoque
         If ok = False Then
             Rotinas.erro_comum("Não foi possível consultar estoque.")
             Me.Dispose()
+            Exit Sub
         End If
         '-----
         If stLoja.usarteclado = 0 Then
