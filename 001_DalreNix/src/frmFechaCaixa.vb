@@ -80,6 +80,7 @@ Public Class frmFechaCaixa
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -251,7 +252,7 @@ Public Class frmFechaCaixa
             Me.Dispose()
         Catch ex As Exception
             ' Undoes the closing and any transfer rows already written in this transaction.
-            TRANSACAO.Rollback()
+            If TRANSACAO.Connection IsNot Nothing Then TRANSACAO.Rollback()
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
             Exit Sub
