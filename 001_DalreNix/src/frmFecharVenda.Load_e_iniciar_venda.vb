@@ -176,6 +176,7 @@ Partial Public Class frmFecharVenda
                 Return True
             End If
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
@@ -265,7 +266,7 @@ Partial Public Class frmFecharVenda
             txtPedido.Text = Trim(txtPedido.Text)
             ' A field that is empty after trimming loads nothing.
             If txtPedido.Text = "" Then Exit Sub
-            wn_pedido = txtPedido.Text
+            If Not Integer.TryParse(txtPedido.Text, wn_pedido) Then Exit Sub
             carrega_pedido(wn_pedido)
         End If
 
