@@ -92,6 +92,7 @@ Partial Public Class frmFecharVenda
                             If tbPedidoCabec.Rows(0).Item("nfce_emissorerro") <> stNFCe.cnpj Then
                                 Dim wl_caixaestacao As String
                                 wl_caixaestacao = retorna_caixaestacao_pelo_cnpj(tbPedidoCabec.Rows(0).Item("nfce_emissorerro"))
+                                fechar_aguardando()
                                 mensagem("Atenção!", "CNPJ Emissor da NFC-e vinculada a esse pedido não é o configurado para o caixa. A operação deve ser realiza no caixa: " & wl_caixaestacao & ".")
                                 carrega_pedido = False
                                 Exit Function
