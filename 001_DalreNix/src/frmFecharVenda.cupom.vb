@@ -619,6 +619,7 @@ Partial Public Class frmFecharVenda
                     Return True
                 Catch
                     erro_comum(Err.Description)
+                    fechar_cn(cnLoja)
                     Return False
                 End Try
 
