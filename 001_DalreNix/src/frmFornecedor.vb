@@ -27,19 +27,23 @@ Public Class frmFornecedor
             Return False
         End If
         Dim varconexao As Boolean = True
+        Dim tbNovo As Data.DataTable = Nothing
         Call exibir_aguardando()
         If wc_tipoacesso = "D" Then
             Try
-                tb = buscar_fornecedor(wn_wregcliente, TextEdit1.Text)
+                tbNovo = buscar_fornecedor(wn_wregcliente, TextEdit1.Text)
             Catch ex As Exception
                 varconexao = False
             End Try
         Else
+            Dim cliente As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim cliente As New webLordaNor.ServiceNVSoapClient
+                cliente = New webLordaNor.ServiceNVSoapClient
                 cliente.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tb = cliente.buscar_fornecedor(wn_wregcliente, TextEdit1.Text)
+                tbNovo = cliente.buscar_fornecedor(wn_wregcliente, TextEdit1.Text)
+                cliente.Close()
             Catch ex As Exception
+                If cliente IsNot Nothing Then cliente.Abort()
                 varconexao = False
             End Try
         End If
@@ -52,10 +56,11 @@ Public Class frmFornecedor
         End If
         ' A table with no columns counts as an access failure. A table with columns but no rows is
         ' a valid empty result.
-        If tb.Columns.Count = 0 Then
+        If tbNovo Is Nothing OrElse tbNovo.Columns.Count = 0 Then
             Call erro_comum("Não foi possível acessar o banco de dados.")
             Return False
         End If
+        tb = tbNovo
         GridControl1.DataSource = tb
         Return True
     End Function
