@@ -39,11 +39,14 @@ Public Class frmHistoricoRecebimento
 
         Else
 
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tb = ws.historico_recebimento_pedido_cabec(wn_wregcliente, frmPedidos.wn_lojarecebimento, stPedido.codigo)
+                ws.Close()
             Catch ex As Exception
+                If ws IsNot Nothing Then ws.Abort()
                 erro = False
             End Try
 
