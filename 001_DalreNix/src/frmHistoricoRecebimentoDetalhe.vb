@@ -54,15 +54,18 @@ Public Class frmHistoricoRecebimentoDetalhe
 
         Else
 
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
 
 
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                 tb = ws.historico_recebimento_pedido_itens(VariaveisPublicas.wn_wregcliente, VariaveisPublicas.stPedido.codigorecebimento)
+                ws.Close()
 
             Catch ex As Exception
 
+                If ws IsNot Nothing Then ws.Abort()
                 retorno = False
 
             End Try
