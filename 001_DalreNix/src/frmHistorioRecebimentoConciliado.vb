@@ -138,10 +138,14 @@ Public Class frmHistorioRecebimentoConciliado
                 ds = WebServiceLocal.select_tabelas_padrao(wn_wregcliente, tabelas, campos, where, join, order, group)
             Else
                 Dim wbmtable As New webLordaNor.ServiceNVSoapClient()
-                ' The address comes from wc_cnWeb and replaces whatever endpoint the client was
-                ' built with.
-                wbmtable.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                ds = wbmtable.select_tabelas_padrao(wn_wregcliente, tabelas, campos, where, join, order, group)
+                Try
+                    ' The address comes from wc_cnWeb and replaces whatever endpoint the client was
+                    ' built with.
+                    wbmtable.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    ds = wbmtable.select_tabelas_padrao(wn_wregcliente, tabelas, campos, where, join, order, group)
+                Finally
+                    wbmtable.Abort()
+                End Try
             End If
 
             Call fechar_aguardando()
@@ -175,6 +179,7 @@ Public Class frmHistorioRecebimentoConciliado
             Exit Sub
         End If
 
+        If ds.Tables("pedcompra_recebecabec") Is Nothing Then Exit Sub
         Dim linhadados As DataRow = ds.Tables("pedcompra_recebecabec").Rows(wn_linhadev(GridView1))
         ' Passed to the detail dialog through stPedido; it must be set before ShowDialog.
         stPedido.codigonf = linhadados("numeronf")
@@ -191,6 +196,7 @@ Public Class frmHistorioRecebimentoConciliado
             Exit Sub
         End If
 
+        If ds.Tables("pedcompra_recebecabec") Is Nothing Then Exit Sub
         Dim linhadados As DataRow = ds.Tables("pedcompra_recebecabec").Rows(wn_linhadev(GridView1))
         ' Returns -1 for not found and for any error; the message has already been shown, so this
         ' handler just stops.
@@ -238,8 +244,12 @@ Public Class frmHistorioRecebimentoConciliado
                 tb = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, group)
             Else
                 Dim wbmtable As New webLordaNor.ServiceNVSoapClient()
-                wbmtable.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = wbmtable.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, group)
+                Try
+                    wbmtable.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = wbmtable.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, group)
+                Finally
+                    wbmtable.Abort()
+                End Try
             End If
 
             Call fechar_aguardando()
@@ -286,8 +296,12 @@ Public Class frmHistorioRecebimentoConciliado
         Else
             Try
                 Dim wbmtable As New webLordaNor.ServiceNVSoapClient()
-                wbmtable.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbReceber = wbmtable.carregar_pedido_conciliado_etiquetas(wn_wregcliente, wn_codigorepositorio)
+                Try
+                    wbmtable.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbReceber = wbmtable.carregar_pedido_conciliado_etiquetas(wn_wregcliente, wn_codigorepositorio)
+                Finally
+                    wbmtable.Abort()
+                End Try
             Catch ex As Exception
                 wresult = False
             End Try
