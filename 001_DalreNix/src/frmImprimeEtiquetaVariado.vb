@@ -208,12 +208,15 @@ Public Class frmImprimeEtiquetaVariado
                 wl_naoerro = False
             End Try
         Else
+            Dim webservice As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim webservice As New webLordaNor.ServiceNVSoapClient()
+                webservice = New webLordaNor.ServiceNVSoapClient()
                 webservice.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbdtrecebeult = webservice.carregar_data_ultimo_recebimento(wn_wregcliente, tbModeloCor)
             Catch ex As Exception
                 wl_naoerro = False
+            Finally
+                If webservice IsNot Nothing Then webservice.Abort()
             End Try
         End If
 
