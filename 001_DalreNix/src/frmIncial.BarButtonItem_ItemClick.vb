@@ -31,7 +31,7 @@ Partial Public Class frmIncial
         ' Only the first row of parametros is read; the code needs at least one row to be present
         ' after ReadXml.
         With DsLocal.parametros.Rows(0)
-            If Trim(.Item("banco_local")) = "" Then
+            If IsDBNull(.Item("banco_local")) OrElse Trim(.Item("banco_local")) = "" Then
                 If confirma("Banco de Dados", "Nome do Banco de Dados Local não foi informado nas configurações." & vbCrLf & "Deseja fazer a configuração ?") Then
                     Process.Start(CurDir() & "\" & "DalreNixConfig.exe")
                 End If
@@ -121,6 +121,7 @@ Partial Public Class frmIncial
             Return True
 
         Catch Erro As Exception
+            fechar_aguardando()
             erro_comum(Erro.Message)
             Return False
         End Try
