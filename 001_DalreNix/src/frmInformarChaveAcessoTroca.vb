@@ -75,7 +75,8 @@ Public Class frmInformarChaveAcessoTroca
                 Return False
             End If
 
-            stCupomSatTroca.chaveacesso = txtChaveAcesso.Text
+            txtChaveAcesso.Text = wc_chaveacesso
+            stCupomSatTroca.chaveacesso = wc_chaveacesso
             stCupomSatTroca.confirma = True
         End If
         Return True
@@ -118,8 +119,14 @@ Public Class frmInformarChaveAcessoTroca
 
             Else
                 Dim clientws As New webLordaNor.ServiceNVSoapClient
-                clientws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dsTabelas = clientws.select_tabelas_padrao(wn_wregcliente, dtTabelas, dtCampos, dtWhere, dtJoin, dtOrder, dtGroup)
+                Try
+                    clientws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dsTabelas = clientws.select_tabelas_padrao(wn_wregcliente, dtTabelas, dtCampos, dtWhere, dtJoin, dtOrder, dtGroup)
+                    clientws.Close()
+                Catch
+                    clientws.Abort()
+                    Throw
+                End Try
             End If
             ' The wait indicator is closed before any message appears. The Catch block closes it
             ' too, so it never stays open after an error.
