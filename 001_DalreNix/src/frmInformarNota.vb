@@ -93,9 +93,10 @@ Public Class frmInformarNota
                 End Try
             Else
                 Try
-                    Dim WS As New webLordaNor.ServiceNVSoapClient
-                    WS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    tbSelecionaNota = WS.dsPagar_InformaNotaFiscal(wn_wregcliente, wn_numeronf, wn_codloja)
+                    Using WS As New webLordaNor.ServiceNVSoapClient
+                        WS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        tbSelecionaNota = WS.dsPagar_InformaNotaFiscal(wn_wregcliente, wn_numeronf, wn_codloja)
+                    End Using
                 Catch ex As Exception
                     okWS = False
                 End Try
@@ -196,13 +197,14 @@ Public Class frmInformarNota
                 End Try
             Else
                 Try
-                    Dim WS As New webLordaNor.ServiceNVSoapClient
-                    WS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    If wc_chavedeacesso = "" Then
-                        tbRetorno = WS.dsPagar_VerificarNotaLancada(wn_wregcliente, wn_codfornecedor, wn_codnota)
-                    Else
-                        tbRetorno = WS.dsPagar_VerificarNotaLancadaPelaChaveAcesso(wn_wregcliente, wc_chavedeacesso)
-                    End If
+                    Using WS As New webLordaNor.ServiceNVSoapClient
+                        WS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        If wc_chavedeacesso = "" Then
+                            tbRetorno = WS.dsPagar_VerificarNotaLancada(wn_wregcliente, wn_codfornecedor, wn_codnota)
+                        Else
+                            tbRetorno = WS.dsPagar_VerificarNotaLancadaPelaChaveAcesso(wn_wregcliente, wc_chavedeacesso)
+                        End If
+                    End Using
                 Catch ex As Exception
                     okWS = False
                 End Try
