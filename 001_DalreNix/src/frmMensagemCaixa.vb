@@ -56,6 +56,7 @@ Public Class frmMensagemCaixa
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
