@@ -46,7 +46,7 @@ Public Class frmMensagemPedido
             ' separated by one blank line.
             If rMensagem.Text = "" Then
                 rMensagem.Text = Trim(myRow.Item("obs"))
-            Else
+            ElseIf Trim(myRow.Item("obs")) <> "" Then
                 rMensagem.Text = rMensagem.Text + vbCrLf + vbCrLf + Trim(myRow.Item("obs"))
             End If
 
