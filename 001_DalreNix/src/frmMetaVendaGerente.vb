@@ -17,9 +17,19 @@ Public Class frmMetaVendaGerente
                 End With
                 frmTecladoVirtual.ShowDialog()
                 If stUsuario.confirma = False Then Exit Sub
-                ' The flag is only read by carrega_dataset, so clearing it affects the next load
-                ' and not the figures already on screen.
+                ' The flag is only read by carrega_dataset, so the data is reloaded and the figures
+                ' on screen are redrawn after clearing it.
                 wl_restricaolocal = False
+                If Not carrega_dataset() Then Exit Sub
+                Dim vl_vendas_mes As Decimal = tbConsulta.Rows(0).Item("vendas_mes")
+                With DsCR.grafico_loja.Rows(0)
+                    .Item("meta") = tbConsulta.Rows(0).Item("meta_loja")
+                    .Item("meta2") = tbConsulta.Rows(0).Item("segundameta")
+                    .Item("meta3") = tbConsulta.Rows(0).Item("terceirameta")
+                    .Item("meta_estimada") = Math.Round(vl_vendas_mes + (vl_vendas_mes / Today.Day) * (Rotinas.ultimo_dia(Today).Day - Today.Day), 2)
+                    .Item("venda_mes") = vl_vendas_mes
+                End With
+                determina_analise()
 
         End Select
     End Sub
