@@ -26,6 +26,7 @@ Public Class frmModelos
             LookUpEdit1.EditValue = tbMarca.Rows(0).Item("codigo")
         Else
             Dispose()
+            Exit Sub
         End If
         ' KeyPreview lets the form see function keys before the focused editor. Without it,
         ' frmModelos_KeyDown would not handle F2 to F6.
@@ -110,6 +111,7 @@ Public Class frmModelos
             ModeloBindingSource.DataSource = tbModelo
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -163,9 +165,11 @@ Public Class frmModelos
                     Exit Sub
                 End If
                 TextEdit3.Text = wc_varstring
-                ' This is an implicit String-to-Integer conversion. Text that is not a whole
-                ' number within Integer range throws here, before the Try in filtrar_modelo.
-                wn_varint = TextEdit3.Text
+                ' Text that is not a whole number within Integer range ends the search here,
+                ' before the Try in filtrar_modelo.
+                If Not Integer.TryParse(TextEdit3.Text, wn_varint) Then
+                    Exit Sub
+                End If
                 filtrar_modelo(7, "", wn_varint)
         End Select
     End Sub
@@ -217,7 +221,9 @@ Public Class frmModelos
                         Exit Sub
                     End If
                     TextEdit3.Text = wc_varstring
-                    wn_varint = TextEdit3.Text
+                    If Not Integer.TryParse(TextEdit3.Text, wn_varint) Then
+                        Exit Sub
+                    End If
 
                     filtrar_modelo(7, "", wn_varint)
                 End If
@@ -286,6 +292,7 @@ Public Class frmModelos
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
