@@ -51,6 +51,7 @@ Public Class frmModelosSemPreco
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
