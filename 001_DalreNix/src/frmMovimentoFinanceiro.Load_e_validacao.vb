@@ -98,6 +98,7 @@ Partial Public Class frmMovimentoFinanceiro
             Return True
 
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
