@@ -539,6 +539,7 @@ Partial Public Class frmMovimentoFinanceiro
             tran.Rollback()
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
+            Exit Sub
         End Try
 
         Dim wc_chaveAcesso As String
@@ -591,11 +592,14 @@ Partial Public Class frmMovimentoFinanceiro
             End Try
 
         Else
+            Dim objWeb As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim objWeb As New webLordaNor.ServiceNVSoapClient
+                objWeb = New webLordaNor.ServiceNVSoapClient
                 objWeb.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 dt_rcebaemcasa = objWeb.select_tabelas_padrao_unica(wn_wregcliente, dt_tabelas, dt_campos, dt_where, dt_join, dt_order, dt_group)
+                objWeb.Close()
             Catch ex As Exception
+                If objWeb IsNot Nothing Then objWeb.Abort()
                 dt_rcebaemcasa.Columns.Clear()
             End Try
         End If
