@@ -179,6 +179,7 @@ Partial Public Class frmMovimentoFinanceiro
             fechar_cn(cnLoja)
         Catch ex As Exception
             erro_comum(Err.Description)
+            fechar_cn(cnLoja)
             Return False
         End Try
         If wn_codigonota = 0 Then Return True
@@ -262,6 +263,7 @@ Partial Public Class frmMovimentoFinanceiro
             Return True
         Catch ex As Exception
             erro_comum(Err.Description)
+            fechar_cn(cnLoja)
             Return False
         End Try
     End Function
