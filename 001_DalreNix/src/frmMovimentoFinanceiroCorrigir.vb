@@ -172,6 +172,12 @@ Public Class frmMovimentoFinanceiroCorrigir
                         ''___________________ TEF
                         tbLin_f("TEF") = tbVendaFinanceiro.Rows(wn_i)("TEF")
 
+                        ''___________________ NSU
+                        tbLin_f("NSU") = tbVendaFinanceiro.Rows(wn_i)("NSU")
+
+                        ''___________________ bandeira
+                        tbLin_f("codbandeira") = tbVendaFinanceiro.Rows(wn_i)("codbandeira")
+
                         ''_________ faz saldo
                         wn_saldo = Math.Round(wn_saldo - tbVendaFinanceiro.Rows(wn_i)("valor"), 2)
 
@@ -243,6 +249,8 @@ Public Class frmMovimentoFinanceiroCorrigir
             Return True
 
         Catch ex As Exception
+
+            fechar_aguardando()
 
             erro_comum(ex.Message)
 
@@ -560,7 +568,7 @@ Public Class frmMovimentoFinanceiroCorrigir
             If wn_codvendatipo <= 3 Then
                 ' For sales the outcome is read from column vf of the first returned row, and on
                 ' failure column mensagem holds the text to show.
-                ln_ret = tbRetorno.Rows(0)("vf")
+                ln_ret = tbRetorno.Rows.Count > 0 AndAlso tbRetorno.Rows(0)("vf")
             End If
 
 
@@ -705,7 +713,7 @@ Public Class frmMovimentoFinanceiroCorrigir
 
             ''______________________
 
-            If wn_codvendatipo <= 3 Then
+            If wn_codvendatipo <= 3 AndAlso tbRetorno.Rows.Count > 0 Then
                 erro_comum(tbRetorno.Rows(0)("mensagem"))
             Else
                 erro_comum("Não foi possível corrigir o pagamento. Verifique sua conexão com a Internet e/ou tente mais tarde.")
