@@ -69,12 +69,15 @@ Public Class frmMovimentoFinanceiroData
                 wl_ret = False
             End Try
         Else
+            Dim cliente As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim cliente As New webLordaNor.ServiceNVSoapClient
+                cliente = New webLordaNor.ServiceNVSoapClient
                 cliente.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 wl_ret = cliente.corrigir_data_multiplos(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wd_datanovo, dtCorrige)
             Catch ex As Exception
                 wl_ret = False
+            Finally
+                If cliente IsNot Nothing Then cliente.Abort()
             End Try
         End If
         Rotinas.fechar_aguardando()
@@ -114,6 +117,7 @@ Public Class frmMovimentoFinanceiroData
                 Rotinas.fechar_cn(cnLoja)
                 Rotinas.erro_comum("Atenção! A data foi corrigida na retaguarda, porém não foi corrigida na loja. Entre em contato com o suporte do sistema.")
                 Dispose()
+                Exit Sub
             End Try
             wl_confirma = True
             mensagem("Atenção!", "Data corrigida com sucesso.")
