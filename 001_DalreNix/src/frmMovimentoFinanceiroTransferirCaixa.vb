@@ -58,6 +58,7 @@ Public Class frmMovimentoFinanceiroTransferirCaixa
             wc_TransfCaixaMesmoDia = ds.Tables("parametros").Rows(0)("TransfCaixaMesmoDia")
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -79,6 +80,7 @@ Public Class frmMovimentoFinanceiroTransferirCaixa
             UsuarioBindingSource.DataSource = tbUsuario
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -219,6 +221,7 @@ Public Class frmMovimentoFinanceiroTransferirCaixa
                 fechar_cn(cnLoja)
                 erro_comum("Atenção! O caixa foi transferido na retaguarda, porém não foi transferido na loja. Entre em contato com o suporte do sistema.")
                 Me.Dispose()
+                Exit Sub
             End Try
 
             ' This is set only after both sides are updated, so the caller can tell that a
