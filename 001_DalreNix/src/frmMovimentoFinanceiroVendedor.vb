@@ -42,6 +42,7 @@ Public Class frmMovimentoFinanceiroVendedor
             VendedorBindingSource.DataSource = tbVendedor
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message) : Return False
         End Try
     End Function
@@ -117,6 +118,7 @@ Public Class frmMovimentoFinanceiroVendedor
             fechar_cn(cnLoja)
             erro_comum("Atenção! O vendedor foi corrigido na retaguarda, porém não foi corrgido na loja. Entre em contato com o suporte do sistema.")
             Me.Dispose()
+            Exit Sub
         End Try
         ' AcceptChanges marks the grid row unchanged, so the new code reads as already saved.
         With frmMovimentoFinanceiro.tbMovimento.Rows(wn_linhadev(frmMovimentoFinanceiro.GridView1))
