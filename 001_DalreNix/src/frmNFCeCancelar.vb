@@ -69,6 +69,7 @@ Public Class frmNFCeCancelar
 
         Catch ex As Exception
 
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
@@ -103,7 +104,7 @@ Public Class frmNFCeCancelar
 
         ' The trimmed key is written back so the confirmation text and the cancellation call use
         ' the same value.
-        txtChaveAcesso.Text = Trim(txtChaveAcesso.Text)
+        txtChaveAcesso.Text = tira_espacos(Trim(txtChaveAcesso.Text))
 
         If txtChaveAcesso.Text = "" Then
             mensagem("Atenção!", $"Informe a chave de acesso da NFC-e.")
