@@ -447,11 +447,10 @@ Public Class frmNFCeCorrigirErroOffLine
             abrir_cnSQL(cnLoja)
             Dim dr_reader As SqlDataReader = comandoSQL_L.ExecuteReader
 
-            ' A NULL cpfcnpj makes GetString throw. The Catch then returns 0, which the caller
-            ' treats as "sale not found".
+            ' A NULL cpfcnpj leaves wc_cpfaux empty.
             If dr_reader.Read() Then
                 wn_retorno = dr_reader.GetInt32(0)
-                wc_cpfaux = Trim(dr_reader.GetString(1))
+                wc_cpfaux = If(dr_reader.IsDBNull(1), "", Trim(dr_reader.GetString(1)))
             End If
 
             dr_reader.Close()
@@ -763,6 +762,7 @@ Public Class frmNFCeCorrigirErroOffLine
             tr_transacao.Rollback()
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
+            Return False
         End Try
 
         Return True
