@@ -38,6 +38,7 @@ Public Class frmNFCeEmissor
             NfceemissorBindingSource.DataSource = tbEmissor
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
