@@ -25,6 +25,7 @@ Public Class frmNFCeEmitirTeste
                 Return True
             End If
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
