@@ -36,6 +36,7 @@ Public Class frmNFCeInutilizar
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
