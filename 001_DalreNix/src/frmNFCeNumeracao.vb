@@ -34,6 +34,7 @@ Public Class frmNFCeNumeracao
             NfcecontroleBindingSource.DataSource = tbControle
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -71,6 +72,7 @@ Public Class frmNFCeNumeracao
 
         Catch ex As Exception
             fechar_cn(cnLoja)
+            erro_comum(ex.Message)
             Exit Sub
         End Try
 
