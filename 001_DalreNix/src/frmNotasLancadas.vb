@@ -41,12 +41,13 @@ Public Class frmNotasLancadas
                 End Try
             Else
                 Try
-                    Dim wsLocalInter = New DalreNix.webLordaNor.ServiceNVSoapClient
+                    Using wsLocalInter = New DalreNix.webLordaNor.ServiceNVSoapClient
                     wsLocalInter.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                     dsNotas = wsLocalInter.frmNotasLancadas_filtro(VariaveisPublicas.wn_wregcliente _
                                                           , wd_lanca1 _
                                                           , wd_lanca2 _
                                                           , VariaveisPublicas.stLoja.codigo)
+                    End Using
                 Catch ex As Exception
                     ok = False
                 End Try
@@ -153,9 +154,10 @@ Public Class frmNotasLancadas
         Else
             Try
                 Rotinas.exibir_aguardando()
-                Dim wsLocalInter = New DalreNix.webLordaNor.ServiceNVSoapClient
+                Using wsLocalInter = New DalreNix.webLordaNor.ServiceNVSoapClient
                 wsLocalInter.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                 titulosPago = wsLocalInter.dsPagar_verifica_titulos_pagos(VariaveisPublicas.wn_wregcliente, wn_codigonota)
+                End Using
             Catch ex As Exception
                 ok = False
             Finally
@@ -195,9 +197,10 @@ Public Class frmNotasLancadas
         Else
             Try
                 Rotinas.exibir_aguardando()
-                Dim wsLocalInter = New DalreNix.webLordaNor.ServiceNVSoapClient
+                Using wsLocalInter = New DalreNix.webLordaNor.ServiceNVSoapClient
                 wsLocalInter.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                 excluido = wsLocalInter.frmNotas_Excluir(VariaveisPublicas.wn_wregcliente, wn_codigonota)
+                End Using
             Catch ex As Exception
                 ok = False
             Finally
