@@ -43,6 +43,7 @@ Public Class frmOperacoesCaixa
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -192,8 +193,10 @@ Public Class frmOperacoesCaixa
         Dim cmimp As SqlCommand
         cmimp = New SqlCommand
         cmimp.Connection = cnLoja
-        sql = "select top 1 codigo from venda_cabec where cod_vendatipo=@pcod_vendatipo and cod_vendamovimento=@pcod_vendamovimento order by codigo desc"
+        sql = "select top 1 codigo from venda_cabec where cod_vendatipo=@pcod_vendatipo and cod_vendamovimento=@pcod_vendamovimento and cod_caixaloja=@pcod_caixaloja order by codigo desc"
         cmimp.CommandText = sql
+        cmimp.Parameters.Add("pcod_caixaloja", SqlDbType.Int)
+        cmimp.Parameters("pcod_caixaloja").Value = stLoja.codigocaixa
         cmimp.Parameters.Add("pcod_vendatipo", SqlDbType.Int)
         cmimp.Parameters.Add("pcod_vendamovimento", SqlDbType.Int)
         cmimp.Parameters("pcod_vendatipo").Value = stOperacoesCaixa.cod_tipo
@@ -273,7 +276,7 @@ Public Class frmOperacoesCaixa
             Return True
         Catch
             ' Rollback discards the header, the forms and the queue row together.
-            tr.Rollback()
+            If tr.Connection IsNot Nothing Then tr.Rollback()
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
             Return False
