@@ -53,6 +53,8 @@ Public Class frmOperacoesCaixaTipo
 
         Catch ex As Exception
 
+            fechar_aguardando()
+
             erro_comum(ex.Message)
 
             Return False
