@@ -71,12 +71,15 @@ Public Class frmParcelamentoNota
                     wl = False
                 End Try
             Else
+                Dim wwss As webLordaNor.ServiceNVSoapClient = Nothing
                 Try
-                    Dim wwss As New webLordaNor.ServiceNVSoapClient
+                    wwss = New webLordaNor.ServiceNVSoapClient
                     wwss.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                     dsTabelas = wwss.dsPagar_TabelasGerais(wn_wregcliente, wn_aux_codlojaDeposito, stPagar.fornecedor_codigo, stPagar.numeronf, stPagar.valornf, stPagar.emissaonf, stPagar.chaveacessonfe)
                 Catch ex As Exception
                     wl = False
+                Finally
+                    If wwss IsNot Nothing Then wwss.Abort()
                 End Try
             End If
 
@@ -481,9 +484,9 @@ Public Class frmParcelamentoNota
         wn_cabecalho.Columns.Add("cod_grupo", GetType(Integer))
         wn_cabecalho.Columns.Add("cod_subgrupo", GetType(Integer))
         wn_cabecalho.Columns.Add("dtemissao", GetType(Date))
-        wn_cabecalho.Columns.Add("vlbruto", GetType(Single))
-        wn_cabecalho.Columns.Add("vldesconto", GetType(Single))
-        wn_cabecalho.Columns.Add("vlliquido", GetType(Single))
+        wn_cabecalho.Columns.Add("vlbruto", GetType(Decimal))
+        wn_cabecalho.Columns.Add("vldesconto", GetType(Decimal))
+        wn_cabecalho.Columns.Add("vlliquido", GetType(Decimal))
         wn_cabecalho.Columns.Add("cod_pedido", GetType(Integer))
         wn_cabecalho.Columns.Add("cod_usuario", GetType(Integer))
         wn_cabecalho.Columns.Add("automatico", GetType(String))
@@ -497,8 +500,8 @@ Public Class frmParcelamentoNota
         wn_titulo.Columns.Add("cod_local", GetType(Integer))
         wn_titulo.Columns.Add("extra", GetType(String))
         wn_titulo.Columns.Add("dtvencimento", GetType(Date))
-        wn_titulo.Columns.Add("vloriginal", GetType(Single))
-        wn_titulo.Columns.Add("vldesconto", GetType(Single))
+        wn_titulo.Columns.Add("vloriginal", GetType(Decimal))
+        wn_titulo.Columns.Add("vldesconto", GetType(Decimal))
         wn_titulo.Columns.Add("documento", GetType(String))
         wn_titulo.Columns.Add("cod_cc", GetType(Integer))
 
@@ -595,15 +598,17 @@ Public Class frmParcelamentoNota
                 fechar_aguardando()
             End Try
         Else
+            Dim wwss As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 exibir_aguardando()
-                Dim wwss As New webLordaNor.ServiceNVSoapClient
+                wwss = New webLordaNor.ServiceNVSoapClient
                 wwss.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wdt_tabela = wwss.frmParcelamentoNota_SalvarNovo(wn_wregcliente, wn_aux_codlojaDeposito, stUsuario.codigo, wn_cabecalho, wn_titulo, wn_pedido, wn_tabelarecebecabec, wl_forma_diferente)
             Catch ex As Exception
                 wl_salvo = False
             Finally
                 fechar_aguardando()
+                If wwss IsNot Nothing Then wwss.Abort()
             End Try
         End If
 
