@@ -114,6 +114,7 @@ Partial Public Class frmPedidoCliente
             ' Without sellers, store settings and price tables no order can be built, so the form
             ' is discarded.
             Me.Dispose()
+            Exit Sub
         Else
             fraFoto.Visible = stDigital.exibirfotopdv
 
@@ -130,6 +131,7 @@ Partial Public Class frmPedidoCliente
                 Case Else
                     If carrega_pedido() = False Then
                         Me.Dispose()
+                        Exit Sub
                     End If
             End Select
         End If
@@ -348,6 +350,7 @@ Partial Public Class frmPedidoCliente
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
