@@ -229,7 +229,7 @@ Partial Public Class frmPedidoCliente
         '------------------------- Prepara o comando que busca o ultimo pedido -----------------------
         Dim sqlcomandoselect As New SqlClient.SqlCommand
         sqlcomandoselect.Connection = cnLoja
-        sqlcomandoselect.CommandText = "select ultimopedido from parametros"
+        sqlcomandoselect.CommandText = "select ultimopedido from parametros with (updlock, holdlock)"
 
         '------------------------- Prepara o comando que atualiza o ultimo pedido --------------------
         Dim sqlcomandoupdate As New SqlClient.SqlCommand
@@ -259,7 +259,7 @@ Partial Public Class frmPedidoCliente
         '----------------------------------------------------------------------------------------------------------------------------------
 
         '--- verificando os itens do pedido (operacao E pode indicar que tem troca) --------------------
-        Dim vltotalbruto, vldesconto, vltotal As Single
+        Dim vltotalbruto, vldesconto, vltotal As Decimal
         vltotalbruto = 0
         vldesconto = 0
         vltotal = 0
@@ -304,6 +304,7 @@ Partial Public Class frmPedidoCliente
         vltotal = Math.Round(vltotal, 2)
 
         Dim sqltransaction As SqlClient.SqlTransaction
+        Dim lb_commitado As Boolean = False
 
         Try
             ' Every command below must be enlisted in this transaction. ADO.NET refuses to run a
@@ -491,6 +492,7 @@ Partial Public Class frmPedidoCliente
             ' Everything after this commit runs outside the transaction. The order is already
             ' saved when the dialogs below open.
             sqltransaction.Commit()
+            lb_commitado = True
 
             fechar_cn(cnLoja)
 
@@ -537,10 +539,12 @@ Partial Public Class frmPedidoCliente
         Catch excecao As Exception
             ' The rollback undoes the header, the item replacement, the reservation marks, the
             ' counter and the queue entry together.
-            sqltransaction.Rollback()
+            If Not lb_commitado Then
+                sqltransaction.Rollback()
+            End If
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
-            Return False
+            Return lb_commitado
         End Try
     End Function
 
