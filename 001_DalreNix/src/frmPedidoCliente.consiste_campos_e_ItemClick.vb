@@ -178,6 +178,7 @@ Partial Public Class frmPedidoCliente
             fechar_cn(cnLoja)
             verifica_pedido_efetivado = wn_status
         Catch ex As Exception
+            fechar_cn(cnLoja)
             erro_comum(Err.Description)
             verifica_pedido_efetivado = -1
         End Try
@@ -212,6 +213,7 @@ Partial Public Class frmPedidoCliente
                 Return False
             End If
         Catch ex As Exception
+            fechar_cn(cnLoja)
             erro_comum(Err.Description)
             Return True
         End Try
@@ -267,6 +269,8 @@ Partial Public Class frmPedidoCliente
                     frmSolicitarGerente.ShowDialog()
                     Select Case stUsuario.tipoautorizatroca
                         Case 0 'cancelou senha do gerente
+                            txtProduto.Focus()
+                            Exit Sub
                         Case 1 'autorizou senha sem exigir troca
                             If Not verifica_acesso_botao(30, 10, 20) Then Exit Sub
                             stUsuario.codigoultimotroca = stUsuario.codigoultimaautorizacao
