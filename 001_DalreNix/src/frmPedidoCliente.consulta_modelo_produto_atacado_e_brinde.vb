@@ -163,7 +163,7 @@ Partial Public Class frmPedidoCliente
 
             End Try
 
-            ' Callers treat any value other than -2, -1 and 0 as success.
+            ' Callers treat any value other than -3, -2, -1 and 0 as success.
             Return tb.Rows(0).Item("cod_produto")
         Catch ex As Exception
             Return -2
@@ -477,6 +477,9 @@ Partial Public Class frmPedidoCliente
 
                         Case 0
                             Rotinas.mensagem("Atenção!", "Produto sem preço não pode ser vendido.")
+
+                        Case -3
+                            ' Nothing was added and the message was already shown.
 
 
                         Case Else
