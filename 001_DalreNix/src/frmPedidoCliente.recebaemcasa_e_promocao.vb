@@ -69,14 +69,16 @@ Partial Public Class frmPedidoCliente
 
         Else
 
+            Dim cs As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 exibir_aguardando()
-                Dim cs As New webLordaNor.ServiceNVSoapClient
+                cs = New webLordaNor.ServiceNVSoapClient
                 cs.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 dt = cs.frmMarketplace_PedidosLojas_Verificar(wn_wregcliente, stLoja.codigo, dt_info)
             Catch ex As Exception
                 wvf = False
             Finally
+                If cs IsNot Nothing Then cs.Abort()
                 fechar_aguardando()
             End Try
 
@@ -127,15 +129,17 @@ Partial Public Class frmPedidoCliente
 
         Else
 
+            Dim cs As webLordaNor.ServiceNVSoapClient = Nothing
             Try
 
                 exibir_aguardando()
-                Dim cs As New webLordaNor.ServiceNVSoapClient
+                cs = New webLordaNor.ServiceNVSoapClient
                 cs.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 dt = cs.frmMarketplace_PedidosLojas_VerificarFrete(wn_wregcliente, totalpedido)
             Catch ex As Exception
                 wvf = False
             Finally
+                If cs IsNot Nothing Then cs.Abort()
                 fechar_aguardando()
             End Try
 
