@@ -88,9 +88,10 @@ Public Class frmPedidos
             End Try
         Else
             Try
-                Dim RetornoWEB As New webLordaNor.ServiceNVSoapClient
-                RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbRetorno = RetornoWEB.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "margem_recebimento,margem_modelocor,tipoentradaCD,recebimentocompleto", "codigo", "")
+                Using RetornoWEB As New webLordaNor.ServiceNVSoapClient
+                    RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbRetorno = RetornoWEB.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "margem_recebimento,margem_modelocor,tipoentradaCD,recebimentocompleto", "codigo", "")
+                End Using
             Catch ex As Exception
                 WNotOK = False
             End Try
@@ -138,6 +139,7 @@ Public Class frmPedidos
             PedidostatusrecebeBindingSource.DataSource = tbStatusRecebe
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -161,9 +163,10 @@ Public Class frmPedidos
             End Try
         Else
             Try
-                Dim RetornoWEB As New webLordaNor.ServiceNVSoapClient
-                RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tb = RetornoWEB.pedidos_filtro_numero(wn_wregcliente, wc_codigopedido)
+                Using RetornoWEB As New webLordaNor.ServiceNVSoapClient
+                    RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tb = RetornoWEB.pedidos_filtro_numero(wn_wregcliente, wc_codigopedido)
+                End Using
             Catch ex As Exception
                 wok = False
             End Try
@@ -207,9 +210,10 @@ Public Class frmPedidos
             End Try
         Else
             Try
-                Dim RetornoWEB As New webLordaNor.ServiceNVSoapClient
-                RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tb = RetornoWEB.pedidos_filtro_numero_varios(wn_wregcliente, tbEnvio)
+                Using RetornoWEB As New webLordaNor.ServiceNVSoapClient
+                    RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tb = RetornoWEB.pedidos_filtro_numero_varios(wn_wregcliente, tbEnvio)
+                End Using
             Catch ex As Exception
                 wok = False
             End Try
@@ -264,9 +268,10 @@ Public Class frmPedidos
             End Try
         Else
             Try
-                Dim RetornoWEB As New webLordaNor.ServiceNVSoapClient
-                RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tb = RetornoWEB.pedidos_filtro_geral(wn_wregcliente, wn_lojarecebimento, wn_tipobusca, wn_fornecedorinicio, wn_fornecedorfinal, wd_datainicio, wd_datafinal, wc_partedescricao)
+                Using RetornoWEB As New webLordaNor.ServiceNVSoapClient
+                    RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tb = RetornoWEB.pedidos_filtro_geral(wn_wregcliente, wn_lojarecebimento, wn_tipobusca, wn_fornecedorinicio, wn_fornecedorfinal, wd_datainicio, wd_datafinal, wc_partedescricao)
+                End Using
             Catch ex As Exception
                 wok = False
             End Try
@@ -326,9 +331,10 @@ Public Class frmPedidos
             End Try
         Else
             Try
-                Dim RetornoWEB As New webLordaNor.ServiceNVSoapClient
-                RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbReceber = RetornoWEB.carregar_pedido_receber_etiquetas(wn_wregcliente, wn_lojarecebimento, stPedido.codigo)
+                Using RetornoWEB As New webLordaNor.ServiceNVSoapClient
+                    RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbReceber = RetornoWEB.carregar_pedido_receber_etiquetas(wn_wregcliente, wn_lojarecebimento, stPedido.codigo)
+                End Using
             Catch ex As Exception
                 ok = False
             End Try
@@ -501,9 +507,10 @@ Public Class frmPedidos
             End Try
         Else
             Try
-                Dim RetornoWEB As New webLordaNor.ServiceNVSoapClient
-                RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbLocal = RetornoWEB.buscar_chaveacesso_repositorio(wn_wregcliente, wc_chaveacesso)
+                Using RetornoWEB As New webLordaNor.ServiceNVSoapClient
+                    RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbLocal = RetornoWEB.buscar_chaveacesso_repositorio(wn_wregcliente, wc_chaveacesso)
+                End Using
             Catch ex As Exception
                 wok = False
             End Try
@@ -665,9 +672,10 @@ Public Class frmPedidos
             End Try
         Else
             Try
-                Dim RetornoWEB As New webLordaNor.ServiceNVSoapClient
-                RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                dsServidor = RetornoWEB.carrega_pedido_compra_impressao(wn_wregcliente, wn_lojarecebimento, tb.Rows(wn_linhadev(GridView1))("codigo"))
+                Using RetornoWEB As New webLordaNor.ServiceNVSoapClient
+                    RetornoWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    dsServidor = RetornoWEB.carrega_pedido_compra_impressao(wn_wregcliente, wn_lojarecebimento, tb.Rows(wn_linhadev(GridView1))("codigo"))
+                End Using
             Catch ex As Exception
                 wok = False
             End Try
