@@ -98,12 +98,15 @@ Public Class frmPedidosEntreLojas_Cliente
 
         Else
 
+            Dim objSer As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim objSer As New webLordaNor.ServiceNVSoapClient
+                objSer = New webLordaNor.ServiceNVSoapClient
                 objSer.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 dsClientes = objSer.web_carrega_lista_tabelas_web(wn_wregcliente, tbsel)
             Catch b As Exception
                 dsClientes.Tables.Clear()
+            Finally
+                If objSer IsNot Nothing Then objSer.Abort()
             End Try
 
         End If
@@ -560,11 +563,12 @@ Public Class frmPedidosEntreLojas_Cliente
 
         Else
 
+            Dim objSer As webLordaNor.ServiceNVSoapClient = Nothing
             Try
 
                 exibir_aguardando()
 
-                Dim objSer As New webLordaNor.ServiceNVSoapClient
+                objSer = New webLordaNor.ServiceNVSoapClient
                 objSer.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tbretorno = objSer.frmMP_GravarPedido(wn_wregcliente, stLoja.codigo, stUsuario.codigo, wn_codigocliente, tbpai, tbfilho)
 
@@ -574,6 +578,7 @@ Public Class frmPedidosEntreLojas_Cliente
 
             Finally
 
+                If objSer IsNot Nothing Then objSer.Abort()
                 fechar_aguardando()
 
             End Try
