@@ -39,6 +39,7 @@ Public Class frmProdutosModelo
 
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
