@@ -71,6 +71,7 @@ Public Class frmProdutosQuantidades
             End If
 
         Catch ex As System.Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -144,9 +145,10 @@ Public Class frmProdutosQuantidades
             End Try
         Else
             Try
-                Dim ws = New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbdtrecebeult = ws.carregar_data_ultimo_recebimento(wn_wregcliente, tbModeloCor)
+                Using ws = New webLordaNor.ServiceNVSoapClient
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbdtrecebeult = ws.carregar_data_ultimo_recebimento(wn_wregcliente, tbModeloCor)
+                End Using
             Catch ex As Exception
                 blnt1 = False
             End Try
@@ -217,9 +219,10 @@ Public Class frmProdutosQuantidades
             End Try
         Else
             Try
-                Dim ws = New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = ws.carregar_estoque_modelocor(wn_wregcliente, stLoja.codigo, tbModeloCor)
+                Using ws = New webLordaNor.ServiceNVSoapClient
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = ws.carregar_estoque_modelocor(wn_wregcliente, stLoja.codigo, tbModeloCor)
+                End Using
             Catch ex As Exception
                 blnt1 = False
             End Try
