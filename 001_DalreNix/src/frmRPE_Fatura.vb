@@ -60,11 +60,14 @@ Public Class frmRPE_Fatura
                 lb_ok = False
             End Try
         Else
+            Dim novaNV As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim novaNV As New webLordaNor.ServiceNVSoapClient
+                novaNV = New webLordaNor.ServiceNVSoapClient
                 novaNV.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
                 dsTabelasRPE = novaNV.select_tabelas_padrao(wn_wregcliente, dtTabelas, dtCampos, dtWhere, dtJoin, dtOrderBy, dtGroupBy)
+                novaNV.Close()
             Catch ex As Exception
+                If novaNV IsNot Nothing Then novaNV.Abort()
                 lb_ok = False
             End Try
         End If
