@@ -55,13 +55,16 @@ Public Class frmRPE_Simular
 
         Else
 
+            Dim webNet As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim webNet As New webLordaNor.ServiceNVSoapClient
+                webNet = New webLordaNor.ServiceNVSoapClient
                 ' The client uses the address in wc_cnWeb instead of the configured endpoint.
                 webNet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 dsTabelasRPE = webNet.select_tabelas_padrao(wn_wregcliente, tabelas, campos, where, join, order, group)
+                webNet.Close()
             Catch ex As Exception
                 erro = False
+                If webNet IsNot Nothing Then webNet.Abort()
             End Try
 
         End If
