@@ -152,11 +152,14 @@ Partial Public Class frmReceber
                 retorno = False
             End Try
         Else
+            Dim server As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim server As New webLordaNor.ServiceNVSoapClient
+                server = New webLordaNor.ServiceNVSoapClient
                 server.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 dsReceber = server.carregar_pedido_receber(wn_wregcliente, frmPedidos.wn_lojarecebimento, stPedido.codigo, stPedido.codfornecedor)
+                server.Close()
             Catch ex As Exception
+                If server IsNot Nothing Then server.Abort()
                 retorno = False
             End Try
         End If
@@ -289,12 +292,13 @@ Partial Public Class frmReceber
     End Sub
     ''' <summary>
     ''' Writes the collected NCM codes, the order prices and the brand CNPJs to the store database.
-    ''' Each command commits on its own, and any exception is swallowed with True still returned. If
-    ''' both tbmodelos_ncm and tbmarcas are empty, the price loop is also skipped.
+    ''' Each command commits on its own, and any exception makes the function return False. If
+    ''' tbmodelos_ncm, tbreceber_modelos and tbmarcas are all empty, nothing is written.
     ''' </summary>
     Public Function atualizar_ncm_preco_local() As Boolean
         Dim wl_alterar_precovenda As Boolean = False
-        If Me.tbmodelos_ncm.Rows.Count = 0 And Me.tbmarcas.Rows.Count = 0 Then Return True
+        Dim wl_retorno As Boolean = True
+        If Me.tbmodelos_ncm.Rows.Count = 0 And Me.tbmarcas.Rows.Count = 0 And Me.tbreceber_modelos.Rows.Count = 0 Then Return True
 
         Try
             Dim cmdNCM As New SqlCommand
@@ -389,6 +393,7 @@ Partial Public Class frmReceber
             End With
 
         Catch ex As Exception
+            wl_retorno = False
         Finally
             fechar_cn(cnLoja)
         End Try
@@ -397,7 +402,7 @@ Partial Public Class frmReceber
         If wl_alterar_precovenda = True Then
             exibir_aviso_preco(verifica_alteracao_preco())
         End If
-        Return True
+        Return wl_retorno
 
     End Function
     ''' <summary>
