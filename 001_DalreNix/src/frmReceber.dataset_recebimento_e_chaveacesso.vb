@@ -259,7 +259,7 @@ Partial Public Class frmReceber
             erro_comum("Não foi possível fazer consistência de quantidades do pedido.")
             Return False
         End If
-        If dsReceber.Tables("pedcompra_receber").Columns.Count = 0 Then
+        If tb.Columns.Count = 0 Then
             erro_comum("Não foi possível fazer consistência de quantidades do pedido.")
             Return False
         End If
