@@ -100,12 +100,15 @@ Partial Public Class frmReceber
                     wb_sucessonota = False
                 End Try
             Else
+                Dim clientew As webLordaNor.ServiceNVSoapClient = Nothing
                 Try
-                    Dim clientew As New webLordaNor.ServiceNVSoapClient
+                    clientew = New webLordaNor.ServiceNVSoapClient
                     clientew.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                     wb_sucessonota = clientew.recebimento_pedido(wn_wregcliente, frmPedidos.wn_lojarecebimento, stPedido.codigo, stUsuario.codigo, stPedido.codigopedido, stRecebimento.numeronotaint, stRecebimento.valornota, stRecebimento.emissaonota, tbreceber_modelos, tbreceber_itens, tbmodelos_ncm, wb_baixaestoque, stRecebimento.outradatarecebimento, stRecebimento.datarecebimento, tbmarcas, stRecebimento.chaveacesso, stRecebimento.chavefornecedor, stRecebimento.serienota, frmPedidos.wn_lojaentradaestoque, stRecebimento.vicmsnota, stRecebimento.vicmspedido)
                 Catch ex As Exception
                     wb_sucessonota = False
+                Finally
+                    If clientew IsNot Nothing Then clientew.Abort()
                 End Try
             End If
 
