@@ -202,6 +202,7 @@ Public Class frmReceberConciliado
                 cnweb.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 dsLocal = cnweb.recebimento_conciliado_select_tabelas(wn_wregcliente, txtChaveAcesso.Text)
+                cnweb.Close()
 
             Catch ex As Exception
                 wl_resultado = False
@@ -662,6 +663,7 @@ Public Class frmReceberConciliado
         Catch ex As Exception
             Rotinas.fechar_aguardando()
             Rotinas.erro_comum(Err.Description)
+            Return False
         End Try
 
         Rotinas.fechar_aguardando()
@@ -679,7 +681,7 @@ Public Class frmReceberConciliado
 
         For i As Integer = 0 To Me.dsLocal.Tables("prod").Rows.Count - 1
             With Me.dsLocal.Tables("prod").Rows(i)
-                wn_qtde += .Item("qCom")
+                If Not IsDBNull(.Item("qCom")) Then wn_qtde += .Item("qCom")
             End With
         Next
 
@@ -775,6 +777,7 @@ Public Class frmReceberConciliado
                 cnweb.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 tbResultado = cnweb.recebimento_pedido_IntegradoConciliado(wn_wregcliente, Me.dsLocal.Tables("listapedidos"), tbVarRecebimento, tbreceber_modelos, tbreceber_itens, tbmodelos_ncm, tbmarcas, tbCabecalho, tbTituloIncluir)
+                cnweb.Close()
 
 
             Catch ex As Exception
@@ -855,6 +858,7 @@ Public Class frmReceberConciliado
                 cnweb.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 tbReceber = cnweb.carregar_pedido_conciliado_etiquetas(wn_wregcliente, wn_codigorepositorio)
+                cnweb.Close()
 
             Catch ex As Exception
                 wl_resultado = False
