@@ -260,10 +260,11 @@ Public Class frmReceberDetalhes
     ''' </summary>
     Public Function validar_ncm(wc_ncm As String) As Boolean
         Dim wl_validarecebimento As Boolean = False
+        Dim cl_webVelmerex As webAdmLordaNor.AdmServiceNVSoapClient = Nothing
 
         Try
             exibir_aguardando()
-            Dim cl_webVelmerex As New webAdmLordaNor.AdmServiceNVSoapClient
+            cl_webVelmerex = New webAdmLordaNor.AdmServiceNVSoapClient
             cl_webVelmerex.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebVelmerex)
             wl_validarecebimento = cl_webVelmerex.webvelmerex_verifica_ncm(wc_ncm)
 
@@ -272,6 +273,7 @@ Public Class frmReceberDetalhes
             wl_validarecebimento = False
         Finally
             fechar_aguardando()
+            If cl_webVelmerex IsNot Nothing Then cl_webVelmerex.Abort()
         End Try
         Return wl_validarecebimento
     End Function
@@ -299,10 +301,11 @@ Public Class frmReceberDetalhes
 
 
         Dim tbConsulta As New DataTable("tbConsulta")
+        Dim cl_webVelmerex As webAdmLordaNor.AdmServiceNVSoapClient = Nothing
 
         Try
             exibir_aguardando()
-            Dim cl_webVelmerex As New webAdmLordaNor.AdmServiceNVSoapClient
+            cl_webVelmerex = New webAdmLordaNor.AdmServiceNVSoapClient
             cl_webVelmerex.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebVelmerex)
             tbConsulta = cl_webVelmerex.webvelmerex_verifica_ncm_tributos(wc_ncm)
 
@@ -329,6 +332,7 @@ Public Class frmReceberDetalhes
             Return tbRetorno
         Finally
             fechar_aguardando()
+            If cl_webVelmerex IsNot Nothing Then cl_webVelmerex.Abort()
         End Try
         Return tbRetorno
     End Function
