@@ -281,6 +281,7 @@ Public Class frmReceberDetalhesCompleto
             Dim wsadm = New webAdmLordaNor.AdmServiceNVSoapClient
             wsadm.Endpoint.Address = New EndpointAddress(wc_cnWebVelmerex)
             wl_valido = wsadm.webvelmerex_verifica_ncm(wc_ncm)
+            wsadm.Close()
 
         Catch ex As Exception
             erro_comum(ex.Message)
@@ -313,10 +314,11 @@ Public Class frmReceberDetalhesCompleto
         tb_retorno.Rows(0)("iestadual") = 0
 
         Dim tb_consulta As New DataTable("tbConsulta")
+        Dim wsadm As webAdmLordaNor.AdmServiceNVSoapClient = Nothing
 
         Try
             exibir_aguardando()
-            Dim wsadm = New webAdmLordaNor.AdmServiceNVSoapClient
+            wsadm = New webAdmLordaNor.AdmServiceNVSoapClient
             wsadm.Endpoint.Address = New EndpointAddress(wc_cnWebVelmerex)
             tb_consulta = wsadm.webvelmerex_verifica_ncm_tributos(wc_ncm)
             If tb_Vazia(tb_consulta) Then
@@ -337,6 +339,7 @@ Public Class frmReceberDetalhesCompleto
         Catch ex As Exception
             tb_retorno.Rows.Clear()
         Finally
+            If wsadm IsNot Nothing Then wsadm.Abort()
             fechar_aguardando()
         End Try
         Return tb_retorno
@@ -383,6 +386,7 @@ Public Class frmReceberDetalhesCompleto
                 Dim wsadm = New webLordaNor.ServiceNVSoapClient
                 wsadm.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbRetorno = wsadm.buscar_chaveacesso_repositorio(wn_wregcliente, txtChaveAcesso.Text)
+                wsadm.Close()
             Catch ex As Exception
                 wl_ret = False
             End Try
