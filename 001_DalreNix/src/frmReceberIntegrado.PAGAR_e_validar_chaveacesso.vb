@@ -69,6 +69,7 @@ Partial Public Class frmReceberIntegrado
                     Dim _web As New webLordaNor.ServiceNVSoapClient
                     _web.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                     dsTabelas = _web.dsPagar_TabelasGeraisIntegrado(wn_wregcliente, wi_cod_loja, stPedido.codigo)
+                    _web.Close()
                 Catch ex As Exception
                     wlconsistencia = False
                 End Try
@@ -165,6 +166,7 @@ Partial Public Class frmReceberIntegrado
             Dim _web As New webAdmLordaNor.AdmServiceNVSoapClient
             _web.Endpoint.Address = New EndpointAddress(wc_cnWebVelmerex)
             wl_valido = _web.webvelmerex_verifica_ncm(wc_ncm)
+            _web.Close()
         Catch ex As Exception
             erro_comum(ex.Message)
             wl_valido = False
@@ -199,6 +201,7 @@ Partial Public Class frmReceberIntegrado
             Dim _web As New webAdmLordaNor.AdmServiceNVSoapClient
             _web.Endpoint.Address = New EndpointAddress(wc_cnWebVelmerex)
             tabelaconsulta = _web.webvelmerex_verifica_ncm_tributos(wc_ncm)
+            _web.Close()
             If tb_Vazia(tabelaconsulta) Then
                 tabela.Rows.Clear()
             Else
@@ -286,6 +289,7 @@ Partial Public Class frmReceberIntegrado
                 Dim _web As New webLordaNor.ServiceNVSoapClient
                 _web.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbConsulta = _web.buscar_chaveacesso_repositorio(wn_wregcliente, txtChaveAcesso.Text)
+                _web.Close()
             Catch ex As Exception
                 wlconsistencia = False
             End Try
@@ -384,6 +388,7 @@ Partial Public Class frmReceberIntegrado
                     If Not confirma("Divergência", wc_msg) Then
                         stRecebimento.confirma = False
                         Me.Dispose()
+                        Return False
                     End If
 
                 End If
@@ -395,6 +400,7 @@ Partial Public Class frmReceberIntegrado
                     If Not lancamento_automatico_pelo_xml() Then
                         stRecebimento.confirma = False
                         Me.Dispose()
+                        Return False
                     End If
                 Else
                     fraCamposPagar.Visible = True
