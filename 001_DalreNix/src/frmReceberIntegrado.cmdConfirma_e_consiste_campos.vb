@@ -229,9 +229,11 @@ Partial Public Class frmReceberIntegrado
 
         Else
 
+            Dim wsweblordanor As webLordaNor.ServiceNVSoapClient = Nothing
+
             Try
 
-                Dim wsweblordanor As New webLordaNor.ServiceNVSoapClient
+                wsweblordanor = New webLordaNor.ServiceNVSoapClient
 
                 ' The endpoint from configuration is replaced by wc_cnWeb before the call.
                 wsweblordanor.Endpoint.Address = New EndpointAddress(wc_cnWeb)
@@ -245,7 +247,11 @@ Partial Public Class frmReceberIntegrado
                                                                       tbCabecalho,
                                                                       tbTitulo)
 
+                wsweblordanor.Close()
+
             Catch ex As Exception
+
+                If wsweblordanor IsNot Nothing Then wsweblordanor.Abort()
 
                 erro_comum(Err.Description)
 
@@ -482,16 +488,21 @@ Partial Public Class frmReceberIntegrado
 
         Else
 
+            Dim wsweblordanor As webLordaNor.ServiceNVSoapClient = Nothing
+
             Try
 
-                Dim wsweblordanor As New webLordaNor.ServiceNVSoapClient
+                wsweblordanor = New webLordaNor.ServiceNVSoapClient
 
                 wsweblordanor.Endpoint.Address = New EndpointAddress(wc_cnWeb)
 
                 tb = wsweblordanor.carregar_pedido_receber_consistencia(wn_wregcliente,
                                                                           frmPedidos.wn_lojarecebimento,
                                                                           stPedido.codigo)
+                wsweblordanor.Close()
             Catch ex As Exception
+
+                If wsweblordanor IsNot Nothing Then wsweblordanor.Abort()
 
                 l_ok = False
 
@@ -507,9 +518,9 @@ Partial Public Class frmReceberIntegrado
             Return False
         End If
 
-        ' Without the columns of pedcompra_receber the comparison cannot be trusted, so the
+        ' Without the columns of the returned table the comparison cannot be trusted, so the
         ' receipt stops.
-        If frmReceber.dsReceber.Tables("pedcompra_receber").Columns.Count = 0 Then
+        If tb.Columns.Count = 0 Then
             erro_comum("Não foi possível fazer consistência de quantidades do pedido.")
             Return False
         End If
