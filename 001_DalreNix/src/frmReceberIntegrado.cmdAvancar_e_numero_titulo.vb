@@ -19,6 +19,10 @@ Partial Public Class frmReceberIntegrado
             mensagem("Atenção!", "Informe o número do primeiro título.")
             Exit Sub
         End If
+        If IsDate(DateEdit2.EditValue) = False Then
+            mensagem("Atenção!", "Informe a data do primeiro vencimento.")
+            Exit Sub
+        End If
 
         ' Rows are cleared so each run replaces the installments instead of adding to them.
         DsPagar.parcelamento.Rows.Clear()
@@ -243,15 +247,15 @@ Partial Public Class frmReceberIntegrado
     End Sub
     Public Function exibe_oculta_label_divergente() As Boolean
         Dim ln_loop As Integer
-        Dim ln_soma As Single = 0
+        Dim ln_soma As Decimal = 0
 
         For ln_loop = 0 To DsPagar.parcelamento.Rows.Count - 1
             With DsPagar.parcelamento.Rows(ln_loop)
                 ln_soma += .Item("vloriginal")
             End With
         Next
-        Dim ln_somatot As Single = Math.Round(ln_soma, 2)
-        Dim ln_valor_nota_fiscal As Single = Math.Round(CalcEdit1.Value, 2)
+        Dim ln_somatot As Decimal = Math.Round(ln_soma, 2)
+        Dim ln_valor_nota_fiscal As Decimal = Math.Round(CalcEdit1.Value, 2)
 
         Dim ln_diferenca As Single = ln_somatot - ln_valor_nota_fiscal
         ' Both sides are rounded to 2 decimals before the exact comparison. Any nonzero difference
