@@ -98,6 +98,7 @@ Public Class frmRecebimentoSemPedido
             End If
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             Rotinas.erro_comum(ex.Message)
             Return False
         End Try
@@ -123,8 +124,12 @@ Public Class frmRecebimentoSemPedido
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
-                tbCarrega = ws.web_carrega_cadastro_padrao_campos(VariaveisPublicas.wn_wregcliente, "parametros", "tipoentradaCD", "codigo", "")
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
+                    tbCarrega = ws.web_carrega_cadastro_padrao_campos(VariaveisPublicas.wn_wregcliente, "parametros", "tipoentradaCD", "codigo", "")
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 bConfirma = False
             End Try
@@ -329,8 +334,12 @@ Public Class frmRecebimentoSemPedido
                 tbprodutoaux = WebServiceLocal.select_tabelas_padrao_unica(VariaveisPublicas.wn_wregcliente, tbDadosTabela, tbDadosCampos, tbDadoswhere, tbDadosJoin, tbDadosOrder, tbDadosGroup)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
-                tbprodutoaux = ws.select_tabelas_padrao_unica(VariaveisPublicas.wn_wregcliente, tbDadosTabela, tbDadosCampos, tbDadoswhere, tbDadosJoin, tbDadosOrder, tbDadosGroup)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
+                    tbprodutoaux = ws.select_tabelas_padrao_unica(VariaveisPublicas.wn_wregcliente, tbDadosTabela, tbDadosCampos, tbDadoswhere, tbDadosJoin, tbDadosOrder, tbDadosGroup)
+                Finally
+                    ws.Abort()
+                End Try
             End If
 
             Rotinas.fechar_aguardando()
@@ -412,8 +421,12 @@ Public Class frmRecebimentoSemPedido
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
-                wc_msg = ws.recebimento_sem_pedido(VariaveisPublicas.wn_wregcliente, tbCabec, tbItens, tbModeloCor)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
+                    wc_msg = ws.recebimento_sem_pedido(VariaveisPublicas.wn_wregcliente, tbCabec, tbItens, tbModeloCor)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wc_msg = Err.Description
             End Try
