@@ -362,7 +362,9 @@ Partial Class frmRecebimentoSemPedidoEtiquetas
         ToolTipItem2.LeftIndent = 6
         ToolTipItem2.Text = "Clique para imprimir as etiquetas escolhidas."
         ToolTipTitleItem2.LeftIndent = 6
-        Me.navEscolhidas.SuperTip = Nothing
+        Me.navEscolhidas.SuperTip = New DevExpress.Utils.SuperToolTip()
+        Me.navEscolhidas.SuperTip.Items.Add(ToolTipTitleItem2)
+        Me.navEscolhidas.SuperTip.Items.Add(ToolTipItem2)
         '
         'navCancelar
         '
@@ -373,7 +375,8 @@ Partial Class frmRecebimentoSemPedidoEtiquetas
         Me.navCancelar.Name = "navCancelar"
         ToolTipTitleItem3.Text = "Cancelar"
         ToolTipTitleItem3.LeftIndent = 6
-        Me.navCancelar.SuperTip = Nothing
+        Me.navCancelar.SuperTip = New DevExpress.Utils.SuperToolTip()
+        Me.navCancelar.SuperTip.Items.Add(ToolTipTitleItem3)
         '
         'frmRecebimentoSemPedidoEtiquetas
         '

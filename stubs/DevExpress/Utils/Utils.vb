@@ -159,6 +159,7 @@ Namespace DevExpress.Utils
     End Class
 
     Public Class SuperToolTip
+        Public ReadOnly Property Items As New List(Of ToolTipItem)
     End Class
 
 End Namespace
