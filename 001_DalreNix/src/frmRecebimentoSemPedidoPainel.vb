@@ -46,8 +46,14 @@ Public Class frmRecebimentoSemPedidoPainel
 
             Else
                 Dim wsql As New webLordaNor.ServiceNVSoapClient
-                wsql.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                dsTabelas = wsql.select_tabelas_padrao(wn_wregcliente, tabelas, campos, wheres, juncoes, orderby, groupby)
+                Try
+                    wsql.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    dsTabelas = wsql.select_tabelas_padrao(wn_wregcliente, tabelas, campos, wheres, juncoes, orderby, groupby)
+                    wsql.Close()
+                Catch
+                    wsql.Abort()
+                    Throw
+                End Try
             End If
             ' Closed before the checks so the waiting indicator goes away on every path, and the
             ' Catch closes it too.
@@ -183,8 +189,14 @@ Public Class frmRecebimentoSemPedidoPainel
                 tbEtiquetas = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, wheres, juncoes, orderby, groupby)
             Else
                 Dim wsql As New webLordaNor.ServiceNVSoapClient
-                wsql.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbEtiquetas = wsql.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, wheres, juncoes, orderby, groupby)
+                Try
+                    wsql.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbEtiquetas = wsql.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, wheres, juncoes, orderby, groupby)
+                    wsql.Close()
+                Catch
+                    wsql.Abort()
+                    Throw
+                End Try
             End If
             fechar_aguardando()
             ' An empty result counts as a failure, so a receipt with no joinable items prints
