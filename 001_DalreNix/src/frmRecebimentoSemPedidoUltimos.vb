@@ -43,8 +43,14 @@ Public Class frmRecebimentoSemPedidoUltimos
                 dsTabelas = WebServiceLocal.select_tabelas_padrao(wn_wregcliente, tabelas, campos, wheres, juncoes, ordens, grid)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                dsTabelas = ws.select_tabelas_padrao(wn_wregcliente, tabelas, campos, wheres, juncoes, ordens, grid)
+                Try
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    dsTabelas = ws.select_tabelas_padrao(wn_wregcliente, tabelas, campos, wheres, juncoes, ordens, grid)
+                    ws.Close()
+                Catch
+                    ws.Abort()
+                    Throw
+                End Try
             End If
             fechar_aguardando()
 
@@ -126,8 +132,14 @@ Public Class frmRecebimentoSemPedidoUltimos
                 dtTemp = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, wheres, juncoes, ordens, grid)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                dtTemp = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, wheres, juncoes, ordens, grid)
+                Try
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    dtTemp = ws.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, wheres, juncoes, ordens, grid)
+                    ws.Close()
+                Catch
+                    ws.Abort()
+                    Throw
+                End Try
             End If
             fechar_aguardando()
             ' An empty result is reported as a load failure and nothing is copied. Because of the
