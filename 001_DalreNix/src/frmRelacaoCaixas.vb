@@ -49,6 +49,7 @@ Public Class frmRelacaoCaixas
 
         Catch ex As Exception
 
+            fechar_aguardando()
             Call erro_comum(ex.Message)
             Return False
 
