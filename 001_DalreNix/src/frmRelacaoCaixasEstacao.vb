@@ -30,6 +30,7 @@ Public Class frmRelacaoCaixasEstacao
 
         Catch ex As Exception
 
+            fechar_aguardando()
             erro_comum(ex.Message)
 
             Return False
