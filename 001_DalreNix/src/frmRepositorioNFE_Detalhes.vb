@@ -28,7 +28,13 @@ Public Class frmRepositorioNFE_Detalhes
             Else
                 Dim cli As New webLordaNor.ServiceNVSoapClient()
                 cli.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbProdutos = cli.web_carrega_cadastro_padrao_int(wn_wregcliente, "repositorio_nfe_prod", "codigo", "cod_cabec", wn_cod)
+                Try
+                    tbProdutos = cli.web_carrega_cadastro_padrao_int(wn_wregcliente, "repositorio_nfe_prod", "codigo", "cod_cabec", wn_cod)
+                    cli.Close()
+                Catch
+                    cli.Abort()
+                    Throw
+                End Try
             End If
 
             fechar_aguardando()
@@ -41,6 +47,7 @@ Public Class frmRepositorioNFE_Detalhes
             RepositorionfeprodBindingSource.DataSource = tbProdutos
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
