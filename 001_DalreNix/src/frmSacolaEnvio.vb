@@ -209,6 +209,7 @@ Public Class frmSacolaEnvio
             Try
                 tbFechaEnvio = WebServiceLocal.Sacola_Enviar(wn_wregcliente, tbCabec, tbItem)
             Catch ex As Exception
+                Call fechar_aguardando()
                 Call erro_comum(Err.Description)
                 Exit Sub
             End Try
@@ -218,6 +219,7 @@ Public Class frmSacolaEnvio
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tbFechaEnvio = ws.Sacola_Enviar(wn_wregcliente, tbCabec, tbItem)
             Catch ex As Exception
+                Call fechar_aguardando()
                 Call erro_comum(Err.Description)
                 Exit Sub
             End Try
