@@ -199,6 +199,8 @@ Public Class frmSacolaRetorno
 
     Public wl_confirmasacola As Boolean
 
+    Private wl_statusalterado As Boolean = False
+
     Private Sub navSelecionar_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSelecionar.LinkClicked
 
         ' This must run first, because it fills wn_qtdtotal, wn_valortotal and wn_valortotalbruto,
@@ -232,15 +234,14 @@ Public Class frmSacolaRetorno
 
         ' The bag status change and stock return run on the server before the local order insert.
         ' The two steps are not in one transaction.
-        If operacao_sacola(wn_sacolaatualizar, 2, wn_valortotal, wn_qtdtotal, 0) = True Then
+        If wl_statusalterado OrElse operacao_sacola(wn_sacolaatualizar, 2, wn_valortotal, wn_qtdtotal, 0) = True Then
+            wl_statusalterado = True
             vs = salvar_pedido(wn_sacolaatualizar)
 
-            ' This runs whenever the status change succeeded, whatever the order result was. The
-            ' form closes only when the order was saved.
-            frmSacolasPendentes.tbPendentes.Rows(wn_linhadev(frmSacolasPendentes.GridView1)).Delete()
-            frmSacolasPendentes.tbPendentes.AcceptChanges()
-
+            ' The bag row is removed and the form closes only when the order was saved.
             If vs = True Then
+                frmSacolasPendentes.tbPendentes.Rows(wn_linhadev(frmSacolasPendentes.GridView1)).Delete()
+                frmSacolasPendentes.tbPendentes.AcceptChanges()
                 Me.Dispose()
             End If
 
@@ -262,6 +263,7 @@ Public Class frmSacolaRetorno
             Try
                 tb = WebServiceLocal.Sacola_MudarStatus_VoltaEstoque(wn_wregcliente, stLoja.codigo, wn_codigosacola, wn_status, wn_valor, wn_qtd, stUsuario.codigo)
             Catch ex As Exception
+                fechar_aguardando()
                 erro_comum(Err.Description)
                 Return False
             End Try
@@ -271,6 +273,7 @@ Public Class frmSacolaRetorno
                 wsi.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tb = wsi.Sacola_MudarStatus_VoltaEstoque(wn_wregcliente, stLoja.codigo, wn_codigosacola, wn_status, wn_valor, wn_qtd, stUsuario.codigo)
             Catch ex As Exception
+                fechar_aguardando()
                 erro_comum(Err.Description)
                 Return False
             End Try
@@ -539,7 +542,7 @@ Public Class frmSacolaRetorno
             Return True
 
         Catch ex As Exception
-            xTran.Rollback()
+            If xTran.Connection IsNot Nothing Then xTran.Rollback()
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
             Return False
@@ -566,6 +569,7 @@ Public Class frmSacolaRetorno
             wc_today = tbData.Rows(0)("datasql")
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -574,6 +578,11 @@ Public Class frmSacolaRetorno
 
     Private Sub navSair_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSair.LinkClicked
 
+        ' A bag whose status already changed on the server leaves the pending list, even when its order was not saved.
+        If wl_statusalterado Then
+            frmSacolasPendentes.tbPendentes.Rows(wn_linhadev(frmSacolasPendentes.GridView1)).Delete()
+            frmSacolasPendentes.tbPendentes.AcceptChanges()
+        End If
         Me.Dispose()
 
     End Sub
