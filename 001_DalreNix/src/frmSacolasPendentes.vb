@@ -24,9 +24,10 @@ Public Class frmSacolasPendentes
                 End Try
             Else
                 Try
-                    Dim webn As New webLordaNor.ServiceNVSoapClient
-                    webn.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                    tbPendentes = webn.Sacola_Pendentes_Retorno(wn_wregcliente, stLoja.codigo)
+                    Using webn As New webLordaNor.ServiceNVSoapClient
+                        webn.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                        tbPendentes = webn.Sacola_Pendentes_Retorno(wn_wregcliente, stLoja.codigo)
+                    End Using
                 Catch ex As Exception
                     vf = False
                 End Try
@@ -130,9 +131,10 @@ Public Class frmSacolasPendentes
             End Try
         Else
             Try
-                Dim webn As New webLordaNor.ServiceNVSoapClient
-                webn.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbRet = webn.Sacola_MudarStatus_VoltaEstoque(wn_wregcliente, stLoja.codigo, wn_codigosacola, wn_status, wn_valor, wn_qtd, stUsuario.codigo)
+                Using webn As New webLordaNor.ServiceNVSoapClient
+                    webn.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbRet = webn.Sacola_MudarStatus_VoltaEstoque(wn_wregcliente, stLoja.codigo, wn_codigosacola, wn_status, wn_valor, wn_qtd, stUsuario.codigo)
+                End Using
             Catch ex As Exception
                 fechar_aguardando()
                 erro_comum(Err.Description)
@@ -186,6 +188,7 @@ Public Class frmSacolasPendentes
         Catch ex As Exception
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
+            Return False
         End Try
         Try
             CmdCab.ExecuteNonQuery()
