@@ -35,9 +35,10 @@ Public Class frmSelecinarProdutosTrocaCupom
                 tbVenda = web_carrega_cadastro_padrao_int(wn_wregcliente, "venda_cabec", "codigo", "codigo", stCupomSatTroca.codigovenda)
 
             Else
-                Dim webn As New webLordaNor.ServiceNVSoapClient
-                webn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbVenda = webn.web_carrega_cadastro_padrao_int(wn_wregcliente, "venda_cabec", "codigo", "codigo", stCupomSatTroca.codigovenda)
+                Using webn As New webLordaNor.ServiceNVSoapClient
+                    webn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbVenda = webn.web_carrega_cadastro_padrao_int(wn_wregcliente, "venda_cabec", "codigo", "codigo", stCupomSatTroca.codigovenda)
+                End Using
 
             End If
 
@@ -127,9 +128,10 @@ Public Class frmSelecinarProdutosTrocaCupom
             If wc_tipoacesso = "D" Then
                 tbComprasInicial = select_tabelas_padrao_unica(wn_wregcliente, tabelas_local, campos_local, where_local, join_local, order_local, group_local)
             Else
-                Dim webn As New webLordaNor.ServiceNVSoapClient
-                webn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbComprasInicial = webn.select_tabelas_padrao_unica(wn_wregcliente, tabelas_local, campos_local, where_local, join_local, order_local, group_local)
+                Using webn As New webLordaNor.ServiceNVSoapClient
+                    webn.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbComprasInicial = webn.select_tabelas_padrao_unica(wn_wregcliente, tabelas_local, campos_local, where_local, join_local, order_local, group_local)
+                End Using
             End If
 
             fechar_aguardando()
