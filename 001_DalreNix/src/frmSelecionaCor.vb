@@ -47,6 +47,7 @@ Public Class frmSelecionaCor
             Return True
 
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
