@@ -73,6 +73,7 @@ Public Class frmSelecionarCorTamanho
             CortamanhoBindingSource.DataSource = tbCodigos
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
