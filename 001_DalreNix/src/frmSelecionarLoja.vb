@@ -29,9 +29,10 @@ Public Class frmSelecionarLoja
             End Try
         Else
             Try
-                Dim web As New webLordaNor.ServiceNVSoapClient()
-                web.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbLoja = web.web_carrega_cadastro_padrao_campos(wn_wregcliente, "loja", "codigo,fantasia,siglaloja", "codigo", "")
+                Using web As New webLordaNor.ServiceNVSoapClient()
+                    web.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbLoja = web.web_carrega_cadastro_padrao_campos(wn_wregcliente, "loja", "codigo,fantasia,siglaloja", "codigo", "")
+                End Using
             Catch ex As Exception
                 wb_retorno = False
             End Try
