@@ -111,12 +111,15 @@ Public Class frmSenha
                 wb_result = False
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wb_result = ws.alterar_senha_usuario(wn_wregcliente, wc_senha, wn_codigo)
             Catch ex As Exception
                 wb_result = False
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
         fechar_aguardando()
