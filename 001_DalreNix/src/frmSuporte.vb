@@ -55,6 +55,7 @@ Public Class frmSuporte
 
         Catch ex As Exception
 
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
@@ -85,6 +86,7 @@ Public Class frmSuporte
 
         Catch ex As Exception
 
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
 
@@ -306,7 +308,7 @@ Public Class frmSuporte
 
             ' InStr returns the 1-based position of the word, or 0 when it is absent. A nonzero
             ' position converts to True. The word may appear anywhere in the text.
-            If InStr(wc_nomearquivo, wc_texto) Then
+            If InStr(1, wc_nomearquivo, wc_texto, CompareMethod.Text) Then
                 Return True
             Else
                 Return False
@@ -385,6 +387,7 @@ Public Class frmSuporte
             Me.Dispose()
 
         Catch
+            fechar_cn(cnLoja)
             erro_comum(Err.Description)
         End Try
 
