@@ -144,6 +144,7 @@ Public Class frmSuporteOpcoes
             wcmd_2.Transaction = vSQLTrans
         Catch ex As Exception
             Rotinas.fechar_cn(cnTransmissao)
+            Rotinas.mensagem("Atenção!", "Não foi possível alterar emissão de NFC-e." & vbCrLf & ex.Message)
             Return False
         End Try
         Try
@@ -160,6 +161,7 @@ Public Class frmSuporteOpcoes
         Catch ex As Exception
             vSQLTrans.Rollback()
             Rotinas.fechar_cn(cnTransmissao)
+            Rotinas.mensagem("Atenção!", "Não foi possível alterar emissão de NFC-e." & vbCrLf & ex.Message)
             Return False
         End Try
 
