@@ -73,7 +73,7 @@ Public Class frmTEFValoresVelmerex
         stTEF.nomeform = Me.Name
 
         ' Only an approved transaction fills stTEF and closes the dialog. Otherwise the form stays
-        ' open with the option buttons still disabled.
+        ' open with the option buttons enabled again.
         If TEFClasse.TEF_recebervalor(wn_codgrupo, wf_valor) = True Then
 
             ' The stored group is set from the chosen type and need not equal the group passed to
@@ -105,6 +105,8 @@ Public Class frmTEFValoresVelmerex
             stTEF.confirma = True
 
             Me.Dispose()
+        Else
+            fraOpcoes.Enabled = True
         End If
 
     End Sub
