@@ -50,6 +50,7 @@ Public Class frmTecladoVirtual
             If wn_qtda = 0 Then
                 If VariaveisPublicas.stUsuario.cod_tipo_maximo = -1 Then
                     Me.Dispose()
+                    Exit Sub
                 Else
                     VariaveisPublicas.stUsuario.codigo = 1
                     VariaveisPublicas.stUsuario.cod_tipo = 20
@@ -61,6 +62,7 @@ Public Class frmTecladoVirtual
                     VariaveisPublicas.stUsuario.descricaotipo = "PROVISÓRIO"
                     VariaveisPublicas.stUsuario.confirma = True
                     Me.Dispose()
+                    Exit Sub
                 End If
             End If
 
@@ -68,7 +70,9 @@ Public Class frmTecladoVirtual
             LookUpEdit1.EditValue = tbUsuario.Rows(0).Item("codigo")
 
         Catch ex As Exception
-
+            Rotinas.mensagem("Login", ex.Message)
+            VariaveisPublicas.stUsuario.confirma = False
+            Me.Dispose()
         End Try
     End Sub
 
@@ -81,8 +85,17 @@ Public Class frmTecladoVirtual
                     Else
                         If Not confirma_direta() Then Exit Sub
                     End If
-                    VariaveisPublicas.stUsuario.confirma = True
-                    Me.Dispose()
+                    If LookUpEdit1.Text = "VELMEREX" And VariaveisPublicas.wn_registrocliente <= 2999999 And VariaveisPublicas.stLoja.computador <> "LORDANORSIS" Then
+                        wl_contrasenha = False
+                        Call frmSenhaVelmerex.ShowDialog()
+                        If wl_contrasenha Then
+                            VariaveisPublicas.stUsuario.confirma = True
+                            Me.Dispose()
+                        End If
+                    Else
+                        VariaveisPublicas.stUsuario.confirma = True
+                        Me.Dispose()
+                    End If
                 Case Keys.F3
                     VariaveisPublicas.stUsuario.confirma = False
                     Me.Dispose()
