@@ -40,7 +40,7 @@ Public Class frmTempoComunicacao
                 scSQL.Parameters.Add("pestacao", SqlDbType.VarChar)
                 scSQL.Parameters("pestacao").Value = stLoja.estacao
             End If
-            scSQL.Parameters.Add("phoje", SqlDbType.VarChar)
+            scSQL.Parameters.Add("phoje", SqlDbType.Date)
             scSQL.Parameters("phoje").Value = Today
 
             stSQL2 = "select isnull(sum(venda_item.precototal),0) as valor_saidas from venda_item inner join venda_cabec " +
@@ -57,7 +57,7 @@ Public Class frmTempoComunicacao
                 scSQL2.Parameters.Add("pestacao", SqlDbType.VarChar)
                 scSQL2.Parameters("pestacao").Value = stLoja.estacao
             End If
-            scSQL2.Parameters.Add("phoje", SqlDbType.VarChar)
+            scSQL2.Parameters.Add("phoje", SqlDbType.Date)
             scSQL2.Parameters("phoje").Value = Today
 
             Dim wn_valor_dc As Single = 0
@@ -109,6 +109,7 @@ Public Class frmTempoComunicacao
 
         Catch ex As Exception
             erro_comum(Err.Description)
+            If cnLoja.State <> ConnectionState.Closed Then fechar_cn(cnLoja)
             ' The error has already been reported here, so the caller only closes the form.
             Return False
         End Try
