@@ -65,8 +65,12 @@ Public Class frmTransferenciaEstoque
                 ds_retorno = WebServiceLocal.consultar_estoque_transferencias(wn_wregcliente, stModelo.cod_modelo)
             Else
                 Dim servidorweb_nv1 As New webLordaNor.ServiceNVSoapClient
-                servidorweb_nv1.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                ds_retorno = servidorweb_nv1.consultar_estoque_transferencias(wn_wregcliente, stModelo.cod_modelo)
+                Try
+                    servidorweb_nv1.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    ds_retorno = servidorweb_nv1.consultar_estoque_transferencias(wn_wregcliente, stModelo.cod_modelo)
+                Finally
+                    servidorweb_nv1.Abort()
+                End Try
             End If
 
             ' Beyond this check, every table is fetched by name. A missing table throws, and the
