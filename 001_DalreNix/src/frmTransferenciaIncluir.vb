@@ -97,12 +97,15 @@ Public Class frmTransferenciaIncluir
                 wl_ok = False
             End Try
         Else
+            Dim objwsNv As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim objwsNv = New webLordaNor.ServiceNVSoapClient
+                objwsNv = New webLordaNor.ServiceNVSoapClient
                 objwsNv.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tb = objwsNv.carregar_itens_transferencia_servidor(wn_wregcliente,
                                                                                 stTransferencia.codigo)
+                objwsNv.Close()
             Catch ex As Exception
+                If objwsNv IsNot Nothing Then objwsNv.Abort()
                 wl_ok = False
             End Try
         End If
@@ -249,9 +252,10 @@ Public Class frmTransferenciaIncluir
                     .Item("transferir") = spQtd.Value
                     .Item("qtde_original") = 0
                     .Item("descricao_marca") = tbProduto.Rows(0)("descricao_marca")
-                    ' Numbers the new line by the row count after adding it, so the third item
-                    ' gets 3. The grid sorts seq descending, which puts the newest item on top.
-                    .Item("seq") = tb.Rows.Count()
+                    ' Numbers the new line one above the highest existing seq. The grid sorts seq
+                    ' descending, which puts the newest item on top.
+                    Dim wo_maxseq = tb.Compute("Max(seq)", "seq IS NOT NULL")
+                    .Item("seq") = If(IsDBNull(wo_maxseq), 0, CInt(wo_maxseq)) + 1
                 End With
                 tb.AcceptChanges()
             End If
@@ -302,8 +306,9 @@ Public Class frmTransferenciaIncluir
                 wn_codigo = 0
             End Try
         Else
+            Dim objwsNv As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim objwsNv = New webLordaNor.ServiceNVSoapClient
+                objwsNv = New webLordaNor.ServiceNVSoapClient
                 objwsNv.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wn_codigo = objwsNv.efetivar_transferencia_servidor(wn_wregcliente,
                                                           stTransferencia.operacao,
@@ -312,7 +317,9 @@ Public Class frmTransferenciaIncluir
                                                           stOrigemDestino.origem,
                                                           stOrigemDestino.destino,
                                                           tbtemp)
+                objwsNv.Close()
             Catch ex As Exception
+                If objwsNv IsNot Nothing Then objwsNv.Abort()
                 erro_comum(Err.Description)
                 wn_codigo = 0
             End Try
