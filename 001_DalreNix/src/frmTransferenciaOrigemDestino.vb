@@ -31,12 +31,15 @@ Public Class frmTransferenciaOrigemDestino
                 lConexaoOK = False
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 wr_lojas = ws.carregar_lojas_transferencia(wn_wregcliente, stLoja.codigo)
+                ws.Close()
             Catch ex As Exception
                 lConexaoOK = False
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
 
