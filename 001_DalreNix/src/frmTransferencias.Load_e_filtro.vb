@@ -106,13 +106,16 @@ Partial Public Class frmTransferencias
                 wl_retorno = False
             End Try
         Else
+            Dim webMate As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim webMate As New webLordaNor.ServiceNVSoapClient
+                webMate = New webLordaNor.ServiceNVSoapClient
                 ' A new client is built on every call, and its endpoint is replaced with the
                 ' address in wc_cnWeb instead of the configured one.
                 webMate.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                 tb1 = webMate.carregar_transferencias_servidor(VariaveisPublicas.wn_wregcliente, VariaveisPublicas.stLoja.codigo, wn_tipo, wn_codigo)
+                webMate.Close()
             Catch ex As Exception
+                If webMate IsNot Nothing Then webMate.Abort()
                 wl_retorno = False
             End Try
         End If
@@ -159,11 +162,14 @@ Partial Public Class frmTransferencias
                 wl_retorno = False
             End Try
         Else
+            Dim webMate As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim webMate As New webLordaNor.ServiceNVSoapClient
+                webMate = New webLordaNor.ServiceNVSoapClient
                 webMate.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                 tb2 = webMate.carregar_transferencias_PSaida_servidor(VariaveisPublicas.wn_wregcliente, VariaveisPublicas.stLoja.codigo)
+                webMate.Close()
             Catch ex As Exception
+                If webMate IsNot Nothing Then webMate.Abort()
                 wl_retorno = False
             End Try
         End If
@@ -205,11 +211,14 @@ Partial Public Class frmTransferencias
                 wl_retorno = False
             End Try
         Else
+            Dim webMate As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim webMate As New webLordaNor.ServiceNVSoapClient
+                webMate = New webLordaNor.ServiceNVSoapClient
                 webMate.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                 tb3 = webMate.carregar_transferencias_PEntrada_servidor(VariaveisPublicas.wn_wregcliente, VariaveisPublicas.stLoja.codigo)
+                webMate.Close()
             Catch ex As Exception
+                If webMate IsNot Nothing Then webMate.Abort()
                 wl_retorno = False
             End Try
         End If
