@@ -29,6 +29,7 @@ Public Class frmUsuarios
             UsuariotipoBindingSource.DataSource = tbUsuarioTipo
             Return True
         Catch ex As Exception
+            fechar_aguardando()
             erro_comum(ex.Message)
             Return False
         End Try
@@ -60,11 +61,14 @@ Public Class frmUsuarios
                      bConexao = False
                   End Try
             Else
+                  Dim wbLordaNor As webLordaNor.ServiceNVSoapClient = Nothing
                   Try
-                     Dim wbLordaNor As New webLordaNor.ServiceNVSoapClient
+                     wbLordaNor = New webLordaNor.ServiceNVSoapClient
                      wbLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                      bVerificarExcluido = wbLordaNor.verificar_usuario_existe(wn_wregcliente, CInt(.Item("codigo")))
+                     wbLordaNor.Close()
                   Catch ex As Exception
+                     If wbLordaNor IsNot Nothing Then wbLordaNor.Abort()
                      bConexao = False
                   End Try
             End If
