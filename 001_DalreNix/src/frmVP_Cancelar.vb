@@ -47,7 +47,13 @@ Public Class frmVP_Cancelar
 
         Dim wbol_comando As Boolean = True
 
-        wn_cod_cancela = txtNumero.Text
+        Try
+            wn_cod_cancela = txtNumero.Text
+        Catch ex As OverflowException
+            mensagem("Atenção!", "Código de cancelamento inválido.")
+            txtNumero.Focus()
+            Exit Sub
+        End Try
 
         exibir_aguardando()
         If wc_tipoacesso = "D" Then
@@ -59,12 +65,15 @@ Public Class frmVP_Cancelar
                 wbol_comando = False
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tbVale = ws.consultar_um_vale_presente_historico(wn_wregcliente, stVale.codigohistorico)
             Catch ex As Exception
                 wbol_comando = False
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
             End Try
         End If
         fechar_aguardando()
@@ -130,14 +139,16 @@ Public Class frmVP_Cancelar
                 fechar_aguardando()
             End Try
         Else
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 exibir_aguardando()
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tb = ws.frmValePresente_cancelar(wn_wregcliente, wn_cod_vale, stLoja.codigo, stUsuario.codigo, wsn_valor)
             Catch ex As Exception
                 wbol_comando = False
             Finally
+                If ws IsNot Nothing Then ws.Abort()
                 fechar_aguardando()
             End Try
         End If
