@@ -6,6 +6,7 @@ Public Class frmVP_Recarga
     Dim wn_chaveauxiliar As Integer
     Dim tbVale As New DataTable
     Dim wl_primeira As Boolean
+    Dim wl_recarga_efetivada As Boolean
     Dim tbVendaMovimento As New DataTable
     Dim tbVendaPagto As New DataTable
     Dim tbVendaPagtoGrupo As New DataTable
@@ -171,8 +172,12 @@ Public Class frmVP_Recarga
         End If
         If Not confirma("Salvar", "Confirma recarga do Vale Presente ?") Then Exit Sub
         'coloca numero da nota vale presente a ser utilizada ----------------------------------------------------------------------------
-        If Not efetivar_recarga_VP() Then
-            Exit Sub
+        If Not wl_recarga_efetivada Then
+            If Not efetivar_recarga_VP() Then
+                Exit Sub
+            End If
+            wl_recarga_efetivada = True
+            calValor.Enabled = False
         End If
         'declaro os comandos sql
         Dim scom_cab As New SqlCommand
@@ -302,7 +307,7 @@ Public Class frmVP_Recarga
             ' with the payments still entered.
             Me.Dispose()
         Catch EX As Exception
-            strans.Rollback()
+            If strans.Connection IsNot Nothing Then strans.Rollback()
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
             Exit Sub
