@@ -65,12 +65,15 @@ Public Class frmVP_Saldo
         Else
 
             ' Chamada por WebService
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 dsVale = ws.consultar_vale_presente_historico_saldo(wn_wregcliente, wc_numero)
+                ws.Close()
             Catch ex As Exception
+                If ws IsNot Nothing Then ws.Abort()
                 wl_ok = False
             End Try
 
@@ -301,12 +304,15 @@ Public Class frmVP_Saldo
         Else
 
             ' Chamada por WebService
+            Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ws As New webLordaNor.ServiceNVSoapClient
+                ws = New webLordaNor.ServiceNVSoapClient
                 ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
                 wl_return = ws.frmValePresente_impressao(wn_wregcliente, wn_codigo, wc_tipo)
+                ws.Close()
             Catch ex As Exception
+                If ws IsNot Nothing Then ws.Abort()
                 erro_comum(Err.Description)
                 wl_ok = False
             End Try
