@@ -50,12 +50,15 @@ Public Class frmVP_Usar
                 vf = False
             End Try
         Else
+            Dim ClienteWs As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim ClienteWs As New webLordaNor.ServiceNVSoapClient
+                ClienteWs = New webLordaNor.ServiceNVSoapClient
                 ClienteWs.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tbVale = ClienteWs.consultar_um_vale_presente(wn_wregcliente, wc_vale)
             Catch ex As Exception
                 vf = False
+            Finally
+                If ClienteWs IsNot Nothing Then ClienteWs.Abort()
             End Try
         End If
         fechar_aguardando()
@@ -193,9 +196,10 @@ Public Class frmVP_Usar
                 fechar_aguardando()
             End Try
         Else
+            Dim ClienteWs As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 Rotinas.exibir_aguardando()
-                Dim ClienteWs As New webLordaNor.ServiceNVSoapClient
+                ClienteWs = New webLordaNor.ServiceNVSoapClient
                 ClienteWs.Endpoint.Address = New EndpointAddress(wc_cnWeb)
                 tb = ClienteWs.frmValePresente_usar(wn_wregcliente, _
                                                 wn_vale, _
@@ -207,6 +211,7 @@ Public Class frmVP_Usar
                 vf = False
             Finally
                 fechar_aguardando()
+                If ClienteWs IsNot Nothing Then ClienteWs.Abort()
             End Try
         End If
         If vf = False Then
