@@ -319,7 +319,7 @@ Public Class frmVP_Vender
             Me.Dispose()
 
         Catch ex As Exception
-            cnTrans.Rollback()
+            If cnTrans.Connection IsNot Nothing Then cnTrans.Rollback()
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
             Exit Sub
@@ -344,15 +344,17 @@ Public Class frmVP_Vender
                 fechar_aguardando()
             End Try
         Else
+            Dim wwebservice As webLordaNor.ServiceNVSoapClient = Nothing
             Try
                 exibir_aguardando()
-                Dim wwebservice As New webLordaNor.ServiceNVSoapClient()
+                wwebservice = New webLordaNor.ServiceNVSoapClient()
                 wwebservice.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
                 tbResultado = wwebservice.frmValePresente_vender(wn_wregcliente, wc_numero, stLoja.codigo, stUsuario.codigo, calValor.Value)
             Catch ex As Exception
                 wg_erro = False
             Finally
                 fechar_aguardando()
+                If wwebservice IsNot Nothing Then wwebservice.Abort()
             End Try
         End If
 
