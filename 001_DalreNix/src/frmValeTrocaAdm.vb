@@ -43,12 +43,15 @@ Public Class frmValeTrocaAdm
                 ok = False
             End Try
         Else
+            Dim objnv As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim objnv As New webLordaNor.ServiceNVSoapClient
+                objnv = New webLordaNor.ServiceNVSoapClient
                 objnv.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tbLoja = objnv.carregar_lojas_resumo_servidor(wn_wregcliente)
             Catch ex As Exception
                 ok = False
+            Finally
+                If objnv IsNot Nothing Then objnv.Abort()
             End Try
         End If
 
@@ -162,12 +165,15 @@ Public Class frmValeTrocaAdm
                 ok = False
             End Try
         Else
+            Dim objnv As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim objnv As New webLordaNor.ServiceNVSoapClient
+                objnv = New webLordaNor.ServiceNVSoapClient
                 objnv.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tbVale = objnv.carregar_vale_troca(wn_wregcliente, wn_numero, txtCPF.Text)
             Catch ex As Exception
                 ok = False
+            Finally
+                If objnv IsNot Nothing Then objnv.Abort()
             End Try
         End If
 
@@ -237,8 +243,9 @@ Public Class frmValeTrocaAdm
                 ok = False
             End Try
         Else
+            Dim objnv As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim objnv As New webLordaNor.ServiceNVSoapClient
+                objnv = New webLordaNor.ServiceNVSoapClient
                 objnv.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 ok_impr = objnv.frmValeTroca_impressao(wn_wregcliente, wn_codigo, "I")
             Catch ex As Exception
@@ -246,6 +253,8 @@ Public Class frmValeTrocaAdm
                 ' below it.
                 erro_comum(Err.Description)
                 ok = False
+            Finally
+                If objnv IsNot Nothing Then objnv.Abort()
             End Try
         End If
 
@@ -344,13 +353,16 @@ Public Class frmValeTrocaAdm
                 ok = False
             End Try
         Else
+            Dim objnv As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim objnv As New webLordaNor.ServiceNVSoapClient
+                objnv = New webLordaNor.ServiceNVSoapClient
                 objnv.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 ok_impr = objnv.frmValeTroca_impressao(wn_wregcliente, wn_codigo, "C")
             Catch ex As Exception
                 erro_comum(Err.Description)
                 ok = False
+            Finally
+                If objnv IsNot Nothing Then objnv.Abort()
             End Try
         End If
 
