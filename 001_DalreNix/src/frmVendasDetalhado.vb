@@ -81,6 +81,7 @@ Public Class frmVendasDetalhado
 
             Return True
         Catch ex As Exception
+            Rotinas.fechar_aguardando()
             erro_comum(Err.Description)
             Return False
         End Try
@@ -99,11 +100,14 @@ Public Class frmVendasDetalhado
                 wlOK = False
             End Try
         Else
+            Dim cliwsnv As webLordaNor.ServiceNVSoapClient = Nothing
             Try
-                Dim cliwsnv As New webLordaNor.ServiceNVSoapClient
+                cliwsnv = New webLordaNor.ServiceNVSoapClient
                 cliwsnv.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 tbRestricao = cliwsnv.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "restricao_consulta_loja", "codigo", "")
+                cliwsnv.Close()
             Catch ex As Exception
+                If cliwsnv IsNot Nothing Then cliwsnv.Abort()
                 wlOK = False
             End Try
         End If
