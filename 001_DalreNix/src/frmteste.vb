@@ -5,9 +5,9 @@ Public Class frmteste
 
         Dim dts As New DataSet
         dts.Tables.Clear()
-        dts.ReadXml("f:\temp\teste.xml")
+        If System.IO.File.Exists("f:\temp\teste.xml") Then dts.ReadXml("f:\temp\teste.xml")
         ' Tables(0) throws if the XML yields no table.
-        Me.GridControl1.DataSource = dts.Tables(0)
+        If dts.Tables.Count > 0 Then Me.GridControl1.DataSource = dts.Tables(0)
 
 
         Dim dt As New DataTable
