@@ -132,8 +132,6 @@ Module rotinas_rpe
                 stRPE.id_cliente = 0
             End If
 
-            Clipboard.SetText(stRPE.token)
-
             fechar_aguardando()
             If stRPE.retornogeral = False Then
                 fechar_aguardando()
