@@ -33,7 +33,7 @@ Partial Class rptEtiquetaPreco1
         '
         Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPanel1})
         Me.Detail.Dpi = 254!
-        Me.Detail.HeightF = 130.0!
+        Me.Detail.HeightF = 100.0!
         Me.Detail.MultiColumn.ColumnCount = 3
         Me.Detail.MultiColumn.ColumnSpacing = 30!
         Me.Detail.MultiColumn.ColumnWidth = 300!
