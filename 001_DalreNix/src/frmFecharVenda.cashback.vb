@@ -289,7 +289,8 @@ Partial Public Class frmFecharVenda
 
         ' The digits of the code list which kinds have a non-zero total: 1 cashback, 2 percentage
         ' coupon, 3 coupon in reais. Example: cashback plus coupon in reais gives 13. When all
-        ' three totals are zero, no branch matches and the previous value is kept.
+        ' three totals are zero, no branch matches and the code stays 0.
+        wn_opcoescashcupom = 0
         If wn_totalcash <> 0 And wn_totalcupom = 0 And wn_totalcupomreais = 0 Then
             wn_opcoescashcupom = 1
         End If
