@@ -18,8 +18,12 @@ Public Class frmProdutosPromocao
                 tbPromo = buscar_produtos_promocao(wn_wregcliente, stLoja.codigo)
             Else
                 Dim wxWebService As New webLordaNor.ServiceNVSoapClient()
-                wxWebService.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbPromo = wxWebService.buscar_produtos_promocao(wn_wregcliente, stLoja.codigo)
+                Try
+                    wxWebService.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbPromo = wxWebService.buscar_produtos_promocao(wn_wregcliente, stLoja.codigo)
+                Finally
+                    wxWebService.Abort()
+                End Try
             End If
             ' An empty result counts as a failure, the same as an exception, so Load closes the
             ' form.
