@@ -199,7 +199,7 @@ Public Class frmConexao
         Try
             vn_registro = CInt(txtRegistro.Text)
             exibir_aguardando()
-            Dim webADM2 As New webAdmLordaNor.AdmServiceNVSoapClient
+            Dim webADM2 As webAdmLordaNor.AdmServiceNVSoapClient = webADM
             webADM2.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebVelmerex)
             ' The service receives the registration number offset by 1357924, e.g. 1234567 is sent
             ' as 2592491.
@@ -207,6 +207,7 @@ Public Class frmConexao
             webADM2.Close()
             fechar_aguardando()
         Catch ex As Exception
+            webADM.Abort()
             fechar_aguardando()
             Return False
         End Try
