@@ -12,7 +12,7 @@ Public Class frmInformarChaveAcesso
                 ' The key and the confirm flag go into shared state before Dispose, so the caller
                 ' can read them once the dialog closes. If the key never validates, the flag is
                 ' left untouched.
-                stRepositorio.informarchaveacessonfe = txtChaveAcesso.Text
+                stRepositorio.informarchaveacessonfe = tira_espacos(txtChaveAcesso.Text)
                 stRepositorio.informarconfirma = True
                 Call Me.Dispose()
             End If
@@ -21,7 +21,7 @@ Public Class frmInformarChaveAcesso
     End Sub
     Private Sub cmdValidarChave_Click(sender As Object, e As EventArgs) Handles cmdValidarChave.Click
         If validar_chaveacesso(txtChaveAcesso.Text) Then
-            stRepositorio.informarchaveacessonfe = txtChaveAcesso.Text
+            stRepositorio.informarchaveacessonfe = tira_espacos(txtChaveAcesso.Text)
             stRepositorio.informarconfirma = True
             Call Me.Dispose()
         End If
