@@ -442,7 +442,7 @@ Public Class frmValeTrocaEmitir
 
         Catch ex As Exception
 
-            wn_transacao.Rollback()
+            If wn_transacao.Connection IsNot Nothing Then wn_transacao.Rollback()
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
             Return False
