@@ -90,10 +90,14 @@ Public Class frmEstoque
                 '-----
                 Try
                     Dim s As New webLordaNor.ServiceNVSoapClient
-                    ' The endpoint address comes from wc_cnWeb at runtime and replaces whatever
-                    ' address the client was configured with.
-                    s.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    dsEstoque = s.consultar_estoque(VariaveisPublicas.wn_wregcliente, stModelo.cod_modelo)
+                    Try
+                        ' The endpoint address comes from wc_cnWeb at runtime and replaces whatever
+                        ' address the client was configured with.
+                        s.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        dsEstoque = s.consultar_estoque(VariaveisPublicas.wn_wregcliente, stModelo.cod_modelo)
+                    Finally
+                        s.Abort()
+                    End Try
                 Catch ex As Exception
                     ok_servidor = False
                 End Try
