@@ -361,8 +361,12 @@ Partial Public Class frmFecharVenda
             Try
 
                 Dim wService As New webLordaNor.ServiceNVSoapClient
-                wService.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbCashback = wService.buscar_cashback_cliente(wn_wregcliente, wn_codcliente)
+                Try
+                    wService.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbCashback = wService.buscar_cashback_cliente(wn_wregcliente, wn_codcliente)
+                Finally
+                    wService.Abort()
+                End Try
 
             Catch ex As Exception
                 tbCashback.Columns.Clear()
