@@ -352,8 +352,12 @@ Partial Public Class frmFecharVenda
         Else
             Try
                 Dim WBS As New webLordaNor.ServiceNVSoapClient
-                WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbRetorno = WBS.frmCB_ValidarCashBack(wn_wregcliente, tbCodigos, wn_valorefetivocupomdesconto)
+                Try
+                    WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbRetorno = WBS.frmCB_ValidarCashBack(wn_wregcliente, tbCodigos, wn_valorefetivocupomdesconto)
+                Finally
+                    WBS.Abort()
+                End Try
             Catch ex As Exception
                 tbRetorno.Columns.Clear()
             End Try
@@ -402,8 +406,12 @@ Partial Public Class frmFecharVenda
         Else
             Try
                 Dim WBS As New webLordaNor.ServiceNVSoapClient
-                WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbRetorno = WBS.frmCB_EstornoValidacao(wn_wregcliente, tbCodigos)
+                Try
+                    WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbRetorno = WBS.frmCB_EstornoValidacao(wn_wregcliente, tbCodigos)
+                Finally
+                    WBS.Abort()
+                End Try
             Catch ex As Exception
                 tbRetorno.Columns.Clear()
             End Try
@@ -465,8 +473,12 @@ Partial Public Class frmFecharVenda
             Try
                 exibir_aguardando()
                 Dim WBS As New webLordaNor.ServiceNVSoapClient
-                WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbFrete = WBS.frmMarketplace_PedidosLojas_VerificarFrete(wn_wregcliente, wn_valorpedido)
+                Try
+                    WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbFrete = WBS.frmMarketplace_PedidosLojas_VerificarFrete(wn_wregcliente, wn_valorpedido)
+                Finally
+                    WBS.Abort()
+                End Try
             Catch ex As Exception
                 wl_sucesso = False
             Finally
@@ -585,8 +597,12 @@ Partial Public Class frmFecharVenda
                     Try
                         exibir_aguardando()
                         Dim WBS As New webLordaNor.ServiceNVSoapClient
-                        WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                        tbRetorno = WBS.atualizar_tabelas_padrao(wn_wregcliente, tbTabelas, tbCampos, "", "", 0)
+                        Try
+                            WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                            tbRetorno = WBS.atualizar_tabelas_padrao(wn_wregcliente, tbTabelas, tbCampos, "", "", 0)
+                        Finally
+                            WBS.Abort()
+                        End Try
                     Catch ex As Exception
                         wl_sucesso = False
                     Finally
@@ -645,8 +661,12 @@ Partial Public Class frmFecharVenda
         Else
             Try
                 Dim WBS As New webLordaNor.ServiceNVSoapClient
-                WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbRetorno = WBS.carrega_cadastro_padrao_int_2order(wn_wregcliente, "nfe_cabec", "cod_status", "codigo", "", "codigo", wn_codigonota)
+                Try
+                    WBS.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbRetorno = WBS.carrega_cadastro_padrao_int_2order(wn_wregcliente, "nfe_cabec", "cod_status", "codigo", "", "codigo", wn_codigonota)
+                Finally
+                    WBS.Abort()
+                End Try
             Catch ex As Exception
 
             End Try
