@@ -108,8 +108,12 @@ Public Class frmMetaVendaGerente
         Else
             Try
                 Dim webLordaNor As New webLordaNor.ServiceNVSoapClient
-                webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbRestricao = webLordaNor.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "restricao_consulta_loja", "codigo", "")
+                Try
+                    webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbRestricao = webLordaNor.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "restricao_consulta_loja", "codigo", "")
+                Finally
+                    webLordaNor.Abort()
+                End Try
             Catch ex As Exception
                 ok = False
             End Try
@@ -149,8 +153,12 @@ Public Class frmMetaVendaGerente
         Else
             Try
                 Dim webLordaNor As New webLordaNor.ServiceNVSoapClient
-                webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbConsulta = webLordaNor.dsCR_metas_lojaSN(wn_wregcliente, mes, ano, stLoja.codigo, wl_restricaolocal, stLoja.QtdDiasRelatorio)
+                Try
+                    webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbConsulta = webLordaNor.dsCR_metas_lojaSN(wn_wregcliente, mes, ano, stLoja.codigo, wl_restricaolocal, stLoja.QtdDiasRelatorio)
+                Finally
+                    webLordaNor.Abort()
+                End Try
             Catch ex As Exception
                 ok = False
             End Try
