@@ -544,18 +544,22 @@ Public Class frmMovimentoFinanceiroCorrigir
 
                     Dim BDproxy As New webLordaNor.ServiceNVSoapClient
 
-                    BDproxy.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    Try
+                        BDproxy.Endpoint.Address = New EndpointAddress(wc_cnWeb)
 
-                    ''____________ contas a receber corrigidas vêm na tabela e contas pagas vêm com código REJ005 (erro proposital)
-                    If wn_codvendatipo <= 3 Then
+                        ''____________ contas a receber corrigidas vêm na tabela e contas pagas vêm com código REJ005 (erro proposital)
+                        If wn_codvendatipo <= 3 Then
 
-                        tbRetorno = BDproxy.corrigir_pagamento_venda(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_codvendatipo, ws_datafinanceiro, tbNovasFormas, wn_totalcomissao, wn_bccomissao)
+                            tbRetorno = BDproxy.corrigir_pagamento_venda(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_codvendatipo, ws_datafinanceiro, tbNovasFormas, wn_totalcomissao, wn_bccomissao)
 
-                    Else
+                        Else
 
-                        ln_ret = BDproxy.corrigir_pagamento_outras(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_codvendatipo, wn_codvendamovimento, ws_datafinanceiro, tbNovasFormas)
+                            ln_ret = BDproxy.corrigir_pagamento_outras(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_codvendatipo, wn_codvendamovimento, ws_datafinanceiro, tbNovasFormas)
 
-                    End If
+                        End If
+                    Finally
+                        BDproxy.Abort()
+                    End Try
 
                 Catch ex As Exception
                     ln_ret = False
