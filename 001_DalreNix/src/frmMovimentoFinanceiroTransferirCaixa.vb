@@ -46,8 +46,12 @@ Public Class frmMovimentoFinanceiroTransferirCaixa
                 ds = web_carrega_lista_tabelas_web(wn_wregcliente, tblocal)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                ds = ws.web_carrega_lista_tabelas_web(wn_wregcliente, tblocal)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    ds = ws.web_carrega_lista_tabelas_web(wn_wregcliente, tblocal)
+                Finally
+                    ws.Abort()
+                End Try
             End If
             fechar_aguardando()
             If ds.Tables.Count = 0 Then
@@ -172,8 +176,12 @@ Public Class frmMovimentoFinanceiroTransferirCaixa
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                lcos = ws.transferir_caixa_multiplos(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguardanovo, wc_estacao, tbLanc)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    lcos = ws.transferir_caixa_multiplos(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguardanovo, wc_estacao, tbLanc)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 lcos = False
             End Try
