@@ -68,8 +68,12 @@ Public Class frmMovimentoFinanceiroVendedor
         Else
             Try
                 Dim ob As New webLordaNor.ServiceNVSoapClient()
-                ob.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                ret = ob.corrigir_vendedor(VariaveisPublicas.wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_vendedornovo)
+                Try
+                    ob.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    ret = ob.corrigir_vendedor(VariaveisPublicas.wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_vendedornovo)
+                Finally
+                    ob.Abort()
+                End Try
             Catch ex As Exception
                 ret = False
             End Try
