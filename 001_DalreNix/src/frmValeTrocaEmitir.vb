@@ -244,8 +244,12 @@ Public Class frmValeTrocaEmitir
             Try
 
                 Dim wws As New webLordaNor.ServiceNVSoapClient
-                wws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                WTB = wws.frmValeTrocaEmitir_salvar(wn_wregcliente, stLoja.codigo, stUsuario.codigo, wn_valorvale, txtCliente.Text, txtCPF.Text, tbenvio, stValeTroca.tipo, stLoja.LojaMovEstoque, wn_nrpedido)
+                Try
+                    wws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    WTB = wws.frmValeTrocaEmitir_salvar(wn_wregcliente, stLoja.codigo, stUsuario.codigo, wn_valorvale, txtCliente.Text, txtCPF.Text, tbenvio, stValeTroca.tipo, stLoja.LojaMovEstoque, wn_nrpedido)
+                Finally
+                    wws.Abort()
+                End Try
 
 
             Catch ex As Exception
