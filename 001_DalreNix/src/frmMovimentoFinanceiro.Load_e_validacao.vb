@@ -126,9 +126,13 @@ Partial Public Class frmMovimentoFinanceiro
             Try
                 Dim wslordanor As New webLordaNor.ServiceNVSoapClient
 
-                wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                Try
+                    wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
-                libera_imp_funcionarios = wslordanor.frmVerificarLiberacaoImpFuncionario(wn_wregcliente)
+                    libera_imp_funcionarios = wslordanor.frmVerificarLiberacaoImpFuncionario(wn_wregcliente)
+                Finally
+                    wslordanor.Abort()
+                End Try
             Catch ex As Exception
             End Try
         End If
@@ -265,9 +269,13 @@ Partial Public Class frmMovimentoFinanceiro
             Try
                 Dim wslordanor As New webLordaNor.ServiceNVSoapClient
 
-                wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                Try
+                    wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
-                tbretorno = wslordanor.liberar_alteracao_restricao_dinheiro(wn_wregcliente, stLoja.codigo, wd_data, wn_chaveretaguarda, wn_vendatipo)
+                    tbretorno = wslordanor.liberar_alteracao_restricao_dinheiro(wn_wregcliente, stLoja.codigo, wd_data, wn_chaveretaguarda, wn_vendatipo)
+                Finally
+                    wslordanor.Abort()
+                End Try
             Catch ex As Exception
                 wn_retorno_servidor = False
             End Try
@@ -350,9 +358,13 @@ Partial Public Class frmMovimentoFinanceiro
             Try
                 Dim wslordanor As New webLordaNor.ServiceNVSoapClient
 
-                wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                Try
+                    wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
-                wn_liberado = wslordanor.liberar_alteracao(wn_wregcliente, stLoja.codigo, wd_data)
+                    wn_liberado = wslordanor.liberar_alteracao(wn_wregcliente, stLoja.codigo, wd_data)
+                Finally
+                    wslordanor.Abort()
+                End Try
             Catch ex As Exception
                 wn_retorno_servidor = False
             End Try
@@ -433,9 +445,13 @@ Partial Public Class frmMovimentoFinanceiro
             Try
                 Dim wslordanor As New webLordaNor.ServiceNVSoapClient
 
-                wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                Try
+                    wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
-                wn_liberado = wslordanor.liberar_corrigirdata(wn_wregcliente, stLoja.codigo, wd_data)
+                    wn_liberado = wslordanor.liberar_corrigirdata(wn_wregcliente, stLoja.codigo, wd_data)
+                Finally
+                    wslordanor.Abort()
+                End Try
             Catch ex As Exception
                 wn_retorno_servidor = False
             End Try
@@ -510,9 +526,13 @@ Partial Public Class frmMovimentoFinanceiro
             Try
                 Dim wslordanor As New webLordaNor.ServiceNVSoapClient
 
-                wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                Try
+                    wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
-                wn_liberado = wslordanor.liberar_transferircaixa(wn_wregcliente, stLoja.codigo, wd_data)
+                    wn_liberado = wslordanor.liberar_transferircaixa(wn_wregcliente, stLoja.codigo, wd_data)
+                Finally
+                    wslordanor.Abort()
+                End Try
             Catch ex As Exception
                 wn_retorno_servidor = False
             End Try
@@ -613,9 +633,13 @@ Partial Public Class frmMovimentoFinanceiro
             Try
                 Dim wslordanor As New webLordaNor.ServiceNVSoapClient
 
-                wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                Try
+                    wslordanor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
-                wn_liberado = wslordanor.liberar_cancelamento(wn_wregcliente, stLoja.codigo, wd_data)
+                    wn_liberado = wslordanor.liberar_cancelamento(wn_wregcliente, stLoja.codigo, wd_data)
+                Finally
+                    wslordanor.Abort()
+                End Try
             Catch ex As Exception
                 wn_retorno_servidor = False
             End Try
