@@ -44,8 +44,12 @@ Partial Public Class frmMovimentoFinanceiro
             Try
                 Call exibir_aguardando()
                 Dim svc As New webLordaNor.ServiceNVSoapClient
-                svc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbEXEC = svc.atualizar_tabelas_padrao(wn_wregcliente, tbIUD, tbCamposIUD, "", "", 0)
+                Try
+                    svc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbEXEC = svc.atualizar_tabelas_padrao(wn_wregcliente, tbIUD, tbCamposIUD, "", "", 0)
+                Finally
+                    svc.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             Finally
@@ -134,8 +138,12 @@ Partial Public Class frmMovimentoFinanceiro
         Else
             Try
                 Dim svc As New webLordaNor.ServiceNVSoapClient
-                svc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbCashback = svc.select_tabelas_padrao_unica(wn_wregcliente, tbTAB, tbCAMP, tbWHERE, tbJOIN, tbORDER, tbGROUP)
+                Try
+                    svc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbCashback = svc.select_tabelas_padrao_unica(wn_wregcliente, tbTAB, tbCAMP, tbWHERE, tbJOIN, tbORDER, tbGROUP)
+                Finally
+                    svc.Abort()
+                End Try
             Catch ex As Exception
                 tbCashback.Columns.Clear()
             End Try
@@ -231,8 +239,12 @@ Partial Public Class frmMovimentoFinanceiro
                 Try
                     Call exibir_aguardando()
                     Dim svc As New webLordaNor.ServiceNVSoapClient
-                    svc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                    tbEXEC = svc.atualizar_tabelas_padrao(wn_wregcliente, tbIUD, tbCamposIUD, "", "", 0)
+                    Try
+                        svc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                        tbEXEC = svc.atualizar_tabelas_padrao(wn_wregcliente, tbIUD, tbCamposIUD, "", "", 0)
+                    Finally
+                        svc.Abort()
+                    End Try
                 Catch ex As Exception
                     wl_ok = False
                 Finally
@@ -282,8 +294,12 @@ Partial Public Class frmMovimentoFinanceiro
         Else
             Try
                 Dim svc As New webLordaNor.ServiceNVSoapClient
-                svc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbNota = svc.carrega_cadastro_padrao_int_2order(wn_wregcliente, "nfe_cabec", "cod_status,nota", "codigo", "", "codigo", wn_codigonota)
+                Try
+                    svc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbNota = svc.carrega_cadastro_padrao_int_2order(wn_wregcliente, "nfe_cabec", "cod_status,nota", "codigo", "", "codigo", wn_codigonota)
+                Finally
+                    svc.Abort()
+                End Try
             Catch ex As Exception
             End Try
         End If
