@@ -45,8 +45,12 @@ Partial Public Class frmReceber
             Else
                 Try
                     Dim webLordaNor As New webLordaNor.ServiceNVSoapClient
-                    webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    tbcores_modelo = webLordaNor.CarregarCoresModelo_Dibs(wn_wregcliente, tb_mod)
+                    Try
+                        webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        tbcores_modelo = webLordaNor.CarregarCoresModelo_Dibs(wn_wregcliente, tb_mod)
+                    Finally
+                        webLordaNor.Abort()
+                    End Try
                 Catch ex As Exception
                     wl_ok = False
                 End Try
@@ -248,8 +252,12 @@ Partial Public Class frmReceber
         Else
             Try
                 Dim webLordaNor As New webLordaNor.ServiceNVSoapClient
-                webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = webLordaNor.carregar_pedido_receber_consistencia(wn_wregcliente, frmPedidos.wn_lojarecebimento, stPedido.codigo)
+                Try
+                    webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = webLordaNor.carregar_pedido_receber_consistencia(wn_wregcliente, frmPedidos.wn_lojarecebimento, stPedido.codigo)
+                Finally
+                    webLordaNor.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
@@ -408,8 +416,12 @@ Partial Public Class frmReceber
         Else
             Try
                 Dim webLordaNor As New webLordaNor.ServiceNVSoapClient
-                webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = webLordaNor.buscar_chaveacesso_repositorio(wn_wregcliente, txtChaveAcesso.Text)
+                Try
+                    webLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = webLordaNor.buscar_chaveacesso_repositorio(wn_wregcliente, txtChaveAcesso.Text)
+                Finally
+                    webLordaNor.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
