@@ -216,8 +216,12 @@ Public Class frmSacolaEnvio
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbFechaEnvio = ws.Sacola_Enviar(wn_wregcliente, tbCabec, tbItem)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbFechaEnvio = ws.Sacola_Enviar(wn_wregcliente, tbCabec, tbItem)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 Call fechar_aguardando()
                 Call erro_comum(Err.Description)
