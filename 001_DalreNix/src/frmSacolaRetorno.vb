@@ -49,8 +49,12 @@ Public Class frmSacolaRetorno
             Else
                 Try
                     Dim wsi As New webLordaNor.ServiceNVSoapClient
-                    wsi.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    tbItens = wsi.Sacola_CarregarItens(wn_wregcliente, wn_codsacola)
+                    Try
+                        wsi.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        tbItens = wsi.Sacola_CarregarItens(wn_wregcliente, wn_codsacola)
+                    Finally
+                        wsi.Abort()
+                    End Try
                 Catch ex As Exception
                     vs = False
                 End Try
@@ -270,8 +274,12 @@ Public Class frmSacolaRetorno
         Else
             Try
                 Dim wsi As New webLordaNor.ServiceNVSoapClient
-                wsi.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = wsi.Sacola_MudarStatus_VoltaEstoque(wn_wregcliente, stLoja.codigo, wn_codigosacola, wn_status, wn_valor, wn_qtd, stUsuario.codigo)
+                Try
+                    wsi.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = wsi.Sacola_MudarStatus_VoltaEstoque(wn_wregcliente, stLoja.codigo, wn_codigosacola, wn_status, wn_valor, wn_qtd, stUsuario.codigo)
+                Finally
+                    wsi.Abort()
+                End Try
             Catch ex As Exception
                 fechar_aguardando()
                 erro_comum(Err.Description)
