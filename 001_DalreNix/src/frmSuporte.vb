@@ -476,9 +476,13 @@ limpartela:
             Try
                 Dim webNVLoja As New webLordaNor.ServiceNVSoapClient
 
-                webNVLoja.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
+                Try
+                    webNVLoja.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
 
-                tbModelo = webNVLoja.carregar_modelo_cor_fotos(wn_wregcliente)
+                    tbModelo = webNVLoja.carregar_modelo_cor_fotos(wn_wregcliente)
+                Finally
+                    webNVLoja.Abort()
+                End Try
 
             Catch ex As Exception
                 ok = False
