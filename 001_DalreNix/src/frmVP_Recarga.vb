@@ -93,8 +93,12 @@ Public Class frmVP_Recarga
         Else
             Try
                 Dim xs As New webLordaNor.ServiceNVSoapClient
-                xs.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbVale = xs.consultar_um_vale_presente(wn_wregcliente, wnvale)
+                Try
+                    xs.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbVale = xs.consultar_um_vale_presente(wn_wregcliente, wnvale)
+                Finally
+                    xs.Abort()
+                End Try
             Catch ex As Exception
                 vf = False
             End Try
@@ -340,8 +344,12 @@ Public Class frmVP_Recarga
                 Try
                     exibir_aguardando()
                     Dim xs As New webLordaNor.ServiceNVSoapClient
-                    xs.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    wtabela = xs.frmValePresente_recarregar(wn_wregcliente, wid, stLoja.codigo, stUsuario.codigo, calValor.Value, wdtnow)
+                    Try
+                        xs.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        wtabela = xs.frmValePresente_recarregar(wn_wregcliente, wid, stLoja.codigo, stUsuario.codigo, calValor.Value, wdtnow)
+                    Finally
+                        xs.Abort()
+                    End Try
                 Catch ex As Exception
                     vf = False
                 End Try
