@@ -720,6 +720,17 @@ Public Class TestesFormularios
     Public Sub Troca_no_pedido_pede_o_gerente_e_poe_o_pedido_em_modo_de_troca()
         Dim vistos As New List(Of String)
         AoAbrir(Of frmPedidoCliente)(Sub(p)
+            ' A manager who cancels stops the exchange: the receipt key that ClienteTroca 4 asks for is not asked.
+            Dim clienteTroca = stLoja.ClienteTroca
+            stLoja.ClienteTroca = 4
+            AoAbrir(Of frmInformarChaveAcessoTroca)(Sub(k)
+                vistos.Add(k.Text)
+                k.SimpleButton2.PerformClick()
+            End Sub)
+            AoAbrir(Of frmSolicitarGerente)(Sub(g) g.cmdCancela.PerformClick())
+            p.BarButtonItem2.PerformClick()
+            vistos.Add(p.txtProduto.BackColor.Name)
+            stLoja.ClienteTroca = clienteTroca
             AoAbrir(Of frmSolicitarGerente)(Sub(g)
                 ' The manager's password, then the exchange button's own.
                 Senha("4711")
@@ -731,7 +742,7 @@ Public Class TestesFormularios
             p.BarButtonItem12.PerformClick()
         End Sub)
         chamar_formulario(30, 10)
-        Assert.Equal({"Red"}, vistos)
+        Assert.Equal({"White", "Red"}, vistos)
         Assert.Equal({1, 12}, {stUsuario.tipoautorizatroca, stUsuario.codigoultimotroca})
         Assert.Empty(Avisos)
     End Sub

@@ -81,6 +81,15 @@ Public Class TestesInicioSemBanco
             Dim f = Iniciar()
             Assert.StartsWith("Nome do Banco de Dados Local não foi informado", pergunta)
             Assert.True(f.IsDisposed)
+            ' Left out altogether, the element reads as null: the same question.
+            File.WriteAllText(arquivo, original.Replace("<banco_local>127.0.0.1</banco_local>", ""))
+            pergunta = Nothing
+            AoAbrir(Of frmConfirma)(Sub(c)
+                                        pergunta = c.LabelControl1.Text
+                                        c.cmdNao.PerformClick()
+                                    End Sub)
+            Assert.True(Iniciar().IsDisposed)
+            Assert.StartsWith("Nome do Banco de Dados Local não foi informado", pergunta)
         Finally
             File.WriteAllText(arquivo, original)
         End Try
