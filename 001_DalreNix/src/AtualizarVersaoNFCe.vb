@@ -69,8 +69,12 @@ Module AtualizarVersaoNFCe
                 Return WebServiceLocal.deletar_nfce_atualiza(wn_wregcliente, stLoja.codigo)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                Return ws.deletar_nfce_atualiza(wn_wregcliente, stLoja.codigo)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    Return ws.deletar_nfce_atualiza(wn_wregcliente, stLoja.codigo)
+                Finally
+                    ws.Abort()
+                End Try
             End If
         Catch ex As Exception
             erro_comunica_velmerex("Function apagar_atualizacao_nfce - " & Err.Description)
@@ -86,8 +90,12 @@ Module AtualizarVersaoNFCe
                 tbLoja = WebServiceLocal.web_carrega_cadastro_padrao_int(wn_wregcliente, "loja", "codigo", "codigo", stLoja.codigo)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbLoja = ws.web_carrega_cadastro_padrao_int(wn_wregcliente, "loja", "codigo", "codigo", stLoja.codigo)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbLoja = ws.web_carrega_cadastro_padrao_int(wn_wregcliente, "loja", "codigo", "codigo", stLoja.codigo)
+                Finally
+                    ws.Abort()
+                End Try
             End If
         Catch ex As Exception
             Return falha_nfce("Não foi possível ler a loja na Retaguarda - " & Err.Description, wl_mensagem)
@@ -129,8 +137,12 @@ Module AtualizarVersaoNFCe
                 tb = WebServiceLocal.web_carrega_cadastro_padrao_int(wn_wregcliente, "nfce_emissor", "codigo", "cod_loja", wn_codigoloja)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = ws.web_carrega_cadastro_padrao_int(wn_wregcliente, "nfce_emissor", "codigo", "cod_loja", wn_codigoloja)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = ws.web_carrega_cadastro_padrao_int(wn_wregcliente, "nfce_emissor", "codigo", "cod_loja", wn_codigoloja)
+                Finally
+                    ws.Abort()
+                End Try
             End If
         Catch ex As Exception
             falha_nfce("Não foi possível carregar as configurações de NFC-e da Retaguarda - " & Err.Description, wl_mensagem)
