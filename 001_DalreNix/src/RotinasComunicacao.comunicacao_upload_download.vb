@@ -100,8 +100,12 @@ Partial Module RotinasComunicacao
                     dtRetorno = WebServiceLocal.venda_fila_abrecaixa(wn_wregcliente, stLoja.codigo, .Item("cod_usuario"), .Item("estacao"), .Item("dtabre"), .Item("hrabre"), data_fila(.Item("dtabre")))
                 Else
                     Dim ws As New webLordaNor.ServiceNVSoapClient
-                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    dtRetorno = ws.venda_fila_abrecaixa(wn_wregcliente, stLoja.codigo, .Item("cod_usuario"), .Item("estacao"), .Item("dtabre"), .Item("hrabre"), data_fila(.Item("dtabre")))
+                    Try
+                        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        dtRetorno = ws.venda_fila_abrecaixa(wn_wregcliente, stLoja.codigo, .Item("cod_usuario"), .Item("estacao"), .Item("dtabre"), .Item("hrabre"), data_fila(.Item("dtabre")))
+                    Finally
+                        ws.Abort()
+                    End Try
                 End If
             End With
         Catch ex As Exception
@@ -131,8 +135,12 @@ Partial Module RotinasComunicacao
                     dtRetorno = WebServiceLocal.venda_fila_fechacaixa(wn_wregcliente, stLoja.codigo, .Item("chaveretaguarda"), .Item("dtfecha"), .Item("hrfecha"), data_fila(.Item("dtfecha")))
                 Else
                     Dim ws As New webLordaNor.ServiceNVSoapClient
-                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    dtRetorno = ws.venda_fila_fechacaixa(wn_wregcliente, stLoja.codigo, .Item("chaveretaguarda"), .Item("dtfecha"), .Item("hrfecha"), data_fila(.Item("dtfecha")))
+                    Try
+                        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        dtRetorno = ws.venda_fila_fechacaixa(wn_wregcliente, stLoja.codigo, .Item("chaveretaguarda"), .Item("dtfecha"), .Item("hrfecha"), data_fila(.Item("dtfecha")))
+                    Finally
+                        ws.Abort()
+                    End Try
                 End If
             End With
         Catch ex As Exception
@@ -182,8 +190,12 @@ Partial Module RotinasComunicacao
                 dtRetorno = WebServiceLocal.venda_fila_registro3(wn_wregcliente, stLoja.codigo, wds, dr("datapedido"), stLoja.LojaMovEstoque, dr("codigosacola"))
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dtRetorno = ws.venda_fila_registro3(wn_wregcliente, stLoja.codigo, wds, dr("datapedido"), stLoja.LojaMovEstoque, dr("codigosacola"))
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dtRetorno = ws.venda_fila_registro3(wn_wregcliente, stLoja.codigo, wds, dr("datapedido"), stLoja.LojaMovEstoque, dr("codigosacola"))
+                Finally
+                    ws.Abort()
+                End Try
             End If
         Catch ex As Exception
             erro_comunica_velmerex("Function transmite_venda - PARTE 2 - " & Err.Description)
@@ -232,8 +244,12 @@ Partial Module RotinasComunicacao
                     dtRetorno = WebServiceLocal.venda_fila_cancelamento(wn_wregcliente, stLoja.codigo, .Item("cod_usuario"), .Item("chaveretaguarda"), .Item("cod_vendatipo"), .Item("cod_vendamovimento"), .Item("vlliquido"), .Item("sat_chaveacesso"), .Item("sat_chaveacessocancela"), .Item("data"), .Item("xmlsatcancela"), .Item("dtcancela"), .Item("hrcancela"), .Item("motivocancela"), stLoja.LojaMovEstoque, .Item("codigosacola"), .Item("cnpjemissor"), .Item("nfcenumero"), .Item("nfceserie"))
                 Else
                     Dim ws As New webLordaNor.ServiceNVSoapClient
-                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    dtRetorno = ws.venda_fila_cancelamento(wn_wregcliente, stLoja.codigo, .Item("cod_usuario"), .Item("chaveretaguarda"), .Item("cod_vendatipo"), .Item("cod_vendamovimento"), .Item("vlliquido"), .Item("sat_chaveacesso"), .Item("sat_chaveacessocancela"), .Item("data"), .Item("xmlsatcancela"), .Item("dtcancela"), .Item("hrcancela"), .Item("motivocancela"), stLoja.LojaMovEstoque, .Item("codigosacola"), .Item("cnpjemissor"), .Item("nfcenumero"), .Item("nfceserie"))
+                    Try
+                        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        dtRetorno = ws.venda_fila_cancelamento(wn_wregcliente, stLoja.codigo, .Item("cod_usuario"), .Item("chaveretaguarda"), .Item("cod_vendatipo"), .Item("cod_vendamovimento"), .Item("vlliquido"), .Item("sat_chaveacesso"), .Item("sat_chaveacessocancela"), .Item("data"), .Item("xmlsatcancela"), .Item("dtcancela"), .Item("hrcancela"), .Item("motivocancela"), stLoja.LojaMovEstoque, .Item("codigosacola"), .Item("cnpjemissor"), .Item("nfcenumero"), .Item("nfceserie"))
+                    Finally
+                        ws.Abort()
+                    End Try
                 End If
             End With
         Catch ex As Exception
