@@ -208,8 +208,12 @@ Partial Module RotinasComunicacao
             Else
                 Try
                     Dim ws As New webLordaNor.ServiceNVSoapClient
-                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    dtRetorno = ws.venda_fila_sobepedido(wn_wregcliente, stLoja.codigo, wds)
+                    Try
+                        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        dtRetorno = ws.venda_fila_sobepedido(wn_wregcliente, stLoja.codigo, wds)
+                    Finally
+                        ws.Abort()
+                    End Try
                 Catch ex As Exception
                     Call Rotinas.erro_comunica_velmerex("Function transmite_pedido_venda - PARTE 2 - " & Err.Description)
                     wbTransmitido = False
@@ -311,8 +315,12 @@ Partial Module RotinasComunicacao
             Else
                 Try
                     Dim ws As New webLordaNor.ServiceNVSoapClient
-                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    dtRetorno = ws.venda_fila_pedidocancelado(wn_wregcliente, stLoja.codigo, wtb_pedido_cabec)
+                    Try
+                        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        dtRetorno = ws.venda_fila_pedidocancelado(wn_wregcliente, stLoja.codigo, wtb_pedido_cabec)
+                    Finally
+                        ws.Abort()
+                    End Try
                 Catch ex As Exception
                     Call Rotinas.erro_comunica_velmerex("Function atualiza_pedido_cancela - PARTE 2 - " & Err.Description)
                     wbTransmitido = False
@@ -502,8 +510,12 @@ Partial Module RotinasComunicacao
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dtRetorno = ws.venda_fila_apagapedidovtemitido(wn_wregcliente, stLoja.codigo, wn_chave, wd_datapedido)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dtRetorno = ws.venda_fila_apagapedidovtemitido(wn_wregcliente, stLoja.codigo, wn_chave, wd_datapedido)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 Call Rotinas.erro_comunica_velmerex("Function apagar_pedido_valetroca_efetivado - PARTE 2 - " & Err.Description)
                 wlTransmitido = False
