@@ -136,8 +136,12 @@ Module RotinasDados
             Try
                 Call exibir_aguardando()
                 Dim wsnet As New webLordaNor.ServiceNVSoapClient
-                wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = wsnet.CB_RegistrarNovaMensagem(wn_wregcliente, wn_codigo, wc_celular, wn_codtipomsg)
+                Try
+                    wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = wsnet.CB_RegistrarNovaMensagem(wn_wregcliente, wn_codigo, wc_celular, wn_codtipomsg)
+                Finally
+                    wsnet.Abort()
+                End Try
             Catch ex As Exception
                 registrar_mensagem_cash_back = False
             Finally
@@ -868,8 +872,12 @@ Module RotinasDados
         Else
             Try
                 Dim wsnet As New webLordaNor.ServiceNVSoapClient
-                wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                wl_ok = wsnet.verificar_usuario_existe(wn_wregcliente, stUsuario.codigo)
+                Try
+                    wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    wl_ok = wsnet.verificar_usuario_existe(wn_wregcliente, stUsuario.codigo)
+                Finally
+                    wsnet.Abort()
+                End Try
             Catch ex As Exception
                 wl_verifcar_web = False
             End Try
@@ -1054,8 +1062,12 @@ Module RotinasDados
         Else
             Try
                 Dim wsnet As New webLordaNor.ServiceNVSoapClient
-                wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = wsnet.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "recebimentocompleto", "codigo", "")
+                Try
+                    wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = wsnet.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "recebimentocompleto", "codigo", "")
+                Finally
+                    wsnet.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
@@ -1177,8 +1189,12 @@ Module RotinasDados
         Else
             Try
                 Dim wsnet As New webLordaNor.ServiceNVSoapClient
-                wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                wn_quantidade = wsnet.consultar_estoque_produto_loja(wn_wregcliente, wn_codproduto, wn_codloja)
+                Try
+                    wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    wn_quantidade = wsnet.consultar_estoque_produto_loja(wn_wregcliente, wn_codproduto, wn_codloja)
+                Finally
+                    wsnet.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
@@ -2170,8 +2186,12 @@ Module RotinasDados
                 tb = WebServiceLocal.web_carrega_cadastro_padrao_int(wn_wregcliente, "clientes", "codigo", "codigo", wn_codigocliente)
             Else
                 Dim wsnet As New webLordaNor.ServiceNVSoapClient
-                wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = wsnet.web_carrega_cadastro_padrao_int(wn_wregcliente, "clientes", "codigo", "codigo", wn_codigocliente)
+                Try
+                    wsnet.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = wsnet.web_carrega_cadastro_padrao_int(wn_wregcliente, "clientes", "codigo", "codigo", wn_codigocliente)
+                Finally
+                    wsnet.Abort()
+                End Try
             End If
             Call fechar_aguardando()
             ' An empty column set is how the table loaders signal failure, so only a table with
@@ -2358,9 +2378,13 @@ Module RotinasDados
             Dim wn_cep As Integer = Mid(wc_cep, 1, 5) & Mid(wc_cep, 7, 3)
             Dim ds As New DataSet
             Dim ws As New webdne.ServiceSoapClient
-            ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebDNE)
-            Call exibir_aguardando()
-            ds = ws.consulta_cep(5051, wn_origem, wn_cep)
+            Try
+                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebDNE)
+                Call exibir_aguardando()
+                ds = ws.consulta_cep(5051, wn_origem, wn_cep)
+            Finally
+                ws.Abort()
+            End Try
             Call fechar_aguardando()
             ' An unknown CEP leaves tbCEP untouched. A found one replaces its rows with exactly
             ' one row.
