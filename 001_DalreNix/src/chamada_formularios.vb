@@ -802,8 +802,12 @@ Module chamada_formularios
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                wn_retorno = ws.retorna_tipo_recebimento_pedido(wn_wregcliente)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    wn_retorno = ws.retorna_tipo_recebimento_pedido(wn_wregcliente)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_teveretorno = False
             End Try
@@ -837,10 +841,14 @@ Module chamada_formularios
 
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
-                rg = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", _
-                                                            "tipoentradaCD,tiporecebimentocompra,recebimentocompleto", "codigo", "")
+                    rg = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", _
+                                                                "tipoentradaCD,tiporecebimentocompra,recebimentocompleto", "codigo", "")
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_teveretorno = False
             End Try
