@@ -85,8 +85,12 @@ Public Class frmAbreCaixa
         Else
             Try
                 Dim wsvc As New webLordaNor.ServiceNVSoapClient
-                wsvc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tb = wsvc.web_pegar_data_servidor(wn_wregcliente)
+                Try
+                    wsvc.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tb = wsvc.web_pegar_data_servidor(wn_wregcliente)
+                Finally
+                    wsvc.Abort()
+                End Try
             Catch ex As Exception
 
             End Try
