@@ -44,11 +44,15 @@ Public Class frmAlteracaoGeralPrecos
             Try
 
                 Dim client As New webLordaNor.ServiceNVSoapClient()
-                ' The address in wc_cnWeb replaces the configured endpoint, so it decides which
-                ' server answers.
-                client.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                Try
+                    ' The address in wc_cnWeb replaces the configured endpoint, so it decides which
+                    ' server answers.
+                    client.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
 
-                tbPrecos = client.carregar_todos_precos(wn_wregcliente)
+                    tbPrecos = client.carregar_todos_precos(wn_wregcliente)
+                Finally
+                    client.Abort()
+                End Try
 
             Catch ex As Exception
                 bResp = False
