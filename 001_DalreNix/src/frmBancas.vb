@@ -453,9 +453,13 @@ Public Class frmBancas
         Else
             Try
                 Dim myWEB As New webLordaNor.ServiceNVSoapClient
-                myWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                Try
+                    myWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
 
-                wn_chave = myWEB.banca_grava_solicitacao(wn_wregcliente, stLoja.codigo, wn_codigousuario, myRow("descricao"), myRow("qtde"), dtItens)
+                    wn_chave = myWEB.banca_grava_solicitacao(wn_wregcliente, stLoja.codigo, wn_codigousuario, myRow("descricao"), myRow("qtde"), dtItens)
+                Finally
+                    myWEB.Abort()
+                End Try
             Catch ex As Exception
                 wn_chave = 0
             End Try
@@ -549,9 +553,13 @@ Public Class frmBancas
         Else
             Try
                 Dim myWEB As New webLordaNor.ServiceNVSoapClient
-                myWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                Try
+                    myWEB.Endpoint.Address = New EndpointAddress(wc_cnWeb)
 
-                wn_status = myWEB.banca_receber_aprovacao(wn_wregcliente, wn_chaveretaguarda)
+                    wn_status = myWEB.banca_receber_aprovacao(wn_wregcliente, wn_chaveretaguarda)
+                Finally
+                    myWEB.Abort()
+                End Try
             Catch ex As Exception
                 wn_status = 0
             End Try
