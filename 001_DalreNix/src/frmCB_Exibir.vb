@@ -77,8 +77,12 @@ Public Class frmCB_Exibir
         Else
             Try
                 Dim ServidorWeb As New webLordaNor.ServiceNVSoapClient
-                ServidorWeb.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
-                dsVencidos = ServidorWeb.buscar_cashback_vencido(VariaveisPublicas.wn_wregcliente, wn_codcliente, wn_diasvencido)
+                Try
+                    ServidorWeb.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
+                    dsVencidos = ServidorWeb.buscar_cashback_vencido(VariaveisPublicas.wn_wregcliente, wn_codcliente, wn_diasvencido)
+                Finally
+                    ServidorWeb.Abort()
+                End Try
             Catch ex As Exception
                 dsVencidos.Tables.Clear()
             End Try
@@ -321,8 +325,12 @@ Public Class frmCB_Exibir
                 Try
                     exibir_aguardando()
                     Dim ServidorWeb As New webLordaNor.ServiceNVSoapClient
-                    ServidorWeb.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
-                    wc_retorno = ServidorWeb.CB_RenegociarCashback(VariaveisPublicas.wn_wregcliente, wn_codcashback, wn_novadatavalidade, wn_percmin)
+                    Try
+                        ServidorWeb.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
+                        wc_retorno = ServidorWeb.CB_RenegociarCashback(VariaveisPublicas.wn_wregcliente, wn_codcashback, wn_novadatavalidade, wn_percmin)
+                    Finally
+                        ServidorWeb.Abort()
+                    End Try
                 Catch ex As Exception
                     wl_conectado = False
                 Finally
