@@ -29,8 +29,12 @@ Public Class frmCR_MelhoresModelos
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbRestricao = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "restricao_consulta_loja", "codigo", "")
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbRestricao = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "restricao_consulta_loja", "codigo", "")
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
@@ -103,16 +107,20 @@ Public Class frmCR_MelhoresModelos
                 End If
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                If wl_cor And wl_rede Then
-                    tbMelhores = ws.dsCR_melhores_modelos_DetalharCorRede(wn_wregcliente, wn_marca, wd_inicio, wd_final, stLoja.codigo, wn_ordem, wl_restricao)
-                ElseIf wl_cor Then
-                    tbMelhores = ws.dsCR_melhores_modelos_DetalharCor(wn_wregcliente, wn_marca, wd_inicio, wd_final, stLoja.codigo, wn_ordem, wl_restricao)
-                ElseIf wl_rede Then
-                    tbMelhores = ws.dsCR_melhores_modelos_AgruparCorRede(wn_wregcliente, wn_marca, wd_inicio, wd_final, stLoja.codigo, wn_ordem, wl_restricao)
-                Else
-                    tbMelhores = ws.dsCR_melhores_modelos_AgruparCor(wn_wregcliente, wn_marca, wd_inicio, wd_final, stLoja.codigo, wn_ordem, wl_restricao)
-                End If
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    If wl_cor And wl_rede Then
+                        tbMelhores = ws.dsCR_melhores_modelos_DetalharCorRede(wn_wregcliente, wn_marca, wd_inicio, wd_final, stLoja.codigo, wn_ordem, wl_restricao)
+                    ElseIf wl_cor Then
+                        tbMelhores = ws.dsCR_melhores_modelos_DetalharCor(wn_wregcliente, wn_marca, wd_inicio, wd_final, stLoja.codigo, wn_ordem, wl_restricao)
+                    ElseIf wl_rede Then
+                        tbMelhores = ws.dsCR_melhores_modelos_AgruparCorRede(wn_wregcliente, wn_marca, wd_inicio, wd_final, stLoja.codigo, wn_ordem, wl_restricao)
+                    Else
+                        tbMelhores = ws.dsCR_melhores_modelos_AgruparCor(wn_wregcliente, wn_marca, wd_inicio, wd_final, stLoja.codigo, wn_ordem, wl_restricao)
+                    End If
+                Finally
+                    ws.Abort()
+                End Try
             End If
         Catch ex As Exception
             wl_ok = False
