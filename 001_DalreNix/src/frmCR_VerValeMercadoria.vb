@@ -17,8 +17,12 @@ Public Class frmCR_VerValeMercadoria
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                ds = ws.dsFuncionario_Verba(wn_wregcliente, stLoja.codigo, "VM")
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    ds = ws.dsFuncionario_Verba(wn_wregcliente, stLoja.codigo, "VM")
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
@@ -80,8 +84,12 @@ Public Class frmCR_VerValeMercadoria
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbVales = ws.frmCarregaPDFuncionario(wn_wregcliente, cmbFuncionario.EditValue, dtInicio.DateTime, dtFinal.DateTime, optData.EditValue)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbVales = ws.frmCarregaPDFuncionario(wn_wregcliente, cmbFuncionario.EditValue, dtInicio.DateTime, dtFinal.DateTime, optData.EditValue)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
