@@ -23,8 +23,12 @@ Public Class frmCargaTotalNova
         Else
             Try
                 Dim svc As New webLordaNor.ServiceNVSoapClient
-                svc.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dsTabelas = svc.carregar_tabelas_Servidor(wn_wregcliente, stLoja.codigo, True, wc_versao)
+                Try
+                    svc.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dsTabelas = svc.carregar_tabelas_Servidor(wn_wregcliente, stLoja.codigo, True, wc_versao)
+                Finally
+                    svc.Abort()
+                End Try
             Catch ex As Exception
                 dsTabelas.Tables.Clear()
             End Try
