@@ -49,8 +49,12 @@ Public Class frmContratosClienteCPF
 
             Try
                 Dim ClsLordaNor As New webLordaNor.ServiceNVSoapClient
-                ClsLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbContratos = ClsLordaNor.frmCredCarregaContratoCPF(wn_wregcliente, txtCPF.Text)
+                Try
+                    ClsLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbContratos = ClsLordaNor.frmCredCarregaContratoCPF(wn_wregcliente, txtCPF.Text)
+                Finally
+                    ClsLordaNor.Abort()
+                End Try
 
             Catch ex As Exception
                 bServer = False
