@@ -19,8 +19,12 @@ Public Class frmCredContratosCliente
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dsTabelas = ws.frmCredCarregaContratosCliente(wn_wregcliente, stCliente.codigo)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dsTabelas = ws.frmCredCarregaContratosCliente(wn_wregcliente, stCliente.codigo)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
@@ -127,8 +131,12 @@ Public Class frmCredContratosCliente
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbAcordo = ws.frmCredContratosDoAcordo(wn_wregcliente, dr("codigo"))
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbAcordo = ws.frmCredContratosDoAcordo(wn_wregcliente, dr("codigo"))
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
