@@ -39,8 +39,12 @@ Public Class frmDefeitoSeparar
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = ws.carregar_itens_defeito_servidor(wn_wregcliente, stDefeito.codigo)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = ws.carregar_itens_defeito_servidor(wn_wregcliente, stDefeito.codigo)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 vl = False
             End Try
@@ -92,10 +96,14 @@ Public Class frmDefeitoSeparar
                 Else
                     Try
                         Dim ws As New webLordaNor.ServiceNVSoapClient
-                        ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                        vl = ws.efetivar_saida_defeito_servidor(wn_wregcliente, stDefeito.codigo, stLoja.codigo,
-                                                                               stUsuario.codigo, resp_local, reimportar, tb_defeito,
-                                                                               stLoja.LojaMovEstoque)
+                        Try
+                            ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                            vl = ws.efetivar_saida_defeito_servidor(wn_wregcliente, stDefeito.codigo, stLoja.codigo,
+                                                                                   stUsuario.codigo, resp_local, reimportar, tb_defeito,
+                                                                                   stLoja.LojaMovEstoque)
+                        Finally
+                            ws.Abort()
+                        End Try
                     Catch ex As Exception
                         vl = False
                     End Try
