@@ -122,8 +122,12 @@ Public Class frmDefeitos
 
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                ds = ws.carregar_tabelas_basicas_defeitos_servidor(wn_wregcliente)
+                Try
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    ds = ws.carregar_tabelas_basicas_defeitos_servidor(wn_wregcliente)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_retorno = False
             End Try
@@ -173,8 +177,12 @@ Public Class frmDefeitos
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbItensImpressao = ws.carregar_itens_defeito_servidor(wn_wregcliente, stDefeito.codigo)
+                Try
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbItensImpressao = ws.carregar_itens_defeito_servidor(wn_wregcliente, stDefeito.codigo)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_retorno = False
             End Try
@@ -333,8 +341,12 @@ Public Class frmDefeitos
 
                 Try
                     Dim ws As New webLordaNor.ServiceNVSoapClient
-                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                    wl_retorno = ws.excluir_defeito_servidor(wn_wregcliente, CInt(.Item("codigo")))
+                    Try
+                        ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                        wl_retorno = ws.excluir_defeito_servidor(wn_wregcliente, CInt(.Item("codigo")))
+                    Finally
+                        ws.Abort()
+                    End Try
                 Catch ex As Exception
                     wl_retorno = False
                 End Try
