@@ -435,8 +435,12 @@ Public Class frmDescontoAutorizacaoAutomatica
             Try
                 exibir_aguardando()
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dtRetorno = ws.atualizar_tabelas_padrao(wn_wregcliente, dtTabela, dtCampo, "", "", 0)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dtRetorno = ws.atualizar_tabelas_padrao(wn_wregcliente, dtTabela, dtCampo, "", "", 0)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_conseguiu = False
             Finally
@@ -537,8 +541,12 @@ Public Class frmDescontoAutorizacaoAutomatica
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbRetorno = ws.retorna_codigo_autorizacao_desconto(wn_wregcliente, lblCodigo.Text)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbRetorno = ws.retorna_codigo_autorizacao_desconto(wn_wregcliente, lblCodigo.Text)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 tbRetorno.Columns.Clear()
             End Try
@@ -574,8 +582,12 @@ Public Class frmDescontoAutorizacaoAutomatica
             Try
                 exibir_aguardando()
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dtRetorno = ws.atualizar_tabelas_padrao(wn_wregcliente, dtTabela, dtCampo, "", "", 0)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dtRetorno = ws.atualizar_tabelas_padrao(wn_wregcliente, dtTabela, dtCampo, "", "", 0)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_conseguiu = False
             Finally
