@@ -111,8 +111,12 @@ Public Class frmDigitalFotosFTP
                 dsTabelas = WebServiceLocal.select_tabelas_padrao(wn_wregcliente, tabelas, campos, where, join, order, groups)
             Else
                 Dim wb As New webLordaNor.ServiceNVSoapClient
-                wb.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dsTabelas = wb.select_tabelas_padrao(wn_wregcliente, tabelas, campos, where, join, order, groups)
+                Try
+                    wb.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dsTabelas = wb.select_tabelas_padrao(wn_wregcliente, tabelas, campos, where, join, order, groups)
+                Finally
+                    wb.Abort()
+                End Try
             End If
             fechar_aguardando()
 
@@ -178,8 +182,12 @@ Public Class frmDigitalFotosFTP
                 tbSelectLinks = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, groups)
             Else
                 Dim wb As New webLordaNor.ServiceNVSoapClient
-                wb.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbSelectLinks = wb.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, groups)
+                Try
+                    wb.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbSelectLinks = wb.select_tabelas_padrao_unica(wn_wregcliente, tabelas, campos, where, join, order, groups)
+                Finally
+                    wb.Abort()
+                End Try
             End If
             fechar_aguardando()
 
