@@ -138,8 +138,12 @@ Public Class frmEmitirNFE
                 dsNota = WebServiceLocal.frmCarregarEmissaoNFE(wn_wregcliente, stLoja.codigo)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                dsNota = ws.frmCarregarEmissaoNFE(wn_wregcliente, stLoja.codigo)
+                Try
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    dsNota = ws.frmCarregarEmissaoNFE(wn_wregcliente, stLoja.codigo)
+                Finally
+                    ws.Abort()
+                End Try
             End If
             fechar_aguardando()
             ' A call that returns no tables is treated as a failure.
@@ -226,8 +230,12 @@ Public Class frmEmitirNFE
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                dsClientes = ws.web_carrega_lista_tabelas_web(wn_wregcliente, ta)
+                Try
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    dsClientes = ws.web_carrega_lista_tabelas_web(wn_wregcliente, ta)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 dsClientes.Tables.Clear()
             End Try
@@ -703,8 +711,12 @@ Public Class frmEmitirNFE
                 Try
                     exibir_aguardando()
                     Dim ws As New webLordaNor.ServiceNVSoapClient
-                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                    td_retorno = ws.frmNFE_Cliente(wn_wregcliente, stLoja.codigo, stUsuario.codigo, td, dsNota)
+                    Try
+                        ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                        td_retorno = ws.frmNFE_Cliente(wn_wregcliente, stLoja.codigo, stUsuario.codigo, td, dsNota)
+                    Finally
+                        ws.Abort()
+                    End Try
                 Catch ex As Exception
                     wl_conectou = False
                 End Try
@@ -860,8 +872,12 @@ Public Class frmEmitirNFE
                 t = WebServiceLocal.select_tabelas_padrao_unica(wn_wregcliente, tb_tabelas, tb_campos, tb_where, tb_join, tb_order, tb_group)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                t = ws.select_tabelas_padrao_unica(wn_wregcliente, tb_tabelas, tb_campos, tb_where, tb_join, tb_order, tb_group)
+                Try
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    t = ws.select_tabelas_padrao_unica(wn_wregcliente, tb_tabelas, tb_campos, tb_where, tb_join, tb_order, tb_group)
+                Finally
+                    ws.Abort()
+                End Try
             End If
 
             If tb_Vazia(t) = False Then
