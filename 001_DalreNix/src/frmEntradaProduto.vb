@@ -32,8 +32,12 @@ Public Class frmEntradaProduto
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbRetorno = ws.frmInventario_efetivar_inventario_UmModelo_Servidor(wn_wregcliente, stLoja.codigo, stUsuario.codigo, tbDiferencas, tbModelos, stLoja.LojaMovEstoque)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbRetorno = ws.frmInventario_efetivar_inventario_UmModelo_Servidor(wn_wregcliente, stLoja.codigo, stUsuario.codigo, tbDiferencas, tbModelos, stLoja.LojaMovEstoque)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
