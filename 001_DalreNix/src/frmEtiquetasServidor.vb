@@ -18,8 +18,12 @@ Public Class frmEtiquetasServidor
         Try
             exibir_aguardando()
             Dim WcWebVelmeRex As New webAdmLordaNor.AdmServiceNVSoapClient
-            WcWebVelmeRex.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebVelmerex)
-            tbEtiquetas = WcWebVelmeRex.webvelmerex_etiquetasclientes()
+            Try
+                WcWebVelmeRex.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebVelmerex)
+                tbEtiquetas = WcWebVelmeRex.webvelmerex_etiquetasclientes()
+            Finally
+                WcWebVelmeRex.Abort()
+            End Try
             Return True
         Catch ex As Exception
             erro_comum(ex.Message)
