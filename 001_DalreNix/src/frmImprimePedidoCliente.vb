@@ -58,8 +58,12 @@ Public Class frmImprimePedidoCliente
                 tbFrete = WebServiceLocal.frmMarketplace_PedidosLojas_VerificarFrete(wn_wregcliente, wn_valorpedido)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbFrete = ws.frmMarketplace_PedidosLojas_VerificarFrete(wn_wregcliente, wn_valorpedido)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbFrete = ws.frmMarketplace_PedidosLojas_VerificarFrete(wn_wregcliente, wn_valorpedido)
+                Finally
+                    ws.Abort()
+                End Try
             End If
         Catch ex As Exception
             fechar_aguardando()
