@@ -29,8 +29,12 @@ Public Class frmRelatorioVendas
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbRestricao = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "restricao_consulta_loja", "codigo", "")
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbRestricao = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "parametros", "restricao_consulta_loja", "codigo", "")
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
@@ -93,8 +97,12 @@ Public Class frmRelatorioVendas
                 dsVendas = WebServiceLocal.dsComissoesPremiosSN_Grupo(wn_wregcliente, dtInicio.DateTime.Date, dtFinal.DateTime.Date, stLoja.codigo, wl_restricao, wn_grupo)
             Else
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                dsVendas = ws.dsComissoesPremiosSN_Grupo(wn_wregcliente, dtInicio.DateTime.Date, dtFinal.DateTime.Date, stLoja.codigo, wl_restricao, wn_grupo)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    dsVendas = ws.dsComissoesPremiosSN_Grupo(wn_wregcliente, dtInicio.DateTime.Date, dtFinal.DateTime.Date, stLoja.codigo, wl_restricao, wn_grupo)
+                Finally
+                    ws.Abort()
+                End Try
             End If
         Catch ex As Exception
             wl_ok = False
