@@ -19,8 +19,12 @@ Public Class frmTitulos
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbTitulos = ws.dsPagar_Titulos(wn_wregcliente, stPagar.codnota)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbTitulos = ws.dsPagar_Titulos(wn_wregcliente, stPagar.codnota)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
