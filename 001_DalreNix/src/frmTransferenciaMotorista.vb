@@ -15,8 +15,12 @@ Public Class frmTransferenciaMotorista
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbMotoristas = ws.carregar_motoristas_servidor(wn_wregcliente)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbMotoristas = ws.carregar_motoristas_servidor(wn_wregcliente)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
