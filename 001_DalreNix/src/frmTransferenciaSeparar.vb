@@ -53,8 +53,12 @@ Public Class frmTransferenciaSeparar
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tb = ws.carregar_itens_transferencia_servidor(wn_wregcliente, stTransferencia.codigo)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tb = ws.carregar_itens_transferencia_servidor(wn_wregcliente, stTransferencia.codigo)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
@@ -184,29 +188,33 @@ Public Class frmTransferenciaSeparar
         exibir_aguardando()
         Try
             Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
-            If wc_tipoacesso <> "D" Then
-                ws = New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-            End If
-            If wl_reserva Then
-                If ws Is Nothing Then
-                    tbRetorno = WebServiceLocal.aceitar_reserva_marketplace_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stOrigemDestino.destino, stUsuario.codigo, stTransferencia.cod_pedidomp)
-                Else
-                    tbRetorno = ws.aceitar_reserva_marketplace_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stOrigemDestino.destino, stUsuario.codigo, stTransferencia.cod_pedidomp)
+            Try
+                If wc_tipoacesso <> "D" Then
+                    ws = New webLordaNor.ServiceNVSoapClient
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
                 End If
-            ElseIf stTransferencia.operacao = "S" Then
-                If ws Is Nothing Then
-                    tbRetorno = WebServiceLocal.efetivar_saida_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stUsuario.codigo, wl_completa, tbItens, stTransferencia.cod_pedidomp, stOrigemDestino.destino)
+                If wl_reserva Then
+                    If ws Is Nothing Then
+                        tbRetorno = WebServiceLocal.aceitar_reserva_marketplace_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stOrigemDestino.destino, stUsuario.codigo, stTransferencia.cod_pedidomp)
+                    Else
+                        tbRetorno = ws.aceitar_reserva_marketplace_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stOrigemDestino.destino, stUsuario.codigo, stTransferencia.cod_pedidomp)
+                    End If
+                ElseIf stTransferencia.operacao = "S" Then
+                    If ws Is Nothing Then
+                        tbRetorno = WebServiceLocal.efetivar_saida_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stUsuario.codigo, wl_completa, tbItens, stTransferencia.cod_pedidomp, stOrigemDestino.destino)
+                    Else
+                        tbRetorno = ws.efetivar_saida_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stUsuario.codigo, wl_completa, tbItens, stTransferencia.cod_pedidomp, stOrigemDestino.destino)
+                    End If
                 Else
-                    tbRetorno = ws.efetivar_saida_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stUsuario.codigo, wl_completa, tbItens, stTransferencia.cod_pedidomp, stOrigemDestino.destino)
+                    If ws Is Nothing Then
+                        tbRetorno = WebServiceLocal.efetivar_entrada_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stUsuario.codigo, stMotorista.codigo, stOrigemDestino.origem, stOrigemDestino.destino, stTransferencia.procedencia, tbItens, stLoja.LojaMovEstoque, stTransferencia.cod_pedidomp)
+                    Else
+                        tbRetorno = ws.efetivar_entrada_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stUsuario.codigo, stMotorista.codigo, stOrigemDestino.origem, stOrigemDestino.destino, stTransferencia.procedencia, tbItens, stLoja.LojaMovEstoque, stTransferencia.cod_pedidomp)
+                    End If
                 End If
-            Else
-                If ws Is Nothing Then
-                    tbRetorno = WebServiceLocal.efetivar_entrada_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stUsuario.codigo, stMotorista.codigo, stOrigemDestino.origem, stOrigemDestino.destino, stTransferencia.procedencia, tbItens, stLoja.LojaMovEstoque, stTransferencia.cod_pedidomp)
-                Else
-                    tbRetorno = ws.efetivar_entrada_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stLoja.codigo, stUsuario.codigo, stMotorista.codigo, stOrigemDestino.origem, stOrigemDestino.destino, stTransferencia.procedencia, tbItens, stLoja.LojaMovEstoque, stTransferencia.cod_pedidomp)
-                End If
-            End If
+            Finally
+                If ws IsNot Nothing Then ws.Abort()
+            End Try
         Catch ex As Exception
             wl_ok = False
         End Try
@@ -253,8 +261,12 @@ Public Class frmTransferenciaSeparar
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbRetorno = ws.recusar_saida_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stUsuario.codigo, stTransferencia.cod_pedidomp, wc_obs, stLoja.codigo)
+                Try
+                    ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbRetorno = ws.recusar_saida_transferencia_servidor(wn_wregcliente, stTransferencia.codigo, stUsuario.codigo, stTransferencia.cod_pedidomp, wc_obs, stLoja.codigo)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 wl_ok = False
             End Try
