@@ -34,10 +34,14 @@ Partial Public Class frmTransferencias
 
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ' The endpoint is replaced on every call, so wc_cnWeb decides the address, not the
-                ' client configuration.
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                ds = ws.carregar_tabelas_basicas_transferencias_servidor(wn_wregcliente)
+                Try
+                    ' The endpoint is replaced on every call, so wc_cnWeb decides the address, not the
+                    ' client configuration.
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    ds = ws.carregar_tabelas_basicas_transferencias_servidor(wn_wregcliente)
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 processou = False
             End Try
@@ -104,8 +108,12 @@ Partial Public Class frmTransferencias
 
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                tbCanalMarketplace = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "mp_canal", "codigo,descricao", "codigo", "")
+                Try
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    tbCanalMarketplace = ws.web_carrega_cadastro_padrao_campos(wn_wregcliente, "mp_canal", "codigo,descricao", "codigo", "")
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 processou = False
             End Try
@@ -283,8 +291,12 @@ Partial Public Class frmTransferencias
 
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
-                ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                processou = ws.excluir_transferencia_servidor(wn_wregcliente, drx("codigo"))
+                Try
+                    ws.Endpoint.Address = New EndpointAddress(wc_cnWeb)
+                    processou = ws.excluir_transferencia_servidor(wn_wregcliente, drx("codigo"))
+                Finally
+                    ws.Abort()
+                End Try
             Catch ex As Exception
                 processou = False
             End Try
