@@ -74,8 +74,12 @@ Public Class frmVT_Usar
         Else
             Try
                 Dim web As New webLordaNor.ServiceNVSoapClient
-                web.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                tbVale = web.consultar_um_vale_troca(wn_wregcliente, wn_numero)
+                Try
+                    web.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                    tbVale = web.consultar_um_vale_troca(wn_wregcliente, wn_numero)
+                Finally
+                    web.Abort()
+                End Try
             Catch ex As Exception
                 wl_acesso = False
             End Try
@@ -281,8 +285,12 @@ Public Class frmVT_Usar
             Else
                 Try
                     Dim web As New webLordaNor.ServiceNVSoapClient
-                    web.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    tb = web.frmValeTroca_Usar(wn_wregcliente, stLoja.codigo, stUsuario.codigo, wn_valorsaldo, wc_nomecliente, wc_cpfcliente, calValor.Value, wn_codigovt)
+                    Try
+                        web.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                        tb = web.frmValeTroca_Usar(wn_wregcliente, stLoja.codigo, stUsuario.codigo, wn_valorsaldo, wc_nomecliente, wc_cpfcliente, calValor.Value, wn_codigovt)
+                    Finally
+                        web.Abort()
+                    End Try
                 Catch ex As Exception
                     erro_comum(Err.Description)
                     wl_oper = False
