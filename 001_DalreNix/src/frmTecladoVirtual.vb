@@ -80,22 +80,8 @@ Public Class frmTecladoVirtual
         If VariaveisPublicas.stLoja.usarteclado = 1 Then
             Select Case e.KeyCode
                 Case Keys.F2
-                    If VariaveisPublicas.stLoja.tiposenha = "V" Then
-                        If Not confirma_virtual() Then Exit Sub
-                    Else
-                        If Not confirma_direta() Then Exit Sub
-                    End If
-                    If LookUpEdit1.Text = "VELMEREX" And VariaveisPublicas.wn_registrocliente <= 2999999 And VariaveisPublicas.stLoja.computador <> "LORDANORSIS" Then
-                        wl_contrasenha = False
-                        Call frmSenhaVelmerex.ShowDialog()
-                        If wl_contrasenha Then
-                            VariaveisPublicas.stUsuario.confirma = True
-                            Me.Dispose()
-                        End If
-                    Else
-                        VariaveisPublicas.stUsuario.confirma = True
-                        Me.Dispose()
-                    End If
+                    ' The same steps as Confirma, the VELMEREX counter-password included.
+                    cmdConfirma_Click(sender, e)
                 Case Keys.F3
                     VariaveisPublicas.stUsuario.confirma = False
                     Me.Dispose()
