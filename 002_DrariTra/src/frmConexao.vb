@@ -199,12 +199,11 @@ Public Class frmConexao
         Try
             vn_registro = CInt(txtRegistro.Text)
             exibir_aguardando()
-            Dim webADM2 As webAdmLordaNor.AdmServiceNVSoapClient = webADM
-            webADM2.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebVelmerex)
+            webADM.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWebVelmerex)
             ' The service receives the registration number offset by 1357924, e.g. 1234567 is sent
             ' as 2592491.
-            testar_conexao_web = webADM2.testar_conexao_cliente(vn_registro + 1357924)
-            webADM2.Close()
+            testar_conexao_web = webADM.testar_conexao_cliente(vn_registro + 1357924)
+            webADM.Close()
             fechar_aguardando()
         Catch ex As Exception
             webADM.Abort()
