@@ -166,21 +166,21 @@ Public Class frmConexao
             wlconexao = wlconexao & "," & txtPorta.Text
         End If
 
-        Dim cm As New SqlConnection
-        cm.ConnectionString = wlconexao
+        Dim cn As New SqlConnection
+        cn.ConnectionString = wlconexao
 
         Try
             exibir_aguardando()
-            cm.Open()
-            cm.Close()
+            cn.Open()
+            cn.Close()
             fechar_aguardando()
             ' The tested string is kept only when the connection opened.
             wc_cnDireta = wlconexao
             Return True
 
         Catch ex As Exception
-            If cm.State = ConnectionState.Open Then
-                cm.Close()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
             End If
             fechar_aguardando()
             Return False
