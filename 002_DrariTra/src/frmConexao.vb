@@ -156,18 +156,18 @@ Public Class frmConexao
     Function testar_conexao_direta() As Boolean
         ' Builds the string from the form, e.g. registration 1234567, server "srv" and port 1433
         ' give Initial Catalog=DB1234567 and Data Source=srv,1433.
-        Dim wlconexao = "User ID=" + txtUsuario.Text + ";" +
+        Dim wc_conexao = "User ID=" + txtUsuario.Text + ";" +
         "PWD=" + txtSenha.Text + ";" +
         "Initial Catalog=DB" + txtRegistro.Text + ";" +
         "Connect Timeout=10;" +
         "Data Source=" + txtServidor.Text
 
         If txtPorta.Text <> "" Then
-            wlconexao = wlconexao & "," & txtPorta.Text
+            wc_conexao = wc_conexao & "," & txtPorta.Text
         End If
 
         Dim cn As New SqlConnection
-        cn.ConnectionString = wlconexao
+        cn.ConnectionString = wc_conexao
 
         Try
             exibir_aguardando()
@@ -175,7 +175,7 @@ Public Class frmConexao
             cn.Close()
             fechar_aguardando()
             ' The tested string is kept only when the connection opened.
-            wc_cnDireta = wlconexao
+            wc_cnDireta = wc_conexao
             Return True
 
         Catch ex As Exception
