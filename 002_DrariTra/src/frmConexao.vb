@@ -217,7 +217,7 @@ Public Class frmConexao
     ''' <summary>
     ''' Leaves without saving and without setting wl_confirma.
     ''' </summary>
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles cmdSair.Click
+    Private Sub cmdSair_Click(sender As Object, e As EventArgs) Handles cmdSair.Click
         Dispose()
     End Sub
 
