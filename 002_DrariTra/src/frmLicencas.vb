@@ -25,7 +25,7 @@ Public Class frmLicencas
     ''' Startup runs in order: read settings and connect, load local tables, offer store
     ''' initialization when controle is empty, then ask for login. Any failure disposes the form.
     ''' </summary>
-    Private Sub frmInicial_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLicencas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         VariaveisPublicas.wc_versao = "5.10"
         Dim wl_retorno As Boolean
 
