@@ -21,9 +21,7 @@ Module Rotinas
         Return wl_resultado
     End Function
     Public Function format_data(ByVal wd_data As Date) As String
-        Dim wc_resultado As String
-        wc_resultado = strzeron(wd_data.Day, 2) & "/" & strzeron(wd_data.Month, 2) & "/" & strzeron(wd_data.Year, 4)
-        Return wc_resultado
+        Return strzeron(wd_data.Day, 2) & "/" & strzeron(wd_data.Month, 2) & "/" & strzeron(wd_data.Year, 4)
     End Function
     Public Function so_numeros_dev(ByVal mye As KeyPressEventArgs, ByVal mytext As DevExpress.XtraEditors.TextEdit) As Boolean
 
