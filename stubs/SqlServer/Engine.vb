@@ -417,7 +417,7 @@ Class Session
         Return If(i < t.Count AndAlso t(i).K = "w"c, t(i).U, "")
     End Function
 
-    ' runs (or, with run False, skips) the statement at i; returns the index after it
+    ' runs (or, with go False, skips) the statement at i; returns the index after it
     Function Run(t As List(Of Tok), i As Integer, pars As Dictionary(Of String, Object()), c As Conn, go As Boolean) As Integer
         If t(i).T = ";" Then Return i + 1
         Dim u = W(t, i)
