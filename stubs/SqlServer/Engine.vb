@@ -684,7 +684,7 @@ Class Session
                 NonQuery("DELETE FROM " & tr.Sql(2, t.Count - 1), tr, pars)
                 c.Done(1, 0, 0)
             Case "begin", "commit", "rollback"
-                Dim id = TranId, err = Tran(If(u0 = "begin", "begin", u0))
+                Dim id = TranId, err = Tran(u0)
                 If err <> "" Then Throw New SqlErr(err, 3902)
                 If u0 = "begin" Then c.EnvBytes(8, BitConverter.GetBytes(TranId), {}) Else c.EnvBytes(If(u0 = "commit", 9, 10), {}, BitConverter.GetBytes(id))
                 c.Done(1, 0, 0)
