@@ -413,14 +413,14 @@ Class Session
         c.EndRequest(failed)
     End Sub
 
-    Shared Function W(t As List(Of Tok), i As Integer) As String
+    Shared Function WordAt(t As List(Of Tok), i As Integer) As String
         Return If(i < t.Count AndAlso t(i).K = "w"c, t(i).U, "")
     End Function
 
     ' runs (or, with go False, skips) the statement at i; returns the index after it
     Function Run(t As List(Of Tok), i As Integer, pars As Dictionary(Of String, Object()), c As Conn, go As Boolean) As Integer
         If t(i).T = ";" Then Return i + 1
-        Dim u = W(t, i)
+        Dim u = WordAt(t, i)
         If u = "if" Then
             Dim e = StmtEnd(t, i), cond = False
             If e >= t.Count Then Throw New SqlErr("Incorrect syntax near 'IF'.", 102)
@@ -430,12 +430,12 @@ Class Session
             End If
             Dim j = Run(t, e, pars, c, go AndAlso cond)
             While j < t.Count AndAlso t(j).T = ";" : j += 1 : End While
-            If W(t, j) = "else" Then j = Run(t, j + 1, pars, c, go AndAlso Not cond)
+            If WordAt(t, j) = "else" Then j = Run(t, j + 1, pars, c, go AndAlso Not cond)
             Return j
         End If
-        If u = "begin" AndAlso W(t, i + 1) <> "tran" AndAlso W(t, i + 1) <> "transaction" Then
+        If u = "begin" AndAlso WordAt(t, i + 1) <> "tran" AndAlso WordAt(t, i + 1) <> "transaction" Then
             Dim j = i + 1
-            While j < t.Count AndAlso W(t, j) <> "end"
+            While j < t.Count AndAlso WordAt(t, j) <> "end"
                 j = Run(t, j, pars, c, go)
             End While
             Return j + 1
@@ -446,8 +446,8 @@ Class Session
     End Function
 
     Shared Function StmtEnd(t As List(Of Tok), i As Integer) As Integer
-        Dim n = t.Count, first = W(t, i), d = 0, cs = 0, seenSet = False, seenSel = first = "select", seenVals = False
-        If first = "create" AndAlso {"procedure", "proc", "trigger", "view", "function"}.Contains(W(t, i + 1)) Then Return n
+        Dim n = t.Count, first = WordAt(t, i), d = 0, cs = 0, seenSet = False, seenSel = first = "select", seenVals = False
+        If first = "create" AndAlso {"procedure", "proc", "trigger", "view", "function"}.Contains(WordAt(t, i + 1)) Then Return n
         For k = i + 1 To n - 1
             Dim tk = t(k), u = tk.U
             If tk.T = "(" Then d += 1
@@ -477,7 +477,7 @@ Class Session
                 Case "create", "if", "begin", "declare", "exec", "execute", "use", "truncate", "print", "return", "commit", "rollback", "while"
                     Return k
                 Case "alter", "drop"
-                    If {"table", "index", "procedure", "proc", "view", "database", "trigger", "function"}.Contains(W(t, k + 1)) Then Return k
+                    If {"table", "index", "procedure", "proc", "view", "database", "trigger", "function"}.Contains(WordAt(t, k + 1)) Then Return k
             End Select
         Next
         Return n
@@ -578,11 +578,11 @@ Class Session
     End Function
 
     Sub Simple(t As List(Of Tok), pars As Dictionary(Of String, Object()), c As Conn)
-        Dim tr = NewTr(t, pars), u0 = W(t, 0), u1 = W(t, 1)
+        Dim tr = NewTr(t, pars), u0 = WordAt(t, 0), u1 = WordAt(t, 1)
         Select Case u0
             Case "select", "with"
                 Dim into = tr.Find(1, t.Count - 1, "into", "from")
-                If into > 0 AndAlso W(t, into) = "into" Then
+                If into > 0 AndAlso WordAt(t, into) = "into" Then
                     SelectInto(tr, into, pars, c)
                 Else
                     Send(Query(tr.Sql(), tr, pars), c)
@@ -592,15 +592,15 @@ Class Session
                 c.Done(&H11, If(u0 = "insert", &HC3, If(u0 = "update", &HC5, &HC4)), NonQuery(tr.Sql(), tr, pars))
             Case "create"
                 Dim k = 1
-                While {"unique", "clustered", "nonclustered"}.Contains(W(t, k)) : k += 1 : End While
-                Select Case W(t, k)
+                While {"unique", "clustered", "nonclustered"}.Contains(WordAt(t, k)) : k += 1 : End While
+                Select Case WordAt(t, k)
                     Case "table" : NonQuery(tr.CreateTable(), tr, pars)
                     Case "database" : CreateDb(t(2).U)
                     Case "index"
                         Dim o = tr.Find(k, t.Count - 1, "on"), p = o + 1
                         While p < t.Count AndAlso tr.Skip(p) : p += 1 : End While
                         If o < 0 OrElse p + 1 >= t.Count OrElse t(p + 1).T <> "(" Then Throw New SqlErr("Incorrect syntax near 'INDEX'.", 102)
-                        Exec("CREATE " & If(k > 1 AndAlso W(t, 1) = "unique", "UNIQUE ", "") & "INDEX [" & t(p).U & "__" & t(k + 1).U & "] ON " & tr.Sql(p, tr.M(p + 1)))
+                        Exec("CREATE " & If(k > 1 AndAlso WordAt(t, 1) = "unique", "UNIQUE ", "") & "INDEX [" & t(p).U & "__" & t(k + 1).U & "] ON " & tr.Sql(p, tr.M(p + 1)))
                     Case "procedure", "proc" : Proc(tr, False)
                     Case "view" : NonQuery(tr.Sql(), tr, pars)
                     Case Else : Throw New SqlErr("Incorrect syntax near '" & t(k).T & "'.", 102)
@@ -621,7 +621,7 @@ Class Session
                 Select Case u1
                     Case "table", "view" : NonQuery(tr.Sql(), tr, pars)
                     Case "index"
-                        If t.Count > 4 AndAlso t(3).T = "." Then Exec("DROP INDEX [" & t(2).U & "__" & t(4).U & "]") Else Exec("DROP INDEX [" & W(t, 4) & "__" & t(2).U & "]")
+                        If t.Count > 4 AndAlso t(3).T = "." Then Exec("DROP INDEX [" & t(2).U & "__" & t(4).U & "]") Else Exec("DROP INDEX [" & WordAt(t, 4) & "__" & t(2).U & "]")
                     Case "procedure", "proc"
                         Dim nm = t.Last().U
                         If Not Schema().ContainsKey("__procs") OrElse CLng(Scalar("SELECT count(*) FROM __procs WHERE name=@p0", nm)) = 0 Then Throw New SqlErr("Cannot drop the procedure '" & nm & "', because it does not exist.", 3701)
@@ -728,7 +728,7 @@ Class Session
         While k < t.Count AndAlso tr.Skip(k) : k += 1 : End While
         Dim tb = t(k).U, nm = t(k).T
         If Not Schema().ContainsKey(tb) Then Throw New SqlErr("Cannot find the object """ & nm & """ because it does not exist or you do not have permissions.", 4902)
-        Dim act = W(t, k + 1), last = t.Count - 1
+        Dim act = WordAt(t, k + 1), last = t.Count - 1
         If act = "add" Then
             For Each it In tr.Split(k + 2, last)
                 Dim a = it(0)
@@ -748,11 +748,11 @@ Class Session
                 End If
             Next
         ElseIf act = "drop" Then
-            If W(t, k + 2) = "constraint" Then Return
-            For Each it In tr.Split(If(W(t, k + 2) = "column", k + 3, k + 2), last)
+            If WordAt(t, k + 2) = "constraint" Then Return
+            For Each it In tr.Split(If(WordAt(t, k + 2) = "column", k + 3, k + 2), last)
                 Exec("ALTER TABLE " & nm & " DROP COLUMN " & t(it(0)).T)
             Next
-        ElseIf act = "alter" AndAlso W(t, k + 2) = "column" Then
+        ElseIf act = "alter" AndAlso WordAt(t, k + 2) = "column" Then
             Dim e = k + 4
             If e + 1 <= last AndAlso t(e + 1).T = "(" Then e = tr.M(e + 1)
             SetCol(tb, t(k + 3).U, tr.Txt(k + 4, e).ToLowerInvariant(), Nothing, tr.IsWord(last, "null") AndAlso tr.IsWord(last - 1, "not"))
