@@ -414,7 +414,7 @@ Class Tr
         Return Nothing
     End Function
 
-    Shared Function Hi(a As TType, b As TType) As TType
+    Shared Function Higher(a As TType, b As TType) As TType
         If a Is Nothing Then Return b
         If b Is Nothing Then Return a
         Return If(b.Rank() > a.Rank(), b, a)
@@ -448,7 +448,7 @@ Class Tr
                 If r IsNot Nothing AndAlso r.N = "decimal" AndAlso ts(k).N = "decimal" Then
                     r = New TType("decimal", 38, Math.Min(12, If(ops(k - 1) = "*", r.S + ts(k).S, If(ops(k - 1) = "/", Math.Max(6, r.S + ts(k).L + 1), Math.Max(r.S, ts(k).S)))))
                 Else
-                    r = Hi(r, ts(k))
+                    r = Higher(r, ts(k))
                     If r.N = "decimal" AndAlso k > 0 AndAlso ops(k - 1) = "/" Then r = New TType("decimal", 38, Math.Max(6, r.S))
                 End If
             Next
@@ -486,7 +486,7 @@ Class Tr
                 ElseIf IsWord(k, "then", "else") Then
                     Dim e = k + 1
                     While e < b AndAlso Not IsWord(e, "when", "else") : e = If(M(e) > e, M(e), e) + 1 : End While
-                    r = Hi(r, TypeOf_(k + 1, e - 1))
+                    r = Higher(r, TypeOf_(k + 1, e - 1))
                     k = e - 1
                 End If
                 k += 1
@@ -507,7 +507,7 @@ Class Tr
                     Return If(a0, If(ar.Count > 1, TypeOf_(ar(1)(0), ar(1)(1)), Nothing))
                 Case "iif"
                     If ar.Count < 3 Then Return Nothing
-                    Return Hi(TypeOf_(ar(1)(0), ar(1)(1)), TypeOf_(ar(2)(0), ar(2)(1)))
+                    Return Higher(TypeOf_(ar(1)(0), ar(1)(1)), TypeOf_(ar(2)(0), ar(2)(1)))
                 Case "cast"
                     Dim x = Find(a + 2, b - 1, "as")
                     Return If(x < 0, Nothing, TType.Parse(Txt(x + 1, b - 1)))
