@@ -392,8 +392,8 @@ Class Session
         Return d
     End Function
 
-    Function NewTr(t As List(Of Tok), pars As Dictionary(Of String, Object())) As Tr
-        Return New Tr(t, Schema(), pars) With {.DbName = Db}
+    Function Translate(t As List(Of Tok), pars As Dictionary(Of String, Object())) As Translation
+        Return New Translation(t, Schema(), pars) With {.DbName = Db}
     End Function
 
     Sub Execute(sql As String, pars As Dictionary(Of String, Object()), c As Conn)
@@ -425,7 +425,7 @@ Class Session
             Dim e = StmtEnd(t, i), cond = False
             If e >= t.Count Then Throw New SqlErr("Incorrect syntax near 'IF'.", 102)
             If go Then
-                Dim tr = NewTr(t.GetRange(i + 1, e - i - 1), pars)
+                Dim tr = Translate(t.GetRange(i + 1, e - i - 1), pars)
                 cond = CLng(Query("SELECT CASE WHEN " & tr.Sql() & " THEN 1 ELSE 0 END", tr, pars).Rows(0)(0)) = 1
             End If
             Dim j = Run(t, e, pars, c, go AndAlso cond)
@@ -483,7 +483,7 @@ Class Session
         Return n
     End Function
 
-    Function Cmd(sql As String, tr As Tr, pars As Dictionary(Of String, Object())) As SqliteCommand
+    Function Cmd(sql As String, tr As Translation, pars As Dictionary(Of String, Object())) As SqliteCommand
         Dim cm = Cn().CreateCommand()
         cm.CommandText = sql
         cm.CommandTimeout = 30
@@ -504,7 +504,7 @@ Class Session
     End Sub
 
     ' runs a query and converts its rows to the T-SQL types: declared column type, else the expression's type, else one read from the values
-    Function Query(sql As String, tr As Tr, pars As Dictionary(Of String, Object())) As Rs
+    Function Query(sql As String, tr As Translation, pars As Dictionary(Of String, Object())) As Rs
         Dim rs As New Rs, decl As String()
         Using cm = Cmd(sql, tr, pars), r = cm.ExecuteReader()
             Dim n = r.FieldCount
@@ -568,7 +568,7 @@ Class Session
         c.Done(&H11, &HC1, rs.Rows.Count)
     End Sub
 
-    Function NonQuery(sql As String, tr As Tr, pars As Dictionary(Of String, Object())) As Integer
+    Function NonQuery(sql As String, tr As Translation, pars As Dictionary(Of String, Object())) As Integer
         If Trace Then Console.Error.WriteLine("exec: " & sql)
         Using cm = Cmd(sql, tr, pars)
             Dim n = cm.ExecuteNonQuery()
@@ -578,7 +578,7 @@ Class Session
     End Function
 
     Sub Simple(t As List(Of Tok), pars As Dictionary(Of String, Object()), c As Conn)
-        Dim tr = NewTr(t, pars), u0 = WordAt(t, 0), u1 = WordAt(t, 1)
+        Dim tr = Translate(t, pars), u0 = WordAt(t, 0), u1 = WordAt(t, 1)
         Select Case u0
             Case "select", "with"
                 Dim into = tr.Find(1, t.Count - 1, "into", "from")
@@ -646,7 +646,7 @@ Class Session
                 Dim q As List(Of Tok), np = pars, i = 0
                 If t(1).T = "(" Then
                     ' EXEC ('text') runs the text the expression gives.
-                    Dim tx = NewTr(t.GetRange(2, t.Count - 3), pars)
+                    Dim tx = Translate(t.GetRange(2, t.Count - 3), pars)
                     q = Lex(CStr(Query("SELECT " & tx.Sql(), tx, pars).Rows(0)(0)))
                 Else
                     ' EXEC name args: the stored body runs with the procedure's parameters bound in order.
@@ -656,10 +656,10 @@ Class Session
                     If body Is Nothing Then Throw New SqlErr("Could not find stored procedure '" & t(k).T & "'.", 2812)
                     q = Lex(CStr(body))
                     i = q.FindIndex(Function(x) x.U = "as") + 1
-                    Dim ps = q.Take(i).Where(Function(x) x.K = "p"c).ToList(), a = NewTr(t.GetRange(k + 1, t.Count - k - 1), pars)
+                    Dim ps = q.Take(i).Where(Function(x) x.K = "p"c).ToList(), a = Translate(t.GetRange(k + 1, t.Count - k - 1), pars)
                     np = New Dictionary(Of String, Object())(StringComparer.OrdinalIgnoreCase)
                     For Each it In If(a.T.Count = 0, New List(Of Integer()), a.Split(0, a.T.Count - 1)).Select(Function(r, j) {r(0), r(1), j})
-                        Dim v = NewTr(a.T.GetRange(it(0), it(1) - it(0) + 1), pars)
+                        Dim v = Translate(a.T.GetRange(it(0), it(1) - it(0) + 1), pars)
                         np(ps(it(2)).U) = {Query("SELECT " & v.Sql(), v, pars).Rows(0)(0), q(q.IndexOf(ps(it(2))) + 1).U}
                     Next
                 End If
@@ -693,7 +693,7 @@ Class Session
         End Select
     End Sub
 
-    Sub SelectInto(tr As Tr, into As Integer, pars As Dictionary(Of String, Object()), c As Conn)
+    Sub SelectInto(tr As Translation, into As Integer, pars As Dictionary(Of String, Object()), c As Conn)
         Dim nm = tr.T(into + 1).T
         tr.Skip(into) = True : tr.Skip(into + 1) = True
         Dim rs = Query(tr.Sql(), tr, pars)
@@ -713,7 +713,7 @@ Class Session
         End SyncLock
     End Sub
 
-    Sub Proc(tr As Tr, alter As Boolean)
+    Sub Proc(tr As Translation, alter As Boolean)
         Dim k = 2
         While k < tr.T.Count AndAlso tr.Skip(k) : k += 1 : End While
         Dim nm = tr.T(k).U, body = String.Join(" ", tr.T.Select(Function(x) x.T))
@@ -723,7 +723,7 @@ Class Session
         Exec("INSERT OR REPLACE INTO __procs VALUES (@p0, @p1)", nm, body)
     End Sub
 
-    Sub AlterTable(tr As Tr)
+    Sub AlterTable(tr As Translation)
         Dim t = tr.T, k = 2
         While k < t.Count AndAlso tr.Skip(k) : k += 1 : End While
         Dim tb = t(k).U, nm = t(k).T
@@ -764,7 +764,7 @@ Class Session
     ' changes a column's declared type or default in the table's stored CREATE TABLE text (SQLite keeps no other record of either)
     Sub SetCol(tb As String, col As String, ty As String, dflt As String, Optional notNull As Boolean = False)
         Dim sql = CStr(Scalar("SELECT sql FROM sqlite_master WHERE type='table' AND name=@p0 COLLATE NOCASE", tb))
-        Dim tr As New Tr(Lex(sql), New Dictionary(Of String, List(Of String())), Nothing)
+        Dim tr As New Translation(Lex(sql), New Dictionary(Of String, List(Of String())), Nothing)
         Dim t = tr.T, o = 0
         While t(o).T <> "(" : o += 1 : End While
         Dim parts As New List(Of String), found = False

@@ -124,7 +124,7 @@ Module Lexer
 End Module
 
 ' One statement's tokens, with the marks that turn them into SQLite text and the types of its expressions.
-Class Tr
+Class Translation
     Public T As List(Of Tok)
     Public M As Integer()
     Public Skip As Boolean(), Pre As String(), Post As String(), Rep As String(), Jmp As Integer()
