@@ -600,7 +600,7 @@ Class Session
                         Dim o = tr.Find(k, t.Count - 1, "on"), p = o + 1
                         While p < t.Count AndAlso tr.Skip(p) : p += 1 : End While
                         If o < 0 OrElse p + 1 >= t.Count OrElse t(p + 1).T <> "(" Then Throw New SqlErr("Incorrect syntax near 'INDEX'.", 102)
-                        Exec("CREATE " & If(k > 1 AndAlso WordAt(t, 1) = "unique", "UNIQUE ", "") & "INDEX [" & t(p).U & "__" & t(k + 1).U & "] ON " & tr.Sql(p, tr.M(p + 1)))
+                        Exec("CREATE " & If(k > 1 AndAlso WordAt(t, 1) = "unique", "UNIQUE ", "") & "INDEX [" & t(p).U & "__" & t(k + 1).U & "] ON " & tr.Sql(p, tr.Match(p + 1)))
                     Case "procedure", "proc" : Proc(tr, False)
                     Case "view" : NonQuery(tr.Sql(), tr, pars)
                     Case Else : Throw New SqlErr("Incorrect syntax near '" & t(k).T & "'.", 102)
@@ -754,7 +754,7 @@ Class Session
             Next
         ElseIf act = "alter" AndAlso WordAt(t, k + 2) = "column" Then
             Dim e = k + 4
-            If e + 1 <= last AndAlso t(e + 1).T = "(" Then e = tr.M(e + 1)
+            If e + 1 <= last AndAlso t(e + 1).T = "(" Then e = tr.Match(e + 1)
             SetCol(tb, t(k + 3).U, tr.Txt(k + 4, e).ToLowerInvariant(), Nothing, tr.IsWord(last, "null") AndAlso tr.IsWord(last - 1, "not"))
         Else
             Throw New SqlErr("Incorrect syntax near '" & If(k + 1 <= last, t(k + 1).T, nm) & "'.", 102)
@@ -768,7 +768,7 @@ Class Session
         Dim t = tr.T, o = 0
         While t(o).T <> "(" : o += 1 : End While
         Dim parts As New List(Of String), found = False
-        For Each d In tr.Split(o + 1, tr.M(o) - 1)
+        For Each d In tr.Split(o + 1, tr.Match(o) - 1)
             Dim raw = sql.Substring(t(d(0)).P, t(d(1)).E - t(d(0)).P)
             If t(d(0)).U = col.ToLowerInvariant() AndAlso (t(d(0)).K = "w"c OrElse t(d(0)).K = "q"c) Then
                 found = True
@@ -776,14 +776,14 @@ Class Session
                 Dim s = "", k = d(0) + 1
                 If k <= d(1) AndAlso t(k).U.StartsWith("t_") Then
                     Dim e = k
-                    If e + 1 <= d(1) AndAlso t(e + 1).T = "(" Then e = tr.M(e + 1)
+                    If e + 1 <= d(1) AndAlso t(e + 1).T = "(" Then e = tr.Match(e + 1)
                     s = If(ty IsNot Nothing, "t_" & ty.Replace("(max)", "_max"), sql.Substring(t(k).P, t(e).E - t(k).P))
                     k = e + 1
                 End If
                 While k <= d(1)
                     Dim u = t(k).U
                     If u = "default" AndAlso dflt IsNot Nothing Then
-                        k = If(t(k + 1).T = "(", tr.M(k + 1), k + 1)
+                        k = If(t(k + 1).T = "(", tr.Match(k + 1), k + 1)
                     ElseIf ty IsNot Nothing AndAlso (u = "collate" OrElse (u = "not" AndAlso tr.IsWord(k + 1, "null"))) Then
                         k += 1
                     ElseIf Not (ty IsNot Nothing AndAlso u = "null") Then

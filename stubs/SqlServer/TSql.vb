@@ -126,7 +126,7 @@ End Module
 ' One statement's tokens, with the marks that turn them into SQLite text and the types of its expressions.
 Class Translation
     Public T As List(Of Tok)
-    Public M As Integer()
+    Public Match As Integer()
     Public Skip As Boolean(), Pre As String(), Post As String(), Rep As String(), Jmp As Integer()
     ReadOnly Lim As New Dictionary(Of Integer, List(Of Integer()))
     Public Scope As New List(Of Object())
@@ -138,15 +138,15 @@ Class Translation
     Sub New(toks As List(Of Tok), sch As Dictionary(Of String, List(Of String())), pars As Dictionary(Of String, Object()))
         T = toks : Me.Sch = sch : Me.Pars = pars
         Dim n = T.Count
-        ReDim M(n - 1), Skip(n - 1), Pre(n - 1), Post(n - 1), Rep(n - 1), Jmp(n - 1)
+        ReDim Match(n - 1), Skip(n - 1), Pre(n - 1), Post(n - 1), Rep(n - 1), Jmp(n - 1)
         Dim st As New Stack(Of Integer)
         For i = 0 To n - 1
-            M(i) = -1
+            Match(i) = -1
             Dim u = T(i).U
             If T(i).T = "(" OrElse (T(i).K = "w"c AndAlso u = "case") Then
                 st.Push(i)
             ElseIf (T(i).T = ")" OrElse (T(i).K = "w"c AndAlso u = "end")) AndAlso st.Count > 0 AndAlso (T(st.Peek()).T = "(") = (T(i).T = ")") Then
-                M(i) = st.Peek() : M(st.Pop()) = i
+                Match(i) = st.Peek() : Match(st.Pop()) = i
             End If
         Next
         Dim lastKw = "", depth = 0
@@ -170,7 +170,7 @@ Class Translation
                     If j < n - 1 AndAlso T(j).U = "top" Then
                         Dim a = j + 1, b = j + 1
                         Jmp(j) = b
-                        If T(a).T = "(" Then Jmp(j) = M(a) : b = M(a) - 1 : a += 1
+                        If T(a).T = "(" Then Jmp(j) = Match(a) : b = Match(a) - 1 : a += 1
                         If IsWord(Jmp(j) + 1, "percent") Then Jmp(j) += 1
                         Dim e = i, d = 0
                         While e + 1 < n AndAlso Not (T(e + 1).T = ")" AndAlso d = 0) AndAlso T(e + 1).T <> ";"
@@ -207,8 +207,8 @@ Class Translation
                 Scope.Add({al, u, depth, True})
                 If al <> u Then Scope.Add({u, u, depth, False})
                 ' a table hint, with (updlock, holdlock), only locks: SQLite's one writer needs none
-                If nx = "with" AndAlso i + 2 < n AndAlso T(i + 2).T = "(" AndAlso M(i + 2) > 0 Then
-                    For k = i + 1 To M(i + 2) : Skip(k) = True : Next
+                If nx = "with" AndAlso i + 2 < n AndAlso T(i + 2).T = "(" AndAlso Match(i + 2) > 0 Then
+                    For k = i + 1 To Match(i + 2) : Skip(k) = True : Next
                 End If
             End If
         Next
@@ -270,8 +270,8 @@ Class Translation
     Function Split(a As Integer, b As Integer, Optional sep As String = ",") As List(Of Integer())
         Dim r As New List(Of Integer()), s = a, i = a
         While i <= b
-            If M(i) > i Then
-                i = M(i)
+            If Match(i) > i Then
+                i = Match(i)
             ElseIf T(i).T = sep OrElse (T(i).K = "w"c AndAlso T(i).U = sep) Then
                 r.Add({s, i - 1}) : s = i + 1
             End If
@@ -284,7 +284,7 @@ Class Translation
     Function Find(a As Integer, b As Integer, ParamArray w As String()) As Integer
         Dim i = a
         While i <= b
-            If M(i) > i Then i = M(i) Else If T(i).K = "w"c AndAlso w.Contains(T(i).U) Then Return i
+            If Match(i) > i Then i = Match(i) Else If T(i).K = "w"c AndAlso w.Contains(T(i).U) Then Return i
             i += 1
         End While
         Return -1
@@ -312,8 +312,8 @@ Class Translation
             ElseIf Not Skip(i) Then
                 txt = tk.T
                 If tk.K = "p"c Then txt = If(tk.U = "@@identity", "last_insert_rowid()", tk.U)
-                If tk.K = "w"c AndAlso i + 1 <= b AndAlso T(i + 1).T = "(" AndAlso M(i + 1) > 0 Then
-                    Dim e = M(i + 1), ar = Split(i + 2, e - 1), f = Fn(tk.U, ar, i + 1)
+                If tk.K = "w"c AndAlso i + 1 <= b AndAlso T(i + 1).T = "(" AndAlso Match(i + 1) > 0 Then
+                    Dim e = Match(i + 1), ar = Split(i + 2, e - 1), f = Fn(tk.U, ar, i + 1)
                     If f IsNot Nothing Then txt = f : last = e
                 ElseIf tk.K = "w"c AndAlso (tk.U = "current_timestamp" OrElse tk.U = "getdate") Then
                     txt = NowSql
@@ -374,8 +374,8 @@ Class Translation
     ' the operand that ends at i (start index) or starts at i (end index)
     Function OpStart(i As Integer) As Integer
         If i < 0 Then Return 0
-        If M(i) >= 0 AndAlso M(i) < i Then
-            i = M(i)
+        If Match(i) >= 0 AndAlso Match(i) < i Then
+            i = Match(i)
             If T(i).T = "(" AndAlso i > 0 AndAlso T(i - 1).K = "w"c AndAlso (Not Kw.Contains(T(i - 1).U) OrElse IsWord(i - 1, "left", "right")) Then i -= 1
             Return i
         End If
@@ -386,8 +386,8 @@ Class Translation
     Function OpEnd(i As Integer) As Integer
         If i >= T.Count Then Return T.Count - 1
         If T(i).T = "-" OrElse T(i).T = "+" Then i += 1
-        If i + 1 < T.Count AndAlso T(i + 1).T = "(" AndAlso T(i).K = "w"c AndAlso M(i + 1) > 0 Then Return M(i + 1)
-        If M(i) > i Then Return M(i)
+        If i + 1 < T.Count AndAlso T(i + 1).T = "(" AndAlso T(i).K = "w"c AndAlso Match(i + 1) > 0 Then Return Match(i + 1)
+        If Match(i) > i Then Return Match(i)
         While i + 2 < T.Count AndAlso T(i + 1).T = "." : i += 2 : End While
         Return i
     End Function
@@ -423,14 +423,14 @@ Class Translation
     ' the T-SQL type of the expression in tokens a..b, Nothing when unknown
     Function TypeOf_(a As Integer, b As Integer) As TType
         If a > b OrElse a < 0 OrElse b >= T.Count Then Return Nothing
-        While T(a).T = "(" AndAlso M(a) = b
+        While T(a).T = "(" AndAlso Match(a) = b
             a += 1 : b -= 1
             If IsWord(a, "select") Then Return SelType(a, 0)
         End While
         Dim parts As New List(Of Integer()), ops As New List(Of String), s = a, i = a
         While i <= b
-            If M(i) > i Then
-                i = M(i)
+            If Match(i) > i Then
+                i = Match(i)
             ElseIf i > s AndAlso {"+", "-", "*", "/", "%", "||"}.Contains(T(i).T) AndAlso Not (T(i - 1).K = "o"c AndAlso T(i - 1).T <> ")") Then
                 parts.Add({s, i - 1}) : ops.Add(T(i).T) : s = i + 1
             End If
@@ -478,14 +478,14 @@ Class Translation
             Return Nothing
         End If
         If (tk.K = "w"c OrElse tk.K = "q"c) AndAlso b = a + 2 AndAlso T(a + 1).T = "." Then Return ColType(tk.U, T(b).U)
-        If tk.K = "w"c AndAlso tk.U = "case" AndAlso M(a) = b Then
+        If tk.K = "w"c AndAlso tk.U = "case" AndAlso Match(a) = b Then
             Dim r As TType = Nothing, k = a + 1
             While k < b
-                If M(k) > k Then
-                    k = M(k)
+                If Match(k) > k Then
+                    k = Match(k)
                 ElseIf IsWord(k, "then", "else") Then
                     Dim e = k + 1
-                    While e < b AndAlso Not IsWord(e, "when", "else") : e = If(M(e) > e, M(e), e) + 1 : End While
+                    While e < b AndAlso Not IsWord(e, "when", "else") : e = If(Match(e) > e, Match(e), e) + 1 : End While
                     r = Higher(r, TypeOf_(k + 1, e - 1))
                     k = e - 1
                 End If
@@ -493,7 +493,7 @@ Class Translation
             End While
             Return r
         End If
-        If tk.K = "w"c AndAlso T(a + 1).T = "(" AndAlso M(a + 1) = b Then
+        If tk.K = "w"c AndAlso T(a + 1).T = "(" AndAlso Match(a + 1) = b Then
             Dim ar = Split(a + 2, b - 1), a0 = TypeOf_(ar(0)(0), ar(0)(1))
             Select Case tk.U
                 Case "count", "year", "month", "day", "datepart", "len", "charindex", "datediff" : Return New TType("int")
@@ -524,7 +524,7 @@ Class Translation
             Return Nothing
         End If
         If tk.K = "w"c AndAlso b > a AndAlso IsWord(a + 1, "over") Then Return TypeOf_(a, a + 2)
-        If tk.K = "w"c AndAlso T(a + 1).T = "(" AndAlso M(a + 1) < b AndAlso IsWord(M(a + 1) + 1, "over") Then Return TypeOf_(a, M(a + 1))
+        If tk.K = "w"c AndAlso T(a + 1).T = "(" AndAlso Match(a + 1) < b AndAlso IsWord(Match(a + 1) + 1, "over") Then Return TypeOf_(a, Match(a + 1))
         Return Nothing
     End Function
 
@@ -533,8 +533,8 @@ Class Translation
         Dim a = s + 1
         While a < T.Count AndAlso (Jmp(a) > 0 OrElse IsWord(a, "distinct", "all")) : a = Math.Max(a, Jmp(a)) + 1 : End While
         Dim b = a
-        While b < T.Count AndAlso Not (T(b).T = ")" AndAlso M(b) < a) AndAlso Not IsWord(b, "from", "into", "union", "where", "group", "order", "having", "except", "intersect") AndAlso T(b).T <> ";"
-            b = If(M(b) > b, M(b), b) + 1
+        While b < T.Count AndAlso Not (T(b).T = ")" AndAlso Match(b) < a) AndAlso Not IsWord(b, "from", "into", "union", "where", "group", "order", "having", "except", "intersect") AndAlso T(b).T <> ";"
+            b = If(Match(b) > b, Match(b), b) + 1
         End While
         Return If(b > a, Split(a, b - 1), New List(Of Integer()))
     End Function
@@ -597,8 +597,8 @@ Class Translation
             If Not Sch.ContainsKey(tb) Then Return
             i += 1
             If T(i).T = "(" AndAlso Not IsWord(i + 1, "select") Then
-                For Each c In Split(i + 1, M(i) - 1) : cols.Add(T(c(0)).U) : Next
-                i = M(i) + 1
+                For Each c In Split(i + 1, Match(i) - 1) : cols.Add(T(c(0)).U) : Next
+                i = Match(i) + 1
             Else
                 cols = Sch(tb).Where(Function(c) c(1) <> "INTEGER").Select(Function(c) c(0)).ToList()
                 Pre(i) = "(" & String.Join(",", cols.Select(Function(c) "[" & c & "]")) & ")"
@@ -606,9 +606,9 @@ Class Translation
             Dim rows As New List(Of List(Of Integer()))
             If IsWord(i, "values") Then
                 i += 1
-                While i < T.Count AndAlso T(i).T = "(" AndAlso M(i) > i
-                    rows.Add(Split(i + 1, M(i) - 1))
-                    i = M(i) + 1
+                While i < T.Count AndAlso T(i).T = "(" AndAlso Match(i) > i
+                    rows.Add(Split(i + 1, Match(i) - 1))
+                    i = Match(i) + 1
                     If i < T.Count AndAlso T(i).T = "," Then i += 1
                 End While
             ElseIf IsWord(i, "select") Then
@@ -636,13 +636,13 @@ Class Translation
     Function ColDef(a As Integer, b As Integer, tablePk As Boolean, keepDefault As Boolean, ByRef dflt As String) As String
         Dim k = a + 1, ty = If(k <= b, T(k).U, "")
         k += 1
-        If k <= b AndAlso T(k).T = "(" Then ty &= Txt(k, M(k)).ToLowerInvariant() : k = M(k) + 1
+        If k <= b AndAlso T(k).T = "(" Then ty &= Txt(k, Match(k)).ToLowerInvariant() : k = Match(k) + 1
         Dim tt = TType.Parse(ty), ident = False, pk = False, notNull = False, rest As New StringBuilder
         While k <= b
             Dim u = T(k).U, e = k
             If u = "identity" Then
                 ident = True
-                If k < b AndAlso T(k + 1).T = "(" Then e = M(k + 1)
+                If k < b AndAlso T(k + 1).T = "(" Then e = Match(k + 1)
             ElseIf u = "primary" Then
                 pk = True : e = k + 1
             ElseIf u = "collate" OrElse u = "constraint" Then
@@ -669,14 +669,14 @@ Class Translation
         Dim o = 3
         While o < T.Count AndAlso T(o).T <> "(" : o += 1 : End While
         If o >= T.Count Then Throw New SqlErr("Incorrect syntax near the table name.")
-        Dim defs = Split(o + 1, M(o) - 1).Where(Function(d) d(0) <= d(1)).ToList()
+        Dim defs = Split(o + 1, Match(o) - 1).Where(Function(d) d(0) <= d(1)).ToList()
         Dim pkDef = defs.FirstOrDefault(Function(d) IsWord(d(0), "primary") OrElse (IsWord(d(0), "constraint") AndAlso IsWord(d(0) + 2, "primary")))
         Dim tablePk = pkDef IsNot Nothing
         If tablePk Then
             Dim p = pkDef(0)
             While T(p).T <> "(" : p += 1 : End While
             Dim c = T(p + 1).U
-            If (M(p) = p + 2 OrElse (M(p) = p + 3 AndAlso IsWord(p + 2, "asc", "desc"))) AndAlso defs.Any(Function(d) T(d(0)).U = c AndAlso Find(d(0), d(1), "identity") > 0) Then defs.Remove(pkDef) : tablePk = False
+            If (Match(p) = p + 2 OrElse (Match(p) = p + 3 AndAlso IsWord(p + 2, "asc", "desc"))) AndAlso defs.Any(Function(d) T(d(0)).U = c AndAlso Find(d(0), d(1), "identity") > 0) Then defs.Remove(pkDef) : tablePk = False
         End If
         Dim r As New List(Of String)
         For Each d In defs
