@@ -46,8 +46,8 @@ End Module
 
 Class Conn
     ReadOnly cl As TcpClient, ns As NetworkStream
-    ReadOnly o As New MemoryStream
-    ReadOnly w As New BinaryWriter(o, Encoding.Unicode)
+    ReadOnly reply As New MemoryStream
+    ReadOnly w As New BinaryWriter(reply, Encoding.Unicode)
     Dim pkt As Integer = 4096
     Public Ses As Session
     Public InProc As Boolean
@@ -77,7 +77,7 @@ Class Conn
                         Case 6 : Done(&H20, 0, 0, &HFD)
                     End Select
                 Catch ex As Exception When Not TypeOf ex Is IOException
-                    o.SetLength(0)
+                    reply.SetLength(0)
                     ErrorTok(50000, ex.Message, 16)
                     Done(2, 0, 0, &HFD)
                 End Try
@@ -115,7 +115,7 @@ Class Conn
     End Function
 
     Sub Flush()
-        Dim d = o.ToArray(), p = 0, id = 1
+        Dim d = reply.ToArray(), p = 0, id = 1
         Do
             Dim n = Math.Min(pkt - 8, d.Length - p), last = p + n >= d.Length
             Dim h As Byte() = {4, CByte(If(last, 1, 0)), CByte((n + 8) >> 8), CByte((n + 8) And 255), 0, 0, CByte(id And 255), 0}
@@ -123,7 +123,7 @@ Class Conn
             ns.Write(d, p, n)
             p += n : id += 1
         Loop Until p >= d.Length
-        o.SetLength(0)
+        reply.SetLength(0)
     End Sub
 
     Sub PreLogin()
