@@ -48,7 +48,7 @@ Class Conn
     ReadOnly cl As TcpClient, ns As NetworkStream
     ReadOnly reply As New MemoryStream
     ReadOnly w As New BinaryWriter(reply, Encoding.Unicode)
-    Dim pkt As Integer = 4096
+    Dim packetSize As Integer = 4096
     Public Ses As Session
     Public InProc As Boolean
 
@@ -117,7 +117,7 @@ Class Conn
     Sub Flush()
         Dim d = reply.ToArray(), p = 0, id = 1
         Do
-            Dim n = Math.Min(pkt - 8, d.Length - p), last = p + n >= d.Length
+            Dim n = Math.Min(packetSize - 8, d.Length - p), last = p + n >= d.Length
             Dim h As Byte() = {4, CByte(If(last, 1, 0)), CByte((n + 8) >> 8), CByte((n + 8) And 255), 0, 0, CByte(id And 255), 0}
             ns.Write(h, 0, 8)
             ns.Write(d, p, n)
@@ -144,7 +144,7 @@ Class Conn
 
     Sub Login(r As BinaryReader)
         Dim m = CType(r.BaseStream, MemoryStream).ToArray()
-        pkt = Math.Max(512, Math.Min(32767, BitConverter.ToInt32(m, 8)))
+        packetSize = Math.Max(512, Math.Min(32767, BitConverter.ToInt32(m, 8)))
         Dim db = LStr(m, 68)
         If db = "" Then db = "master"
         ' The password comes with each byte's halves swapped and XORed with A5; only sa with the password given logs in.
@@ -171,7 +171,7 @@ Class Conn
         Dim prog = "Microsoft SQL Server"
         w.Write(CShort(10 + prog.Length * 2)) : w.Write(CByte(1))
         w.Write(New Byte() {&H74, 0, 0, 4}) : BStr(prog) : w.Write(New Byte() {15, 0, 7, 208})
-        EnvChange(4, pkt.ToString(), "4096")
+        EnvChange(4, packetSize.ToString(), "4096")
         Done(0, 0, 0, &HFD)
     End Sub
 
