@@ -73,7 +73,7 @@ Class Conn
                             InProc = False
                             Ses.Execute(Encoding.Unicode.GetString(m, CInt(r.BaseStream.Position), m.Length - CInt(r.BaseStream.Position)), Nothing, Me)
                         Case 3 : Rpc(r)
-                        Case &HE : Tm(r)
+                        Case &HE : TransactionManager(r)
                         Case 6 : Done(&H20, 0, 0, &HFD)
                     End Select
                 Catch ex As Exception When Not TypeOf ex Is IOException
@@ -202,7 +202,7 @@ Class Conn
         End If
     End Sub
 
-    Sub Tm(r As BinaryReader)
+    Sub TransactionManager(r As BinaryReader)
         SkipHeaders(r)
         Dim req = r.ReadUInt16(), err As String
         If req = 5 Then
