@@ -148,8 +148,8 @@ Class Conn
         Dim db = LStr(m, 68)
         If db = "" Then db = "master"
         ' The password comes with each byte's halves swapped and XORed with A5; only sa with the password given logs in.
-        Dim pw As Integer = BitConverter.ToUInt16(m, 44)
-        For i = pw To pw + BitConverter.ToUInt16(m, 46) * 2 - 1
+        Dim pwStart As Integer = BitConverter.ToUInt16(m, 44)
+        For i = pwStart To pwStart + BitConverter.ToUInt16(m, 46) * 2 - 1
             m(i) = CByte(((m(i) Xor &HA5) >> 4) Or ((m(i) Xor &HA5) << 4 And &HF0))
         Next
         If Not LStr(m, 40).Equals("sa", StringComparison.OrdinalIgnoreCase) OrElse LStr(m, 44) <> SenhaSa Then
