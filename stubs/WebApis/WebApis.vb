@@ -77,14 +77,14 @@ Module WebApis
         End If
         m = Regex.Match(p, "/api/v1/portadores/(\d+)$")
         If req.HttpMethod = "GET" AndAlso m.Success Then
-            Dim x = Portador(m.Groups(1).Value)
-            If x Is Nothing Then status = 404 : Return New JObject From {{"message", "Portador não encontrado."}}
-            Dim fechada = Valor(x, "faturaFechada"), futura = Valor(x, "faturaFutura"), devedor = fechada + futura + Valor(x, "")
-            Return New JObject From {{"id", x("id")}, {"nome", x("nome")}, {"cpf", Digitos(x("cpf"))}, {"email", x("email")}, {"numeroCartaoTruncado", x("panMascarado")},
-                {"statusCartao", x("statusCartao")}, {"melhorDiaCompra", x("melhorDiaCompra")}, {"valorLancamentosFuturos", Valor(x, "")},
-                {"faturaFechada", New JObject From {{"dataVencimento", x("faturaFechada")("dataVencimento")}, {"valorTotal", Texto(fechada)}}},
-                {"faturaFutura", New JObject From {{"dataVencimento", x("faturaFutura")("dataVencimento")}, {"valorTotal", futura}}},
-                {"extratoClienteResponse", New JObject From {{"limite", Texto(x("limite"))}, {"saldoDisponivel", Texto(x("limite") - devedor)},
+            Dim titular = Portador(m.Groups(1).Value)
+            If titular Is Nothing Then status = 404 : Return New JObject From {{"message", "Portador não encontrado."}}
+            Dim fechada = Valor(titular, "faturaFechada"), futura = Valor(titular, "faturaFutura"), devedor = fechada + futura + Valor(titular, "")
+            Return New JObject From {{"id", titular("id")}, {"nome", titular("nome")}, {"cpf", Digitos(titular("cpf"))}, {"email", titular("email")}, {"numeroCartaoTruncado", titular("panMascarado")},
+                {"statusCartao", titular("statusCartao")}, {"melhorDiaCompra", titular("melhorDiaCompra")}, {"valorLancamentosFuturos", Valor(titular, "")},
+                {"faturaFechada", New JObject From {{"dataVencimento", titular("faturaFechada")("dataVencimento")}, {"valorTotal", Texto(fechada)}}},
+                {"faturaFutura", New JObject From {{"dataVencimento", titular("faturaFutura")("dataVencimento")}, {"valorTotal", futura}}},
+                {"extratoClienteResponse", New JObject From {{"limite", Texto(titular("limite"))}, {"saldoDisponivel", Texto(titular("limite") - devedor)},
                     {"devedorTotal", Texto(devedor)}, {"valorFaturaFechada", Texto(fechada)}}}}
         End If
         If req.HttpMethod = "POST" AndAlso p.EndsWith("/api/v1/acheron/simulacao/compras") Then Return Simular(JObject.Parse(corpo), status)
@@ -94,11 +94,11 @@ Module WebApis
     ' Instalment plans of a purchase: interest-free, or at the monthly rate jurosMensal (%) when the administrator
     ' finances it (Price table); the first instalment falls due on the invoice that takes the purchase.
     Function Simular(j As JObject, ByRef status As Integer) As JToken
-        Dim x = Portador(j("cliente")), v As Decimal = j("valorCompra"), d = Date.ParseExact(j("dataVenda"), "yyyy-MM-dd", Inv)
-        Dim erro = If(x Is Nothing, "Cliente não encontrado.", If(v <= 0, "Valor da compra inválido.", If(v > x("limite") - Valor(x, "faturaFechada") - Valor(x, "faturaFutura") - Valor(x, ""), "Limite insuficiente.", "")))
+        Dim titular = Portador(j("cliente")), v As Decimal = j("valorCompra"), d = Date.ParseExact(j("dataVenda"), "yyyy-MM-dd", Inv)
+        Dim erro = If(titular Is Nothing, "Cliente não encontrado.", If(v <= 0, "Valor da compra inválido.", If(v > titular("limite") - Valor(titular, "faturaFechada") - Valor(titular, "faturaFutura") - Valor(titular, ""), "Limite insuficiente.", "")))
         If erro <> "" Then status = 422 : Return New JObject From {{"errorDetail", New JObject From {{"message", erro}}}}
-        Dim melhor As Integer = x("melhorDiaCompra"), fecha = New Date(d.Year, d.Month, 1).AddMonths(If(d.Day >= melhor, 1, 0)).AddDays(melhor - 2)
-        Dim vence = New Date(fecha.Year, fecha.Month, 1).AddDays(CInt(x("diaVencimento")) - 1)
+        Dim melhor As Integer = titular("melhorDiaCompra"), fecha = New Date(d.Year, d.Month, 1).AddMonths(If(d.Day >= melhor, 1, 0)).AddDays(melhor - 2)
+        Dim vence = New Date(fecha.Year, fecha.Month, 1).AddDays(CInt(titular("diaVencimento")) - 1)
         If vence <= fecha Then vence = vence.AddMonths(1)
         Dim planos As New JArray
         For Each o In j("opcoesParcelamento")
@@ -114,8 +114,8 @@ Module WebApis
         Return Rpe("portadores").FirstOrDefault(Function(x) CStr(x("id")) = id)
     End Function
     ' Amount of an invoice of the holder, or of its future instalments ("").
-    Function Valor(x As JToken, fatura As String) As Decimal
-        Return If(fatura = "", If(x("valorLancamentosFuturos"), 0), If(x(fatura)?("valorTotal"), 0))
+    Function Valor(titular As JToken, fatura As String) As Decimal
+        Return If(fatura = "", If(titular("valorLancamentosFuturos"), 0), If(titular(fatura)?("valorTotal"), 0))
     End Function
     Function Texto(v As Decimal) As String
         Return v.ToString("0.00", Inv)
