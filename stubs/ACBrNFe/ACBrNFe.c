@@ -201,9 +201,9 @@ static void now_text(char *out) { datetime(out, NULL); }
 
 /* Access key: cUF AAMM CNPJ mod serie nNF tpEmis cNF and the mod-11 check digit. */
 static void make_key(char *key, int uf, int yy, int mm, const char *cnpj, int mod, int serie, int nnf, int tpemis, int cnf) {
-    char c[32];
-    digits(c, cnpj, 14);
-    snprintf(key, 45, "%02u%02u%02u%014llu%02u%03u%09u%u%08u", (unsigned)uf % 100, (unsigned)yy % 100, (unsigned)mm % 100, strtoull(c, NULL, 10) % 100000000000000ULL,
+    char cnpj_digits[32];
+    digits(cnpj_digits, cnpj, 14);
+    snprintf(key, 45, "%02u%02u%02u%014llu%02u%03u%09u%u%08u", (unsigned)uf % 100, (unsigned)yy % 100, (unsigned)mm % 100, strtoull(cnpj_digits, NULL, 10) % 100000000000000ULL,
              (unsigned)mod % 100, (unsigned)serie % 1000, (unsigned)nnf % 1000000000, (unsigned)tpemis % 10, (unsigned)cnf % 100000000);
     int sum = 0, w = 2;
     for (int i = 42; i >= 0; i--) { sum += (key[i] - '0') * w; w = w == 9 ? 2 : w + 1; }
@@ -363,13 +363,13 @@ static void clear_notes(void) {
 
 /* A homologated event (cancelling is 110111) as its procEventoNFe, on one line. */
 static void event_xml(Buf *b, const char *key, const char *cnpj, const char *type, const char *prot, const char *just, const char *ref, const char *eprot) {
-    char dh[40], c[32];
+    char dh[40], cnpj_digits[32];
     now_text(dh);
-    digits(c, cnpj, 14);
+    digits(cnpj_digits, cnpj, 14);
     put(b, "<procEventoNFe versao=\"1.00\" xmlns=\"http://www.portalfiscal.inf.br/nfe\"><evento versao=\"1.00\">");
     putf(b, "<infEvento Id=\"ID%s%s01\">", type, key);
     putf(b, "<cOrgao>%.2s</cOrgao>", key, "");
-    tag(b, "CNPJ", c);
+    tag(b, "CNPJ", cnpj_digits);
     tag(b, "chNFe", key);
     tag(b, "dhEvento", dh);
     tag(b, "tpEvento", type);
@@ -548,11 +548,11 @@ intptr_t NFE_Cancelar(const char *eChave, const char *AJustificativa, const char
 
 intptr_t NFE_Inutilizar(const char *ACNPJ, const char *AJustificativa, int Ano, int Modelo, int Serie, int NumeroInicial, int NumeroFinal, char *sResposta, int *esTamanho) {
     if (!started) return -1;
-    char c[32], prot[16], dh[40], t[512];
-    digits(c, ACNPJ, 14);
+    char cnpj_digits[32], prot[16], dh[40], t[512];
+    digits(cnpj_digits, ACNPJ, 14);
     now_text(dh);
     snprintf(prot, sizeof prot, "3%02u%03u%09u", (unsigned)Ano % 100, (unsigned)Serie % 1000, (unsigned)NumeroInicial % 1000000000);
-    snprintf(t, sizeof t, "<ano>%02d</ano><CNPJ>%s</CNPJ><mod>%d</mod><serie>%d</serie><nNFIni>%d</nNFIni><nNFFin>%d</nNFFin>", Ano % 100, c, Modelo, Serie, NumeroInicial, NumeroFinal);
+    snprintf(t, sizeof t, "<ano>%02d</ano><CNPJ>%s</CNPJ><mod>%d</mod><serie>%d</serie><nNFIni>%d</nNFIni><nNFFin>%d</nNFFin>", Ano % 100, cnpj_digits, Modelo, Serie, NumeroInicial, NumeroFinal);
     Buf b = {0};
     putf(&b, "[Inutilizacao]\nCStat=102\nXMotivo=Inutilizacao de numero homologado\nNProt=%s\nDhRecbto=%s\nXML=", prot, dh);
     put(&b, "<procInutNFe versao=\"4.00\" xmlns=\"http://www.portalfiscal.inf.br/nfe\"><inutNFe versao=\"4.00\"><infInut><xServ>INUTILIZAR</xServ>");
