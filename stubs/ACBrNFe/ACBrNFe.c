@@ -134,18 +134,18 @@ static void digits(char *out, const char *in, size_t max) {
 
 /* "1.234,5" or "1234.5" with d decimals: "1234.50". */
 static void decimal(char *out, const char *in, int d) {
-    char ip[64] = "", fp[64] = "";
+    char int_part[64] = "", frac_part[64] = "";
     int comma = in && strchr(in, ',') != NULL, neg = in && strchr(in, '-') != NULL, frac = 0;
-    size_t a = 0, b = 0;
+    size_t int_len = 0, frac_len = 0;
     for (; in && *in; in++) {
-        if (isdigit((unsigned char)*in)) { if (frac) { if (b < 60) fp[b++] = *in; } else if (a < 60) ip[a++] = *in; }
+        if (isdigit((unsigned char)*in)) { if (frac) { if (frac_len < 60) frac_part[frac_len++] = *in; } else if (int_len < 60) int_part[int_len++] = *in; }
         else if (*in == (comma ? ',' : '.')) frac = 1;
     }
-    if (!a) ip[a++] = '0';
-    while (b < (size_t)d) fp[b++] = '0';
-    ip[a] = 0;
-    fp[d] = 0;
-    sprintf(out, "%s%s%s%s", neg ? "-" : "", ip, d ? "." : "", fp);
+    if (!int_len) int_part[int_len++] = '0';
+    while (frac_len < (size_t)d) frac_part[frac_len++] = '0';
+    int_part[int_len] = 0;
+    frac_part[d] = 0;
+    sprintf(out, "%s%s%s%s", neg ? "-" : "", int_part, d ? "." : "", frac_part);
 }
 
 static void escape(Buf *b, const char *s) {
