@@ -98,7 +98,7 @@ SITEF IniciaFuncaoSiTefInterativo(int Funcao, const char *Valor, const char *Cup
  * Buffer on the next call. Returns 10000 while there is more, 0 when the function ended well. */
 SITEF ContinuaFuncaoSiTefInterativo(int *Comando, int *TipoCampo, int *TamMin, int *TamMax, char *Buffer,
                                     int TamBuffer, int Continua) {
-    int i;
+    int nsu_pedido;
     if (!ativa) return -9;
     if (Continua == -1) { ativa = 0; atual = NULL; return -2; }
     *TipoCampo = 0; *TamMin = 0; *TamMax = 0;
@@ -114,9 +114,9 @@ SITEF ContinuaFuncaoSiTefInterativo(int *Comando, int *TipoCampo, int *TamMin, i
             passo = 2; PERGUNTA(30, 1, 6, "Forneca o NSU da transacao");
         case 2:
             if (Continua == 1) { passo = 0; return ContinuaFuncaoSiTefInterativo(Comando, TipoCampo, TamMin, TamMax, Buffer, TamBuffer, 0); }
-            i = atoi(Buffer);
-            if (i < 1 || i > nsus || !transacoes[i - 1].confirmada || transacoes[i - 1].cancelada) { ativa = 0; return -40; }
-            atual = &transacoes[i - 1];
+            nsu_pedido = atoi(Buffer);
+            if (nsu_pedido < 1 || nsu_pedido > nsus || !transacoes[nsu_pedido - 1].confirmada || transacoes[nsu_pedido - 1].cancelada) { ativa = 0; return -40; }
+            atual = &transacoes[nsu_pedido - 1];
             snprintf(nsu, sizeof nsu, "%06d", atual->nsu);
             snprintf(autorizacao, sizeof autorizacao, "%06ld", (atual->nsu * 7919L + atual->centavos) % 1000000);
             atual->cancelada = 1;
