@@ -66,8 +66,8 @@ static void ini_set(Ini *ini, const char *sec, const char *key, const char *val)
 
 static char *trim(char *s) {
     while (isspace((unsigned char)*s)) s++;
-    char *f = s + strlen(s);
-    while (f > s && isspace((unsigned char)f[-1])) *--f = 0;
+    char *end = s + strlen(s);
+    while (end > s && isspace((unsigned char)end[-1])) *--end = 0;
     return s;
 }
 
