@@ -11,7 +11,7 @@ Namespace DevExpress.XtraEditors
     Public Class BaseEdit
         Inherits ContainerControl
         Protected Friend Inner As Control
-        Protected P As RepositoryItem
+        Protected Item As RepositoryItem
         Private _v As Object
         Protected Busy As Boolean
         Private _fromInner As Boolean
@@ -21,8 +21,8 @@ Namespace DevExpress.XtraEditors
         Public Property MenuManager As Object
 
         Public Sub New()
-            P = CreateItem()
-            P.Owners.Add(Me)
+            Item = CreateItem()
+            Item.Owners.Add(Me)
             Inner = CreateInner()
             Inner.Dock = DockStyle.Fill
             Controls.Add(Inner)
@@ -39,15 +39,15 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Friend Sub SetItem(item As RepositoryItem)
-            P.Owners.Remove(Me)
-            P = item
-            P.Owners.Add(Me)
+            Me.Item.Owners.Remove(Me)
+            Me.Item = item
+            Me.Item.Owners.Add(Me)
             Sync()
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItem
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -93,12 +93,12 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            P.RaiseKeyDown(Me, e)
+            Item.RaiseKeyDown(Me, e)
         End Sub
 
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
-            P.RaiseKeyPress(Me, e)
+            Item.RaiseKeyPress(Me, e)
         End Sub
 
         Public Overrides Property Text As String
@@ -131,10 +131,10 @@ Namespace DevExpress.XtraEditors
 
         Public Property [ReadOnly] As Boolean
             Get
-                Return P.ReadOnly
+                Return Item.ReadOnly
             End Get
             Set(value As Boolean)
-                P.ReadOnly = value
+                Item.ReadOnly = value
             End Set
         End Property
 
@@ -214,12 +214,12 @@ Namespace DevExpress.XtraEditors
 
         ' Applies the repository item's settings to the inner control.
         Friend Overridable Sub Sync()
-            Dim a = If(P.ReadOnly AndAlso Not P.AppearanceReadOnly.BackColor.IsEmpty, P.AppearanceReadOnly, P.Appearance)
-            Look.Apply(P.Appearance, Me)
+            Dim a = If(Item.ReadOnly AndAlso Not Item.AppearanceReadOnly.BackColor.IsEmpty, Item.AppearanceReadOnly, Item.Appearance)
+            Look.Apply(Item.Appearance, Me)
             If a.BackColor.IsEmpty Then Inner.ResetBackColor() Else Inner.BackColor = a.BackColor
             If a.ForeColor.IsEmpty Then Inner.ResetForeColor() Else Inner.ForeColor = a.ForeColor
-            Look.Align(P.Appearance, Inner)
-            Inner.TabStop = P.AllowFocused
+            Look.Align(Item.Appearance, Inner)
+            Inner.TabStop = Item.AllowFocused
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -228,27 +228,27 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then P.Owners.Remove(Me)
+            If disposing Then Item.Owners.Remove(Me)
             MyBase.Dispose(disposing)
         End Sub
 
         ' Colours set on the editor are its appearance's colours (a parent's colour does not reach the input control).
         Public Overrides Property BackColor As Color
             Get
-                Return If(P Is Nothing OrElse P.Appearance.BackColor.IsEmpty, MyBase.BackColor, P.Appearance.BackColor)
+                Return If(Item Is Nothing OrElse Item.Appearance.BackColor.IsEmpty, MyBase.BackColor, Item.Appearance.BackColor)
             End Get
             Set(value As Color)
-                P.Appearance.BackColor = value
+                Item.Appearance.BackColor = value
                 If Inner IsNot Nothing Then Sync()
             End Set
         End Property
 
         Public Overrides Property ForeColor As Color
             Get
-                Return If(P Is Nothing OrElse P.Appearance.ForeColor.IsEmpty, MyBase.ForeColor, P.Appearance.ForeColor)
+                Return If(Item Is Nothing OrElse Item.Appearance.ForeColor.IsEmpty, MyBase.ForeColor, Item.Appearance.ForeColor)
             End Get
             Set(value As Color)
-                P.Appearance.ForeColor = value
+                Item.Appearance.ForeColor = value
                 If Inner IsNot Nothing Then Sync()
             End Set
         End Property
@@ -259,7 +259,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemTextEdit
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -402,7 +402,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemMemoEdit
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -426,7 +426,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemButtonEdit
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -473,7 +473,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemCalcEdit
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -508,7 +508,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -557,7 +557,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -653,7 +653,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemComboBox
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -733,7 +733,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemCheckedComboBoxEdit
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -795,7 +795,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEdit
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -873,7 +873,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemCheckEdit
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -931,7 +931,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemRadioGroup
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
@@ -1037,7 +1037,7 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows ReadOnly Property Properties As RepositoryItemProgressBar
             Get
-                Return P
+                Return Item
             End Get
         End Property
 
