@@ -12,7 +12,7 @@ Namespace DevExpress.XtraEditors
         Inherits ContainerControl
         Protected Friend Inner As Control
         Protected Item As RepositoryItem
-        Private _v As Object
+        Private _editValue As Object
         Protected Busy As Boolean
         Private _fromInner As Boolean
         Public Event EditValueChanged As EventHandler
@@ -113,12 +113,12 @@ Namespace DevExpress.XtraEditors
         <Browsable(False)>
         Public Overridable Property EditValue As Object
             Get
-                Return _v
+                Return _editValue
             End Get
             Set(value As Object)
                 value = Coerce(value)
-                Dim eq = Same(_v, value)
-                _v = value
+                Dim eq = Same(_editValue, value)
+                _editValue = value
                 Busy = True
                 Try
                     ShowValue()
@@ -148,8 +148,8 @@ Namespace DevExpress.XtraEditors
         Protected Sub UserChanged()
             If Busy Then Return
             Dim v = Coerce(ReadValue())
-            If Same(_v, v) Then Return
-            _v = v
+            If Same(_editValue, v) Then Return
+            _editValue = v
             OnEditValueChanged()
         End Sub
 
@@ -162,7 +162,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overridable Sub ShowValue()
-            Inner.Text = FormatValue(_v)
+            Inner.Text = FormatValue(_editValue)
         End Sub
 
         Protected Overridable Function ReadValue() As Object
