@@ -396,7 +396,7 @@ Namespace DevExpress.XtraEditors
     Public Class GroupControl
         Inherits PanelControl
         Public Event CustomButtonClick(sender As Object, e As XtraBars.Docking2010.BaseButtonEventArgs)
-        Private ReadOnly _hb As New List(Of Button)
+        Private ReadOnly _headerButtons As New List(Of Button)
         Private _show As Boolean = True
         Public ReadOnly Property AppearanceCaption As New AppearanceObject
         Public ReadOnly Property CaptionImageOptions As New GroupCaptionImageOptions
@@ -439,28 +439,28 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Private Sub BuildButtons()
-            For Each b In _hb
+            For Each b In _headerButtons
                 Controls.Remove(b)
                 b.Dispose()
             Next
-            _hb.Clear()
+            _headerButtons.Clear()
             For Each ib In CustomHeaderButtons
                 Dim bb = ib
                 Dim b As New Button With {.FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = ib, .TextImageRelation = TextImageRelation.ImageBeforeText}
                 b.FlatAppearance.BorderSize = 0
                 AddHandler b.Click, Sub(s, e) RaiseEvent CustomButtonClick(Me, New XtraBars.Docking2010.BaseButtonEventArgs(bb))
                 ib.Properties.Changed = AddressOf PlaceButtons
-                _hb.Add(b)
+                _headerButtons.Add(b)
                 Controls.Add(b)
             Next
             PlaceButtons()
         End Sub
 
         Private Sub PlaceButtons()
-            If _hb.Count = 0 Then Return
+            If _headerButtons.Count = 0 Then Return
             Dim x = 6 + If(CaptionImageOptions.Image Is Nothing, 0, CaptionImageOptions.Image.Width + 4)
             If CustomHeaderButtonsLocation <> GroupElementLocation.BeforeText Then x += TextRenderer.MeasureText(Text, CaptionFont).Width + 8
-            For Each b In _hb
+            For Each b In _headerButtons
                 Dim p = DirectCast(b.Tag, IBaseButton).Properties
                 b.Text = p.Caption
                 b.Image = p.ImageOptions.Image
@@ -493,7 +493,7 @@ Namespace DevExpress.XtraEditors
                 g.DrawImage(CaptionImageOptions.Image, x, (h - CaptionImageOptions.Image.Height) \ 2)
                 x += CaptionImageOptions.Image.Width + 4
             End If
-            If CustomHeaderButtonsLocation = GroupElementLocation.BeforeText Then x = _hb.Where(Function(b) b.Visible).Select(Function(b) b.Right + 4).DefaultIfEmpty(x).Max()
+            If CustomHeaderButtonsLocation = GroupElementLocation.BeforeText Then x = _headerButtons.Where(Function(b) b.Visible).Select(Function(b) b.Right + 4).DefaultIfEmpty(x).Max()
             Dim fc = If(AppearanceCaption.ForeColor.IsEmpty, ForeColor, AppearanceCaption.ForeColor)
             Dim fl = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis
             Dim ha = AppearanceCaption.TextOptions.HAlignment
