@@ -166,10 +166,9 @@ Namespace DevExpress.XtraNavBar
             Dim tabs = Groups.Where(Function(x) x.NavigationPaneVisible AndAlso NavigationPaneMaxVisibleGroups <> 0).ToList()
             If tabs.Count > 1 Then
                 For Each x In Enumerable.Reverse(tabs)
-                    Dim gx = x
                     Dim b As New Button With {.Text = x.Caption, .Dock = DockStyle.Top, .Height = 28, .FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleLeft}
                     If Appearance.Button.Options.UseFont Then b.Font = Appearance.Button.Font
-                    AddHandler b.Click, Sub() ActiveGroup = gx
+                    AddHandler b.Click, Sub() ActiveGroup = x
                     mTabs.Controls.Add(b)
                 Next
             End If
@@ -189,7 +188,7 @@ Namespace DevExpress.XtraNavBar
             mList.Visible = useList
             If g IsNot Nothing AndAlso useList Then
                 For Each l In Enumerable.Reverse(g.ItemLinks.ToList())
-                    Dim it = l.Item, lk = l
+                    Dim it = l.Item
                     If Not it.Visible Then Continue For
                     Dim b As New Button With {.Text = it.Caption.Replace("&", "&&"), .Dock = DockStyle.Top, .Height = 30, .Enabled = it.Enabled,
                         .FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleLeft, .Image = If(ShowIcons = DefaultBoolean.False, Nothing, it.ImageOptions.SmallImage),
@@ -197,7 +196,7 @@ Namespace DevExpress.XtraNavBar
                     b.FlatAppearance.BorderSize = 0
                     If it.Appearance.Options.UseFont Then b.Font = it.Appearance.Font
                     If it.Appearance.Options.UseForeColor Then b.ForeColor = it.Appearance.ForeColor
-                    AddHandler b.Click, Sub() it.OnClick(lk)
+                    AddHandler b.Click, Sub() it.OnClick(l)
                     mList.Controls.Add(b)
                 Next
             End If

@@ -445,10 +445,9 @@ Namespace DevExpress.XtraEditors
             Next
             _headerButtons.Clear()
             For Each ib In CustomHeaderButtons
-                Dim bb = ib
                 Dim b As New Button With {.FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = ib, .TextImageRelation = TextImageRelation.ImageBeforeText}
                 b.FlatAppearance.BorderSize = 0
-                AddHandler b.Click, Sub(s, e) RaiseEvent CustomButtonClick(Me, New XtraBars.Docking2010.BaseButtonEventArgs(bb))
+                AddHandler b.Click, Sub(s, e) RaiseEvent CustomButtonClick(Me, New XtraBars.Docking2010.BaseButtonEventArgs(ib))
                 ib.Properties.Changed = AddressOf PlaceButtons
                 _headerButtons.Add(b)
                 Controls.Add(b)
