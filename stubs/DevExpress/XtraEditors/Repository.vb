@@ -225,20 +225,20 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemLookUpEdit
         Inherits RepositoryItemPopupBase
-        Private _ds As Object, _dm As String = "", _vm As String = ""
-        Private _bl As IBindingList
+        Private _dataSource As Object, _displayMember As String = "", _valueMember As String = ""
+        Private _bindingList As IBindingList
         Public ReadOnly Property Columns As New LookUpColumnInfoCollection(Nothing)
         Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject
 
         Public Property DataSource As Object
             Get
-                Return _ds
+                Return _dataSource
             End Get
             Set(value As Object)
-                If _bl IsNot Nothing Then RemoveHandler _bl.ListChanged, AddressOf ListChanged
-                _ds = value
-                _bl = TryCast(Rows(), IBindingList)
-                If _bl IsNot Nothing Then AddHandler _bl.ListChanged, AddressOf ListChanged
+                If _bindingList IsNot Nothing Then RemoveHandler _bindingList.ListChanged, AddressOf ListChanged
+                _dataSource = value
+                _bindingList = TryCast(Rows(), IBindingList)
+                If _bindingList IsNot Nothing Then AddHandler _bindingList.ListChanged, AddressOf ListChanged
                 Version += 1
                 Changed()
             End Set
@@ -246,10 +246,10 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property DisplayMember As String
             Get
-                Return _dm
+                Return _displayMember
             End Get
             Set(value As String)
-                _dm = value
+                _displayMember = value
                 Version += 1
                 Changed()
             End Set
@@ -257,10 +257,10 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property ValueMember As String
             Get
-                Return _vm
+                Return _valueMember
             End Get
             Set(value As String)
-                _vm = value
+                _valueMember = value
                 Version += 1
                 Changed()
             End Set
@@ -273,8 +273,8 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
 
         Friend Function Rows() As IList
-            If _ds Is Nothing Then Return Nothing
-            Return TryCast(ListBindingHelper.GetList(_ds), IList)
+            If _dataSource Is Nothing Then Return Nothing
+            Return TryCast(ListBindingHelper.GetList(_dataSource), IList)
         End Function
 
         Friend Shared Function Field(row As Object, name As String) As Object
@@ -286,12 +286,12 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
 
         Friend Function KeyOf(row As Object) As Object
-            Return Field(row, If(_vm <> "", _vm, _dm))
+            Return Field(row, If(_valueMember <> "", _valueMember, _displayMember))
         End Function
 
         Friend Function DisplayText(row As Object) As String
-            Dim v = Field(row, If(_dm <> "", _dm, _vm))
-            Dim c = Columns.FirstOrDefault(Function(x) String.Equals(x.FieldName, _dm, StringComparison.OrdinalIgnoreCase))
+            Dim v = Field(row, If(_displayMember <> "", _displayMember, _valueMember))
+            Dim c = Columns.FirstOrDefault(Function(x) String.Equals(x.FieldName, _displayMember, StringComparison.OrdinalIgnoreCase))
             If c IsNot Nothing AndAlso c.FormatString <> "" AndAlso TypeOf v Is IFormattable Then Return DirectCast(v, IFormattable).ToString(c.FormatString, Nothing)
             Return Convert.ToString(v)
         End Function
