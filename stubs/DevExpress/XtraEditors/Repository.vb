@@ -70,15 +70,15 @@ Namespace DevExpress.XtraEditors.Repository
     End Class
 
     Public Class MaskSettings
-        Private ReadOnly _d As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+        Private ReadOnly _values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
         Public Sub [Set](name As String, value As Object)
-            _d(name) = value
+            _values(name) = value
         End Sub
 
         Friend Function [Get](name As String) As Object
             Dim v As Object = Nothing
-            _d.TryGetValue(name, v)
+            _values.TryGetValue(name, v)
             Return v
         End Function
     End Class
