@@ -12,7 +12,7 @@ Namespace DevExpress.XtraVerticalGrid
     Public Class VGridControl
         Inherits Panel
         Implements ISupportInitialize
-        Private ReadOnly g As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .AllowUserToResizeRows = False,
+        Private ReadOnly grid As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .AllowUserToResizeRows = False,
             .RowHeadersVisible = False, .ColumnHeadersVisible = False, .BackgroundColor = SystemColors.Window, .SelectionMode = DataGridViewSelectionMode.CellSelect}
         Private src As Object, cm As CurrencyManager, initing As Boolean, busy As Boolean
         Public ReadOnly Property Rows As New VGridRows(Me)
@@ -21,13 +21,13 @@ Namespace DevExpress.XtraVerticalGrid
         Public Property RecordWidth As Integer = 100
 
         Public Sub New()
-            Controls.Add(g)
-            AddHandler g.CellFormatting, Sub(s, e)
-                                             Dim r = If(e.RowIndex < 0, Nothing, TryCast(g.Rows(e.RowIndex).Tag, BaseRow))
+            Controls.Add(grid)
+            AddHandler grid.CellFormatting, Sub(s, e)
+                                             Dim r = If(e.RowIndex < 0, Nothing, TryCast(grid.Rows(e.RowIndex).Tag, BaseRow))
                                              If e.ColumnIndex > 0 AndAlso r IsNot Nothing Then e.Value = GridView.FormatValue(e.Value, r.Properties.Format.FormatString) : e.FormattingApplied = True
                                          End Sub
-            AddHandler g.CellValueChanged, AddressOf Push
-            AddHandler g.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler grid.CellValueChanged, AddressOf Push
+            AddHandler grid.DataError, Sub(s, e) e.ThrowException = False
         End Sub
         Public Property DataSource As Object
             Get
@@ -38,7 +38,7 @@ Namespace DevExpress.XtraVerticalGrid
             End Set
         End Property
         Public Sub PostEditor()
-            g.EndEdit()
+            grid.EndEdit()
         End Sub
 
         Private Function Prop(r As BaseRow) As PropertyDescriptor
@@ -46,11 +46,11 @@ Namespace DevExpress.XtraVerticalGrid
         End Function
         Private Sub Push(s As Object, e As DataGridViewCellEventArgs)
             If busy OrElse e.ColumnIndex < 1 OrElse e.RowIndex < 0 Then Return
-            Dim p = Prop(CType(g.Rows(e.RowIndex).Tag, BaseRow))
+            Dim p = Prop(CType(grid.Rows(e.RowIndex).Tag, BaseRow))
             If p Is Nothing Then Return
             busy = True
             Try
-                Dim v = g(e.ColumnIndex, e.RowIndex).Value
+                Dim v = grid(e.ColumnIndex, e.RowIndex).Value
                 p.SetValue(cm.List(e.ColumnIndex - 1), If(v Is Nothing, DBNull.Value, v))
             Catch
             End Try
@@ -69,17 +69,17 @@ Namespace DevExpress.XtraVerticalGrid
                 If m IsNot Nothing Then AddHandler m.ListChanged, AddressOf DataChanged
             End If
             busy = True
-            g.Rows.Clear() : g.Columns.Clear()
+            grid.Rows.Clear() : grid.Columns.Clear()
             Dim hc = New DataGridViewTextBoxColumn With {.Width = RowHeaderWidth, .ReadOnly = True, .Frozen = True}
             hc.DefaultCellStyle.BackColor = SystemColors.Control
             GridView.Style(hc.DefaultCellStyle, Appearance.RowHeaderPanel)
-            g.Columns.Add(hc)
+            grid.Columns.Add(hc)
             Dim n = If(cm Is Nothing, 0, cm.Count)
             For i = 1 To n
-                g.Columns.Add(New DataGridViewTextBoxColumn With {.Width = RecordWidth, .SortMode = DataGridViewColumnSortMode.NotSortable})
+                grid.Columns.Add(New DataGridViewTextBoxColumn With {.Width = RecordWidth, .SortMode = DataGridViewColumnSortMode.NotSortable})
             Next
             For Each r In Rows.Where(Function(x) x.Visible)
-                Dim gr = g.Rows(g.Rows.Add())
+                Dim gr = grid.Rows(grid.Rows.Add())
                 gr.Tag = r
                 If r.Height > 0 Then gr.Height = r.Height
                 gr.Cells(0).Value = r.Properties.Caption
@@ -95,7 +95,7 @@ Namespace DevExpress.XtraVerticalGrid
                     c.ReadOnly = p.IsReadOnly OrElse Not r.Properties.AllowEdit OrElse Not r.OptionsRow.AllowFocus
                 Next
             Next
-            g.ClearSelection()
+            grid.ClearSelection()
             busy = False
         End Sub
 
