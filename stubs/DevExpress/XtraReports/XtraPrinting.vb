@@ -170,7 +170,7 @@ Namespace DevExpress.XtraPrinting
                 Dim client As New RectangleF(m.Left * k, m.Top * k, w - (m.Left + m.Right) * k, h - (m.Top + m.Bottom) * k)
                 Dim chart = TryCast(Component, DevExpress.XtraCharts.ChartControl)
                 If ctl Is Nothing Then Return
-                Dim dg = Grade(ctl)
+                Dim dg = FindGrid(ctl)
                 If dg IsNot Nothing Then
                     PrintGrid(g, dg, client, CInt(w), CInt(h))
                     Return
@@ -191,8 +191,8 @@ Namespace DevExpress.XtraPrinting
             End Using
         End Sub
         ' A grid (a GridControl holds a DataGridView) prints as a table: its visible columns and the rows shown, page after page.
-        Private Shared Function Grade(c As Control) As DataGridView
-            Return If(TryCast(c, DataGridView), c.Controls.Cast(Of Control)().Select(AddressOf Grade).FirstOrDefault(Function(x) x IsNot Nothing))
+        Private Shared Function FindGrid(c As Control) As DataGridView
+            Return If(TryCast(c, DataGridView), c.Controls.Cast(Of Control)().Select(AddressOf FindGrid).FirstOrDefault(Function(x) x IsNot Nothing))
         End Function
 
         Private Sub PrintGrid(g As Graphics, d As DataGridView, client As RectangleF, w As Integer, h As Integer)
