@@ -431,12 +431,12 @@ Namespace DevExpress.XtraReports.UI
     ' Lays bands out on pages: report header, group headers, one detail per row (in columns if set) with its
     ' detail reports, group footers, report footer; a band that doesn't fit starts a new page.
     Friend Class ReportRenderer
-        Private ReadOnly _r As XtraReport, _ps As PrintingSystem, _ctx As New ReportContext()
+        Private ReadOnly _report As XtraReport, _ps As PrintingSystem, _ctx As New ReportContext()
         Private ReadOnly _k, _pw, _ph, _ml, _mr, _mt, _mb As Single
         Private _g As Graphics, _y, _rowH As Single, _col As Integer
 
         Friend Sub New(r As XtraReport, ps As PrintingSystem)
-            _r = r : _ps = ps : _ctx.Report = r
+            _report = r : _ps = ps : _ctx.Report = r
             _k = PrintingSystem.Dpi / r.Dpi
             _pw = If(r.PageWidth > 0, r.PageWidth, 8.5F * r.Dpi)
             _ph = If(r.PageHeight > 0, r.PageHeight, 11 * r.Dpi)
@@ -446,7 +446,7 @@ Namespace DevExpress.XtraReports.UI
 
         Friend Sub Run()
             NewPage()
-            PrintReport(_r)
+            PrintReport(_report)
             _g.Dispose()
         End Sub
 
@@ -457,7 +457,7 @@ Namespace DevExpress.XtraReports.UI
         Private Sub NewPage()
             _g?.Dispose()
             _g = _ps.AddPage(CInt(_pw * _k), CInt(_ph * _k))
-            For Each b In New Band() {BandOf(Of TopMarginBand)(_r), BandOf(Of BottomMarginBand)(_r)}
+            For Each b In New Band() {BandOf(Of TopMarginBand)(_report), BandOf(Of BottomMarginBand)(_report)}
                 If b IsNot Nothing AndAlso b.Visible AndAlso b.Controls.Count > 0 Then
                     Dim h As Single
                     Draw(Layout(b, h), _ml, If(TypeOf b Is TopMarginBand, 0, _ph - _mb))
@@ -473,13 +473,13 @@ Namespace DevExpress.XtraReports.UI
                 Dim rel = m.Substring(m.LastIndexOf("."c) + 1)
                 If parent.Row.Table.ChildRelations.Contains(rel) Then Return parent.CreateChildView(rel)
             End If
-            Return XpDraw.Rows(If(rb.DataSource, _r.DataSource), m)
+            Return XpDraw.Rows(If(rb.DataSource, _report.DataSource), m)
         End Function
 
         Private Sub PrintReport(rb As XtraReportBase)
             Dim rows = RowsOf(rb)
-            If rb IsNot _r AndAlso rows.Count = 0 Then Return
-            Dim n = If(rows.Count > 0, rows.Count, _r.ReportPrintOptions.DetailCountOnEmptyDataSource)
+            If rb IsNot _report AndAlso rows.Count = 0 Then Return
+            Dim n = If(rows.Count > 0, rows.Count, _report.ReportPrintOptions.DetailCountOnEmptyDataSource)
             _ctx.Stack.Add(New KeyValuePair(Of String, Object)(rb.DataMember, If(rows.Count > 0, rows(0), Nothing)))
             Dim top = _ctx.Stack.Count - 1
             PrintBand(BandOf(Of ReportHeaderBand)(rb))
