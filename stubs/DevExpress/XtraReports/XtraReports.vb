@@ -425,7 +425,7 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Friend Class LayoutItem
-        Friend C As XRControl, R As RectangleF, Text As String
+        Friend Control As XRControl, Bounds As RectangleF, Text As String
     End Class
 
     ' Lays bands out on pages: report header, group headers, one detail per row (in columns if set) with its
@@ -555,7 +555,7 @@ Namespace DevExpress.XtraReports.UI
                 If t IsNot Nothing Then
                     h = PlaceTable(t, x, y, items)
                 Else
-                    Dim it As New LayoutItem With {.C = c, .Text = c.ShownText(_ctx)}
+                    Dim it As New LayoutItem With {.Control = c, .Text = c.ShownText(_ctx)}
                     items.Add(it)
                     If c.Controls.Count > 0 Then
                         Dim cb = Place(c.Controls, x, y, items)
@@ -563,7 +563,7 @@ Namespace DevExpress.XtraReports.UI
                     Else
                         h = Math.Max(h, c.Needed(_g, it.Text, sz.Width, _k))
                     End If
-                    it.R = New RectangleF(x, y, sz.Width, h)
+                    it.Bounds = New RectangleF(x, y, sz.Width, h)
                 End If
                 If dy + h - sz.Height > 0 Then shifts.Add(New PointF(loc.Y + sz.Height, dy + h - sz.Height))
                 bottom = Math.Max(bottom, y + h)
@@ -579,12 +579,12 @@ Namespace DevExpress.XtraReports.UI
                 Dim cw = cells.Sum(Function(c) c.Weight), cx = x, its As New List(Of LayoutItem)
                 For Each cell In cells
                     Dim w = CSng(t.SizeF.Width * cell.Weight / cw)
-                    Dim it As New LayoutItem With {.C = cell, .Text = cell.ShownText(_ctx), .R = New RectangleF(cx, ry, w, 0)}
+                    Dim it As New LayoutItem With {.Control = cell, .Text = cell.ShownText(_ctx), .Bounds = New RectangleF(cx, ry, w, 0)}
                     rh = Math.Max(rh, cell.Needed(_g, it.Text, w, _k))
                     its.Add(it) : cx += w
                 Next
                 For Each it In its
-                    it.R.Height = rh
+                    it.Bounds.Height = rh
                 Next
                 items.AddRange(its) : ry += rh
             Next
@@ -593,8 +593,8 @@ Namespace DevExpress.XtraReports.UI
 
         Private Sub Draw(items As List(Of LayoutItem), ox As Single, oy As Single)
             For Each it In items
-                Dim r As New RectangleF((ox + it.R.X) * _k, (oy + it.R.Y) * _k, it.R.Width * _k, it.R.Height * _k)
-                _ps.AddText(it.C.Paint(_g, r, it.Text, _k))
+                Dim r As New RectangleF((ox + it.Bounds.X) * _k, (oy + it.Bounds.Y) * _k, it.Bounds.Width * _k, it.Bounds.Height * _k)
+                _ps.AddText(it.Control.Paint(_g, r, it.Text, _k))
             Next
         End Sub
     End Class
