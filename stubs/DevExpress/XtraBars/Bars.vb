@@ -83,13 +83,13 @@ Namespace DevExpress.XtraBars
         End Property
 
         Friend Sub Sync()
-            Dim t = mCaption.Replace("&", "&&"), m = -1
+            Dim t = mCaption.Replace("&", "&&"), breakAt = -1
             For i = 0 To t.Length - 1
-                If t(i) = " "c AndAlso (m < 0 OrElse Math.Abs(2 * i - t.Length) < Math.Abs(2 * m - t.Length)) Then m = i
+                If t(i) = " "c AndAlso (breakAt < 0 OrElse Math.Abs(2 * i - t.Length) < Math.Abs(2 * breakAt - t.Length)) Then breakAt = i
             Next
             For Each v In Views
                 ' Large ribbon buttons show their caption on two lines.
-                v.Text = If(m >= 0 AndAlso v.TextImageRelation = TextImageRelation.ImageAboveText, t.Substring(0, m) & vbLf & t.Substring(m + 1), t)
+                v.Text = If(breakAt >= 0 AndAlso v.TextImageRelation = TextImageRelation.ImageAboveText, t.Substring(0, breakAt) & vbLf & t.Substring(breakAt + 1), t)
                 v.Enabled = mEnabled : v.Available = mVis = BarItemVisibility.Always
             Next
         End Sub
