@@ -11,7 +11,7 @@ Namespace DevExpress.XtraGrid
         Friend ReadOnly Grid As New GridGrid With {.Dock = DockStyle.Fill}
         Private ReadOnly footer As New Panel With {.Dock = DockStyle.Bottom, .Visible = False}
         Private ReadOnly filterBar As New Panel With {.Dock = DockStyle.Top, .Visible = False}
-        Private src As Object, mem As String = "", view As BaseView, initing As Boolean, pending As Boolean, dirty As Integer = -1
+        Private src As Object, mem As String = "", view As BaseView, initing As Boolean, pending As Boolean, editedRow As Integer = -1
         Private cmHooked As CurrencyManager, lastSig As String
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
         Public ReadOnly Property RepositoryItems As New List(Of DevExpress.XtraEditors.Repository.RepositoryItem)
@@ -21,7 +21,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.Click, Sub(s, e) OnClick(e)
             AddHandler Grid.DoubleClick, Sub(s, e) OnDoubleClick(e)
             AddHandler Grid.CellFormatting, Sub(s, e) If GV IsNot Nothing Then GV.FormatCell(Grid, e)
-            AddHandler Grid.CellValueChanged, Sub(s, e) If e.RowIndex >= 0 Then dirty = e.RowIndex
+            AddHandler Grid.CellValueChanged, Sub(s, e) If e.RowIndex >= 0 Then editedRow = e.RowIndex
             AddHandler Grid.RowLeave, Sub(s, e) If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf RowDone)) Else RowDone()
             AddHandler Grid.CurrentCellDirtyStateChanged, Sub(s, e) If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
             AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
@@ -139,8 +139,8 @@ Namespace DevExpress.XtraGrid
             GV.ApplySortFilter(False)
         End Sub
         Private Sub RowDone()
-            Dim h = dirty
-            dirty = -1
+            Dim h = editedRow
+            editedRow = -1
             If h >= 0 AndAlso GV IsNot Nothing Then GV.RaiseRowUpdated(h)
         End Sub
         Private Sub DataChanged(s As Object, e As ListChangedEventArgs)
