@@ -17,8 +17,8 @@ Namespace DevExpress.XtraGrid.Columns
     Public Class GridColumn
         Inherits Component
         Friend View As ColumnView
-        Private cap As String = "", fld As String = "", vi As Integer = -1, wid As Integer = 75, ubx As String = ""
-        Private ce As DevExpress.XtraEditors.Repository.RepositoryItem
+        Private mCaption As String = "", mFieldName As String = "", mVisibleIndex As Integer = -1, mWidth As Integer = 75, mUnboundExpression As String = ""
+        Private mColumnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
         Public Property Name As String = ""
         Public Property UnboundType As UnboundColumnType
         Public Property FilterMode As ColumnFilterMode
@@ -37,64 +37,64 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
         Public Property Caption As String
             Get
-                Return cap
+                Return mCaption
             End Get
             Set(v As String)
-                SetP(cap, v)
+                SetP(mCaption, v)
             End Set
         End Property
         Public Property FieldName As String
             Get
-                Return fld
+                Return mFieldName
             End Get
             Set(v As String)
-                SetP(fld, If(v, ""))
+                SetP(mFieldName, If(v, ""))
             End Set
         End Property
         Public Property VisibleIndex As Integer
             Get
-                Return vi
+                Return mVisibleIndex
             End Get
             Set(v As Integer)
-                SetP(vi, Math.Max(v, -1))
+                SetP(mVisibleIndex, Math.Max(v, -1))
             End Set
         End Property
         Public Property Visible As Boolean
             Get
-                Return vi >= 0
+                Return mVisibleIndex >= 0
             End Get
             Set(v As Boolean)
                 If v = Visible Then Return
-                VisibleIndex = If(v, If(View Is Nothing, 0, View.Columns.Max(Function(c) c.vi) + 1), -1)
+                VisibleIndex = If(v, If(View Is Nothing, 0, View.Columns.Max(Function(c) c.mVisibleIndex) + 1), -1)
             End Set
         End Property
         Public Property Width As Integer
             Get
-                Return wid
+                Return mWidth
             End Get
             Set(v As Integer)
-                SetP(wid, v)
+                SetP(mWidth, v)
             End Set
         End Property
         Public Property ColumnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
             Get
-                Return ce
+                Return mColumnEdit
             End Get
             Set(v As DevExpress.XtraEditors.Repository.RepositoryItem)
-                SetP(ce, v)
+                SetP(mColumnEdit, v)
             End Set
         End Property
         Public Property UnboundExpression As String
             Get
-                Return ubx
+                Return mUnboundExpression
             End Get
             Set(v As String)
-                SetP(ubx, If(v, ""))
+                SetP(mUnboundExpression, If(v, ""))
             End Set
         End Property
         Public ReadOnly Property SummaryItem As GridColumnSummaryItem
             Get
-                If Summary.Count = 0 Then Summary.Add(New GridColumnSummaryItem(SummaryItemType.None, fld, ""))
+                If Summary.Count = 0 Then Summary.Add(New GridColumnSummaryItem(SummaryItemType.None, mFieldName, ""))
                 Summary(0).Col = Me
                 Return Summary(0)
             End Get
