@@ -234,7 +234,7 @@ Namespace DevExpress.XtraPrinting
         Friend Function GdiFont(f As DevExpress.Drawing.DXFont) As Font
             Const k = PrintingSystem.Dpi / 72
             If f Is Nothing Then Return New Font("Arial", 9.75F * k, GraphicsUnit.Pixel)
-            Return New Font(f.Name, Math.Max(1, f.Size * k), CType(CInt(f.Style), FontStyle), GraphicsUnit.Pixel)
+            Return New Font(f.Name, Math.Max(1, f.Size * k), CType(f.Style, FontStyle), GraphicsUnit.Pixel)
         End Function
 
         Friend Function Format(a As TextAlignment, wrap As Boolean) As StringFormat
