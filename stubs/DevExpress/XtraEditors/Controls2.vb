@@ -397,7 +397,7 @@ Namespace DevExpress.XtraEditors
         Inherits PanelControl
         Public Event CustomButtonClick(sender As Object, e As XtraBars.Docking2010.BaseButtonEventArgs)
         Private ReadOnly _headerButtons As New List(Of Button)
-        Private _show As Boolean = True
+        Private _showCaption As Boolean = True
         Public ReadOnly Property AppearanceCaption As New AppearanceObject
         Public ReadOnly Property CaptionImageOptions As New GroupCaptionImageOptions
         Public Property CustomHeaderButtonsLocation As GroupElementLocation
@@ -410,10 +410,10 @@ Namespace DevExpress.XtraEditors
 
         Public Property ShowCaption As Boolean
             Get
-                Return _show
+                Return _showCaption
             End Get
             Set(value As Boolean)
-                _show = value
+                _showCaption = value
                 PerformLayout()
                 Invalidate()
             End Set
@@ -427,7 +427,7 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly Property CaptionHeight As Integer
             Get
-                Return If(_show, Math.Max(CaptionFont.Height, If(CaptionImageOptions.Image Is Nothing, 0, CaptionImageOptions.Image.Height)) + 8, 0)
+                Return If(_showCaption, Math.Max(CaptionFont.Height, If(CaptionImageOptions.Image Is Nothing, 0, CaptionImageOptions.Image.Height)) + 8, 0)
             End Get
         End Property
 
@@ -463,7 +463,7 @@ Namespace DevExpress.XtraEditors
                 Dim p = DirectCast(b.Tag, IBaseButton).Properties
                 b.Text = p.Caption
                 b.Image = p.ImageOptions.Image
-                b.Visible = p.Visible AndAlso _show
+                b.Visible = p.Visible AndAlso _showCaption
                 b.Enabled = p.Enabled
                 b.Font = Font
                 b.Height = Math.Max(16, CaptionHeight - 4)
@@ -482,7 +482,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            If Not _show Then Return
+            If Not _showCaption Then Return
             Dim h = CaptionHeight, g = e.Graphics
             Using br As New SolidBrush(ControlPaint.Light(SystemColors.ControlDark, 0.6F))
                 g.FillRectangle(br, 0, 0, Width, h)
