@@ -8,7 +8,7 @@ Public Class Servidores
     Implements IDisposable
     Public Shared ReadOnly Raiz As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
     Private Shared _porta As Integer = 14400 + (Process.GetCurrentProcess().Id Mod 200) * 2
-    Private ReadOnly _sql, _adm As Process
+    Private ReadOnly _sql, _dataCenter As Process
     Public ReadOnly Porta As Integer, Pasta As String
 
     Public Sub New()
@@ -19,7 +19,7 @@ Public Class Servidores
         Pasta = Path.Combine(Path.GetTempPath(), "testes" & Porta & "_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(Pasta, "dados"))
         _sql = Iniciar("stubs/SqlServer/bin/Debug/net48/SqlServer.exe", Porta & " " & Path.Combine(Pasta, "dados") & " sa")
-        _adm = Iniciar("stubs/DataCenter/bin/Debug/net48/DataCenter.exe", (Porta + 1) & " 127.0.0.1," & Porta & ";PWD=sa " & Path.Combine(Raiz, "run/tabelas.xml"))
+        _dataCenter = Iniciar("stubs/DataCenter/bin/Debug/net48/DataCenter.exe", (Porta + 1) & " 127.0.0.1," & Porta & ";PWD=sa " & Path.Combine(Raiz, "run/tabelas.xml"))
         ' The programs read parametros.xml from the working folder; this one points at the stand-in.
         File.WriteAllText(Path.Combine(Pasta, "parametros.xml"), File.ReadAllText(Path.Combine(Raiz, "run/parametros.xml")).Replace("14330", Porta.ToString()))
         For i = 1 To 100
@@ -74,7 +74,7 @@ Public Class Servidores
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each p In {_sql, _adm}
+        For Each p In {_sql, _dataCenter}
             Try
                 p.Kill()
             Catch ex As Exception
