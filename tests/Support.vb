@@ -36,8 +36,7 @@ Public Class Servidores
     End Sub
 
     Private Shared Function Iniciar(exe As String, args As String) As Process
-        Dim p As New ProcessStartInfo("mono", Path.Combine(Raiz, exe) & " " & args) With {.UseShellExecute = False}
-        Return Process.Start(p)
+        Return Process.Start(New ProcessStartInfo("mono", Path.Combine(Raiz, exe) & " " & args) With {.UseShellExecute = False})
     End Function
 
     Public Function Conexao(banco As String) As String
