@@ -232,11 +232,10 @@ Public Class TestesFormularios
 
     <Fact>
     Public Sub Codigos_de_Cancelamento_marca_a_despesa_na_retaguarda_e_mostra_o_codigo()
-        Dim hq = "DB" & LojaComRetaguarda.Registro
-        S.Executar(hq, "delete from func_pdfuncionario")
-        S.Executar(hq, "insert into func_cadastro (nome) values ('JOAO')")
-        S.Executar(hq, "insert into func_pd (descricao) values ('VALE ALMOCO')")
-        S.Executar(hq, "insert into func_pdfuncionario (codfunc,cod_pd,cod_lojalanca,emissao,valor) values ((select max(codigo) from func_cadastro),(select max(codigo) from func_pd),3,@p0,-25)", Today)
+        S.Executar(Hq, "delete from func_pdfuncionario")
+        S.Executar(Hq, "insert into func_cadastro (nome) values ('JOAO')")
+        S.Executar(Hq, "insert into func_pd (descricao) values ('VALE ALMOCO')")
+        S.Executar(Hq, "insert into func_pdfuncionario (codfunc,cod_pd,cod_lojalanca,emissao,valor) values ((select max(codigo) from func_cadastro),(select max(codigo) from func_pd),3,@p0,-25)", Today)
         Dim codigo As String = Nothing, lista As String() = Nothing
         AoAbrir(Of frmMovimentoFinanceiro)(Sub(m)
             AoAbrir(Of frmCodigosCancelamentoFuncionario)(Sub(c)
@@ -257,7 +256,7 @@ Public Class TestesFormularios
         Assert.Equal({"JOAO VALE ALMOCO 25,00"}, lista)
         Assert.Equal({"Pode gerar código de cancelamento para o lançamento ?"}, Confirmacoes)
         Assert.Matches("^[1-9][0-9]*$", codigo)
-        Assert.Equal(codigo, S.Tabela(hq, "select codcancela from func_pdfuncionario").Rows(0)(0))
+        Assert.Equal(codigo, S.Tabela(Hq, "select codcancela from func_pdfuncionario").Rows(0)(0))
     End Sub
 
     ' An open order (seller ANA, one product of 120.00) flagged as vale mercadoria or not.
@@ -268,18 +267,17 @@ Public Class TestesFormularios
 
     <Fact>
     Public Sub Efetivar_Vale_Mercadoria_escolhe_o_vale_aberto_lanca_as_parcelas_e_imprime_os_vales()
-        Dim hq = "DB" & LojaComRetaguarda.Registro
         Produto()
         Pedido(500, True)
         Pedido(501, False)
         S.Executar("dalrenix", "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto,pagacomissao) values (9,'VALE MERCADORIA',9,1,'VM','N')")
-        S.Executar(hq, "delete from func_pdfuncionario")
-        S.Executar(hq, "update parametros set maxparcelasvale=3,extensaovale=40")
-        S.Executar(hq, "insert into func_funcao (descricao) values ('VENDEDOR')")
-        S.Executar(hq, "insert into func_cadastro (nome,optBloqueioVM,VMlimite,cod_funcao,cod_lojatrabalho,cod_status) values ('CARLA',0,0,(select max(codigo) from func_funcao),3,1)")
-        S.Executar(hq, "insert into func_pd (descricao,idPD,pd,lojavisualiza) values ('VALE MERCADORIA','VM','D',1)")
-        S.Executar(hq, "insert into venda_pagto (cod_grupo,IDpagto,descricao,ativo,pagacomissao) values (9,'VM','VALE MERCADORIA',1,'N')")
-        Dim funcionario = S.Tabela(hq, "select max(codigo) from func_cadastro").Rows(0)(0)
+        S.Executar(Hq, "delete from func_pdfuncionario")
+        S.Executar(Hq, "update parametros set maxparcelasvale=3,extensaovale=40")
+        S.Executar(Hq, "insert into func_funcao (descricao) values ('VENDEDOR')")
+        S.Executar(Hq, "insert into func_cadastro (nome,optBloqueioVM,VMlimite,cod_funcao,cod_lojatrabalho,cod_status) values ('CARLA',0,0,(select max(codigo) from func_funcao),3,1)")
+        S.Executar(Hq, "insert into func_pd (descricao,idPD,pd,lojavisualiza) values ('VALE MERCADORIA','VM','D',1)")
+        S.Executar(Hq, "insert into venda_pagto (cod_grupo,IDpagto,descricao,ativo,pagacomissao) values (9,'VM','VALE MERCADORIA',1,'N')")
+        Dim funcionario = S.Tabela(Hq, "select max(codigo) from func_cadastro").Rows(0)(0)
         Dim vistos As New List(Of String)
         AoAbrir(Of frmSelecionarVMAberto)(Sub(v)
             vistos.AddRange(Linhas(v.GridView1, "codigo", "cliente", "vltotal"))
@@ -301,7 +299,7 @@ Public Class TestesFormularios
         Assert.Empty(Avisos)
         Dim p = S.Tabela("dalrenix", "select * from pedido_cabec where codigo=500").Rows(0)
         Assert.Equal({"2", "True", "CARLA", "2", "60,00"}, {p("cod_status"), p("valemercadoriaefetivado"), p("vale_nome"), p("vale_qtdparcelas"), p("vale_vlparcelas")}.Select(Function(x) x.ToString()))
-        Assert.Equal(2, S.Tabela(hq, "select * from func_pdfuncionario where codfunc=@p0 and valor=60", funcionario).Rows.Count)
+        Assert.Equal(2, S.Tabela(Hq, "select * from func_pdfuncionario where codfunc=@p0 and valor=60", funcionario).Rows.Count)
         ' One slip a parcel, each with its number.
         Dim vales = Directory.GetFiles("Relatorios", "rptPedidoCliente_*.txt").Select(Function(a) File.ReadAllText(a)).ToList()
         Assert.Equal(2, vales.Count)
@@ -373,7 +371,6 @@ Public Class TestesFormularios
 
     <Fact>
     Public Sub Transferencias_separa_a_saida_imprime_e_recebe_a_entrada_com_o_motorista()
-        Dim hq = "DB" & LojaComRetaguarda.Registro
         ProdutosRetaguarda()
         Retaguarda("delete from transferencia_item", "delete from transferencia", "delete from loja", "delete from transferencia_status", "delete from transferencia_origem", "delete from transferencia_motorista",
                    "update mp_parametros set lojarecusatransferencia=0,motivorecusa=0",
@@ -386,7 +383,7 @@ Public Class TestesFormularios
                    "insert into transferencia_item (cod_transferencia,cod_produto,qtde,qtde_original) values (1,4012,2,2)",
                    "insert into transferencia_item (cod_transferencia,cod_produto,qtde,qtde_original) values (2,4012,1,1)")
         Dim vistos As New List(Of String)
-        Dim motorista = S.Tabela(hq, "select codigo from transferencia_motorista").Rows(0)(0)
+        Dim motorista = S.Tabela(Hq, "select codigo from transferencia_motorista").Rows(0)(0)
         AoAbrir(Of frmTransferencias)(Sub(t)
             vistos.AddRange(Linhas(t.GridView3, "codigo"))
             vistos.AddRange(Linhas(t.GridView5, "codigo"))
@@ -428,7 +425,7 @@ Public Class TestesFormularios
         Assert.Equal({"1", "2", "Separar Transferência (Saída): LOJA TRES > LOJA QUATRO", "0000000001234 2 2", "Receber Transferência (Entrada)", "0 0"}, vistos)
         Assert.Equal({"Pode efetivar a saída da transferência ?", "Pode imprimir transferência ?", "Marcar todos os itens como conferidos ?", "Pode efetivar a entrada da transferência ?"}, Confirmacoes)
         Assert.Equal({"Transferência efetivada com sucesso.", "Transferência efetivada com sucesso."}, Avisos)
-        Dim tr = S.Tabela(hq, "select codigo,cod_status,cod_motorista from transferencia order by codigo")
+        Dim tr = S.Tabela(Hq, "select codigo,cod_status,cod_motorista from transferencia order by codigo")
         Assert.Equal(3, CInt(tr.Rows(0)("cod_status")))
         Assert.Equal({4, CInt(motorista)}, {CInt(tr.Rows(1)("cod_status")), CInt(tr.Rows(1)("cod_motorista"))})
         Assert.Contains("Transferência nº 1" & vbNewLine & "Origem: LOJA TRES - Destino: LOJA QUATRO", File.ReadAllText(Directory.GetFiles("Relatorios", "*.txt").Single()))
