@@ -14,17 +14,17 @@ Public Class LojaComRetaguarda
 
     Public Sub New()
         S.CriarRetaguarda("DB" & Registro)
-        Dim l = Sub(q As String, v As Object()) S.Executar("dalrenix", q, v)
-        l("insert into conexao (tipo_conexao,endereco_banco,porta_banco,nome_banco,usuario_banco,senha_banco) values (0,'127.0.0.1',@p0,@p1,'sa',@p2)", {S.Porta.ToString(), Registro, Senhas.criptografa("sa", "")})
-        l("insert into controle (codigocliente,codigoloja,nlicenca) values (77,3,'5550001112')", {})
-        l("insert into estacao (estacao,tipo,nlicenca,maquina,comunicador) values ('CX1',4,'5550001113',@p0,'N')", {SystemInformation.ComputerName})
-        l("insert into loja (siglaloja,fantasia,vias_pedido,qtddiasmovimentocaixa) values ('LJ3','LOJA TRES',1,0)", {})
-        l("update parametros set tiposenha='D',fecha_mes=@p0", {Today.ToString("MMyyyy")})
-        l("insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (12,10,'GERENTE',@p0,0,1,1,0)", {Senhas.criptografa("4711", "0012")})
-        l("insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (99,10,'VELMEREX',@p0,0,1,1,0)", {Senhas.criptografa("9090", "0099")})
-        l("insert into venda_caixa (cod_usuario,cod_status,estacao,dtabre,hrabre) values (12,0,'CX1',@p0,'08:00:00')", {Today})
-        l("insert into nfce_emissor (codigo,caixaestacao,razaonfe,cnpj,arquivoINI) values (1,'CX1','LOJA TRES LTDA','11222333000181','[NFe]')", {})
-        l("insert into vendedor (codigo,descricao,cod_loja,ativo) values (5,'ANA',3,1)", {})
+        Dim naLoja = Sub(q As String, v As Object()) S.Executar("dalrenix", q, v)
+        naLoja("insert into conexao (tipo_conexao,endereco_banco,porta_banco,nome_banco,usuario_banco,senha_banco) values (0,'127.0.0.1',@p0,@p1,'sa',@p2)", {S.Porta.ToString(), Registro, Senhas.criptografa("sa", "")})
+        naLoja("insert into controle (codigocliente,codigoloja,nlicenca) values (77,3,'5550001112')", {})
+        naLoja("insert into estacao (estacao,tipo,nlicenca,maquina,comunicador) values ('CX1',4,'5550001113',@p0,'N')", {SystemInformation.ComputerName})
+        naLoja("insert into loja (siglaloja,fantasia,vias_pedido,qtddiasmovimentocaixa) values ('LJ3','LOJA TRES',1,0)", {})
+        naLoja("update parametros set tiposenha='D',fecha_mes=@p0", {Today.ToString("MMyyyy")})
+        naLoja("insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (12,10,'GERENTE',@p0,0,1,1,0)", {Senhas.criptografa("4711", "0012")})
+        naLoja("insert into usuario (codigo,cod_tipo,descricao,senha,cod_loja,ativo,ativoloja,provisorio) values (99,10,'VELMEREX',@p0,0,1,1,0)", {Senhas.criptografa("9090", "0099")})
+        naLoja("insert into venda_caixa (cod_usuario,cod_status,estacao,dtabre,hrabre) values (12,0,'CX1',@p0,'08:00:00')", {Today})
+        naLoja("insert into nfce_emissor (codigo,caixaestacao,razaonfe,cnpj,arquivoINI) values (1,'CX1','LOJA TRES LTDA','11222333000181','[NFe]')", {})
+        naLoja("insert into vendedor (codigo,descricao,cod_loja,ativo) values (5,'ANA',3,1)", {})
     End Sub
 End Class
 
