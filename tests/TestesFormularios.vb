@@ -788,7 +788,7 @@ Public Class TestesFormularios
         AoAbrir(Of frmEstoque)(Sub(e)
             vistos.AddRange(Linhas(e.GridView1, "cor_aux", "fantasia", "COL2"))
             AoAbrir(Of frmDigitalFotosFTP)(Sub(f)
-                Dim g = CType(f.GalleryControl1.Gallery.Groups(0), DevExpress.XtraBars.Ribbon.GalleryItemGroup)
+                Dim g = f.GalleryControl1.Gallery.Groups(0)
                 vistos.Add(g.Caption & " " & g.Items(0).Caption)
                 g.Items(0).Checked = True
                 AoAbrir(Of frmMP_FotosCorVerFoto)(Sub(v)
