@@ -671,7 +671,7 @@ Public Class TestesFormularios
         ' A store with a Bematech SAT (the legacy receipt path, reached only through reemitir_cupom_fiscal), whose
         ' SAT tax settings no start-up code loads any more.
         wn_sat = 1
-        wn_fabricante = 11
+        wn_fabricante = eSAT_fabricante.Bematech
         stLoja.cfop = "5102" : stLoja.cfopST = "" : stLoja.icms_cst = "102" : stLoja.pis_cst = "49" : stLoja.cofins_cst = "49"
         Dim enviado As Boolean
         Try
