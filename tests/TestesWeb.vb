@@ -433,7 +433,7 @@ Public Class TestesWeb
         ok("frmCredBuscarCodigoCliente contrato", WebServiceLocal.frmCredBuscarCodigoCliente(reg, "C-77", "", False))
         ok("frmCredCarregaContratosCliente", WebServiceLocal.frmCredCarregaContratosCliente(reg, cliente))
         ok("frmCredContratosDoAcordo", WebServiceLocal.frmCredContratosDoAcordo(reg, acordo))
-        Dim abertas = CType(ok("frmCredCarregaParcelasAbertoCliente", WebServiceLocal.frmCredCarregaParcelasAbertoCliente(reg, cliente, 1)), DataSet)
+        ok("frmCredCarregaParcelasAbertoCliente", WebServiceLocal.frmCredCarregaParcelasAbertoCliente(reg, cliente, 1))
         ok("frmCredBaixarParcela", WebServiceLocal.frmCredBaixarParcela(reg, Linha("codigo,codlojapagto,vljuros,vlpago", parcela - 2, 1, 0D, 100D), Linha("codigo", contrato)))
         ok("frmCredAcordosParaEfetivar", WebServiceLocal.frmCredAcordosParaEfetivar(reg, cliente))
         ok("frmCredEfetivarAcordoCaixa", WebServiceLocal.frmCredEfetivarAcordoCaixa(reg, acordo))
