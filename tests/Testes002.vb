@@ -1,4 +1,4 @@
-' 002_DrariTra (licence manager): its start and each job, through its own forms and routines.
+' 002_DrariTra (licence manager): its start and each task, through its own forms and routines.
 Imports System.Data.SqlClient
 Imports System.IO
 Imports DrariTra

@@ -77,7 +77,7 @@ Public Class TestesFormularios
         Next
     End Sub
 
-    ' Every job closes the wait screen (frmAguardando) it shows while it loads.
+    ' Every form closes the wait screen (frmAguardando) it shows while it loads.
     Public Sub Dispose() Implements IDisposable.Dispose
         Vigia.Dispose()
         Assert.Empty(Application.OpenForms.OfType(Of frmAguardando)())

@@ -1,4 +1,4 @@
-' 001's jobs that reach outside web services (CEP, message gateways, RPE card API, head office in web access mode)
+' 001's tasks that reach outside web services (CEP, message gateways, RPE card API, head office in web access mode)
 ' and the head-office database script, through the program's own forms and WebServiceLocal functions.
 Imports System.IO
 Imports DalreNix
@@ -327,7 +327,7 @@ Public Class TestesWeb
                      Return r
                  End Function
         ' A head office with a user, a product in stock, a supplier's purchase order and its invoice, a customer
-        ' with cashback and a credit contract, and the settings rows the jobs read.
+        ' with cashback and a credit contract, and the settings rows these functions read.
         Dim norte = 2
         Dim usuario = Novo("usuario", "descricao,cod_tipo,cod_loja,ativo", "GERENTE", 50, 1, 1)
         For i = 1 To 30
