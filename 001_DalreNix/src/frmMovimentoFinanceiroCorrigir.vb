@@ -453,7 +453,7 @@ Public Class frmMovimentoFinanceiroCorrigir
         If confirma("Corrigir", "Confirma correção das formas de pagamento ?") = False Then Exit Sub
 
         Dim wn_bccomissao As Single = 0
-        Dim wn_totalcomissao As Boolean = False
+        Dim wl_existeformasemcomissao As Boolean = False
         Dim ws_pagacomissao As String = "S"
 
         ''___________ só se aplica a garçom e gerente
@@ -472,7 +472,7 @@ Public Class frmMovimentoFinanceiroCorrigir
                 ' base is reset to vlliquido instead.
                 If ws_pagacomissao = "N" Then
 
-                    wn_totalcomissao = True
+                    wl_existeformasemcomissao = True
 
                 Else
 
@@ -526,7 +526,7 @@ Public Class frmMovimentoFinanceiroCorrigir
                     ''____________ contas a receber corrigidas vêm na tabela e contas pagas vêm com código REJ005 (erro proposital)
                     If wn_codvendatipo <= 3 Then
 
-                        tbRetorno = WebServiceLocal.corrigir_pagamento_venda(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_codvendatipo, ws_datafinanceiro, tbNovasFormas, wn_totalcomissao, wn_bccomissao)
+                        tbRetorno = WebServiceLocal.corrigir_pagamento_venda(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_codvendatipo, ws_datafinanceiro, tbNovasFormas, wl_existeformasemcomissao, wn_bccomissao)
 
                     Else
 
@@ -550,7 +550,7 @@ Public Class frmMovimentoFinanceiroCorrigir
                         ''____________ contas a receber corrigidas vêm na tabela e contas pagas vêm com código REJ005 (erro proposital)
                         If wn_codvendatipo <= 3 Then
 
-                            tbRetorno = BDproxy.corrigir_pagamento_venda(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_codvendatipo, ws_datafinanceiro, tbNovasFormas, wn_totalcomissao, wn_bccomissao)
+                            tbRetorno = BDproxy.corrigir_pagamento_venda(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguarda, wn_codvendatipo, ws_datafinanceiro, tbNovasFormas, wl_existeformasemcomissao, wn_bccomissao)
 
                         Else
 
@@ -685,7 +685,7 @@ Public Class frmMovimentoFinanceiroCorrigir
 
                 If wn_codvendatipo <= 3 Then
 
-                    If wn_totalcomissao = True Then
+                    If wl_existeformasemcomissao = True Then
                         ' _______ recalcular base para comissao
                         cmLojaV2.ExecuteNonQuery()
                     Else
