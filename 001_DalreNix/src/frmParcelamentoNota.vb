@@ -477,42 +477,42 @@ Public Class frmParcelamentoNota
             wl_mais_de_um_pedido = verifica_mais_de_um_pedido(dsTabelas.Tables("relacao_pedidos"))
         End If
 
-        Dim wn_cabecalho As New DataTable("cabecalho")
-        wn_cabecalho.Columns.Add("nota", GetType(String))
-        wn_cabecalho.Columns.Add("cod_ccusto", GetType(Integer))
-        wn_cabecalho.Columns.Add("cod_fornecedor", GetType(Integer))
-        wn_cabecalho.Columns.Add("cod_grupo", GetType(Integer))
-        wn_cabecalho.Columns.Add("cod_subgrupo", GetType(Integer))
-        wn_cabecalho.Columns.Add("dtemissao", GetType(Date))
-        wn_cabecalho.Columns.Add("vlbruto", GetType(Decimal))
-        wn_cabecalho.Columns.Add("vldesconto", GetType(Decimal))
-        wn_cabecalho.Columns.Add("vlliquido", GetType(Decimal))
-        wn_cabecalho.Columns.Add("cod_pedido", GetType(Integer))
-        wn_cabecalho.Columns.Add("cod_usuario", GetType(Integer))
-        wn_cabecalho.Columns.Add("automatico", GetType(String))
-        wn_cabecalho.Columns.Add("obs", GetType(String))
-        wn_cabecalho.Columns.Add("chaveacesso", GetType(String))
-        wn_cabecalho.Columns.Add("chavecnpj", GetType(String))
+        Dim tbCabecalho As New DataTable("cabecalho")
+        tbCabecalho.Columns.Add("nota", GetType(String))
+        tbCabecalho.Columns.Add("cod_ccusto", GetType(Integer))
+        tbCabecalho.Columns.Add("cod_fornecedor", GetType(Integer))
+        tbCabecalho.Columns.Add("cod_grupo", GetType(Integer))
+        tbCabecalho.Columns.Add("cod_subgrupo", GetType(Integer))
+        tbCabecalho.Columns.Add("dtemissao", GetType(Date))
+        tbCabecalho.Columns.Add("vlbruto", GetType(Decimal))
+        tbCabecalho.Columns.Add("vldesconto", GetType(Decimal))
+        tbCabecalho.Columns.Add("vlliquido", GetType(Decimal))
+        tbCabecalho.Columns.Add("cod_pedido", GetType(Integer))
+        tbCabecalho.Columns.Add("cod_usuario", GetType(Integer))
+        tbCabecalho.Columns.Add("automatico", GetType(String))
+        tbCabecalho.Columns.Add("obs", GetType(String))
+        tbCabecalho.Columns.Add("chaveacesso", GetType(String))
+        tbCabecalho.Columns.Add("chavecnpj", GetType(String))
 
-        Dim wn_titulo As New DataTable("tituloincluir")
-        wn_titulo.Columns.Add("nparcela", GetType(Integer))
-        wn_titulo.Columns.Add("titulo", GetType(String))
-        wn_titulo.Columns.Add("cod_local", GetType(Integer))
-        wn_titulo.Columns.Add("extra", GetType(String))
-        wn_titulo.Columns.Add("dtvencimento", GetType(Date))
-        wn_titulo.Columns.Add("vloriginal", GetType(Decimal))
-        wn_titulo.Columns.Add("vldesconto", GetType(Decimal))
-        wn_titulo.Columns.Add("documento", GetType(String))
-        wn_titulo.Columns.Add("cod_cc", GetType(Integer))
+        Dim tbTituloIncluir As New DataTable("tituloincluir")
+        tbTituloIncluir.Columns.Add("nparcela", GetType(Integer))
+        tbTituloIncluir.Columns.Add("titulo", GetType(String))
+        tbTituloIncluir.Columns.Add("cod_local", GetType(Integer))
+        tbTituloIncluir.Columns.Add("extra", GetType(String))
+        tbTituloIncluir.Columns.Add("dtvencimento", GetType(Date))
+        tbTituloIncluir.Columns.Add("vloriginal", GetType(Decimal))
+        tbTituloIncluir.Columns.Add("vldesconto", GetType(Decimal))
+        tbTituloIncluir.Columns.Add("documento", GetType(String))
+        tbTituloIncluir.Columns.Add("cod_cc", GetType(Integer))
 
-        Dim wn_pedido As New DataTable("pedido")
-        wn_pedido.Columns.Add("cod_pedido", GetType(Integer))
+        Dim tbPedido As New DataTable("pedido")
+        tbPedido.Columns.Add("cod_pedido", GetType(Integer))
 
-        Dim wn_tabelarecebecabec As New DataTable("recebecabec")
-        wn_tabelarecebecabec.Columns.Add("codigo", GetType(Integer))
+        Dim tbRecebeCabec As New DataTable("recebecabec")
+        tbRecebeCabec.Columns.Add("codigo", GetType(Integer))
 
-        wn_cabecalho.Rows.Add()
-        With wn_cabecalho.Rows(0)
+        tbCabecalho.Rows.Add()
+        With tbCabecalho.Rows(0)
             .Item("nota") = stPagar.numeronf
             .Item("cod_ccusto") = dsTabelas.Tables("ccusto").Rows(0)("codigo")
             .Item("cod_fornecedor") = stPagar.fornecedor_codigo
@@ -540,8 +540,8 @@ Public Class frmParcelamentoNota
         End With
 
         For wn_ct = 0 To DsPagar.parcelamento.Rows.Count - 1
-            wn_titulo.Rows.Add()
-            With wn_titulo.Rows(wn_titulo.Rows.Count - 1)
+            tbTituloIncluir.Rows.Add()
+            With tbTituloIncluir.Rows(tbTituloIncluir.Rows.Count - 1)
                 .Item("titulo") = DsPagar.parcelamento.Rows(wn_ct).Item("titulo")
                 ' Instalment numbers are 1-based and follow the grid row order.
                 .Item("nparcela") = wn_ct + 1
@@ -562,17 +562,17 @@ Public Class frmParcelamentoNota
 
         For wn_ct = 0 To dsTabelas.Tables("relacao_pedidos").Rows.Count - 1
             ' Duplicate purchase order codes are sent once.
-            If verifica_pedido_existe_tabela(dsTabelas.Tables("relacao_pedidos").Rows(wn_ct)("cod_pedcompra"), wn_pedido) = False Then
-                wn_pedido.Rows.Add()
-                With wn_pedido.Rows(wn_pedido.Rows.Count - 1)
+            If verifica_pedido_existe_tabela(dsTabelas.Tables("relacao_pedidos").Rows(wn_ct)("cod_pedcompra"), tbPedido) = False Then
+                tbPedido.Rows.Add()
+                With tbPedido.Rows(tbPedido.Rows.Count - 1)
                     .Item("cod_pedido") = dsTabelas.Tables("relacao_pedidos").Rows(wn_ct)("cod_pedcompra")
                 End With
             End If
 
             ' One recebecabec row is added per related row on each pass. Rows(wn_ct) therefore
             ' addresses the row just added, and this holds only because the table starts empty.
-            wn_tabelarecebecabec.Rows.Add()
-            With wn_tabelarecebecabec.Rows(wn_ct)
+            tbRecebeCabec.Rows.Add()
+            With tbRecebeCabec.Rows(wn_ct)
                 .Item("codigo") = dsTabelas.Tables("relacao_pedidos").Rows(wn_ct)("codigo_recebecabec")
             End With
         Next
@@ -591,7 +591,7 @@ Public Class frmParcelamentoNota
         If wc_tipoacesso = "D" Then
             Try
                 exibir_aguardando()
-                wdt_tabela = WebServiceLocal.frmParcelamentoNota_SalvarNovo(wn_wregcliente, wn_aux_codlojaDeposito, stUsuario.codigo, wn_cabecalho, wn_titulo, wn_pedido, wn_tabelarecebecabec, wl_forma_diferente)
+                wdt_tabela = WebServiceLocal.frmParcelamentoNota_SalvarNovo(wn_wregcliente, wn_aux_codlojaDeposito, stUsuario.codigo, tbCabecalho, tbTituloIncluir, tbPedido, tbRecebeCabec, wl_forma_diferente)
             Catch ex As Exception
                 wl_salvo = False
             Finally
@@ -603,7 +603,7 @@ Public Class frmParcelamentoNota
                 exibir_aguardando()
                 wwss = New webLordaNor.ServiceNVSoapClient
                 wwss.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                wdt_tabela = wwss.frmParcelamentoNota_SalvarNovo(wn_wregcliente, wn_aux_codlojaDeposito, stUsuario.codigo, wn_cabecalho, wn_titulo, wn_pedido, wn_tabelarecebecabec, wl_forma_diferente)
+                wdt_tabela = wwss.frmParcelamentoNota_SalvarNovo(wn_wregcliente, wn_aux_codlojaDeposito, stUsuario.codigo, tbCabecalho, tbTituloIncluir, tbPedido, tbRecebeCabec, wl_forma_diferente)
             Catch ex As Exception
                 wl_salvo = False
             Finally
