@@ -90,10 +90,10 @@ Partial Public Class frmFecharVenda
                     If stNFCe.NFCeDetalhada Then
                         If Not IsDBNull(tbPedidoCabec.Rows(0).Item("nfce_emissorerro")) Then
                             If tbPedidoCabec.Rows(0).Item("nfce_emissorerro") <> stNFCe.cnpj Then
-                                Dim wl_caixaestacao As String
-                                wl_caixaestacao = retorna_caixaestacao_pelo_cnpj(tbPedidoCabec.Rows(0).Item("nfce_emissorerro"))
+                                Dim wc_caixaestacao As String
+                                wc_caixaestacao = retorna_caixaestacao_pelo_cnpj(tbPedidoCabec.Rows(0).Item("nfce_emissorerro"))
                                 fechar_aguardando()
-                                mensagem("Atenção!", "CNPJ Emissor da NFC-e vinculada a esse pedido não é o configurado para o caixa. A operação deve ser realiza no caixa: " & wl_caixaestacao & ".")
+                                mensagem("Atenção!", "CNPJ Emissor da NFC-e vinculada a esse pedido não é o configurado para o caixa. A operação deve ser realiza no caixa: " & wc_caixaestacao & ".")
                                 carrega_pedido = False
                                 Exit Function
                             End If
