@@ -213,27 +213,27 @@ Public Class frmEfetivarValeMercadoria
             End If
 
             'declaracao
-            Dim wn_pedidocabec As DataRow
+            Dim drPedido As DataRow
             Dim wn_contador As Integer
 
             'valida informacoes e transforma pedido em listview vale mercadoria
-            wn_pedidocabec = tbPedidoCabec.Rows(0)
+            drPedido = tbPedidoCabec.Rows(0)
 
             'pedido com status de aberto?
-            If wn_pedidocabec.Item("cod_status") <> 1 Then
+            If drPedido.Item("cod_status") <> 1 Then
                 fechar_aguardando()
                 mensagem("Atenção!", "Pedido não está em aberto.")
                 Return False
             End If
 
             'pedido é de valemercadoria
-            If wn_pedidocabec.Item("valemercadoria") = False Then
+            If drPedido.Item("valemercadoria") = False Then
                 fechar_aguardando()
                 mensagem("Atenção!", "Este pedido não é de Vale Mercadoria.")
                 Return False
             End If
 
-            wn_pedidocabec = Nothing
+            drPedido = Nothing
 
             'add itens
             DsVenda.pedidovenda.Rows.Clear()
@@ -356,12 +356,12 @@ Public Class frmEfetivarValeMercadoria
         wn_idduplicidade = GerarNumeroAleatorio8Digitos()
         wl_apagarlancamentoaosair = False
 
-        Dim wn_pedidocabec As DataRow
-        wn_pedidocabec = tbPedidoCabec.Rows(0)
+        Dim drPedido As DataRow
+        drPedido = tbPedidoCabec.Rows(0)
 
 
         'gravar IMPRESSAO VALE MERCADORIA
-        stVale.valortotal = wn_pedidocabec.Item("vltotal")
+        stVale.valortotal = drPedido.Item("vltotal")
         stPedidoCliente.numeroimprime = stPedidoCliente.numero
         stVale.nome = cmbFuncionario.Text
         stVale.qtdparcelas = SpinEdit1.EditValue
@@ -369,7 +369,7 @@ Public Class frmEfetivarValeMercadoria
         stVale.vencimento = dteVale.DateTime
         stPedidoCliente.valemercadoria = True
 
-        wn_pedidocabec = Nothing
+        drPedido = Nothing
 
         stVale.confirma = True
         Me.Dispose()
@@ -533,7 +533,7 @@ Public Class frmEfetivarValeMercadoria
     ''' </summary>
     Function grava_funcionario_local(ByVal wn_valorparcela As Single) As Boolean
         'declarar
-        Dim wn_pedidocabec As DataRow
+        Dim drPedido As DataRow
         Dim cm As New SqlCommand
 
         'montar o insert de venda_cabec
@@ -560,19 +560,19 @@ Public Class frmEfetivarValeMercadoria
         cm.Parameters.Add("pcod_usuariotroca", SqlDbType.Int)
 
         'parametros
-        wn_pedidocabec = tbPedidoCabec.Rows(0)
-        cm.Parameters("pcod_vendatipo").Value = wn_pedidocabec.Item("cod_vendatipo")
+        drPedido = tbPedidoCabec.Rows(0)
+        cm.Parameters("pcod_vendatipo").Value = drPedido.Item("cod_vendatipo")
         cm.Parameters("pcod_vendamovimento").Value = 0
         cm.Parameters("pcod_usuario").Value = stUsuario.codigo
-        cm.Parameters("pcod_vendedor").Value = wn_pedidocabec.Item("cod_vendedor")
-        cm.Parameters("pcod_pedido").Value = wn_pedidocabec.Item("codigo")
+        cm.Parameters("pcod_vendedor").Value = drPedido.Item("cod_vendedor")
+        cm.Parameters("pcod_pedido").Value = drPedido.Item("codigo")
         cm.Parameters("pcod_caixaloja").Value = stLoja.codigocaixa
         cm.Parameters("pcod_estacao").Value = stLoja.estacao
-        cm.Parameters("pcliente").Value = wn_pedidocabec.Item("cliente")
+        cm.Parameters("pcliente").Value = drPedido.Item("cliente")
         cm.Parameters("pdata").Value = stMensagemCaixa.data_operacao
         cm.Parameters("phora").Value = hora_minuto_segundo()
-        cm.Parameters("pvldesconto").Value = wn_pedidocabec.Item("vldesconto")
-        cm.Parameters("pvlliquido").Value = wn_pedidocabec.Item("vltotal")
+        cm.Parameters("pvldesconto").Value = drPedido.Item("vldesconto")
+        cm.Parameters("pvlliquido").Value = drPedido.Item("vltotal")
         cm.Parameters("pobs").Value = "VALE MERCADORIA - " & Trim(cmbFuncionario.Text)
         cm.Parameters("ptiposn").Value = True
 
@@ -580,7 +580,7 @@ Public Class frmEfetivarValeMercadoria
         If ds.Tables("venda_pagto").Rows(0).Item("pagacomissao") = "N" Then
             cm.Parameters("pbccomissao").Value = 0
         Else
-            cm.Parameters("pbccomissao").Value = wn_pedidocabec.Item("vltotal")
+            cm.Parameters("pbccomissao").Value = drPedido.Item("vltotal")
         End If
 
         cm.Parameters("pchaveauxiliar").Value = wn_chaveauxiliar
@@ -588,9 +588,9 @@ Public Class frmEfetivarValeMercadoria
         'funcionario
         cm.Parameters("pcod_funcionario").Value = cmbFuncionario.EditValue
 
-        cm.Parameters("pcod_usuariodesconto").Value = wn_pedidocabec.Item("cod_usuariodesconto")
-        cm.Parameters("pcod_usuariotroca").Value = wn_pedidocabec.Item("cod_usuariotroca")
-        wn_pedidocabec = Nothing
+        cm.Parameters("pcod_usuariodesconto").Value = drPedido.Item("cod_usuariodesconto")
+        cm.Parameters("pcod_usuariotroca").Value = drPedido.Item("cod_usuariotroca")
+        drPedido = Nothing
 
         'obter chave da venda gravada
         Dim cmChaveRetaguarda As New SqlCommand
@@ -723,29 +723,29 @@ Public Class frmEfetivarValeMercadoria
 
             'Gravar itens
             For wn_contador = 0 To tbPedidoItem.Rows.Count - 1
-                wn_pedidocabec = tbPedidoItem.Rows(wn_contador)
+                drPedido = tbPedidoItem.Rows(wn_contador)
                 cmItem.Parameters("pcod_venda").Value = wn_chaveretaguarda
-                cmItem.Parameters("pcod_produto").Value = wn_pedidocabec.Item("cod_produto")
-                cmItem.Parameters("pqtde").Value = wn_pedidocabec.Item("qtde")
-                cmItem.Parameters("pprecopadrao").Value = wn_pedidocabec.Item("precopadrao")
-                cmItem.Parameters("pdesconto_v").Value = wn_pedidocabec.Item("desconto_v")
-                cmItem.Parameters("pprecoliquido").Value = wn_pedidocabec.Item("precoliquido")
-                cmItem.Parameters("pprecototal").Value = wn_pedidocabec.Item("precototal")
-                cmItem.Parameters("poperacao").Value = wn_pedidocabec.Item("operacao")
+                cmItem.Parameters("pcod_produto").Value = drPedido.Item("cod_produto")
+                cmItem.Parameters("pqtde").Value = drPedido.Item("qtde")
+                cmItem.Parameters("pprecopadrao").Value = drPedido.Item("precopadrao")
+                cmItem.Parameters("pdesconto_v").Value = drPedido.Item("desconto_v")
+                cmItem.Parameters("pprecoliquido").Value = drPedido.Item("precoliquido")
+                cmItem.Parameters("pprecototal").Value = drPedido.Item("precototal")
+                cmItem.Parameters("poperacao").Value = drPedido.Item("operacao")
 
                 cmItem.ExecuteNonQuery()
 
                 ' A nonzero chavebanca links the item to a banca_item row. That row is deleted as
                 ' sold, and banca_cabec.qtde is reset to the remaining count.
-                If wn_pedidocabec.Item("chavebanca") <> 0 Then
+                If drPedido.Item("chavebanca") <> 0 Then
                     'obter cod_banca
-                    cmChaveBanca.Parameters("pcodigo").Value = wn_pedidocabec.Item("chavebanca")
+                    cmChaveBanca.Parameters("pcodigo").Value = drPedido.Item("chavebanca")
                     ' cod_banca must be read before the delete, because the banca_item row holding
                     ' it is gone afterwards.
                     wn_chavebancacabec = cmChaveBanca.ExecuteScalar
 
                     'excluir item vendido de banca_item
-                    cmExluirItensVendidos.Parameters("pcodigo").Value = wn_pedidocabec.Item("chavebanca")
+                    cmExluirItensVendidos.Parameters("pcodigo").Value = drPedido.Item("chavebanca")
                     cmExluirItensVendidos.ExecuteNonQuery()
 
                     'obter qtde em banca_item
@@ -759,7 +759,7 @@ Public Class frmEfetivarValeMercadoria
                     cmGravarBanca.Parameters("pcodigo").Value = wn_chavebancacabec
                     cmGravarBanca.ExecuteNonQuery()
                 End If
-                wn_pedidocabec = Nothing
+                drPedido = Nothing
             Next
 
             'Gravar efetivar pedido de venda
