@@ -375,18 +375,18 @@ Public Class frmDespesaFuncionario
         If Not stFuncionario.confirma Then Exit Sub
 
         Dim tn_idx As Integer
-        Dim tbFunc As DataRow
+        Dim drFunc As DataRow
         Dim vl_achou As Boolean
 
         ' An employee picked through the network search may not be in this store's list. It is
         ' added so the lookup can display and select it.
         For tn_idx = 0 To ds.Tables("func_cadastro").Rows.Count - 1
-            tbFunc = ds.Tables("func_cadastro").Rows(tn_idx)
-            If tbFunc("codigo") = stFuncionario.codigo Then
+            drFunc = ds.Tables("func_cadastro").Rows(tn_idx)
+            If drFunc("codigo") = stFuncionario.codigo Then
                 vl_achou = True
                 Exit For
             End If
-            tbFunc = Nothing
+            drFunc = Nothing
         Next
         If Not vl_achou Then
             ds.Tables("func_cadastro").Rows.Add()
