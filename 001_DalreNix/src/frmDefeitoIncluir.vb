@@ -135,8 +135,7 @@ Public Class frmDefeitoIncluir
         End If
 
         ' The product chosen in the selector dialogs is looked up by code, with an empty barcode.
-        Dim ok As Integer = consulta_modelo_produto("", VariaveisPublicas.stPedidoCliente.codigoproduto, CInt(Me.spQtd.Value))
-        Select Case ok
+        Select Case consulta_modelo_produto("", VariaveisPublicas.stPedidoCliente.codigoproduto, CInt(Me.spQtd.Value))
             Case -2
                 mensagem("Atenção!", "Erro ao acessar arquivo.")
             Case -1
@@ -180,8 +179,7 @@ Public Class frmDefeitoIncluir
             Return False
         End If
 
-        Dim k As Integer = consulta_modelo_produto(Me.txtProduto.Text, 0, CInt(Me.spQtd.Value))
-        Select Case k
+        Select Case consulta_modelo_produto(Me.txtProduto.Text, 0, CInt(Me.spQtd.Value))
             Case -3
                 Return False
             Case -2
