@@ -165,31 +165,31 @@ Public Class frmMovimentoFinanceiroTransferirCaixa
             lrow = Nothing
         Next
         If confirma("Transferência", "Confirma transferência ? Total de " & tbLanc.Rows.Count & " lançamento(s).") = False Then Exit Sub
-        Dim lcos As Boolean
+        Dim wl_ret As Boolean
         exibir_aguardando()
         If wc_tipoacesso = "D" Then
             Try
-                lcos = transferir_caixa_multiplos(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguardanovo, wc_estacao, tbLanc)
+                wl_ret = transferir_caixa_multiplos(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguardanovo, wc_estacao, tbLanc)
             Catch ex As Exception
-                lcos = False
+                wl_ret = False
             End Try
         Else
             Try
                 Dim ws As New webLordaNor.ServiceNVSoapClient
                 Try
                     ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
-                    lcos = ws.transferir_caixa_multiplos(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguardanovo, wc_estacao, tbLanc)
+                    wl_ret = ws.transferir_caixa_multiplos(wn_wregcliente, stLoja.codigo, stUsuario.codigoultimaautorizacao, wn_chaveretaguardanovo, wc_estacao, tbLanc)
                 Finally
                     ws.Abort()
                 End Try
             Catch ex As Exception
-                lcos = False
+                wl_ret = False
             End Try
         End If
         fechar_aguardando()
         ' The head-office server is changed first and the local database only after it returns
         ' True, so a local failure leaves the two out of step, as the message in the Catch says.
-        If lcos = True Then
+        If wl_ret = True Then
             'Alterar todos os lançamentos marcados para o novo caixa aberto
             Dim cmdSql As New SqlCommand
             cmdSql.Connection = cnLoja
