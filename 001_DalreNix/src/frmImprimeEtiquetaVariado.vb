@@ -241,7 +241,7 @@ Public Class frmImprimeEtiquetaVariado
     Function buscar_dtrecebeult(wn_codmodelocor As Integer) As Object
 
         ' DBNull is returned both when the code is not in the reply and when its date is null.
-        Dim varia As Object = DBNull.Value
+        Dim dt_ult As Object = DBNull.Value
         Dim i As Integer
 
         For i = 0 To tbdtrecebeult.Rows.Count - 1
@@ -249,14 +249,14 @@ Public Class frmImprimeEtiquetaVariado
                 ' The server table keys the modelocor code in its "codigo" column.
                 If .Item("codigo") = wn_codmodelocor Then
                     If Not IsDBNull(.Item("dtrecebeult")) Then
-                        varia = .Item("dtrecebeult")
+                        dt_ult = .Item("dtrecebeult")
                     End If
                     Exit For
                 End If
             End With
         Next
 
-        Return varia
+        Return dt_ult
     End Function
     Private Sub navImprimirA4_LinkClicked(sender As Object, e As NavBarLinkEventArgs) Handles navImprimirA4.LinkClicked
         Dim i As Integer
