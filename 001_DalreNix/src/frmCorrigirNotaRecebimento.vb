@@ -89,28 +89,28 @@ Public Class frmCorrigirNotaRecebimento
             Exit Sub
         End If
 
-        Dim uldados As DataRow
+        Dim drNota As DataRow
 
         ' The view is grouped and sorted by launch date, so this index must be a position in
         ' tbCabecalho, not a visible row.
-        uldados = tbCabecalho.Rows.Item(wn_linhadev(GridView1))
+        drNota = tbCabecalho.Rows.Item(wn_linhadev(GridView1))
 
-        If uldados("lancado") = True Then
+        If drNota("lancado") = True Then
             mensagem("Atenção!", "Esta nota já foi utilizada para lançamento de CONTAS À PAGAR. Não pode ser alterada.")
             Exit Sub
         End If
 
-        Dim wn_codigonota As Integer = uldados("codigo")
+        Dim wn_codigonota As Integer = drNota("codigo")
 
         ' Reset before the dialog, so closing or cancelling it leaves False and nothing is saved.
         stRecebimento.confirma = False
         stRecebimento.tituloformulario = "Alterar Nota"
         stRecebimento.perguntaformulario = "Confirma alteração da nota ?"
-        stRecebimento.labelfornecedor = uldados("fantasia")
-        stRecebimento.labelpedido = uldados("codigopedido")
-        stRecebimento.numeronota = uldados("numeronf")
-        stRecebimento.valornota = uldados("valornf")
-        stRecebimento.emissaonota = uldados("emissaonf")
+        stRecebimento.labelfornecedor = drNota("fantasia")
+        stRecebimento.labelpedido = drNota("codigopedido")
+        stRecebimento.numeronota = drNota("numeronf")
+        stRecebimento.valornota = drNota("valornf")
+        stRecebimento.emissaonota = drNota("emissaonf")
         stRecebimento.nomeform = Me.Name
 
         frmReceberDetalhes.ShowDialog()
@@ -119,7 +119,7 @@ Public Class frmCorrigirNotaRecebimento
             Exit Sub
         End If
 
-        uldados = Nothing
+        drNota = Nothing
 
         ' A failed call and a False reply both leave the grid row unchanged.
         If corrigir_cabecalho(wn_codigonota, stRecebimento.numeronota, stRecebimento.valornota, stRecebimento.emissaonota) = False Then
@@ -127,15 +127,15 @@ Public Class frmCorrigirNotaRecebimento
         End If
 
         ' The dialog is modal, so the focused row is still the one that was edited.
-        uldados = tbCabecalho.Rows.Item(wn_linhadev(GridView1))
+        drNota = tbCabecalho.Rows.Item(wn_linhadev(GridView1))
 
-        uldados.Item("numeronf") = stRecebimento.numeronota
-        uldados.Item("valornf") = stRecebimento.valornota
-        uldados.Item("emissaonf") = stRecebimento.emissaonota
+        drNota.Item("numeronf") = stRecebimento.numeronota
+        drNota.Item("valornf") = stRecebimento.valornota
+        drNota.Item("emissaonf") = stRecebimento.emissaonota
 
         ' The server already holds the new values, so the row must not stay marked as modified.
-        uldados.AcceptChanges()
-        uldados = Nothing
+        drNota.AcceptChanges()
+        drNota = Nothing
     End Sub
 
     Function corrigir_cabecalho(wn_codigonota As Integer, wn_numeronf As Integer, wn_valornf As Single, wd_emissaonf As Date) As Boolean
