@@ -428,14 +428,14 @@ Partial Public Class frmFecharVenda
     End Function
 
     Public Function preencher_NCM_produto(wn_codcategoria As Integer) As String
-        Dim obj As String = "64039990"
+        Dim wc_ncm As String = "64039990"
         Try
             For linha As Integer = 0 To tbCategoria.Rows.Count - 1
                 Dim Row As DataRow = tbCategoria.Rows(linha)
                 If Row("codigo") = wn_codcategoria Then
                     If Not IsDBNull(Row("ncmpadrao")) Then
                         If Trim(Row("ncmpadrao")) <> "" Then
-                            obj = Trim(Row("ncmpadrao"))
+                            wc_ncm = Trim(Row("ncmpadrao"))
                         End If
                     End If
 
@@ -443,9 +443,9 @@ Partial Public Class frmFecharVenda
                 End If
             Next
         Catch ex As Exception
-            obj = "64039990"
+            wc_ncm = "64039990"
         End Try
-        Return obj
+        Return wc_ncm
     End Function
 
     Function verifica_so_dinheiro_e_funcionario_e_outros() As Boolean
