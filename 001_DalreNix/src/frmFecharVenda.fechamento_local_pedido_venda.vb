@@ -449,16 +449,16 @@ Partial Public Class frmFecharVenda
     End Function
 
     Function verifica_so_dinheiro_e_funcionario_e_outros() As Boolean
-        Dim obj As Boolean = True
+        Dim wl_retorno As Boolean = True
 
         For linha As Integer = 0 To DsCaixa.pagto_venda.Rows.Count - 1
             Dim rPagto As DataRow = DsCaixa.pagto_venda.Rows(linha)
             If rPagto("cod_vendapagtogrupo") <> 1 And rPagto("cod_vendapagtogrupo") <> 5 And rPagto("cod_vendapagtogrupo") <> 6 Then
-                obj = False
+                wl_retorno = False
                 Exit For
             End If
         Next
-        Return obj
+        Return wl_retorno
 
     End Function
 
