@@ -388,7 +388,7 @@ Partial Public Class frmFecharVenda
         Dim wn_total As Single = 0
         Dim wn_percentualdesconto As Single = 0
         Dim wn_descontocashamosttra As Single = 0
-        Dim wn_general As Single = 0
+        Dim wn_diferenca As Single = 0
 
         For i = 0 To DsVenda.pedidovenda.Rows.Count - 1
             With DsVenda.pedidovenda.Rows(i)
@@ -443,11 +443,11 @@ Partial Public Class frmFecharVenda
 
         wn_total = Math.Round(wn_total, 2)
         If wn_descontocashamosttra <> wn_total Then
-            wn_general = wn_total - wn_descontocashamosttra
-            wn_general = Math.Round(wn_general, 2)
+            wn_diferenca = wn_total - wn_descontocashamosttra
+            wn_diferenca = Math.Round(wn_diferenca, 2)
 
-            If wn_general <> 0 Then
-                acertar_arredondamento_cashbak(wn_general)
+            If wn_diferenca <> 0 Then
+                acertar_arredondamento_cashbak(wn_diferenca)
             End If
 
         End If
