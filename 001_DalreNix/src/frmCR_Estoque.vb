@@ -71,10 +71,10 @@ Public Class frmCR_Estoque
     Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
 
         ' Stays 0 when "Todas" is chosen, so 0 is what the service gets for all brands.
-        Dim wc_codmarca As Integer = 0
+        Dim wn_codmarca As Integer = 0
 
         If Me.RadioGroup1.EditValue = 1 Then
-            wc_codmarca = Me.LookUpEdit1.EditValue
+            wn_codmarca = Me.LookUpEdit1.EditValue
         End If
 
 
@@ -88,7 +88,7 @@ Public Class frmCR_Estoque
             If VariaveisPublicas.wc_tipoacesso = "D" Then
                 Try
                     Me.tbestoque_por_marca = WebServiceLocal.dsCR_estoque_por_marca_loja(
-                        VariaveisPublicas.wn_wregcliente, wc_codmarca, VariaveisPublicas.stLoja.codigo)
+                        VariaveisPublicas.wn_wregcliente, wn_codmarca, VariaveisPublicas.stLoja.codigo)
 
                 Catch ex As Exception
                     wlb_ret = False
@@ -100,7 +100,7 @@ Public Class frmCR_Estoque
                     ' Replaces the configured endpoint address with the one in wc_cnWeb.
                     ws.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
                     Me.tbestoque_por_marca = ws.dsCR_estoque_por_marca_loja(
-                        VariaveisPublicas.wn_wregcliente, wc_codmarca, VariaveisPublicas.stLoja.codigo)
+                        VariaveisPublicas.wn_wregcliente, wn_codmarca, VariaveisPublicas.stLoja.codigo)
                     ws.Close()
 
                 Catch ex As Exception
