@@ -303,7 +303,7 @@ Public Class frmDefeitoCliente
 
     Public Function imprimir_comprovante_cliente(wl_preview As Boolean) As Boolean
 
-        Dim wn_nomecliente As String = lblCliente.Text
+        Dim wc_nomecliente As String = lblCliente.Text
         ' This assumes frmDefeitos has loaded a "texto" table with at least one row.
         Dim wc_texto As String = frmDefeitos.ds.Tables("texto").Rows(0).Item("texto")
         Dim wd_dtemissao As Date
@@ -318,7 +318,7 @@ Public Class frmDefeitoCliente
 
         ds = popular_analise_defeito(stDefeito.codigo, _
                                      wd_dtemissao, _
-                                     wn_nomecliente, _
+                                     wc_nomecliente, _
                                      wn_valorcredito, _
                                      wc_texto, _
                                      tb)
