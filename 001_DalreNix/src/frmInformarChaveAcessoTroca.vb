@@ -108,7 +108,7 @@ Public Class frmInformarChaveAcessoTroca
 
         Dim dsTabelas As New DataSet
 
-        Dim wc_number_of_days As Integer = 30
+        Dim wn_diascupomtroca As Integer = 30
 
         Try
             Call exibir_aguardando()
@@ -150,13 +150,13 @@ Public Class frmInformarChaveAcessoTroca
                     Return False
                 End If
 
-                wc_number_of_days = dsTabelas.Tables("parametros").Rows(0)("diascupomtroca")
+                wn_diascupomtroca = dsTabelas.Tables("parametros").Rows(0)("diascupomtroca")
 
                 ' The comparison is strictly less-than against midnight today: with diascupomtroca
                 ' = 30, a receipt issued 31 days back is refused and one issued exactly 30 days
                 ' back is accepted.
-                If dsTabelas.Tables("repositoriosat").Rows(0)("dtemissao") < Today.AddDays(wc_number_of_days * -1) Then
-                    mensagem("Atenção!", "Cupom fora do prazo para trocas. Máximo " & wc_number_of_days & " dias.")
+                If dsTabelas.Tables("repositoriosat").Rows(0)("dtemissao") < Today.AddDays(wn_diascupomtroca * -1) Then
+                    mensagem("Atenção!", "Cupom fora do prazo para trocas. Máximo " & wn_diascupomtroca & " dias.")
                     Return False
                 End If
             End If
