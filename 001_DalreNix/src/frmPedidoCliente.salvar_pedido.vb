@@ -304,7 +304,7 @@ Partial Public Class frmPedidoCliente
         vltotal = Math.Round(vltotal, 2)
 
         Dim sqltransaction As SqlClient.SqlTransaction
-        Dim lb_commitado As Boolean = False
+        Dim wl_gravado As Boolean = False
 
         Try
             ' Every command below must be enlisted in this transaction. ADO.NET refuses to run a
@@ -492,7 +492,7 @@ Partial Public Class frmPedidoCliente
             ' Everything after this commit runs outside the transaction. The order is already
             ' saved when the dialogs below open.
             sqltransaction.Commit()
-            lb_commitado = True
+            wl_gravado = True
 
             fechar_cn(cnLoja)
 
@@ -539,12 +539,12 @@ Partial Public Class frmPedidoCliente
         Catch excecao As Exception
             ' The rollback undoes the header, the item replacement, the reservation marks, the
             ' counter and the queue entry together.
-            If Not lb_commitado Then
+            If Not wl_gravado Then
                 sqltransaction.Rollback()
             End If
             fechar_cn(cnLoja)
             erro_comum(Err.Description)
-            Return lb_commitado
+            Return wl_gravado
         End Try
     End Function
 
