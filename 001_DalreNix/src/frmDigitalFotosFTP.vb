@@ -326,7 +326,7 @@ Public Class frmDigitalFotosFTP
 
 
         GalleryControl1.Gallery.ShowItemText = True
-        CType(GalleryControl1.Gallery, StandaloneGallery).FilterCaption = stDigital.pasta_fotos
+        GalleryControl1.Gallery.FilterCaption = stDigital.pasta_fotos
 
         preencher_resumo()
         criar_grupos()
@@ -470,7 +470,7 @@ Public Class frmDigitalFotosFTP
         If stDigital.tipofotoproduto = 2 Or stDigital.tipofotoproduto = 3 Then
             Dim wn_indicetabelagrupo As Integer = -1
             For i = 0 To GalleryControl1.Gallery.Groups.Count - 1
-                If CType(GalleryControl1.Gallery.Groups(i), GalleryItemGroup).Caption = wc_nomegrupo Then
+                If GalleryControl1.Gallery.Groups(i).Caption = wc_nomegrupo Then
                     wn_indicetabelagrupo = i
                     Exit For
                 End If
