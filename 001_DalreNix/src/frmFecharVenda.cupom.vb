@@ -98,7 +98,6 @@ Partial Public Class frmFecharVenda
 
     Public Function valor_venda_incide_cupom(ByVal wn_desconto As Single, ByVal wn_marca As Integer, ByVal wn_categoria As Integer) As Single
 
-        Dim wn_retorno As Single = 0
         Dim wn_valorincide As Single = 0
         Dim i As Integer
 
@@ -110,9 +109,7 @@ Partial Public Class frmFecharVenda
             End With
         Next
 
-        wn_retorno = Math.Round(wn_valorincide, 2)
-
-        Return wn_retorno
+        Return Math.Round(wn_valorincide, 2)
     End Function
     Public Function aplicar_cupom_para_marca_categoria(ByVal wn_marca As Integer, ByVal wn_marcacupom As Integer, ByVal wn_categoria As Integer, ByVal wn_categoriacupom As Integer) As Boolean
 
