@@ -507,12 +507,10 @@ Partial Public Class frmReceber
     End Function
 
     Public Function retorna_qtd_xml(wc_qtd As String) As Integer
-        Dim retorno As Integer = 0
         ' The dot becomes a comma before the implicit conversion, which follows the current
         ' culture; under a comma-decimal culture "3.0000" becomes 3.
         wc_qtd = wc_qtd.Replace(".", ",")
-        retorno = wc_qtd
-        Return retorno
+        Return wc_qtd
     End Function
 
 End Class
