@@ -131,24 +131,24 @@ Public Class frmCredAbrirParcelasBaixadas
         ' One parcela row per instalment, but each contract only once. Instalments on contracts
         ' 10, 10 and 12 give three parcela rows and two contract rows (10, 12).
         For I As Integer = 0 To dsTabelas.Tables("cred_parcelabaixada").Rows.Count - 1
-            Dim coritem = dsTabelas.Tables("cred_parcelabaixada").Rows.Item(I)
+            Dim drParcela = dsTabelas.Tables("cred_parcelabaixada").Rows.Item(I)
 
             dtParcela.Rows.Add()
-            dtParcela.Rows(dtParcela.Rows.Count - 1).Item(0) = coritem("codigo_parcela")
+            dtParcela.Rows(dtParcela.Rows.Count - 1).Item(0) = drParcela("codigo_parcela")
 
 
             Dim existe As Boolean = False
             For Jk As Integer = 0 To dtContrato.Rows.Count - 1
-                If coritem("codigo_contrato") = dtContrato.Rows(Jk).Item(0) Then
+                If drParcela("codigo_contrato") = dtContrato.Rows(Jk).Item(0) Then
                     existe = True
                     Exit For
                 End If
             Next
             If Not existe Then
                 dtContrato.Rows.Add()
-                dtContrato.Rows(dtContrato.Rows.Count - 1).Item(0) = coritem("codigo_contrato")
+                dtContrato.Rows(dtContrato.Rows.Count - 1).Item(0) = drParcela("codigo_contrato")
             End If
-            coritem = Nothing
+            drParcela = Nothing
         Next
 
         If wc_tipoacesso = "D" Then
