@@ -139,10 +139,10 @@ Public Class ClasseTEF
         Dim wc_valores(20000) As Byte
         Dim wn_buffertamanho As Integer = wc_buffer.Length
 
-        Dim wc_cpf As String = ""
-        Dim wd_cpf As Date = Now
+        Dim wc_historico As String = ""
+        Dim wd_qrcode As Date = Now
         Dim wn_diferenca As Integer = 0
-        Dim wl_cmpf_lido As Boolean = False
+        Dim wl_qrcode_solicitado As Boolean = False
 
         ' Cleared on every transaction so receipts, brand or NSU from an earlier sale are never
         ' printed or recorded again. Installments default to 1 when field 505 never arrives.
@@ -370,17 +370,17 @@ Public Class ClasseTEF
                     ' prompt. This reads frmTEFValoresVelmerex whatever stTEF.nomeform holds.
                     ' Timing only advances when ContinuaFuncao returns and the loop comes round
                     ' again.
-                    If Not wl_cmpf_lido Then  'Pego a data da primeira condição
-                        wc_cpf = Trim(frmTEFValoresVelmerex.lblHistorico.Text)
-                        wc_cpf = UCase(wc_cpf)
-                        If verificar_texto_existe_string(wc_cpf, "SOLICITE A LEITURA DO QR CODE") Then
-                            wl_cmpf_lido = True
-                            wd_cpf = Now
+                    If Not wl_qrcode_solicitado Then  'Pego a data da primeira condição
+                        wc_historico = Trim(frmTEFValoresVelmerex.lblHistorico.Text)
+                        wc_historico = UCase(wc_historico)
+                        If verificar_texto_existe_string(wc_historico, "SOLICITE A LEITURA DO QR CODE") Then
+                            wl_qrcode_solicitado = True
+                            wd_qrcode = Now
                         End If
                     Else
                         ' This runs only on iterations after the prompt was detected, so the
                         ' detection pass itself leaves the difference at 0.
-                        wn_diferenca = DateDiff(DateInterval.Second, wd_cpf, Now) 'pego o tempo quando tem o texto lido
+                        wn_diferenca = DateDiff(DateInterval.Second, wd_qrcode, Now) 'pego o tempo quando tem o texto lido
                     End If
 
                     ' After more than 40 seconds the operator is offered a cancel. Declining
@@ -393,7 +393,7 @@ Public Class ClasseTEF
                         If stTEF.CancelarProcessamentoPix Then
                             wn_result = -1
                         Else
-                            wd_cpf = Now
+                            wd_qrcode = Now
                         End If
                     End If
                 End If
