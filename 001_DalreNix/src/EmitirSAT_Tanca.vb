@@ -770,11 +770,11 @@ Module EmitirSAT_Tanca
     ''' </summary>
     Public Function Base64ToString(base64 As String) As String
 
-        Dim ascii As System.Text.Encoding = System.Text.Encoding.UTF8
+        Dim utf8 As System.Text.Encoding = System.Text.Encoding.UTF8
 
         Dim buffer As Byte() = System.Convert.FromBase64String(base64)
 
-        base64 = ascii.GetString(buffer)
+        base64 = utf8.GetString(buffer)
 
         Return base64
 
