@@ -302,13 +302,13 @@ Module AtualizarVersaoNFCe
             linhas.Add("[" & wc_secao & "]")
             wn_secao = linhas.Count - 1
         End If
-        Dim wn_fim As Integer = wn_secao + 1
-        Do While wn_fim < linhas.Count AndAlso Not linhas(wn_fim).Trim.StartsWith("[")
-            If linhas(wn_fim).Trim.StartsWith(wc_chave & "=", StringComparison.OrdinalIgnoreCase) Then
-                linhas(wn_fim) = wc_chave & "=" & wc_valor
+        Dim wn_linha As Integer = wn_secao + 1
+        Do While wn_linha < linhas.Count AndAlso Not linhas(wn_linha).Trim.StartsWith("[")
+            If linhas(wn_linha).Trim.StartsWith(wc_chave & "=", StringComparison.OrdinalIgnoreCase) Then
+                linhas(wn_linha) = wc_chave & "=" & wc_valor
                 Return String.Join(vbCrLf, linhas)
             End If
-            wn_fim += 1
+            wn_linha += 1
         Loop
         linhas.Insert(wn_secao + 1, wc_chave & "=" & wc_valor)
         Return String.Join(vbCrLf, linhas)
