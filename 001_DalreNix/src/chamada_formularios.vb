@@ -175,7 +175,7 @@ Module chamada_formularios
                         Return False
                     End If
                 End If
-                ' Only setting 2 blocks closing when verify_alteracao_preco reports "S". Any other
+                ' Only setting 2 blocks closing when verifica_alteracao_preco reports "S". Any other
                 ' setting lets the register close.
                 If stLoja.AlteracaoPrecoFechaCaixa = 2 Then
                     '2 - Avisa principal que não deixa fechar
