@@ -278,7 +278,7 @@ Partial Public Class frmCadastroCliente
                 ' DateDiff by year counts calendar-year changes, not completed birthdays. Someone
                 ' born 31/12 of year X counts as 14 on 01/01 of X+14. The accepted range 14..100
                 ' is inclusive.
-                wn_idade = DateDiff(DateInterval.Year, dtNascimento.DateTime, CDate(Today))
+                wn_idade = DateDiff(DateInterval.Year, dtNascimento.DateTime, Today)
                 If wn_idade < 14 Or wn_idade > 100 Then
                     Rotinas.mensagem("Atenção!", "Data de nascimento do cliente inválida.")
                     dtNascimento.Focus()
