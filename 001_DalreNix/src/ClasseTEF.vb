@@ -542,8 +542,7 @@ Public Class ClasseTEF
                 ' The stream is rewound because Deserialize reads from the current position, which
                 ' is at the end after Write.
                 .Seek(0, SeekOrigin.Begin)
-                Dim obj As Object = objBinaryFormatter.Deserialize(objMS)
-                Return obj
+                Return objBinaryFormatter.Deserialize(objMS)
             End With
         End Using
     End Function
