@@ -154,12 +154,12 @@ Public Class frmAD_Usar
     End Sub
     Public Function efetivar_uso_VT() As Boolean
         Dim vl_retorno As Boolean = True
-        Dim vt3 As New DataTable
+        Dim tbStatusPagamento As New DataTable
         exibir_aguardando()
 
         If wc_tipoacesso = "D" Then
             Try
-                vt3 = WebServiceLocal.frmDefeitosLoja_StatusPagamento(wn_wregcliente, wn_codigodefeito, 5, stLoja.codigo)
+                tbStatusPagamento = WebServiceLocal.frmDefeitosLoja_StatusPagamento(wn_wregcliente, wn_codigodefeito, 5, stLoja.codigo)
             Catch ex As Exception
                 vl_retorno = False
             End Try
@@ -169,7 +169,7 @@ Public Class frmAD_Usar
                 Dim webLordaNor As New webLordaNor.ServiceNVSoapClient
                 Try
                     webLordaNor.Endpoint.Address = New EndpointAddress(wc_cnWeb)
-                    vt3 = webLordaNor.frmDefeitosLoja_StatusPagamento(wn_wregcliente, wn_codigodefeito, 5, stLoja.codigo)
+                    tbStatusPagamento = webLordaNor.frmDefeitosLoja_StatusPagamento(wn_wregcliente, wn_codigodefeito, 5, stLoja.codigo)
                     webLordaNor.Close()
                 Catch
                     webLordaNor.Abort()
@@ -187,7 +187,7 @@ Public Class frmAD_Usar
         End If
         ' The service reports its own refusal through the "vf" column. That is separate from a
         ' connection failure.
-        If vt3.Rows(0).Item("vf") = False Then
+        If tbStatusPagamento.Rows(0).Item("vf") = False Then
             mensagem("Atenção!", "Não foi possível utilizar o Crédito. Verifique sua conexão com a internet e tente novamente.")
             Return False
         End If
