@@ -308,14 +308,14 @@ Public Class frmCB_Exibir
             Dim wn_novadatavalidade As Integer = dsVencidos.Tables("cb_parametros").Rows(0).Item("validadediasreativado")
             Dim wn_percmin As Single = dsVencidos.Tables("cb_parametros").Rows(0).Item("percentualminreativado")
             Dim wl_conectado As Boolean = True
-            Dim wc_retorno As New DataTable
+            Dim tbRetorno As New DataTable
 
             ' Any exception counts as a failed connection. Finally closes the waiting indicator
             ' either way.
             If VariaveisPublicas.wc_tipoacesso = "D" Then
                 Try
                     exibir_aguardando()
-                    wc_retorno = WebServiceLocal.CB_RenegociarCashback(VariaveisPublicas.wn_wregcliente, wn_codcashback, wn_novadatavalidade, wn_percmin)
+                    tbRetorno = WebServiceLocal.CB_RenegociarCashback(VariaveisPublicas.wn_wregcliente, wn_codcashback, wn_novadatavalidade, wn_percmin)
                 Catch ex As Exception
                     wl_conectado = False
                 Finally
@@ -327,7 +327,7 @@ Public Class frmCB_Exibir
                     Dim ServidorWeb As New webLordaNor.ServiceNVSoapClient
                     Try
                         ServidorWeb.Endpoint.Address = New System.ServiceModel.EndpointAddress(VariaveisPublicas.wc_cnWeb)
-                        wc_retorno = ServidorWeb.CB_RenegociarCashback(VariaveisPublicas.wn_wregcliente, wn_codcashback, wn_novadatavalidade, wn_percmin)
+                        tbRetorno = ServidorWeb.CB_RenegociarCashback(VariaveisPublicas.wn_wregcliente, wn_codcashback, wn_novadatavalidade, wn_percmin)
                     Finally
                         ServidorWeb.Abort()
                     End Try
@@ -343,8 +343,8 @@ Public Class frmCB_Exibir
             End If
             ' A false vf means the service refused. Its message is shown and nothing changes
             ' locally.
-            If wc_retorno.Rows(0).Item("vf") = False Then
-                erro_comum(wc_retorno.Rows(0).Item("mensagem"))
+            If tbRetorno.Rows(0).Item("vf") = False Then
+                erro_comum(tbRetorno.Rows(0).Item("mensagem"))
                 Return
             End If
             ' Appends the reactivated cashback to the valid list without reloading. Validity
