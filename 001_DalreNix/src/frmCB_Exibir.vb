@@ -131,8 +131,8 @@ Public Class frmCB_Exibir
                 Return False
             End If
         End If
-        Dim wn_canalpadrao_desc As String = wc_mensagem
-        Dim wn_validade As Date
+        Dim wc_canalpadrao_desc As String = wc_mensagem
+        Dim wd_validade As Date
         Dim wn_valor As Single
         Dim wc_cupom As String
         Dim wc_celular As String
@@ -143,8 +143,8 @@ Public Class frmCB_Exibir
         Dim wd_dtemissao As Date
 
         With tbCashDesconto.Rows(wn_linhadev(GridView2))
-            If Not confirma(wc_mensagem, "Confirma envio de " & wn_canalpadrao_desc & " para o celular " & .Item("celatual") & " ?") Then Return False
-            wn_validade = .Item("dtvalidade")
+            If Not confirma(wc_mensagem, "Confirma envio de " & wc_canalpadrao_desc & " para o celular " & .Item("celatual") & " ?") Then Return False
+            wd_validade = .Item("dtvalidade")
             wn_valor = .Item("vlemissao")
             wc_cupom = .Item("codigocb")
             wc_celular = .Item("celatual")
@@ -193,7 +193,7 @@ Public Class frmCB_Exibir
         If wl_semwa Then
             wc_mensagem_final = "CODIGO DE RESGATE: " & wc_cupom
         Else
-            wc_mensagem_final = gerar_mensagem_sms_cashback(wc_mensagempadrao, wc_cliente, wn_validade, wn_valor, wc_cupom, frmCadastroCliente.wn_tipocashcupom, wn_percentualmin, wn_canalpadrao, wn_compraminima, wd_dtemissao)
+            wc_mensagem_final = gerar_mensagem_sms_cashback(wc_mensagempadrao, wc_cliente, wd_validade, wn_valor, wc_cupom, frmCadastroCliente.wn_tipocashcupom, wn_percentualmin, wn_canalpadrao, wn_compraminima, wd_dtemissao)
         End If
         If wn_canalpadrao = 1 Then
             wc_retorno = enviarSMS(wc_usuario, wc_senha, wc_celular, wc_mensagem_final, wl_servidor_sms, wl_servidor_sms_newvarejo)
