@@ -114,27 +114,27 @@ Public Class frmCodigosCancelamentoFuncionario
     End Sub
 
     Public Function retorna_parcelas_vm(ByVal wn_grupovm As Integer) As DataTable
-        Dim tbVendaMovel As New DataTable
+        Dim tbParcelas As New DataTable
         Try
             exibir_aguardando()
             If wc_tipoacesso = "D" Then
-                tbVendaMovel = web_carrega_cadastro_padrao_int(wn_wregcliente, "func_pdfuncionario", "vencimento", "grupovm", wn_grupovm)
+                tbParcelas = web_carrega_cadastro_padrao_int(wn_wregcliente, "func_pdfuncionario", "vencimento", "grupovm", wn_grupovm)
             Else
                 Dim coreCliente As New webLordaNor.ServiceNVSoapClient
                 coreCliente.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
-                tbVendaMovel = coreCliente.web_carrega_cadastro_padrao_int(wn_wregcliente, "func_pdfuncionario", "vencimento", "grupovm", wn_grupovm)
+                tbParcelas = coreCliente.web_carrega_cadastro_padrao_int(wn_wregcliente, "func_pdfuncionario", "vencimento", "grupovm", wn_grupovm)
                 coreCliente.Close()
             End If
             fechar_aguardando()
-            If tbVendaMovel.Columns.Count = 0 Then
+            If tbParcelas.Columns.Count = 0 Then
                 erro_comum("Não foi possível processar consulta.")
             End If
         Catch ex As Exception
             fechar_aguardando()
             erro_comum(ex.Message)
-            tbVendaMovel.Columns.Clear()
+            tbParcelas.Columns.Clear()
         End Try
-        Return tbVendaMovel
+        Return tbParcelas
     End Function
 
     Public Function gerar_cancelamento_generico(ByVal wn_codigo As Integer) As String
