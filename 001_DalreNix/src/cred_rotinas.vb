@@ -29,15 +29,15 @@ Module cred_rotinas
 
                         'juros
                         If wl_liberajuros = 0 Then
-                            Dim woObj As System.Data.DataRow
+                            Dim drFaixa As System.Data.DataRow
                             Dim wni As Integer
                             For wni = 0 To tbFaixasJuros.Rows.Count - 1
-                                woObj = tbFaixasJuros.Rows(wni)
+                                drFaixa = tbFaixasJuros.Rows(wni)
                                 ' The band is chosen by total overdue days, but interest is
                                 ' charged only for days past the counting start. The first
                                 ' matching row wins. With no match, no interest is added.
-                                If wn_diasatraso >= woObj.Item("inicio") And wn_diasatraso <= woObj.Item("final") Then
-                                    wn_jurosperc = woObj.Item("vjuros")
+                                If wn_diasatraso >= drFaixa.Item("inicio") And wn_diasatraso <= drFaixa.Item("final") Then
+                                    wn_jurosperc = drFaixa.Item("vjuros")
                                     ' A monthly rate spread over 30 days, e.g. 100.00 at 3% with
                                     ' 10 interest days: 3.00 / 30 * 10 = 1.00.
                                     wn_jurosvalor = wn_valorparcela * wn_jurosperc / 100
@@ -48,7 +48,7 @@ Module cred_rotinas
 
                                     Exit For
                                 End If
-                                woObj = Nothing
+                                drFaixa = Nothing
                             Next
                         End If
 
