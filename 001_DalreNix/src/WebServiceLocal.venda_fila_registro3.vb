@@ -106,12 +106,6 @@ Namespace DalreNix
             cmInsert.Parameters.Add("pcod_respositorisattroca", SqlDbType.Int)
             cmInsert.Parameters.Add("pusouatacado", SqlDbType.Bit)
 
-            Dim cmCodigoVenda As New SqlClient.SqlCommand
-            cmCodigoVenda.Connection = cn
-            cmCodigoVenda.CommandText = "select top 1 codigo from venda_cabec where cod_loja=@pcod_loja order by codigo desc"
-            cmCodigoVenda.Parameters.Add("pcod_loja", SqlDbType.Int)
-            cmCodigoVenda.Parameters("pcod_loja").Value = wn_codigoloja
-
             Dim cmDataVenda As New SqlClient.SqlCommand
             cmDataVenda.Connection = cn
             cmDataVenda.CommandText = "update venda_cabec set dtvenda=CONVERT(VARCHAR(12),dtvenda,103) where codigo=@pcodigo"
@@ -390,11 +384,6 @@ Namespace DalreNix
             cmINSCPNota.Parameters.Add("pcod_lojalanca", SqlDbType.Int)
             cmINSCPNota.Parameters.Add("pcod_caixaoperacoes", SqlDbType.Int)
 
-            Dim cmCodCPNota As New SqlClient.SqlCommand
-            cmCodCPNota.Connection = cn
-            cmCodCPNota.CommandText = "select top 1 codigo from cp_nota where cod_fornecedor=@pcod_fornecedor order by codigo desc"
-            cmCodCPNota.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
-
             Dim cmINSTitulo As New SqlClient.SqlCommand
             cmINSTitulo.Connection = cn
             cmINSTitulo.CommandText = "insert into cp_titulo (cod_nota,nparcela,titulo,cod_local,cod_status,extra,dtvencimento,vloriginal,vldesconto,vljuros,documento,cod_cc,cod_formapagto,dtpagamento,vlpago,dtbaixa,dtincidencia,cod_usuariobaixa) values (@pcod_nota,@pnparcela,@ptitulo,@pcod_local,@pcod_status,@pextra,@pdtvencimento,@pvloriginal,@pvldesconto,@pvljuros,@pdocumento,@pcod_cc,@pcod_formapagto,@pdtpagamento,@pvlpago,@pdtbaixa,@pdtincidencia,@pcod_usuariobaixa)"
@@ -586,7 +575,6 @@ Namespace DalreNix
                 cmComissao.Transaction = tX1
                 cmCustoProduto.Transaction = tX1
                 cmInsert.Transaction = tX1
-                cmCodigoVenda.Transaction = tX1
                 cmDataVenda.Transaction = tX1
                 cmVendaCabecExiste.Transaction = tX1
                 cmVendaItem.Transaction = tX1
@@ -618,7 +606,6 @@ Namespace DalreNix
                 cmAtualizaMedia.Transaction = tX1
                 cmSacolaAlt.Transaction = tX1
                 cmINSCPNota.Transaction = tX1
-                cmCodCPNota.Transaction = tX1
                 cmINSTitulo.Transaction = tX1
                 cmSelIndefinido.Transaction = tX1
                 cmContaPadraoCP.Transaction = tX1
@@ -1756,7 +1743,6 @@ Namespace DalreNix
                                         ' cod_caixaoperacoes ties the note back to the
                                         ' cash-register operation just inserted.
                                         cmINSCPNota.Parameters("pcod_caixaoperacoes").Value = wn_codigovenda
-                                        cmCodCPNota.Parameters("pcod_fornecedor").Value = wn_codigoindefinido
                                         ' The insert returns the code of the note it generated,
                                         ' read in the same batch on tX1.
                                         wn_codnota = cmINSCPNota.ExecuteScalar()
