@@ -344,14 +344,12 @@ Partial Module WebServiceLocal
                 ' pdata is a Date parameter, so the server time from getdate is stored without its
                 ' hour.
                 cm_insert.Parameters("pdata").Value = dt_data
+                ' The header's codigo is the identity value returned by the insert itself.
                 wcodcabec = cm_insert.ExecuteScalar
                 wstatus = "CADASTRADO"
                 'SE FOR PEDIDO INTEIRO, GRAVA OS ITENS
                 If wl_pedidointeiro = True Then
-                    Dim codigoauxiliar As Integer
                     Dim produtoitem As Integer
-                    ' The header's codigo is the identity value returned by the insert itself.
-                    codigoauxiliar = wcodcabec
 
                     ' tbProdutosPedido must have the columns cod_produto, qtde and vlliquido. It
                     ' is read only when wl_pedidointeiro is True. An empty table records the
@@ -359,7 +357,7 @@ Partial Module WebServiceLocal
                     ' rolled back and ERRO is returned.
                     For produtoitem = 0 To tbProdutosPedido.Rows.Count - 1
                         With tbProdutosPedido.Rows(produtoitem)
-                            cm_pedido_itens.Parameters("pcod_cabec").Value = codigoauxiliar
+                            cm_pedido_itens.Parameters("pcod_cabec").Value = wcodcabec
                             cm_pedido_itens.Parameters("pcod_produto").Value = .Item("cod_produto")
                             cm_pedido_itens.Parameters("pqtde").Value = .Item("qtde")
                             cm_pedido_itens.Parameters("pvlliquido").Value = .Item("vlliquido")
