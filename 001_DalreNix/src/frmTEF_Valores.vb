@@ -44,7 +44,7 @@ Public Class frmTEF_Valores
             If Me.calValor.Value < 0 Then
                 mensagem("Atenção!", "Por favor, preencha corretamente o campo.")
             Else
-                stTEF.retorno_texto = CType(Me.calValor.Value, Decimal).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture)
+                stTEF.retorno_texto = Me.calValor.Value.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture)
                 ' retorno_botao is 1 for Confirma, 2 for Tela Anterior and 3 for Fechar.
                 stTEF.retorno_botao = 1
                 Me.Dispose()
