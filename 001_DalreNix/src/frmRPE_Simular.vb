@@ -116,7 +116,7 @@ Public Class frmRPE_Simular
     Private Sub calValor_KeyPress(sender As Object, e As KeyPressEventArgs) Handles calValor.KeyPress
 
         ' Pressing Enter (character 13) in the value field runs the same validation as the button.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
 
             If Not valida_enter_botao() Then Exit Sub
 

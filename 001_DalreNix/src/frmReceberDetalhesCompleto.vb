@@ -349,7 +349,7 @@ Public Class frmReceberDetalhesCompleto
     Private Sub txtChaveAcesso_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtChaveAcesso.KeyPress
         e.Handled = so_numeros_dev(e, txtChaveAcesso, False)
         ' Enter (char 13) validates the key, the same as the button.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             validar_chaveacesso()
         End If
     End Sub

@@ -92,7 +92,7 @@ Public Class frmSacolaRetorno
         End If
 
         ' Pressing Enter (character 13) trims the code and adds it. An empty code is ignored.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             txtProduto.Text = Trim(txtProduto.Text)
             If txtProduto.Text <> "" Then
                 incluir_produto_grid()

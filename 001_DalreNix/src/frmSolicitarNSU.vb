@@ -14,7 +14,7 @@ Public Class frmSolicitarNSU
             e.Handled = so_numeros_dev(e, TextEdit1, False)
         End If
         ' Enter confirms like the button; an empty entry keeps the dialog open.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             If confirma_nsu() Then
                 Me.Dispose()
             End If

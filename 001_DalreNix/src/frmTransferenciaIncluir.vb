@@ -160,7 +160,7 @@ Public Class frmTransferenciaIncluir
             ' Enter adds the trimmed code, but only if it is not empty.
             e.Handled = so_numeros_dev(e, txtProduto, False)
         End If
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             txtProduto.Text = Trim(txtProduto.Text)
             If txtProduto.Text <> "" Then
                 incluir_produto_grid()

@@ -76,7 +76,7 @@ Public Class frmTransferenciaSeparar
         If Not wl_codigoaceitaletra Then
             e.Handled = so_numeros_dev(e, txtProduto, False)
         End If
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             txtProduto.Text = Trim(txtProduto.Text)
             If txtProduto.Text <> "" Then conferir_produto()
         End If

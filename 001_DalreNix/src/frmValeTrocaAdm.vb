@@ -93,7 +93,7 @@ Public Class frmValeTrocaAdm
 
         ' Enter searches. An empty field is ignored silently, while the Filtrar button shows a
         ' message.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             TextEdit1.Text = Trim(TextEdit1.Text)
             If TextEdit1.Text = "" Then
                 Exit Sub
@@ -105,7 +105,7 @@ Public Class frmValeTrocaAdm
 
     Private Sub txtCPF_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCPF.KeyPress
 
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             txtCPF.Text = Trim(txtCPF.Text)
             If txtCPF.Text = "" Then
                 Exit Sub

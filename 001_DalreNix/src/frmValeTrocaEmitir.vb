@@ -30,7 +30,7 @@ Public Class frmValeTrocaEmitir
         e.Handled = so_numeros_dev(e, TextEdit1, False)
 
         ' The Enter key runs the lookup, and an empty box does nothing.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
 
             TextEdit1.Text = Trim(TextEdit1.Text)
 
