@@ -462,7 +462,7 @@ Partial Module WebServiceLocal
                 ' Each sold quantity is added back. When the store has no estoque row for the
                 ' product, one is created holding just that quantity. Otherwise the existing row
                 ' is incremented, so 3 units returned to a row holding 5 leave 8.
-                For ii As Integer = 0 To CInt(vt_item.Rows.Count) - 1
+                For ii As Integer = 0 To vt_item.Rows.Count - 1
                     x = vt_item.Rows(ii)
                     wn_cod_estoque = 0
                     c_select_estoque.Parameters("pcod_loja").Value = wn_LojaMovEstoque
@@ -543,7 +543,7 @@ Partial Module WebServiceLocal
 
                 Dim r_vendaitem As DataRow
 
-                For ii As Integer = 0 To CInt(t_venda_item.Rows.Count) - 1
+                For ii As Integer = 0 To t_venda_item.Rows.Count - 1
                     r_vendaitem = t_venda_item.Rows(ii)
 
                     c_insert_venda_itemex.Parameters("pcodigo").Value = r_vendaitem.Item("codigo")
@@ -562,7 +562,7 @@ Partial Module WebServiceLocal
 
                 Dim r_itemfinanceiro As DataRow
 
-                For ii As Integer = 0 To CInt(t_venda_financeiro.Rows.Count) - 1
+                For ii As Integer = 0 To t_venda_financeiro.Rows.Count - 1
                     r_itemfinanceiro = t_venda_financeiro.Rows(ii)
 
                     c_insert_venda_financeiroex.Parameters("pcodigo").Value = r_itemfinanceiro.Item("codigo")
