@@ -23,7 +23,7 @@ Partial Module WebServiceLocal
         tbRetorno.Rows(0)("mensagem") = ""
         Dim wn_voltar_chave_atualizar As Integer = 0
 
-        Dim wn_contar_campo As Boolean = False
+        Dim wl_errodigitacao As Boolean = False
 
 
         Dim wvf_tabela_valida As Boolean
@@ -99,7 +99,7 @@ Partial Module WebServiceLocal
                             wc_tabela_insert = "delete from " & identificador_sql(CStr(.Item("tabela"))) & " "
 
                         Case Else
-                            wn_contar_campo = True
+                            wl_errodigitacao = True
                             ' An unknown command stops the table loop. Commands already run for
                             ' earlier tables stay pending until the rollback below.
                             Exit For
@@ -180,7 +180,7 @@ Partial Module WebServiceLocal
                                     End If
 
                                 Case Else
-                                    wn_contar_campo = True
+                                    wl_errodigitacao = True
                                     ' This Exit For only leaves the field loop; the flag is
                                     ' checked after the loop to also stop the table loop.
                                     Exit For
@@ -191,7 +191,7 @@ Partial Module WebServiceLocal
 
                     Next
 
-                    If wn_contar_campo Then Exit For
+                    If wl_errodigitacao Then Exit For
 
 
                     If .Item("where") <> "" Then
@@ -218,7 +218,7 @@ Partial Module WebServiceLocal
             Next
 
             ' The rollback undoes the commands already executed for earlier tables.
-            If wn_contar_campo Then
+            If wl_errodigitacao Then
                 'cancela as alterações já executadas
                 c_transacao.Rollback()
                 fechar_cn(c_cn)
