@@ -270,11 +270,11 @@ Partial Module WebServiceLocal
 
         Dim wn_codigopedido As Integer = 0
         Dim i As Integer
-        Dim wn_sku As String = ""
+        Dim wc_sku As String = ""
         Dim wn_modelo As Integer = 0
-        Dim wn_cor As String = ""
-        Dim wn_tamanho As String = ""
-        Dim wn_descricao As String = ""
+        Dim wc_cor As String = ""
+        Dim wc_tamanho As String = ""
+        Dim wc_descricao As String = ""
         Dim tran As SqlClient.SqlTransaction
 
         Try
@@ -325,11 +325,11 @@ Partial Module WebServiceLocal
                     ' item.
                     If (reader.Read()) Then
                         lida = True
-                        wn_sku = reader.GetString(0)
+                        wc_sku = reader.GetString(0)
                         wn_modelo = reader.GetInt32(1)
-                        wn_cor = reader.GetString(2)
-                        wn_tamanho = reader.GetString(3)
-                        wn_descricao = reader.GetString(4)
+                        wc_cor = reader.GetString(2)
+                        wc_tamanho = reader.GetString(3)
+                        wc_descricao = reader.GetString(4)
                     End If
                     ' The reader is closed before the item insert because a connection allows only
                     ' one open reader at a time unless MARS is enabled.
@@ -339,14 +339,14 @@ Partial Module WebServiceLocal
                         cmdGravarPedidoItem.Parameters("pcod_pedido").Value = wn_codigopedido
                         cmdGravarPedidoItem.Parameters("pcod_produto").Value = .Item("codigo")
                         cmdGravarPedidoItem.Parameters("pcod_modelo").Value = wn_modelo
-                        cmdGravarPedidoItem.Parameters("psku").Value = wn_sku
-                        cmdGravarPedidoItem.Parameters("pdescricao").Value = wn_descricao
+                        cmdGravarPedidoItem.Parameters("psku").Value = wc_sku
+                        cmdGravarPedidoItem.Parameters("pdescricao").Value = wc_descricao
                         cmdGravarPedidoItem.Parameters("pqtd").Value = .Item("qtd")
                         cmdGravarPedidoItem.Parameters("ppreco").Value = .Item("preco")
                         ' Keeps at most the first 20 characters of the colour. A 25-character
                         ' value is stored as its first 20, and a shorter one is stored whole.
-                        cmdGravarPedidoItem.Parameters("pcornet").Value = Mid(wn_cor, 1, 20)
-                        cmdGravarPedidoItem.Parameters("ptamanhonet").Value = wn_tamanho
+                        cmdGravarPedidoItem.Parameters("pcornet").Value = Mid(wc_cor, 1, 20)
+                        cmdGravarPedidoItem.Parameters("ptamanhonet").Value = wc_tamanho
                         cmdGravarPedidoItem.ExecuteNonQuery()
                     End If
 
