@@ -21,25 +21,25 @@ Public Class frmSelecionarModeloCorImpressao
     Private Sub frmSelecionarModeloCorImpressao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim wn_linha As Integer
         Dim wn_linha_auxiliar As Integer
-        Dim wn_existe As Boolean
+        Dim wl_existe As Boolean
         Dim wn_numero As Integer
 
         DsRecebimento.selecionar_modelos.Rows.Clear()
         'carrega matriz de modelos/cor
         For wn_linha = 0 To frmPedidos.tbReceber.Rows.Count - 1
             'exibe somente ainda não selecionados
-            wn_existe = True
+            wl_existe = True
             ' Searches the rows already added so each code appears only once.
             For wn_linha_auxiliar = 0 To DsRecebimento.selecionar_modelos.Rows.Count - 1
                 With DsRecebimento.selecionar_modelos.Rows(wn_linha_auxiliar)
                     If frmPedidos.tbReceber.Rows(wn_linha)("cod_modelocor") = .Item("cod_modelocor") Then
-                        wn_existe = False
+                        wl_existe = False
                         Exit For
                     End If
                 End With
             Next
             '
-            If wn_existe Then
+            If wl_existe Then
                 DsRecebimento.selecionar_modelos.Rows.Add()
                 With DsRecebimento.selecionar_modelos.Rows(DsRecebimento.selecionar_modelos.Rows.Count - 1)
                     .Item("cod_modelocor") = frmPedidos.tbReceber.Rows(wn_linha)("cod_modelocor")
@@ -76,19 +76,19 @@ Public Class frmSelecionarModeloCorImpressao
     ''' </summary>
     Private Sub SimpleButton11_Click(sender As Object, e As EventArgs) Handles SimpleButton11.Click
         Dim wn_linha As Integer
-        Dim wn_existe As Boolean
+        Dim wl_existe As Boolean
 
-        wn_existe = False
+        wl_existe = False
         For wn_linha = 0 To DsRecebimento.selecionar_modelos.Rows.Count - 1
             With DsRecebimento.selecionar_modelos.Rows(wn_linha)
                 If .Item("ok") = True Then
-                    wn_existe = True
+                    wl_existe = True
                     Exit For
                 End If
             End With
         Next
 
-        If wn_existe = False Then
+        If wl_existe = False Then
             Rotinas.mensagem("Atenção!", "Selecione pelo menos um Modelo/Cor para impressão das etiquetas.")
             Exit Sub
         End If
