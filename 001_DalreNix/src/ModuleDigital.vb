@@ -16,12 +16,12 @@ Module ModuleDigital
 
     Public Function deletar_arquivos_digitais_temporarios() As Boolean
 
-        Dim wl_pasta As String = CurDir() & "\tempdigital\"
+        Dim wc_pasta As String = CurDir() & "\tempdigital\"
 
         ' A missing folder or a locked file stops the deletion silently, and True is returned
         ' anyway.
         Try
-            For Each file As String In System.IO.Directory.GetFiles(wl_pasta, "*.*", IO.SearchOption.TopDirectoryOnly)
+            For Each file As String In System.IO.Directory.GetFiles(wc_pasta, "*.*", IO.SearchOption.TopDirectoryOnly)
                 IO.File.Delete(file)
             Next
         Catch ex As Exception
