@@ -333,9 +333,9 @@ Module Rotinas
         Else
             ' ParseExact with a Nothing provider uses the current culture, and "/" in the pattern
             ' is that culture's date separator, so this relies on the separator being "/".
-            Dim wd_DataS As String = strzeron(wd_data.Day, 2) & "/" & strzeron(wd_data.Month, 2) & "/" & strzeron(wd_data.Year, 4)
+            Dim wc_dataS As String = strzeron(wd_data.Day, 2) & "/" & strzeron(wd_data.Month, 2) & "/" & strzeron(wd_data.Year, 4)
 
-            wd_res = DateTime.ParseExact(wd_DataS, "dd/MM/yyyy", Nothing)
+            wd_res = DateTime.ParseExact(wc_dataS, "dd/MM/yyyy", Nothing)
             wd_res = wd_res.AddHours(12)
             Return wd_res
         End If
