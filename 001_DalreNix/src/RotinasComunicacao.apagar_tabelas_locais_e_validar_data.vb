@@ -106,10 +106,10 @@ Partial Module RotinasComunicacao
     End Function
 
     ''' <summary>
-    ''' Returns whatever the web service answers, or 3 when the call throws.
+    ''' Returns whatever the web service answers, or vbRmtValidarData.iOffline when the call throws.
     ''' </summary>
     Function validar_data_servidor() As Integer
-        Dim retorno_funcao As Integer = 2
+        Dim retorno_funcao As Integer = vbRmtValidarData.iErro
 
         Dim dia As Integer = Today.Day
         Dim mes As Integer = Today.Month
@@ -122,7 +122,7 @@ Partial Module RotinasComunicacao
             Try
                 retorno_funcao = WebServiceLocal.data_igual_servidor(wn_wregcliente, dia, mes, ano)
             Catch ex As Exception
-                retorno_funcao = 3
+                retorno_funcao = vbRmtValidarData.iOffline
             End Try
         Else
             Dim WSN As webLordaNor.ServiceNVSoapClient = Nothing
@@ -133,7 +133,7 @@ Partial Module RotinasComunicacao
 
                 retorno_funcao = WSN.data_igual_servidor(wn_wregcliente, dia, mes, ano)
             Catch ex As Exception
-                retorno_funcao = 3
+                retorno_funcao = vbRmtValidarData.iOffline
             Finally
                 If WSN IsNot Nothing Then WSN.Abort()
             End Try
