@@ -326,7 +326,7 @@ Public Class frmVP_Vender
         End Try
     End Sub
     Public Function efetivar_venda_VP() As Boolean
-        Dim wg_erro As Boolean = True
+        Dim wl_ok As Boolean = True
         Dim tbResultado As New DataTable
         Dim wc_numero As String = ""
         wc_numero = Trim(txtNumero.Text)
@@ -338,8 +338,7 @@ Public Class frmVP_Vender
                 exibir_aguardando()
                 tbResultado = WebServiceLocal.frmValePresente_vender(wn_wregcliente, wc_numero, stLoja.codigo, stUsuario.codigo, calValor.Value)
             Catch ex As Exception
-                ' Despite the name, wg_erro = False means the call failed.
-                wg_erro = False
+                wl_ok = False
             Finally
                 fechar_aguardando()
             End Try
@@ -351,14 +350,14 @@ Public Class frmVP_Vender
                 wwebservice.Endpoint.Address = New ServiceModel.EndpointAddress(wc_cnWeb)
                 tbResultado = wwebservice.frmValePresente_vender(wn_wregcliente, wc_numero, stLoja.codigo, stUsuario.codigo, calValor.Value)
             Catch ex As Exception
-                wg_erro = False
+                wl_ok = False
             Finally
                 fechar_aguardando()
                 If wwebservice IsNot Nothing Then wwebservice.Abort()
             End Try
         End If
 
-        If wg_erro = False Then
+        If wl_ok = False Then
             mensagem("Atenção!", "Não foi possível conectar Servidor.")
             Return False
         End If
