@@ -253,7 +253,7 @@ Partial Module WebServiceLocal
         cmdInsertEvolucao.Parameters.Add("pdataaltera", SqlDbType.SmallDateTime)
         cmdInsertEvolucao.Parameters.Add("pprecocusto", SqlDbType.Decimal)
         cmdInsertEvolucao.Parameters.Add("pprecovenda", SqlDbType.Decimal)
-        Dim bit_preco_iguais As Boolean
+        Dim bit_gravar_evolucao As Boolean
 
         Dim tbULTIMO_Evolucao As New DataTable("verificaevolucaopreco")
         Dim cmdULTIMOevolucaopreco As New SqlClient.SqlCommand
@@ -778,7 +778,7 @@ Partial Module WebServiceLocal
                                 cmdALTERAModelo.Parameters("pcodigo").Value = .Item("codigo")
                                 cmdALTERAModelo.ExecuteNonQuery()
 
-                                bit_preco_iguais = False
+                                bit_gravar_evolucao = False
 
 
                                 tbULTIMO_Evolucao.Rows.Clear()
@@ -789,20 +789,19 @@ Partial Module WebServiceLocal
                                 da_lojas = New SqlClient.SqlDataAdapter(cmdULTIMOevolucaopreco)
                                 da_lojas.Fill(tbULTIMO_Evolucao)
 
-                                ' Despite its name, bit_preco_iguais set to True means a new
-                                ' price-history row is written. That happens when the model has no
-                                ' history yet, or when the latest row's cost or sale price differs
-                                ' at 2 decimals.
+                                ' A new price-history row is written when the model has no history
+                                ' yet, or when the latest row's cost or sale price differs at 2
+                                ' decimals.
                                 If tbULTIMO_Evolucao.Rows.Count = 0 Then
-                                    bit_preco_iguais = True
+                                    bit_gravar_evolucao = True
                                 ElseIf Math.Round(tbULTIMO_Evolucao.Rows(0)("precocusto"), 2) <> Math.Round(vlcusto_estoque, 2) Then
-                                    bit_preco_iguais = True
+                                    bit_gravar_evolucao = True
                                 ElseIf Math.Round(tbULTIMO_Evolucao.Rows(0)("precovenda"), 2) <> Math.Round(.Item("precovenda"), 2) Then
-                                    bit_preco_iguais = True
+                                    bit_gravar_evolucao = True
                                 End If
 
 
-                                If bit_preco_iguais Then
+                                If bit_gravar_evolucao Then
                                     ' History type 3 is used by this branch and type 5 by the
                                     ' opportunity branch.
                                     cmdInsertEvolucao.Parameters("pcod_tipo").Value = 3
@@ -950,7 +949,7 @@ Partial Module WebServiceLocal
                                 cmdALTERAModelo.ExecuteNonQuery()
 
 
-                                bit_preco_iguais = False
+                                bit_gravar_evolucao = False
 
 
                                 tbULTIMO_Evolucao.Rows.Clear()
@@ -960,15 +959,15 @@ Partial Module WebServiceLocal
                                 da_lojas.Fill(tbULTIMO_Evolucao)
 
                                 If tbULTIMO_Evolucao.Rows.Count = 0 Then
-                                    bit_preco_iguais = True
+                                    bit_gravar_evolucao = True
                                 ElseIf Math.Round(tbULTIMO_Evolucao.Rows(0)("precocusto"), 2) <> Math.Round(.Item("pcustooportunidade"), 2) Then
-                                    bit_preco_iguais = True
+                                    bit_gravar_evolucao = True
                                 ElseIf Math.Round(tbULTIMO_Evolucao.Rows(0)("precovenda"), 2) <> Math.Round(.Item("pvendaoportunidade"), 2) Then
-                                    bit_preco_iguais = True
+                                    bit_gravar_evolucao = True
                                 End If
 
 
-                                If bit_preco_iguais Then
+                                If bit_gravar_evolucao Then
                                     cmdInsertEvolucao.Parameters("pcod_tipo").Value = 5
                                     cmdInsertEvolucao.Parameters("pcod_modelocor").Value = .Item("cod_modelocor")
                                     cmdInsertEvolucao.Parameters("pcod_usuario").Value = tbRecebe.Rows(0)("wn_codigousuario")
