@@ -21,9 +21,8 @@ Public Class frmRPE_Simular
 
     End Sub
     Function carrega_parametros_rpe() As Boolean
-        ' erro stays True when the query succeeds and turns False only if the call throws. The
-        ' name reads inverted, so keep that meaning.
-        Dim erro As Boolean = True
+        ' ok stays True when the query succeeds and turns False only if the call throws.
+        Dim ok As Boolean = True
 
         Dim tabelas As New DataTable("tabelas")
         Dim campos As New DataTable("campos")
@@ -50,7 +49,7 @@ Public Class frmRPE_Simular
             Try
                 dsTabelasRPE = WebServiceLocal.select_tabelas_padrao(wn_wregcliente, tabelas, campos, where, join, order, group)
             Catch ex As Exception
-                erro = False
+                ok = False
             End Try
 
         Else
@@ -63,7 +62,7 @@ Public Class frmRPE_Simular
                 dsTabelasRPE = webNet.select_tabelas_padrao(wn_wregcliente, tabelas, campos, where, join, order, group)
                 webNet.Close()
             Catch ex As Exception
-                erro = False
+                ok = False
                 If webNet IsNot Nothing Then webNet.Abort()
             End Try
 
@@ -71,7 +70,7 @@ Public Class frmRPE_Simular
         ' Both branches catch their exceptions, so the waiting screen always closes here.
         fechar_aguardando()
 
-        If Not erro Then
+        If Not ok Then
             erro_comum("Não foi possível acessar o banco de dados.")
             Return False
         End If
