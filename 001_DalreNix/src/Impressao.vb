@@ -108,8 +108,8 @@ Module Impressao
         End With
 
         Dim ls As Boolean = True
-        ' ls_erro stays True while no call has failed.
-        Dim ls_erro As Boolean = True
+        ' ls_ok stays True while no call has failed.
+        Dim ls_ok As Boolean = True
         Dim tbRetorno As New DataTable
         exibir_aguardando()
 
@@ -119,7 +119,7 @@ Module Impressao
             Try
                 tbRetorno = carregar_precoporloja_etiquetas(wn_wregcliente, stEtiqueta.codigoloja, tbEnvio)
             Catch ex As Exception
-                ls_erro = False
+                ls_ok = False
             End Try
         Else
             Dim ws As webLordaNor.ServiceNVSoapClient = Nothing
@@ -134,14 +134,14 @@ Module Impressao
                 If ws IsNot Nothing Then
                     ws.Abort()
                 End If
-                ls_erro = False
+                ls_ok = False
             End Try
         End If
 
         ' Both paths catch their own exceptions, so the waiting indicator is always closed here.
         fechar_aguardando()
 
-        If ls_erro = False Then
+        If ls_ok = False Then
             tbRetorno.Columns.Clear()
         End If
 
