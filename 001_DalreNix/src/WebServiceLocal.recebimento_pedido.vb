@@ -18,7 +18,7 @@ Partial Module WebServiceLocal
         Dim i, l As Integer
         '------------------------------------
         Dim dtHora As Date = Today
-        Dim nCodLoja As Integer = 0
+        Dim nCodEstoque As Integer = 0
         Dim nAtualizaEstoqueLojaPedido As Boolean = True
         Dim wn_total As Integer = 0
         Dim wn_recebido As Integer = 0
@@ -27,7 +27,7 @@ Partial Module WebServiceLocal
         ' The order status is 2 unless an item is found with qtde different from recebido.
         Dim wn_status As Integer = 2
         Dim cHora As String
-        Dim wn_tipolog, nCodLog As Integer
+        Dim wn_tipolog, nCodRecebeCabec As Integer
         '------------------------------------
         Dim cmd_datahora As New SqlCommand
         cmd_datahora.Connection = cn
@@ -327,9 +327,9 @@ Partial Module WebServiceLocal
             '------------------------------------------------------
             cmd_select_recebecabec.Parameters("pcod_pedcompra").Value = wn_codigopedido
             cmd_select_recebecabec.Parameters("pcod_loja").Value = wn_codigoloja
-            ' nCodLog holds the header key. Every pedcompra_recebeitens row written below points
-            ' to it.
-            nCodLog = cmd_select_recebecabec.ExecuteScalar
+            ' nCodRecebeCabec holds the header key. Every pedcompra_recebeitens row written below
+            ' points to it.
+            nCodRecebeCabec = cmd_select_recebecabec.ExecuteScalar
             '------------------------------------------------------
             For i = 0 To tbModelos.Rows.Count - 1
                 With tbModelos.Rows(i)
@@ -456,19 +456,19 @@ Partial Module WebServiceLocal
                     cmd_update_pedcomprapedidoitens.ExecuteNonQuery()
                     '------------------------------------------------
                     nAtualizaEstoqueLojaPedido = True
-                    nCodLoja = 0
+                    nCodEstoque = 0
                     ' Stock always goes to wn_codigolojaentradaestoque, which may differ from
                     ' wn_codigoloja recorded on the header and in the log.
                     cmd_select_estoque.Parameters("pcod_loja").Value = wn_codigolojaentradaestoque
                     cmd_select_estoque.Parameters("pcod_produto").Value = .Item("cod_produto")
                     dr_select_estoque = cmd_select_estoque.ExecuteReader
-                    ' nCodLoja holds the codigo of the existing estoque row. When a row is found
-                    ' the received quantity is added to it. Otherwise a new row starts at the
-                    ' received quantity.
+                    ' nCodEstoque holds the codigo of the existing estoque row. When a row is
+                    ' found the received quantity is added to it. Otherwise a new row starts at
+                    ' the received quantity.
                     If dr_select_estoque.Read = True Then
                         nAtualizaEstoqueLojaPedido = False
                         ' GetInt32 requires estoque.codigo to be an int column.
-                        nCodLoja = dr_select_estoque.GetInt32(0)
+                        nCodEstoque = dr_select_estoque.GetInt32(0)
                     End If
                     dr_select_estoque.Close()
                     If nAtualizaEstoqueLojaPedido = True Then
@@ -479,11 +479,11 @@ Partial Module WebServiceLocal
                         cmd_insert_estoque.ExecuteNonQuery()
                     Else
                         cmd_update_estoque.Parameters("precebido").Value = .Item("recebido")
-                        cmd_update_estoque.Parameters("pcodigo").Value = nCodLoja
+                        cmd_update_estoque.Parameters("pcodigo").Value = nCodEstoque
                         cmd_update_estoque.ExecuteNonQuery()
                     End If
                     '------------------------------------------------------
-                    cmd_insert_recebeitens.Parameters("pcod_recebecabec").Value = nCodLog
+                    cmd_insert_recebeitens.Parameters("pcod_recebecabec").Value = nCodRecebeCabec
                     cmd_insert_recebeitens.Parameters("pcod_produto").Value = .Item("cod_produto")
                     cmd_insert_recebeitens.Parameters("precebido").Value = .Item("recebido")
                     cmd_insert_recebeitens.Parameters("pprecocusto").Value = .Item("precocusto_pedido")
