@@ -562,7 +562,7 @@ Partial Module WebServiceLocal
         Dim dt_recebimento As Date = Today()
         Dim dt_primeiracompra As Date = Today()
 
-        Dim nmaximoTransf As Integer = 0
+        Dim nCodEstoque As Integer = 0
 
         Dim bit_produto_novo As Boolean = True
 
@@ -1020,16 +1020,16 @@ Partial Module WebServiceLocal
 
                             ' VERIFICAR SE SERÁ LANÇADO ESTOQUE NOVO 
                             bit_produto_novo = True
-                            ' nmaximoTransf carries estoque.codigo when a row exists for this
+                            ' nCodEstoque carries estoque.codigo when a row exists for this
                             ' store and product. Otherwise a new row starts at the received
                             ' quantity.
-                            nmaximoTransf = 0
+                            nCodEstoque = 0
                             cmdEstoque.Parameters("pcod_loja").Value = tbRecebe.Rows(0)("wn_codigolojaentradaestoque")
                             cmdEstoque.Parameters("pcod_produto").Value = .Item("cod_produto")
                             drEstoque = cmdEstoque.ExecuteReader()
                             If drEstoque.Read Then
                                 bit_produto_novo = False
-                                nmaximoTransf = drEstoque.GetInt32(0)
+                                nCodEstoque = drEstoque.GetInt32(0)
                             End If
                             drEstoque.Close()
                             If bit_produto_novo Then
@@ -1044,7 +1044,7 @@ Partial Module WebServiceLocal
                                 cmdUpdateEstoque.Parameters("precebido").Value = .Item("recebido")
                                 ' The increment happens in SQL, so it adds to whatever quantity is
                                 ' stored at that moment.
-                                cmdUpdateEstoque.Parameters("pcodigo").Value = nmaximoTransf
+                                cmdUpdateEstoque.Parameters("pcodigo").Value = nCodEstoque
                                 cmdUpdateEstoque.ExecuteNonQuery()
                             End If
 
