@@ -515,7 +515,7 @@ Partial Module WebServiceLocal
         Dim VendaCalcVenda As Single = 0
         Dim DataHoraServidor As DateTime = Today
         Dim dtOutraData As DateTime = Today
-        Dim altera_evolucao As Integer = 0
+        Dim cod_estoque As Integer = 0
         Dim fg As Boolean = True
 
         Dim cod_pedcompra_recebecabec As Integer
@@ -891,7 +891,7 @@ Partial Module WebServiceLocal
                 cmdInsertPedidoItens.ExecuteNonQuery()
 
                 fg = True
-                altera_evolucao = 0
+                cod_estoque = 0
 
                 ' Stock is booked to wn_codigolojaentradaestoque, which can differ from the
                 ' receiving store wn_codigoloja recorded on the header and the log.
@@ -900,9 +900,9 @@ Partial Module WebServiceLocal
                 drVerificaEstoque = cmdVerificaEstoque.ExecuteReader()
                 If drVerificaEstoque.Read() Then
                     fg = False
-                    ' altera_evolucao holds the estoque row's codigo here, and the increment below
+                    ' cod_estoque holds the estoque row's codigo here, and the increment below
                     ' uses it.
-                    altera_evolucao = drVerificaEstoque.GetInt32(0)
+                    cod_estoque = drVerificaEstoque.GetInt32(0)
                 End If
                 drVerificaEstoque.Close()
                 If fg Then
@@ -916,7 +916,7 @@ Partial Module WebServiceLocal
                 Else
 
                     cmdUpdateEstoque.Parameters("precebido").Value = mov_DRPRODUTO("recebido")
-                    cmdUpdateEstoque.Parameters("pcodigo").Value = altera_evolucao
+                    cmdUpdateEstoque.Parameters("pcodigo").Value = cod_estoque
                     cmdUpdateEstoque.ExecuteNonQuery()
                 End If
                 cmdInsertRecebeItens.Parameters("pcod_recebecabec").Value = cod_pedcompra_recebecabec
