@@ -27,7 +27,7 @@ Module OutrasFuncoes
         Dim wc_ultforma As String = ""
         'dimensoes para aplicar desconto item
         Dim wn_desconto_v As Single = 0
-        Dim wn_totaldescontov As Single = 0
+        Dim wn_precoliquido As Single = 0
 
         'preenchimento Fiscal
         For I = 0 To dsCupom.Tables("cupom_item").Rows.Count - 1
@@ -55,9 +55,9 @@ Module OutrasFuncoes
                 'será preenchido o campo desconto valor independente de haver desconto ou nao
 
                 If Math.Round(.Item("preco"), 2) <> Math.Round(.Item("precobruto"), 2) And .Item("desconto_v") <> 0 Then
-                    ' wn_totaldescontov holds the unit net price. It is the tax base for both
+                    ' wn_precoliquido holds the unit net price. It is the tax base for both
                     ' branches below.
-                    wn_totaldescontov = Math.Round(.Item("precobruto"), 2) - Math.Round(.Item("desconto_v"), 2)
+                    wn_precoliquido = Math.Round(.Item("precobruto"), 2) - Math.Round(.Item("desconto_v"), 2)
 
                     dsECF.Tables("itens").Rows(I).Item("vlbruto") = Math.Round(.Item("precobruto"), 2)
                     dsECF.Tables("itens").Rows(I).Item("desconto") = Math.Round(.Item("desconto_v"), 2)
@@ -69,14 +69,14 @@ Module OutrasFuncoes
 
                     dsECF.Tables("itens").Rows(I).Item("vlbruto_c") = decimal_para_string(Math.Round(.Item("precobruto"), 2))
                     dsECF.Tables("itens").Rows(I).Item("desconto_c") = decimal_para_string(Math.Round(.Item("desconto_v"), 2))
-                    dsECF.Tables("itens").Rows(I).Item("vlliquido_c") = decimal_para_string(wn_totaldescontov)
+                    dsECF.Tables("itens").Rows(I).Item("vlliquido_c") = decimal_para_string(wn_precoliquido)
                     dsECF.Tables("itens").Rows(I).Item("vltotal_c") = decimal_para_string(dsECF.Tables("itens").Rows(I).Item("vltotal"))
 
                     wn_desconto_v = Math.Round(.Item("qtd") * .Item("desconto_v"), 2)
                     dsECF.Tables("itens").Rows(I).Item("descontototal") = wn_desconto_v
                     dsECF.Tables("itens").Rows(I).Item("descontototal_c") = decimal_para_string(wn_desconto_v)
                 Else
-                    wn_totaldescontov = Math.Round(.Item("preco"), 2)
+                    wn_precoliquido = Math.Round(.Item("preco"), 2)
                     dsECF.Tables("itens").Rows(I).Item("vlbruto") = Math.Round(.Item("preco"), 2)
                     dsECF.Tables("itens").Rows(I).Item("desconto") = 0
                     dsECF.Tables("itens").Rows(I).Item("vlliquido") = Math.Round(.Item("preco"), 2)
@@ -93,18 +93,18 @@ Module OutrasFuncoes
 
                 ' Each tax adds qtd x unit net price x rate / 100. For example, 2 x 90.00 x 30 /
                 ' 100 = 54.00.
-                wn_totimpostos = wn_totimpostos + (.Item("qtd") * Math.Round(wn_totaldescontov, 2) * Math.Round(.Item("tributos_aproximados"), 2) / 100)
+                wn_totimpostos = wn_totimpostos + (.Item("qtd") * Math.Round(wn_precoliquido, 2) * Math.Round(.Item("tributos_aproximados"), 2) / 100)
                 'IMPOSTOS (FEDERAL EX: 4,20(equipto importado) OU 11,50 OU 4,0 OU 21,75/ ESTADUAL EX: 12/ OU 18)
                 If IsDBNull(.Item("ifederal")) Then
-                    wn_totimpfederal = wn_totimpfederal + ((.Item("qtd") * Math.Round(wn_totaldescontov, 2) * 4.2 / 100))
+                    wn_totimpfederal = wn_totimpfederal + ((.Item("qtd") * Math.Round(wn_precoliquido, 2) * 4.2 / 100))
                 Else
-                    wn_totimpfederal = wn_totimpfederal + (.Item("qtd") * Math.Round(wn_totaldescontov, 2) * Math.Round(.Item("ifederal"), 2) / 100)
+                    wn_totimpfederal = wn_totimpfederal + (.Item("qtd") * Math.Round(wn_precoliquido, 2) * Math.Round(.Item("ifederal"), 2) / 100)
                 End If
                 'IMPOSTOS (FEDERAL EX: 4,20(equipto importado) OU 11,50 OU 4,0 OU 21,75/ ESTADUAL EX: 12/ OU 18)
                 If IsDBNull(.Item("iestadual")) Then
-                    wn_totimpestadual = wn_totimpestadual + ((.Item("qtd") * Math.Round(wn_totaldescontov, 2) * 18 / 100))
+                    wn_totimpestadual = wn_totimpestadual + ((.Item("qtd") * Math.Round(wn_precoliquido, 2) * 18 / 100))
                 Else
-                    wn_totimpestadual = wn_totimpestadual + (.Item("qtd") * Math.Round(wn_totaldescontov, 2) * Math.Round(.Item("iestadual"), 2) / 100)
+                    wn_totimpestadual = wn_totimpestadual + (.Item("qtd") * Math.Round(wn_precoliquido, 2) * Math.Round(.Item("iestadual"), 2) / 100)
                 End If
             End With
         Next
