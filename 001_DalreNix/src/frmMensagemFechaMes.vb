@@ -18,17 +18,17 @@ Public Class frmMensagemFechaMes
 
         resultado_data = RotinasComunicacao.validar_data_servidor()
         Select Case resultado_data
-            Case 0
+            Case vbRmtValidarData.iDivergente
                 Rotinas.mensagem("Atenção!", "A data do seu computador está diferente da data do Servidor Retaguarda. Acerte a data do seu computador antes de fechar o mês.")
-            Case 1
-            Case 2
+            Case vbRmtValidarData.iValido
+            Case vbRmtValidarData.iErro
                 Rotinas.mensagem("Atenção!", "Não foi possível validar a data com o Servidor. Por favor tente mais tarde.")
-            Case 3
+            Case vbRmtValidarData.iOffline
                 Rotinas.mensagem("Atenção!", "Não foi possível acessar o Servidor. Verifique sua conexão com a internet e tente mais tarde.")
         End Select
 
-        ' Only result 1 deletes orders; any other value, including unlisted ones, skips cleanup.
-        If resultado_data = 1 Then
+        ' Only iValido deletes orders; any other value, including unlisted ones, skips cleanup.
+        If resultado_data = vbRmtValidarData.iValido Then
             wd_data_do_servidor = Today
 
             If apagar_antigos_reindexar() Then
