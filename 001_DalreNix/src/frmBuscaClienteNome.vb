@@ -10,7 +10,7 @@ Public Class frmBuscaClienteNome
     End Sub
 
     Private Sub txtNome_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNome.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then buscar_cliente()
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then buscar_cliente()
     End Sub
     Private Sub cmdAvancar_Click(sender As Object, e As EventArgs) Handles cmdAvancar.Click
         buscar_cliente()

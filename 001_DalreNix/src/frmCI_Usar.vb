@@ -130,7 +130,7 @@ Public Class frmCI_Usar
 
         ' Enter validates right away; every other key goes through so_numeros_dev to decide
         ' whether it is dropped.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             validar_contrato()
         Else
             e.Handled = so_numeros_dev(e, txtNumero, False)

@@ -44,7 +44,7 @@ Public Class frmDigitarSenha
     End Sub
 
     Private Sub txtSenha_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSenha.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             If confirma_senha() = True Then Me.Dispose()
         End If
     End Sub

@@ -284,7 +284,7 @@ Public Class frmEscolherFormaPagto
 
     Private Sub calValor_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles calValor.KeyPress
         ' Enter in the value field acts like the Receber button and the grid double click.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             If Not linha_valida(GridView1) Then
                 Exit Sub
             End If

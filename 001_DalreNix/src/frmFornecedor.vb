@@ -12,7 +12,7 @@ Public Class frmFornecedor
         filtrar_parte_nome_fornecedor()
     End Sub
     Private Sub TextEdit1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextEdit1.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             Call filtrar_parte_nome_fornecedor()
         End If
     End Sub

@@ -7,7 +7,7 @@ Public Class frmInformarChaveAcesso
     Private Sub txtChaveAcesso_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtChaveAcesso.KeyPress
         e.Handled = so_numeros_dev(e, txtChaveAcesso, False)
         '*** PRESSIONOU ENTER
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             If validar_chaveacesso(txtChaveAcesso.Text) Then
                 ' The key and the confirm flag go into shared state before Dispose, so the caller
                 ' can read them once the dialog closes. If the key never validates, the flag is

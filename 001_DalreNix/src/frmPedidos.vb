@@ -148,7 +148,7 @@ Public Class frmPedidos
     Private Sub txtpedido_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtpedido.KeyPress
         ' Spaces are trimmed on every key press, and only Enter (char 13) starts the search.
         txtpedido.Text = Trim(txtpedido.Text)
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             If txtpedido.Text <> "" Then filtrar_numero_pedido(txtpedido.Text)
         End If
     End Sub
