@@ -44,7 +44,7 @@ Public Class frmOperacoesSAT
         Select Case wn_fabricante
             Case 1
                 Try
-                    iRetMetodo = Bematech_FI_AbreCupom("")
+                    iRetMetodo = Bematech_FI_CancelaCupom()
                 Catch ex As Exception
                     erro_comum(Err.Description)
                 End Try
