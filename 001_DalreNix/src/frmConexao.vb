@@ -274,8 +274,6 @@ Public Class frmConexao
             fechar_aguardando()
             vl_cn.Close()
 
-            vl_retorno = True
-
         Catch ex As Exception
             vl_cn.Abort()
             fechar_aguardando()
