@@ -411,6 +411,8 @@ Public Class TestesWeb
         ok("historico_recebimento_pedido_cabec", WebServiceLocal.historico_recebimento_pedido_cabec(reg, 1, pedido))
         ok("historico_recebimento_pedido_itens", WebServiceLocal.historico_recebimento_pedido_itens(reg, recebe))
         ok("web_pegar_data_servidor", WebServiceLocal.web_pegar_data_servidor(reg))
+        ' A client date unlike the server's answers 0, whatever its day; day 1 must not read as "equal".
+        If WebServiceLocal.data_igual_servidor(reg, 1, 1, 2000) <> 0 Then erros.Add("data_igual_servidor: 01/01/2000 não é divergente")
         ok("recebimento_sem_pedido", WebServiceLocal.recebimento_sem_pedido(reg, Linha("cod_loja,cod_lojafeito,cod_usuario,qtdtotal,dtdocumento,vldocumento,nrdocumento,obsmarca", 1, 1, usuario, 3, Today, 105D, "NF 88", ""),
                                                                        Linha("cod_produto,cod_modelo,qtd", produto, modelo, 3), Linha("cod_modelocor,precocusto,precovenda,novoprecocusto,novoprecovenda", cor, 35D, 79.9D, 36D, 84.9D)))
         ok("dsPagar_InformaNotaFiscal", WebServiceLocal.dsPagar_InformaNotaFiscal(reg, 1234, 1))

@@ -170,7 +170,7 @@ Partial Module WebServiceLocal
             If wdia = wn_dia2 And wmes = wn_mes2 And wano = wn_ano2 Then
                 data_igual_servidor = 1
             Else
-                data_igual_servidor = wn_dia2
+                data_igual_servidor = 0 'divergente
             End If
 
         Catch ex As Exception
