@@ -171,6 +171,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = ex.Message
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -331,6 +332,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = Err.Description
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
@@ -443,6 +445,7 @@ Partial Module WebServiceLocal
                 tbRetorno.Rows(0)("mensagem") = Err.Description
                 tbRetorno.Rows(0)("vf") = False
             Catch ex2 As Exception
+                fechar_cn(cn)
                 tbRetorno.Rows(0)("mensagem") = "Houve um problema na comunicação com o Banco de Dados. Verifique sua conexão e tente novamente."
                 tbRetorno.Rows(0)("vf") = False
             End Try
