@@ -300,7 +300,7 @@ Public Class frmCredEfetivarAcodo
 
         If confirma("Salvar", "Confirma Efetivação do Acordo ?") Then
             ' The server confirms the agreement before anything is written locally. If the local
-            ' transaction below fails, its rollback cannot undo what the server already recorded.
+            ' transaction below fails, desfazer_contrato_acordo returns it to awaiting activation.
             If Not efetivar_contrato_acordo() Then
                 Exit Sub
             End If
@@ -381,7 +381,7 @@ Public Class frmCredEfetivarAcodo
 
             Try
                 ' If the connection or transaction cannot be started, nothing is written locally,
-                ' but the server has already confirmed the agreement.
+                ' and the agreement the server already confirmed is undone.
                 abrir_cnSQL(cnLoja)
                 trans1 = cnLoja.BeginTransaction()
                 comm1.Transaction = trans1
@@ -391,6 +391,7 @@ Public Class frmCredEfetivarAcodo
             Catch
                 fechar_cn(cnLoja)
                 erro_comum(Err.Description)
+                desfazer_contrato_acordo()
                 Exit Sub
             End Try
 
@@ -436,6 +437,7 @@ Public Class frmCredEfetivarAcodo
                 trans1.Rollback()
                 fechar_cn(cnLoja)
                 erro_comum(Err.Description)
+                desfazer_contrato_acordo()
             End Try
 
         End If
@@ -489,6 +491,29 @@ Public Class frmCredEfetivarAcodo
 
         Return True
     End Function
+
+    ''' <summary>
+    ''' Returns the agreement to status 1 (awaiting activation) on the server, undoing
+    ''' efetivar_contrato_acordo when the local sale could not be written.
+    ''' </summary>
+    Public Sub desfazer_contrato_acordo()
+        Dim wdt_processamento As New DataTable
+        Try
+            If wc_tipoacesso = "D" Then
+                wdt_processamento = WebServiceLocal.frmCredStatusContrato(wn_wregcliente, wn_codigocontratoescolhido, 1)
+            Else
+                Dim wbd As New webLordaNor.ServiceNVSoapClient
+                wbd.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                wdt_processamento = wbd.frmCredStatusContrato(wn_wregcliente, wn_codigocontratoescolhido, 1)
+                wbd.Close()
+            End If
+        Catch ex As Exception
+        End Try
+
+        If wdt_processamento.Rows.Count = 0 OrElse wdt_processamento.Rows(0).Item("vf") = False Then
+            Rotinas.mensagem("Atenção!", "Não foi possível desfazer a efetivação do acordo no Servidor.")
+        End If
+    End Sub
 
     Private Sub navSair_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles navSair.LinkClicked
         Me.Dispose()
