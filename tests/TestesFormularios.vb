@@ -660,6 +660,12 @@ Public Class TestesFormularios
     End Sub
 
     <Fact>
+    Public Sub Corrigir_Forma_de_Pagamento_com_loja_sem_limite_de_dias_na_retaguarda_volta_a_tabela_de_falha()
+        Retaguarda("delete from loja", "insert into loja (codigo,fantasia) values (3,'LOJA TRES')")
+        Assert.Equal(0, WebServiceLocal.liberar_alteracao_restricao_dinheiro(wn_wregcliente, 3, Today, 900, 1).Columns.Count)
+    End Sub
+
+    <Fact>
     Public Sub Cupom_SAT_em_teste_mostra_o_XML_e_fechar_nao_envia_ao_aparelho()
         Produto()
         Movimento()
