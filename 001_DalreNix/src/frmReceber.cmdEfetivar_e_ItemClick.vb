@@ -117,9 +117,8 @@ Partial Public Class frmReceber
 
             fechar_aguardando()
         Else
-            atualizar_ncm_preco_local()
-            ' Integrated modes report success after only the local update.
-            wb_sucessonota = True
+            ' Integrated modes report the result of the local update alone.
+            wb_sucessonota = atualizar_ncm_preco_local()
         End If
 
         If wb_sucessonota = True Then
