@@ -1372,7 +1372,7 @@ Module ACBr_Funcoes
         Dim lcRespostaACBr_Size As Long = 100240
 
         Try
-            lnRetorno = ACbrClasse.NFE_DistribuicaoDFePorUltNSU(35, "11222333000181", "0", lcRespostaACBr, lcRespostaACBr_Size)
+            lnRetorno = ACbrClasse.NFE_DistribuicaoDFePorUltNSU(stNFCe.ibgeUF, stNFCe.cnpj, "0", lcRespostaACBr, lcRespostaACBr_Size)
         Catch ex As Exception
             lnRetorno = 1000
             lcMsg = Err.Description
