@@ -417,6 +417,10 @@ Public Class TestesWeb
                                                                        Linha("cod_produto,cod_modelo,qtd", produto, modelo, 3), Linha("cod_modelocor,precocusto,precovenda,novoprecocusto,novoprecovenda", cor, 35D, 79.9D, 36D, 84.9D)))
         ok("dsPagar_InformaNotaFiscal", WebServiceLocal.dsPagar_InformaNotaFiscal(reg, 1234, 1))
         ok("dsPagar_TabelasGerais", WebServiceLocal.dsPagar_TabelasGerais(reg, 1, fornecedor, 1234, 420, Today, chave))
+        ' An invoice of 123.456,78 reaches the function as the form's Single; its receipt is still found.
+        Novo("pedcompra_recebecabec", "cod_pedcompra,cod_loja,data,numeronf,valornf,emissaonf,usuario", pedido, 1, Today, 1235, 123456.78D, Today, usuario)
+        Dim grande = CType(ok("dsPagar_TabelasGerais 123456,78", WebServiceLocal.dsPagar_TabelasGerais(reg, 1, fornecedor, 1235, CSng(123456.78D), Today, "")), DataSet)
+        If grande.Tables.Count <> 0 AndAlso grande.Tables("relacao_pedidos").Rows.Count = 0 Then erros.Add("dsPagar_TabelasGerais: nota de 123456,78 sem pedidos")
         ok("dsPagar_VerificarNotaLancada", WebServiceLocal.dsPagar_VerificarNotaLancada(reg, fornecedor, 1234))
         ok("dsPagar_VerificarNotaLancadaPelaChaveAcesso", WebServiceLocal.dsPagar_VerificarNotaLancadaPelaChaveAcesso(reg, chave))
         ' Customer register: saved, found by name, cashback shown, resent and renewed, LGPD check and erasure.

@@ -62,7 +62,7 @@ Partial Module WebServiceLocal
                           "from pedcompra_recebecabec " &
                           "inner join pedcompra on pedcompra_recebecabec.cod_pedcompra=pedcompra.codigo " &
                           "inner join fornecedor on pedcompra.cod_fornecedor=fornecedor.codigo " &
-                          "where cod_loja=@pcod_loja and pedcompra.cod_fornecedor=@pcod_fornecedor and numeronf=@pnumeronf and valornf=@pvalornf and lancado=0 and datepart(year,emissaonf)=@pano and datepart(month,emissaonf)=@pmes and datepart(day,emissaonf)=@pdia group by cod_pedcompra,cod_formapagto,pedcompra_recebecabec.codigo"
+                          "where cod_loja=@pcod_loja and pedcompra.cod_fornecedor=@pcod_fornecedor and numeronf=@pnumeronf and abs(valornf-@pvalornf)<=abs(@pvalornf)/10000000 and lancado=0 and datepart(year,emissaonf)=@pano and datepart(month,emissaonf)=@pmes and datepart(day,emissaonf)=@pdia group by cod_pedcompra,cod_formapagto,pedcompra_recebecabec.codigo"
         cm.Parameters.Add("pcod_loja", SqlDbType.Int)
         cm.Parameters.Add("pcod_fornecedor", SqlDbType.Int)
         cm.Parameters.Add("pnumeronf", SqlDbType.Int)
@@ -73,7 +73,10 @@ Partial Module WebServiceLocal
         cm.Parameters("pcod_loja").Value = wn_cod_loja
         cm.Parameters("pcod_fornecedor").Value = wn_cod_fornecedor
         cm.Parameters("pnumeronf").Value = wn_nota
-        cm.Parameters("pvalornf").Value = wn_valor
+        ' wn_valor is a Single (the web contract's type) and holds only about seven significant digits,
+        ' so the receipt's valornf is matched within the Single's rounding (less than one part in ten
+        ' million). CDbl keeps the Single's exact value; CDec alone would cut it to seven digits.
+        cm.Parameters("pvalornf").Value = CDec(CDbl(wn_valor))
         cm.Parameters("pano").Value = li_ano
         cm.Parameters("pmes").Value = li_mes
         cm.Parameters("pdia").Value = li_dia
