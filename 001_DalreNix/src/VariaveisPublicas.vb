@@ -494,7 +494,7 @@ Module VariaveisPublicas
         Public fornecedor_fantasia As String ' campo usado apenas no pagamento (saida , entrada feito diretamente)
 
         Public numeronf As Integer
-        Public valornf As Single
+        Public valornf As Decimal
         Public emissaonf As Date
         Public chaveacessonfe As String
         Public chavecnpjfornecedor As Integer
