@@ -120,8 +120,7 @@ Partial Public Class frmFecharVenda
                         'perde a info do serviço. e só permitir vender em CAIXA, CRED, DEB e CHEQ
                         fraCliente.CustomHeaderButtons(0).Properties.Visible = False
                         fraCliente.CustomHeaderButtons(1).Properties.Visible = False
-                        ' Edit is disabled for these orders, but it is enabled again further down
-                        ' once the order loads.
+                        ' Edit stays disabled for these orders once the order loads.
                         cmdEditarPedido.Enabled = False
                     Else
                         cmdEditarPedido.Enabled = True
@@ -147,12 +146,12 @@ Partial Public Class frmFecharVenda
 
 
                     ' After a successful load the order number and order search are locked, and
-                    ' closing, editing and new sale are enabled.
+                    ' closing and new sale are enabled; editing only for orders without home delivery.
                     txtPedido.Enabled = False
                     fraVendedor.CustomHeaderButtons(0).Properties.Enabled = False
                     cmdPedido.Enabled = False
                     cmdIniciarVenda.Enabled = True
-                    cmdEditarPedido.Enabled = True
+                    cmdEditarPedido.Enabled = (.Item("cod_pedidomp") = 0)
                     tilFechamento.Enabled = True
                     GroupControl2.Enabled = True
 
