@@ -294,17 +294,17 @@ Public Class TestesImpressao
         FecharVenda501()
         S.Executar("dalrenix", "update modelo set iestadual=18 where codigo=10")
         Assert.Matches("^35\d{4}11222333000181650010000001241", S.Tabela("dalrenix", "select sat_chaveacesso from venda_cabec where cod_pedido=501 order by codigo desc").Rows(0)(0).ToString())
-        ' The same order for home delivery (cod_pedidomp, no freight) loads with its edit button off.
+        ' The same order for home delivery (cod_pedidomp, no freight) loads with its edit and customer buttons off.
         S.Executar("dalrenix", "update pedido_cabec set cod_status=1,cod_pedidomp=7 where codigo=501")
         S.Executar("DB" & Registro, "insert into mp_fretepedidointerno (faixainicio,faixafinal,valorfrete) values (0,1000,0)")
         Dim estado As Boolean() = Nothing
         AoAbrir(Of frmFecharVenda)(Sub(v)
-                                       estado = {v.carrega_pedido(501), v.cmdEditarPedido.Enabled}
+                                       estado = {v.carrega_pedido(501), v.cmdEditarPedido.Enabled, v.fraCliente.CustomHeaderButtons(0).Properties.Visible}
                                        v.cmdSair.PerformClick()
                                    End Sub)
         chamar_formulario(10, 10)
         S.Executar("dalrenix", "update pedido_cabec set cod_pedidomp=0 where codigo=501")
-        Assert.Equal({True, False}, estado)
+        Assert.Equal({True, False, False}, estado)
     End Sub
 
     <Fact>

@@ -182,6 +182,7 @@ Partial Public Class frmFecharVenda
 
                     ' A customer code of 0 means an unregistered customer. Person type defaults to
                     ' 1 with empty name and documents, and the second header button stays hidden.
+                    ' Both customer buttons stay hidden for home-delivery orders (cod_pedidomp).
                     If .Item("codigocliente") = 0 Then
                         lblNomeCliente.Text = "CLIENTE NÃO CADASTRADO"
                         wn_codpessoaescolhido = 1
@@ -189,7 +190,7 @@ Partial Public Class frmFecharVenda
                         wc_cpfescolhido = ""
                         wc_cnpjescolhido = ""
                         wn_codigoclienteescolhido = 0
-                        fraCliente.CustomHeaderButtons(0).Properties.Visible = True
+                        fraCliente.CustomHeaderButtons(0).Properties.Visible = (.Item("cod_pedidomp") = 0)
                         fraCliente.CustomHeaderButtons(1).Properties.Visible = False
                     Else
                         lblNomeCliente.Text = Trim(.Item("nome"))
@@ -211,8 +212,8 @@ Partial Public Class frmFecharVenda
                         wc_nomeescolhido = .Item("nome")
                         wn_codigoclienteescolhido = .Item("codigocliente")
 
-                        fraCliente.CustomHeaderButtons(0).Properties.Visible = True
-                        fraCliente.CustomHeaderButtons(1).Properties.Visible = True
+                        fraCliente.CustomHeaderButtons(0).Properties.Visible = (.Item("cod_pedidomp") = 0)
+                        fraCliente.CustomHeaderButtons(1).Properties.Visible = (.Item("cod_pedidomp") = 0)
                     End If
                 End With
 
