@@ -212,11 +212,11 @@ Public Class TestesWeb
         Dim tam = Novo("tamanho", "descricao,ordem", "GG", 4), marca = Novo("marca", "descricao,cnpj", "ATLAS", "11.222.333/0001-81")
         Dim modelo = Novo("modelo", "descricao,cod_marca,cod_genero,cod_categoria,cod_unidade,ativo,ncm,picmscompra", "JAQUETA", marca, Novo("genero", "descricao", "MASCULINO"), Novo("categoria", "descricao", "CASACOS"), 1, 1, "62034200", 0)
         Dim cor = Novo("modelo_cor", "cor_aux,cod_modelo,precovenda,precovendainicial,precoparcelado,precocusto", "VERDE", modelo, 199.9, 199.9, 0, 80)
-        Dim produto = Novo("produto", "codbarras,cod_modelocor,cod_tamanho,codproprio,codEAN", "7893000000015", cor, tam, "", "")
+        Dim produto = Novo("produto", "codbarras,cod_modelocor,cod_tamanho,codproprio,codEAN", "7893000000015", cor, tam, "", "7893000000015")
         Dim fornecedor = Novo("fornecedor", "fantasia,razao,indefinido,usarpedcompra", "ATLAS", "ATLAS MODA LTDA", 0, True)
         Dim pedido = Novo("pedcompra", "cod_fornecedor,codigopedido,dtemissao,dtentrega,cod_status,cod_statusrecebe,qtde,recebido,saldo", fornecedor, "7001", Today, Today, 1, 2, 5, 0, 5)
         Novo("pedcompra_item", "cod_pedcompra,cod_loja,cod_modelo,cod_modelocor,cod_produto,qtde,recebido,saldo,precocusto,precovenda,precocompraparcelado", pedido, 1, modelo, cor, produto, 5, 0, 5, 80, 199.9, 0)
-        Dim avisos As New List(Of String), notas = -1
+        Dim avisos As New List(Of String), notas = -1, xml = -1
         Dim respostas = Responder(avisos)
         ' Caixa › Receber Mercadoria › com pedido: the order found by its number, all of it received with invoice 5678.
         AoAbrir(Of frmTipoRecebimento2)(Sub(t) t.cmdReceberPedido.PerformClick())
@@ -224,6 +224,17 @@ Public Class TestesWeb
                                    p.txtpedido.Text = "7001"
                                    p.cmdBuscaNumero.PerformClick()
                                    AoAbrir(Of frmReceber)(Sub(r)
+                                                              ' The invoice's XML lists 2 jackets: its key validated twice counts them once.
+                                                              stRepositorio.chaveacessonfe = "35" & Today.ToString("yyMM") & "11222333000181550010000056781000056785"
+                                                              r.txtChaveAcesso.Text = stRepositorio.chaveacessonfe
+                                                              VariaveisPublicas.tbProdutosXML = New DataTable
+                                                              VariaveisPublicas.tbProdutosXML.Columns.Add("cEAN")
+                                                              VariaveisPublicas.tbProdutosXML.Columns.Add("qCom", GetType(Integer))
+                                                              VariaveisPublicas.tbProdutosXML.Rows.Add("7893000000015", 2)
+                                                              r.validar_chaveacesso()
+                                                              r.validar_chaveacesso()
+                                                              xml = r.dsReceber.Tables("pedcompra_receber").Rows(0)("receber")
+                                                              VariaveisPublicas.tbProdutosXML = New DataTable
                                                               r.cmdReceberTudo.PerformClick()
                                                               AoAbrir(Of frmReceberDetalhes)(Sub(d)
                                                                                                  d.txtNota.Text = "5678"
@@ -248,6 +259,7 @@ Public Class TestesWeb
         respostas.Dispose()
         Assert.Equal({"Recebimento efetuado com sucesso."}, avisos)
         Assert.Equal(1, notas)
+        Assert.Equal(2, xml)
     End Sub
 
     ' Inserts a head-office row and returns its code.

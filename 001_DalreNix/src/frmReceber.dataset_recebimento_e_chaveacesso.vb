@@ -382,8 +382,8 @@ Partial Public Class frmReceber
 
     Public Function validar_chaveacesso() As Boolean
         ' Compared before spaces are removed. When the same key is already loaded, the lookup is
-        ' skipped and the XML already in memory is applied again, which adds its quantities once
-        ' more.
+        ' skipped and the XML already in memory is applied, once per screen (see
+        ' preencher_quantidades_xml).
         If stRepositorio.chaveacessonfe = txtChaveAcesso.Text Then
             preencher_quantidades_xml()
             Return True
@@ -494,6 +494,9 @@ Partial Public Class frmReceber
     Public Function preencher_quantidades_xml() As Boolean
         Dim wn_aux As Integer
         Dim wn_tot As Integer = 0
+        ' The quantities of a key are added once per screen; validating the same key again adds nothing.
+        If wc_chavepreenchida = stRepositorio.chaveacessonfe Then Return True
+        wc_chavepreenchida = stRepositorio.chaveacessonfe
         For wn_aux = 0 To tbProdutosXML.Rows.Count - 1
             With tbProdutosXML.Rows(wn_aux)
                 ' Not typed, so there is no length check and no message. Each XML line adds its

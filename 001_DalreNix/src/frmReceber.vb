@@ -25,6 +25,11 @@ Partial Class frmReceber
     Private wc_recebimentocompleto As String
 
     ''' <summary>
+    ''' The access key whose XML quantities were already added on this screen.
+    ''' </summary>
+    Private wc_chavepreenchida As String = ""
+
+    ''' <summary>
     ''' The value is the Windows class style that greys out and disables the title-bar close box. It
     ''' takes effect only when combined into CreateParams.ClassStyle before the window handle is
     ''' created. Setting it later does not change an existing window.
