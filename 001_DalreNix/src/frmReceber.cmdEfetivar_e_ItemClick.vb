@@ -163,6 +163,8 @@ Partial Public Class frmReceber
     End Sub
 
     Private Sub cmdLimparTudo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles cmdLimparTudo.ItemClick
+        ' Validating the same key again after this fills its XML quantities anew.
+        wc_chavepreenchida = ""
         For Each wdrrecebimento_item As DataRow In dsReceber.Tables("pedcompra_receber").Rows
             wdrrecebimento_item("receber") = 0
         Next

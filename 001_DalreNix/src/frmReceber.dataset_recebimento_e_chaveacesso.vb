@@ -494,7 +494,7 @@ Partial Public Class frmReceber
     Public Function preencher_quantidades_xml() As Boolean
         Dim wn_aux As Integer
         Dim wn_tot As Integer = 0
-        ' The quantities of a key are added once per screen; validating the same key again adds nothing.
+        ' The quantities of a key are added once; validating the same key again adds nothing until Limpar Tudo.
         If wc_chavepreenchida = stRepositorio.chaveacessonfe Then Return True
         wc_chavepreenchida = stRepositorio.chaveacessonfe
         For wn_aux = 0 To tbProdutosXML.Rows.Count - 1
