@@ -578,6 +578,27 @@ Public Class TestesFormularios
         chamar_formulario(10, 65, 3)
         ' 10 days late: 2% fine plus 3% a month for 10 days.
         Assert.Equal({"ROSA SILVA", "ROSA SILVA", "3-100 2X SEM ENTRADA ABERTO LOJA TRES", "1/2 10 103 EM ABERTO", "2/2 0 100 EM ABERTO"}, vistos)
+        ' Receiving 1/2 while the store database cannot be opened: the server's settlement is undone.
+        Retaguarda("update cred_contrato set codstatus=2", "update cred_parcela set protesto=1,valorprotesto=0")
+        S.Executar("dalrenix", "insert into venda_movimento (codigo,descricao,cod_tipo,ativo,IDmovimento) values (23,'PARCELA CREDIARIO',5,1,'PC')")
+        S.Executar("dalrenix", "insert into venda_pagto (codigo,descricao,cod_grupo,ativo,IDpagto) values (1,'DINHEIRO',1,1,'')")
+        stCliente.codigo = S.Tabela(Hq, "select max(codigo) from clientes").Rows(0)(0)
+        AoAbrir(Of frmCredReceberParcela)(Sub(r)
+            r.dsTabelas.Tables("cred_parcelaaberto").Rows(0)("marcar") = True
+            Clicar(r, r.navReceber)
+            AoAbrir(Of frmEscolherFormaPagto)(Sub(f)
+                f.GridView1.FocusedRowHandle = 0
+                f.cmdReceber.PerformClick()
+            End Sub)
+            r.SimpleButton2.PerformClick()
+            Respostas.Enqueue(True)
+            cnLoja.ConnectionString = S.Conexao("semloja")
+            Clicar(r, r.navEfetivar)
+            cnLoja.ConnectionString = S.Conexao("dalrenix")
+            Clicar(r, r.navSair)
+        End Sub)
+        Global.My.MyProject.Forms.frmCredReceberParcela.ShowDialog()
+        Assert.Equal({"1 2", "1 2"}, S.Tabela(Hq, "select p.codstatus,c.codstatus from cred_parcela p inner join cred_contrato c on p.codcontrato=c.codigo order by p.nparcela").Rows.Cast(Of DataRow).Select(Function(x) x(0) & " " & x(1)))
     End Sub
 
     <Fact>

@@ -555,7 +555,8 @@ Public Class frmCredReceberParcela
         Dim wt_parcelaretornada As New DataTable
         ' The server settlement runs before anything is written locally. A returned table with no
         ' columns means it failed, and the receipt stops here with nothing recorded in the store
-        ' database.
+        ' database. If the local write below fails, desfazer_recebimento_parcela reopens the
+        ' installments on the server.
         wt_parcelaretornada = efetivar_recebimento_parcela()
 
         If wt_parcelaretornada.Columns.Count = 0 Then
@@ -649,12 +650,13 @@ Public Class frmCredReceberParcela
         Dim StrConMovimento As SqlClient.SqlTransaction
 
         Dim wn_codvendacab, wn_codvendapagto As Integer
+        Dim wl_gravou As Boolean = False
 
         wn_codvendacab = 0
         wn_codvendapagto = 0
 
         ' Opening the connection and starting the transaction happen before any write; a failure
-        ' here leaves the store database untouched.
+        ' here leaves the store database untouched, and the server settlement is undone.
         Try
 
             Rotinas.abrir_cnSQL(cnLoja)
@@ -670,6 +672,7 @@ Public Class frmCredReceberParcela
         Catch ex As Exception
             Rotinas.fechar_cn(cnLoja)
             Rotinas.erro_comum(Err.Description)
+            desfazer_recebimento_parcela(wt_parcelaretornada)
             Exit Sub
         End Try
 
@@ -724,6 +727,7 @@ Public Class frmCredReceberParcela
             ' Commit comes before printing, so a print failure cannot undo the recorded sale; the
             ' inner Try swallows print errors and the form closes either way.
             StrConMovimento.Commit()
+            wl_gravou = True
             Rotinas.fechar_cn(cnLoja)
 
             ' Runs only after a successful commit.
@@ -758,11 +762,13 @@ Public Class frmCredReceberParcela
 
         Catch ex As Exception
 
-            ' Only the local inserts are rolled back; the server settlement already made by
-            ' efetivar_recebimento_parcela is not touched by this handler.
-            StrConMovimento.Rollback()
+            ' The local inserts are rolled back (a dropped connection has already discarded them),
+            ' and the server settlement made by efetivar_recebimento_parcela is undone unless the
+            ' sale was already committed.
+            If StrConMovimento.Connection IsNot Nothing Then StrConMovimento.Rollback()
             Rotinas.fechar_cn(cnLoja)
             Rotinas.erro_comum(Err.Description)
+            If Not wl_gravou Then desfazer_recebimento_parcela(wt_parcelaretornada)
             Exit Sub
 
         End Try
@@ -879,6 +885,40 @@ Public Class frmCredReceberParcela
         Return tbParcelasBaixar
 
     End Function
+
+    ''' <summary>
+    ''' Reopens on the server the installments efetivar_recebimento_parcela settled (tbParcelas),
+    ''' with their contracts, when the local sale could not be written.
+    ''' </summary>
+    Public Sub desfazer_recebimento_parcela(ByVal tbParcelas As DataTable)
+
+        Dim tbContratos As New DataTable("contrato")
+        tbContratos.Columns.Add("codigo", GetType(Integer))
+
+        For wn_x As Integer = 0 To dsTabelas.Tables("cred_parcelaaberto").Rows.Count - 1
+            With dsTabelas.Tables("cred_parcelaaberto").Rows(wn_x)
+                If .Item("marcar") = True Then tbContratos.Rows.Add(.Item("codigo_contrato"))
+            End With
+        Next
+
+        Dim wt_retorno As New DataTable
+        Try
+            If wc_tipoacesso = "D" Then
+                wt_retorno = WebServiceLocal.frmCredEstornarParcelasBaixadas(wn_wregcliente, tbParcelas, tbContratos)
+            Else
+                Dim TwsLordaNor As New ServiceNVSoapClient
+                TwsLordaNor.Endpoint.Address = New System.ServiceModel.EndpointAddress(wc_cnWeb)
+                wt_retorno = TwsLordaNor.frmCredEstornarParcelasBaixadas(wn_wregcliente, tbParcelas, tbContratos)
+                TwsLordaNor.Abort()
+            End If
+        Catch ex As Exception
+        End Try
+
+        If wt_retorno.Rows.Count = 0 OrElse wt_retorno.Rows(0)("vf") = False Then
+            Rotinas.mensagem("Atenção!", "Não foi possível desfazer a baixa das parcelas no Servidor.")
+        End If
+
+    End Sub
 
     ''' <summary>
     ''' Prints one receipt listing all marked installments and all payment rows. Preview or print
