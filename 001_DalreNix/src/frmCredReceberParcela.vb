@@ -586,7 +586,7 @@ Public Class frmCredReceberParcela
 
         Dim cmGravarVendaCabec As New SqlClient.SqlCommand
         cmGravarVendaCabec.Connection = cnLoja
-        cmGravarVendaCabec.CommandText = "insert into venda_cabec (cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,data,hora,vldesconto,vlliquido,obs,cod_status,chaveretaguarda,bccomissao) values (@pcod_vendatipo,@pcod_vendamovimento,@pcod_usuario,@pcod_vendedor,@pcod_pedido,@pcod_caixaloja,@pcod_estacao,@pdata,@phora,@pvldesconto,@pvlliquido,@pobs,2,0,0)"
+        cmGravarVendaCabec.CommandText = "insert into venda_cabec (cod_vendatipo,cod_vendamovimento,cod_usuario,cod_vendedor,cod_pedido,cod_caixaloja,cod_estacao,data,hora,vldesconto,vlliquido,obs,cod_status,chaveretaguarda,bccomissao) values (@pcod_vendatipo,@pcod_vendamovimento,@pcod_usuario,@pcod_vendedor,@pcod_pedido,@pcod_caixaloja,@pcod_estacao,@pdata,@phora,@pvldesconto,@pvlliquido,@pobs,2,0,0); select cast(scope_identity() as int)"
         cmGravarVendaCabec.Parameters.Add("pcod_vendatipo", SqlDbType.Int)
         cmGravarVendaCabec.Parameters.Add("pcod_vendamovimento", SqlDbType.Int)
         cmGravarVendaCabec.Parameters.Add("pcod_usuario", SqlDbType.Int)
@@ -613,14 +613,6 @@ Public Class frmCredReceberParcela
         cmGravarVendaCabec.Parameters("pvldesconto").Value = 0
         cmGravarVendaCabec.Parameters("pvlliquido").Value = calValor.Value
         cmGravarVendaCabec.Parameters("pobs").Value = wc_obs
-
-        Dim cmBuscaUltimaVenda As New SqlClient.SqlCommand
-        cmBuscaUltimaVenda.Connection = cnLoja
-        ' The new venda_cabec key is taken as the highest codigo for this cash register, read
-        ' inside the same transaction right after the insert.
-        cmBuscaUltimaVenda.CommandText = "select top 1 codigo from venda_cabec where cod_caixaloja=@pcod_caixaloja order by codigo desc"
-        cmBuscaUltimaVenda.Parameters.Add("pcod_caixaloja", SqlDbType.Int)
-        cmBuscaUltimaVenda.Parameters("pcod_caixaloja").Value = stLoja.codigocaixa
 
         Dim cmGravarPagtos As New SqlClient.SqlCommand
         cmGravarPagtos.Connection = cnLoja
@@ -664,7 +656,6 @@ Public Class frmCredReceberParcela
             StrConMovimento = cnLoja.BeginTransaction
 
             cmGravarVendaCabec.Transaction = StrConMovimento
-            cmBuscaUltimaVenda.Transaction = StrConMovimento
             cmGravarPagtos.Transaction = StrConMovimento
             cmGravarBaixa.Transaction = StrConMovimento
             cmGravarFila.Transaction = StrConMovimento
@@ -678,11 +669,9 @@ Public Class frmCredReceberParcela
 
         Try
 
-            cmGravarVendaCabec.ExecuteNonQuery()
-
-            ' The scalar is stored in an Integer and used as the key for all payment, settlement
-            ' and queue rows.
-            wn_codvendacab = cmBuscaUltimaVenda.ExecuteScalar
+            ' The insert returns the venda_cabec code it generated, the key for all payment,
+            ' settlement and queue rows.
+            wn_codvendacab = cmGravarVendaCabec.ExecuteScalar
 
             With DsCaixa
 

@@ -140,7 +140,6 @@ Public Class frmVP_Vender
         ' undoes local rows.
         Dim cnTrans As SqlClient.SqlTransaction
         Dim cmdIns As New SqlClient.SqlCommand
-        Dim cmdGetID As New SqlClient.SqlCommand
         Dim cmdInsItem As New SqlClient.SqlCommand
         Dim cmdInsFila As New SqlClient.SqlCommand
 
@@ -181,7 +180,7 @@ Public Class frmVP_Vender
             + "2," _
             + "0," _
             + "0," _
-            + "@pchaveauxiliar)"
+            + "@pchaveauxiliar); select cast(scope_identity() as int)"
         cmdIns.Parameters.Add("pcod_vendatipo", SqlDbType.Int)
         cmdIns.Parameters.Add("pcod_vendamovimento", SqlDbType.Int)
         cmdIns.Parameters.Add("pcod_usuario", SqlDbType.Int)
@@ -210,13 +209,6 @@ Public Class frmVP_Vender
         cmdIns.Parameters("pvlliquido").Value = calValor.Value
         cmdIns.Parameters("pobs").Value = "VENDA VALE PRESENTE"
         cmdIns.Parameters("pchaveauxiliar").Value = wn_chaveauxiliar
-
-        cmdGetID.Connection = cnLoja
-        ' Runs in the same transaction right after the header insert, and takes the highest codigo
-        ' for this till as the new sale id.
-        cmdGetID.CommandText = "select top 1 codigo from venda_cabec where cod_caixaloja=@pcod_caixaloja order by codigo desc"
-        cmdGetID.Parameters.Add("pcod_caixaloja", SqlDbType.Int)
-        cmdGetID.Parameters("pcod_caixaloja").Value = stLoja.codigocaixa
 
         'salvar tabela pagamento
         cmdInsItem.Connection = cnLoja
@@ -248,7 +240,6 @@ Public Class frmVP_Vender
             cnTrans = cnLoja.BeginTransaction
 
             cmdIns.Transaction = cnTrans
-            cmdGetID.Transaction = cnTrans
             cmdInsItem.Transaction = cnTrans
             cmdInsFila.Transaction = cnTrans
 
@@ -259,9 +250,8 @@ Public Class frmVP_Vender
         End Try
 
         Try
-            cmdIns.ExecuteNonQuery()
-            'pega o ID da ultima inserção
-            wn_cod_venda = cmdGetID.ExecuteScalar
+            ' The insert returns the venda_cabec code it generated.
+            wn_cod_venda = cmdIns.ExecuteScalar
 
             'add pagamentos
             For wn_i2 = 0 To DsCaixa.pagto_outras_operacoes.Rows.Count - 1
