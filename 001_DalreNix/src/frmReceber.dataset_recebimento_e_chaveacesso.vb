@@ -382,8 +382,8 @@ Partial Public Class frmReceber
 
     Public Function validar_chaveacesso() As Boolean
         ' Compared before spaces are removed. When the same key is already loaded, the lookup is
-        ' skipped and the XML already in memory is applied, once per screen (see
-        ' preencher_quantidades_xml).
+        ' skipped and the XML already in memory is applied; preencher_quantidades_xml adds its
+        ' quantities only once.
         If stRepositorio.chaveacessonfe = txtChaveAcesso.Text Then
             preencher_quantidades_xml()
             Return True
